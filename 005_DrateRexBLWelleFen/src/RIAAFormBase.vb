@@ -1,0 +1,118 @@
+Imports Normetra.Utils.Convert
+Imports Normetra.Utils.FileSystem
+Imports RIAASecurity
+
+Partial Public Class RIAAFormBase
+    Inherits System.Windows.Forms.Form
+
+    Private _oLastCursor As System.Windows.Forms.Cursor = Cursors.Default
+    Private _sHelpFile As String = ""
+    Private _sHelpKeyword As String = ""
+
+#Region " Constructors "
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+#End Region
+
+    Public Property HelpKeyword() As String
+        Get
+            Return _sHelpKeyword
+        End Get
+        Set(ByVal Value As String)
+            _sHelpKeyword = Value
+        End Set
+    End Property
+
+#Region " Working "
+
+    Protected Sub Working()
+        Me.Cursor = Cursors.WaitCursor
+    End Sub
+
+    ''' <summary>
+    ''' Always sets the default cursor, not the one shown before Working.
+    ''' </summary>
+    Protected Sub NotWorking()
+        Me.Cursor = Cursors.Default
+    End Sub
+
+#End Region
+
+#Region " BindField "
+
+    Protected Sub BindField(ByVal control As System.Windows.Forms.Control, ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String)
+        Dim oBinding As System.Windows.Forms.Binding
+        ' Walks backwards so that removing a binding does not shift the indexes still to be
+        ' visited.
+        For i As Integer = control.DataBindings.Count - 1 To 0 Step -1
+            oBinding = control.DataBindings.Item(i)
+            If oBinding.PropertyName = propertyName Then control.DataBindings.Remove(oBinding)
+        Next
+        ' Any earlier binding on this property was removed above, because WinForms throws when a
+        ' second binding targets the same property.
+        control.DataBindings.Add(propertyName, dataSource, dataMember)
+    End Sub
+
+#End Region
+
+#Region " ResetBinding "
+    ''' <summary>
+    ''' Behaves exactly like BindField, replacing any existing binding rather than adding one.
+    ''' </summary>
+    Protected Sub ResetBinding(ByVal control As System.Windows.Forms.Control, ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String)
+        Call BindField(control, propertyName, dataSource, dataMember)
+    End Sub
+#End Region
+
+    Private Sub RIAAFormBase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Call SetupHelpFile()
+    End Sub
+
+#Region " SetupHelpFile "
+
+    Private Sub SetupHelpFile()
+        _sHelpFile = ApplicationPath() & "RIAA.CHM"
+    End Sub
+
+#End Region
+
+#Region " UnBindControl "
+
+    Private Sub UnBindControl(ByVal control As System.Windows.Forms.Control)
+
+        Dim oBinding As System.Windows.Forms.Binding
+
+        For i As Integer = control.DataBindings.Count - 1 To 0 Step -1
+            oBinding = control.DataBindings.Item(i)
+            control.DataBindings.Remove(oBinding)
+        Next
+
+    End Sub
+
+#End Region
+    Private Sub RIAAFormBase_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+        Dim oControl As Control
+        ' Only the form's direct children are visited, so controls inside containers keep their
+        ' bindings.
+        For Each oControl In Me.Controls
+            Call UnBindControl(oControl)
+        Next
+    End Sub
+
+    Private Sub RIAAFormBase_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        ' KeyPreview is set in the designer, so the form sees F1 even when a child control has
+        ' focus.
+        If e.KeyCode = Windows.Forms.Keys.F1 Then
+            ' Show the help file
+            If IO.File.Exists(_sHelpFile) Then
+                Help.ShowHelp(Me, _sHelpFile, _sHelpKeyword)
+            Else
+                MessageBox.Show("The help file: " & _sHelpFile & " could not be found.", "Help", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
+    End Sub
+End Class

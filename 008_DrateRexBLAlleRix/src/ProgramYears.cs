@@ -1,0 +1,159 @@
+using System;
+using System.Data;
+using System.Runtime.CompilerServices;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace DrateRex.BL.AlleRix
+{
+	
+	/// <summary>
+	/// Programme years table with start and end dates, read from the local ProgramYears file.
+	/// </summary>
+	public class ProgramYears : WelleFen.Base
+	{
+		
+		private DataTable _oTaxRates;
+        private DataView _dvProgramYears;
+        private int _MinYear;
+
+		#region ProgramYear Work Items
+		
+		[IndexerName("ProgramYearFromDate")]
+		public int this[DateTime TheDate]
+		{
+			get
+			{
+				var oDV = new DataView();
+				oDV.Table = oMyData;
+				// Finds the year whose StartDate to EndDate range includes the date, both ends
+				// inclusive; when ranges overlap, the first matching row wins.
+				oDV.RowFilter = "#" + TheDate.ToShortDateString() + "# >= StartDate AND #" + TheDate.ToShortDateString() + "# <=EndDate";
+				
+				if (oDV.Count == 0)
+				{
+					throw new ApplicationException("There is no program year defined for " + TheDate.ToShortDateString());
+				}
+				
+				return Conversions.ToInteger(oDV[0]["ProgramYear"]);
+			}
+		}
+		
+		public DateTime get_StartDateofProgramYear(int TheYear)
+		{
+			var oDV = new DataView();
+			oDV.Table = oMyData;
+			oDV.RowFilter = "ProgramYear=" + TheYear.ToString();
+			
+			if (oDV.Count == 0)
+			{
+				throw new ApplicationException("There is no program year " + TheYear.ToString());
+			}
+			
+			return Conversions.ToDate(oDV[0]["StartDate"]);
+		}
+		
+		public DateTime get_EndDateofProgramYear(int TheYear)
+		{
+			var oDV = new DataView();
+			oDV.Table = oMyData;
+			oDV.RowFilter = "ProgramYear=" + TheYear.ToString();
+			
+			if (oDV.Count == 0)
+			{
+				throw new ApplicationException("There is no program year " + TheYear.ToString());
+			}
+			
+			return Conversions.ToDate(oDV[0]["EndDate"]);
+		}
+		
+		#endregion ProgramYear Work Items
+		
+		public int Count
+		{
+			get
+			{
+				return YearsList.Count;
+			}
+		}
+		
+		/// <summary>
+		/// The view is built once and cached; it filters on _MinYear and sorts newest first, and
+		/// later changes to oMyData are not picked up.
+		/// </summary>
+		public DataView YearsList
+		{
+			get
+			{
+				if (_dvProgramYears == null)
+				{
+					_dvProgramYears = new DataView(oMyData);
+					_dvProgramYears.RowFilter = "ProgramYear >= " + _MinYear.ToString();
+					_dvProgramYears.Sort = "ProgramYear DESC";
+				}
+				return _dvProgramYears;
+			}
+		}
+
+		#region Standard CDT Map Generated Code
+		
+		public void LoadExisting(bool bAttemptDownload = false)
+		{
+			string oFileName;
+			
+			oFileName = AppPath + oUser.get_ApplicationSettings("ProgramYears");
+			
+			if (bAttemptDownload)
+			{
+				// Do NOT allow gateway errors to interrupt the refresh.
+				try
+				{
+					// Only attempt if online, so always delete the local data now.
+					if (System.IO.File.Exists(oFileName))
+						System.IO.File.Delete(oFileName);
+					
+					DrateRexData.DataDownload.ProgramYears(false);
+				}
+				catch (EVDELINException.IsNotOnlineException ex)
+				{
+				}
+			}
+			
+			try
+			{
+				oMyData = base.GetDT(oFileName);
+			}
+			catch (Exception ex)
+			{
+				throw new EVDELINException.BadLocalDataException();
+            }
+		}
+		
+		public new void MarkDirty()
+		{
+			base.MarkDirty();
+		}
+		
+		public ProgramYears()
+		{
+			_MinYear = 0;
+			LoadExisting();
+		}
+
+        public ProgramYears(int MinYear)
+        {
+            // MinYear limits which years YearsList and Count show; the date lookups still search
+            // every year.
+            _MinYear = 0;
+            _MinYear = MinYear;
+            LoadExisting();
+        }
+
+        public void Dispose()
+		{
+			base.Dispose();
+		}
+		
+		#endregion Standard CDT Map Generated Code
+		
+	}
+}

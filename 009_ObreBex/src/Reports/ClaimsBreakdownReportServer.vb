@@ -1,0 +1,13 @@
+Imports DrateRex.BL
+
+Namespace Reports
+''' <summary>
+''' Declares no members of its own; all behavior comes from Base.
+''' </summary>
+Public Class ClaimsBreakdownReportServer
+    Inherits Base
+
+
+End Class
+
+End Namespace

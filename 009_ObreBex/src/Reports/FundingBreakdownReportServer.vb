@@ -1,0 +1,15 @@
+Imports DrateRex.BL
+
+Namespace Reports
+''' <summary>
+''' Holds a private ReportDisplay for export; no other members beyond Base.
+''' </summary>
+Public Class FundingBreakdownReportServer
+    Inherits Base
+
+
+    Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+End Class
+
+End namespace

@@ -1,0 +1,17 @@
+Imports JaldaDex
+Imports Normetra.Utils
+
+Imports DrateRex.BL
+
+Namespace Reports
+''' <summary>
+''' Holds a private ReportDisplay for export; no other members beyond Base.
+''' </summary>
+Public Class PaymentProcessReport
+    Inherits Base
+
+    Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+End Class
+
+End Namespace

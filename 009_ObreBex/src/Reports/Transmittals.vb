@@ -1,0 +1,14 @@
+Imports DrateRex.BL
+
+Namespace Reports
+''' <summary>
+''' Keeps its own ReportDisplay for exports; adds nothing else to Base.
+''' </summary>
+Public Class Transmittals
+    Inherits Base
+
+
+    Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+End Class
+End namespace

@@ -1,0 +1,13 @@
+Imports DrateRex.BL
+
+Namespace SupportingData
+''' <summary>
+''' Declares no members of its own; all behavior comes from Base.
+''' </summary>
+Public Class Settings
+    Inherits Base
+
+
+End Class
+
+End Namespace

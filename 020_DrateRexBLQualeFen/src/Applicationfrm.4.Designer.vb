@@ -1,0 +1,74 @@
+Partial Class Applicationfrm
+    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+
+    Friend WithEvents cmdRemoveNote As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents lblMemberIncomeCodes As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSelectMemberIncomeCodes As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdSelectHOHIncomeCodes As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents lblHOHIncomeCodes As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chkSpecialReview As System.Windows.Forms.CheckBox
+    Friend WithEvents grdTrashStickers As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents cmdRemoveTrashSticker As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdAddTrashSticker As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents uebNavigation As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
+    Friend WithEvents txtDteApplication As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents cboFamilyType As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboRelationshipToHOH As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboInterviewer As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboWhereAppTaken As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txtSite As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblSite As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblFamilyType As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblRelationshiptoHOH As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtApplicationSignedBy As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblSignedBy As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblInterviewer As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblApplicationDate As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblWhereAppTaken As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblRemoteIntakeNum As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblRemoteSite As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents txtTotChild0to18 As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtTotChild0to5 As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtTotChild3to5 As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtTotChild0to2 As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblTotElderly As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtTotEderly As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtTotVeterans As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtTotNativeAmerican As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txtTotDisabled As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lblTotChild0to18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotChild0to5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotChild3to5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotChild0to2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotChildren As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotVeterans As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotNativeAmerican As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotDisabled As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblTotinHousehold As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lblHouseholdItems As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtTotinHousehold As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblHouseholdInfo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSave As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtMembEducation As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtEducation As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txtDOB As Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
+    Friend WithEvents txtMembDOB As Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
+    Friend WithEvents cmdCancel As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdEdit As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdDelete As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cboMedSelectInfoFrom As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboAssistanceWhere As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboEthnicityHH As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents lblEthnicityHH As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cboMembEthnicity As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents lblMembEthnicity As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chkDisabled2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHOHInsurance2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cboPrimaryLanguage As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class rptCentralIntakeReport
+    Inherits DataDynamics.ActiveReports.ActiveReport
+
+End Class
