@@ -22,7 +22,7 @@ Public MustInherit Class Base
 
 #Region "Properties"
 
-    Protected WithEvents oUser As EVDELINIdentity
+    Protected WithEvents oUser As RIAAIdentity
 
     '' Declare storage for the broken business rules.
     Protected oBrokenRules As DataTable
@@ -493,9 +493,9 @@ Public MustInherit Class Base
         ' The lock object and the broken-rules table must exist before any derived constructor
         ' asserts a rule.
         ErrorTableLock = New Object
-        ' The current principal's identity must be a EVDELINIdentity; any other identity type
+        ' The current principal's identity must be a RIAAIdentity; any other identity type
         ' makes this cast throw, and the object is not created.
-        oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+        oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
         CreateBrokenRules()
     End Sub
 

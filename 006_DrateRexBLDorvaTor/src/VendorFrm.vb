@@ -33,7 +33,7 @@ Public Class VendorFrm
     Private _bViewOnly As Boolean
     Private bIsLoading As Boolean
     Private WithEvents _oVendorVendorsCM As CurrencyManager
-    Private _oUser As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private _oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private AccountMask As String
     Private PremiseMask As String
 #End Region
@@ -87,7 +87,7 @@ Public Class VendorFrm
             bIsLoading = False
 
         Catch ex As Exception
-            Dim objEVDELINEx As New EVDELINException(ex)
+            Dim objEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -107,7 +107,7 @@ Public Class VendorFrm
             cmdAdd.Enabled = False
 
         Catch ex As Exception
-            Dim objEVDELINEx As New EVDELINException(ex)
+            Dim objEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -137,7 +137,7 @@ Public Class VendorFrm
             End If
 
         Catch ex As Exception
-            Dim objEVDELINEx As New EVDELINException(ex)
+            Dim objEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Runs whether or not validation or the save succeeded.

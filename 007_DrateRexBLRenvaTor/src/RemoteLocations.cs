@@ -12,7 +12,7 @@ namespace DrateRex.BL.RenvaTor
         public RemoteLocations()
             : base()
         {
-            this.bCanEdit = base.oUser.CanDoThis(Security.EVDELINIdentity.EVDELINFunctions.Edit_Locations);
+            this.bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.Edit_Locations);
         }
 
         /// <summary>

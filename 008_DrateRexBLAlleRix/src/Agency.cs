@@ -12,7 +12,7 @@ namespace DrateRex.BL.AlleRix
 	{
 		private CymeNia.RIAAWServiceProxy oRIAAWServiceProxy;
 		private DataRow oDR;
-		private Security.EVDELINIdentity _oUser;
+		private Security.RIAAIdentity _oUser;
 
 		#region Properties
 		public int AgencyKey
@@ -474,11 +474,11 @@ namespace DrateRex.BL.AlleRix
 		public Agency()
 		{
 			oRIAAWServiceProxy = new CymeNia.RIAAWServiceProxy();
-			_oUser = (Security.EVDELINIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
+			_oUser = (Security.RIAAIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
 
 			// Edit rights come from the AgenciesMaintenance function of the current identity, read
 			// once at construction.
-			bCanEdit = base.oUser.CanDoThis(Security.EVDELINIdentity.EVDELINFunctions.AgenciesMaintenance);
+			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.AgenciesMaintenance);
 		}
 		
 		/// <summary>
@@ -511,7 +511,7 @@ namespace DrateRex.BL.AlleRix
                 // now holds; being offline is ignored here.
                 DrateRexData.DataDownload.AgencyData(false);
             }
-            catch (EVDELINException.IsNotOnlineException ex)
+            catch (RIAAException.IsNotOnlineException ex)
             {
             }
 
@@ -533,7 +533,7 @@ namespace DrateRex.BL.AlleRix
                 {
                     DrateRexData.DataDownload.AgencyData(false);
                 }
-                catch (EVDELINException.IsNotOnlineException ex)
+                catch (RIAAException.IsNotOnlineException ex)
                 {
                 }
             }
@@ -546,7 +546,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new EVDELINException.BadLocalDataException();
+				throw new RIAAException.BadLocalDataException();
             }
 			
 			// The first column is taken as the key so Rows.Find can look up the agency by key.

@@ -11,7 +11,7 @@ namespace DrateRex.BL.AlleRix
 	{
 		private CymeNia.RIAAWServiceProxy oRIAAWServiceProxy;
 		private DataRow oDR;
-		private Security.EVDELINIdentity _oUser;
+		private Security.RIAAIdentity _oUser;
 
 		#region Properties
 		public int CountyKey
@@ -58,7 +58,7 @@ namespace DrateRex.BL.AlleRix
 		public AgencyCounties()
 		{
 			oRIAAWServiceProxy = new CymeNia.RIAAWServiceProxy();
-			_oUser = (Security.EVDELINIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
+			_oUser = (Security.RIAAIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
 		}
 		
 		public void LoadExisting(bool bAttemptDownload = false)
@@ -77,7 +77,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new EVDELINException.BadLocalDataException();
+				throw new RIAAException.BadLocalDataException();
             }
 			
 			oPrimaryKey[0] = oMyData.Columns[0];
@@ -97,7 +97,7 @@ namespace DrateRex.BL.AlleRix
                 {
                     DrateRexData.DataDownload.AgencyCountiesData(false);
                 }
-                catch (EVDELINException.IsNotOnlineException ex)
+                catch (RIAAException.IsNotOnlineException ex)
                 {
                 }
             }

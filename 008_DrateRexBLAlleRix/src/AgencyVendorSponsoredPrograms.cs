@@ -10,7 +10,7 @@ namespace DrateRex.BL.AlleRix
 	public class AgencyVendorSponsoredPrograms : WelleFen.Base
 	{
 		private DataRow oDR;
-		private Security.EVDELINIdentity _oUser;
+		private Security.RIAAIdentity _oUser;
 
 		#region Properties
 		public int EAPVendorKey
@@ -73,7 +73,7 @@ namespace DrateRex.BL.AlleRix
 
 		public AgencyVendorSponsoredPrograms()
 		{
-			_oUser = (Security.EVDELINIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
+			_oUser = (Security.RIAAIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
 		}
 		
 		public void LoadExisting(bool bAttemptDownload = false)
@@ -91,7 +91,7 @@ namespace DrateRex.BL.AlleRix
                     // Refreshes the agency data download, not a separate download for this file.
                     DrateRexData.DataDownload.AgencyData(false);
                 }
-                catch (EVDELINException.IsNotOnlineException ex)
+                catch (RIAAException.IsNotOnlineException ex)
                 {
                 }
             }
@@ -104,7 +104,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new EVDELINException.BadLocalDataException();
+				throw new RIAAException.BadLocalDataException();
             }
 			
 			oPrimaryKey[0] = oMyData.Columns[0];

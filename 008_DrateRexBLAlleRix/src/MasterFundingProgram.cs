@@ -12,7 +12,7 @@ namespace DrateRex.BL.AlleRix
 	{
 		private CymeNia.RIAAWServiceProxy oRIAAWServiceProxy;
 		private DataRow oDR;
-		private Security.EVDELINIdentity _oUser;
+		private Security.RIAAIdentity _oUser;
 
 		#region Properties
 		public int EAPMasterFundingProgramKey
@@ -59,9 +59,9 @@ namespace DrateRex.BL.AlleRix
 		public MasterFundingProgram()
 		{
 			oRIAAWServiceProxy = new CymeNia.RIAAWServiceProxy();
-			_oUser = (Security.EVDELINIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
+			_oUser = (Security.RIAAIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
 
-			bCanEdit = base.oUser.CanDoThis(Security.EVDELINIdentity.EVDELINFunctions.AgenciesMaintenance);
+			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.AgenciesMaintenance);
 			
 			LoadExisting();
 		}
@@ -82,7 +82,7 @@ namespace DrateRex.BL.AlleRix
 				oDR1[1] = " ";
 				oMyData.Rows.InsertAt(oDR1, 0);
 			}
-			catch (EVDELINException.IsNotOnlineException ex)
+			catch (RIAAException.IsNotOnlineException ex)
 			{
 			}
 			

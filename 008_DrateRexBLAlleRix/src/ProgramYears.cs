@@ -113,7 +113,7 @@ namespace DrateRex.BL.AlleRix
 					
 					DrateRexData.DataDownload.ProgramYears(false);
 				}
-				catch (EVDELINException.IsNotOnlineException ex)
+				catch (RIAAException.IsNotOnlineException ex)
 				{
 				}
 			}
@@ -124,7 +124,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new EVDELINException.BadLocalDataException();
+				throw new RIAAException.BadLocalDataException();
             }
 		}
 		

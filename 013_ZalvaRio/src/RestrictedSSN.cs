@@ -31,7 +31,7 @@ namespace ZalvaRio
 
         public RestrictedSSN(bool bShouldDownload = false)
         {
-            bCanEdit = oUser.CanDoThis(DrateRex.BL.Security.EVDELINIdentity.EVDELINFunctions.EditRestrictedSSN);
+            bCanEdit = oUser.CanDoThis(DrateRex.BL.Security.RIAAIdentity.RIAAFunctions.EditRestrictedSSN);
             if (bShouldDownload)
             {
                 try
@@ -85,7 +85,7 @@ namespace ZalvaRio
             }
             catch (System.Exception ex)
             {
-                throw new DrateRex.BL.EVDELINException(ex);
+                throw new DrateRex.BL.RIAAException(ex);
             }
 
             if (oMyData != null)
@@ -191,7 +191,7 @@ namespace ZalvaRio
             }
             catch (System.Exception exx)
             {
-                throw new DrateRex.BL.EVDELINException(exx);
+                throw new DrateRex.BL.RIAAException(exx);
             }
         }
 

@@ -16,7 +16,7 @@ Public Class AnnualBudgetCollection
     Private _oFundProgram As FundProgram
     Private _oFundSource As FundingSource
     Private WithEvents oMyData As DataTable
-    Private oUser As Security.EVDELINIdentity = Threading.Thread.CurrentPrincipal.Identity
+    Private oUser As Security.RIAAIdentity = Threading.Thread.CurrentPrincipal.Identity
 
     Private _sInsertAgencyKeys As String
     Private resetEvent As New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)

@@ -20,9 +20,9 @@ Public Class FundPrograms
     Private _oDTAnnualBudgets As New DataTable
     ''' <summary>
     ''' CType throws InvalidCastException when the collection is created if the thread's
-    ''' identity is not a EVDELINIdentity.
+    ''' identity is not a RIAAIdentity.
     ''' </summary>
-    Private oUser As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
 
     Public Event ListChanged(ByVal sender As System.Object, _
      ByVal e As System.ComponentModel.ListChangedEventArgs) Implements IBindingList.ListChanged

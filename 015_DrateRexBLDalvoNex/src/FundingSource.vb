@@ -1,7 +1,7 @@
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.Security
 Imports DrateRex.BL.CymeNia.RIAAWServiceProxy
-Imports DrateRex.BL.EVDELINException
+Imports DrateRex.BL.RIAAException
 Imports DrateRex.BL.DrateRexData
 
 ''' <summary>
@@ -602,7 +602,7 @@ Public Class FundingSource
             End With
 
             ' Edit permission is read once, when this object is built.
-            bCanEdit = oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.ManageFundingSources)
+            bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ManageFundingSources)
         Finally
             oRow = Nothing
         End Try

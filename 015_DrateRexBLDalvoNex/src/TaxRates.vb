@@ -3,7 +3,7 @@ Imports DrateRex.BL.DrateRexData
 Imports System.IO
 Imports DrateRex.BL.Security
 Imports System.Data.SqlClient
-Imports DrateRex.BL.EVDELINException
+Imports DrateRex.BL.RIAAException
 ''' <summary>
 ''' Finds the tax rate in effect on a date from locally stored rate data.
 ''' </summary>

@@ -7,7 +7,7 @@ using DrateRex.BL.DrateRexData;
 using DrateRex.BL.CymeNia;
 using DrateRex.BL.EVDELINFundSrc;
 using DrateRex.BL.Security;
-using static DrateRex.BL.Security.EVDELINIdentity;
+using static DrateRex.BL.Security.RIAAIdentity;
 using DrateRex.BL.SecurityBase;
 
 using System;
@@ -29,7 +29,7 @@ namespace DrateRex.BL.ObtaTro
         Collection _oFundClaimTypes;
         Collection _oClaimsSelected;
 
-        protected override EVDELINIdentity oUser
+        protected override RIAAIdentity oUser
         {
             get
             {
@@ -492,7 +492,7 @@ namespace DrateRex.BL.ObtaTro
         public ClaimTypeSupport()
         {
             // Reads oUser during construction, so the user must already be set by then.
-            bCanEdit = oUser.CanDoThis(EVDELINFunctions.BL_CLAIM_TYPE_SETUP);
+            bCanEdit = oUser.CanDoThis(RIAAFunctions.BL_CLAIM_TYPE_SETUP);
         }
     }
 }

@@ -24,7 +24,7 @@ namespace DrateRex.BL.QualeDor
 
 		#region " Interface/Connecting Functions"
 
-		protected override EVDELINIdentity oUser {
+		protected override RIAAIdentity oUser {
 			get { return base.oUser; }
 			// The handler is removed from the old identity before the swap, so CodeDataChanged is
 			// never attached twice or left on an identity that is no longer used.

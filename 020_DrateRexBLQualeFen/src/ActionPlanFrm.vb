@@ -8,7 +8,7 @@ Imports DrateRex.BL.Security
 ''' </summary>
 Public Class ActionPlanFrm
     'Form used to hold the action plan
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     ''' <summary>
     ''' These are the tables both grids are bound to and the tables SaveGrids stores. Every add,
@@ -31,7 +31,7 @@ Public Class ActionPlanFrm
 
     Private DurationInfo As New DataView
 
-    Private oUser As EVDELINIdentity = Threading.Thread.CurrentPrincipal.Identity
+    Private oUser As RIAAIdentity = Threading.Thread.CurrentPrincipal.Identity
 
     Public Sub New(ByVal FDActionPlanKey As Integer, ByVal AppKey As Integer, ByVal ActionPlanDate As Date, ByVal Application As App.Application, ByVal Agency As DrateRex.BL.EVDELINAgency.Agency _
                    , ByVal GoalNumber As Integer, ByVal RevisionNumber As Integer)
@@ -198,7 +198,7 @@ Public Class ActionPlanFrm
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
 
         ' Users without edit rights get a warning and the form closes without any save.
-        If oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.FamilyDevelopment_Edit) Then
+        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FamilyDevelopment_Edit) Then
 
             formclose()
 
@@ -381,7 +381,7 @@ Public Class ActionPlanFrm
 
     Private Sub cmdAddNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddNote.Click
         ' Read again from the thread principal so each saved note carries the current user.
-        Dim oUser As EVDELINIdentity = Threading.Thread.CurrentPrincipal.Identity
+        Dim oUser As RIAAIdentity = Threading.Thread.CurrentPrincipal.Identity
 
         If cmdAddNote.Text = "Add" Then
             Dim actionDR As DataRow
@@ -891,7 +891,7 @@ Public Class ActionPlanFrm
 
         ' Without edit rights every entry control and button is disabled. The only remaining
         ' actions are print and close.
-        If Not oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.FamilyDevelopment_Edit) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FamilyDevelopment_Edit) Then
 
             Me.cmdAddGoal.Enabled = False
             Me.cmdAddNote.Enabled = False

@@ -2,7 +2,7 @@ Imports DrateRex.BL.WelleFen
 Imports Infragistics.Win.UltraWinTabs
 
 Partial Class ApplicantSearchFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

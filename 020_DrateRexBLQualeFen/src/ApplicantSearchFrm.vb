@@ -6,11 +6,11 @@ Imports DrateRex.BL.Security
 
 Public Class ApplicantSearchFrm
 
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region "Class level variables"
     Dim WithEvents oSearchResults As New SearchApp
-    Dim WithEvents oUser As New EVDELINIdentity(System.Threading.Thread.CurrentPrincipal.Identity)
+    Dim WithEvents oUser As New RIAAIdentity(System.Threading.Thread.CurrentPrincipal.Identity)
     Dim _bIsHistorical As Boolean = False
 #End Region
 
@@ -118,7 +118,7 @@ Public Class ApplicantSearchFrm
             MessageBox.Show(oEx.Message, "Error", MessageBoxButtons.OK, _
                    MessageBoxIcon.Error)
         Catch oEx As Exception
-            Dim oEVDELINEx As New EVDELINException(oEx)
+            Dim oEVDELINEx As New RIAAException(oEx)
 
             MessageBox.Show(oEx.Message, "Error", MessageBoxButtons.OK, _
                    MessageBoxIcon.Error)
@@ -172,7 +172,7 @@ Public Class ApplicantSearchFrm
             MessageBox.Show(oEx.Message, "Error", MessageBoxButtons.OK, _
                     MessageBoxIcon.Error)
         Catch oEx As Exception
-            Dim oEVDELINEx As New EVDELINException(oEx)
+            Dim oEVDELINEx As New RIAAException(oEx)
 
             MessageBox.Show(oEx.Message, "Error", MessageBoxButtons.OK, _
                     MessageBoxIcon.Error)
@@ -203,7 +203,7 @@ Public Class ApplicantSearchFrm
         Try
             Me.Close()
         Catch oEx As Exception
-            Dim oEVDELINEx As New EVDELINException(oEx)
+            Dim oEVDELINEx As New RIAAException(oEx)
 
             MessageBox.Show(oEx.Message, "Error", MessageBoxButtons.OK, _
                 MessageBoxIcon.Error)

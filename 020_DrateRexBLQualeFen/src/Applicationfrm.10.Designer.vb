@@ -1,5 +1,5 @@
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()

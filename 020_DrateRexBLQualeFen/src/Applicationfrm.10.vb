@@ -30,7 +30,7 @@ Imports DrateRex.BL.EVDELINSecurity
 Imports DrateRex.BL.EVDELINVendors
 Imports DrateRex.BL.EVDELINCodes
 Imports DrateRex.BL.EVDELINFundSrc
-Imports DrateRex.BL.EVDELINReportsLogic
+Imports DrateRex.BL.RIAAReportLogic
 
 Imports ActiveReports6
 Imports ActiveReports.Document
@@ -42,7 +42,7 @@ Imports DrateRex.BL.ZennoLio
 #End Region
 
 Partial Public Class Applicationfrm
-    Inherits WelleFen.EVDELINFormBase
+    Inherits WelleFen.RIAAFormBase
 
 #Region "Claims"
 

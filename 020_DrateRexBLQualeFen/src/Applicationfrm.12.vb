@@ -21,7 +21,7 @@ Imports DrateRex.BL.EVDELINAgency
 Imports DrateRex.BL.Security
 
 Partial Public Class Applicationfrm
-    Inherits WelleFen.EVDELINFormBase
+    Inherits WelleFen.RIAAFormBase
 
 
 #Region "Actions Tab"
@@ -48,7 +48,7 @@ Partial Public Class Applicationfrm
 
         Catch oException As Exception
 
-            Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+            Dim oEVDELINException As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
@@ -72,7 +72,7 @@ Partial Public Class Applicationfrm
 
         Catch oException As Exception
 
-            Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+            Dim oEVDELINException As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
@@ -98,7 +98,7 @@ Partial Public Class Applicationfrm
 
         Catch oException As Exception
 
-            Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+            Dim oEVDELINException As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             oAction = Nothing
@@ -118,7 +118,7 @@ Partial Public Class Applicationfrm
 
             oNoteForm.ShowDialog()
         Catch oException As Exception
-            Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+            Dim oEVDELINException As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             oNote = Nothing
@@ -145,7 +145,7 @@ Partial Public Class Applicationfrm
 
         Catch oException As Exception
 
-            Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+            Dim oEVDELINException As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
@@ -170,7 +170,7 @@ Partial Public Class Applicationfrm
 
         Catch oException As Exception
 
-            Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+            Dim oEVDELINException As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             oTrashSticker = Nothing
@@ -332,8 +332,8 @@ Partial Public Class Applicationfrm
         If Not uebNavigation Is Nothing Then
             With uebNavigation
                 If .Groups.Count >= 3 Then
-                    .Groups(0).Visible = oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.RetailerFunctions)
-                    .Groups(1).Visible = oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.StateFunctions)
+                    .Groups(0).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.RetailerFunctions)
+                    .Groups(1).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.StateFunctions)
                     ' Group 2 shows for users who are not state users and for super users.
                     .Groups(2).Visible = Not oUser.IsState Or oUser.IsSuperUser
                 End If
@@ -357,7 +357,7 @@ Partial Public Class Applicationfrm
                 utcApp.SelectedTab = tpcAudit.Tab
 
             Catch oException As Exception
-                Dim oEVDELINException As EVDELINException = New EVDELINException(oException)
+                Dim oEVDELINException As RIAAException = New RIAAException(oException)
                 MessageBox.Show("Can not open application for auditing.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Any failure while entering audit mode closes the form rather than leave it
                 ' partly set up.

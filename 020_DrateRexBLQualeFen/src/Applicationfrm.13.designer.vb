@@ -1,5 +1,5 @@
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 
     'NOTE: The following procedure is required by the Windows Form Designer

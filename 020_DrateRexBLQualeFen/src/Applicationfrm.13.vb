@@ -1,17 +1,17 @@
 Imports DrateRex.BL
-Imports DrateRex.BL.EVDELINException
+Imports DrateRex.BL.RIAAException
 Imports DrateRex.BL.Screens
 Imports DrateRex.BL.App
 Imports DrateRex.BL.Codes.CodeTableRowTypes
 Imports DrateRex.BL.Screens.ExportScreenFields
 Imports Infragistics.Win
 Imports DrateRex.BL.Security
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.ZennoLio
 
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region "Private Members"
 #End Region

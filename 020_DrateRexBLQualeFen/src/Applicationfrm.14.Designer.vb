@@ -12,7 +12,7 @@ Imports Infragistics.Win.UltraWinSchedule
 Imports Infragistics.Win.UltraWinSchedule.CalendarCombo
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart11()
         Dim Appearance177 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance

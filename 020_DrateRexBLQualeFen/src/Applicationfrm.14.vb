@@ -1,11 +1,11 @@
 Imports DrateRex.BL.WelleFen
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinEditors
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 
 Imports System.IO
 Imports System.Drawing.Printing
-Imports DrateRex.BL.EVDELINUser
+Imports DrateRex.BL.RIAAUser
 Imports DrateRex.BL.App
 Imports DrateRex.BL.Agency
 Imports DrateRex.BL.Security
@@ -15,7 +15,7 @@ Imports DrateRex.BL.ClaimAcct
 Imports System.Text.RegularExpressions
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 #Region "Printing"
 
@@ -350,7 +350,7 @@ Partial Public Class Applicationfrm
 
             _oApplication.SaveEAPApp()
 
-        Catch exEVDELIN As EVDELINInformationException
+        Catch exEVDELIN As RIAAInformationException
             ' Each catch rebinds the combos before rethrowing, so the bindings cleared above
             ' are restored.
             BindCombos()

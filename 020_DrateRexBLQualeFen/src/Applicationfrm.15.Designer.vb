@@ -4,7 +4,7 @@ Imports System.ComponentModel
 Imports Infragistics.Win
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart12()
         Dim Appearance1 = New Infragistics.Win.Appearance

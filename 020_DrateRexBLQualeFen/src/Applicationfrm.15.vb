@@ -15,7 +15,7 @@ Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinEditors
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 
 #Region " Appearance Modifications "
@@ -527,7 +527,7 @@ Partial Public Class Applicationfrm
             Loop
             bBusy = True
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' The flag is set even when formatting throws, so a failed first layout is not retried on

@@ -1,5 +1,5 @@
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -647,7 +647,7 @@ Partial Public Class Applicationfrm
         '
         Me.utmPopUps.DesignerFlags = 1
         Me.utmPopUps.DockWithinContainer = Me
-        Me.utmPopUps.DockWithinContainerBaseType = GetType(DrateRex.BL.WelleFen.EVDELINFormBase)
+        Me.utmPopUps.DockWithinContainerBaseType = GetType(DrateRex.BL.WelleFen.RIAAFormBase)
         Me.utmPopUps.ShowFullMenusDelay = 500
         UltraToolbar7.DockedColumn = 0
         UltraToolbar7.DockedPosition = Infragistics.Win.UltraWinToolbars.DockedPosition.Floating

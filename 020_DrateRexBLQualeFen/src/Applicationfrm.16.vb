@@ -3,7 +3,7 @@ Imports DrateRex.BL.WelleFen.RIAADBAccessLayer
 Imports DrateRex.DataTools
 
 Partial Public Class Applicationfrm
-	Inherits WelleFen.EVDELINFormBase
+	Inherits WelleFen.RIAAFormBase
 
 
 #Region "Form Specific Code"

@@ -1,5 +1,5 @@
 Partial Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Friend WithEvents ddClaimHHMember As Infragistics.Win.UltraWinEditors.UltraComboEditor
     Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel

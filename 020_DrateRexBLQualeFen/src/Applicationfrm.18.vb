@@ -7,7 +7,7 @@ Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region " Reporting "
 

@@ -1,5 +1,5 @@
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Friend WithEvents grpFamilyRelations As System.Windows.Forms.GroupBox
     Friend WithEvents chkFamilyBeenExposedToDomesticViolence As Infragistics.Win.UltraWinEditors.UltraCheckEditor

@@ -2,12 +2,12 @@ Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.EVDELINAgency
 Imports DrateRex.BL.EVDELINVendors
 Imports DrateRex.BL.Security
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.EVDELINCodes
 Imports DrateRex.BL.EVDELINFundSrc
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     ''' <summary>
     ''' The vendor source, report and code objects are created once per form and live as long as it
@@ -16,11 +16,11 @@ Partial Public Class Applicationfrm
     Dim _oVendors As New VendorSource
     ''' <summary>
     ''' The identity is read once, when the form is built, from the principal of the thread that
-    ''' builds it. That principal must already be set to a EVDELINIdentity at that point. The
+    ''' builds it. That principal must already be set to a RIAAIdentity at that point. The
     ''' implicit narrowing from IIdentity throws InvalidCastException for any other identity type,
     ''' so the form never gets constructed.
     ''' </summary>
-    Dim oUser As EVDELINIdentity = System.Threading.Thread.CurrentPrincipal.Identity
+    Dim oUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
     Dim oClientReports As New ClientReports
     Dim oCodes As New Codes(Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
     Dim _bForceClearBindings As Boolean = False

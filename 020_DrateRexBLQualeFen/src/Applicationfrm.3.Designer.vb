@@ -1,5 +1,5 @@
 Partial Class Applicationfrm
-    Inherits WelleFen.EVDELINFormBase
+    Inherits WelleFen.RIAAFormBase
 
     Friend WithEvents cboInsuranceType As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents cboMembGender As Infragistics.Win.UltraWinGrid.UltraCombo

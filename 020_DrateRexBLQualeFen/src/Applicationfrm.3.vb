@@ -9,7 +9,7 @@ Imports Infragistics.Win.UltraWinToolbars
 
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 #Region " Windows Form Designer generated code "
 

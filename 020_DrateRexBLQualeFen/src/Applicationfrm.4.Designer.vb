@@ -1,5 +1,5 @@
 Partial Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Friend WithEvents cmdRemoveNote As Infragistics.Win.Misc.UltraButton
     Friend WithEvents lblMemberIncomeCodes As Infragistics.Win.Misc.UltraLabel

@@ -7,7 +7,7 @@ Imports Infragistics.Win.Misc
 Imports DrateRex.BL.WelleFen
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()

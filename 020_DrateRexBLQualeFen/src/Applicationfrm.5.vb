@@ -2,7 +2,7 @@ Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.CymeNia
 Imports EVDELINSecurity.BL.EVDELINSecurity
 
-Imports EVDELINUser.BL.EVDELINUser
+Imports RIAAUser.BL.RIAAUser
 
 Imports Utils.BL.UTLS
 Imports DrateRex.DL.EVDELINVendors
@@ -14,7 +14,7 @@ Imports EVDELINFundSrc.DL.EVDELINFundSrcs
 
 Partial Public Class Applicationfrm
 
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 #Region "Windows Form Designer generated code"
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -10,7 +10,7 @@ Imports Infragistics.Win.UltraWinSchedule
 
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -18,7 +18,7 @@ Imports DrateRex.BL.Security
 Imports DrateRex.BL.CymeNia
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private Sub Applicationfrm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
@@ -63,7 +63,7 @@ Partial Public Class Applicationfrm
                 End If
             End If
 
-        Catch ex As EVDELINInformationException
+        Catch ex As RIAAInformationException
             ' A halting error keeps the form open. A non-halting one is only shown, and the close
             ' goes ahead.
             If ex.Halt Then
@@ -73,7 +73,7 @@ Partial Public Class Applicationfrm
                 System.Windows.Forms.MessageBox.Show(ex.Message, ex.Header, MessageBoxButtons.OK, ex.Icon)
             End If
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Call NotWorking()
@@ -122,7 +122,7 @@ Partial Public Class Applicationfrm
             ' limit.
             YearBuiltNE.MaxValue = Today.Year
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Call NotWorking()
@@ -141,12 +141,12 @@ Partial Public Class Applicationfrm
                 Call SaveApplication()
             End If
 
-        Catch ex As EVDELINInformationException
+        Catch ex As RIAAInformationException
             If ex.Halt Then
                 System.Windows.Forms.MessageBox.Show(ex.Message, ex.Header, MessageBoxButtons.OK, ex.Icon)
 
             Else
-                ' A EVDELINInformationException without Halt is how SaveApplication reports a
+                ' A RIAAInformationException without Halt is how SaveApplication reports a
                 ' successful save. The audit save, the notification prompt and the success dialog
                 ' all hang off this branch.
                 Dim sMsg As String = ex.Message
@@ -230,7 +230,7 @@ Partial Public Class Applicationfrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Call NotWorking()
@@ -249,7 +249,7 @@ Partial Public Class Applicationfrm
         Try
             System.Windows.Forms.MessageBox.Show(sMessage, "Invalid Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class Applicationfrm
             Me.uebNavigation.Groups.Item("Print").Enabled = False
 
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             'I don't believe we need this but leaving it here for now for reversability
@@ -328,7 +328,7 @@ Partial Public Class Applicationfrm
 
 
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Call NotWorking()
@@ -365,12 +365,12 @@ Partial Public Class Applicationfrm
                 Me.Close()
             End If
 
-        Catch ex As EVDELINInformationException
+        Catch ex As RIAAInformationException
             ' Information errors here, including those from DeleteChecks, are shown as errors, and
             ' the delete does not happen.
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Call NotWorking()

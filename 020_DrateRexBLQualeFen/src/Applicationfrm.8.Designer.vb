@@ -2,7 +2,7 @@ Imports DrateRex.BL.WelleFen
 Imports Infragistics.Win.UltraWinGrid
 
 Partial Public Class Applicationfrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()

@@ -14,7 +14,7 @@ Imports Infragistics.Win.Misc
 
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region "Data Members"
 

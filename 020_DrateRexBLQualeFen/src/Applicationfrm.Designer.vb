@@ -1,5 +1,5 @@
 Partial Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Friend WithEvents grdClaims As Infragistics.Win.UltraWinGrid.UltraGrid
 

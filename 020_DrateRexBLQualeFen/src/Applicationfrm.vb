@@ -1,12 +1,12 @@
 Imports System.ComponentModel
 
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.EVDELINCodes
 Imports DrateRex.BL.EVDELINVendors
 Imports DrateRex.BL.EVDELINAgency
 
 Partial Public Class Applicationfrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     ''' <summary>
     ''' Partial class: members declared here share one type with every other Partial declaration of

@@ -1,5 +1,5 @@
 Public Class BrokenRulesDetailsFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
     ''' <summary>
     ''' The row is only read on Load.
     ''' </summary>

@@ -1,5 +1,5 @@
 Public Class CalculatorForm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     ''' <summary>
     ''' Stays False unless Cancel is clicked, so callers should check it before reading Amount.

@@ -2,7 +2,7 @@ Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.DrateRexControls
 
 Public Class ImportApplicationFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private _oDT As DataTable
     Private _nSelectedApplication As Int32 = 0
@@ -55,7 +55,7 @@ Public Class ImportApplicationFrm
 
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Catch ex As Exception
-            Dim myError As New EVDELINException(ex)
+            Dim myError As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()

@@ -1,7 +1,7 @@
 Imports DrateRex.BL.WelleFen
 
 Public Class IncomeTypes
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private _oMember As BL.App.Member
     Private InActiveIncomeTypes As BL.App.IncomeTypes

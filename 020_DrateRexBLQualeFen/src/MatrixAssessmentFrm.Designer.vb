@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MatrixAssessmentFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -13,14 +13,14 @@ Imports DrateRex.BL.EVDELINAgency
 ''' on the application.
 ''' </summary>
 Public Class MatrixAssessmentFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
     Private WithEvents returnDT As New DataTable
     Private supportingTable As DataTable
     Private appkey As Integer
     Private application As BL.App.Application
     Private FDservice As New BL.App.FamilyDevelopmentMatrix
     Private agency As BL.EVDELINAgency.Agency
-    Private oUser As EVDELINIdentity = System.Threading.Thread.CurrentPrincipal.Identity
+    Private oUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
     Private assessmentKey As Integer
     ''' <summary>
     ''' Set by reloadTable and cleared by save. Close uses it to decide whether to prompt.
@@ -321,7 +321,7 @@ Public Class MatrixAssessmentFrm
     End Sub
 
     Private Sub save()
-        If oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.FDMatrix) Then
+        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FDMatrix) Then
 
             If returnDT IsNot Nothing OrElse returnDT.Rows.Count = 0 Then
 
@@ -442,7 +442,7 @@ Public Class MatrixAssessmentFrm
     Private Sub setSecurity()
         ' Without the permission, every editing control is disabled, so reloadTable cannot be
         ' triggered from the screen.
-        If oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.FDMatrix) = False Then
+        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FDMatrix) = False Then
             cmdSave.Enabled = False
             uTxtDate.Enabled = False
             uTxtDescription.Enabled = False

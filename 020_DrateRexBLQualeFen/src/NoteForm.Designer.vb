@@ -1,7 +1,7 @@
 Imports DrateRex.BL.WelleFen
 
 Partial Class NoteForm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Friend WithEvents cmdOK As Infragistics.Win.Misc.UltraButton
     Friend WithEvents txtdteNote As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor

@@ -1,5 +1,5 @@
 Public Class SuccessfulSaveFrm
-    Inherits WelleFen.EVDELINFormBase
+    Inherits WelleFen.RIAAFormBase
 
     Public Sub New(ByVal sTitle As String, ByVal sMsg As String)
         ' This call is required by the Windows Form Designer.

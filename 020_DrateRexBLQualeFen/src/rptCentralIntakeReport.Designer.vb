@@ -8,7 +8,7 @@ Partial Public Class rptCentralIntakeReport
 
     Private _oApplication As App.Application
 
-    Private oUser As BL.Security.EVDELINIdentity = System.Threading.Thread.CurrentPrincipal.Identity
+    Private oUser As BL.Security.RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
 
     Private oCodes As New EVDELINCodes.Codes(EVDELINCodes.Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
 

@@ -15,7 +15,7 @@ Public Class rptClientCharacteristics
     ''' The identity is read and converted when the report is constructed. If the thread's principal
     ''' carries another identity type, the conversion throws InvalidCastException at that point.
     ''' </summary>
-    Private oUser As Security.EVDELINIdentity = Threading.Thread.CurrentPrincipal.Identity
+    Private oUser As Security.RIAAIdentity = Threading.Thread.CurrentPrincipal.Identity
     ''' <summary>
     ''' This one code table serves every lookup in the report: housing, race, ethnicity and
     ''' insurance descriptions.

@@ -11,10 +11,10 @@ Partial Public Class rptEAPApplicationLetterReport
     ''' <summary>
     ''' Set by a field initializer, so it runs before the constructor body and reads the principal
     ''' of the thread that builds the report, not the one that later renders it. The identity is
-    ''' narrowed to EVDELINIdentity at run time, so construction throws an InvalidCastException if
+    ''' narrowed to RIAAIdentity at run time, so construction throws an InvalidCastException if
     ''' the current principal carries any other identity type.
     ''' </summary>
-    Private oUser As EVDELINIdentity = Thread.CurrentPrincipal.Identity
+    Private oUser As RIAAIdentity = Thread.CurrentPrincipal.Identity
     ''' <summary>
     ''' The shown constructor always overwrites this default.
     ''' </summary>

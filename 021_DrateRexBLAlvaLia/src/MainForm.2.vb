@@ -9,18 +9,18 @@ Imports DrateRex.BL.Security
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.EVDELINVendors
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.EVDELINAgency
 
 Partial Public Class MainForm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     ''' <summary>
     ''' This cast runs as a field initializer when the form is built, so the thread's principal
-    ''' must already carry a EVDELINIdentity. Any other identity type makes CType throw
+    ''' must already carry a RIAAIdentity. Any other identity type makes CType throw
     ''' InvalidCastException before the constructor's Try block is reached.
     ''' </summary>
-    Dim oUser As EVDELINIdentity = CType(Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Dim oUser As RIAAIdentity = CType(Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private _oMsgStack As New SortedList
     Private _oBase As New VendorSource
     Private oClientReports As New ClientReports

@@ -1,7 +1,7 @@
 Imports DrateRex.BL.WelleFen
 
 Partial Public Class MainForm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 
 #Region " Windows Form Designer generated code "

@@ -8,7 +8,7 @@ Imports DrateRex.BL.WebSvcs
 Imports DrateRex.BL.EVDELINAgency
 Imports DrateRex.BL.Security
 Imports DrateRex.BL.SuppData
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.CymeNia
 Imports Infragistics.Win.UltraWinGrid
 Imports DrateRex.BL.Tran
@@ -26,7 +26,7 @@ Imports System.Management
 ''' ************************************************************************
 
 Partial Public Class MainForm
-Inherits BL.WelleFen.EVDELINFormBase
+Inherits BL.WelleFen.RIAAFormBase
 
 #Region " Windows Form Designer generated code "
 
@@ -35,7 +35,7 @@ Inherits BL.WelleFen.EVDELINFormBase
     ''' new identity detaches those handlers from the old object and attaches them to the new one.
     ''' While the field is Nothing, none of those handlers run.
     ''' </summary>
-    Private WithEvents oUser As BL.Security.EVDELINIdentity
+    Private WithEvents oUser As BL.Security.RIAAIdentity
 
     Private icoConnected As Icon
     Private icoOff As Icon

@@ -1,6 +1,6 @@
-Imports DrateRex.BL.Security.EVDELINIdentity
+Imports DrateRex.BL.Security.RIAAIdentity
 Imports DrateRex.BL.CymeNia
-Imports DrateRex.BL.CymeNia.EVDELINReportProxy
+Imports DrateRex.BL.CymeNia.RIAAReportProxy
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.ZennoLio
 
@@ -26,7 +26,7 @@ Public Class Payments
     Public Sub New(ByVal oParent As System.Windows.Forms.Form)
         ' Construction fails when offline or when the user lacks the Payments function.
         If Not Ping.IsOnline() Then Throw New IsNotOnlineException()
-        If Not oUser.CanDoThis(EVDELINFunctions.Payments) Then Throw New InvalidCredentialsException()
+        If Not oUser.CanDoThis(RIAAFunctions.Payments) Then Throw New InvalidCredentialsException()
 
         _oParent = oParent
     End Sub
@@ -88,7 +88,7 @@ Public Class Payments
     End Function
 
     Public Sub SetDateReturnedFromVendor(ByVal TransmittalKey As Integer, ByVal dteReturned As Date)
-        DrateRex.BL.CymeNia.EVDELINReportProxy.SetDateReturnedFromVendor(TransmittalKey, dteReturned)
+        DrateRex.BL.CymeNia.RIAAReportProxy.SetDateReturnedFromVendor(TransmittalKey, dteReturned)
     End Sub
 
     Public Sub Retract(ByVal TransmittalKey As Integer, ByVal ADMS_DrawKey As Integer)

@@ -1,5 +1,5 @@
 Public Class TransSummary
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Private _oPay As Payments
 
@@ -21,7 +21,7 @@ Public Class TransSummary
             Working()
             _oPay.BindDatePaidCombo(cboPaidDate)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Finally pairs NotWorking with Working even when binding throws.
@@ -38,7 +38,7 @@ Public Class TransSummary
             Working()
             _oPay.BindVendorListView(lvDisplay, CDate(cboPaidDate.Value))
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -77,7 +77,7 @@ Public Class TransSummary
             sVendor = lvDisplay.Items(lvDisplay.SelectedIndices(0)).Text
             _oPay.TransPaySummaryReport(CDate(cboPaidDate.Value), sVendor, chkGenerateAttach.Checked)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -105,7 +105,7 @@ Public Class TransSummary
             sVendor = sVendor.Remove(sVendor.Length - 1, 1)
             _oPay.TransPaySummaryReport(CDate(cboPaidDate.Value), sVendor, chkGenerateAttach.Checked)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()

@@ -54,7 +54,7 @@ namespace SyraBex
         public void MarkDirty()
         {
             base.MarkDirty();
-            DrateRex.BL.Security.EVDELINIdentity withEventsField_oUser = oUser;
+            DrateRex.BL.Security.RIAAIdentity withEventsField_oUser = oUser;
             object argoMsg = new msgIsDirty();
             object argoSender = this;
             withEventsField_oUser.SendMessage(ref argoMsg, ref argoSender);

@@ -19,7 +19,7 @@ namespace SyraBex
         /// </summary>
         private int _nSelectedIndex = 1;
         private int _nFamilySize = 1;
-        protected override EVDELINIdentity oUser
+        protected override RIAAIdentity oUser
         {
             get
             {
@@ -43,7 +43,7 @@ namespace SyraBex
         }
         public PovGuidelines()
         {
-            bCanEdit = base.oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.PovertyGuidelines);
+            bCanEdit = base.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.PovertyGuidelines);
         }
 
         public Microsoft.VisualBasic.Collection PovertyDetails

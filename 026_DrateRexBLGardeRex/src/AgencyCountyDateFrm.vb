@@ -3,12 +3,12 @@ Imports DrateRex.BL.Security
 Imports DrateRex.BL.EVDELINAgency
 
 Public Class AgencyCountyDateFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
-    Private oClientReports As EVDELINReportLogic.ClientReports
+    Private oClientReports As RIAAReportLogic.ClientReports
     Private oAgency As DrateRex.BL.EVDELINAgency.Agency
     Private oProgramYears As DrateRex.BL.EVDELINAgency.ProgramYears
-    Private ThisUser As EVDELINIdentity = System.Threading.Thread.CurrentPrincipal.Identity
+    Private ThisUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
 
     Public Sub New()
         InitializeComponent()
@@ -30,7 +30,7 @@ Public Class AgencyCountyDateFrm
         cboProgramYear.SelectedValue = oAgency.CurrentProgramYear
 
         '########### LOAD THE ClientReports CLASS WITH VALUES #############
-        oClientReports = New DrateRex.BL.EVDELINReportLogic.ClientReports()
+        oClientReports = New DrateRex.BL.RIAAReportLogic.ClientReports()
         ' Set before the binding on cboProgramYear, so the bound property already holds the
         ' current year.
         oClientReports.ProgramYear = oAgency.CurrentProgramYear

@@ -1,6 +1,6 @@
 #Region " Imports Statements "
 Imports DrateRex.BL.WelleFen
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.EVDELINAgency
 #End Region
 
@@ -10,7 +10,7 @@ Imports DrateRex.BL.EVDELINAgency
 ''' options panel shows and which report prints.
 ''' </summary>
 Public Class ApplicantListByVendor
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 #Region " Windows Form Designer generated code "
 

@@ -1,4 +1,4 @@
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.Security
 Imports DrateRex.BL.EVDELINFundSrc
@@ -6,9 +6,9 @@ Imports DrateRex.BL.ZennoLio
 Public Class BenefitsFrm
     ''' <summary>
     ''' DirectCast throws while the form is constructed if the thread's identity is not a
-    ''' EVDELINIdentity.
+    ''' RIAAIdentity.
     ''' </summary>
-    Private WithEvents oUser As EVDELINIdentity = DirectCast(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private WithEvents oUser As RIAAIdentity = DirectCast(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private ReportDT As DataTable
     Private oFundingPrograms As FundingSource
     Private oDT As DataTable
@@ -76,7 +76,7 @@ Public Class BenefitsFrm
                     oUser.ChangeAppStatus(Me, "Generating Secondary Benefit Report . . . ")
                     ' CType throws on non-integer text such as "30 days"; CDate parses the combo
                     ' text with the current culture.
-                    ReportDT = EVDELINReportProxy.getSecondaryBenefit(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
+                    ReportDT = RIAAReportProxy.getSecondaryBenefit(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
 
                     Dim Rpt As New rptSecondaryBenefitReport
 
@@ -110,7 +110,7 @@ Public Class BenefitsFrm
 
                     oUser.ChangeAppStatus(Me, "Generating Benefits by Poverty Report . . . ")
 
-                    ReportDT = EVDELINReportProxy.getBenefitsByPoverty(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
+                    ReportDT = RIAAReportProxy.getBenefitsByPoverty(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
 
                     Dim Rpt As New rptBenefitsbyPovertyReport
 

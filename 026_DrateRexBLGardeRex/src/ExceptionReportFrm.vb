@@ -3,7 +3,7 @@ Imports DrateRex.BL.CymeNia.RIAAWServiceProxy
 Imports DrateRex.BL.Security
 Imports ObreBex.Admin
 Imports ObreBex.SupportingData
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.ObtaTro
 Imports DrateRex.BL.ZennoLio
@@ -13,16 +13,16 @@ Imports DrateRex.BL.ZennoLio
 ''' Creates the EAP Exception Report 's GUI
 ''' </summary>
 Public Class ExceptionReportFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 
     Private WithEvents _oClaimTypes As New ClaimTypeSupport()
     Private WithEvents _oCodes As ObreBex.SupportingData.Codes
     ''' <summary>
     ''' This is cast when the form is constructed, so it throws InvalidCastException unless the
-    ''' current identity is a EVDELINIdentity.
+    ''' current identity is a RIAAIdentity.
     ''' </summary>
-    Private WithEvents oUser As EVDELINIdentity = CType(Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private WithEvents oUser As RIAAIdentity = CType(Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private ReportDT As DataTable
     Private oFundingPrograms As EVDELINFundSrc.FundingSource
     Private oDT As DataTable
@@ -197,7 +197,7 @@ Public Class ExceptionReportFrm
 
         Dim oRpt As New rptExceptionsReport
         ' The -1 values from GetRadioValues are passed through to the service unchanged.
-        Dim dtReport As DataTable = EVDELINReportProxy.getMissingClaimByType(iAgencykey, iProgramYear, iFundingProgramkey, iMissingProgramkey, iClaimTypeKey, iOwnertypekey, iSubsidized)
+        Dim dtReport As DataTable = RIAAReportProxy.getMissingClaimByType(iAgencykey, iProgramYear, iFundingProgramkey, iMissingProgramkey, iClaimTypeKey, iOwnertypekey, iSubsidized)
 
         oRpt.Fields.Clear()
         oRpt.Agency.Text = oUser.ActAsAgencyName.ToString.Trim

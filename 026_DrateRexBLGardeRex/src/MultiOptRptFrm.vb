@@ -1,10 +1,10 @@
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.EVDELINAgency
 
 
 Public Class MultiOptRptFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
 #Region " Windows Form Designer generated code "
 

@@ -1,7 +1,7 @@
 Imports DrateRex.BL.WelleFen
 
 Partial Class NotifLettersFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -1,6 +1,6 @@
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.EVDELINFundSrc
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 
 Public Class NotifLettersFrm
 
@@ -37,7 +37,7 @@ Public Class NotifLettersFrm
             End If
             _oApplicantReports.PrintApplicantNotificationReport(Me.MdiParent, sFundSourceString)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             NotWorking()

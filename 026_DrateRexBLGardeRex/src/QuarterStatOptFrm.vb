@@ -1,7 +1,7 @@
 Option Explicit On
 
-Imports DrateRex.BL.WelleFen.EVDELINFormBase
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.WelleFen.RIAAFormBase
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.EVDELINAgency
 Imports DrateRex.BL.Security
 
@@ -16,7 +16,7 @@ Imports DrateRex.BL.Security
 #End Region
 
 Public Class QuarterStatOptFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Private oReportName As String
     Private oClientReports As New ClientReports
@@ -29,9 +29,9 @@ Public Class QuarterStatOptFrm
     Private oMasterFundingPrograms As New MasterFundingProgram
     ''' <summary>
     ''' This implicit cast throws when the form is built if the thread identity is not a
-    ''' EVDELINIdentity.
+    ''' RIAAIdentity.
     ''' </summary>
-    Private WithEvents oUser As EVDELINIdentity = System.Threading.Thread.CurrentPrincipal.Identity
+    Private WithEvents oUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
 
 #Region " Windows Form Designer generated code "
 

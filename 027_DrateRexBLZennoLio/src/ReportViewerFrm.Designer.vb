@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ReportViewerFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -80,7 +80,7 @@ Partial Class ReportViewerFrm
         '
         Me.UltraToolbarsManager1.DesignerFlags = 1
         Me.UltraToolbarsManager1.DockWithinContainer = Me
-        Me.UltraToolbarsManager1.DockWithinContainerBaseType = GetType(DrateRex.BL.WelleFen.EVDELINFormBase)
+        Me.UltraToolbarsManager1.DockWithinContainerBaseType = GetType(DrateRex.BL.WelleFen.RIAAFormBase)
         Me.UltraToolbarsManager1.ShowFullMenusDelay = 500
         UltraToolbar1.DockedColumn = 0
         UltraToolbar1.DockedRow = 0

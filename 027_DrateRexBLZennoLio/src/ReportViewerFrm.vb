@@ -1,4 +1,4 @@
-Partial Friend Class ReportViewerFrm : Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+Partial Friend Class ReportViewerFrm : Inherits DrateRex.BL.WelleFen.RIAAFormBase
     Public Sub New()
         MyBase.New()
 

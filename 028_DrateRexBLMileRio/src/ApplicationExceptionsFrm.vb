@@ -49,10 +49,10 @@ Public Class ApplicationExceptionsFrm
         Dim agencyKey As Integer
         Dim exceptionReason As String
 
-        Dim oIdentity As BL.Security.EVDELINIdentity
+        Dim oIdentity As BL.Security.RIAAIdentity
 
-        ' Throws if the current identity is not a EVDELINIdentity.
-        oIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, BL.Security.EVDELINIdentity)
+        ' Throws if the current identity is not a RIAAIdentity.
+        oIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, BL.Security.RIAAIdentity)
 
         ' The application text must convert to Integer, or CInt throws.
         appID = CInt(Me.ApplicationNumberTxt.Text)

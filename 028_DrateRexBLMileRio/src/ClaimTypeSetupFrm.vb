@@ -1,15 +1,15 @@
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.Security
 Public Class ClaimTypeSetupFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private WithEvents _oClaimTypes As ObtaTro.ClaimTypeSupport
     Private _bViewOnly As Boolean = False
     Private bIsLoading As Boolean
     ''' <summary>
-    ''' The cast throws when the form is created if the current identity is not a EVDELINIdentity.
+    ''' The cast throws when the form is created if the current identity is not a RIAAIdentity.
     ''' </summary>
-    Private WithEvents oUser As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private WithEvents oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private WithEvents _oClaimTypesCM As CurrencyManager
     Private WithEvents _oFundProgramsCM As CurrencyManager
 
@@ -49,7 +49,7 @@ Public Class ClaimTypeSetupFrm
             _oFundProgramsCM_CurrentChanged(sender, e)
 
         Catch ex As Exception
-            Dim _oEx As New EVDELINException(ex)
+            Dim _oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -123,7 +123,7 @@ Public Class ClaimTypeSetupFrm
             ''actually make the updates
             Me._oClaimTypes.AcceptTableChanges()
         Catch ex As Exception
-            Dim _oEx As New EVDELINException(ex)
+            Dim _oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -139,7 +139,7 @@ Public Class ClaimTypeSetupFrm
                 Me._oClaimTypes.Save(_oFundProgramsCM.Current.FundProgramKey)
             End If
         Catch ex As Exception
-            Dim _oEx As New EVDELINException(ex)
+            Dim _oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs whether Save succeeded or threw, rebinding the form and reapplying row
@@ -166,7 +166,7 @@ Public Class ClaimTypeSetupFrm
             Me.ugdClaimTypes.ActiveRow = Me.ugdClaimTypes.Rows(Me.ugdClaimTypes.Rows.Count - 1)
 
         Catch ex As Exception
-            Dim _oEx As New EVDELINException(ex)
+            Dim _oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()

@@ -2,14 +2,14 @@ Option Strict On
 Option Explicit On
 
 Partial Public Class ClmsMgmtUsrFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region "   Member Variables    "
     ''' <summary>
     ''' The cast runs when the form is constructed and throws if the thread identity is not a
-    ''' EVDELINIdentity.
+    ''' RIAAIdentity.
     ''' </summary>
-    Private oUser As Security.EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, DrateRex.BL.Security.EVDELINIdentity)
+    Private oUser As Security.RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, DrateRex.BL.Security.RIAAIdentity)
 #End Region
 #Region "   Component Designer generated code   "
 

@@ -1,5 +1,5 @@
 Partial Class CountyBudgetsFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
     
 
     'Required by the Windows Form Designer

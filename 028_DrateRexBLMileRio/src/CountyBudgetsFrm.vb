@@ -7,17 +7,17 @@ Imports Infragistics.Win.UltraWinMaskedEdit
 Imports Infragistics.Win.Misc
 
 Public Class CountyBudgetsFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
         
 #Region "Declare Local Variables"
     Private WithEvents _oCountyBudgets As CountyBudgetSupport
     Private _bViewOnly As Boolean = False
     Dim bIsLoading As Boolean
     ''' <summary>
-    ''' The thread's principal must carry a EVDELINIdentity, otherwise this cast throws when the
+    ''' The thread's principal must carry a RIAAIdentity, otherwise this cast throws when the
     ''' form is created.
     ''' </summary>
-    Private WithEvents oUser As EVDELINIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private WithEvents oUser As RIAAIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private _nEndYear As Integer
     Private _nEAPFPKey As Integer
 
@@ -91,7 +91,7 @@ Public Class CountyBudgetsFrm
 
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' These run in Finally so the wording is set even when loading fails; the "EvvaRex"
@@ -130,7 +130,7 @@ Public Class CountyBudgetsFrm
             BindTheGrid()
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -146,7 +146,7 @@ Public Class CountyBudgetsFrm
         Try
             BindField(chkIsDirty, "Checked", _oCountyBudgets, "IsDirty")
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -170,7 +170,7 @@ Public Class CountyBudgetsFrm
 
             BindField(ugdCountiesServedBudgets, "enabled", _oCountyBudgets, "CanEdit")
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -221,7 +221,7 @@ Public Class CountyBudgetsFrm
 
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -254,7 +254,7 @@ Public Class CountyBudgetsFrm
 
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -302,7 +302,7 @@ Public Class CountyBudgetsFrm
             End If
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -322,7 +322,7 @@ Public Class CountyBudgetsFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -349,7 +349,7 @@ Public Class CountyBudgetsFrm
             End If
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DMSAwardFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -32,7 +32,7 @@ Partial Class DMSAwardFrm
         Dim UltraGridColumn8 As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("Selected", 0)
         Dim ValueList1 As Infragistics.Win.ValueList = New Infragistics.Win.ValueList(18480987)
         Me.grdLineItems = New Infragistics.Win.UltraWinGrid.UltraGrid
-        Me.FormData = New DrateRex.BL.CymeNia.ADMS.Claims.EVDELINAwardsData
+        Me.FormData = New DrateRex.BL.CymeNia.ADMS.Claims.RIAAAwardsData
         Me.cmdCancel = New Infragistics.Win.Misc.UltraButton
         Me.cmdSave = New Infragistics.Win.Misc.UltraButton
         CType(Me.grdLineItems, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -133,5 +133,5 @@ Partial Class DMSAwardFrm
     Friend WithEvents grdLineItems As Infragistics.Win.UltraWinGrid.UltraGrid
     Friend WithEvents cmdCancel As Infragistics.Win.Misc.UltraButton
     Friend WithEvents cmdSave As Infragistics.Win.Misc.UltraButton
-    Friend WithEvents FormData As DrateRex.BL.CymeNia.ADMS.Claims.EVDELINAwardsData
+    Friend WithEvents FormData As DrateRex.BL.CymeNia.ADMS.Claims.RIAAAwardsData
 End Class

@@ -11,7 +11,7 @@ Public Class DMSAwardFrm
     Private _SelectedDevelopmentProgramKey As Integer = 0
     Private _OriginalDevelopmentProgramKey As Integer = 0
     Private _SelectedBudget As AnnualBudget
-    Private _oUser As EVDELINIdentity
+    Private _oUser As RIAAIdentity
 
     Private Sub New()
 
@@ -21,7 +21,7 @@ Public Class DMSAwardFrm
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Public Sub New(ByVal ProgramKey As Integer, ByVal DevelopmentProgramKey As Integer, ByVal SelectedBudget As AnnualBudget, ByVal oUser As EVDELINIdentity)
+    Public Sub New(ByVal ProgramKey As Integer, ByVal DevelopmentProgramKey As Integer, ByVal SelectedBudget As AnnualBudget, ByVal oUser As RIAAIdentity)
         Me.New()
         _ProgramKey = ProgramKey
         _SelectedDevelopmentProgramKey = DevelopmentProgramKey

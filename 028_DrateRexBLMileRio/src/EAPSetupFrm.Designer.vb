@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class EAPSetupFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region " Windows Form Designer generated code "
 

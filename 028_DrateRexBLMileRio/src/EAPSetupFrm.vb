@@ -1,4 +1,4 @@
-Imports DrateRex.BL.EVDELINException
+Imports DrateRex.BL.RIAAException
 Imports Infragistics.Win.UltraWinGrid
 Imports System.Windows.Forms.CheckBox
 Imports DrateRex.BL.CymeNia.RIAAWServiceProxy
@@ -8,7 +8,7 @@ Imports DrateRex.BL.Security
 
 
 Partial Public Class EAPSetupFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private WithEvents oAgency As New DrateRex.BL.EVDELINAgency.Agency
     Private WithEvents oNotifications As New DrateRex.BL.MileRio.SuppData
@@ -17,7 +17,7 @@ Partial Public Class EAPSetupFrm
     ''' Stays -1 until LoadPage copies the key from the loaded agency.
     ''' </summary>
     Private nAgencyKey As Integer = -1
-    Private oUser As EVDELINIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private oUser As RIAAIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private _OrgNotification As Boolean = False
 
     Public Sub New()
@@ -42,7 +42,7 @@ Partial Public Class EAPSetupFrm
 
             LoadPage()
         Catch ex As Exception
-            Dim oEVDELINEx As New EVDELINException(ex)
+            Dim oEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -149,7 +149,7 @@ Partial Public Class EAPSetupFrm
 
         Catch ex As Exception
 
-            Dim oEVDELINEx As New EVDELINException(ex)
+            Dim oEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
@@ -172,7 +172,7 @@ Partial Public Class EAPSetupFrm
             End If
         Catch ex As Exception
 
-            Dim oEVDELINEx As New EVDELINException(ex)
+            Dim oEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
@@ -199,7 +199,7 @@ Partial Public Class EAPSetupFrm
             End If
         Catch ex As Exception
 
-            Dim oEVDELINEx As New EVDELINException(ex)
+            Dim oEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
 
@@ -242,7 +242,7 @@ Partial Public Class EAPSetupFrm
             bLoaded = True
 
         Catch ex As Exception
-            Dim oEVDELINEx As New EVDELINException(ex)
+            Dim oEVDELINEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

@@ -9,10 +9,10 @@ Imports System.Data.DataTableExtensions
 ''' AgencyKey matches the user's ActAsAgencyKey can be edited or removed.
 ''' </summary>
 Public Class IneligibleClientsFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
     Private FilterList As New List(Of String)
     Private IneligibleClientsDT As DataTable
-    Private WithEvents oUser As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private WithEvents oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
 
 #Region " Form Set up Code"
     Private Sub IneligibleClientsFrm_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load

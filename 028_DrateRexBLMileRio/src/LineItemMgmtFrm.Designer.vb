@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class LineItemMgmtFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -35,7 +35,7 @@ Partial Public Class LineItemMgmtFrm
         Me.btnSearch = New Infragistics.Win.Misc.UltraButton
         Me.lblSearch = New Infragistics.Win.Misc.UltraLabel
         Me.cboEVDELINFundingProgram = New System.Windows.Forms.ComboBox
-        Me.LineItemData = New CymeNia.ADMS.Claims.EVDELINLineItemMaintenanceData
+        Me.LineItemData = New CymeNia.ADMS.Claims.RIAALineItemMaintenanceData
         Me.grdLineItems = New Infragistics.Win.UltraWinGrid.UltraGrid
         CType(Me.LineItemData, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grdLineItems, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -165,6 +165,6 @@ Partial Public Class LineItemMgmtFrm
     Friend WithEvents btnSearch As Infragistics.Win.Misc.UltraButton
     Friend WithEvents lblSearch As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents cboEVDELINFundingProgram As System.Windows.Forms.ComboBox
-    Friend WithEvents LineItemData As CymeNia.ADMS.Claims.EVDELINLineItemMaintenanceData
+    Friend WithEvents LineItemData As CymeNia.ADMS.Claims.RIAALineItemMaintenanceData
     Friend WithEvents grdLineItems As Infragistics.Win.UltraWinGrid.UltraGrid
 End Class

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class LineItemSearchFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -37,7 +37,7 @@ Partial Class LineItemSearchFrm
         Me.btnSave = New Infragistics.Win.Misc.UltraButton()
         Me.UltraLabel7 = New Infragistics.Win.Misc.UltraLabel()
         Me.grdLineItems = New Infragistics.Win.UltraWinGrid.UltraGrid()
-        Me.LineItemData = New DrateRex.BL.CymeNia.ADMS.Claims.EVDELINLineItemMaintenanceData()
+        Me.LineItemData = New DrateRex.BL.CymeNia.ADMS.Claims.RIAALineItemMaintenanceData()
         CType(Me.grdLineItems, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LineItemData, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -158,5 +158,5 @@ Partial Class LineItemSearchFrm
     Friend WithEvents btnSave As Infragistics.Win.Misc.UltraButton
     Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents grdLineItems As Infragistics.Win.UltraWinGrid.UltraGrid
-    Friend WithEvents LineItemData As DrateRex.BL.CymeNia.ADMS.Claims.EVDELINLineItemMaintenanceData
+    Friend WithEvents LineItemData As DrateRex.BL.CymeNia.ADMS.Claims.RIAALineItemMaintenanceData
 End Class

@@ -1,5 +1,5 @@
 Public Class MatrixSetupFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
     Private WithEvents oMatrix As New BL.SolteTo.MatrixSetup()
     Private nAgencyKey As Integer = -1
 
@@ -21,7 +21,7 @@ Public Class MatrixSetupFrm
             grdMatrix.DisplayLayout.Bands(0).Columns(1).Header.Caption = "Category"
             LoadPage()
         Catch ex As Exception
-            Dim ra As New EVDELINException(ex)
+            Dim ra As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             ' This runs even when loading fails, so the busy state set by Working never sticks.

@@ -7,7 +7,7 @@ Imports DrateRex.BL.EVDELINCodes
 ''' them only while it reports IsDirty.
 ''' </summary>
 Public Class PovertyGuidelinesFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
     Private WithEvents oPoverty As New PovGuidelines
     'for locking
     Dim nAgencyKey As Integer = -1
@@ -34,7 +34,7 @@ Public Class PovertyGuidelinesFrm
             LoadPage()
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()
@@ -71,7 +71,7 @@ Public Class PovertyGuidelinesFrm
             txtPerPerson.ReadOnly = False
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()
@@ -94,7 +94,7 @@ Public Class PovertyGuidelinesFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()
@@ -108,7 +108,7 @@ Public Class PovertyGuidelinesFrm
             ' whole number in that range.
             oPoverty.FamilySize = CType(cboFamily.Text, Integer)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()
@@ -120,7 +120,7 @@ Public Class PovertyGuidelinesFrm
             Me.Working()
             oPoverty.SelectedIndex = cboEffectiveDate.SelectedIndex
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()
@@ -146,7 +146,7 @@ Public Class PovertyGuidelinesFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()
@@ -170,7 +170,7 @@ Public Class PovertyGuidelinesFrm
                 txtNewEffDate.Visible = False
             End If
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.NotWorking()

@@ -1,9 +1,9 @@
 Imports DrateRex.BL.WelleFen
-Imports DrateRex.BL.EVDELINException
+Imports DrateRex.BL.RIAAException
 Imports DrateRex.BL.RenvaTor
 
 Public Class RemoteLocSetupFrm
-    Inherits WelleFen.EVDELINFormBase
+    Inherits WelleFen.RIAAFormBase
 
     Private WithEvents oRemoteLoc As New RemoteLocations
     Private nAgencyKey As Integer = -1
@@ -58,7 +58,7 @@ Public Class RemoteLocSetupFrm
             grdLocations.DataSource = RemoteLocations
             LoadPage()
         Catch ex As Exception
-            Dim _excpt As New EVDELINException(ex)
+            Dim _excpt As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, _
                             MessageBoxIcon.Error)
         Finally
@@ -122,7 +122,7 @@ Public Class RemoteLocSetupFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim _excpt As New EVDELINException(ex)
+            Dim _excpt As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, _
                             MessageBoxIcon.Error)
         Finally
@@ -164,7 +164,7 @@ Public Class RemoteLocSetupFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim _excpt As New EVDELINException(ex)
+            Dim _excpt As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, _
                             MessageBoxIcon.Error)
         Finally
@@ -184,7 +184,7 @@ Public Class RemoteLocSetupFrm
             grdLocations.DataSource = RemoteLocations
             LoadPage()
         Catch ex As Exception
-            Dim _excpt As New EVDELINException(ex)
+            Dim _excpt As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, _
                             MessageBoxIcon.Error)
         Finally

@@ -13,7 +13,7 @@ Public Class User
     ''' row is found there it is Nothing and any property access throws a NullReferenceException.
     ''' </summary>
     Private oDR As DataRow
-    Private _oUser As EVDELINIdentity
+    Private _oUser As RIAAIdentity
 
     Public Property AgencyKey() As Integer
         Get
@@ -242,7 +242,7 @@ Public Class User
         MyBase.New()
 
         ' CType throws InvalidCastException unless the thread's current identity is a
-        ' EVDELINIdentity. A matching principal must therefore be set before a User is created.
-        _oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+        ' RIAAIdentity. A matching principal must therefore be set before a User is created.
+        _oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     End Sub
 End Class

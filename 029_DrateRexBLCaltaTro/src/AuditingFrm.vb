@@ -5,14 +5,14 @@ Imports DrateRex.BL.EVDELINAgency
 Imports DrateRex.BL.Security
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.App
-Imports EVDELINException
-Imports DrateRex.BL.EVDELINReportLogic
+Imports RIAAException
+Imports DrateRex.BL.RIAAReportLogic
 Imports ActiveReports.Document
 Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinGrid
 
 Partial Public Class AuditingFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private _oProgramYears As New ProgramYears
     Private _oAgency As New Agency(True)
@@ -23,10 +23,10 @@ Partial Public Class AuditingFrm
     Private _intAgency As Integer = _oAgency.AgencyKey
     Private _intDefaultProgYr As Integer = _oAgency.CurrentProgramYear
     ''' <summary>
-    ''' The current principal's identity must be a EVDELINIdentity, or this cast throws while the
+    ''' The current principal's identity must be a RIAAIdentity, or this cast throws while the
     ''' form is being constructed.
     ''' </summary>
-    Private WithEvents oUser As EVDELINIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private WithEvents oUser As RIAAIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private _IsState As Boolean = oUser.IsState
 
     Private WithEvents debugTimer As New Timer
@@ -223,7 +223,7 @@ Partial Public Class AuditingFrm
 
             bInProgress = True
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         bInProgress = True
@@ -518,7 +518,7 @@ Partial Public Class AuditingFrm
         Catch ex As IsNotOnlineException
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
-            Dim evdelinEx As New EVDELINException(ex)
+            Dim evdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()

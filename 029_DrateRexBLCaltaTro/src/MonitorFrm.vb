@@ -6,15 +6,15 @@ Imports DrateRex.BL.Security
 
 
 Public Class MonitorFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
 #Region "Class Level Fields & Events "
     Private _Monitor As Monitor
     ''' <summary>
-    ''' The current principal's identity must be a EVDELINIdentity; any other type makes this cast
+    ''' The current principal's identity must be a RIAAIdentity; any other type makes this cast
     ''' throw when the form is constructed.
     ''' </summary>
-    Private _User As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private _User As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     'Keep track of the currency managers of the grids.  When their position
     'changes the dependent grids are repopulated for the new row
     Private WithEvents _CriteriaCurrencyMgr As CurrencyManager
@@ -1036,7 +1036,7 @@ Public Class MonitorFrm
         Catch ex As IsNotOnlineException
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
-            Dim ex2 As New EVDELINException(ex)
+            Dim ex2 As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The busy state and status text are cleared before the modal dialog opens below, so

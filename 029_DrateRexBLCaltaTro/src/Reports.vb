@@ -2,7 +2,7 @@ Imports Normetra.Utils
 Imports DrateRex.BL.Security
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.ZennoLio
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.CymeNia
 
 Public Class Reports
@@ -116,7 +116,7 @@ Public Class Reports
     End Sub
 
     Public Sub PrintBatchClaimLabels(ByRef oParent As System.Windows.Forms.Form, ByVal BatchClaimsDT As System.Data.DataTable, ByVal bOrderByZipCode As Boolean)
-        Dim rptAllClientsLabels1 As New EVDELINReportLogic.rptAllClientsLabels
+        Dim rptAllClientsLabels1 As New RIAAReportLogic.rptAllClientsLabels
         Try
             oUser.ChangeAppStatus(Me, "Generating All Clients Labels")
             Dim ClientLabelDV As New DataView(BatchClaimsDT)

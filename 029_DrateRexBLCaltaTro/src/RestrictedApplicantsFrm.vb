@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 
 Public Class RestrictedApplicantsFrm
 
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     Private WithEvents oRestrictedSSN As New RestrictedSSN(False)
     Private WithEvents _oRestrictedSSNCM As System.Windows.Forms.CurrencyManager
@@ -15,7 +15,7 @@ Public Class RestrictedApplicantsFrm
             oRestrictedSSN.LoadExisting(True)
             LoadPage()
         Catch ex As Exception
-            Dim Excep As New EVDELINException(ex)
+            Dim Excep As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -61,7 +61,7 @@ Public Class RestrictedApplicantsFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim Excep As New EVDELINException(ex)
+            Dim Excep As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -97,7 +97,7 @@ Public Class RestrictedApplicantsFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            Dim Excep As New EVDELINException(ex)
+            Dim Excep As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()
@@ -113,7 +113,7 @@ Public Class RestrictedApplicantsFrm
 
             LoadPage()
         Catch ex As Exception
-            Dim Excep As New EVDELINException(ex)
+            Dim Excep As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             NotWorking()

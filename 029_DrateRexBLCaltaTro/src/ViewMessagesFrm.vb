@@ -1,9 +1,9 @@
 Imports DrateRex.BL.WelleFen
-Imports DrateRex.BL.EVDELINException
-Imports DrateRex.BL.EVDELINUser
+Imports DrateRex.BL.RIAAException
+Imports DrateRex.BL.RIAAUser
 
 Public Class ViewMessagesFrm
-    Inherits WelleFen.EVDELINFormBase
+    Inherits WelleFen.RIAAFormBase
 
     Private _oMessages As Messages
     Private _oMessageDV As DataView
@@ -43,7 +43,7 @@ Public Class ViewMessagesFrm
             If grdMessages.Rows.Count > 0 Then grdMessages.ActiveRow = grdMessages.Rows(0)
 
         Catch ex As Exception
-            Dim excep As New EVDELINException(ex)
+            Dim excep As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Application Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Hide()
         Finally
@@ -129,7 +129,7 @@ Public Class ViewMessagesFrm
             End With
             grdMessages.ResumeLayout()
         Catch ex As System.Exception
-            Dim excep As New EVDELINException(ex)
+            Dim excep As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Application Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -1,17 +1,17 @@
 Imports System.Threading
 Imports DrateRex.BL.Security
-Imports DrateRex.EVDELINException
+Imports DrateRex.RIAAException
 ''' <summary>
 ''' Parameter form for the remote-site transmittal breakdown, taking a batch number, a transmittal
 ''' number or both.
 ''' </summary>
 Friend Class TransBreakFrm
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
     ''' <summary>
     ''' Cast when the form is constructed, so the form can only be built after the thread principal
-    ''' holds a EVDELINIdentity; any other identity type throws InvalidCastException from New.
+    ''' holds a RIAAIdentity; any other identity type throws InvalidCastException from New.
     ''' </summary>
-    Private oUser As EVDELINIdentity = CType(Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Private oUser As RIAAIdentity = CType(Thread.CurrentPrincipal.Identity, RIAAIdentity)
 
 #Region " Windows Form Designer generated code "
     Private _oTrans As VendFundTrans
@@ -61,7 +61,7 @@ Friend Class TransBreakFrm
         Catch inoex As IsNotOnlineException
             MessageBox.Show(inoex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            Dim oEvdelinEx As New EVDELINException.EVDELINException(ex)
+            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             'Render the form Not working
@@ -93,7 +93,7 @@ Friend Class TransBreakFrm
         Catch inoex As IsNotOnlineException
             MessageBox.Show(inoex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            Dim oEvdelinEx As New EVDELINException.EVDELINException(ex)
+            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             'Render the form Not working

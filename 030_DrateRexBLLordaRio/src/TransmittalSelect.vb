@@ -4,10 +4,10 @@
 ''' can be printed in turn.
 ''' </summary>
 Friend Class TransmittalSelect
-    Inherits DrateRex.BL.WelleFen.EVDELINFormBase
+    Inherits DrateRex.BL.WelleFen.RIAAFormBase
 
     Private _eType As TransmittalSelectType = TransmittalSelectType.BatchSummary
-    Private oUser As Security.EVDELINIdentity
+    Private oUser As Security.RIAAIdentity
     Private _oTrans As VendFundTrans
 
     Public Sub New(ByRef oParent As Form, ByVal eType As TransmittalSelectType)
@@ -15,8 +15,8 @@ Friend Class TransmittalSelect
         ' The permission check runs before InitializeComponent, so a user without
         ' VendorFundSourceTransmittals rights gets InvalidCredentialsException and no controls are
         ' built.
-        oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.EVDELINIdentity)
-        If Not (oUser.CanDoThis(Security.EVDELINIdentity.EVDELINFunctions.VendorFundSourceTransmittals)) Then
+        oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
+        If Not (oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.VendorFundSourceTransmittals)) Then
             Throw New Exceptions.InvalidCredentialsException()
         End If
 
@@ -118,7 +118,7 @@ Friend Class TransmittalSelect
             Me.uosOrder.Value = 0
         Catch ex As Exception
             ' A load error leaves the form open and shows the original exception text.
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, _
                             MessageBoxDefaultButton.Button1, _
@@ -172,7 +172,7 @@ Friend Class TransmittalSelect
                            MessageBoxDefaultButton.Button1, _
                            MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                            MessageBoxIcon.Exclamation, _
                            MessageBoxDefaultButton.Button1, _
@@ -235,7 +235,7 @@ Friend Class TransmittalSelect
                     ' Pending window messages are processed so the screen redraws before the label
                     ' report starts.
                     Application.DoEvents()
-                    Dim oData As EVDELINReportLogic.VendorReports = New EVDELINReportLogic.VendorReports(EVDELINReportLogic.VendorReports.VendorFrmType.Trans)
+                    Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Trans)
                     ' The labels receive the vendor count returned by the transmittal run.
                     oData.PrintReport(Me.ParentForm, nvendors)
                 End If
@@ -257,7 +257,7 @@ Friend Class TransmittalSelect
             Else
                 If MessageBox.Show("Do you wish to print labels for these vendors?", "Print Labels", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.Yes Then
                     Application.DoEvents()
-                    Dim oData As EVDELINReportLogic.VendorReports = New EVDELINReportLogic.VendorReports(EVDELINReportLogic.VendorReports.VendorFrmType.Trans)
+                    Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Trans)
                     ' This differs from TransmittalBatch only in calling RunMoratorium and passing
                     ' True as the third PrintReport argument.
                     oData.PrintReport(Me.ParentForm, nvendors, True)

@@ -11,7 +11,7 @@ Friend Class UnpaidTransmittals
     ''' </summary>
     Public Sub RunUnpaidTransmittalsReport(ByRef oParent As Form)
 
-        Dim oUser As Security.EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.EVDELINIdentity)
+        Dim oUser As Security.RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
 
         Try
             Dim oTrans As New VendFundTrans(oParent, VendFundTrans.VendFundTransType.Reprint)
@@ -31,7 +31,7 @@ Friend Class UnpaidTransmittals
                            MessageBoxDefaultButton.Button1, _
                            MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                            MessageBoxIcon.Exclamation, _
                            MessageBoxDefaultButton.Button1, _

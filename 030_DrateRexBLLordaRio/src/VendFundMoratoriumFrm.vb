@@ -1,6 +1,6 @@
-Imports DrateRex.BL.EVDELINReportLogic.VendorReports.VendorFrmType
+Imports DrateRex.BL.RIAAReportLogic.VendorReports.VendorFrmType
 Imports DrateRex.BL
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.Security
 ''' <summary>
 ''' Moratorium variant of the vendor funding form; relabels the base form's order options and
@@ -34,7 +34,7 @@ Friend Class VendFundMoratoriumFrm
         Dim sFundSrcIds As String = ""
         Dim lngTCnt As Integer
         Dim bResubmit As Boolean = True
-        Dim oVndRplLgc As EVDELINReportLogic.VendorReports
+        Dim oVndRplLgc As RIAAReportLogic.VendorReports
 
         Try
             'build funding source id string from selects funding sources
@@ -78,7 +78,7 @@ Friend Class VendFundMoratoriumFrm
                     System.Windows.Forms.MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                 Application.DoEvents()
                 Working()
-                oVndRplLgc = New EVDELINReportLogic.VendorReports(EVDELINReportLogic.VendorReports.VendorFrmType.Label)
+                oVndRplLgc = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Label)
                 oVndRplLgc.PrintReport(_oTrans.ParentForm, lngTCnt, True)
 
             End If
@@ -92,7 +92,7 @@ Friend Class VendFundMoratoriumFrm
             End If
 
         Catch ex As Exception
-            Dim oEx As New EVDELINException(ex)
+            Dim oEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "EVDELIN", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.MessageBoxDefaultButton.Button1, Windows.Forms.MessageBoxOptions.DefaultDesktopOnly)
         Finally
             oUser.ChangeAppStatus(Me, "")

@@ -1,7 +1,7 @@
 Imports DrateRex.BL.WelleFen
 
 Partial Class VendFundTransFrm
-    Inherits EVDELINFormBase
+    Inherits RIAAFormBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Overloads Sub Dispose(ByVal disposing As Boolean)

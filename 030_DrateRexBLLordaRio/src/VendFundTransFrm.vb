@@ -4,7 +4,7 @@ Imports System.Drawing
 Imports System.Windows.Forms
 Imports System.ComponentModel
 Imports DrateRex.BL.WelleFen
-Imports DrateRex.BL.EVDELINReportLogic
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.Security
 Imports Microsoft
 Imports DrateRex.BL
@@ -35,13 +35,13 @@ Friend Class VendFundTransFrm
 #Region "Form Code"
     Protected _oTrans As VendFundTrans
     ''' <summary>
-    ''' Throws at construction if the thread's identity is not a EVDELINIdentity.
+    ''' Throws at construction if the thread's identity is not a RIAAIdentity.
     ''' </summary>
-    Protected oUser As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Protected oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
 
     Private Sub VendFundTransFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oException As Exception
-        Dim oEx As EVDELINException
+        Dim oEx As RIAAException
 
         Try
 
@@ -63,7 +63,7 @@ Friend Class VendFundTransFrm
             txtEndClaimDate.Value = Now.Date
         Catch ex As Exception
             oException = ex
-            oEx = New EVDELINException(oException)
+            oEx = New RIAAException(oException)
             MessageBox.Show(oException.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                 MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
@@ -81,7 +81,7 @@ Friend Class VendFundTransFrm
         Dim oItem As Object
         Dim rowID As Integer
         Dim ReportFilterHorizontal As Boolean = True
-        Dim reports As EVDELINReportLogic.VendorReports
+        Dim reports As RIAAReportLogic.VendorReports
 
         Try
             ' Each checked item is a bound row, and the value in column 0 is appended with a comma
@@ -128,7 +128,7 @@ Friend Class VendFundTransFrm
                         Application.DoEvents()
 
                         Me.Working()
-                        reports = New EVDELINReportLogic.VendorReports(EVDELINReportLogic.VendorReports.VendorFrmType.Labels)
+                        reports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Labels)
                         reports.PrintReport(_oTrans.ParentForm, rowID)
                     End If
 
@@ -148,7 +148,7 @@ Friend Class VendFundTransFrm
 
         Catch ex As Exception
             Dim oException As Exception = ex
-            Dim oEx As EVDELINException = New EVDELINException(oException)
+            Dim oEx As RIAAException = New RIAAException(oException)
             MessageBox.Show(oException.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                             MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally

@@ -13,7 +13,7 @@ Friend Class VendorResponse
 
     ' The cast sits outside the Try so the Finally block can rely on oPrincipal; an identity of
     ' another type throws to the caller instead of showing a warning.
-    Dim oPrincipal As EVDELINIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, EVDELINIdentity)
+    Dim oPrincipal As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
 
     Try
 
@@ -54,7 +54,7 @@ Friend Class VendorResponse
       MessageBox.Show(connError.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
 
     Catch ex As Exception
-      Dim oAppEx As New EVDELINException(ex)
+      Dim oAppEx As New RIAAException(ex)
       MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
 
     Finally

@@ -16,7 +16,7 @@ Namespace RIAADLLs
     Public Class DLL
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        Private evdeLinCredentialsValueField As EVDELINCredentials
+        Private evdeLinCredentialsValueField As RIAACredentials
         
         Private getDLLsOperationCompleted As System.Threading.SendOrPostCallback
         
@@ -37,7 +37,7 @@ Namespace RIAADLLs
             End If
         End Sub
         
-        Public Property EVDELINCredentialsValue() As EVDELINCredentials
+        Public Property RIAACredentialsValue() As RIAACredentials
             Get
                 Return Me.evdeLinCredentialsValueField
             End Get
@@ -79,7 +79,7 @@ Namespace RIAADLLs
         
         ''' <summary>
         ''' The header is read from the member named in this attribute string. Renaming
-        ''' EVDELINCredentialsValue without updating the string breaks the call.
+        ''' RIAACredentialsValue without updating the string breaks the call.
         ''' </summary>
         <System.Web.Services.Protocols.SoapHeaderAttribute("EVDELINCredentialsValue"),  _
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RIAAWService/DLL/getDLLs", RequestNamespace:="http://tempuri.org/RIAAWService/DLL", ResponseNamespace:="http://tempuri.org/RIAAWService/DLL", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
@@ -149,7 +149,7 @@ Namespace RIAADLLs
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/RIAAWService/DLL"),  _
      System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://tempuri.org/RIAAWService/DLL", IsNullable:=false)>  _
-    Public Class EVDELINCredentials
+    Public Class RIAACredentials
         Inherits System.Web.Services.Protocols.SoapHeader
         
         Private rIAAGUIDField As String

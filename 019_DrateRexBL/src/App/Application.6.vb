@@ -2,7 +2,7 @@ Imports DrateRex.BL.EVDELINCodes
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.DA.DrateRexDA
 Imports DrateRex.BL.CymeNia
-Imports DrateRex.BL.Security.EVDELINIdentity
+Imports DrateRex.BL.Security.RIAAIdentity
 Imports Normetra.Utils
 
 Namespace App
@@ -427,7 +427,7 @@ Namespace App
                 _oTrashStickers.Load(oMyDataSet.Tables("TrashStickers"), Me)
             End If
 
-            oUsers = New EVDELINUser.UserSupport
+            oUsers = New RIAAUser.UserSupport
             oUsers.LoadExisting(False)
             If _oPovGuide Is Nothing Then _oPovGuide = New SyraBex.PovGuidelines
             _oPovGuide.LoadExisting(False)
@@ -455,16 +455,16 @@ Namespace App
                         _bCanEAPDelete = False
                         _bCanCIDelete = False
                     Else
-                        _bIsEAPReadonly = Not oUser.CanDoThis(EVDELINFunctions.EAPUpdate)
-                        _bIsCIReadonly = Not oUser.CanDoThis(EVDELINFunctions.CIUpdate)
-                        _bCanEAPDelete = oUser.CanDoThis(EVDELINFunctions.EAPFullDelete)
-                        _bCanCIDelete = oUser.CanDoThis(EVDELINFunctions.CIFullDelete)
+                        _bIsEAPReadonly = Not oUser.CanDoThis(RIAAFunctions.EAPUpdate)
+                        _bIsCIReadonly = Not oUser.CanDoThis(RIAAFunctions.CIUpdate)
+                        _bCanEAPDelete = oUser.CanDoThis(RIAAFunctions.EAPFullDelete)
+                        _bCanCIDelete = oUser.CanDoThis(RIAAFunctions.CIFullDelete)
                     End If
                 Else
-                    _bIsEAPReadonly = Not oUser.CanDoThis(EVDELINFunctions.EAPUpdate)
-                    _bIsCIReadonly = Not oUser.CanDoThis(EVDELINFunctions.CIUpdate)
-                    _bCanEAPDelete = oUser.CanDoThis(EVDELINFunctions.EAPFullDelete)
-                    _bCanCIDelete = oUser.CanDoThis(EVDELINFunctions.CIFullDelete)
+                    _bIsEAPReadonly = Not oUser.CanDoThis(RIAAFunctions.EAPUpdate)
+                    _bIsCIReadonly = Not oUser.CanDoThis(RIAAFunctions.CIUpdate)
+                    _bCanEAPDelete = oUser.CanDoThis(RIAAFunctions.EAPFullDelete)
+                    _bCanCIDelete = oUser.CanDoThis(RIAAFunctions.CIFullDelete)
                 End If
             Finally
                 If Not dv Is Nothing Then

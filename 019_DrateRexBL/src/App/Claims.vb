@@ -32,10 +32,10 @@ Namespace App
         Private _oFundPrograms As FundingSource = New FundingSource
         Private oMyData As DataTable = New DataTable
         ''' <summary>
-        ''' Requires the thread's current principal identity to be a EVDELINIdentity; any other
+        ''' Requires the thread's current principal identity to be a RIAAIdentity; any other
         ''' identity makes the cast throw when the collection is constructed.
         ''' </summary>
-        Private oUser As Security.EVDELINIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, Security.EVDELINIdentity)
+        Private oUser As Security.RIAAIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
         Private _bValidAddNew As Boolean = False
         Private _oClaimTypeSetup As New ObtaTro.ClaimTypeSupport
         Private _oTaxRates As New TaxRates
@@ -565,7 +565,7 @@ Namespace App
             ' under status 160.
             Dim bIsCombinedAmountMoreThanBenefits As Boolean = (Me.CurrentHeatingElectricAmountOnClaims > (Me._oMyApplication.BenefitCrisis + Me._oMyApplication.BenefitRegular))
             Me._oMyApplication.AssertRule("Invalid total claim amount.", (bIsOnHold And bIsCombinedAmountMoreThanBenefits), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
                                           "The total claim amounts for Heating Fuel & Electricity exceed the combined EAP/Crisis Benefit amount (from the Matrix page).", "")
         End Sub
 
@@ -573,7 +573,7 @@ Namespace App
             Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
             Dim bIsCrisisAmountMoreThanCrisisBenefit As Boolean = (Me.CurrentCrisisAmountOnClaims > Me._oMyApplication.BenefitCrisis)
             Me._oMyApplication.AssertRule("Invalid total Crisis claim amount.", (bIsOnHold And bIsCrisisAmountMoreThanCrisisBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
                                           "The total claim amounts funded from CRISIS claims do not exceed the entered amount of Crisis dollars (from the Matrix page).", "")
         End Sub
 
@@ -581,7 +581,7 @@ Namespace App
             Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
             Dim bIsRegularAmountMoreThanRegularBenefit As Boolean = (Me.CurrentRegularAmountOnClaims > Me._oMyApplication.BenefitRegular)
             Me._oMyApplication.AssertRule("Invalid total Regular claim amount.", (bIsOnHold And bIsRegularAmountMoreThanRegularBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
                                           "The total claim amounts funded from REGULAR EAP exceed the standard benefit amount (from the Matrix page).", "")
         End Sub
 
@@ -719,7 +719,7 @@ Namespace App
 
             Catch exNull As NullReferenceException
             Catch ex As Exception
-                Dim oEVDELINException As EVDELINException = New EVDELINException(ex)
+                Dim oEVDELINException As RIAAException = New RIAAException(ex)
             End Try
         End Sub
 
@@ -762,7 +762,7 @@ Namespace App
 
             Catch exNull As NullReferenceException
             Catch ex As Exception
-                Dim oEVDELINException As EVDELINException = New EVDELINException(ex)
+                Dim oEVDELINException As RIAAException = New RIAAException(ex)
             End Try
         End Sub
 
@@ -808,7 +808,7 @@ Namespace App
 
             'validate
             Me._oMyApplication.AssertRule("Negative claim introduces a negative net amount.", (bNegativeCaimFound), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(EVDELINIdentity.EVDELINFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
                                           "Negative claim introduces a negative net amount.", "")
 
         End Sub

@@ -152,9 +152,9 @@ Namespace App
                     _oMyApplication.HOH.Suffix = sSuffix
 
                     'Set HOH Race2 and Ethnicity to No for Velvenia
-                    Dim Identity As New Security.EVDELINIdentity
-                    ' CType throws if the current principal's identity is not a EVDELINIdentity.
-                    Identity = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.EVDELINIdentity)
+                    Dim Identity As New Security.RIAAIdentity
+                    ' CType throws if the current principal's identity is not a RIAAIdentity.
+                    Identity = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
                     If Identity.UserLicense.Equals("RBVelvenia") Then
                         _oMyApplication.HOH.Race2 = oCodes.KeyByInternalID(308)
                     End If

@@ -115,7 +115,7 @@ Namespace EVDELINReports
         <System.Web.Services.Protocols.SoapHeaderAttribute("EVDELINCredentialsValue"),  _
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RIAAWService/Reports/getMissingClaimByType", RequestNamespace:="http://tempuri.org/RIAAWService/Reports", ResponseNamespace:="http://tempuri.org/RIAAWService/Reports", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getMissingClaimByType(ByVal nAgencyKey As Integer, ByVal nProgramYear As Integer, ByVal nEAPFPKey As Integer, ByVal sEAPFPKeyNE As Integer, ByVal nClaimType As Integer, ByVal nOwnership As Integer, ByVal nSubsidy As Integer) As <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> Byte()
-            ' The SoapHeaderAttribute above sends the EVDELINCredentialsValue member as a header
+            ' The SoapHeaderAttribute above sends the RIAACredentialsValue member as a header
             ' on this call. When that member is Nothing no header is written, so set it before
             ' calling.
             Dim results() As Object = Me.Invoke("getMissingClaimByType", New Object() {nAgencyKey, nProgramYear, nEAPFPKey, sEAPFPKeyNE, nClaimType, nOwnership, nSubsidy})
@@ -461,7 +461,7 @@ Namespace EVDELINReports
         <System.Web.Services.Protocols.SoapHeaderAttribute("EVDELINCredentialsValue"),  _
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RIAAWService/Reports/getApplicantListByVendor", RequestNamespace:="http://tempuri.org/RIAAWService/Reports", ResponseNamespace:="http://tempuri.org/RIAAWService/Reports", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getApplicantListByVendor(ByVal nEAPVendorKey As Integer, ByVal dteStart As String, ByVal dteEnd As String, ByVal nProgramYear As Integer) As <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> Byte()
-            ' The credentials header comes from the EVDELINCredentialsValue member, as in the
+            ' The credentials header comes from the RIAACredentialsValue member, as in the
             ' other operations. dteStart and dteEnd go out as text without conversion.
             Dim results() As Object = Me.Invoke("getApplicantListByVendor", New Object() {nEAPVendorKey, dteStart, dteEnd, nProgramYear})
             Return CType(results(0),Byte())

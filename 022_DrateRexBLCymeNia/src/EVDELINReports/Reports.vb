@@ -134,7 +134,7 @@ Namespace EVDELINReports
 		Public Event getEAPStatsByCountyReportCompleted As getEAPStatsByCountyReportCompletedEventHandler
 
 		''' <summary>
-		''' The header value is read from the member named EVDELINCredentialsValue on this instance
+		''' The header value is read from the member named RIAACredentialsValue on this instance
 		''' at call time, so it must be assigned before calling. The SOAPAction and both namespaces
 		''' must match the service description exactly, or the service will not recognise the
 		''' request. With the literal, wrapped style, each parameter name becomes a child element

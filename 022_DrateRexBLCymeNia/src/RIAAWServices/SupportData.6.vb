@@ -18,7 +18,7 @@ Namespace RIAAWServices
         ''' for character. With Literal use and Wrapped style, each call goes out as one element
         ''' named after the operation, and each parameter name becomes a child element name.
         ''' Renaming bData or bDeletedData therefore changes the message the service reads. The
-        ''' SoapHeader attribute makes the framework read the member named EVDELINCredentialsValue
+        ''' SoapHeader attribute makes the framework read the member named RIAACredentialsValue
         ''' on this class and send it as a header with the request. That member and this string must
         ''' be renamed together.
         ''' </summary>
