@@ -32,7 +32,6 @@ Namespace Utils
             Finally
                 strm = Nothing
                 btValue = Nothing
-                Compress = Nothing
                 If Not ms Is Nothing Then
                     ms.Close()
                     ms = Nothing
@@ -114,7 +113,6 @@ Namespace Utils
                 Throw ex
             Finally
                 strm = Nothing
-                Compress = Nothing
                 If Not ms Is Nothing Then
                     ms.Close()
                     ms = Nothing

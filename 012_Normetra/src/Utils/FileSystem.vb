@@ -9,7 +9,7 @@ Namespace Utils
     Public Class FileSystem
 
         ''' <summary>
-        ''' Returns the folder of the executing assembly, always ending in a backslash. A trailing
+        ''' Returns the folder of the executing assembly, always ending in the directory separator (a backslash on Windows). A trailing
         ''' BIN folder is dropped, so "C:\App\bin\Lib.dll" gives "C:\App\" and "C:\App\Lib.dll" also
         ''' gives "C:\App\".
         ''' </summary>
@@ -19,20 +19,20 @@ Namespace Utils
             Dim lPos As Long
 
             Path = Trim(Reflection.Assembly.GetExecutingAssembly().Location)
-            lPos = Path.LastIndexOf("\")
+            lPos = Path.LastIndexOf(IO.Path.DirectorySeparatorChar)
             sFolder = Trim(Path.Substring(0, lPos))
-            If UCase(sFolder).EndsWith("\BIN") Then
+            If UCase(sFolder).EndsWith(IO.Path.DirectorySeparatorChar & "BIN") Then
                 'There are situations when the BIN folder was manually added
                 'This checks for it, and if found, the BIN folder is taken off
-                lPos = sFolder.LastIndexOf("\")
+                lPos = sFolder.LastIndexOf(IO.Path.DirectorySeparatorChar)
                 ' Path and sFolder share the same prefix, so the index found in sFolder cuts Path
                 ' just before "\bin".
                 ApplicationPath = Trim(Path.Substring(0, lPos)) & "\"
             Else
                 ApplicationPath = sFolder
             End If
-            If Right(ApplicationPath, 1) <> "\" Then
-                ApplicationPath &= "\"
+            If Right(ApplicationPath, 1) <> IO.Path.DirectorySeparatorChar Then
+                ApplicationPath &= IO.Path.DirectorySeparatorChar
             End If
         End Function
 

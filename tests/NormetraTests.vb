@@ -1,0 +1,32 @@
+Imports Normetra.Utils
+Imports Xunit
+
+Public Class NormetraTests
+
+    ' Client and server exchange DataSets as compressed XML with their schema.
+    <Fact>
+    Public Sub CompressedDataSetRoundTripKeepsSchemaValuesAndCheckSum()
+        Dim oDS As New DataSet("UsersData")
+        Dim oDT As DataTable = oDS.Tables.Add("Users")
+        oDT.Columns.Add("UserKey", GetType(Integer))
+        oDT.Columns.Add("Login", GetType(String))
+        oDT.Columns.Add("dteFiscalStart", GetType(Date))
+        oDT.Columns.Add("MatrixAdder", GetType(Decimal))
+        oDT.Rows.Add(7, "jdoe", New Date(2026, 10, 1, 8, 30, 0), 12.5D)
+        oDT.Rows.Add(8, "o'hara", New Date(2025, 2, 28), 0D)
+        oDT.ExtendedProperties("CheckSum") = "4711"
+
+        Dim bData As Byte() = Compression.CompressDataSet(oDS)
+        Dim oBack As DataSet = Compression.DecompressDataSet(bData)
+
+        Dim oBackDT As DataTable = oBack.Tables("Users")
+        Assert.Equal(GetType(Integer), oBackDT.Columns("UserKey").DataType)
+        Assert.Equal(GetType(Date), oBackDT.Columns("dteFiscalStart").DataType)
+        Assert.Equal(2, oBackDT.Rows.Count)
+        Assert.Equal("o'hara", oBackDT.Rows(1)("Login"))
+        Assert.Equal(New Date(2026, 10, 1, 8, 30, 0), oBackDT.Rows(0)("dteFiscalStart"))
+        Assert.Equal(12.5D, oBackDT.Rows(0)("MatrixAdder"))
+        Assert.Equal("4711", oBackDT.ExtendedProperties("CheckSum"))
+    End Sub
+
+End Class
