@@ -1,4 +1,0 @@
-Partial Public Class rptCentralIntakeReport
-    Inherits DataDynamics.ActiveReports.ActiveReport
-
-End Class
