@@ -1,5 +1,7 @@
 Option Explicit On
 
+Namespace App
+
 Public Class FraudCheck
     Inherits WelleFen.Base
 
@@ -17,3 +19,5 @@ Public Class FraudCheck
     End Sub
 
 End Class
+
+End Namespace

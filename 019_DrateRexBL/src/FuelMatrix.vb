@@ -1,5 +1,7 @@
 Option Explicit On
 
+Namespace App
+
 Public Class FuelMatrix
     Inherits WelleFen.Base
 
@@ -8,7 +10,7 @@ Public Class FuelMatrix
 
     Private _oMyApp As Application
     Private _oMyRef As Referrals
-    Private _Agency As New BL.RIAAAgency.Agency(True)
+    Private _Agency As New BL.AlleRix.Agency(True)
 
     Public Sub New(ByRef oApplication As Application)
         _oMyApp = oApplication
@@ -23,3 +25,5 @@ Public Class FuelMatrix
     End Sub
 
 End Class
+
+End Namespace

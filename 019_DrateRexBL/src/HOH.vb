@@ -1,5 +1,7 @@
 Option Explicit On
 
+Namespace App
+
 Public Class HOH
     Inherits Member
 
@@ -20,3 +22,5 @@ Public Class HOH
     End Sub
 
 End Class
+
+End Namespace

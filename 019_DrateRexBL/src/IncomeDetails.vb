@@ -2,6 +2,8 @@ Option Explicit On
 
 Imports System.Data.SqlClient
 
+Namespace App
+
 ''' <summary>
 ''' Wraps one application's income detail rows and the views used to total them per member. The
 ''' inner view MyIncomeDetailsDV is shared by every method, and each one sets its own RowFilter
@@ -425,3 +427,5 @@ Public Class IncomeDetails
 #End Region
 
 End Class
+
+End Namespace

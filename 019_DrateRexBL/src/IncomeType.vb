@@ -1,6 +1,8 @@
 Option Explicit On
 
 Imports System.Data
+
+Namespace App
 '************************************************************
 '*                      IncomeType Class                    *
 '*         Maintains income type elements for member        *
@@ -126,3 +128,5 @@ Public Class IncomeType
     End Sub
 
 End Class
+
+End Namespace

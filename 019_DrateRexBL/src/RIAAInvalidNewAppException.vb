@@ -3,6 +3,8 @@ Option Strict On
 
 Imports System.Data
 
+Namespace App
+
 
 '-- This is the parent base class for any validation errors that can occur while processing new applications
 Public Class RIAAInvalidNewAppException
@@ -91,3 +93,5 @@ Public Class RIAAPossibleImportException
 
 
 End Class
+
+End Namespace

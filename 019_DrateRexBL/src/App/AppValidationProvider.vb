@@ -6,8 +6,8 @@ Imports DrateRex.BL.EVDELINCodes
 Imports DrateRex.BL.WelleFen
 Imports DrateRex.BL.ObtaTro.ClaimTypeSetup
 Imports DrateRex.BL.EVDELINFundSrc
-Imports DrateRex.BL.EVDELINFundSrc.FundingSource
-Imports DrateRex.BL.EVDELINAgency.Agency
+Imports DrateRex.BL.DalvoNex.FundingSource
+Imports DrateRex.BL.AlleRix.Agency
 Imports RIAAException.EVDELINExceptionHandling
 Imports DrateRex.BL.EVDELINAgency
 Imports System.Math

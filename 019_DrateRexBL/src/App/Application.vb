@@ -199,10 +199,10 @@ Namespace App
         ''' </summary>
         Private Sub New()
             MyBase.New(True)
-            Me._nEAPNotApplyingFor = CodeKeys.BECACEAPApplicationStatus.NOTAPPLYINGFROM
-            Me._nEAPIncomplete = CodeKeys.BECACEAPApplicationStatus.APPLICATIONINCOMPLETE
-            Me._nCentralApproved = CodeKeys.ALTARIOCentralAppKeys.APPROVED
-            Me._nCentralNotApplyingFor = CodeKeys.ALTARIOCentralAppKeys.NOTAPPLYINGFROM
+            Me._nEAPNotApplyingFor = Codes.CommonInternalIDs.EAPAppStatusNotApplyingFor
+            Me._nEAPIncomplete = Codes.CommonInternalIDs.EAPAppStatusIncomplete
+            Me._nCentralApproved = Codes.CommonInternalIDs.CentralAppStatusApproved
+            Me._nCentralNotApplyingFor = Codes.CommonInternalIDs.CentralAppStatusNotApplyingFor
             ' Online only when the user is not forced offline and the ping succeeds.
             _bIsOnline = (Not oUser.ForceOffLine AndAlso Ping.IsOnline())
             _sOfflineAppsFolder = ApplicationPath() & oUser.ApplicationSettings("offlineappsfolder")
@@ -400,7 +400,7 @@ Namespace App
                 Dim HOHRelationShipToSignerSort As String = _oPossibleRelationshipTypes.Sort
                 Dim HOHRelationShipToSignerIndex As Integer
                 _oPossibleRelationshipTypes.Sort = "InternalID"
-                HOHRelationShipToSignerIndex = _oPossibleRelationshipTypes.Find(RIAACodes.Codes.CommonInternalIDs.HOH)
+                HOHRelationShipToSignerIndex = _oPossibleRelationshipTypes.Find(QualeDor.Codes.CommonInternalIDs.RelationshipSelf)
                 HOHRelationShipToSigner = CInt(_oPossibleRelationshipTypes.Item(HOHRelationShipToSignerIndex).Item("CodeKey"))
                 _oPossibleRelationshipTypes.Sort = HOHRelationShipToSignerSort
 
@@ -408,22 +408,22 @@ Namespace App
                 ' leaves all statuses unset. If both keys are equal, the central-app branch wins.
                 Select Case nProgramType
                     Case oUser.CentralAppCK
-                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOCentralAppKeys.APPLICATIONINCOMPLETE))
+                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusIncomplete))
                         _oMyRow.Item("HasEAPApp") = False
                         _oMyRow.Item("HasCentralApp") = True
-                        EAPStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.BECACEAPApplicationStatus.NOTAPPLYINGFROM))
-                        SummerCoolStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOSummerCoolAppStatus.NOTAPPLYINGFROM))
-                        SummerFillStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOSummerFillAppStatus.NOTAPPLYINGFROM))
-                        LocalFundingProgram = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOLocalFundingProgram.NOTAPPLYINGFROM))
+                        EAPStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusNotApplyingFor))
+                        SummerCoolStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusNotApplyingFor))
+                        SummerFillStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusNotApplyingFor))
+                        LocalFundingProgram = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.LocalFundingNotApplyingFor))
 
                     Case oUser.ProgramCK
-                        EAPStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.BECACEAPApplicationStatus.APPLICATIONINCOMPLETE))
-                        SummerCoolStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOSummerCoolAppStatus.NOTAPPLYINGFROM))
-                        SummerFillStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOSummerFillAppStatus.NOTAPPLYINGFROM))
-                        LocalFundingProgram = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOLocalFundingProgram.NOTAPPLYINGFROM))
+                        EAPStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusIncomplete))
+                        SummerCoolStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusNotApplyingFor))
+                        SummerFillStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusNotApplyingFor))
+                        LocalFundingProgram = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.LocalFundingNotApplyingFor))
                         _oMyRow.Item("HasEAPApp") = True
                         _oMyRow.Item("HasCentralApp") = False
-                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOCentralAppKeys.NOTAPPLYINGFROM))
+                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.CentralAppStatusNotApplyingFor))
 
                 End Select
 
@@ -534,26 +534,26 @@ Namespace App
                 ' restored for the shared view.
                 sHOHRelShipToSignerSort = _oPossibleRelationshipTypes.Sort
                 _oPossibleRelationshipTypes.Sort = "InternalID"
-                nHOHRelationShipToSignerIndex = _oPossibleRelationshipTypes.Find(RIAACodes.Codes.CommonInternalIDs.HOH)
+                nHOHRelationShipToSignerIndex = _oPossibleRelationshipTypes.Find(QualeDor.Codes.CommonInternalIDs.RelationshipSelf)
                 HOHRelationShipToSigner = CInt(_oPossibleRelationshipTypes.Item(nHOHRelationShipToSignerIndex).Item("CodeKey"))
                 _oPossibleRelationshipTypes.Sort = sHOHRelShipToSignerSort
 
                 ' The summer statuses are reset for either program type. LocalFundingProgram is
                 ' not reset here, so the imported value is kept.
-                SummerCoolStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOSummerCoolAppStatus.NOTAPPLYINGFROM))
-                SummerFillStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOSummerFillAppStatus.NOTAPPLYINGFROM))
+                SummerCoolStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusNotApplyingFor))
+                SummerFillStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusNotApplyingFor))
 
                 Select Case nProgramType
                     Case oUser.CentralAppCK
-                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOCentralAppKeys.APPLICATIONINCOMPLETE))
+                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusIncomplete))
                         _oMyRow.Item("HasEAPApp") = False
                         _oMyRow.Item("HasCentralApp") = True
-                        EAPStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.BECACEAPApplicationStatus.NOTAPPLYINGFROM))
+                        EAPStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusNotApplyingFor))
                     Case oUser.ProgramCK
-                        EAPStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.BECACEAPApplicationStatus.APPLICATIONINCOMPLETE))
+                        EAPStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusIncomplete))
                         _oMyRow.Item("HasEAPApp") = True
                         _oMyRow.Item("HasCentralApp") = False
-                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(CodeKeys.ALTARIOCentralAppKeys.NOTAPPLYINGFROM))
+                        CentralAppStatus = CInt(_oCodes.KeyByInternalID(Codes.CommonInternalIDs.CentralAppStatusNotApplyingFor))
 
                 End Select
 
@@ -4458,7 +4458,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
         Private Function FormatAgencyInformation(ByVal AgencyKey As Integer, ByVal ApplicationDate As Date, ByVal EAPStatus As String) As String
             Dim sMsg As String = ""
             Dim ao(0) As Object
-            Dim oAgency As New EVDELINAgency.Agency
+            Dim oAgency As New AlleRix.Agency
             Dim dtAgencies As DataTable = Nothing
             Dim oAgencyRow As DataRow
 
@@ -4720,7 +4720,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                 _oMatrix.SkipCalculation = False
             End If
             CalculateCounts()
-            Dim oAgency As New EVDELINAgency.Agency
+            Dim oAgency As New AlleRix.Agency
             Dim dv As DataView
             Dim datFiscalStart As Date
             oAgency.LoadExisting(False)
@@ -4776,27 +4776,27 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                 If Not bSetupDone Then
                     _oFundSrc.LoadExisting(False)
 
-                    _oPossibleInsuranceTypes = _oCodes.ObjectData(Codes.CodeCategories.InsuranceType)
-                    _oPossibleRaceTypes = _oCodes.ObjectData(Codes.CodeCategories.Race)
+                    _oPossibleInsuranceTypes = _oCodes.ObjectData(Codes.CodeCategories.InsuranceTypes)
+                    _oPossibleRaceTypes = _oCodes.ObjectData(Codes.CodeCategories.RaceCodes)
                     _oPossibleEthnicityTypes = _oCodes.ObjectData(Codes.CodeCategories.Ethnicity)
-                    _oPossibleDwellingTypes = _oCodes.ObjectData(Codes.CodeCategories.DwellingType)
-                    _oPossibleReferralTypes = _oCodes.ObjectData(Codes.CodeCategories.ReferralType)
-                    _oPossibleOwnershipTypes = _oCodes.ObjectData(Codes.CodeCategories.OwnershipType)
-                    _opossibleHeatFuelTypes = _oCodes.ObjectData(Codes.CodeCategories.HeatFuelType)
-                    _opossiblePrimaryCoolingTypes = _oCodes.ObjectData(Codes.CodeCategories.PrimaryCoolingTypes)
+                    _oPossibleDwellingTypes = _oCodes.ObjectData(Codes.CodeCategories.EAPDwellingTypes)
+                    _oPossibleReferralTypes = _oCodes.ObjectData(Codes.CodeCategories.Refer)
+                    _oPossibleOwnershipTypes = _oCodes.ObjectData(Codes.CodeCategories.EAPOwnerShip)
+                    _opossibleHeatFuelTypes = _oCodes.ObjectData(Codes.CodeCategories.Fuel)
+                    _opossiblePrimaryCoolingTypes = _oCodes.ObjectData(Codes.CodeCategories.CoolingSources)
                     _oPossibleEAPApplicationStatusTypes = _oCodes.ObjectData(Codes.CodeCategories.EAPApplicationStatus)
                     _oPossibleSummerCoolApplicationStatusTypes = _oCodes.ObjectData(Codes.CodeCategories.SummerCoolApplicationStatus)
                     _oPossibleSummerFillAPplicationStatusTypes = _oCodes.ObjectData(Codes.CodeCategories.SummerFillApplicationStatus)
-                    _oPossibleLocalFundApplicationStatusTypes = _oCodes.ObjectData(Codes.CodeCategories.LocalApplicationStatus)
+                    _oPossibleLocalFundApplicationStatusTypes = _oCodes.ObjectData(Codes.CodeCategories.LocalFundApplicationStatus)
                     _oPossibleRelationshipTypes = _oCodes.ObjectData(Codes.CodeCategories.Relationship)
-                    _oPossibleFamilyTypes = _oCodes.ObjectData(Codes.CodeCategories.FamilyType)
-                    _oPossibleOwnerInfo = _oCodes.ObjectData(Codes.CodeCategories.OwnerInfo)
-                    _oPossibleCIDwellingType = _oCodes.ObjectData(Codes.CodeCategories.CIDwellingStatus)
-                    _oPossibleEdTypes = _oCodes.ObjectData(Codes.CodeCategories.EducationType)
-                    _oPossibleClaimTypes = _oCodes.ObjectData(Codes.CodeCategories.ClaimType)
+                    _oPossibleFamilyTypes = _oCodes.ObjectData(Codes.CodeCategories.Family)
+                    _oPossibleOwnerInfo = _oCodes.ObjectData(Codes.CodeCategories.CentralAppOwnership)
+                    _oPossibleCIDwellingType = _oCodes.ObjectData(Codes.CodeCategories.CentralAppDwelling)
+                    _oPossibleEdTypes = _oCodes.ObjectData(Codes.CodeCategories.CentralEdTypes)
+                    _oPossibleClaimTypes = _oCodes.ObjectData(Codes.CodeCategories.ClaimTypes)
                     _oPossibleClaimStatus = _oCodes.ObjectData(Codes.CodeCategories.ClaimStatus)
-                    _oPossibleReferralOptions = _oCodes.ObjectData(Codes.CodeCategories.ReferralOption)
-                    _oPossibleLanguages = _oCodes.ObjectData(Codes.CodeCategories.Language)
+                    _oPossibleReferralOptions = _oCodes.ObjectData(Codes.CodeCategories.ReferralOptions)
+                    _oPossibleLanguages = _oCodes.ObjectData(Codes.CodeCategories.Languages)
 
                     'need to load up full Actions list
                     _oPossibleActions = _oAgencyActions.GetActiveAgencyActions
@@ -4854,7 +4854,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
 
                 ' Denial reasons are rebuilt on every call. ToTable gives a separate table, so the
                 ' blank row inserted below goes only into this copy and not into the code view.
-                oRowView = _oCodes.ObjectData(Codes.CodeCategories.DenialCategories)
+                oRowView = _oCodes.ObjectData(Codes.CodeCategories.DenialReason)
                 With oRowView
                     _oPossibleDenialReasons = .ToTable
                 End With

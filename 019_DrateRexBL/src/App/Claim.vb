@@ -24,9 +24,9 @@ Public Class Claim
     Private _oPossibleFundingPrograms As DataView
     Private _oPossibleClaimTypes As DataView
 
-    Private _oVendors As EVDELINVendors.VendorSource
-    Private _oFundPrograms As EVDELINFundSrc.FundingSource
-    Private _oTaxRates As EVDELINFundSrc.TaxRates
+    Private _oVendors As DorvaTor.VendorSource
+    Private _oFundPrograms As DalvoNex.FundingSource
+    Private _oTaxRates As DalvoNex.TaxRates
     Private _NeedsRefreshed As Boolean = True
 
     ''' <summary>
@@ -191,7 +191,7 @@ Public Class Claim
             MarkDirty()
             ' An air-conditioner claim always starts with one unit, so the unit-count rule in
             ' ValidateFansAndAirCon does not fire for a type chosen a moment ago.
-            If Value = _oMyApplication.Codes.KeyByInternalID(RIAASS.AC) Then
+            If Value = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeAirCon) Then
                 _oMyRow("UnitCount") = 1
                 _oMyApplication.ShouldCheckPrevAirCon = True
             End If
@@ -220,9 +220,9 @@ Public Class Claim
             _oMyApplication.Claims.ValidateEmergencyFunds()
             _oMyApplication.Claims.ValidateTotalDollarsUsed()
             _oMyApplication.Validator.ValidateInoperableHeatSource()
-            If Value = _oMyApplication.Codes.KeyByInternalID(RIAASS.ELC) Then
+            If Value = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Then
                 _oMyApplication.Validator.ValidateElecIncl(Me)
-            ElseIf Value = _oMyApplication.Codes.KeyByInternalID(RIAASS.HTG) Then
+            ElseIf Value = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel) Then
                 _oMyApplication.Validator.ValidateHeatIncl(Me)
             End If
             ' Done last so the vendor list matches the new type; electric claims offer only
@@ -646,7 +646,7 @@ Public Class Claim
 
     Private Sub FilterVendors()
         ' Electric claims should only be allowed to be linked to electric vendor
-        If Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.ELC) Then
+        If Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Then
             _oPossibleVendors.RowFilter = "IsElectric = True And IsActive = True"
         Else
             _oPossibleVendors.RowFilter = "IsActive = True"
@@ -657,16 +657,16 @@ Public Class Claim
         ' Any of the listed EAP, summer cool or summer fill statuses drops the agency restriction.
         ' Every active funding program is then offered, whatever agency it belongs to.
         Dim bShowNormal As Boolean = True  ' show only normal funding sources, active or in use
-        If _oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.AA) _
-                Or _oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.Denied) Then
+        If _oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved) _
+                Or _oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) Then
             bShowNormal = False
         End If
-        If _oMyApplication.SummerCoolStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.ACPending) _
-                Or _oMyApplication.SummerCoolStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.ACComplete) Then
+        If _oMyApplication.SummerCoolStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusDenied) _
+                Or _oMyApplication.SummerCoolStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusApproved) Then
             bShowNormal = False
         End If
-        If _oMyApplication.SummerFillStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.SApproved) _
-        Or _oMyApplication.SummerFillStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.SDenied) Then
+        If _oMyApplication.SummerFillStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusApproved) _
+        Or _oMyApplication.SummerFillStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusDenied) Then
             bShowNormal = False
         End If
         Dim strFundFilter As String = ""
@@ -782,24 +782,24 @@ Public Class Claim
         Dim bInvalidElectricVendor As Boolean
         Dim bInvalidElectricClaimAdderAmt As Boolean
         Dim bInvalidElectricClaimAdderAmtHigh As Boolean
-        bInvalidElectricVendor = ((Not _oMyClaimsObject.Vendors.IsElectricVendorByKey(Me.EAPVendorKey)) And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.ELC)))
+        bInvalidElectricVendor = ((Not _oMyClaimsObject.Vendors.IsElectricVendorByKey(Me.EAPVendorKey)) And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)))
         ' The minimum applies only to non-negative CEAP electric claims, so negative amounts are
         ' never flagged here.
-        bInvalidElectricClaimAdderAmt = ((Me.ClaimAmount < oUser.ProgramElectricAdder) And Me.ClaimAmount >= 0 And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.ELC)) And Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CEAP))
+        bInvalidElectricClaimAdderAmt = ((Me.ClaimAmount < oUser.ProgramElectricAdder) And Me.ClaimAmount >= 0 And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular))
 
         ' For 2013 and 2014 the maximum covers only CEAP; other years also cover CHEAP.
         ' All-electric households are exempt in every year.
         Select Case _oMyApplication.ProgramYear
             Case "2013", "2014"
-                bInvalidElectricClaimAdderAmtHigh = ((Me.ClaimAmount > oUser.ProgramElectricAdder) And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.ELC)) And ((Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CEAP))) And (Not (_oMyApplication.HeatFuelType = _oMyApplication.Codes.KeyByInternalID(PrimaryHeatFuelType.AllElec))))
+                bInvalidElectricClaimAdderAmtHigh = ((Me.ClaimAmount > oUser.ProgramElectricAdder) And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And ((Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular))) And (Not (_oMyApplication.HeatFuelType = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric))))
             Case Else
-                bInvalidElectricClaimAdderAmtHigh = ((Me.ClaimAmount > oUser.ProgramElectricAdder) And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.ELC)) And ((Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CEAP)) Or (Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CHEAP))) And (Not (_oMyApplication.HeatFuelType = _oMyApplication.Codes.KeyByInternalID(PrimaryHeatFuelType.AllElec))))
+                bInvalidElectricClaimAdderAmtHigh = ((Me.ClaimAmount > oUser.ProgramElectricAdder) And (Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And ((Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or (Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular))) And (Not (_oMyApplication.HeatFuelType = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric))))
         End Select
         _oMyApplication.AssertRule("Invalid electric vendor on claim.", bInvalidElectricVendor, False, False, "The vendor selected for the electric claim is not eligible to receive Electricity payments. Please select a vendor that has been marked as able to receive electric payments or mark the current vendor accordingly in the Vendor Maintenance Screen." & Me.GetClaimInformation, _UniqueKey.ToString)
         'If the claim amount for electric is below, the minimum claim amount then throw a warning.
 
         _oMyApplication.AssertRule("Invalid Minimum electric claim amount." _
-                & "Claim below $" & oUser.ProgramElectricAdder.ToString & ".", bInvalidElectricClaimAdderAmt And Not (_oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(EVDELINActSetup.Actions.CAEHDC)), True, True, "The minimum amount for an Electric claim is $" & oUser.ProgramElectricAdder.ToString & "." & Me.GetClaimInformation, _UniqueKey.ToString)
+                & "Claim below $" & oUser.ProgramElectricAdder.ToString & ".", bInvalidElectricClaimAdderAmt And Not (_oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold)), True, True, "The minimum amount for an Electric claim is $" & oUser.ProgramElectricAdder.ToString & "." & Me.GetClaimInformation, _UniqueKey.ToString)
 
         'If the claim amount for electric is above, the max claim amount then throw a warning.
         _oMyApplication.AssertRule("Invalid Maximum electric claim amount." _
@@ -817,9 +817,9 @@ Public Class Claim
 
     Private Sub ValidateFansAndAirCon()
         Dim bMissingAirConCount As Boolean
-        bMissingAirConCount = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.AC)) And (Me.UnitCount <= 0))
+        bMissingAirConCount = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeAirCon)) And (Me.UnitCount <= 0))
         Dim bMissingFanCount As Boolean
-        bMissingFanCount = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.FAN)) And (Me.UnitCount <= 0))
+        bMissingFanCount = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeFans)) And (Me.UnitCount <= 0))
 
         _oMyApplication.AssertRule("Invalid unit count of number of Air Conditioners for Claim.", bMissingAirConCount, True, False, "Claim Type of Summer Cool - Air Conditioners was selected but the unit count of the number of Air Conditioners installed is less than 1.  Please enter the number of Air Conditioners installed or change the Claim Type." & Me.GetClaimInformation, _UniqueKey.ToString)
 
@@ -851,7 +851,7 @@ Public Class Claim
         'year (based on SSN), then don't allow another heating benefit.
 
         'if EAP status is XF then it is an all elec home heating is in this case
-        If Me.Application.EAPStatus = _oMyApplication.Codes.KeyByInternalID(EVDELINActSetup.Actions.CAEHDC) Then
+        If Me.Application.EAPStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold) Then
             Return
         End If
 
@@ -860,9 +860,9 @@ Public Class Claim
             Case "2013", "2014"
                 ' A regular heating claim is flagged only above 200 when last year's summer fill
                 ' count is positive; amounts up to 200 pass.
-                bPreviousSummerFillCheck = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.HTG)) And (Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CEAP))) And _oMyApplication.PreviousSummerFill > 0 And Me.ClaimAmount > 200
+                bPreviousSummerFillCheck = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And (Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular))) And _oMyApplication.PreviousSummerFill > 0 And Me.ClaimAmount > 200
             Case Else
-                bPreviousSummerFillCheck = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.HTG)) And ((Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CEAP)) Or (Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(EVDELINFundSrc.FundingSource.FP.CHEAP)))) And _oMyApplication.PreviousSummerFill > 0 And Me.ClaimAmount > 200
+                bPreviousSummerFillCheck = ((Me.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And ((Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or (Me.EAPFPKey = _oMyClaimsObject.FundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular)))) And _oMyApplication.PreviousSummerFill > 0 And Me.ClaimAmount > 200
         End Select
         _oMyApplication.AssertRule("Invalid claim amount on Claim.", bPreviousSummerFillCheck, True, True, "You have entered a regular heating claim, and this client has a summer fill claim (based on SSN) for last year.  This client is not eligible for regular heating this year." & Me.GetClaimInformation, _UniqueKey.ToString)
 
@@ -872,14 +872,14 @@ Public Class Claim
         'verify that Crisis claims can only be made on an account in disconnect status
         Dim bCrisisClaimCheck, bBudgetBillingCheck As Boolean
         bCrisisClaimCheck = False
-        If Me.ClaimStatusCK = _oMyApplication.Codes.KeyByInternalID(RIAASS.C_DISC) Then
+        If Me.ClaimStatusCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimDisconnect) Then
             bCrisisClaimCheck = True
         End If
         bBudgetBillingCheck = _oMyApplication.BudgetBilling
         ' Fires only for Crisis-fund claims on a budget-billing account in program years after
         ' 2013 whose status is not disconnect. Unlike the other rules, it is raised with an empty
         ' key rather than this claim's UniqueKey.
-        _oMyApplication.AssertRule("Invalid Crisis claim while not marked in 'Disconnect' status", Not bCrisisClaimCheck AndAlso bBudgetBillingCheck AndAlso _oMyApplication.ProgramYear > 2013 AndAlso EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.Crisis), True, _
+        _oMyApplication.AssertRule("Invalid Crisis claim while not marked in 'Disconnect' status", Not bCrisisClaimCheck AndAlso bBudgetBillingCheck AndAlso _oMyApplication.ProgramYear > 2013 AndAlso EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis), True, _
                                       oUser.IsSupervisor Or oUser.IsSuperUser, "A Crisis claim cannot be made on a budget billing account unless it is in disconnect status", "")
 
     End Sub
@@ -892,11 +892,11 @@ Public Class Claim
                 ' Flags a summer-month claim unless it is dated in the year before the program
                 ' year. Example: program year 2014, claim in August 2013 (2013 + 1 = 2014) passes,
                 ' and August 2014 is flagged.
-                bApplicationDateClaimTypeCheck = (Month(Me.dteClaim) >= Codes.Months.July AndAlso Month(Me.dteClaim) <= Codes.Months.September AndAlso _oMyApplication.ProgramYear <> Year(Me.dteClaim) + 1 AndAlso (EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.CEAP) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.R_E_O_C)))
+                bApplicationDateClaimTypeCheck = (Month(Me.dteClaim) >= Codes.Months.July AndAlso Month(Me.dteClaim) <= Codes.Months.September AndAlso _oMyApplication.ProgramYear <> Year(Me.dteClaim) + 1 AndAlso (EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)))
             Case "2013"
-                bApplicationDateClaimTypeCheck = (Month(Me.dteClaim) >= Codes.Months.June AndAlso Month(Me.dteClaim) <= Codes.Months.September AndAlso _oMyApplication.ProgramYear <> Year(Me.dteClaim) + 1 AndAlso (EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.CEAP) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.R_E_O_C)))
+                bApplicationDateClaimTypeCheck = (Month(Me.dteClaim) >= Codes.Months.June AndAlso Month(Me.dteClaim) <= Codes.Months.September AndAlso _oMyApplication.ProgramYear <> Year(Me.dteClaim) + 1 AndAlso (EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)))
             Case Else
-                bApplicationDateClaimTypeCheck = (Month(Me.dteClaim) >= Codes.Months.June AndAlso Month(Me.dteClaim) <= Codes.Months.September AndAlso _oMyApplication.ProgramYear <> Year(Me.dteClaim) + 1 AndAlso (EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.CEAP) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.CHEAP) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.HCAP) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.FP.USAPP)))
+                bApplicationDateClaimTypeCheck = (Month(Me.dteClaim) >= Codes.Months.June AndAlso Month(Me.dteClaim) <= Codes.Months.September AndAlso _oMyApplication.ProgramYear <> Year(Me.dteClaim) + 1 AndAlso (EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis) OrElse Me.EAPFPKey = _oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis)))
         End Select
 
         ' Superusers, supervisors and users in the REOC role are never checked by this rule.
@@ -915,7 +915,7 @@ Public Class Claim
         Dim bZeroDollarClaim As Boolean
         ' Flags a claim amount of exactly 0 only while the application's EAP status is the
         ' approved code.
-        bZeroDollarClaim = _oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(DrateRex.BL.EVDELINActSetup.Actions.AA) And Me.ClaimAmount = 0
+        bZeroDollarClaim = _oMyApplication.EAPStatus = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved) And Me.ClaimAmount = 0
         _oMyApplication.AssertRule("Zero dollar claim on Approved application.", bZeroDollarClaim, False, True, "This approved application contains a claim of zero dollars, this claim will appear on the Moratorium and no benefit will be granted.", _UniqueKey.ToString)
     End Sub
 

@@ -167,7 +167,7 @@ Namespace App
         Dim it As IncomeType
         _sIncomeOtherDesc = value
         For Each it In Me
-          If it.IncomeTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.InternalValue.OtherIncome) Then
+          If it.IncomeTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeOther) Then
             it.IncomeDesc = _sIncomeOtherDesc
           End If
         Next
@@ -187,7 +187,7 @@ Namespace App
       Dim dv As DataRowView, dr As DataRow
 
       Try
-        _oPossibleIncomeTypes = _oMyApplication.Codes.ObjectData(RIAACodes.Codes.CodeCategories.IncomeType)
+        _oPossibleIncomeTypes = _oMyApplication.Codes.ObjectData(QualeDor.Codes.CodeCategories.Income)
         _oPossibleIncomeTypes.Sort = "CodeName"
 
         ' A member with no income rows yet gets one unselected row for each possible income code,
@@ -232,8 +232,8 @@ Namespace App
                       Order By r("CodeName")
                              Select New IncomeType(r, _oMyApplication, _oMyAppMember))
 
-        _nIncomeOtherKey = _oMyApplication.Codes.KeyByInternalID(Codes.InternalValue.OtherIncome)
-        _nIncomeSSIKey = _oMyApplication.Codes.KeyByInternalID(Codes.InternalValue.SSI)
+        _nIncomeOtherKey = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeOther)
+        _nIncomeSSIKey = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeSSI)
 
       Finally
         dv = Nothing

@@ -25,7 +25,7 @@ Public Class Matrix
     ''' later calls return without calculating.
     ''' </summary>
     Private _bDoingCalc As Boolean = False
-    Private _Agency As New RIAAAgency.Agency(True)
+    Private _Agency As New AlleRix.Agency(True)
 #End Region
 
 #Region " Properties "  '==============================================================
@@ -93,7 +93,7 @@ Public Class Matrix
         Dim oMember As Member = Nothing
         Dim decEAPAward As Double = 0
         Dim dblSummerFill As Double = 0
-        Dim oAgency As New RIAAAgency.Agency
+        Dim oAgency As New AlleRix.Agency
 
         Dim bShouldgetEAP As Boolean = False
         Dim bShouldgetLIHEAP As Boolean = False
@@ -475,7 +475,7 @@ Public Class Matrix
         Dim oMember As Member = Nothing
         Dim dblEAPAward As Double = 0
         Dim dblSummerFill As Double = 0
-        Dim oAgency As New RIAAAgency.Agency
+        Dim oAgency As New AlleRix.Agency
         Dim bShouldgetEAP As Boolean = False
         Dim bShouldgetLIHEAP As Boolean = False
         Dim strFilter As String = ""

@@ -111,7 +111,7 @@ Namespace App
                Optional ByVal DOB As Date = #1/1/1900#, Optional ByVal nProgramType As Integer = 0, Optional ByVal sMidInitial As String = "", Optional ByVal sSuffix As String = "")
 
             'codes
-            Dim oCodes As New Codes(Codes.CodeCategories.Race, False, "Select All", False, "IsSelected")
+            Dim oCodes As New Codes(Codes.CodeCategories.RaceCodes, False, "Select All", False, "IsSelected")
 
             Dim oMember As Member
             Dim oRow As DataRow
