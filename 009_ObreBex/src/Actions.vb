@@ -56,4 +56,43 @@ Public Class Actions
 
 
 	End Sub
+
+	''' <summary>
+	''' The actions of one application; ApplicationType.Undefined gives every kind.
+	''' </summary>
+	Public Sub LoadExisting(ByVal nApplicationKey As Integer, ByVal nApplicationType As ApplicationType)
+		Dim oCmd As SqlCommand = getRoeCommand()
+		With oCmd
+			.CommandText = "ApplicationActions_sel"
+			.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
+			.Parameters.Add("@ApplicationType", SqlDbType.Int).Value = CInt(nApplicationType)
+		End With
+		FillFromSP(oCmd, TABLENAME_ACTIONS)
+	End Sub
+
+	''' <summary>
+	''' The ApplicationActionKey values stored for this application.
+	''' </summary>
+	Private Function GetKeys(ByRef oTrans As SqlTransaction) As DataTable
+		Dim oCmd As SqlCommand = getRoeCommand()
+		oCmd.CommandText = "ApplicationActionKeys_sel"
+		oCmd.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = _nApplicationKey
+		Return runSPDS(oCmd, oTrans).Tables(0)
+	End Function
+
+	Private Sub DeleteAction(ByVal nApplicationActionKey As Integer, ByRef oTrans As SqlTransaction)
+		Dim oCmd As SqlCommand = getRoeCommand()
+		oCmd.CommandText = "ApplicationActions_del"
+		oCmd.Parameters.Add("@ApplicationActionKey", SqlDbType.Int).Value = nApplicationActionKey
+		runSP(oCmd, oTrans)
+	End Sub
+
+	''' <summary>
+	''' Rows already saved and marked deleted in Save are skipped.
+	''' </summary>
+	Private Sub SaveAction(ByVal oRow As DataRow, ByRef oTrans As SqlTransaction)
+		If oRow.RowState = DataRowState.Deleted OrElse oRow.RowState = DataRowState.Detached Then Exit Sub
+		oRow("ApplicationKey") = _nApplicationKey
+		oRow("ApplicationActionKey") = RunSPForRow("ApplicationActions_cod", oRow, "ApplicationActionKey", oTrans)
+	End Sub
 End Class

@@ -806,6 +806,64 @@ Public Class Application
         Return ds.Tables("RIAASaveLog")
     End Function
 
+    ''' <summary>
+    ''' Loads the Application row (-999: none, only the columns) into oMyData.
+    ''' </summary>
+    Private Sub LoadAppInfo(ByVal nApplicationKey As Integer)
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        oCmd.CommandText = "Application_sel"
+        oCmd.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
+        FillFromSP(oCmd, TABLENAME_APPLICATION)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the income period, income code and mobile carrier lookups the application carries.
+    ''' </summary>
+    Private Sub LoadIncomeDetailSupportTables()
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        oCmd.CommandText = "IncomeDetailSupport_sel"
+        Dim oDS As DataSet = runSPDS(oCmd, Nothing, True)
+        _oIncomePeriodData = oDS.Tables(0)
+        _oIncomeCodeData = oDS.Tables(1)
+        _oMobileCarriers = oDS.Tables(2)
+    End Sub
+
+    ''' <summary>
+    ''' Compares the stored VersionGUID with the posted one: 1 when they match, 0 when the stored
+    ''' application has changed since, -1 when it is not stored.
+    ''' </summary>
+    Private Function ApplicationHasChanged(ByVal nApplicationKey As Integer, ByVal gVersionGUID As Guid) As Integer
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "ApplicationVersion_chk"
+            .Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
+            .Parameters.Add("@VersionGUID", SqlDbType.UniqueIdentifier).Value = gVersionGUID
+            .Parameters.Add("@Result", SqlDbType.Int).Direction = ParameterDirection.Output
+        End With
+        runSP(oCmd)
+        Return CInt(oCmd.Parameters("@Result").Value)
+    End Function
+
+    ''' <summary>
+    ''' Saves the Application row with a new VersionGUID; a new application gets its key here.
+    ''' </summary>
+    Private Sub SaveApplicationData(ByRef oTrans As SqlClient.SqlTransaction, ByRef sLog As String)
+        Dim oRow As DataRow = oMyData.Rows(0)
+        oRow("VersionGUID") = Guid.NewGuid()
+        sLog += vbCrLf + "Saving application row"
+        oRow("ApplicationKey") = RunSPForRow("Application_cod", oRow, "ApplicationKey", oTrans)
+    End Sub
+
+    Private Sub SaveWarnings(ByVal nApplicationKey As Integer, ByVal sRuleDesc As String, ByRef oTrans As SqlClient.SqlTransaction)
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "ApplicationWarnings_ins"
+            .Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
+            .Parameters.Add("@RuleDesc", SqlDbType.VarChar, 500).Value = sRuleDesc
+        End With
+        runSP(oCmd, oTrans)
+    End Sub
+
     Public Sub ClearSaveLog()
         Dim sPath As String = System.Web.HttpRuntime.AppDomainAppPath.ToString() + "reports\RIAASaveLog.dts"
         Dim ds As New DataSet

@@ -114,6 +114,42 @@ Public MustInherit Class Base
 
     End Sub
 
+    ''' <summary>
+    ''' Runs the stored procedure and returns every result set it gives, compressed with its
+    ''' schema.
+    ''' </summary>
+    Protected Function RunSPCompressedDS(ByRef oCmd As SqlCommand, Optional ByRef oTrans As SqlTransaction = Nothing) As Byte()
+        Return Normetra.Utils.Compression.CompressDataSet(runSPDS(oCmd, oTrans), XmlWriteMode.WriteSchema)
+    End Function
+
+    ''' <summary>
+    ''' Runs a read procedure and keeps its first result set in oMyData under sTableName.
+    ''' </summary>
+    Protected Function FillFromSP(ByRef oCmd As SqlCommand, ByVal sTableName As String, Optional ByRef oTrans As SqlTransaction = Nothing) As DataSet
+        Dim oDS As DataSet = runSPDS(oCmd, oTrans, oTrans Is Nothing)
+        oMyData = oDS.Tables(0)
+        oMyData.TableName = sTableName
+        Return oDS
+    End Function
+
+    ''' <summary>
+    ''' Runs a save or delete procedure for one row, each column going in as @ColumnName. The
+    ''' key column is sent InputOutput and takes back the key the procedure returns (a new row's
+    ''' key). Deleted rows are read from their original version.
+    ''' </summary>
+    Protected Function RunSPForRow(ByVal sProcName As String, ByVal oRow As DataRow, ByVal sKeyColumn As String, Optional ByRef oTrans As SqlTransaction = Nothing) As Integer
+        Dim oCmd As SqlCommand = getRoeCommand()
+        Dim oVersion As DataRowVersion = IIf(oRow.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Default)
+        oCmd.CommandText = sProcName
+        For Each oCol As DataColumn In oRow.Table.Columns
+            Dim oParam As SqlParameter = oCmd.Parameters.AddWithValue("@" & oCol.ColumnName, oRow(oCol, oVersion))
+            If oCol.ColumnName = sKeyColumn Then oParam.Direction = ParameterDirection.InputOutput
+        Next
+        runSP(oCmd, oTrans)
+        If sKeyColumn = "" OrElse IsDBNull(oCmd.Parameters("@" & sKeyColumn).Value) Then Return 0
+        Return CInt(oCmd.Parameters("@" & sKeyColumn).Value)
+    End Function
+
 End Class
 
 Namespace SupportingData
@@ -126,6 +162,12 @@ Public Class Codes
     End Sub
     Public Sub New(ByRef oData As DataTable)
         MyBase.New(oData)
+    End Sub
+
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "Codes_sel"
+        FillFromSP(oCmd, "Codes")
     End Sub
     ''' <summary>
     ''' The first matching row wins, and 0 means no row matched.
@@ -277,12 +319,24 @@ Public Class ZipCodes
     Public Sub New()
         MyBase.New()
     End Sub
+
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "ZipCodes_sel"
+        FillFromSP(oCmd, "ZipCodes")
+    End Sub
 End Class
 
 Public Class TaxRates
     Inherits Base
     Public Sub New()
         MyBase.New()
+    End Sub
+
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "TaxRates_sel"
+        FillFromSP(oCmd, "TaxRates")
     End Sub
 
 End Class
@@ -299,6 +353,15 @@ Public Class ProgramYears
     Public Sub New()
         MyBase.New()
     End Sub
+
+    ''' <summary>
+    ''' Every program year with its StartDate and EndDate.
+    ''' </summary>
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "ProgramYears_sel"
+        FillFromSP(oCmd, "ProgramYears")
+    End Sub
    
 End Class
 
@@ -313,6 +376,12 @@ Public Class CalculationMethods
         MyBase.New()
     End Sub
 
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "CalculationMethods_sel"
+        FillFromSP(oCmd, "CalculationMethods")
+    End Sub
+
 End Class
 
 ''' <summary>
@@ -324,6 +393,13 @@ Public Class Counties
 
     Public Sub New()
         MyBase.New()
+    End Sub
+
+    Public Sub LoadExisting(ByVal sCountyState As String)
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "Counties_sel"
+        oCmd.Parameters.Add("@CountyState", SqlDbType.VarChar, 2).Value = sCountyState
+        FillFromSP(oCmd, "Counties")
     End Sub
 
 End Class

@@ -301,9 +301,9 @@ Partial Public Class ValidationBrokenRulesProvider
             AssertRule(RuleString, False, True, False, "", key)
         End If
 
-        ' Users holding CanViewRestrictedSSN never get the HOH restricted-list rule. For everyone
+        ' Users holding EditAppsWithRestrictedSSN never get the HOH restricted-list rule. For everyone
         ' else it breaks when the SSN is on the agency's restricted list.
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.CanViewRestrictedSSN) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditAppsWithRestrictedSSN) Then
             Dim oRestSSNParam(0) As Object
             oRestSSNParam(0) = sSSN
             BrokenRuleString = "You do not have the proper security privileges to view/edit applications when the HOH's SSN is on the restricted list."
@@ -617,7 +617,7 @@ Partial Public Class ValidationBrokenRulesProvider
     Private Sub CheckMemberAgainstRestrictedSSN(ByRef oRow As DataRow)
         ' The HOH's SSN is checked in HOHSSNChanged, so HOH rows leave here, and so do rows with a
         ' null IsHOH. Placeholder SSNs and users allowed to view restricted SSNs also leave.
-        If (oRow("SSN") = "000000000" OrElse oRow("SSN") = "999999999" OrElse oUser.CanDoThis(RIAAIdentity.RIAAFunctions.CanViewRestrictedSSN)) OrElse IIf(IsDBNull(oRow("IsHOH")), True, oRow("IsHOH")) Then Exit Sub
+        If (oRow("SSN") = "000000000" OrElse oRow("SSN") = "999999999" OrElse oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditAppsWithRestrictedSSN)) OrElse IIf(IsDBNull(oRow("IsHOH")), True, oRow("IsHOH")) Then Exit Sub
 
         Dim oRestSSNParam(0) As Object
         oRestSSNParam(0) = oRow("SSN")
@@ -829,9 +829,9 @@ Partial Public Class ValidationBrokenRulesProvider
 
             ' The fund program maximum is checked per claim, not per application. Two claims of
             ' 300 on a fund with a 500 maximum each pass here. The fourth argument follows
-            ' AllowBenefitOverage.
+            ' ApplicationsClaimsMaxBenefitOverride.
             nOverage = CDec(_oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, nFundProgramKey, nProgramYear))
-            AssertRule("Fund program maximum benefit exceeded on claim.", (nClaimAmount > nOverage), True, oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AllowBenefitOverage), "This Claim has exceeded the Maximum Benefit allowable for this Fund Program. The current Maximum Benefit for this funding source is $" & nOverage.ToString & ClaimInformation, sClaimKey)
+            AssertRule("Fund program maximum benefit exceeded on claim.", (nClaimAmount > nOverage), True, oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), "This Claim has exceeded the Maximum Benefit allowable for this Fund Program. The current Maximum Benefit for this funding source is $" & nOverage.ToString & ClaimInformation, sClaimKey)
 
             'An air conditioner or fan claim needs a unit count of at least 1
             bACUnitCountInvalid = (nClaimTypeCK = _oCodes.KeyByInternalID(48) And nUnitCount <= 0)
@@ -982,8 +982,8 @@ Partial Public Class ValidationBrokenRulesProvider
 
         Next
         ' The fourth argument is True only for supervisors, super users and holders of
-        ' AllowBenefitOverage.
-        AssertRule("Negative claim introduces a negative net amount.", NegativeClaimEncountered, True, oUser.IsSupervisor Or oUser.IsSuperUser Or oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AllowBenefitOverage), "Negative claim introduces a negative net amount.", "")
+        ' ApplicationsClaimsMaxBenefitOverride.
+        AssertRule("Negative claim introduces a negative net amount.", NegativeClaimEncountered, True, oUser.IsSupervisor Or oUser.IsSuperUser Or oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), "Negative claim introduces a negative net amount.", "")
         If SummerFillAccount.Length > 0 Then
             SummerFillAccount = SummerFillAccount.Remove(SummerFillAccount.Length - 1, 1)
         End If
@@ -1785,7 +1785,7 @@ Partial Public Class ValidationBrokenRulesProvider
                 ' Runs once per claim whatever its fund. It breaks for any claim dated on or after
                 ' April 2014 outside program year 2014. A null claim date does not break it.
                 If oRow("Subsidized") Then
-                    AssertRule(RULE_SUBSIDIZEDINVALID, Not (oRow("ProgramYear") = 2014) And (Not IsDBNull(claim("dteClaim")) AndAlso CDate(claim("dteClaim")) >= #4/1/2014#), True, oUser.IsSupervisor Or oUser.IsSuperUser Or oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AllowBenefitOverage) _
+                    AssertRule(RULE_SUBSIDIZEDINVALID, Not (oRow("ProgramYear") = 2014) And (Not IsDBNull(claim("dteClaim")) AndAlso CDate(claim("dteClaim")) >= #4/1/2014#), True, oUser.IsSupervisor Or oUser.IsSuperUser Or oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride) _
                     , "This application is marked as subsidized AND a CRISIS benefit is present.", "")
                 End If
             Next

@@ -18,6 +18,16 @@ Namespace SupportingData
 			If Not (VerifyStructure(FieldNames.Agencies)) Then Throw New Exception(sError)
 
 		End Sub
+
+		''' <summary>
+		''' One agency, or every agency when nAgencyKey is -1.
+		''' </summary>
+		Public Sub LoadExisting(ByVal nAgencyKey As Integer)
+			Dim oCmd As SqlCommand = getRoeCommand()
+			oCmd.CommandText = "Agencies_sel"
+			oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+			FillFromSP(oCmd, "Agencies")
+		End Sub
 #Region " Commands "
 
 #End Region
@@ -33,6 +43,18 @@ Namespace SupportingData
 			MyBase.New(oData)
 		End Sub
 
+		Public Sub LoadExisting(ByVal nAgencyKey As Integer, ByVal nActionKey As Integer, ByVal bJustAgency As Boolean, ByVal bJustActive As Boolean)
+			Dim oCmd As SqlCommand = getRoeCommand()
+			With oCmd
+				.CommandText = "AgencyActions_sel"
+				.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+				.Parameters.Add("@ActionKey", SqlDbType.Int).Value = nActionKey
+				.Parameters.Add("@JustAgency", SqlDbType.Bit).Value = bJustAgency
+				.Parameters.Add("@JustActive", SqlDbType.Bit).Value = bJustActive
+			End With
+			FillFromSP(oCmd, "AgencyActions")
+		End Sub
+
 	End Class
 	Public Class AgencyClaimTypes
 		Inherits Base
@@ -45,12 +67,35 @@ Namespace SupportingData
 			MyBase.New(oData)
 		End Sub
 
+		Public Sub LoadExisting(ByVal nAgencyKey As Integer, ByVal nEFPCTKey As Integer, ByVal nEAPFPKey As Integer, ByVal bJustActive As Boolean, ByVal bJustAgency As Boolean)
+			Dim oCmd As SqlCommand = getRoeCommand()
+			With oCmd
+				.CommandText = "AgencyClaimTypes_sel"
+				.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+				.Parameters.Add("@EFPCTKey", SqlDbType.Int).Value = nEFPCTKey
+				.Parameters.Add("@EAPFPKey", SqlDbType.Int).Value = nEAPFPKey
+				.Parameters.Add("@JustActive", SqlDbType.Bit).Value = bJustActive
+				.Parameters.Add("@JustAgency", SqlDbType.Bit).Value = bJustAgency
+			End With
+			FillFromSP(oCmd, "AgencyClaimTypes")
+		End Sub
+
 	End Class
 	Public Class AgencyCounties
 		Inherits Base
 
 		Public Sub New()
 			MyBase.New()
+		End Sub
+
+		Public Sub LoadExisting(ByVal sCountyState As String, ByVal nAgencyKey As Integer)
+			Dim oCmd As SqlCommand = getRoeCommand()
+			With oCmd
+				.CommandText = "AgencyCounties_sel"
+				.Parameters.Add("@CountyState", SqlDbType.VarChar, 2).Value = sCountyState
+				.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+			End With
+			FillFromSP(oCmd, "AgencyCounties")
 		End Sub
 
 	End Class
@@ -77,6 +122,19 @@ Namespace SupportingData
 #Region " Private Methods "
 #End Region
 #Region " Public Methods "
+		''' <summary>
+		''' The locations of one agency; -1 for nAgencyLocationKey gives them all.
+		''' </summary>
+		Public Sub LoadExisting(ByVal nAgencyKey As Integer, ByVal nAgencyLocationKey As Integer)
+			Dim oCmd As SqlCommand = getRoeCommand()
+			With oCmd
+				.CommandText = "AgencyLocations_sel"
+				.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+				.Parameters.Add("@AgencyLocationKey", SqlDbType.Int).Value = nAgencyLocationKey
+			End With
+			FillFromSP(oCmd, "AgencyLocations")
+		End Sub
+
 		Public Sub Save()
 			Dim oCmd As SqlCommand = getRoeCommand()
 			Dim row As DataRow

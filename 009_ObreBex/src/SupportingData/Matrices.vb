@@ -12,6 +12,11 @@ Public Class FuelMatrix
     Public Sub New()
         MyBase.New()
     End Sub
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "EAPFuelMatrix_sel"
+        FillFromSP(oCmd, "EAPFuelMatrix")
+    End Sub
 End Class
 Public Class FundClaimTypes
     Inherits Base
@@ -20,6 +25,18 @@ Public Class FundClaimTypes
     End Sub
     Public Sub New(ByRef oData As DataTable)
         MyBase.New(oData)
+    End Sub
+    Public Sub LoadExisting(ByVal nAgencyKey As Integer, ByVal nEFPCTKey As Integer, ByVal nEAPFPKey As Integer, ByVal bJustActive As Boolean, ByVal bJustAgency As Boolean)
+        Dim oCmd As SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "FundClaimTypes_sel"
+            .Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+            .Parameters.Add("@EFPCTKey", SqlDbType.Int).Value = nEFPCTKey
+            .Parameters.Add("@EAPFPKey", SqlDbType.Int).Value = nEAPFPKey
+            .Parameters.Add("@JustActive", SqlDbType.Bit).Value = bJustActive
+            .Parameters.Add("@JustAgency", SqlDbType.Bit).Value = bJustAgency
+        End With
+        FillFromSP(oCmd, "FundClaimTypes")
     End Sub
 End Class
 Public Class LicenseServer
@@ -30,11 +47,33 @@ Public Class LicenseServer
     Public Sub New(ByRef oData As DataTable)
         MyBase.New(oData)
     End Sub
+    ''' <summary>
+    ''' The configuration row: License, CountyLabel, ActiveUsersAllowed, ActiveUserCount.
+    ''' </summary>
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "RIAALicense_sel"
+        FillFromSP(oCmd, "RIAALicense")
+    End Sub
 End Class
 Public Class Matrix
     Inherits Base
     Public Sub New()
         MyBase.New()
+    End Sub
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "EAPMatrix_sel"
+        FillFromSP(oCmd, "EAPMatrix")
+    End Sub
+    ''' <summary>
+    ''' The family development support matrix, kept beside the points matrix in the client's
+    ''' matrix file.
+    ''' </summary>
+    Public Sub LoadFamilyDevelopmentMatrix()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "FamilyDevelopmentSupportMatrix_sel"
+        FillFromSP(oCmd, "FamilyDevelopmentSupportMatrix")
     End Sub
 End Class
 
@@ -45,6 +84,12 @@ Public Class MessagesServer
     End Sub
     Public Sub New(ByRef oData As DataTable)
         MyBase.New(oData)
+    End Sub
+    Public Sub LoadExisting(ByVal nAgencyKey As Integer)
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "Messages_sel"
+        oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+        FillFromSP(oCmd, "Messages")
     End Sub
 End Class
 End Namespace

@@ -22,12 +22,26 @@ Namespace SupportingData
 
             ' The table must match the Poverty field list, or construction fails and no instance
             ' is produced.
-            If VerifyStructure(DrateRex.BL.FieldNames.Poverty, "") = False Then
+            If VerifyStructure(FieldNames.Poverty, "") = False Then
                 Throw New Exception(INVALIDDATA)
             End If
 
         End Sub
 #End Region
+
+        ''' <summary>
+        ''' Guideline rows with EffectiveDateString and dteEffectiveEndDate; 0 for nPovertyKey
+        ''' gives every row in force on or after dteEffective.
+        ''' </summary>
+        Public Sub LoadExisting(ByVal nPovertyKey As Integer, ByVal dteEffective As DateTime)
+            Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+            With oCmd
+                .CommandText = "EAPPoverty_sel"
+                .Parameters.Add("@PovertyKey", SqlDbType.Int).Value = nPovertyKey
+                .Parameters.Add("@dteEffective", SqlDbType.SmallDateTime).Value = dteEffective
+            End With
+            FillFromSP(oCmd, "Poverty")
+        End Sub
 
         Public Sub Save()
             ' One command and its parameter set are built once and reused for every row; only the

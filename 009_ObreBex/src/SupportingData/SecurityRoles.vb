@@ -7,6 +7,12 @@ Namespace SupportingData
 Public Class SecurityRoles
     Inherits Base
 
+    Public Sub LoadExisting()
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        oCmd.CommandText = "SecurityRoles_sel"
+        FillFromSP(oCmd, "SecurityRoles")
+    End Sub
+
 End Class
 
 End Namespace

@@ -16,9 +16,34 @@ Public Class Vendors
         Const INVALIDDATA As String = "Invalid Data Format"
 
         ' The table must match the Vendors field list, or construction throws.
-        If VerifyStructure(DrateRex.BL.FieldNames.Vendors, "") = False Then
+        If VerifyStructure(FieldNames.Vendors, "") = False Then
             Throw New Exception(INVALIDDATA)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The vendors an agency uses; 0 for nEAPVendorKey and "" for sVendorCode leave that filter
+    ''' off.
+    ''' </summary>
+    Public Sub LoadExisting(ByVal nAgencyKey As Integer, ByVal nEAPVendorKey As Integer, ByVal sVendorCode As String)
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "EAPVendors_sel"
+            .Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+            .Parameters.Add("@EAPVendorKey", SqlDbType.Int).Value = nEAPVendorKey
+            .Parameters.Add("@VendorCode", SqlDbType.VarChar, 20).Value = sVendorCode
+        End With
+        FillFromSP(oCmd, "Vendors")
+    End Sub
+
+    ''' <summary>
+    ''' The vendor-sponsored programs open to an agency.
+    ''' </summary>
+    Public Sub LoadAgencyVendorSponsoredPrograms(ByVal nAgencyKey As Integer)
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        oCmd.CommandText = "AgencyEAPVendorSponsoredPrograms_sel"
+        oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+        FillFromSP(oCmd, "AgencyVendorSponsoredPrograms")
     End Sub
 
 

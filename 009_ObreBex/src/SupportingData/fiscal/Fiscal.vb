@@ -17,6 +17,19 @@ Public Class AFPFiscalCountyBudgets
         MyBase.New(oData)
     End Sub
 
+    Public Sub LoadExisting(ByVal nEAPAFPFCBKey As Integer, ByVal nEAPAFPFiscalKey As Integer, ByVal nEAPAFPKey As Integer, ByVal nEAPFPKey As Integer, ByVal bJustActive As Boolean)
+        Dim oCmd As SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "EAPAFPFiscalCountyBudgets_sel"
+            .Parameters.Add("@EAPAFPFCBKey", SqlDbType.Int).Value = nEAPAFPFCBKey
+            .Parameters.Add("@EAPAFPFiscalKey", SqlDbType.Int).Value = nEAPAFPFiscalKey
+            .Parameters.Add("@EAPAFPKey", SqlDbType.Int).Value = nEAPAFPKey
+            .Parameters.Add("@EAPFPKey", SqlDbType.Int).Value = nEAPFPKey
+            .Parameters.Add("@JustActive", SqlDbType.Bit).Value = bJustActive
+        End With
+        FillFromSP(oCmd, "FiscalCountyBudgets")
+    End Sub
+
 End Class
 
 #End Region
@@ -37,6 +50,23 @@ Public Class AFPFiscal
         _oMyRow = oRow
 
     End Sub
+
+    ''' <summary>
+    ''' Fiscal rows whose period meets dteStart to dteEnd; 0 keys leave those filters off.
+    ''' </summary>
+    Public Sub LoadExisting(ByVal nEAPAFPFiscalKey As Integer, ByVal nEAPAFPKey As Integer, ByVal nEAPFPKey As Integer, ByVal bJustActive As Boolean, ByVal dteStart As Date, ByVal dteEnd As Date)
+        Dim oCmd As SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "EAPAFPFiscal_sel"
+            .Parameters.Add("@EAPAFPFiscalKey", SqlDbType.Int).Value = nEAPAFPFiscalKey
+            .Parameters.Add("@EAPAFPKey", SqlDbType.Int).Value = nEAPAFPKey
+            .Parameters.Add("@EAPFPKey", SqlDbType.Int).Value = nEAPFPKey
+            .Parameters.Add("@JustActive", SqlDbType.Bit).Value = bJustActive
+            .Parameters.Add("@dteStart", SqlDbType.DateTime).Value = dteStart
+            .Parameters.Add("@dteEnd", SqlDbType.DateTime).Value = dteEnd
+        End With
+        FillFromSP(oCmd, "AFPFiscal")
+    End Sub
 End Class
 #End Region
 
@@ -52,6 +82,25 @@ Public Class AgencyFundPrograms
     Public Sub New(ByRef oRow As DataRow)
         MyBase.New()
         _oMyRow = oRow
+    End Sub
+
+    ''' <summary>
+    ''' Agency fund programs whose period meets dteStart to dteEnd; 0 keys leave those filters
+    ''' off.
+    ''' </summary>
+    Public Sub LoadExisting(ByVal nEAPAFPKey As Integer, ByVal nAgencyKey As Integer, ByVal nEAPFPKey As Integer, ByVal bJustActive As Boolean, ByVal bJustAgency As Boolean, ByVal dteStart As Date, ByVal dteEnd As Date)
+        Dim oCmd As SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "EAPAgencyFundPrograms_sel"
+            .Parameters.Add("@EAPAFPKey", SqlDbType.Int).Value = nEAPAFPKey
+            .Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+            .Parameters.Add("@EAPFPKey", SqlDbType.Int).Value = nEAPFPKey
+            .Parameters.Add("@JustActive", SqlDbType.Bit).Value = bJustActive
+            .Parameters.Add("@JustAgency", SqlDbType.Bit).Value = bJustAgency
+            .Parameters.Add("@dteStart", SqlDbType.DateTime).Value = dteStart
+            .Parameters.Add("@dteEnd", SqlDbType.DateTime).Value = dteEnd
+        End With
+        FillFromSP(oCmd, "AgencyFundPrograms")
     End Sub
 End Class
 #End Region
@@ -245,6 +294,12 @@ Public Class MasterFundingPrograms
     Inherits Base
     Public Sub New()
         MyBase.New()
+    End Sub
+
+    Public Sub LoadExisting()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "MasterFundingPrograms_sel"
+        FillFromSP(oCmd, "MasterFundingPrograms")
     End Sub
 End Class
 
