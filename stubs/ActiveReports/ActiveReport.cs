@@ -92,6 +92,8 @@ namespace DataDynamics.ActiveReports
         public float PrintWidth { get; set; }
         public bool MasterReport { get; set; }
         public Image Watermark { get; set; }
+        public string WatermarkPrintOnPages { get; set; }
+        public SizeModes WatermarkSizeMode { get; set; }
         public string ScriptLanguage { get; set; }
         public int PageNumber { get { return _pageNumber; } }
 
@@ -340,6 +342,8 @@ namespace DDCssLib
     public class StyleSheetRule
     {
         public StyleSheetRule(string rule, string name) { Rule = rule; Name = name; }
+        public StyleSheetRule(string rule, string name, string parentName) : this(rule, name) { ParentName = parentName; }
+        public string ParentName { get; private set; }
         public string Rule { get; private set; }
         public string Name { get; private set; }
     }
