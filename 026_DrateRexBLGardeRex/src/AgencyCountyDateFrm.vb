@@ -6,8 +6,8 @@ Public Class AgencyCountyDateFrm
     Inherits RIAAFormBase
 
     Private oClientReports As RIAAReportLogic.ClientReports
-    Private oAgency As DrateRex.BL.EVDELINAgency.Agency
-    Private oProgramYears As DrateRex.BL.EVDELINAgency.ProgramYears
+    Private oAgency As DrateRex.BL.AlleRix.Agency
+    Private oProgramYears As DrateRex.BL.AlleRix.ProgramYears
     Private ThisUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
 
     Public Sub New()
@@ -23,7 +23,7 @@ Public Class AgencyCountyDateFrm
         oAgency = New Agency(True)
 
         '########### LOAD PROGRAM YEAR AND SET DEFAULT TO CURRENT YEAR #############
-        oProgramYears = New DrateRex.BL.EVDELINAgency.ProgramYears
+        oProgramYears = New DrateRex.BL.AlleRix.ProgramYears
         BindField(cboProgramYear, "DataSource", oProgramYears, "YearsList")
         cboProgramYear.DisplayMember = "ProgramYear"
         cboProgramYear.ValueMember = "ProgramYear"

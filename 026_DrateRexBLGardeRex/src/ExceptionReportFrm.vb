@@ -17,14 +17,14 @@ Public Class ExceptionReportFrm
 
 
     Private WithEvents _oClaimTypes As New ClaimTypeSupport()
-    Private WithEvents _oCodes As ObreBex.SupportingData.Codes
+    Private WithEvents _oCodes As DrateRex.BL.QualeDor.Codes
     ''' <summary>
     ''' This is cast when the form is constructed, so it throws InvalidCastException unless the
     ''' current identity is a RIAAIdentity.
     ''' </summary>
     Private WithEvents oUser As RIAAIdentity = CType(Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Private ReportDT As DataTable
-    Private oFundingPrograms As EVDELINFundSrc.FundingSource
+    Private oFundingPrograms As DalvoNex.FundingSource
     Private oDT As DataTable
     Private oDs As DataSet
 

@@ -22,7 +22,7 @@ MyBase.New()
 		Me.Text = "Homeowners By Funding Source"
 		chkGroupByLoc.Visible = False
 
-		Dim oProgamYears As RIAAAgency.ProgramYears
+		Dim oProgamYears As AlleRix.ProgramYears
 		' These controls exist only in Controls, so cmdOK_Click finds the combo by the name
 		' "cboProgramYear". Renaming it breaks that lookup.
 		Dim lblYear As New Label
@@ -34,7 +34,7 @@ MyBase.New()
 
 		cboProgramYear.Name = "cboProgramYear"
 
-		oProgamYears = New RIAAAgency.ProgramYears
+		oProgamYears = New AlleRix.ProgramYears
 		cboProgramYear.DataSource = oProgamYears.YearsList
 		cboProgramYear.DisplayMember = "ProgramYear"
 		cboProgramYear.ValueMember = "ProgramYear"

@@ -48,8 +48,8 @@ Public Class MultiOptRptFrm
     Dim oApplicantReports As ApplicantReports
     Dim oReportName As String
     Private oParentForm As System.Windows.Forms.Form
-    Private oAgency As DrateRex.BL.EVDELINAgency.Agency
-    Private oProgramYears As DrateRex.BL.EVDELINAgency.ProgramYears
+    Private oAgency As DrateRex.BL.AlleRix.Agency
+    Private oProgramYears As DrateRex.BL.AlleRix.ProgramYears
 
 
     Private Sub MultiOptRptFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -80,8 +80,8 @@ Public Class MultiOptRptFrm
             Me.grp2.Visible = False
             Me.grpOrder.Visible = False
         End If
-        Me.oAgency = New DrateRex.BL.EVDELINAgency.Agency(True)
-        Me.oProgramYears = New DrateRex.BL.EVDELINAgency.ProgramYears()
+        Me.oAgency = New DrateRex.BL.AlleRix.Agency(True)
+        Me.oProgramYears = New DrateRex.BL.AlleRix.ProgramYears()
 
         BindField(Me.cboProgramYear, "DataSource", Me.oProgramYears, "YearsList")
         cboProgramYear.DisplayMember = "ProgramYear"

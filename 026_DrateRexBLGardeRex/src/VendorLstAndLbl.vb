@@ -22,9 +22,9 @@ Public Class VendorLstAndLbl
         'Help
         Select Case nVendorFrmType
             ' Any other form type keeps the help keyword set in the designer.
-            Case VendorLst
+            Case VendorList
                 Me.HelpKeyword = "Client Reports.htm"
-            Case VendorLbl
+            Case VendorLabel
                 Me.HelpKeyword = "Labels.htm"
         End Select
     End Sub
