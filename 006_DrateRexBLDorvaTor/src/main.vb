@@ -44,7 +44,7 @@ Public Class VendorSource
     ''' The vendor type codes include a "-- Select a type --" entry. They back the self-pay check
     ''' and the vendor type combo.
     ''' </summary>
-    Private _oCodes As New Codes(Codes.CodeCategories.VendorTypes, True, "-- Select a type --", , "IsSelected")
+    Private _oCodes As New Codes(Codes.CodeCategories.EAPVendorTypes, True, "-- Select a type --", , "IsSelected")
     Private _MasterVendors As DataTable
     Private _MasterVendorDatePull As DataTable
 #Region "Constructors"
@@ -148,7 +148,7 @@ Public Class VendorSource
                 If oDV.Count > 0 Then
                     ' Compares the row's type key with the code key whose internal ID is the
                     ' self-pay type.
-                    If oDV(0).Row("VendorTypeCK") = _oCodes.KeyByInternalID(CodeValues.VendorType_SelfPay) Then
+                    If oDV(0).Row("VendorTypeCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.VendorTypeSelfPay) Then
                         bFound = True
                     End If
                 End If
@@ -323,7 +323,7 @@ Public Class VendorSource
     End Sub
 
     Public Sub LoadVendorTypesComboBox(ByRef oCombo As ComboBox)
-        oCombo.DataSource = _oCodes.ObjectData(Codes.CodeCategories.VendorTypes)
+        oCombo.DataSource = _oCodes.ObjectData(Codes.CodeCategories.EAPVendorTypes)
         oCombo.DisplayMember = "CodeDescription"
         oCombo.ValueMember = "CodeKey"
     End Sub

@@ -38,7 +38,7 @@ namespace DrateRex.BL.AlleRix
 			}
 		}
 		
-		public DateTime get_StartDateofProgramYear(int TheYear)
+		public DateTime StartDateofProgramYear(int TheYear)
 		{
 			var oDV = new DataView();
 			oDV.Table = oMyData;
@@ -52,7 +52,7 @@ namespace DrateRex.BL.AlleRix
 			return Conversions.ToDate(oDV[0]["StartDate"]);
 		}
 		
-		public DateTime get_EndDateofProgramYear(int TheYear)
+		public DateTime EndDateofProgramYear(int TheYear)
 		{
 			var oDV = new DataView();
 			oDV.Table = oMyData;

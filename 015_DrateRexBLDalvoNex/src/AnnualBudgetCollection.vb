@@ -21,7 +21,7 @@ Public Class AnnualBudgetCollection
     Private _sInsertAgencyKeys As String
     Private resetEvent As New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)
     Public Event DuplicateYearConstraintError()
-    Private _ProgramYears As New DrateRex.BL.EVDELINAgency.ProgramYears
+    Private _ProgramYears As New DrateRex.BL.AlleRix.ProgramYears
 
     Public Event ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Implements System.ComponentModel.IBindingList.ListChanged
 

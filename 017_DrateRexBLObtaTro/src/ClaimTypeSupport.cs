@@ -5,7 +5,7 @@ using Microsoft.VisualBasic.CompilerServices;
 using DrateRex.BL;
 using DrateRex.BL.DrateRexData;
 using DrateRex.BL.CymeNia;
-using DrateRex.BL.EVDELINFundSrc;
+using DrateRex.BL.DalvoNex;
 using DrateRex.BL.Security;
 using static DrateRex.BL.Security.RIAAIdentity;
 using DrateRex.BL.SecurityBase;

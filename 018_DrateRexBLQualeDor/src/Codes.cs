@@ -142,6 +142,15 @@ namespace DrateRex.BL.QualeDor
             MatrixAtRisk = 315
         }
 
+        /// <summary>
+        /// Calendar months as Month() returns them (1 to 12), for date rules on claims.
+        /// </summary>
+        public enum Months
+        {
+            January = 1, February, March, April, May, June,
+            July, August, September, October, November, December
+        }
+
         #endregion 
 
         #region " Interface/Connecting Functions"
@@ -171,7 +180,7 @@ namespace DrateRex.BL.QualeDor
             }
         }
 
-        public string get_CodeNameByInternalID(int InternalID)
+        public string CodeNameByInternalID(int InternalID)
         {
             string functionReturnValue = "";
             // Each lookup reloads and decompresses the whole file, so calling it in a loop repeats
@@ -193,7 +202,7 @@ namespace DrateRex.BL.QualeDor
             }
         }
 
-        public string get_CodeNameByKey(int CodeKey)
+        public string CodeNameByKey(int CodeKey)
         {
             string functionReturnValue = "";
             LoadExisting();
@@ -211,7 +220,7 @@ namespace DrateRex.BL.QualeDor
             }
         }
 
-        public string get_CodeDescByInternalID(int InternalID)
+        public string CodeDescByInternalID(int InternalID)
         {
             string functionReturnValue = "";
             LoadExisting();
@@ -239,7 +248,7 @@ namespace DrateRex.BL.QualeDor
         /// Passing UseConstructor (0) keeps the current category; any other value replaces it for
         /// this call and for later calls.
         /// </summary>
-        public DataView get_ObjectData(Codes.CodeCategories Category = Codes.CodeCategories.UseConstructor)
+        public new DataView ObjectData(Codes.CodeCategories Category = Codes.CodeCategories.UseConstructor)
         {
             if (Category != Codes.CodeCategories.UseConstructor)
                 _nCategory = Category;
