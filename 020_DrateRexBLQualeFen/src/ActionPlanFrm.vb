@@ -21,7 +21,7 @@ Public Class ActionPlanFrm
     Private _ActionPlanDate As Date
     Private _Application As App.Application
     Private FDservice As New App.FamilyDevelopmentMatrix
-    Private _Agency As DrateRex.BL.EVDELINAgency.Agency
+    Private _Agency As DrateRex.BL.AlleRix.Agency
     Private _GoalNumber As Integer = 0
     Private _RevisionNumber As Integer = 0
     Private _FDMatrixLifeArea As Integer = 0
@@ -33,7 +33,7 @@ Public Class ActionPlanFrm
 
     Private oUser As RIAAIdentity = Threading.Thread.CurrentPrincipal.Identity
 
-    Public Sub New(ByVal FDActionPlanKey As Integer, ByVal AppKey As Integer, ByVal ActionPlanDate As Date, ByVal Application As App.Application, ByVal Agency As DrateRex.BL.EVDELINAgency.Agency _
+    Public Sub New(ByVal FDActionPlanKey As Integer, ByVal AppKey As Integer, ByVal ActionPlanDate As Date, ByVal Application As App.Application, ByVal Agency As DrateRex.BL.AlleRix.Agency _
                    , ByVal GoalNumber As Integer, ByVal RevisionNumber As Integer)
 
         _FDActionPlanKey = FDActionPlanKey

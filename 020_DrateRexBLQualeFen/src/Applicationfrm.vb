@@ -448,7 +448,7 @@ Partial Public Class Applicationfrm
     ''' Each form instance builds its own agency object during construction, so opening several
     ''' forms builds several agencies.
     ''' </summary>
-    Private _Agency As New DrateRex.BL.EVDELINAgency.Agency(True)
+    Private _Agency As New DrateRex.BL.AlleRix.Agency(True)
     ''' <summary>
     ''' This initializer reads _Agency.CurrentProgramYear. VB runs field initializers in declaration
     ''' order, so _Agency must stay declared above this line or it will still be Nothing here.

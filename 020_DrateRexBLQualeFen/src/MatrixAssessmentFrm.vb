@@ -19,7 +19,7 @@ Public Class MatrixAssessmentFrm
     Private appkey As Integer
     Private application As BL.App.Application
     Private FDservice As New BL.App.FamilyDevelopmentMatrix
-    Private agency As BL.EVDELINAgency.Agency
+    Private agency As BL.AlleRix.Agency
     Private oUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
     Private assessmentKey As Integer
     ''' <summary>

@@ -20,7 +20,7 @@ Public Class rptClientCharacteristics
     ''' This one code table serves every lookup in the report: housing, race, ethnicity and
     ''' insurance descriptions.
     ''' </summary>
-    Private oCodes As New BL.EVDELINCodes.Codes(BL.EVDELINCodes.Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
+    Private oCodes As New BL.QualeDor.Codes(BL.QualeDor.Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
 
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptClientCharacteristics))
@@ -1966,19 +1966,19 @@ Public Class rptClientCharacteristics
         Select Case _oApplication.FamilyType
             ' Both single-parent codes mark the same box. A FamilyType with no matching case
             ' leaves all four boxes blank.
-            Case BL.EVDELINCodes.Codes.infFamilyType.singleparent0
+            Case BL.QualeDor.Codes.infFamilyType.singleparent0
                 txtSingleParent.Text = "X"
-            Case BL.EVDELINCodes.Codes.infFamilyType.singleparent1
+            Case BL.QualeDor.Codes.infFamilyType.singleparent1
                 txtSingleParent.Text = "X"
-            Case BL.EVDELINCodes.Codes.infFamilyType.twoparents
+            Case BL.QualeDor.Codes.infFamilyType.twoparents
                 txtTwoParent.Text = "X"
-            Case BL.EVDELINCodes.Codes.infFamilyType.twoadults
+            Case BL.QualeDor.Codes.infFamilyType.twoadults
                 txtTwoAdultsNoChildren.Text = "X"
-            Case BL.EVDELINCodes.Codes.infFamilyType.singleperson
+            Case BL.QualeDor.Codes.infFamilyType.singleperson
                 txtSinglePerson.Text = "X"
             ' The "other" family type has no text box of its own, so the mark is appended to the
             ' label's own text.
-            Case BL.EVDELINCodes.Codes.infFamilyType.other
+            Case BL.QualeDor.Codes.infFamilyType.other
                 Label20.Text = Label20.Text + " X"
 
         End Select
@@ -2100,13 +2100,13 @@ Public Class rptClientCharacteristics
                 ' "4,,7" is read as keys 4, 0 and 7. Convert.ToInt32 throws FormatException on a
                 ' non-numeric entry.
                 Select Case Convert.ToInt32(IIf(arrIncomeKeys(i) = "", 0, arrIncomeKeys(i)))
-                    Case BL.EVDELINCodes.Codes.IncomeType.Wages  'wage
+                    Case BL.QualeDor.Codes.IncomeType.Wages  'wage
                         txtWages.Text = "X"
-                    Case BL.EVDELINCodes.Codes.IncomeType.AFDC, BL.EVDELINCodes.Codes.IncomeType.SSI 'SS or SSI
+                    Case BL.QualeDor.Codes.IncomeType.AFDC, BL.QualeDor.Codes.IncomeType.SSI 'SS or SSI
                         txtSocialSecuritySSI.Text = "X"
-                    Case BL.EVDELINCodes.Codes.IncomeType.Fundally, BL.EVDELINCodes.Codes.IncomeType.OtherWelfare 'TANF
+                    Case BL.QualeDor.Codes.IncomeType.Fundally, BL.QualeDor.Codes.IncomeType.OtherWelfare 'TANF
                         txtTANF.Text = "X"
-                    Case BL.EVDELINCodes.Codes.IncomeType.UnemploymentCompensation 'unemployment
+                    Case BL.QualeDor.Codes.IncomeType.UnemploymentCompensation 'unemployment
                         txtUnemployment.Text = "X"
                     Case Else
                         'employment + other sources
@@ -2152,7 +2152,7 @@ Public Class rptClientCharacteristics
                 Case Is > 11
                     'This means HS grad or GED or 12 + some post secondary or Associates or 4 year
                     Select Case _oApplication.HighSchoolDiplomaType
-                        Case BL.EVDELINCodes.Codes.HighSchoolDiplomaType.GED, BL.EVDELINCodes.Codes.HighSchoolDiplomaType.HSGraduate
+                        Case BL.QualeDor.Codes.HighSchoolDiplomaType.GED, BL.QualeDor.Codes.HighSchoolDiplomaType.HSGraduate
                             If _oApplication.AttendedProfessionalTraining Then
                                 'Select 12 + some post secondary
                                 i12SomePostSecondary = i12SomePostSecondary + 1
@@ -2161,7 +2161,7 @@ Public Class rptClientCharacteristics
                                 iHighSchoolGradGed = iHighSchoolGradGed + 1
                             End If
 
-                        Case BL.EVDELINCodes.Codes.HighSchoolDiplomaType.Assoc  'This means Associate degree
+                        Case BL.QualeDor.Codes.HighSchoolDiplomaType.Assoc  'This means Associate degree
                             i24yrCollegeGrad = i24yrCollegeGrad + 1
 
                         Case Else
@@ -2217,13 +2217,13 @@ Public Class rptClientCharacteristics
                         ' Entries are read the same way as for the head of household: an empty
                         ' entry becomes 0, and a non-numeric entry throws FormatException.
                         Select Case Convert.ToInt32(IIf(arrIncomeKeys(iKey) = "", 0, arrIncomeKeys(iKey)))
-                            Case BL.EVDELINCodes.Codes.IncomeType.Wages  'wage
+                            Case BL.QualeDor.Codes.IncomeType.Wages  'wage
                                 txtWages.Text = "X"
-                            Case BL.EVDELINCodes.Codes.IncomeType.AFDC, BL.EVDELINCodes.Codes.IncomeType.SSI 'SS or SSI
+                            Case BL.QualeDor.Codes.IncomeType.AFDC, BL.QualeDor.Codes.IncomeType.SSI 'SS or SSI
                                 txtSocialSecuritySSI.Text = "X"
-                            Case BL.EVDELINCodes.Codes.IncomeType.Fundally, BL.EVDELINCodes.Codes.IncomeType.OtherWelfare 'TANF
+                            Case BL.QualeDor.Codes.IncomeType.Fundally, BL.QualeDor.Codes.IncomeType.OtherWelfare 'TANF
                                 txtTANF.Text = "X"
-                            Case BL.EVDELINCodes.Codes.IncomeType.UnemploymentCompensation 'unemployment
+                            Case BL.QualeDor.Codes.IncomeType.UnemploymentCompensation 'unemployment
                                 txtUnemployment.Text = "X"
                             Case Else
                                 'employment + other sources
@@ -2305,7 +2305,7 @@ Public Class rptClientCharacteristics
                         Case Is > 11
                             'This means HS grad or GED or 12 + some post secondary or Associates or 4 year
                             Select Case _oApplication.HighSchoolDiplomaType
-                                Case BL.EVDELINCodes.Codes.HighSchoolDiplomaType.GED, BL.EVDELINCodes.Codes.HighSchoolDiplomaType.HSGraduate
+                                Case BL.QualeDor.Codes.HighSchoolDiplomaType.GED, BL.QualeDor.Codes.HighSchoolDiplomaType.HSGraduate
                                     If _oApplication.AttendedProfessionalTraining Then
                                         'Select 12 + some post secondary
                                         i12SomePostSecondary = i12SomePostSecondary + 1
@@ -2314,7 +2314,7 @@ Public Class rptClientCharacteristics
                                         iHighSchoolGradGed = iHighSchoolGradGed + 1
                                     End If
 
-                                Case BL.EVDELINCodes.Codes.HighSchoolDiplomaType.Assoc  'This means Associate degree
+                                Case BL.QualeDor.Codes.HighSchoolDiplomaType.Assoc  'This means Associate degree
                                     i24yrCollegeGrad = i24yrCollegeGrad + 1
 
                                 Case Else

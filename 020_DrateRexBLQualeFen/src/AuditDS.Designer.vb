@@ -1,6 +1,9 @@
 Option Strict Off
 Option Explicit On
 
+' Kept in the namespace of the audit part (029), whose forms name it DrateRex.BL.CaltaTro.AuditDS.
+Namespace Global.DrateRex.BL.CaltaTro
+
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1849,3 +1852,4 @@ Public Class AuditDS
         End Property
     End Class
 End Class
+End Namespace
