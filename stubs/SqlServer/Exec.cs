@@ -69,6 +69,7 @@ namespace SqlServerStandin
                     }
                 }
 
+                CheckAttention();
                 if (cols.Length == 0)
                     Done(doneToken, (ushort)(MORE | (affected >= 0 ? COUNT : 0)), 0xC3, Math.Max(affected, 0));
                 else if (cols.All(c => c.StartsWith("@")))

@@ -15,6 +15,8 @@ namespace SqlServerStandin
         public SqlError(int number, string message, byte cls = 16) : base(message) { Number = number; Class = cls; }
     }
 
+    class Attention : Exception { }
+
     partial class Session
     {
         const byte DONE = 0xFD, DONEPROC = 0xFE, DONEINPROC = 0xFF;
@@ -59,6 +61,11 @@ namespace SqlServerStandin
                             case 0x06: Done(DONE, ATTN, 0, 0); break;
                             default: throw new SqlError(0, "Unsupported TDS message type " + type);
                         }
+                    }
+                    catch (Attention)
+                    {
+                        outBuf.SetLength(0);
+                        Done(DONE, ATTN, 0, 0);
                     }
                     catch (Exception e)
                     {
@@ -105,6 +112,14 @@ namespace SqlServerStandin
                 ms.Write(body, 0, body.Length);
                 if ((h[1] & 0x01) != 0) return ms.ToArray();
             }
+        }
+
+        // Between statements: a client that sent ATTENTION gets no more results.
+        void CheckAttention()
+        {
+            if (!((NetworkStream)net).DataAvailable) return;
+            byte type; bool reset;
+            if (ReadMessage(out type, out reset) != null && type == 0x06) throw new Attention();
         }
 
         void Send()
@@ -297,6 +312,7 @@ namespace SqlServerStandin
             }
             catch (Exception e) when (e is SqlError || e is SqliteException || e is IOException || e is FormatException || e is InvalidCastException || e is OverflowException)
             {
+                Console.Error.WriteLine("spid " + spid + ": " + name + ": " + e.Message);
                 Error(e);
                 Done(DONEPROC, (ushort)(ERR | (more ? MORE : 0)), 0, 0);
             }

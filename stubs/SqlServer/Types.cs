@@ -174,7 +174,8 @@ namespace SqlServerStandin
             if (b == null) return DBNull.Value;
             switch (T)
             {
-                case 0xE7: case 0xEF: case 0x63: case 0xF1: return Encoding.Unicode.GetString(b);
+                case 0xE7: case 0xEF: case 0x63: return Encoding.Unicode.GetString(b);
+                case 0xF1: return Encoding.Unicode.GetString(b).TrimStart('\uFEFF');
                 case 0xA7: case 0xAF: case 0x23: case 0x27: case 0x2F: return Ansi.GetString(b);
                 default: return b;
             }
@@ -196,7 +197,7 @@ namespace SqlServerStandin
                     { long hi = r.I32(); long lo = (uint)r.I32(); return (hi << 32 | lo) / 10000m; }
                 default: // datetime
                     if (n == 4) { int days = r.U16(); return Epoch1900.AddDays(days).AddMinutes(r.U16()); }
-                    { int days = r.I32(); long t300 = (uint)r.I32(); return Epoch1900.AddDays(days).AddTicks((t300 * 100000 + 1) / 3); }
+                    { int days = r.I32(); long t300 = (uint)r.I32(); return Epoch1900.AddDays(days).AddMilliseconds(Math.Round(t300 * 10 / 3.0)); }
             }
         }
 
