@@ -22,6 +22,8 @@ Public Class AuditDS
     
     Private tableQuestionAnswers As QuestionAnswersDataTable
     
+    Private tableAuditReportHeader As AuditReportHeaderDataTable
+    
     Private relationQuestionCategoriesQuestions As Global.System.Data.DataRelation
     
     Private relationQuestionsQuestionAnswers As Global.System.Data.DataRelation
@@ -63,6 +65,9 @@ Public Class AuditDS
             End If
             If (Not (ds.Tables("QuestionAnswers")) Is Nothing) Then
                 MyBase.Tables.Add(New QuestionAnswersDataTable(ds.Tables("QuestionAnswers")))
+            End If
+            If (Not (ds.Tables("AuditReportHeader")) Is Nothing) Then
+                MyBase.Tables.Add(New AuditReportHeaderDataTable(ds.Tables("AuditReportHeader")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -108,6 +113,15 @@ Public Class AuditDS
     Public ReadOnly Property QuestionAnswers() As QuestionAnswersDataTable
         Get
             Return Me.tableQuestionAnswers
+        End Get
+    End Property
+    
+    '''<summary>
+    '''The heading of the audit report: the client, and the agency and state auditors.
+    '''</summary>
+    Public ReadOnly Property AuditReportHeader() As AuditReportHeaderDataTable
+        Get
+            Return Me.tableAuditReportHeader
         End Get
     End Property
     
@@ -187,6 +201,9 @@ Public Class AuditDS
             If (Not (ds.Tables("QuestionAnswers")) Is Nothing) Then
                 MyBase.Tables.Add(New QuestionAnswersDataTable(ds.Tables("QuestionAnswers")))
             End If
+            If (Not (ds.Tables("AuditReportHeader")) Is Nothing) Then
+                MyBase.Tables.Add(New AuditReportHeaderDataTable(ds.Tables("AuditReportHeader")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -237,6 +254,12 @@ Public Class AuditDS
                 Me.tableQuestionAnswers.InitVars
             End If
         End If
+        Me.tableAuditReportHeader = CType(MyBase.Tables("AuditReportHeader"),AuditReportHeaderDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAuditReportHeader) Is Nothing) Then
+                Me.tableAuditReportHeader.InitVars
+            End If
+        End If
         Me.relationQuestionCategoriesQuestions = Me.Relations("QuestionCategoriesQuestions")
         Me.relationQuestionsQuestionAnswers = Me.Relations("QuestionsQuestionAnswers")
     End Sub
@@ -255,6 +278,8 @@ Public Class AuditDS
         MyBase.Tables.Add(Me.tableQuestions)
         Me.tableQuestionAnswers = New QuestionAnswersDataTable()
         MyBase.Tables.Add(Me.tableQuestionAnswers)
+        Me.tableAuditReportHeader = New AuditReportHeaderDataTable()
+        MyBase.Tables.Add(Me.tableAuditReportHeader)
         Dim fkc As Global.System.Data.ForeignKeyConstraint
         fkc = New Global.System.Data.ForeignKeyConstraint("QuestionCategoriesQuestions", New Global.System.Data.DataColumn() {Me.tableQuestionCategories.QuestionCategoryKeyColumn}, New Global.System.Data.DataColumn() {Me.tableQuestions.QuestionCategoryKeyColumn})
         Me.tableQuestions.Constraints.Add(fkc)
@@ -663,6 +688,20 @@ Public Class AuditDS
         
         Private columnListOrder As Global.System.Data.DataColumn
         
+        Private columnQuestionNumber As Global.System.Data.DataColumn
+        
+        Private columnStateQuestionAnswerKey As Global.System.Data.DataColumn
+        
+        Private columnStateAnswer As Global.System.Data.DataColumn
+        
+        Private columnAgencyQuestionAnswerKey As Global.System.Data.DataColumn
+        
+        Private columnAgencyAnswer As Global.System.Data.DataColumn
+        
+        Private columnStateComment As Global.System.Data.DataColumn
+        
+        Private columnAgencyComment As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -754,6 +793,48 @@ Public Class AuditDS
             End Get
         End Property
         
+        Public ReadOnly Property QuestionNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuestionNumber
+            End Get
+        End Property
+        
+        Public ReadOnly Property StateQuestionAnswerKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateQuestionAnswerKey
+            End Get
+        End Property
+        
+        Public ReadOnly Property StateAnswerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateAnswer
+            End Get
+        End Property
+        
+        Public ReadOnly Property AgencyQuestionAnswerKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgencyQuestionAnswerKey
+            End Get
+        End Property
+        
+        Public ReadOnly Property AgencyAnswerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgencyAnswer
+            End Get
+        End Property
+        
+        Public ReadOnly Property StateCommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateComment
+            End Get
+        End Property
+        
+        Public ReadOnly Property AgencyCommentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgencyComment
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
@@ -826,6 +907,13 @@ Public Class AuditDS
             Me.columnStateOnly = MyBase.Columns("StateOnly")
             Me.columnIsActive = MyBase.Columns("IsActive")
             Me.columnListOrder = MyBase.Columns("ListOrder")
+            Me.columnQuestionNumber = MyBase.Columns("QuestionNumber")
+            Me.columnStateQuestionAnswerKey = MyBase.Columns("StateQuestionAnswerKey")
+            Me.columnStateAnswer = MyBase.Columns("StateAnswer")
+            Me.columnAgencyQuestionAnswerKey = MyBase.Columns("AgencyQuestionAnswerKey")
+            Me.columnAgencyAnswer = MyBase.Columns("AgencyAnswer")
+            Me.columnStateComment = MyBase.Columns("StateComment")
+            Me.columnAgencyComment = MyBase.Columns("AgencyComment")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -845,6 +933,20 @@ Public Class AuditDS
             MyBase.Columns.Add(Me.columnIsActive)
             Me.columnListOrder = New Global.System.Data.DataColumn("ListOrder", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnListOrder)
+            Me.columnQuestionNumber = New Global.System.Data.DataColumn("QuestionNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuestionNumber)
+            Me.columnStateQuestionAnswerKey = New Global.System.Data.DataColumn("StateQuestionAnswerKey", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateQuestionAnswerKey)
+            Me.columnStateAnswer = New Global.System.Data.DataColumn("StateAnswer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateAnswer)
+            Me.columnAgencyQuestionAnswerKey = New Global.System.Data.DataColumn("AgencyQuestionAnswerKey", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgencyQuestionAnswerKey)
+            Me.columnAgencyAnswer = New Global.System.Data.DataColumn("AgencyAnswer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgencyAnswer)
+            Me.columnStateComment = New Global.System.Data.DataColumn("StateComment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateComment)
+            Me.columnAgencyComment = New Global.System.Data.DataColumn("AgencyComment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgencyComment)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("AuditDSQuestionKey", New Global.System.Data.DataColumn() {Me.columnQuestionKey}, false))
             Me.columnQuestionKey.AutoIncrement = true
             Me.columnQuestionKey.AutoIncrementSeed = -1
@@ -1504,6 +1606,97 @@ Public Class AuditDS
             End Set
         End Property
         
+        Public Property QuestionNumber() As String
+            Get
+                If Me.IsNull(Me.tableQuestions.QuestionNumberColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableQuestions.QuestionNumberColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableQuestions.QuestionNumberColumn) = value
+            End Set
+        End Property
+        
+        Public Property StateQuestionAnswerKey() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQuestions.StateQuestionAnswerKeyColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StateQuestionAnswerKey' in table 'Questions' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQuestions.StateQuestionAnswerKeyColumn) = value
+            End Set
+        End Property
+        
+        Public Property StateAnswer() As String
+            Get
+                If Me.IsNull(Me.tableQuestions.StateAnswerColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableQuestions.StateAnswerColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableQuestions.StateAnswerColumn) = value
+            End Set
+        End Property
+        
+        Public Property AgencyQuestionAnswerKey() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQuestions.AgencyQuestionAnswerKeyColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AgencyQuestionAnswerKey' in table 'Questions' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQuestions.AgencyQuestionAnswerKeyColumn) = value
+            End Set
+        End Property
+        
+        Public Property AgencyAnswer() As String
+            Get
+                If Me.IsNull(Me.tableQuestions.AgencyAnswerColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableQuestions.AgencyAnswerColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableQuestions.AgencyAnswerColumn) = value
+            End Set
+        End Property
+        
+        Public Property StateComment() As String
+            Get
+                If Me.IsNull(Me.tableQuestions.StateCommentColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableQuestions.StateCommentColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableQuestions.StateCommentColumn) = value
+            End Set
+        End Property
+        
+        Public Property AgencyComment() As String
+            Get
+                If Me.IsNull(Me.tableQuestions.AgencyCommentColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableQuestions.AgencyCommentColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableQuestions.AgencyCommentColumn) = value
+            End Set
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property QuestionCategoriesRow() As QuestionCategoriesRow
@@ -1850,6 +2043,90 @@ Public Class AuditDS
                 Return Me.eventAction
             End Get
         End Property
+    End Class
+    
+    '''<summary>
+    '''One row: the client the audit report is for, and the agency and state auditors.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Public Class AuditReportHeaderDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Private columnClientName As Global.System.Data.DataColumn
+        
+        Private columnAgencyAuditor As Global.System.Data.DataColumn
+        
+        Private columnStateAuditor As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AuditReportHeader"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        Public ReadOnly Property ClientNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClientName
+            End Get
+        End Property
+        
+        Public ReadOnly Property AgencyAuditorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgencyAuditor
+            End Get
+        End Property
+        
+        Public ReadOnly Property StateAuditorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateAuditor
+            End Get
+        End Property
+        
+        Public Function AddAuditReportHeaderRow(ByVal ClientName As String, ByVal AgencyAuditor As String, ByVal StateAuditor As String) As Global.System.Data.DataRow
+            Dim row As Global.System.Data.DataRow = Me.NewRow
+            row.ItemArray = New Object() {ClientName, AgencyAuditor, StateAuditor}
+            Me.Rows.Add(row)
+            Return row
+        End Function
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AuditReportHeaderDataTable = CType(MyBase.Clone,AuditReportHeaderDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AuditReportHeaderDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnClientName = MyBase.Columns("ClientName")
+            Me.columnAgencyAuditor = MyBase.Columns("AgencyAuditor")
+            Me.columnStateAuditor = MyBase.Columns("StateAuditor")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnClientName = New Global.System.Data.DataColumn("ClientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientName)
+            Me.columnAgencyAuditor = New Global.System.Data.DataColumn("AgencyAuditor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgencyAuditor)
+            Me.columnStateAuditor = New Global.System.Data.DataColumn("StateAuditor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateAuditor)
+        End Sub
     End Class
 End Class
 End Namespace
