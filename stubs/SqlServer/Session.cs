@@ -47,7 +47,7 @@ namespace SqlServerStandin
                     byte[] msg = ReadMessage(out type, out reset);
                     if (msg == null) break;
                     outBuf.SetLength(0);
-                    if (reset && tranId != 0) EndTran("ROLLBACK", 10);
+                    if (reset && tranId != 0) { tranId = 0; if (SQLitePCL.raw.sqlite3_get_autocommit(db.Handle) == 0) Sql("ROLLBACK"); }
                     bool close = false;
                     try
                     {
@@ -341,9 +341,8 @@ namespace SqlServerStandin
             {
                 switch (req)
                 {
-                    case 5: // TM_BEGIN_XACT
-                        r.U8(); r.BVarChar();
-                        BeginTran();
+                    case 5: // TM_BEGIN_XACT: READ UNCOMMITTED reads without taking the write lock
+                        BeginTran(r.U8() == 1 ? "BEGIN" : "BEGIN IMMEDIATE");
                         break;
                     case 7: // TM_COMMIT_XACT
                     case 8: // TM_ROLLBACK_XACT
@@ -352,7 +351,7 @@ namespace SqlServerStandin
                             byte flags = r.More ? r.U8() : (byte)0;
                             if (req == 8 && name.Length > 0 && tranId != 0) { Sql("ROLLBACK TO \"" + name.Replace("\"", "\"\"") + "\""); break; }
                             EndTran(req == 7 ? "COMMIT" : "ROLLBACK", (byte)(req == 7 ? 9 : 10));
-                            if ((flags & 1) != 0) { if (r.More) { r.U8(); r.BVarChar(); } BeginTran(); }
+                            if ((flags & 1) != 0) BeginTran("BEGIN IMMEDIATE");
                             break;
                         }
                     case 9: // TM_SAVE_XACT
@@ -369,10 +368,10 @@ namespace SqlServerStandin
             }
         }
 
-        void BeginTran()
+        void BeginTran(string sql)
         {
             if (tranId != 0) throw new SqlError(0, "A transaction is already open on this connection.");
-            Sql("BEGIN IMMEDIATE");
+            Sql(sql);
             tranId = ++lastTranId;
             EnvChange(8, BitConverter.GetBytes(tranId), new byte[0]);
         }
