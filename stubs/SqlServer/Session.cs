@@ -251,6 +251,7 @@ namespace SqlServerStandin
             }
             catch (Exception e) when (e is SqlError || e is SqliteException)
             {
+                Console.Error.WriteLine("spid " + spid + ": batch: " + e.Message);
                 Error(e); Done(DONE, ERR, 0, 0);
             }
         }
@@ -285,7 +286,7 @@ namespace SqlServerStandin
         {
             procName = name;
             var vars = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
-            string sql; int first = 0;
+            string sql; int first = 0; long mark = -1;
             try
             {
                 if (procId == 10 || name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase))
@@ -297,6 +298,7 @@ namespace SqlServerStandin
                 for (int i = first; i < ps.Count; i++) vars[Key(ps[i].Name)] = ps[i].Value;
                 int ret = 0;
                 Execute(sql, vars, DONEINPROC, ref ret);
+                mark = outBuf.Length;
                 w.Write((byte)0x79); w.Write(ret);
                 for (int i = first; i < ps.Count; i++)
                 {
@@ -313,6 +315,7 @@ namespace SqlServerStandin
             catch (Exception e) when (e is SqlError || e is SqliteException || e is IOException || e is FormatException || e is InvalidCastException || e is OverflowException)
             {
                 Console.Error.WriteLine("spid " + spid + ": " + name + ": " + e.Message);
+                if (mark >= 0) outBuf.SetLength(mark);
                 Error(e);
                 Done(DONEPROC, (ushort)(ERR | (more ? MORE : 0)), 0, 0);
             }
