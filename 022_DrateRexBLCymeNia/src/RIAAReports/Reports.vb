@@ -3817,6 +3817,13 @@ Namespace RIAAReports
             End If
             Me.InvokeAsync("getEAPStatsByCountyReport", New Object() {nAgencyKey}, Me.getEAPStatsByCountyReportOperationCompleted, userState)
         End Sub
+        
+        Private Sub OngetEAPStatsByCountyReportOperationCompleted(ByVal arg As Object)
+            If (Not (Me.getEAPStatsByCountyReportCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent getEAPStatsByCountyReportCompleted(Me, New getEAPStatsByCountyReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
 
 		''' <summary>
 		''' Each completion event is declared with its own handler delegate type, so a subscriber
@@ -4352,6 +4359,19 @@ Namespace RIAAReports
             Me.InvokeAsync("getApplicantListByVendor", New Object() {nEAPVendorKey, dteStart, dteEnd, nProgramYear}, Me.getApplicantListByVendorOperationCompleted, userState)
         End Sub
         
+        
+        Private Function IsLocalFileSystemWebService(ByVal url As String) As Boolean
+            If ((url Is Nothing)  _
+                        OrElse (url Is String.Empty)) Then
+                Return false
+            End If
+            Dim wsUri As System.Uri = New System.Uri(url)
+            If ((wsUri.Port >= 1024)  _
+                        AndAlso (String.Compare(wsUri.Host, "localHost", System.StringComparison.OrdinalIgnoreCase) = 0)) Then
+                Return true
+            End If
+            Return false
+        End Function
     End Class
     
 End Namespace

@@ -4761,4 +4761,18 @@ Namespace RIAAWServices
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.18408")>  _
     Public Delegate Sub getAgencyActionsCompletedEventHandler(ByVal sender As Object, ByVal e As getAgencyActionsCompletedEventArgs)
     
+    '''<remarks/>
+    <Global.System.Serializable(),  _
+     Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.Xml.Serialization.XmlRootAttribute("LineItemMappingData2")>  _
+    Partial Public Class LineItemMappingData2
+        Inherits Global.System.Data.DataSet
+        
+        Public Sub New()
+            MyBase.New
+            Me.DataSetName = "LineItemMappingData2"
+        End Sub
+    End Class
+    
 End Namespace
