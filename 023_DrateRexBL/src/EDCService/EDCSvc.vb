@@ -35,7 +35,7 @@ Namespace EDCService
         ''' </summary>
         Public Sub New()
             MyBase.New
-            Me.Url = "https://apps.errorhost.example/errorlog/EDCSvc.asmx"
+            Me.Url = System.Configuration.ConfigurationManager.AppSettings("DrateRexBL.EDCService.EDCSvc")
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false
