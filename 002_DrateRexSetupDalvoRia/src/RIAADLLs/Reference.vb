@@ -81,7 +81,7 @@ Namespace RIAADLLs
         ''' The header is read from the member named in this attribute string. Renaming
         ''' RIAACredentialsValue without updating the string breaks the call.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapHeaderAttribute("EVDELINCredentialsValue"),  _
+        <System.Web.Services.Protocols.SoapHeaderAttribute("RIAACredentialsValue"),  _
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RIAAWService/DLL/getDLLs", RequestNamespace:="http://tempuri.org/RIAAWService/DLL", ResponseNamespace:="http://tempuri.org/RIAAWService/DLL", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function getDLLs(<System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> ByVal bClientVersions() As Byte) As <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)> RIAADLLFile()
             Dim results() As Object = Me.Invoke("getDLLs", New Object() {bClientVersions})
