@@ -10,7 +10,7 @@ Public Class ApplicantSearchFrm
 
 #Region "Class level variables"
     Dim WithEvents oSearchResults As New SearchApp
-    Dim WithEvents oUser As New RIAAIdentity(System.Threading.Thread.CurrentPrincipal.Identity)
+    Dim WithEvents oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
     Dim _bIsHistorical As Boolean = False
 #End Region
 

@@ -1941,6 +1941,75 @@ Partial Public Class Applicationfrm
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Follows the checked item of the navigation bar. A print item runs its print routine, View
+    ''' SSN switches between the masked and the full SSNs, Unsubscribe Notifications takes the
+    ''' household off the agency's notifications, and any other item shows the tab page its Tag
+    ''' names (App Details and App Status of the other groups show the same pages) and binds it.
+    ''' </summary>
+    Private Sub ChangeTab()
+        Dim oItem As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem = uebNavigation.CheckedItem
+        If oItem Is Nothing OrElse oItem.Tag Is Nothing Then Exit Sub
+        Dim sTag As String = oItem.Tag.ToString.ToLower
+
+        Select Case sTag
+            Case "tpcprintappnotificationletter"
+                PrintAppNotificationLetter()
+            Case "tpcprintclaimsaudittrail"
+                PrintClaimsAuditTrail()
+            Case "tpcprintappletter"
+                PrintAppLetter(False)
+            Case "tpcprintapplettercopy"
+                PrintAppLetter(True)
+            Case "tpcprintnotes"
+                PrintNotes()
+            Case "tcpeapmatrix"
+                PrintEAPBenefitMatrix()
+            Case "tpcprintappnopreview"
+                PrintAppLetterNoPreview(False)
+            Case "tcpeapmatrixaudittrail"
+                PrintMatrixAuditTrail()
+            Case "tpccoolvouch"
+                PrintCoolVouch()
+            Case "tpcutilitybill"
+                PrintUtilityBill()
+            Case "tpcincomecalc"
+                PrintIncomeCalc()
+            Case "tpclandlordaffidavit"
+                PrintLandlordAffidavit()
+            Case "tpcprintall"
+                PrintAll()
+            Case "tpappvalack"
+                PrintAppValAcknowledgements(_oApplication.ApplicationKey)
+            Case "tpcprintactions"
+                PrintActions()
+            Case "tpcprintci"
+                PrintCI()
+            Case "tpcprintcc"
+                PrintCC()
+            Case "tpcauditreport"
+                PrintAuditReport()
+            Case "tcpviewssn"
+                cbViewSSN.Checked = Not cbViewSSN.Checked
+                ViewMaskedSSNFields()
+            Case "tpcoptoutnotification"
+                RIAAWServiceProxy.UnsubscribeFromNotifications(_oApplication.ApplicationKey)
+                oItem.Visible = False
+                MessageBox.Show("The household will get no more notifications.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Case Else
+                For Each oTab As Infragistics.Win.UltraWinTabControl.UltraTab In utcApp.Tabs
+                    If oTab.TabPage.Name.ToLower = sTag OrElse oTab.TabPage.Name.ToLower = sTag.TrimEnd("1"c, "2"c) Then
+                        utcApp.SelectedTab = oTab
+                        BindTab(oTab.TabPage)
+                        If sTag = "tcpfamilydevelopment" AndAlso _oApplication.IsOnline Then
+                            LoadFamilyDevelopmentData(_oApplication.ApplicationKey)
+                        End If
+                        Exit For
+                    End If
+                Next
+        End Select
+    End Sub
+
     Private Sub grdMatrix_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles grdMatrix.InitializeLayout
 
         ' The arguments are descending = False and groupBy = False, so rows sort ascending by
@@ -4354,7 +4423,7 @@ Partial Public Class Applicationfrm
                     BindClaims()
 
                 Case "tpcappinfo"
-                    BindAppInfo()
+                    BindAppDetails()
 
                 Case "tpcadditionalinfo"
                     BindAdditionalInfo()

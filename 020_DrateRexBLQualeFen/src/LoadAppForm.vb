@@ -74,7 +74,7 @@ Public Class LoadAppForm
             Dim index As Integer = 0
             Dim formCount As Integer = oParent.MdiChildren.Length - 1
             For index = 0 To formCount
-                If (oParent.MdiChildren(index).Name = "ApplicationFrm") Then
+                If (oParent.MdiChildren(index).Name = "Applicationfrm") Then
                     oApplicationFrm = oParent.MdiChildren(index)
                     Exit For
                 End If
