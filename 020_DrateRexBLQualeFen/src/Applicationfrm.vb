@@ -2010,6 +2010,34 @@ Partial Public Class Applicationfrm
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Edit Codes of the HOH tab: the head of household's income types.
+    ''' </summary>
+    Private Sub cmdSelectHOHIncomeCodes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSelectHOHIncomeCodes.Click
+        Using frm As New IncomeTypes(_oApplication.HOH)
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Edit Codes of the Members tab: the income types of the member selected in the grid.
+    ''' </summary>
+    Private Sub cmdSelectMemberIncomeCodes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSelectMemberIncomeCodes.Click
+        If ugdMembers.ActiveRow Is Nothing Then Return
+        Using frm As New IncomeTypes(_oApplication.Members(ugdMembers.ActiveRow.Index))
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The button of a problem row shows the details of that broken rule.
+    ''' </summary>
+    Private Sub grdProblems_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grdProblems.ClickCellButton
+        Using frm As New BrokenRulesDetailsFrm(CType(e.Cell.Row.ListObject, DataRowView).Row)
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
     Private Sub grdMatrix_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles grdMatrix.InitializeLayout
 
         ' The arguments are descending = False and groupBy = False, so rows sort ascending by
