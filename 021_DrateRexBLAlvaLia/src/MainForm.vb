@@ -1544,21 +1544,21 @@ Public Class MainForm
 
         ' One transmittal selection form handles batch range, single, summary and claim
         ' printing. TransmittalSelectType chooses the mode.
-        ShowTransmittalSelectFrm(Me, TransmittalSelectType.Range)
+        ShowTransmittalSelectFrm(Me, TransmittalSelectType.TransmittalBatch)
 
     End Sub
 
     Private Sub mnuRPIndTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRPIndTrans.Click
 
         ' Single mode selects one transmittal rather than a range.
-        ShowTransmittalSelectFrm(Me, TransmittalSelectType.Single)
+        ShowTransmittalSelectFrm(Me, TransmittalSelectType.IndividualTransmittal)
 
     End Sub
 
     Private Sub mnuRPBatchSumm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRPBatchSumm.Click
 
         ' Summary mode prints the batch summary from the same selection form.
-        ShowTransmittalSelectFrm(Me, TransmittalSelectType.Summary)
+        ShowTransmittalSelectFrm(Me, TransmittalSelectType.BatchSummary)
 
     End Sub
 
@@ -1689,7 +1689,7 @@ Public Class MainForm
     Private Sub mnuTransBatchClaimRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTransBatchClaimRpt.Click
 
         ' Claim mode reuses the transmittal selection form for the batch claim report.
-        ShowTransmittalSelectFrm(Me, TransmittalSelectType.Claim)
+        ShowTransmittalSelectFrm(Me, TransmittalSelectType.TransmittalsByCounty)
 
     End Sub
 
@@ -2248,7 +2248,7 @@ Public Class MainForm
     End Sub
 
     Private Sub SetUserActAsAgencyDteFiscalStart(ByVal oObj As Object)
-        Dim oProgYears As New RIAAAgency.ProgramYears
+        Dim oProgYears As New AlleRix.ProgramYears
         oUser.ActAsAgencyDteFiscalStart = CDate(IIf(IsDBNull(oProgYears.StartDateofProgramYear(_oAgency.CurrentProgramYear)), 0, oProgYears.StartDateofProgramYear(_oAgency.CurrentProgramYear)))
     End Sub
 #End Region
@@ -2369,5 +2369,277 @@ Public Class MainForm
 
 #End Region
 
+#Region "Start"
+    ''' <summary>
+    ''' Sets the form going once the user is logged in and the data is downloaded: the agency
+    ''' combo, the menus the user's roles allow, the messages button, the connection state and the
+    ''' queue of applications saved offline.
+    ''' </summary>
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Text = "RIAA - " & oUser.ActAsAgencyName & " - " & oUser.CurrentLocationName & " - " & oUser.FullName
+        _oAgency.LoadExisting()
+        SetupAgencyCombo()
+        SetupMenus()
+        SetupMessagesButton()
+        sConnected = "Online"
+        sNotConnected = "Offline"
+        icoConnected = SystemIcons.Information
+        icoOff = SystemIcons.Warning
+        icoNotconnected = SystemIcons.Error
+        ShowConnectionStatus()
+        _oQueuedApplications = New QueuedApplications
+        Me.grdApplicationQueue.DataSource = _oQueuedApplications
+        LabelTheQueue()
+        CheckBarcodeFontInstalled()
+        If _bIsOnline Then GetLocalInfo()
+        bIsLoading = False
+    End Sub
+
+    ''' <summary>
+    ''' Each menu area is open only to the roles of its RIAAFunctions entry.
+    ''' </summary>
+    Private Sub SetupMenus()
+        mnuAddEAP.Enabled = oUser.CanDoThis(RIAAFunctions.EditApplications)
+        mnuAddCI.Enabled = oUser.CanDoThis(RIAAFunctions.EditCIApplications)
+        mnuStateRpts.Enabled = oUser.CanDoThis(RIAAFunctions.ViewReportsStateLevel)
+        mnuNotifyLtrsRpt.Enabled = oUser.CanDoThis(RIAAFunctions.RunNotificationLetters)
+        mnuTransmittals.Enabled = oUser.CanDoThis(RIAAFunctions.Transmittals)
+        mnuRunTrans.Enabled = oUser.CanDoThis(RIAAFunctions.RunTransmittals)
+        RunMoratoriumMI.Enabled = oUser.CanDoThis(RIAAFunctions.RunTransmittals)
+        mnuReprint.Enabled = oUser.CanDoThis(RIAAFunctions.ReprintTransmittals)
+        mnuVendorConfirm.Enabled = oUser.CanDoThis(RIAAFunctions.TransmittalPayments)
+        mnuMarkTransPd.Enabled = oUser.CanDoThis(RIAAFunctions.TransmittalPayments)
+        mnuSuppData.Enabled = oUser.CanDoThis(RIAAFunctions.SupportingData)
+        mnuEAPSetup.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataEAPSetup)
+        mnuRemoteSites.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataRemoteLocationSetup)
+        mnuVendors.Enabled = oUser.CanDoThis(RIAAFunctions.VendorMaintenance)
+        mnuFunding.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataFundingSourceSetup)
+        mnuCountyBudgets.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataCountyBudgetsSetup)
+        mnuMatrix.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataMatrixSetup)
+        mnuPoverty.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataPovertyGuidelinesSetup)
+        mnuVariousCodes.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataVariousCodesSetup)
+        mnuClaimTypeSetup.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataClaimTypeSetup)
+        mnuActions.Enabled = oUser.CanDoThis(RIAAFunctions.SuppDataActionsSetup)
+        mnuSysUtils.Enabled = oUser.CanDoThis(RIAAFunctions.SystemUtilities)
+        mnuAddMainUsers.Enabled = oUser.CanDoThis(RIAAFunctions.SysUtilsMaintainUsers)
+        mnuRestrictApps.Enabled = oUser.CanDoThis(RIAAFunctions.SysUtilsRestrictedAppSetup)
+        mnuSetNotfyFlag.Enabled = oUser.CanDoThis(RIAAFunctions.SysUtilsRunNotifyFlagLtrUtil)
+        mnuSystemUtilitiesMonitor.Enabled = oUser.CanDoThis(RIAAFunctions.Monitor)
+        mnuSystemUtilitiesAudit.Enabled = oUser.CanDoThis(RIAAFunctions.AuditApplications)
+    End Sub
+
+    ''' <summary>
+    ''' The second status panel shows the connection: online, forced off line, or no server.
+    ''' </summary>
+    Private Sub ShowConnectionStatus()
+        If oUser.ForceOffLine Then
+            oMessages.Icon = icoOff
+            oMessages.Text = sNotConnected
+        ElseIf Ping.IsOnline() Then
+            oMessages.Icon = icoConnected
+            oMessages.Text = sConnected
+        Else
+            oMessages.Icon = icoNotconnected
+            oMessages.Text = sNotConnected
+        End If
+        MenuItem3.Checked = Not oUser.ForceOffLine
+    End Sub
+
+    Private Sub oUser_MsgReceived(ByRef oSender As Object, ByRef oMsg As Object) Handles oUser.MsgReceived
+        Select Case True
+            Case TypeOf oMsg Is MsgUserChangedAgency
+                ChangeUserAgency()
+            Case TypeOf oMsg Is MsgForceOfflineStatusChanged
+                ShowConnectionStatus()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Status text sent by the business objects; an empty text gives the connection state back.
+    ''' </summary>
+    Private Sub oUser_AppStatusRequest(ByRef oSender As Object, ByRef oMsg As Object) Handles oUser.AppStatusRequest
+        If CStr(oMsg) = "" Then
+            ShowConnectionStatus()
+        Else
+            oMessages.Text = CStr(oMsg)
+        End If
+        oStatusBar.Refresh()
+    End Sub
+#End Region
+
+#Region "Queued Applications"
+    ''' <summary>
+    ''' The queue pane is shown while applications saved offline wait to be uploaded.
+    ''' </summary>
+    Private Sub LabelTheQueue()
+        Me.udmQueuedApplications.Visible = _oQueuedApplications.Count > 0
+        Me.grdApplicationQueue.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' The folder watcher raises these on its own thread: the pane is updated on the form's.
+    ''' </summary>
+    Private Sub _oQueuedApplications_IsDirtyChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _oQueuedApplications.IsDirtyChanged
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New LabelTheQueueCallback(AddressOf LabelTheQueue))
+        ElseIf Not bIsLoading Then
+            LabelTheQueue()
+        End If
+    End Sub
+
+    Private Sub _oQueuedApplications_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles _oQueuedApplications.ListChanged
+        _oQueuedApplications_IsDirtyChanged(sender, e)
+    End Sub
+
+    Private Sub cmdUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpload.Click
+        Try
+            Working()
+            _oQueuedApplications.UploadQueuedApplications()
+            MessageBox.Show("Saved: " & _oQueuedApplications.NumberSaved & vbCrLf & "Not saved: " & _oQueuedApplications.NumberIncorrect & vbCrLf & "Skipped: " & _oQueuedApplications.NumberSkipped, "Upload Queued Applications", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Finally
+            If Not _oQueuedApplications.IsFileSystemWatcherAvailable Then
+                _oQueuedApplications.Clear()
+                _oQueuedApplications.LoadExsingQueue()
+            End If
+            NotWorking()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The Edit column opens the queued application from its file.
+    ''' </summary>
+    Private Sub grdApplicationQueue_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grdApplicationQueue.ClickCellButton
+        If e.Cell.Column.Key = "Edit" Then
+            Dim oFrm As New Applicationfrm(CStr(e.Cell.Row.Cells("FileName").Value))
+            oFrm.MdiParent = Me
+            oFrm.Show()
+        End If
+    End Sub
+#End Region
+
+#Region "Menu items"
+    Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
+        bMenuExit = True
+        Me.Close()
+    End Sub
+
+    Private Sub mnuUnPdClaimsRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUnPdClaimsRpt.Click
+        ShowBegEndDtSelFrm(Me, "rptClientUnpaidClaimsReport")
+    End Sub
+
+    Private Sub mnuAppActionsRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAppActionsRpt.Click
+        ShowBegEndDtSelFrm(Me, "rptAppActionsReport")
+    End Sub
+
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+        ShowBegEndDtSelFrm(Me, "rptTrashBagsReport")
+    End Sub
+
+    Private Sub mnuNotifyLtrsByFS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNotifyLtrsByFS.Click
+        ShowNotifLettersFrm(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Letters for every applicant not yet notified; once shown they are marked as notified.
+    ''' </summary>
+    Private Sub mnuNotifyLtrs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNotifyLtrs.Click
+        If ShowServiceReport("Notification Letters", Function() RIAAReportProxy.getApplicantNotificationReport(oUser.ActAsAgencyKey, 0)) Then
+            RIAAReportProxy.UpdateApplicantNotificationReport(oUser.ActAsAgencyKey, 0)
+        End If
+    End Sub
+
+    Private Sub mnuNotifyLtrsByBatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNotifyLtrsByBatch.Click
+        Dim sBatch As String = InputBox("Transmittal batch number:", "Notification Letters")
+        If IsNumeric(sBatch) Then
+            ShowServiceReport("Notification Letters - Batch " & sBatch, Function() RIAAReportProxy.getApplicantNotificationReportByBatch(oUser.ActAsAgencyKey, CInt(sBatch), 0))
+        End If
+    End Sub
+
+    Private Sub mnuClaimBreakdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClaimBreakdown.Click
+        ShowServiceReport("Claims Breakdown Report", Function() RIAAReportProxy.getClaimBreakdownReport(oUser.ActAsAgencyKey))
+    End Sub
+
+    Private Sub mnuRemotePaySummRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRemotePaySummRpt.Click
+        ShowServiceReport("Remote Payment Summary", Function() RIAAReportProxy.getRemotePaymentSummaryReport(oUser.ActAsAgencyKey))
+    End Sub
+
+    Private Sub mnuCountyStatsRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCountyStatsRpt.Click
+        ShowServiceReport("County Statistics", Function() RIAAReportProxy.getEAPStatsByCountyReport(oUser.ActAsAgencyKey))
+    End Sub
+
+    ''' <summary>
+    ''' Fetches a report's data from the report service and shows it on the plain report layout.
+    ''' Returns False when the report could not be made.
+    ''' </summary>
+    Private Function ShowServiceReport(ByVal sTitle As String, ByVal oFetch As Func(Of Byte())) As Boolean
+        Try
+            Working()
+            oUser.ChangeAppStatus(Me, "Generating " & sTitle)
+            Dim oReport As New PlainReport(sTitle)
+            oReport.AgencyName = oUser.ActAsAgencyName
+            oReport.DataSource = Normetra.Utils.Compression.DecompressDataSet(oFetch()).Tables(0)
+            oReport.Run()
+            ZennoLio.ReportViewer.ViewReport(Me, oReport.Document)
+            Return True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return False
+        Finally
+            oUser.ChangeAppStatus(Me, "")
+            NotWorking()
+        End Try
+    End Function
+
+    Private Sub RunMoratoriumMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunMoratoriumMI.Click
+        ShowMoratoriumRpt(Me)
+    End Sub
+
+    Private Sub ReprintMoratorium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReprintMoratorium.Click
+        ShowTransmittalSelectFrm(Me, TransmittalSelectType.MoratoriumBatch)
+    End Sub
+
+    Private Sub ApplicationExceptionsMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplicationExceptionsMI.Click
+        SuppData.ShowApplicationExceptionsFrm(Me)
+    End Sub
+
+    Private Sub mnuDocumentTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDocumentTypes.Click
+        Dim oFrm As New DocumentTypesFrm
+        oFrm.MdiParent = Me
+        oFrm.Show()
+    End Sub
+
+    Private Sub mnuViewMessages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewMessages.Click
+        SysUtils.ShowViewMessagesFrm(Me)
+    End Sub
+
+    Private Sub mnuSendMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSendMessage.Click
+        SysUtils.ShowSendMessageFrm(Me)
+    End Sub
+
+    Private Sub mnuHelpAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpAbout.Click
+        Dim sLastUpdate As String
+        Try
+            sLastUpdate = Version.LastUpdate().ToShortDateString()
+        Catch ex As Exception
+            sLastUpdate = ex.Message
+        End Try
+        MessageBox.Show("RIAA " & Application.ProductVersion & vbCrLf & "Last update: " & sLastUpdate & vbCrLf & vbCrLf & _
+                        "User: " & oUser.FullName & vbCrLf & "Agency: " & oUser.ActAsAgencyName & vbCrLf & "Location: " & oUser.CurrentLocationName, _
+                        "About RIAA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
+        MessageBox.Show(RIAAWServiceProxy.TransactionTrace(), "Transaction Time", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' OnLine: unticking it makes the program work off line (local files) until it is ticked again.
+    ''' </summary>
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        oUser.ForceOffLine = MenuItem3.Checked
+    End Sub
+#End Region
 
 End Class
