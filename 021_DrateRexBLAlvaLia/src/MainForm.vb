@@ -2391,7 +2391,11 @@ Public Class MainForm
         Me.grdApplicationQueue.DataSource = _oQueuedApplications
         LabelTheQueue()
         CheckBarcodeFontInstalled()
-        If _bIsOnline Then GetLocalInfo()
+        Try
+            If _bIsOnline Then GetLocalInfo()
+        Catch ex As NotImplementedException
+            ' No WMI on this platform (Mono): the system versions are not reported.
+        End Try
         bIsLoading = False
     End Sub
 
@@ -2625,9 +2629,13 @@ Public Class MainForm
         Catch ex As Exception
             sLastUpdate = ex.Message
         End Try
-        MessageBox.Show("RIAA " & Application.ProductVersion & vbCrLf & "Last update: " & sLastUpdate & vbCrLf & vbCrLf & _
+        MessageBox.Show("RIAA " & System.Windows.Forms.Application.ProductVersion & vbCrLf & "Last update: " & sLastUpdate & vbCrLf & vbCrLf & _
                         "User: " & oUser.FullName & vbCrLf & "Agency: " & oUser.ActAsAgencyName & vbCrLf & "Location: " & oUser.CurrentLocationName, _
                         "About RIAA", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub mnuRIAAHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRIAAHelp.Click
+        Help.ShowHelp(Me, Normetra.Utils.FileSystem.ApplicationPath & oUser.ApplicationSettings("helpfilename"))
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
