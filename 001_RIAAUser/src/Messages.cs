@@ -85,7 +85,7 @@ namespace RIAAUser
 			}
 
 
-			strPath = AppPath + base.oUser.get_ApplicationSettings("messages");
+			strPath = AppPath + base.oUser["messages"];
 
 
 			try

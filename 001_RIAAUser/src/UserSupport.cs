@@ -106,7 +106,7 @@ namespace RIAAUser
 			string lcPath = null;
 			try
 			{
-				lcPath = AppPath + base.oUser.get_ApplicationSettings("usersdata");
+				lcPath = AppPath + base.oUser["usersdata"];
 				// The row is sent to the service first. The local file is written only if that
 				// call succeeds.
 				loDS = CloneRow(oRow);
@@ -286,7 +286,7 @@ namespace RIAAUser
 				}
 			}
 
-			sPath = AppPath + base.oUser.get_ApplicationSettings("usersdata");
+			sPath = AppPath + base.oUser["usersdata"];
 
 
 			try
@@ -321,7 +321,7 @@ namespace RIAAUser
 				}
 			}
 
-			sPath = AppPath + base.oUser.get_ApplicationSettings("securityroles");
+			sPath = AppPath + base.oUser["securityroles"];
 
 
 			try
@@ -422,7 +422,7 @@ namespace RIAAUser
 			_ActiveOnly = true;
 			// Edit rights are read once at construction, from the identity already set on the
 			// base.
-			bCanEdit = base.oUser.CanDoThis(DrateRex.BL.Security.RIAAIdentity.RIAAFunctions.EditSecurityRole);
+			bCanEdit = base.oUser.CanDoThis(DrateRex.BL.Security.RIAAIdentity.RIAAFunctions.SysUtilsMaintainUsers);
 		}
 
 

@@ -24,7 +24,7 @@ namespace DrateRex.BL.SolteTo
                 }
             }
 
-				sFile = AppPath + oUser.get_ApplicationSettings("fuelmatrixdata");
+				sFile = AppPath + oUser["fuelmatrixdata"];
 				
                 // Any failure reading the local file surfaces as BadLocalDataException, hiding the
                 // underlying cause.

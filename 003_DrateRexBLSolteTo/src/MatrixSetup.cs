@@ -26,7 +26,7 @@ namespace DrateRex.BL.SolteTo
                 }
             }
 
-				sFile = AppPath + oUser.get_ApplicationSettings("matrixdata");
+				sFile = AppPath + oUser["matrixdata"];
 
                 // Any read failure becomes BadLocalDataException, so callers cannot tell a missing
                 // file from a malformed one.

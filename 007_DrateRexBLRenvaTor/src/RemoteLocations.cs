@@ -12,7 +12,7 @@ namespace DrateRex.BL.RenvaTor
         public RemoteLocations()
             : base()
         {
-            this.bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.Edit_Locations);
+            this.bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.SuppDataRemoteLocationSetup);
         }
 
         /// <summary>
@@ -61,7 +61,7 @@ namespace DrateRex.BL.RenvaTor
                 throw new MainLocationNotSetException();
             }
 
-            string sFileName = base.AppPath + oUser.get_ApplicationSettings("agencylocationsdata");
+            string sFileName = base.AppPath + oUser["agencylocationsdata"];
             System.Data.DataSet oDS;
             // The proxy takes a DataSet, so a table not yet inside one is wrapped in a new DataSet
             // first.
@@ -98,7 +98,7 @@ namespace DrateRex.BL.RenvaTor
         /// </summary>
         public void LoadExisting(bool bAttemptDownload = false)
         {
-            string sFileName = base.AppPath + oUser.get_ApplicationSettings("agencylocationsdata");
+            string sFileName = base.AppPath + oUser["agencylocationsdata"];
             System.Data.DataRow DR = null;
 
             if (bAttemptDownload)

@@ -478,7 +478,7 @@ namespace DrateRex.BL.AlleRix
 
 			// Edit rights come from the AgenciesMaintenance function of the current identity, read
 			// once at construction.
-			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.AgenciesMaintenance);
+			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.SuppDataEAPSetup);
 		}
 		
 		/// <summary>
@@ -497,7 +497,7 @@ namespace DrateRex.BL.AlleRix
 		public void Save()
 		{
 			DataSet oDS;
-			string oLocalDataFileName = AppPath + _oUser.get_ApplicationSettings("agenciesdata");
+			string oLocalDataFileName = AppPath + _oUser["agenciesdata"];
 			
 			// Only worry about the row, nothing else
 			oDS = base.CloneRow(oDR);
@@ -511,7 +511,7 @@ namespace DrateRex.BL.AlleRix
                 // now holds; being offline is ignored here.
                 DrateRexData.DataDownload.AgencyData(false);
             }
-            catch (RIAAException.IsNotOnlineException ex)
+            catch (DrateRex.BL.IsNotOnlineException ex)
             {
             }
 
@@ -533,12 +533,12 @@ namespace DrateRex.BL.AlleRix
                 {
                     DrateRexData.DataDownload.AgencyData(false);
                 }
-                catch (RIAAException.IsNotOnlineException ex)
+                catch (DrateRex.BL.IsNotOnlineException ex)
                 {
                 }
             }
 			
-			oFileName = AppPath + _oUser.get_ApplicationSettings("agenciesdata");
+			oFileName = AppPath + _oUser["agenciesdata"];
 			
 			try
 			{
@@ -546,7 +546,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new RIAAException.BadLocalDataException();
+				throw new DrateRex.BL.BadLocalDataException();
             }
 			
 			// The first column is taken as the key so Rows.Find can look up the agency by key.

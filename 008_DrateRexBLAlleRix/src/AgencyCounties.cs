@@ -69,7 +69,7 @@ namespace DrateRex.BL.AlleRix
 			// Only downloads when asked; the local file is read either way.
 			RefreshData(bAttemptDownload);
 			
-			oFileName = AppPath + _oUser.get_ApplicationSettings("agencycountiesdata");
+			oFileName = AppPath + _oUser["agencycountiesdata"];
 			
 			try
 			{
@@ -77,7 +77,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new RIAAException.BadLocalDataException();
+				throw new DrateRex.BL.BadLocalDataException();
             }
 			
 			oPrimaryKey[0] = oMyData.Columns[0];
@@ -97,7 +97,7 @@ namespace DrateRex.BL.AlleRix
                 {
                     DrateRexData.DataDownload.AgencyCountiesData(false);
                 }
-                catch (RIAAException.IsNotOnlineException ex)
+                catch (DrateRex.BL.IsNotOnlineException ex)
                 {
                 }
             }

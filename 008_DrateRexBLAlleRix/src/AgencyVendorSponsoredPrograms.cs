@@ -91,12 +91,12 @@ namespace DrateRex.BL.AlleRix
                     // Refreshes the agency data download, not a separate download for this file.
                     DrateRexData.DataDownload.AgencyData(false);
                 }
-                catch (RIAAException.IsNotOnlineException ex)
+                catch (DrateRex.BL.IsNotOnlineException ex)
                 {
                 }
             }
 			
-			oFileName = AppPath + _oUser.get_ApplicationSettings("agencyvendorsponsoredprogramsdata");
+			oFileName = AppPath + _oUser["agencyvendorsponsoredprogramsdata"];
 			
 			try
 			{
@@ -104,7 +104,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new RIAAException.BadLocalDataException();
+				throw new DrateRex.BL.BadLocalDataException();
             }
 			
 			oPrimaryKey[0] = oMyData.Columns[0];

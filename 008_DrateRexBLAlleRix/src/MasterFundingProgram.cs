@@ -61,7 +61,7 @@ namespace DrateRex.BL.AlleRix
 			oRIAAWServiceProxy = new CymeNia.RIAAWServiceProxy();
 			_oUser = (Security.RIAAIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
 
-			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.AgenciesMaintenance);
+			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.SuppDataEAPSetup);
 			
 			LoadExisting();
 		}
@@ -82,7 +82,7 @@ namespace DrateRex.BL.AlleRix
 				oDR1[1] = " ";
 				oMyData.Rows.InsertAt(oDR1, 0);
 			}
-			catch (RIAAException.IsNotOnlineException ex)
+			catch (DrateRex.BL.IsNotOnlineException ex)
 			{
 			}
 			

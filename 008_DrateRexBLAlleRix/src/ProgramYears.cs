@@ -100,7 +100,7 @@ namespace DrateRex.BL.AlleRix
 		{
 			string oFileName;
 			
-			oFileName = AppPath + oUser.get_ApplicationSettings("ProgramYears");
+			oFileName = AppPath + oUser["ProgramYears"];
 			
 			if (bAttemptDownload)
 			{
@@ -113,7 +113,7 @@ namespace DrateRex.BL.AlleRix
 					
 					DrateRexData.DataDownload.ProgramYears(false);
 				}
-				catch (RIAAException.IsNotOnlineException ex)
+				catch (DrateRex.BL.IsNotOnlineException ex)
 				{
 				}
 			}
@@ -124,7 +124,7 @@ namespace DrateRex.BL.AlleRix
 			}
 			catch (Exception ex)
 			{
-				throw new RIAAException.BadLocalDataException();
+				throw new DrateRex.BL.BadLocalDataException();
             }
 		}
 		

@@ -37,7 +37,7 @@ namespace DrateRex.BL.RIAAActionsSetup
         /// </summary>
         public Action(DataRow oRow, ref object oParent)
         {
-            bCanEdit = oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.ModifyAgencyInformation);
+            bCanEdit = oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.SuppDataActionsSetup);
             _oParent = (ActionsSupport)oParent;
             _oMyRow = oRow;
         }

@@ -39,7 +39,7 @@ namespace DrateRex.BL.RIAAActionsSetup
         {
             System.Data.DataSet odataSet;
             string sPath;
-            sPath = AppPath + oUser.get_ApplicationSettings("agencyactions");
+            sPath = AppPath + oUser["agencyactions"];
             // The table may not belong to a dataset yet, and the service call needs one.
             if (this.oMyData.DataSet == null)
             {
@@ -58,7 +58,7 @@ namespace DrateRex.BL.RIAAActionsSetup
                 DrateRex.BL.DrateRexData.DataDownload.AgencyActionsData(false);
             }
 
-            catch (DrateRex.BL.RIAAException.IsNotOnlineException) { }
+            catch (DrateRex.BL.IsNotOnlineException) { }
             // AcceptChanges must come before the local save and MarkClean, or NeedsToSave would
             // stay true.
             this.oMyData.DataSet.AcceptChanges();
@@ -114,10 +114,10 @@ namespace DrateRex.BL.RIAAActionsSetup
                 try {
                     DrateRex.BL.DrateRexData.DataDownload.AgencyActionsData(false);
                 }
-                catch (DrateRex.BL.RIAAException.IsNotOnlineException) { }
+                catch (DrateRex.BL.IsNotOnlineException) { }
             }
 
-            sPath = AppPath + oUser.get_ApplicationSettings("agencyactions");
+            sPath = AppPath + oUser["agencyactions"];
             this.oMyData = GetDT(sPath, string.Empty);
             this.oMyData.AcceptChanges();
         }
@@ -159,7 +159,7 @@ namespace DrateRex.BL.RIAAActionsSetup
 
         public ActionsSupport()
         {
-            bCanEdit = oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.ModifyAgencyInformation);
+            bCanEdit = oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.SuppDataActionsSetup);
         }
 
         /// <summary>

@@ -321,7 +321,7 @@ namespace DrateRex.BL.QualeDor
         public void LoadExisting()
         {
             DataColumn[] aKeys = new DataColumn[1];
-            string sFile = this.AppPath + oUser.get_ApplicationSettings("CodesData");
+            string sFile = this.AppPath + oUser["CodesData"];
             try
             {
                 oMyData = DeCompressDataTable(Normetra.Utils.FileSystem.GetFileData(sFile));

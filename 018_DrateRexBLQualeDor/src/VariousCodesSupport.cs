@@ -58,7 +58,7 @@ namespace DrateRex.BL.QualeDor
                 DataRow oRow;
                 DataSet oClonedRow;
                 DataRow oOrigRow;
-                string sLocalFile = this.AppPath + oUser.get_ApplicationSettings("codesdata");
+                string sLocalFile = this.AppPath + oUser["codesdata"];
                 //Set the primary key collumns
                 oPrimarykeys[0] = oMyData.Columns[0];
                 oPrimarykeys[1] = oMyData.Columns[2];
@@ -189,7 +189,7 @@ namespace DrateRex.BL.QualeDor
             catch (IsNotOnlineException ex)
             {
             }
-            string sLocalFile = this.AppPath + oUser.get_ApplicationSettings("codesdata");
+            string sLocalFile = this.AppPath + oUser["codesdata"];
             try
             {
                 oMyData = GetDT(sLocalFile);

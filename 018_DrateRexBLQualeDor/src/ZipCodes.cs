@@ -52,7 +52,7 @@ public class ZipCodes : DrateRex.BL.WelleFen.Base
 	public ZipCodes()
 	{
 		DataColumn[] aKeys = new DataColumn[1];
-		string sFile = this.AppPath + oUser.get_ApplicationSettings("ZipCodes");
+		string sFile = this.AppPath + oUser["ZipCodes"];
 		try {
 			oMyData = DeCompressDataTable(Normetra.Utils.FileSystem.GetFileData(sFile));
 		} catch (Exception ex) {

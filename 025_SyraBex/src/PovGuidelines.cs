@@ -43,7 +43,7 @@ namespace SyraBex
         }
         public PovGuidelines()
         {
-            bCanEdit = base.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.PovertyGuidelines);
+            bCanEdit = base.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.SuppDataPovertyGuidelinesSetup);
         }
 
         public Microsoft.VisualBasic.Collection PovertyDetails
@@ -141,7 +141,7 @@ namespace SyraBex
                 {
                 }
             }
-            sPathToFile = base.AppPath + oUser.get_ApplicationSettings("Povertydata");
+            sPathToFile = base.AppPath + oUser["Povertydata"];
 
 
             try
@@ -207,7 +207,7 @@ namespace SyraBex
         {
             string sPathToFile;
             System.Data.DataSet oDataSet;
-            sPathToFile = base.AppPath + oUser.get_ApplicationSettings("povertydata");
+            sPathToFile = base.AppPath + oUser["povertydata"];
             // A table can only be in one DataSet, so one is created only when the table has none.
             if (oMyData.DataSet == null)
             {
