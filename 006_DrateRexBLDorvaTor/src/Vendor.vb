@@ -15,7 +15,7 @@ Public Class Vendor
     Inherits WelleFen.Base
 
     Dim _oMyRow As DataRow
-    Dim _oParent As RIAAVendors.VendorSource
+    Dim _oParent As DorvaTor.VendorSource
 
     Public Property EAPVendorKey() As Integer
         Get

@@ -245,7 +245,7 @@ Public Class CountyBudgetSupport
     Public Sub New()
         MyBase.New()
         ' The edit right is read once, at construction.
-        bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FundingProgramSetup)
+        bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.SuppDataCountyBudgetsSetup)
     End Sub
 
     Public Sub Dispose()

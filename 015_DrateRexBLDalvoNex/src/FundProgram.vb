@@ -170,7 +170,7 @@ Public Class FundProgram : Inherits Base : Implements IEditableObject
         _oAnnualBudgetsCollection = New AnnualBudgetCollection(oDTAnnualBudgets, Me, _oParent)
 
         ' Permission is read once per instance.
-        bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ManageFundingSources)
+        bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.SuppDataFundingSourceSetup)
     End Sub
 
     ''' <summary>

@@ -602,7 +602,7 @@ Public Class FundingSource
             End With
 
             ' Edit permission is read once, when this object is built.
-            bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ManageFundingSources)
+            bCanEdit = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.SuppDataFundingSourceSetup)
         Finally
             oRow = Nothing
         End Try
