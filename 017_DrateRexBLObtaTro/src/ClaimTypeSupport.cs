@@ -269,7 +269,7 @@ namespace DrateRex.BL.ObtaTro
                 // changes at the start of the call.
                 if (dtChanges != null && dtChanges.Rows.Count != 0)
                 {
-                    sMasterFile = AppPath + oUser.get_ApplicationSettings("agencyclaimsdata");
+                    sMasterFile = AppPath + oUser["agencyclaimsdata"];
                     Save(ref oMyData, ref sMasterFile);
                     MarkClean();
                 }
@@ -354,7 +354,7 @@ namespace DrateRex.BL.ObtaTro
 
             _oFundClaimTypesTbl = new DataTable();
 
-            sMasterFile = AppPath + oUser.get_ApplicationSettings("fundclaimsdata");
+            sMasterFile = AppPath + oUser["fundclaimsdata"];
 
             try
             {
@@ -393,7 +393,7 @@ namespace DrateRex.BL.ObtaTro
 
             string sMasterFile; 
 
-            sMasterFile = AppPath + oUser.get_ApplicationSettings("agencyclaimsdata");
+            sMasterFile = AppPath + oUser["agencyclaimsdata"];
             
             try
             {
@@ -492,7 +492,7 @@ namespace DrateRex.BL.ObtaTro
         public ClaimTypeSupport()
         {
             // Reads oUser during construction, so the user must already be set by then.
-            bCanEdit = oUser.CanDoThis(RIAAFunctions.BL_CLAIM_TYPE_SETUP);
+            bCanEdit = oUser.CanDoThis(RIAAFunctions.SuppDataClaimTypeSetup);
         }
     }
 }
