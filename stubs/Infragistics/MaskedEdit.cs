@@ -1,0 +1,134 @@
+// Stand-in for Infragistics.Win.UltraWinMaskedEdit (Infragistics WinForms masked editor): a
+// MaskedTextBox; the Infragistics input mask is turned into a .NET mask, Value/Text follow
+// DataMode/DisplayMode and EditAs.
+using System;
+using System.ComponentModel;
+using System.Globalization;
+using System.Text;
+using System.Windows.Forms;
+
+namespace Infragistics.Win.UltraWinMaskedEdit
+{
+    public enum EditAsType { UseSpecifiedMask, String, Text, Date, DateTime, DateWithDefaultMask, Time, Integer, Double, Currency, Decimal }
+    public enum MaskMode { Raw, IncludeLiterals, IncludePromptChars, IncludeBoth, IncludeLiteralsWithPadding }
+
+    public class MaskChangedEventArgs : EventArgs
+    {
+        public MaskChangedEventArgs(string oldMask, string newMask) { OldMask = oldMask; NewMask = newMask; }
+        public string OldMask { get; }
+        public string NewMask { get; }
+    }
+    public delegate void MaskChangedEventHandler(object sender, MaskChangedEventArgs e);
+
+    public class UltraMaskedEdit : MaskedTextBox, ISupportInitialize
+    {
+        string inputMask = "";
+        EditAsType editAs;
+        MaskMode dataMode, displayMode;
+
+        public UltraMaskedEdit() { PromptChar = '_'; }
+
+        // Infragistics mask characters: # 9 n digits, A a & C letters/characters, > < case,
+        // \ escapes, mm/dd/yyyy and {date} dates; anything else is a literal.
+        internal static string ToNetMask(string mask)
+        {
+            if (string.IsNullOrEmpty(mask)) return "";
+            string m = mask.Replace("{date}", "mm/dd/yyyy").Replace("{LOC}", "");
+            var sb = new StringBuilder();
+            for (int i = 0; i < m.Length; i++)
+            {
+                char c = m[i];
+                if (m.Substring(i).StartsWith("yyyy")) { sb.Append("0000"); i += 3; continue; }
+                if (m.Substring(i).StartsWith("mm") || m.Substring(i).StartsWith("dd")) { sb.Append("00"); i += 1; continue; }
+                switch (c)
+                {
+                    case '#': case '9': case 'n': sb.Append('9'); break;
+                    case 'A': case 'a': case '&': case 'C': case '>': case '<': sb.Append(c); break;
+                    case '\\': if (i + 1 < m.Length) { sb.Append('\\').Append(m[++i]); } break;
+                    default:
+                        if ("0L?$,.:/|".IndexOf(c) >= 0 || char.IsLetterOrDigit(c)) sb.Append('\\');
+                        sb.Append(c); break;
+                }
+            }
+            return sb.ToString();
+        }
+
+        public string InputMask
+        {
+            get { return inputMask; }
+            set
+            {
+                string old = inputMask;
+                inputMask = value ?? "";
+                Mask = ToNetMask(inputMask);
+                if (old != inputMask) MaskChanged?.Invoke(this, new MaskChangedEventArgs(old, inputMask));
+            }
+        }
+        public EditAsType EditAs
+        {
+            get { return editAs; }
+            set
+            {
+                editAs = value;
+                if (string.IsNullOrEmpty(inputMask) && (value == EditAsType.Date || value == EditAsType.DateWithDefaultMask || value == EditAsType.DateTime))
+                    InputMask = "mm/dd/yyyy";
+            }
+        }
+        public MaskMode DataMode { get { return dataMode; } set { dataMode = value; } }
+        public MaskMode DisplayMode { get { return displayMode; } set { displayMode = value; } }
+        public MaskMode ClipMode { get; set; }
+        public Appearance Appearance { get; set; } = new Appearance();
+        public Appearance MaskLiteralsAppearance { get; set; } = new Appearance();
+        public Appearance PromptCharacterAppearance { get; set; } = new Appearance();
+        public bool UseFlatMode { get; set; }
+        public object MinValue { get; set; }
+        public object MaxValue { get; set; }
+        public bool UseAppStyling { get; set; }
+        public new UIElementBorderStyle BorderStyle { get; set; }
+
+        string TextAs(MaskMode mode)
+        {
+            var keep = TextMaskFormat;
+            TextMaskFormat = mode == MaskMode.Raw ? MaskFormat.ExcludePromptAndLiterals
+                : mode == MaskMode.IncludeLiterals ? MaskFormat.IncludeLiterals
+                : mode == MaskMode.IncludePromptChars ? MaskFormat.IncludePrompt : MaskFormat.IncludePromptAndLiterals;
+            string t = base.Text;
+            TextMaskFormat = keep;
+            if (mode == MaskMode.IncludeLiteralsWithPadding) t = t.Replace(PromptChar, ' ');
+            return t;
+        }
+
+        // Text as DisplayMode gives it (MaskMode.Raw gives the characters typed, no literals).
+        public override string Text
+        {
+            get { return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(displayMode); }
+            set { base.Text = value; }
+        }
+
+        public object Value
+        {
+            get
+            {
+                string raw = string.IsNullOrEmpty(Mask) ? base.Text : TextAs(MaskMode.Raw);
+                if (editAs == EditAsType.Date || editAs == EditAsType.DateTime || editAs == EditAsType.DateWithDefaultMask)
+                {
+                    return DateTime.TryParse(TextAs(MaskMode.IncludeLiterals), CultureInfo.CurrentCulture, DateTimeStyles.None, out var d) ? (object)d : DBNull.Value;
+                }
+                if (raw.Trim().Length == 0) return DBNull.Value;
+                return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(dataMode);
+            }
+            set
+            {
+                if (value == null || value is DBNull) { base.Text = ""; return; }
+                if (value is DateTime d) { base.Text = d.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture); return; }
+                base.Text = Convert.ToString(value);
+            }
+        }
+
+        public event MaskChangedEventHandler MaskChanged;
+        public event EventHandler ValueChanged;
+        protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); ValueChanged?.Invoke(this, e); }
+        public void BeginInit() { }
+        public void EndInit() { }
+    }
+}

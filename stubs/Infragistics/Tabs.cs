@@ -1,0 +1,188 @@
+// Stand-in for Infragistics.Win.UltraWinTabControl and UltraWinTabs (Infragistics WinForms tab
+// control): a TabControl whose tabs (UltraTab) each show an UltraTabPageControl.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+
+namespace Infragistics.Win.UltraWinTabs
+{
+    public enum TabStyle { Default, Flat, PropertyPage, Office2003, VisualStudio2005, Wizard }
+    public enum TabOrientation { Default, TopLeft, TopRight, BottomLeft, BottomRight, LeftTop, LeftBottom, RightTop, RightBottom }
+}
+
+namespace Infragistics.Win.UltraWinTabControl
+{
+    public enum UltraTabControlStyle { Default, Flat, PropertyPage, Office2003, VisualStudio2005, Wizard, Excel, OneNote }
+
+    // The panel a tab shows.
+    public class UltraTabPageControl : Panel
+    {
+        public UltraTab Tab { get; internal set; }
+    }
+
+    // Controls shown on every tab.
+    public class UltraTabSharedControlsPage : Panel
+    {
+    }
+
+    public class UltraTab
+    {
+        public UltraTab() { }
+        public UltraTab(string key) { Key = key; }
+        internal UltraTabControl Owner;
+        internal TabPage Host;
+        public string Key { get; set; }
+        public object Tag { get; set; }
+        public string ToolTipText { get { return Host?.ToolTipText; } set { EnsureHost().ToolTipText = value; } }
+        string text;
+        public string Text { get { return text; } set { text = value; if (Host != null) Host.Text = value; } }
+        UltraTabPageControl page;
+        public UltraTabPageControl TabPage
+        {
+            get { return page; }
+            set { page = value; if (value != null) { value.Tab = this; value.Dock = DockStyle.Fill; EnsureHost().Controls.Add(value); } }
+        }
+        internal TabPage EnsureHost()
+        {
+            if (Host == null) Host = new TabPage(text ?? "") { UseVisualStyleBackColor = true, Tag = this };
+            return Host;
+        }
+        bool visible = true;
+        public bool Visible { get { return visible; } set { visible = value; Owner?.SyncTabs(); } }
+        public bool Enabled { get { return Host == null || Host.Enabled; } set { EnsureHost().Enabled = value; } }
+        public int Index { get { return Owner == null ? -1 : Owner.Tabs.IndexOf(this); } }
+        public bool Active { get { return Owner?.SelectedTab == this; } }
+        public bool Selected { get { return Active; } set { if (value && Owner != null) Owner.SelectedTab = this; } }
+        public Appearance Appearance { get; set; } = new Appearance();
+        public Appearance ActiveAppearance { get; set; } = new Appearance();
+        public Appearance SelectedAppearance { get; set; } = new Appearance();
+        public UltraTabControl TabControl { get { return Owner; } }
+    }
+
+    public class UltraTabsCollection : IEnumerable<UltraTab>
+    {
+        readonly UltraTabControl owner;
+        internal readonly List<UltraTab> List = new List<UltraTab>();
+        internal UltraTabsCollection(UltraTabControl o) { owner = o; }
+        public int Count { get { return List.Count; } }
+        public UltraTab this[int i] { get { return List[i]; } }
+        public UltraTab this[string key] { get { return List.FirstOrDefault(t => string.Equals(t.Key, key, StringComparison.OrdinalIgnoreCase)); } }
+        public bool Exists(string key) { return this[key] != null; }
+        public int IndexOf(UltraTab t) { return List.IndexOf(t); }
+        public UltraTab Add(string key, string text) { var t = new UltraTab(key) { Text = text }; Add(t); return t; }
+        public UltraTab Add(string key) { return Add(key, key); }
+        public void Add(UltraTab t)
+        {
+            t.Owner = owner;
+            if (t.TabPage == null) t.TabPage = new UltraTabPageControl();
+            List.Add(t); owner.SyncTabs();
+        }
+        public void AddRange(UltraTab[] tabs) { foreach (var t in tabs) { t.Owner = owner; if (t.TabPage == null) t.TabPage = new UltraTabPageControl(); List.Add(t); } owner.SyncTabs(); }
+        public void Remove(UltraTab t) { List.Remove(t); owner.SyncTabs(); }
+        public void Clear() { List.Clear(); owner.SyncTabs(); }
+        public IEnumerator<UltraTab> GetEnumerator() { return List.GetEnumerator(); }
+        IEnumerator IEnumerable.GetEnumerator() { return List.GetEnumerator(); }
+    }
+
+    public class SelectedTabChangedEventArgs : EventArgs
+    {
+        public SelectedTabChangedEventArgs(UltraTab previous, UltraTab tab) { PreviousSelectedTab = previous; Tab = tab; }
+        public UltraTab PreviousSelectedTab { get; }
+        public UltraTab Tab { get; }
+    }
+    public delegate void SelectedTabChangedEventHandler(object sender, SelectedTabChangedEventArgs e);
+
+    public class SelectedTabChangingEventArgs : CancelEventArgs
+    {
+        public SelectedTabChangingEventArgs(UltraTab tab) { Tab = tab; }
+        public UltraTab Tab { get; }
+    }
+    public delegate void SelectedTabChangingEventHandler(object sender, SelectedTabChangingEventArgs e);
+
+    public class UltraTabControl : TabControl, ISupportInitialize
+    {
+        UltraTab previous;
+        bool syncing;
+        public UltraTabControl() { Tabs = new UltraTabsCollection(this); }
+        public UltraTabsCollection Tabs { get; }
+        public UltraTabSharedControlsPage SharedControlsPage { get; set; }
+        public Padding TabPageMargins { get; set; }
+        public UltraTabControlStyle Style { get; set; }
+        public Infragistics.Win.UltraWinTabs.TabStyle TabStyle { get; set; }
+        public Infragistics.Win.UltraWinTabs.TabOrientation TabOrientation { get; set; }
+        public Appearance Appearance { get; set; } = new Appearance();
+        public Appearance ClientAreaAppearance { get; set; } = new Appearance();
+        public Appearance ActiveTabAppearance { get; set; } = new Appearance();
+        public Appearance SelectedTabAppearance { get; set; } = new Appearance();
+        public bool UseAppStyling { get; set; }
+
+        // Tab pages arrive through the tabs; the designer's Controls.Add of pages is absorbed here.
+        protected override Control.ControlCollection CreateControlsInstance() { return new PageCollection(this); }
+        class PageCollection : TabControl.ControlCollection
+        {
+            public PageCollection(UltraTabControl owner) : base(owner) { }
+            public override void Add(Control value)
+            {
+                if (value is UltraTabPageControl || value is UltraTabSharedControlsPage) return;
+                base.Add(value);
+            }
+        }
+
+        internal void SyncTabs()
+        {
+            syncing = true;
+            try
+            {
+                var want = Tabs.List.Where(t => t.Visible).Select(t => t.EnsureHost()).ToList();
+                var current = TabPages.Cast<TabPage>().ToList();
+                if (!want.SequenceEqual(current))
+                {
+                    var sel = base.SelectedTab;
+                    TabPages.Clear();
+                    foreach (var p in want) TabPages.Add(p);
+                    if (sel != null && want.Contains(sel)) base.SelectedTab = sel;
+                }
+            }
+            finally { syncing = false; }
+            if (SelectedTabOf() != previous) OnSelectedIndexChanged(EventArgs.Empty);
+        }
+
+        UltraTab SelectedTabOf() { return base.SelectedTab?.Tag as UltraTab; }
+
+        public new UltraTab SelectedTab
+        {
+            get { return SelectedTabOf(); }
+            set { if (value != null && value.Visible) base.SelectedTab = value.EnsureHost(); }
+        }
+        public UltraTab ActiveTab { get { return SelectedTab; } set { SelectedTab = value; } }
+
+        public event SelectedTabChangedEventHandler SelectedTabChanged;
+        public event SelectedTabChangingEventHandler SelectedTabChanging;
+        public event EventHandler ActiveTabChanged;
+
+        protected override void OnSelecting(TabControlCancelEventArgs e)
+        {
+            base.OnSelecting(e);
+            if (syncing || e.TabPage == null) return;
+            var a = new SelectedTabChangingEventArgs(e.TabPage.Tag as UltraTab);
+            SelectedTabChanging?.Invoke(this, a);
+            if (a.Cancel) e.Cancel = true;
+        }
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            base.OnSelectedIndexChanged(e);
+            var now = SelectedTabOf();
+            if (now == previous) return;
+            var was = previous; previous = now;
+            SelectedTabChanged?.Invoke(this, new SelectedTabChangedEventArgs(was, now));
+            ActiveTabChanged?.Invoke(this, EventArgs.Empty);
+        }
+
+        public void BeginInit() { }
+        public void EndInit() { SyncTabs(); }
+    }
+}

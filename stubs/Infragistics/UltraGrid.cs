@@ -1,0 +1,627 @@
+// Stand-in for Infragistics.Win.UltraWinGrid.UltraGrid (Infragistics WinForms grid): shows band 0 of
+// its DataSource in a DataGridView and turns the user's edits, clicks, activations, selections and
+// deletions into the grid events the forms handle. Child bands are reached through the rows.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+
+namespace Infragistics.Win.UltraWinGrid
+{
+    public class UltraGrid : Control, ISupportInitialize
+    {
+        internal readonly DataGridView View;
+        readonly Label caption;
+        readonly DgvEngine engine;
+
+        public UltraGrid()
+        {
+            View = new DataGridView
+            {
+                Dock = DockStyle.Fill,
+                AutoGenerateColumns = false,
+                AllowUserToAddRows = false,
+                AllowUserToResizeRows = false,
+                SelectionMode = DataGridViewSelectionMode.FullRowSelect,
+                RowHeadersWidth = 24,
+                BackgroundColor = SystemColors.Window,
+            };
+            caption = new Label { Dock = DockStyle.Top, Height = 18, Visible = false, TextAlign = ContentAlignment.MiddleCenter, BackColor = SystemColors.ActiveCaption, ForeColor = SystemColors.ActiveCaptionText };
+            Controls.Add(View);
+            Controls.Add(caption);
+            engine = new DgvEngine(this);
+            Selected = new Selected(engine);
+            Layouts = new UltraGridLayoutsCollection();
+        }
+
+        internal GridEngine Engine { get { return engine; } }
+
+        // ---- data
+        [Bindable(true)]
+        public object DataSource { get { return engine.DataSource; } set { engine.DataSource = value; } }
+        public string DataMember { get { return engine.DataMember; } set { engine.DataMember = value; } }
+        public void SetDataBinding(object dataSource, string dataMember) { engine.SetDataBinding(dataSource, dataMember); }
+        public void SetDataBinding(object dataSource, string dataMember, bool hideNewColumns) { engine.SetDataBinding(dataSource, dataMember); }
+        public void DataBind() { engine.Bind(); }
+        public UltraGridLayout DisplayLayout { get { return engine.Layout; } }
+        public UltraGridLayoutsCollection Layouts { get; }
+        public RowsCollection Rows { get { return engine.Rows; } }
+        public Selected Selected { get; }
+        public UltraGridRow ActiveRow { get { return engine.ActiveRow; } set { engine.ActivateRow(value); } }
+        public UltraGridCell ActiveCell { get { return engine.ActiveCell; } set { engine.ActivateCell(value); } }
+        public bool UpdateData() { View.EndEdit(); (View.DataSource as CurrencyManager)?.EndCurrentEdit(); engine.CommitCurrentRow(); return true; }
+        public void BeginUpdate() { View.SuspendLayout(); }
+        public void EndUpdate() { View.ResumeLayout(); View.Invalidate(); }
+        public void EndUpdate(bool invalidate) { EndUpdate(); }
+        public bool PerformAction(UltraGridAction action)
+        {
+            if (action == UltraGridAction.EnterEditMode) return View.BeginEdit(true);
+            if (action == UltraGridAction.ExitEditMode) return View.EndEdit();
+            return false;
+        }
+        public bool PerformAction(UltraGridAction action, bool shift, bool ctrl) { return PerformAction(action); }
+        public bool IsInEditMode { get { return View.IsCurrentCellInEditMode; } }
+        public void DeleteSelectedRows() { DeleteSelectedRows(true); }
+        public void DeleteSelectedRows(bool displayPrompt) { engine.DeleteRows(engine.SelectedRowList().ToArray(), displayPrompt); }
+        public UltraGridRow GetRow(ChildRow which) { return Rows.Count == 0 ? null : which == ChildRow.First ? Rows[0] : Rows[Rows.Count - 1]; }
+
+        public override string Text
+        {
+            get { return base.Text; }
+            set { base.Text = value; caption.Text = value; caption.Visible = !string.IsNullOrEmpty(value); }
+        }
+        public UIElementBorderStyle BorderStyle { get; set; }
+        public bool UseAppStyling { get; set; }
+        public DefaultableBoolean UseOsThemes { get; set; }
+        public bool UseFlatMode { get; set; }
+
+        public void BeginInit() { }
+        public void EndInit() { engine.ApplyPresetsToView(); }
+
+        // ---- events
+        public event InitializeLayoutEventHandler InitializeLayout { add { engine.InitializeLayout += value; } remove { engine.InitializeLayout -= value; } }
+        public event InitializeRowEventHandler InitializeRow { add { engine.InitializeRow += value; } remove { engine.InitializeRow -= value; } }
+        public event BeforeCellUpdateEventHandler BeforeCellUpdate { add { engine.BeforeCellUpdate += value; } remove { engine.BeforeCellUpdate -= value; } }
+        public event CellEventHandler AfterCellUpdate { add { engine.AfterCellUpdate += value; } remove { engine.AfterCellUpdate -= value; } }
+        public event CellEventHandler CellChange;
+        public event CellEventHandler ClickCellButton;
+        public event ClickCellEventHandler ClickCell;
+        public event CancelableCellEventHandler BeforeCellActivate;
+        public event EventHandler AfterCellActivate;
+        public event RowEventHandler BeforeRowActivate;
+        public event EventHandler AfterRowActivate;
+        public event RowEventHandler AfterRowInsert;
+        public event RowEventHandler AfterRowUpdate;
+        public event CancelableRowEventHandler BeforeRowUpdate;
+        public event DoubleClickRowEventHandler DoubleClickRow;
+        public event DoubleClickCellEventHandler DoubleClickCell;
+        public event BeforeRowsDeletedEventHandler BeforeRowsDeleted;
+        public event EventHandler AfterRowsDeleted;
+        public event AfterSelectChangeEventHandler AfterSelectChange;
+        public event ErrorEventHandler Error;
+        public event CancelableCellEventHandler BeforeEnterEditMode;
+        public event EventHandler AfterEnterEditMode;
+        public event EventHandler AfterExitEditMode;
+
+        internal void OnCellChange(UltraGridCell c) { CellChange?.Invoke(this, new CellEventArgs(c)); }
+        internal void OnClickCellButton(UltraGridCell c) { ClickCellButton?.Invoke(this, new CellEventArgs(c)); }
+        internal void OnClickCell(UltraGridCell c) { ClickCell?.Invoke(this, new ClickCellEventArgs(c)); }
+        internal bool OnBeforeCellActivate(UltraGridCell c) { var e = new CancelableCellEventArgs(c); BeforeCellActivate?.Invoke(this, e); return e.Cancel; }
+        internal void OnAfterCellActivate() { AfterCellActivate?.Invoke(this, EventArgs.Empty); }
+        internal void OnBeforeRowActivate(UltraGridRow r) { BeforeRowActivate?.Invoke(this, new RowEventArgs(r)); }
+        internal void OnAfterRowActivate() { AfterRowActivate?.Invoke(this, EventArgs.Empty); }
+        internal void OnAfterRowInsert(UltraGridRow r) { AfterRowInsert?.Invoke(this, new RowEventArgs(r)); }
+        internal bool OnBeforeRowUpdate(UltraGridRow r) { var e = new CancelableRowEventArgs(r); BeforeRowUpdate?.Invoke(this, e); return e.Cancel; }
+        internal void OnAfterRowUpdate(UltraGridRow r) { AfterRowUpdate?.Invoke(this, new RowEventArgs(r)); }
+        internal void OnDoubleClickRow(UltraGridRow r) { DoubleClickRow?.Invoke(this, new DoubleClickRowEventArgs(r)); }
+        internal void OnDoubleClickCell(UltraGridCell c) { DoubleClickCell?.Invoke(this, new DoubleClickCellEventArgs(c)); }
+        internal BeforeRowsDeletedEventArgs OnBeforeRowsDeleted(UltraGridRow[] rows, bool prompt)
+        { var e = new BeforeRowsDeletedEventArgs(rows, prompt); BeforeRowsDeleted?.Invoke(this, e); return e; }
+        internal void OnAfterRowsDeleted() { AfterRowsDeleted?.Invoke(this, EventArgs.Empty); }
+        internal void OnAfterSelectChange(Type t) { AfterSelectChange?.Invoke(this, new AfterSelectChangeEventArgs(t)); }
+        internal bool OnError(Exception ex, UltraGridCell cell)
+        {
+            if (Error == null) return false;
+            var e = new ErrorEventArgs(ex, cell); Error(this, e); return true;
+        }
+        internal bool OnBeforeEnterEditMode(UltraGridCell c) { var e = new CancelableCellEventArgs(c); BeforeEnterEditMode?.Invoke(this, e); return e.Cancel; }
+        internal void OnAfterEnterEditMode() { AfterEnterEditMode?.Invoke(this, EventArgs.Empty); }
+        internal void OnAfterExitEditMode() { AfterExitEditMode?.Invoke(this, EventArgs.Empty); }
+        internal void ForwardMouseDown(MouseEventArgs e) { OnMouseDown(e); }
+        internal void ForwardMouseUp(MouseEventArgs e) { OnMouseUp(e); }
+        internal void ForwardMouseClick(MouseEventArgs e) { OnMouseClick(e); }
+        internal void ForwardClick(EventArgs e) { OnClick(e); }
+        internal void ForwardDoubleClick(EventArgs e) { OnDoubleClick(e); }
+        internal void ForwardKeyDown(KeyEventArgs e) { OnKeyDown(e); }
+        internal void ForwardKeyPress(KeyPressEventArgs e) { OnKeyPress(e); }
+        internal void ForwardKeyUp(KeyEventArgs e) { OnKeyUp(e); }
+        internal void ForwardMouseMove(MouseEventArgs e) { OnMouseMove(e); }
+    }
+
+    // Band 0 of the engine, shown in the grid's DataGridView.
+    internal class DgvEngine : GridEngine
+    {
+        readonly UltraGrid grid;
+        DataGridView V { get { return grid.View; } }
+        readonly Dictionary<DataGridViewColumn, UltraGridColumn> colMap = new Dictionary<DataGridViewColumn, UltraGridColumn>();
+        bool building;
+        UltraGridRow lastActive;
+        UltraGridRow pendingCommit;
+        Control editingControl;
+
+        public DgvEngine(UltraGrid g) : base(g)
+        {
+            grid = g;
+            var v = V;
+            v.DataError += OnDataError;
+            v.CellBeginEdit += OnCellBeginEdit;
+            v.CellEndEdit += (s, e) => grid.OnAfterExitEditMode();
+            v.EditingControlShowing += OnEditingControlShowing;
+            v.CellValidating += OnCellValidating;
+            v.CellValueChanged += OnCellValueChanged;
+            v.CurrentCellDirtyStateChanged += OnDirtyStateChanged;
+            v.CellContentClick += OnCellContentClick;
+            v.CellClick += (s, e) => { var c = CellAt(e.RowIndex, e.ColumnIndex); if (c != null) grid.OnClickCell(c); };
+            v.CurrentCellChanged += OnCurrentCellChanged;
+            v.CellDoubleClick += OnCellDoubleClick;
+            v.UserDeletingRow += OnUserDeletingRow;
+            v.UserDeletedRow += (s, e) => { Rows.Reset(); grid.OnAfterRowsDeleted(); };
+            v.UserAddedRow += (s, e) => { Rows.Reset(); var r = RowAt(e.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
+            v.SelectionChanged += (s, e) => { if (!building) grid.OnAfterSelectChange(typeof(UltraGridRow)); };
+            v.CellFormatting += OnCellFormatting;
+            v.RowValidated += OnRowValidated;
+            v.MouseDown += (s, e) => grid.ForwardMouseDown(e);
+            v.MouseUp += (s, e) => grid.ForwardMouseUp(e);
+            v.MouseClick += (s, e) => grid.ForwardMouseClick(e);
+            v.Click += (s, e) => grid.ForwardClick(e);
+            v.DoubleClick += (s, e) => grid.ForwardDoubleClick(e);
+            v.KeyDown += (s, e) => grid.ForwardKeyDown(e);
+            v.KeyPress += (s, e) => grid.ForwardKeyPress(e);
+            v.KeyUp += (s, e) => grid.ForwardKeyUp(e);
+            v.MouseMove += OnMouseMove;
+            v.ColumnHeaderMouseClick += OnHeaderClick;
+        }
+
+        // ---- building the view
+        protected override void OnBound()
+        {
+            building = true;
+            try
+            {
+                V.DataSource = null;
+                V.Columns.Clear();
+                colMap.Clear();
+                V.DataSource = List;
+                BuildColumns();
+                ApplyLayout();
+            }
+            finally { building = false; }
+            lastActive = null;
+        }
+
+        internal void ApplyPresetsToView()
+        {
+            // Designer columns show (empty) until data is bound.
+            if (List == null && V.Columns.Count == 0 && Layout.BandsSerializer.Presets.Count > 0) { BuildColumns(); ApplyLayout(); }
+        }
+
+        UltraGridBand Band0 { get { return Layout.Bands.Count > 0 ? Layout.Bands[0] : null; } }
+
+        void BuildColumns()
+        {
+            var band = Band0;
+            V.Columns.Clear(); colMap.Clear();
+            if (band == null) return;
+            var cols = band.Columns.List.Select((c, i) => new { c, i })
+                .OrderBy(x => x.c.Header.VisiblePosition < 0 ? int.MaxValue : x.c.Header.VisiblePosition).ThenBy(x => x.i).Select(x => x.c).ToList();
+            foreach (var col in cols)
+            {
+                var dc = MakeColumn(col);
+                V.Columns.Add(dc);
+                colMap[dc] = col;
+                SyncColumn(col, dc);
+            }
+        }
+
+        static bool IsBool(UltraGridColumn col)
+        {
+            Type t = Nullable.GetUnderlyingType(col.DataType) ?? col.DataType;
+            return t == typeof(bool);
+        }
+
+        DataGridViewColumn MakeColumn(UltraGridColumn col)
+        {
+            DataGridViewColumn dc;
+            if (col.Style == ColumnStyle.Button || col.Style == ColumnStyle.EditButton)
+                dc = new DataGridViewButtonColumn();
+            else if (col.Style == ColumnStyle.CheckBox || col.Style == ColumnStyle.TriStateCheckBox || (col.Style == ColumnStyle.Default && IsBool(col) && col.ValueList == null))
+                dc = new DataGridViewCheckBoxColumn { ThreeState = col.Style == ColumnStyle.TriStateCheckBox || !(col.Descriptor?.PropertyType == typeof(bool)) };
+            else if (col.ValueList != null)
+            {
+                var cc = new DataGridViewComboBoxColumn { DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton, FlatStyle = FlatStyle.Flat };
+                cc.DataSource = col.ValueList.GetItems().ToList();
+                cc.ValueMember = "DataValue"; cc.DisplayMember = "DisplayText";
+                dc = cc;
+            }
+            else dc = new DataGridViewTextBoxColumn();
+            dc.Name = col.Key;
+            if (col.Descriptor != null) dc.DataPropertyName = col.Descriptor.Name;
+            dc.SortMode = List is IBindingList bl && bl.SupportsSorting && !(dc is DataGridViewButtonColumn) ? DataGridViewColumnSortMode.Automatic : DataGridViewColumnSortMode.NotSortable;
+            return dc;
+        }
+
+        void SyncColumn(UltraGridColumn col, DataGridViewColumn dc)
+        {
+            dc.HeaderText = col.Header.Caption ?? col.Key;
+            dc.Visible = !col.Hidden && !(col.Group != null && col.Group.Hidden);
+            if (col.Width > 0) dc.Width = col.Width;
+            dc.DefaultCellStyle.Format = col.Format ?? "";
+            if (col.NullText != null) dc.DefaultCellStyle.NullValue = col.NullText;
+            else if (Layout.Override.NullText != null && !(dc is DataGridViewCheckBoxColumn)) dc.DefaultCellStyle.NullValue = Layout.Override.NullText;
+            var a = col.CellAppearance;
+            if (a != null)
+            {
+                if (!a.BackColor.IsEmpty) dc.DefaultCellStyle.BackColor = a.BackColor;
+                if (!a.ForeColor.IsEmpty) dc.DefaultCellStyle.ForeColor = a.ForeColor;
+                if (a.TextHAlign == HAlign.Right) dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight;
+                else if (a.TextHAlign == HAlign.Center) dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter;
+            }
+            if (col.MaxLength > 0 && dc is DataGridViewTextBoxColumn tc) tc.MaxInputLength = col.MaxLength;
+        }
+
+        void ApplyLayout()
+        {
+            var band = Band0;
+            if (band != null) V.ColumnHeadersVisible = band.ColHeadersVisible;
+            V.AutoSizeColumnsMode = Layout.AutoFitStyle == AutoFitStyle.ResizeAllColumns ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
+            var o = band?.Override ?? Layout.Override;
+            AllowAddNew add = o.AllowAddNew != AllowAddNew.Default ? o.AllowAddNew : Layout.Override.AllowAddNew;
+            V.AllowUserToAddRows = add != AllowAddNew.Default && add != AllowAddNew.No && List is IBindingList bl && bl.AllowNew;
+            DefaultableBoolean del = o.AllowDelete != DefaultableBoolean.Default ? o.AllowDelete : Layout.Override.AllowDelete;
+            V.AllowUserToDeleteRows = del != DefaultableBoolean.False;
+            SelectType sel = o.SelectTypeRow != SelectType.Default ? o.SelectTypeRow : Layout.Override.SelectTypeRow;
+            V.MultiSelect = sel != SelectType.Single && sel != SelectType.SingleAutoDrag && sel != SelectType.None;
+            DefaultableBoolean rs = o.RowSelectors != DefaultableBoolean.Default ? o.RowSelectors : Layout.Override.RowSelectors;
+            V.RowHeadersVisible = rs != DefaultableBoolean.False;
+            V.AllowUserToResizeColumns = Layout.Override.AllowColSizing != AllowColSizing.None;
+            V.AllowUserToOrderColumns = Layout.Override.AllowColMoving != AllowColMoving.NotAllowed && Layout.Override.AllowColMoving != AllowColMoving.Default;
+        }
+
+        internal override void LayoutChanged() { if (!building) ApplyLayout(); }
+        internal override void ColumnChanged(UltraGridColumn col)
+        {
+            var dc = colMap.FirstOrDefault(p => p.Value == col).Key;
+            if (dc == null) return;
+            bool structural = (dc is DataGridViewButtonColumn) != (col.Style == ColumnStyle.Button || col.Style == ColumnStyle.EditButton)
+                || (dc is DataGridViewComboBoxColumn) != (col.ValueList != null && !(dc is DataGridViewButtonColumn) && !(dc is DataGridViewCheckBoxColumn))
+                || (col.Style == ColumnStyle.CheckBox && !(dc is DataGridViewCheckBoxColumn));
+            if (structural || dc.DisplayIndex != DisplayIndexFor(col)) ColumnsChanged();
+            else SyncColumn(col, dc);
+        }
+        int DisplayIndexFor(UltraGridColumn col)
+        {
+            return col.Header.VisiblePosition < 0 || col.Header.VisiblePosition >= V.Columns.Count ? V.Columns[col.Key]?.DisplayIndex ?? -1 : col.Header.VisiblePosition;
+        }
+        internal override void ColumnsChanged()
+        {
+            if (building || V.IsCurrentCellInEditMode) return;
+            building = true;
+            try { BuildColumns(); ApplyLayout(); }
+            finally { building = false; }
+        }
+        internal override void RowsChanged() { V.Invalidate(); }
+        internal override void RefreshRow(UltraGridRow row)
+        {
+            int i = RowIndexOf(row);
+            if (i >= 0 && i < V.Rows.Count) V.InvalidateRow(i);
+        }
+        // A cell given its own drop-down (ValueList/EditorControl) gets a combo box cell.
+        internal override void CellEditorChanged(UltraGridCell cell)
+        {
+            var vc = ViewCell(cell);
+            var vl = cell.ValueList ?? cell.EditorControl as IValueList;
+            if (vc == null || vl == null || vc is DataGridViewButtonCell || vc is DataGridViewCheckBoxCell) return;
+            var cc = new DataGridViewComboBoxCell { DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton, FlatStyle = FlatStyle.Flat, ValueMember = "DataValue", DisplayMember = "DisplayText" };
+            cc.DataSource = vl.GetItems().ToList();
+            V.Rows[vc.RowIndex].Cells[vc.ColumnIndex] = cc;
+        }
+
+        internal override void AutoResizeColumn(UltraGridColumn col)
+        {
+            var dc = V.Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => colMap.TryGetValue(c, out var u) && u == col);
+            if (dc != null && V.AutoSizeColumnsMode != DataGridViewAutoSizeColumnsMode.Fill) V.AutoResizeColumn(dc.Index);
+        }
+
+        // ---- mapping between view rows/cells and the model
+        int RowIndexOf(UltraGridRow row) { return row == null || row.Band != Band0 ? -1 : Rows.IndexOf(row); }
+        UltraGridRow RowAt(int index) { return index >= 0 && index < Rows.Count && index < V.Rows.Count && !V.Rows[index].IsNewRow ? Rows[index] : null; }
+        UltraGridCell CellAt(int row, int col)
+        {
+            var r = RowAt(row);
+            if (r == null || col < 0 || !colMap.TryGetValue(V.Columns[col], out var uc)) return null;
+            return r.Cells[uc];
+        }
+        DataGridViewCell ViewCell(UltraGridCell cell)
+        {
+            int i = RowIndexOf(cell.Row);
+            var dc = colMap.FirstOrDefault(p => p.Value == cell.Column).Key;
+            return i < 0 || dc == null || i >= V.Rows.Count ? null : V.Rows[i].Cells[dc.Index];
+        }
+
+        Activation EffectiveActivation(UltraGridCell c)
+        {
+            var a = (Activation)Math.Max((int)c.Activation, Math.Max((int)c.Row.Activation, (int)c.Column.CellActivation));
+            var upd = c.Band.Override.AllowUpdate != DefaultableBoolean.Default ? c.Band.Override.AllowUpdate : Layout.Override.AllowUpdate;
+            if (upd == DefaultableBoolean.False && a == Activation.AllowEdit) a = Activation.NoEdit;
+            return a;
+        }
+
+        // ---- view events
+        void OnDataError(object s, DataGridViewDataErrorEventArgs e)
+        {
+            e.ThrowException = false;
+            if (!grid.OnError(e.Exception, CellAt(e.RowIndex, e.ColumnIndex)) && e.Context.HasFlag(DataGridViewDataErrorContexts.Commit))
+                MessageBox.Show(e.Exception?.Message ?? "Invalid value", "Data Error");
+        }
+
+        void OnCellBeginEdit(object s, DataGridViewCellCancelEventArgs e)
+        {
+            var c = CellAt(e.RowIndex, e.ColumnIndex);
+            if (c == null) return;
+            if (EffectiveActivation(c) != Activation.AllowEdit || grid.OnBeforeEnterEditMode(c)) { e.Cancel = true; return; }
+            grid.OnAfterEnterEditMode();
+        }
+
+        void OnEditingControlShowing(object s, DataGridViewEditingControlShowingEventArgs e)
+        {
+            if (editingControl != null) { editingControl.TextChanged -= OnEditingTextChanged; if (editingControl is ComboBox cb0) cb0.SelectedIndexChanged -= OnEditingTextChanged; }
+            editingControl = e.Control;
+            editingControl.TextChanged += OnEditingTextChanged;
+            if (editingControl is ComboBox cb) cb.SelectedIndexChanged += OnEditingTextChanged;
+        }
+
+        void OnEditingTextChanged(object s, EventArgs e)
+        {
+            if (!V.IsCurrentCellInEditMode) return;
+            var c = CellAt(V.CurrentCell.RowIndex, V.CurrentCell.ColumnIndex);
+            if (c != null) grid.OnCellChange(c);
+        }
+
+        void OnDirtyStateChanged(object s, EventArgs e)
+        {
+            if (!V.IsCurrentCellDirty || !(V.CurrentCell is DataGridViewCheckBoxCell)) return;
+            var c = CellAt(V.CurrentCell.RowIndex, V.CurrentCell.ColumnIndex);
+            if (c != null) grid.OnCellChange(c);
+            V.CommitEdit(DataGridViewDataErrorContexts.Commit);
+        }
+
+        internal override string EditingText(UltraGridCell cell)
+        {
+            if (!V.IsCurrentCellInEditMode || V.CurrentCell == null) return null;
+            var vc = ViewCell(cell);
+            if (vc == null || vc != V.CurrentCell) return null;
+            if (V.EditingControl is ComboBox cb) return cb.Text;
+            if (V.EditingControl != null) return V.EditingControl.Text;
+            return Convert.ToString(vc.EditedFormattedValue);
+        }
+
+        void OnCellValidating(object s, DataGridViewCellValidatingEventArgs e)
+        {
+            if (building || !V.IsCurrentCellDirty) return;
+            var c = CellAt(e.RowIndex, e.ColumnIndex);
+            if (c == null) return;
+            object nv = e.FormattedValue;
+            if (V.Columns[e.ColumnIndex] is DataGridViewComboBoxColumn cc)
+            {
+                var item = c.Column.ValueList?.GetItems().FirstOrDefault(i => i.DisplayText == Convert.ToString(e.FormattedValue));
+                nv = item?.DataValue;
+            }
+            if (FireBeforeCellUpdate(c, nv)) { e.Cancel = true; V.CancelEdit(); V.EndEdit(); }
+        }
+
+        void OnCellValueChanged(object s, DataGridViewCellEventArgs e)
+        {
+            if (building) return;
+            var c = CellAt(e.RowIndex, e.ColumnIndex);
+            if (c == null) return;
+            if (!c.Column.IsBound) c.UnboundValue = V.Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
+            c.DataChanged = true;
+            pendingCommit = c.Row;
+            FireAfterCellUpdate(c);
+            (c.Column.ValueList as UltraDropDown)?.OnValueChosen(c.Value);
+        }
+
+        void OnRowValidated(object s, DataGridViewCellEventArgs e)
+        {
+            if (pendingCommit == null) return;
+            var r = pendingCommit; pendingCommit = null;
+            if (Rows.IsKnown(r) || Rows.IndexOf(r) >= 0) grid.OnAfterRowUpdate(r);
+        }
+
+        internal void CommitCurrentRow()
+        {
+            if (pendingCommit?.ListObject is IEditableObject ed) ed.EndEdit();
+            if (pendingCommit != null) { var r = pendingCommit; pendingCommit = null; grid.OnAfterRowUpdate(r); }
+        }
+
+        void OnCellContentClick(object s, DataGridViewCellEventArgs e)
+        {
+            if (!(V.Columns[e.ColumnIndex] is DataGridViewButtonColumn)) return;
+            var c = CellAt(e.RowIndex, e.ColumnIndex);
+            if (c != null && EffectiveActivation(c) != Activation.Disabled) grid.OnClickCellButton(c);
+        }
+
+        void OnCurrentCellChanged(object s, EventArgs e)
+        {
+            if (building) return;
+            var cur = V.CurrentCell;
+            var row = cur == null ? null : RowAt(cur.RowIndex);
+            if (row != lastActive)
+            {
+                if (row != null) grid.OnBeforeRowActivate(row);
+                lastActive = row;
+                if (row != null) grid.OnAfterRowActivate();
+            }
+            if (cur != null && row != null) grid.OnAfterCellActivate();
+        }
+
+        void OnCellDoubleClick(object s, DataGridViewCellEventArgs e)
+        {
+            var r = RowAt(e.RowIndex);
+            if (r == null) return;
+            var c = CellAt(e.RowIndex, e.ColumnIndex);
+            if (c != null) grid.OnDoubleClickCell(c);
+            grid.OnDoubleClickRow(r);
+        }
+
+        void OnUserDeletingRow(object s, DataGridViewRowCancelEventArgs e)
+        {
+            var r = RowAt(e.Row.Index);
+            if (r == null) return;
+            var args = grid.OnBeforeRowsDeleted(new[] { r }, true);
+            if (args.Cancel) { e.Cancel = true; return; }
+            if (args.DisplayPromptMsg && MessageBox.Show("You have selected 1 row for deletion.\nChoose Yes to delete the row or No to exit.", "Delete Rows", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) != DialogResult.Yes)
+                e.Cancel = true;
+        }
+
+        internal override bool DeleteRows(UltraGridRow[] rows, bool prompt)
+        {
+            if (rows.Length == 0) return false;
+            var args = grid.OnBeforeRowsDeleted(rows, prompt);
+            if (args.Cancel) return false;
+            if (args.DisplayPromptMsg && MessageBox.Show("You have selected " + rows.Length + " row(s) for deletion.\nChoose Yes to delete or No to exit.", "Delete Rows", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) != DialogResult.Yes)
+                return false;
+            base.DeleteRows(rows, prompt);
+            grid.OnAfterRowsDeleted();
+            return true;
+        }
+
+        void OnCellFormatting(object s, DataGridViewCellFormattingEventArgs e)
+        {
+            var c = CellAt(e.RowIndex, e.ColumnIndex);
+            if (c == null) return;
+            if (!c.Column.IsBound)
+            {
+                object v = c.UnboundValue ?? c.Column.DefaultCellValue;
+                if (V.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) e.Value = v;
+                else e.Value = v == null ? null : c.FormatValue(v);
+                e.FormattingApplied = !(V.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn);
+            }
+            Appearance[] apps = { c.Row.Appearance, c.Appearance };
+            foreach (var a in apps)
+            {
+                if (a == null) continue;
+                if (!a.BackColor.IsEmpty) e.CellStyle.BackColor = a.BackColor;
+                if (!a.ForeColor.IsEmpty) e.CellStyle.ForeColor = a.ForeColor;
+            }
+            if (EffectiveActivation(c) == Activation.Disabled) e.CellStyle.ForeColor = SystemColors.GrayText;
+        }
+
+        void OnMouseMove(object s, MouseEventArgs e)
+        {
+            var hit = V.HitTest(e.X, e.Y);
+            var el = Layout.UIElement;
+            var row = hit.Type == DataGridViewHitTestType.Cell || hit.Type == DataGridViewHitTestType.RowHeader ? RowAt(hit.RowIndex) : null;
+            if (row != null)
+            {
+                var re = new RowUIElement { Parent = el, Context = row, Rect = V.GetRowDisplayRectangle(hit.RowIndex, false) };
+                var cell = CellAt(hit.RowIndex, hit.ColumnIndex);
+                el.LastElementEntered = cell == null ? (UIElement)re : new UIElement { Parent = re, Context = cell };
+            }
+            else el.LastElementEntered = el;
+            grid.ForwardMouseMove(e);
+        }
+
+        void OnHeaderClick(object s, DataGridViewCellMouseEventArgs e)
+        {
+            // The DataGridView sorts bound IBindingLists itself; record the indicator.
+            var dc = V.Columns[e.ColumnIndex];
+            if (!colMap.TryGetValue(dc, out var col)) return;
+            foreach (var c in colMap.Values) c.SortIndicator = SortIndicator.None;
+            col.SortIndicator = V.SortOrder == SortOrder.Descending ? SortIndicator.Descending : SortIndicator.Ascending;
+            Rows.Reset();
+        }
+
+        internal override void SortBy(List<UltraGridColumn> cols)
+        {
+            var dc = cols.Count == 0 ? null : V.Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => colMap.TryGetValue(c, out var u) && u == cols[cols.Count - 1]);
+            if (cols.Count == 1 && dc != null && dc.SortMode != DataGridViewColumnSortMode.NotSortable)
+            {
+                V.Sort(dc, cols[0].SortIndicator == SortIndicator.Descending ? ListSortDirection.Descending : ListSortDirection.Ascending);
+                Rows.Reset();
+            }
+            else base.SortBy(cols);
+        }
+
+        // ---- activation and selection
+        internal override UltraGridRow ActiveRow
+        {
+            get { var cur = V.CurrentCell; return cur == null ? null : RowAt(cur.RowIndex); }
+            set { ActivateRow(value); }
+        }
+        internal override void ActivateRow(UltraGridRow row)
+        {
+            int i = RowIndexOf(row);
+            if (i < 0 || i >= V.Rows.Count) { if (row == null) V.CurrentCell = null; return; }
+            var target = V.Rows[i].Cells.Cast<DataGridViewCell>().FirstOrDefault(c => c.Visible);
+            if (target != null && V.CurrentCell != target) V.CurrentCell = target;
+        }
+        internal override UltraGridCell ActiveCell
+        {
+            get { var cur = V.CurrentCell; return cur == null ? null : CellAt(cur.RowIndex, cur.ColumnIndex); }
+            set { ActivateCell(value); }
+        }
+        internal override void ActivateCell(UltraGridCell cell)
+        {
+            var vc = cell == null ? null : ViewCell(cell);
+            if (vc != null && vc.Visible) V.CurrentCell = vc; else ActivateRow(cell?.Row);
+        }
+        internal override bool IsRowSelected(UltraGridRow row)
+        {
+            int i = RowIndexOf(row);
+            return i >= 0 && i < V.Rows.Count ? V.Rows[i].Selected : base.IsRowSelected(row);
+        }
+        internal override void SelectRow(UltraGridRow row, bool value)
+        {
+            int i = RowIndexOf(row);
+            if (i >= 0 && i < V.Rows.Count) V.Rows[i].Selected = value; else base.SelectRow(row, value);
+        }
+        internal override List<UltraGridRow> SelectedRowList()
+        {
+            var rows = V.SelectedRows.Cast<DataGridViewRow>().Select(r => RowAt(r.Index)).Where(r => r != null).OrderBy(r => r.Index).ToList();
+            rows.AddRange(base.SelectedRowList().Where(r => !rows.Contains(r)));
+            return rows;
+        }
+        internal override void ClearSelection() { V.ClearSelection(); base.ClearSelection(); }
+        internal override bool IsCellSelected(UltraGridCell cell) { var vc = ViewCell(cell); return vc != null && vc.Selected; }
+        internal override void SelectCell(UltraGridCell cell, bool value) { var vc = ViewCell(cell); if (vc != null) vc.Selected = value; }
+        internal override List<UltraGridCell> SelectedCellList()
+        {
+            return V.SelectedCells.Cast<DataGridViewCell>().Select(c => CellAt(c.RowIndex, c.ColumnIndex)).Where(c => c != null).ToList();
+        }
+        internal override UltraGridRow FirstDisplayedRow() { return RowAt(V.FirstDisplayedScrollingRowIndex); }
+        internal override void ScrollRowIntoView(UltraGridRow row, bool first)
+        {
+            int i = RowIndexOf(row);
+            if (i >= 0 && i < V.Rows.Count) V.FirstDisplayedScrollingRowIndex = i;
+        }
+        internal override void ScrollRows(RowScrollAction action)
+        {
+            if (V.Rows.Count == 0) return;
+            int i = Math.Max(0, V.FirstDisplayedScrollingRowIndex);
+            int page = Math.Max(1, V.DisplayedRowCount(false));
+            switch (action)
+            {
+                case RowScrollAction.LineDown: i++; break;
+                case RowScrollAction.LineUp: i--; break;
+                case RowScrollAction.PageDown: i += page; break;
+                case RowScrollAction.PageUp: i -= page; break;
+                case RowScrollAction.Top: i = 0; break;
+                case RowScrollAction.Bottom: i = V.Rows.Count - 1; break;
+            }
+            V.FirstDisplayedScrollingRowIndex = Math.Max(0, Math.Min(V.Rows.Count - 1, i));
+        }
+    }
+}
