@@ -1,12 +1,12 @@
 Option Strict On
 Option Explicit On
+
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 Imports System
 Imports System.ComponentModel
 Imports System.Data
-
 
 Namespace RIAAWServices
     
