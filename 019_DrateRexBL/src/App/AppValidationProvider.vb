@@ -410,7 +410,7 @@ Namespace App
                 ' The restricted-list check applies only to users without ApplicationView; for
                 ' other users this rule is not asserted here. An empty or unloaded restricted
                 ' table leaves the rule unbroken.
-                If Not oUser.CanDoThis(RIAAFunctions.ApplicationView) Then
+                If Not oUser.CanDoThis(RIAAFunctions.EditAppsWithRestrictedSSN) Then
 
                     Dim keys(0) As Object
                     keys(0) = SSN
@@ -674,7 +674,7 @@ Namespace App
             ' are also skipped; the HOH is covered in HOHSSNChanged.
             If _oCurrentMember.SSN <> "000000000" Then
                 If _oCurrentMember.SSN = "999999999" Then Exit Sub
-                If oUser.CanDoThis(RIAAFunctions.ApplicationView) Then Exit Sub
+                If oUser.CanDoThis(RIAAFunctions.EditAppsWithRestrictedSSN) Then Exit Sub
                 If _oCurrentMember.IsHOH Then Exit Sub
 
                 Dim sMsgText As String = "You do not have the proper security privileges to view/edit applications when a member's SSN is on the restricted list."
@@ -1274,7 +1274,7 @@ Namespace App
                     If _oApplication.Subsidized Then
                         ' The fourth argument is True for supervisors, super users and users with
                         ' lowincome permission.
-                        AssertRule(RULE_SUBSIDIZEDINVALID, (Not (_oApplication.ProgramYear = 2014)) And aClaim.dteClaim >= "04/01/2014", True, oUser.IsSupervisor() Or oUser.IsSuperUser Or oUser.CanDoThis(RIAAFunctions.lowincome), "This application is marked as subsidized AND a CRISIS benefit is present.", "")
+                        AssertRule(RULE_SUBSIDIZEDINVALID, (Not (_oApplication.ProgramYear = 2014)) And aClaim.dteClaim >= "04/01/2014", True, oUser.IsSupervisor() Or oUser.IsSuperUser Or oUser.CanDoThis(RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), "This application is marked as subsidized AND a CRISIS benefit is present.", "")
                     End If
                 Next
             End If

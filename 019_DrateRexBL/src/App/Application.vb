@@ -205,7 +205,7 @@ Namespace App
             Me._nCentralNotApplyingFor = Codes.CommonInternalIDs.CentralAppStatusNotApplyingFor
             ' Online only when the user is not forced offline and the ping succeeds.
             _bIsOnline = (Not oUser.ForceOffLine AndAlso Ping.IsOnline())
-            _sOfflineAppsFolder = ApplicationPath() & oUser.ApplicationSettings("offlineappsfolder")
+            _sOfflineAppsFolder = Normetra.Utils.FileSystem.ApplicationPath() & oUser.ApplicationSettings("offlineappsfolder")
             Me._oZipCodes = New ZipCodes
             _oRestricedSSN = New RestrictedSSN(False)
         End Sub
@@ -278,8 +278,8 @@ Namespace App
                 ' The restricted check runs before any lookup, so a user without the
                 ' restricted-SSN right gets no information about other applications.
                 If _oRestricedSSN.IsRestricted(sSSN) Then
-                    If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.Access_To_Restricted_SSNs) Then
-                        Throw New RIAAException.ZalvaRioException
+                    If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditAppsWithRestrictedSSN) Then
+                        Throw New ZalvaRioException
                     End If
                 End If
 
@@ -331,7 +331,7 @@ Namespace App
                                                         CStr(drApp.Item("AppStatus")))
                             End If
                         Next
-                        Throw New RIAAException.RIAAHOHAlreadyExistsException(sMessage)
+                        Throw New RIAAHOHAlreadyExistsException(sMessage)
                     End If
                 Catch ex
                     bSkipImportCheck = True
@@ -352,7 +352,7 @@ Namespace App
                     For Each drImport In dtPossibleImport.Rows
                         drImport.Item("DoImport") = False
                     Next
-                    Throw New RIAAException.RIAAPossibleImportException(dtPossibleImport)
+                    Throw New RIAAPossibleImportException(dtPossibleImport)
                 End If
 
                 ' Property-changed events stay off while defaults are written, then come back on
@@ -519,7 +519,7 @@ Namespace App
                 Try
                     NotifyLetterPrinted = False
                 Catch ex As Exception
-                    Dim oException As New RIAAException.RIAAException(ex)
+                    Dim oException As New RIAAException(ex)
                 End Try
 
                 _oMyRow.Item("BenefitCrisis") = 0
@@ -1703,10 +1703,13 @@ Namespace App
             End Set
         End Property
         <ChangesData(True), AppType(AppTypes.SharedApp)> _
-        Public ReadOnly Property AppliedAt() As String ' This changes data
+        Public Property AppliedAt() As String ' This changes data
             Get
                 Return _oMyRow("AppliedAt") + ""
             End Get
+            Set(ByVal value As String)
+                SetStringValue(_oMyRow, "AppliedAt", value)
+            End Set
         End Property
 
 #End Region ' PROPERTIES (MAPPED)
@@ -1807,17 +1810,21 @@ Namespace App
             End Set
         End Property
         ''' <summary>
-        ''' Read-only. The date can only be set through the row itself or by the default stored on
-        ''' first read.
+        ''' The first read of a null date stores today's date.
         ''' </summary>
         <AppType(AppTypes.SharedApp), ChangesData(True)> _
-        Public ReadOnly Property ApplicationDate() As Date
+        Public Property ApplicationDate() As Date
             Get
                 ' The first read of a null date stores today's date. That date then fixes which
                 ' poverty guideline IncomeLevel uses.
                 If _oMyRow.Item("dteApplication") Is DBNull.Value Then _oMyRow.Item("dteApplication") = Date.Today
                 Return CType(_oMyRow.Item("dteApplication"), Date)
             End Get
+            Set(ByVal Value As Date)
+                _oMyRow.Item("dteApplication") = Value
+                MarkDirty()
+                If Not _oValidator Is Nothing Then _oValidator.ApplicationDateChanged()
+            End Set
         End Property
         <AppType(AppTypes.SharedApp), ChangesData(False)> _
         Public ReadOnly Property ApplicationDateFormatted() As String
@@ -2203,14 +2210,18 @@ Public Property UtilityProviders() As String
             End Set
         End Property
         ''' <summary>
-        ''' Read-only, yet reading stores 0 into a null column.
+        ''' Reading stores 0 into a null column.
         ''' </summary>
         <ChangesData(True), AppType(AppTypes.SharedApp)> _
-        Public ReadOnly Property VendorSponsoredProgramKey() As Integer
+        Public Property VendorSponsoredProgramKey() As Integer
             Get
                 If _oMyRow.Item("VendorSponsoredProgramKey") Is DBNull.Value Then _oMyRow.Item("VendorSponsoredProgramKey") = 0
                 Return CType(_oMyRow.Item("VendorSponsoredProgramKey"), Integer)
             End Get
+            Set(ByVal Value As Integer)
+                _oMyRow.Item("VendorSponsoredProgramKey") = Value
+                MarkDirty()
+            End Set
         End Property
         <ChangesData(True), AppType(AppTypes.SharedApp)> _
         Public Property HeatSourceInstallationyear() As Integer
@@ -4585,6 +4596,14 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
         End Function
 #End Region
 
+        ''' <summary>
+        ''' Stores a string column and marks the application dirty, as the other setters do.
+        ''' </summary>
+        Private Sub SetStringValue(ByVal oRow As DataRow, ByVal sColumn As String, ByVal sValue As String)
+            oRow(sColumn) = sValue
+            MarkDirty()
+        End Sub
+
 #Region " Validation Wrappers "
         ''' <summary>
         ''' When ExceptionCode is set and the caller did not ask for persistence, the rule is forced
@@ -4738,16 +4757,16 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                         _bCanEAPDelete = False
                         _bCanCIDelete = False
                     Else
-                        _bIsEAPReadonly = Not oUser.CanDoThis(RIAAFunctions.EAPUpdate)
-                        _bIsCIReadonly = Not oUser.CanDoThis(RIAAFunctions.CIUpdate)
-                        _bCanEAPDelete = oUser.CanDoThis(RIAAFunctions.EAPFullDelete)
-                        _bCanCIDelete = oUser.CanDoThis(RIAAFunctions.CIFullDelete)
+                        _bIsEAPReadonly = Not oUser.CanDoThis(RIAAFunctions.EditApplications)
+                        _bIsCIReadonly = Not oUser.CanDoThis(RIAAFunctions.EditCIApplications)
+                        _bCanEAPDelete = oUser.CanDoThis(RIAAFunctions.DeleteEAPApplications)
+                        _bCanCIDelete = oUser.CanDoThis(RIAAFunctions.DeleteCIApplications)
                     End If
                 Else
-                    _bIsEAPReadonly = Not oUser.CanDoThis(RIAAFunctions.EAPUpdate)
-                    _bIsCIReadonly = Not oUser.CanDoThis(RIAAFunctions.CIUpdate)
-                    _bCanEAPDelete = oUser.CanDoThis(RIAAFunctions.EAPFullDelete)
-                    _bCanCIDelete = oUser.CanDoThis(RIAAFunctions.CIFullDelete)
+                    _bIsEAPReadonly = Not oUser.CanDoThis(RIAAFunctions.EditApplications)
+                    _bIsCIReadonly = Not oUser.CanDoThis(RIAAFunctions.EditCIApplications)
+                    _bCanEAPDelete = oUser.CanDoThis(RIAAFunctions.DeleteEAPApplications)
+                    _bCanCIDelete = oUser.CanDoThis(RIAAFunctions.DeleteCIApplications)
                 End If
             Finally
                 If Not dv Is Nothing Then
@@ -5453,7 +5472,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                 & "You do not have rights to delete EAP applications.", _
                 "RIAA", MessageBoxIcon.Error, False)
 
-        ElseIf Claims.HasClaimsOnTransmittal And Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.BatchEAPApplications) Then
+        ElseIf Claims.HasClaimsOnTransmittal And Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsEditOrRemoveWithTransmittal) Then
 
             Throw New RIAAInformationException("Unable to Delete: This application has EAP Claims that are on a Transmittal.  " _
                 & "You do not have rights to delete EAP applications with Claims on a Transmittal.", _

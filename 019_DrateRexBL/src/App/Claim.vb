@@ -519,7 +519,7 @@ Public Class Claim
             b = _oMyApplication.CanClickEAPButtons
             ' A claim already on a transmittal can be removed only by a user with the EditClaim
             ' permission.
-            If b AndAlso TransmittalKey <> -1 Then b = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditClaim)
+            If b AndAlso TransmittalKey <> -1 Then b = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsEditOrRemoveWithTransmittal)
             Return b
         End Get
     End Property
@@ -567,7 +567,7 @@ Public Class Claim
 
     Public ReadOnly Property HasPerm() As Boolean
         Get
-            Return (oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditClaim))
+            Return (oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsEditOrRemoveWithTransmittal))
         End Get
     End Property
 
@@ -811,7 +811,7 @@ Public Class Claim
         Dim nMaxBenefitAmount As Double
         ' The limit depends on both the fund program and the application's program year.
         nMaxBenefitAmount = _oMyClaimsObject.FundPrograms.FundProgramMaxBenefit(Me.EAPFPKey, _oMyApplication.ProgramYear)
-        _oMyApplication.AssertRule("Fund program maximum benefit exceeded on claim.", Me.ClaimAmount > nMaxBenefitAmount, True, oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AllowClaimMaxExceed),
+        _oMyApplication.AssertRule("Fund program maximum benefit exceeded on claim.", Me.ClaimAmount > nMaxBenefitAmount, True, oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride),
                                   "This Claim has exceeded the Maximum Benefit allowable for this Fund Program. The current Maximum Benefit for this funding source is $" & nMaxBenefitAmount.ToString & Me.GetClaimInformation, _UniqueKey.ToString)
     End Sub
 

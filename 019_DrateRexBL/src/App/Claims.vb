@@ -565,7 +565,7 @@ Namespace App
             ' under status 160.
             Dim bIsCombinedAmountMoreThanBenefits As Boolean = (Me.CurrentHeatingElectricAmountOnClaims > (Me._oMyApplication.BenefitCrisis + Me._oMyApplication.BenefitRegular))
             Me._oMyApplication.AssertRule("Invalid total claim amount.", (bIsOnHold And bIsCombinedAmountMoreThanBenefits), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "The total claim amounts for Heating Fuel & Electricity exceed the combined EAP/Crisis Benefit amount (from the Matrix page).", "")
         End Sub
 
@@ -573,7 +573,7 @@ Namespace App
             Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
             Dim bIsCrisisAmountMoreThanCrisisBenefit As Boolean = (Me.CurrentCrisisAmountOnClaims > Me._oMyApplication.BenefitCrisis)
             Me._oMyApplication.AssertRule("Invalid total Crisis claim amount.", (bIsOnHold And bIsCrisisAmountMoreThanCrisisBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "The total claim amounts funded from CRISIS claims do not exceed the entered amount of Crisis dollars (from the Matrix page).", "")
         End Sub
 
@@ -581,7 +581,7 @@ Namespace App
             Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
             Dim bIsRegularAmountMoreThanRegularBenefit As Boolean = (Me.CurrentRegularAmountOnClaims > Me._oMyApplication.BenefitRegular)
             Me._oMyApplication.AssertRule("Invalid total Regular claim amount.", (bIsOnHold And bIsRegularAmountMoreThanRegularBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "The total claim amounts funded from REGULAR EAP exceed the standard benefit amount (from the Matrix page).", "")
         End Sub
 
@@ -808,7 +808,7 @@ Namespace App
 
             'validate
             Me._oMyApplication.AssertRule("Negative claim introduces a negative net amount.", (bNegativeCaimFound), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
-                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ChangeTotalMaxAmount), _
+                                          Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "Negative claim introduces a negative net amount.", "")
 
         End Sub

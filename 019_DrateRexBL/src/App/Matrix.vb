@@ -430,7 +430,7 @@ Public Class Matrix
 
                 'applications in the program year dated between June and September get no regular benefit
                 If _oMyApp.ProgramYear = Year(_oMyApp.ApplicationDate) AndAlso (Month(_oMyApp.ApplicationDate) >= 6 And Month(_oMyApp.ApplicationDate) <= 9) Then
-                    If _oMyApp.ProgramYear = 2014 AndAlso Year(_oMyApp.ApplicationDate) = 2014 AndAlso Month(_oMyApp.ApplicationDate) = 6 AndAlso Day(_oMyApp.ApplicationDate) <= 13 Then
+                    If _oMyApp.ProgramYear = 2014 AndAlso Year(_oMyApp.ApplicationDate) = 2014 AndAlso Month(_oMyApp.ApplicationDate) = 6 AndAlso Microsoft.VisualBasic.Day(_oMyApp.ApplicationDate) <= 13 Then
                         _oMyApp.BenefitRegular = decEAPAward
                     Else
                         _oMyApp.BenefitRegular = 0

@@ -38,15 +38,23 @@ Public Class Member
             Return _UniqueKey
         End Get
     End Property
-    Public ReadOnly Property LastName() As String
+    Public Property LastName() As String
         Get
             Return CStr(_oMyRow("LastName") + "")
         End Get
+        Set(ByVal Value As String)
+            _oMyRow("LastName") = Value
+            MarkDirty()
+        End Set
     End Property
-    Public ReadOnly Property FirstName() As String
+    Public Property FirstName() As String
         Get
             Return CStr(_oMyRow("FirstName") + "")
         End Get
+        Set(ByVal Value As String)
+            _oMyRow("FirstName") = Value
+            MarkDirty()
+        End Set
     End Property
     Public Property MiddleInitial() As String
         Get
@@ -77,10 +85,14 @@ Public Class Member
             MarkDirty()
         End Set
     End Property
-    Public ReadOnly Property SSN() As String
+    Public Property SSN() As String
         Get
             Return CStr(_oMyRow("SSN") + "")
         End Get
+        Set(ByVal Value As String)
+            _oMyRow("SSN") = Value
+            MarkDirty()
+        End Set
     End Property
     Public Property SSNMasked() As String
         Get
@@ -133,7 +145,7 @@ Public Class Member
             Return CStr(_oMyRow("Gender") + "")
         End Get
     End Property
-    Public ReadOnly Property Race2() As Integer
+    Public Property Race2() As Integer
         Get
             ' Reading stores 0 into a null column. The getter therefore writes to the row and can
             ' change its RowState.
@@ -142,6 +154,10 @@ Public Class Member
             End If
             Return CInt(_oMyRow("Race2CK"))
         End Get
+        Set(ByVal Value As Integer)
+            _oMyRow("Race2CK") = Value
+            MarkDirty()
+        End Set
     End Property
     Public Property Ethnicity() As Integer
         Get
@@ -192,12 +208,16 @@ Public Class Member
             UpdateAppCounts()
         End Set
     End Property
-    Public ReadOnly Property BirthDate() As Date
+    Public Property BirthDate() As Date
         Get
             ' A null DOB falls back to the application date, so age arithmetic on it gives 0
             ' rather than failing.
             Return CDate((IIf(IsDBNull(_oMyRow("DOB")), _oMyApplication.ApplicationDate, _oMyRow("DOB"))))
         End Get
+        Set(ByVal Value As Date)
+            _oMyRow("DOB") = Value
+            MarkDirty()
+        End Set
     End Property
     Public ReadOnly Property BirthdateString() As String
         Get
@@ -305,7 +325,7 @@ Public Class Member
             Return IncomeTypes.HasOtherIncome
         End Get
     End Property
-    Public ReadOnly Property AnnualIncome() As Decimal
+    Public Property AnnualIncome() As Decimal
         Get
             If _oMyRow.RowState = DataRowState.Deleted Then
                 Return 0
@@ -315,6 +335,10 @@ Public Class Member
             End If
             Return CDec(_oMyRow("Income"))
         End Get
+        Set(ByVal Value As Decimal)
+            _oMyRow("Income") = Value
+            MarkDirty()
+        End Set
     End Property
     Public Property InsuranceType() As Integer
         Get
