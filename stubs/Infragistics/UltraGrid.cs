@@ -169,7 +169,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.UserDeletingRow += OnUserDeletingRow;
             v.UserDeletedRow += (s, e) => { Rows.Reset(); grid.OnAfterRowsDeleted(); };
             v.UserAddedRow += (s, e) => { Rows.Reset(); var r = RowAt(e.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
-            v.SelectionChanged += (s, e) => { if (!building) grid.OnAfterSelectChange(typeof(UltraGridRow)); };
+            v.SelectionChanged += OnSelectionChanged;
             v.CellFormatting += OnCellFormatting;
             v.RowValidated += OnRowValidated;
             v.MouseDown += (s, e) => grid.ForwardMouseDown(e);
@@ -409,7 +409,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         void OnCellValidating(object s, DataGridViewCellValidatingEventArgs e)
         {
-            if (building || !V.IsCurrentCellDirty) return;
+            if (building || !V.IsCurrentCellInEditMode) return;
+            if (Convert.ToString(e.FormattedValue) == Convert.ToString(V[e.ColumnIndex, e.RowIndex].FormattedValue)) return;
             var c = CellAt(e.RowIndex, e.ColumnIndex);
             if (c == null) return;
             object nv = e.FormattedValue;
@@ -496,6 +497,17 @@ namespace Infragistics.Win.UltraWinGrid
             base.DeleteRows(rows, prompt);
             grid.OnAfterRowsDeleted();
             return true;
+        }
+
+        // The view clears and then sets the selection; the grid reports the change once.
+        bool selectPending;
+        void OnSelectionChanged(object s, EventArgs e)
+        {
+            if (building) return;
+            if (!V.IsHandleCreated) { grid.OnAfterSelectChange(typeof(UltraGridRow)); return; }
+            if (selectPending) return;
+            selectPending = true;
+            V.BeginInvoke((Action)(() => { selectPending = false; grid.OnAfterSelectChange(typeof(UltraGridRow)); }));
         }
 
         void OnCellFormatting(object s, DataGridViewCellFormattingEventArgs e)
