@@ -143,6 +143,20 @@ namespace DrateRex.BL.QualeDor
         }
 
         /// <summary>
+        /// Household family types as the client characteristics report checks them, by the
+        /// family-type internal IDs (both single-parent types mark the same box).
+        /// </summary>
+        public enum infFamilyType
+        {
+            singleparent0 = CommonInternalIDs.FamilyTypeSingleFemale,
+            singleparent1 = CommonInternalIDs.FamilyTypeSingleMale,
+            twoparents = CommonInternalIDs.FamilyTypeTwoParent,
+            twoadults = CommonInternalIDs.FamilyTypeTwoAdults,
+            singleperson = CommonInternalIDs.FamilyTypeSinglePerson,
+            other = CommonInternalIDs.FamilyTypeOther
+        }
+
+        /// <summary>
         /// Calendar months as Month() returns them (1 to 12), for date rules on claims.
         /// </summary>
         public enum Months
