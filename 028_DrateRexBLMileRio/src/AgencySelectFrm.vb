@@ -32,7 +32,7 @@ Public Class AgencySelectFrm
 
     'LOAD THE FORM
     Private Sub AgencySelectFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim oAgency As BL.EVDELINAgency.Agency = New BL.EVDELINAgency.Agency()
+        Dim oAgency As BL.AlleRix.Agency = New BL.AlleRix.Agency()
         Dim dv As DataView
         Dim i As Integer = 0
 

@@ -18,7 +18,7 @@ Public Class ApplicationExceptionsFrm
 
     Private Sub LoadData()
         ExceptionsDT = RIAAWServiceProxy.GetApplicationExceptions
-        Dim oAgency As BL.EVDELINAgency.Agency = New BL.EVDELINAgency.Agency()
+        Dim oAgency As BL.AlleRix.Agency = New BL.AlleRix.Agency()
         Dim dv As DataView
 
         'Sort agency in alpha order.

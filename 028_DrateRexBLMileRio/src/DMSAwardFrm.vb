@@ -48,7 +48,7 @@ Public Class DMSAwardFrm
         Dim oList As New List(Of String)
         Dim oRow As UltraGridRow
         oList.Add(_ProgramKey)
-        Dim oAgency As New EVDELINAgency.Agency(True)
+        Dim oAgency As New AlleRix.Agency(True)
         FormData.Merge(ADMS_GetAvailableRIAAEAPAwards(oList, oAgency.OrganizationKey))
 
         'Check current Award selected

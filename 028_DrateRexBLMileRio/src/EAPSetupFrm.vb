@@ -10,9 +10,9 @@ Imports DrateRex.BL.Security
 Partial Public Class EAPSetupFrm
     Inherits RIAAFormBase
 
-    Private WithEvents oAgency As New DrateRex.BL.EVDELINAgency.Agency
+    Private WithEvents oAgency As New DrateRex.BL.AlleRix.Agency
     Private WithEvents oNotifications As New DrateRex.BL.MileRio.SuppData
-    Private _oProgramYears As New DrateRex.BL.EVDELINAgency.ProgramYears
+    Private _oProgramYears As New DrateRex.BL.AlleRix.ProgramYears
     ''' <summary>
     ''' Stays -1 until LoadPage copies the key from the loaded agency.
     ''' </summary>

@@ -18,7 +18,7 @@ Public Class FundingSourcesV4
     ''' principal must already be set.
     ''' </summary>
     Private CurrentUser As Security.RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
-    Private oFundPrograms As RIAAFundSrc.FundingSource
+    Private oFundPrograms As DalvoNex.FundingSource
     Private Loading As Boolean
     Private ProgramYearCount As Integer
 
@@ -42,7 +42,7 @@ Public Class FundingSourcesV4
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
-        oFundPrograms = New RIAAFundSrc.FundingSource()
+        oFundPrograms = New DalvoNex.FundingSource()
         oFundPrograms.LoadExisting(True)
 
     End Sub
@@ -53,7 +53,7 @@ Public Class FundingSourcesV4
     ''' BindFundPrograms, because binding the list selects a program and that fills the budget grid.
     ''' </summary>
     Private Sub SetProgramYearValueList() Handles Me.Load
-        Using datalist As New RIAAAgency.ProgramYears
+        Using datalist As New AlleRix.ProgramYears
             Dim values As New List(Of ValueListItem)
             For Each row As DataRowView In datalist.YearsList
                 values.Add(New ValueListItem(row("ProgramYear")))
@@ -192,7 +192,7 @@ Public Class FundingSourcesV4
         cboCalculationMethod.ValueChanged, _
         chkIsActive2.CheckedChanged
         If Loading OrElse SelectedFundProgram Is Nothing Then Exit Sub
-        Dim fp As RIAAFundSrc.FundProgram = lbFundPrograms.SelectedItem
+        Dim fp As DalvoNex.FundProgram = lbFundPrograms.SelectedItem
         fp.Name = txtProgramName.Text
         fp.Description = txtProgramDescription.Text
         ' If the combo is empty, the program keeps its current calculation method.
@@ -362,8 +362,8 @@ Public Class FundingSourcesV4
 
 #Region "GRID"
     Private Sub BindFundPrograms()
-        Dim FundProgramCollectionView As New List(Of RIAAFundSrc.FundProgram)
-        For Each fp As RIAAFundSrc.FundProgram In oFundPrograms.FundPrograms
+        Dim FundProgramCollectionView As New List(Of DalvoNex.FundProgram)
+        For Each fp As DalvoNex.FundProgram In oFundPrograms.FundPrograms
             ' Programs whose row is marked Deleted are left out, so programs removed but not yet
             ' saved don't show again.
             If fp.MyRow.RowState <> DataRowState.Deleted Then

@@ -381,4 +381,57 @@ Public Class SuppData
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Shows the Add/Maintain Users form
+    ''' </summary>
+    ''' <param name="oParent">Parent form</param>
+    Public Shared Sub ShowMaintainUsersFrm(ByRef oParent As Form)
+        Try
+            Dim oMaintainUsersFrm As MaintainUsersFrm = Nothing
+            For nCount As Integer = 0 To oParent.MdiChildren.Length - 1
+                If oParent.MdiChildren(nCount).Name = "MaintainUsersFrm" Then
+                    oMaintainUsersFrm = DirectCast(oParent.MdiChildren(nCount), MaintainUsersFrm)
+                    Exit For
+                End If
+            Next
+
+            If oMaintainUsersFrm Is Nothing Then
+                oMaintainUsersFrm = New MaintainUsersFrm()
+            End If
+
+            oMaintainUsersFrm.MdiParent = oParent
+            oMaintainUsersFrm.Show()
+            oMaintainUsersFrm.Focus()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the Current Budget Utilization form for the given program year
+    ''' </summary>
+    ''' <param name="oParent">Parent form</param>
+    ''' <param name="nProgramYear">Program year shown</param>
+    Public Shared Sub ShowCurrentBudgetUtilizationFrm(ByRef oParent As Form, ByVal nProgramYear As Integer)
+        Try
+            Dim oCBUFrm As CurrentBudgetUtilizationFrm = Nothing
+            For nCount As Integer = 0 To oParent.MdiChildren.Length - 1
+                If oParent.MdiChildren(nCount).Name = "CurrentBudgetUtilizationFrm" Then
+                    oCBUFrm = DirectCast(oParent.MdiChildren(nCount), CurrentBudgetUtilizationFrm)
+                    Exit For
+                End If
+            Next
+
+            If oCBUFrm Is Nothing Then
+                oCBUFrm = New CurrentBudgetUtilizationFrm(nProgramYear)
+            End If
+
+            oCBUFrm.MdiParent = oParent
+            oCBUFrm.Show()
+            oCBUFrm.Focus()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+        End Try
+    End Sub
 End Class

@@ -212,7 +212,7 @@ Public Class User
             Call DrateRexData.DataDownload.UsersData(False)
         Catch exOaNO As IsNotOnlineException
         Finally
-            Save(ds, FileName)
+            MyBase.Save(ds, FileName)
         End Try
     End Sub
 
