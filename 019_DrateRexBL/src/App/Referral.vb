@@ -165,6 +165,10 @@ Public Class Referrals
     Private _oMyApplication As Application
     Private oMyData As New DataTable
     Private _bValidAddNew As Boolean = False
+    ''' <summary>
+    ''' The acting agency, loaded on the first Validate for its MatrixPoints limit.
+    ''' </summary>
+    Private _oAgency As AlleRix.Agency
     Public Event ListChanged As System.ComponentModel.ListChangedEventHandler Implements System.ComponentModel.IBindingList.ListChanged
     Private resetEvent As New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1)
 
@@ -345,19 +349,15 @@ Public Class Referrals
     Public Sub Validate()
         Dim bWAP As Boolean = False
         Dim nWAPKey As Integer = _oMyApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.ReferWAP)
-        Dim oAgency As New AlleRix.Agency(True)
 
         For Each oReferral As Referral In MyBase.List
             oReferral.Validate()
             bWAP = bWAP OrElse (oReferral.ReferralCK = nWAPKey)
         Next
-        Try
-            _oMyApplication.AssertRule("WAP Referral Required.", Not bWAP AndAlso _oMyApplication.MatrixPoints >= oAgency.MatrixPoints, True, True, _
-                "WAP Referral Required.  Application Matrix Points, " & _oMyApplication.MatrixPoints & ", is equal to or exceeds Agency Matrix Limit of " & oAgency.MatrixPoints & ".", _
-                _oMyApplication.ApplicationKey.ToString)
-        Finally
-            oAgency.Dispose()
-        End Try
+        If _oAgency Is Nothing Then _oAgency = New AlleRix.Agency(True)
+        _oMyApplication.AssertRule("WAP Referral Required.", Not bWAP AndAlso _oMyApplication.MatrixPoints >= _oAgency.MatrixPoints, True, True, _
+            "WAP Referral Required.  Application Matrix Points, " & _oMyApplication.MatrixPoints & ", is equal to or exceeds Agency Matrix Limit of " & _oAgency.MatrixPoints & ".", _
+            _oMyApplication.ApplicationKey.ToString)
     End Sub
     Public Sub New(ByRef oData As DataTable, ByRef Application As Application)
         MyBase.New()
@@ -402,6 +402,10 @@ Public Class Referrals
 #Region "Dispose"
     Public Sub Dispose() Implements IDisposable.Dispose
         _oMyApplication = Nothing
+        If _oAgency IsNot Nothing Then
+            _oAgency.Dispose()
+            _oAgency = Nothing
+        End If
         If oMyData IsNot Nothing Then
             oMyData.Dispose()
             oMyData = Nothing
