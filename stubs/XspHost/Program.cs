@@ -35,12 +35,17 @@ namespace XspHost
             string copy = Path.Combine(bin, Path.GetFileName(self));
             if (!string.Equals(Path.GetFullPath(self), copy, StringComparison.Ordinal)) File.Copy(self, copy, true);
 
-            var site = (Site)ApplicationHost.CreateApplicationHost(typeof(Site), "/", root);
             string prefix = "http://" + (address == "0.0.0.0" ? "*" : address) + ":" + port + "/";
-            site.Start(prefix);
-            Console.WriteLine("Listening on " + prefix + " for " + root);
-            Thread.Sleep(Timeout.Infinite);
-            return 0;
+            while (true)
+            {
+                // ASP.NET unloads the site's AppDomain when Web.config or bin/ change; the
+                // listener closes with it and the site is set up again, as xsp4 does.
+                var site = (Site)ApplicationHost.CreateApplicationHost(typeof(Site), "/", root);
+                site.Start(prefix);
+                Console.WriteLine("Listening on " + prefix + " for " + root);
+                try { while (site.Listening) Thread.Sleep(500); } catch (Exception) { }
+                Thread.Sleep(500);
+            }
         }
     }
 
@@ -56,8 +61,11 @@ namespace XspHost
             listener = new HttpListener();
             listener.Prefixes.Add(prefix);
             listener.Start();
+            AppDomain.CurrentDomain.DomainUnload += (o, e) => { try { listener.Close(); } catch (Exception) { } };
             new Thread(Loop) { IsBackground = true }.Start();
         }
+
+        public bool Listening { get { return listener.IsListening; } }
 
         void Loop()
         {
