@@ -309,7 +309,7 @@ Public Class SuppData
 
             oApplicationExceptionsFrm = Nothing
             For nCount As Integer = 0 To oParent.MdiChildren.Length - 1
-                If oParent.MdiChildren(nCount).Name = "ApplicationsExceptionsFrm" Then
+                If oParent.MdiChildren(nCount).Name = "ApplicationExceptionsFrm" Then
                     oApplicationExceptionsFrm = DirectCast(oParent.MdiChildren(nCount), ApplicationExceptionsFrm)
                     Exit For
                 End If
