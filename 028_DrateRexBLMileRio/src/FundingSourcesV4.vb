@@ -222,6 +222,7 @@ Public Class FundingSourcesV4
             Working()
             ' The current selection is kept, because rebinding after AddNew would move it.
             Dim keepselected As Integer? = SelectedFundProgramKey
+            oFundPrograms.FundPrograms.ValidAddNew = True
             oFundPrograms.FundPrograms.AddNew()
             BindFundPrograms()
             If keepselected.HasValue Then
