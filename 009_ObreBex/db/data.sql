@@ -1,0 +1,135 @@
+-- Sample data for trying the program: one state agency and one local agency with locations and
+-- counties, users (password of every sample user: riaa; PWD holds its SHA1 in upper-case hex, as
+-- RIAAIdentity.EncryptPassword makes it), codes, vendors, fund programs, matrices, poverty
+-- guidelines, program years and the license row RIAAInit reads.
+-- Service URLs point at this machine (run-server.sh puts in the ports it uses).
+
+INSERT INTO ErrorCode VALUES (50001, 'The record was changed by another user.');
+
+INSERT INTO RIAALicense VALUES ('Indiana', 'County', 25);
+
+INSERT INTO EAPProgramSettings VALUES (158, 29, 191, 195, 160, 25, 0, 0);
+
+-- Codes: CodeKey = the internal ID the server and client look codes up by.
+INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
+ (45, 1, 'ELC', 'Electric', 45, 1), (46, 1, 'HF', 'Heating Fuel', 46, 2), (47, 1, 'FAN', 'Fans', 47, 3),
+ (48, 1, 'AC', 'Air Conditioner', 48, 4), (49, 1, 'SF', 'Summer Fill', 49, 5), (56, 1, 'CEL', 'Cooling Electric', 56, 6),
+ (32, 1, 'DIS', 'Disconnect', 32, 7),
+ (35, 4, 'SF', 'Single Female', 35, 1), (36, 4, 'SM', 'Single Male', 36, 2), (37, 4, 'TP', 'Two Parent', 37, 3),
+ (38, 4, 'TA', 'Two Adults', 38, 4), (39, 4, 'SP', 'Single Person', 39, 5), (40, 4, 'OT', 'Other', 40, 6),
+ (2, 5, 'NG', 'Natural Gas', 2, 1), (12, 5, 'KER', 'Kerosene', 12, 2), (13, 5, 'LP', 'LP Gas', 13, 3),
+ (14, 5, 'OIL', 'Oil', 14, 4), (15, 5, 'WD', 'Wood', 15, 5), (16, 5, 'COAL', 'Coal', 16, 6), (17, 5, 'ELEC', 'Electric', 17, 7),
+ (20, 7, 'EMP', 'Employment Earnings', 20, 1), (24, 7, 'SSI', 'SSI', 24, 2), (29, 7, 'SELF', 'Self Employment', 29, 3),
+ (30, 7, 'OTH', 'Other Income', 30, 4),
+ (7, 8, 'W', 'White', 7, 1),
+ (57, 9, 'WAP', 'Weatherization', 57, 1), (58, 9, 'REACH', 'Reach', 58, 2), (59, 9, 'OTH', 'Other', 59, 3),
+ (31, 10, 'ACT', 'Active', 31, 1),
+ (76, 16, 'MH', 'Mobile Home', 76, 1), (77, 16, 'SBS', 'Site Built Single', 77, 2), (78, 16, 'SBM', 'Site Built Multi-Unit', 78, 3),
+ (80, 17, 'OWN', 'Own', 80, 1), (81, 17, 'RENT', 'Rent', 81, 2), (82, 17, 'SHEL', 'Shelter', 82, 3),
+ (98, 18, 'SELF', 'Self', 98, 1),
+ (158, 20, 'EAP', 'Energy Assistance Program', 158, 1),
+ (160, 29, 'APP', 'Approved', 160, 1), (161, 29, 'DEN', 'Denied', 161, 2), (162, 29, 'INC', 'Incomplete', 162, 3),
+ (163, 29, 'STI', 'Status Incomplete', 163, 4), (199, 29, 'NA', 'Not Applying For', 199, 5),
+ (300, 30, 'UTIL', 'Utility', NULL, 1), (301, 30, 'FUEL', 'Fuel Dealer', NULL, 2),
+ (191, 35, 'APP', 'Approved', 191, 1), (195, 36, 'APP', 'Approved', 195, 1),
+ (291, 43, 'W', 'White', 291, 1), (295, 44, 'NH', 'Not Hispanic', 295, 1);
+
+INSERT INTO Counties (CountyKey, CountyID, CountyName, CountyState) VALUES
+ (1, '01', 'Adams', 'IN'), (2, '02', 'Allen', 'IN'), (3, '49', 'Marion', 'IN'), (4, '53', 'Monroe', 'IN');
+
+INSERT INTO Agency (AgencyKey, AAANmbr, AgencyName, FedID, IsState, HouseNmbr, Address1, City, State, ZipCode, CountyKey,
+    PhoneArea, PhoneNmbr, MainLocationKey, dteFiscalStart, EAPContact, ADMS_OrganizationKey, CurrentProgramYear) VALUES
+ (1, '000', 'State Energy Office', '35-0000001', 1, '100', 'N Senate Ave', 'Indianapolis', 'IN', '46204', 3,
+    '317', '555-0100', 1, '2025-10-01 00:00:00', 'State Contact', 1, 2026),
+ (2, '101', 'Monroe Community Action', '35-0000002', 0, '200', 'W Kirkwood Ave', 'Bloomington', 'IN', '47404', 4,
+    '812', '555-0200', 2, '2025-10-01 00:00:00', 'Local Contact', 2, 2026);
+
+INSERT INTO AgencyLocations (AgencyLocationKey, AgencyKey, LocationDesc, IsActive, MainLocationKey) VALUES
+ (1, 1, 'State Office', 1, 1), (2, 2, 'Bloomington Main Office', 1, 1), (3, 2, 'Ellettsville Outreach', 1, 0);
+
+INSERT INTO AgencyCounties VALUES (1, 1), (1, 2), (1, 3), (1, 4), (2, 4);
+
+INSERT INTO Users (UserKey, AgencyKey, FirstName, LastName, Login, PWD, Initials, Active, Email, Roles, DefaultLocationKey,
+    OnlySingleLocation, IsEAPUser, EAPMessagesViewedDate, ADMS_UserToken, ADMS_WebServiceURL, ADMS_WebServiceAuthToken,
+    CymeNia_RIAAWServices_SupportData_URL) VALUES
+ (1, 1, 'Sam', 'State', 'admin', '1EDFDD050D1F75B0E9B4D835C669792999A85CA3', 'SS', 1, 'admin@example.org', 'RSU,RSS', 1,
+    1, 1, '2025-10-01 00:00:00', '6F1D3A52-0C4B-4E8A-9D43-2B7E1C5A9F01',
+    'http://127.0.0.1:8090/ADMSDataService/Claims/RIAA/default.asmx', 'A3C1E7B9-5D2F-4A60-8B14-7E9D0C3F6A22',
+    'http://127.0.0.1:8080/RIAAWService/SupportData.asmx'),
+ (2, 2, 'Lee', 'Local', 'worker', '1EDFDD050D1F75B0E9B4D835C669792999A85CA3', 'LL', 1, 'worker@example.org', 'RSA,RETP,RECR', 2,
+    0, 1, '2025-10-01 00:00:00', NULL,
+    'http://127.0.0.1:8090/ADMSDataService/Claims/RIAA/default.asmx', NULL,
+    'http://127.0.0.1:8080/RIAAWService/SupportData.asmx'),
+ (3, 2, 'Ina', 'Inactive', 'former', '1EDFDD050D1F75B0E9B4D835C669792999A85CA3', 'II', 0, NULL, 'RSA', 2,
+    1, 1, '2025-10-01 00:00:00', NULL, NULL, NULL, NULL);
+
+INSERT INTO SecurityRoles (SecurityRoleKey, RoleCode, DisplayName) VALUES
+ (1, 'RSU', 'Super User'), (2, 'RSS', 'State Supervisor'), (3, 'RSA', 'Agency Supervisor'),
+ (4, 'RETP', 'Transmittal Processor'), (5, 'RECR', 'Client Reports'), (6, 'RESR', 'State Reports'),
+ (7, 'RESD', 'Supporting Data'), (8, 'REVM', 'Vendor Maintenance');
+
+INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, County, CountyState,
+    CountyName, ContactName, VendorTypeCK, VendorTypeName, VendorTypeDesc, BusinessArea, BusinessNmbr, IsElectric,
+    IsHeatingFuel, IsBulkFuel, IsActive, DoesElectronicTransmittals) VALUES
+ (1, 0, 'E100', 'Hoosier Power & Light', '1 Power Plaza', 'Indianapolis', 'IN', '46204', 3, 'IN', 'Marion', 'Billing Dept',
+    300, 'Utility', 'Utility company', '317', '555-0300', 1, 0, 0, 1, 1),
+ (2, 0, 'G200', 'Central Gas Utility', '2 Gas Way', 'Bloomington', 'IN', '47404', 4, 'IN', 'Monroe', 'Accounts',
+    300, 'Utility', 'Utility company', '812', '555-0400', 0, 1, 0, 1, 0),
+ (3, 2, 'F300', 'Monroe Propane', '3 Tank Rd', 'Ellettsville', 'IN', '47429', 4, 'IN', 'Monroe', 'Owner',
+    301, 'Fuel Dealer', 'Bulk fuel dealer', '812', '555-0500', 0, 1, 1, 1, 0);
+
+INSERT INTO VendorSponsoredPrograms VALUES (1, 1, 'Efficient Lighting', 2026, 50, 1);
+INSERT INTO AgencyVendorSponsoredPrograms VALUES (2, 1, 1);
+
+INSERT INTO AgencyActions (ActionKey, AgencyKey, ActionDescription, IsActive) VALUES
+ (1, 0, 'Application mailed', 1), (2, 0, 'Client called', 1), (3, 2, 'Home visit', 1), (4, 2, 'Old action', 0);
+
+INSERT INTO EAPFundPrograms (EAPFPKey, FundName, InternalID, AgencyKey, CalcMethod, IsActive) VALUES
+ (1, 'Regular EAP', 1, 0, 1, 1), (2, 'Crisis', 2, 0, 1, 1), (3, 'Summer Fill', 3, 0, 2, 1),
+ (4, 'Summer Cool', 4, 0, 2, 1), (5, 'Monroe Local Fund', 10, 2, 1, 1);
+INSERT INTO EAPAgencyFundPrograms (EAPAFPKey, AgencyKey, EAPFPKey, dteStart, dteEnd) VALUES
+ (1, 2, 1, '2025-10-01 00:00:00', '2026-09-30 00:00:00'), (2, 2, 2, '2025-10-01 00:00:00', '2026-09-30 00:00:00'),
+ (3, 2, 5, '2025-10-01 00:00:00', '2026-09-30 00:00:00');
+INSERT INTO EAPAFPFiscal (EAPAFPFiscalKey, EAPAFPKey, EAPFPKey, ProgramYear, EAPVendorKey, dteStart, dteEnd, TANFBudget,
+    NonTANFBudget, MaxBenefitAmount, IsElectric, IsHeating) VALUES
+ (1, 1, 1, 2026, 0, '2025-10-01 00:00:00', '2026-09-30 00:00:00', 50000, 150000, 1000, 1, 1),
+ (2, 2, 2, 2026, 0, '2025-10-01 00:00:00', '2026-09-30 00:00:00', 10000, 40000, 400, 1, 1),
+ (3, 3, 5, 2026, 0, '2025-10-01 00:00:00', '2026-09-30 00:00:00', 0, 5000, 150, 0, 1);
+INSERT INTO EAPAFPFiscalCountyBudget (EAPAFPFCBKey, EAPAFPFiscalKey, CountyKey, TANFBudget, NonTANFBudget) VALUES
+ (1, 1, 4, 50000, 150000), (2, 2, 4, 10000, 40000);
+INSERT INTO FundClaimTypes (EFPCTKey, EAPFPKey, ClaimTypeCK) VALUES (1, 1, 45), (2, 1, 46), (3, 2, 45), (4, 2, 46), (5, 5, 46);
+INSERT INTO AgencyClaimTypes (AgencyClaimTypeKey, AgencyKey, EFPCTKey) VALUES (1, 2, 1), (2, 2, 2), (3, 2, 3), (4, 2, 4), (5, 2, 5);
+INSERT INTO MasterFundingPrograms VALUES (1, 'LIHEAP 2026', 2026, 1001);
+INSERT INTO CalculationMethods VALUES (1, 'Matrix'), (2, 'Flat amount');
+
+INSERT INTO EAPMatrix (EAPMatrixKey, EAPProgramYear, MatrixInternalId, MatrixCategoryDesc, Factors, Sequence, PointValue,
+    PointAward, AmountPer, BenefitAmount) VALUES
+ (1, 2026, 1, 'Household Size', '1 person', 1, 1, 1, 0, 0),
+ (2, 2026, 2, 'Household Size', '2-3 persons', 2, 2, 2, 0, 0),
+ (3, 2026, 10, 'Elderly/Disabled', 'Any member', 3, 3, 3, 0, 0),
+ (4, 2026, 20, 'Benefit', '0-5 points', 4, 5, 0, 0, 300),
+ (5, 2026, 21, 'Benefit', '6+ points', 5, 10, 0, 0, 500);
+INSERT INTO FamilyDevelopmentSupportMatrix VALUES (1, 1, 'Housing: stable', 3), (2, 1, 'Housing: at risk', 1);
+INSERT INTO EAPFuelMatrix (EAPFuelMatrixKey, EAPProgramYear, HeatFuelCK, FuelDesc, MinimumMembers, MaximumMembers,
+    MinimumIncome, MaximumIncome, BenefitAmount) VALUES
+ (1, 2026, 2, 'Natural Gas', 1, 3, 0, 20000, 350), (2, 2026, 17, 'Electric', 1, 3, 0, 20000, 400),
+ (3, 2026, 13, 'LP Gas', 1, 99, 0, 40000, 600);
+
+INSERT INTO EAPPoverty (PovertyKey, Amount, PerPerson, dteEffective, dteEffectiveEndDate, EffectiveDateString) VALUES
+ (1, 15060, 5380, '2024-01-01 00:00:00', '2024-12-31 00:00:00', '1/1/2024'),
+ (2, 15650, 5500, '2025-01-01 00:00:00', '2079-06-06 00:00:00', '1/1/2025');
+
+INSERT INTO RestrictedSSN (RestrictedSSNKey, AgencyKey, SSN) VALUES (1, 2, 123456789);
+INSERT INTO IneligibleClients (IneligiblePersonKey, AgencyKey, UserKey, SSN, FirstName, LastName, DOB, Reason, Ineligible) VALUES
+ (1, 2, 2, '987654321', 'Pat', 'Sample', '1970-05-05 00:00:00', 'Fraud finding', 1);
+
+INSERT INTO ZipCodes VALUES ('46204', 'Indianapolis', 'IN', 3), ('47404', 'Bloomington', 'IN', 4), ('47429', 'Ellettsville', 'IN', 4);
+INSERT INTO TaxRates (TaxRateKey, TaxRate, dteEffective, dteEffectiveEndDate) VALUES
+ (1, 0.07, '2008-04-01 00:00:00', '2079-06-06 00:00:00');
+INSERT INTO ProgramYears VALUES (2025, '2024-10-01 00:00:00', '2025-09-30 00:00:00'), (2026, '2025-10-01 00:00:00', '2026-09-30 00:00:00');
+INSERT INTO Messages (MessageKey, AgencyKey, dteMessage, Subject, Message) VALUES
+ (1, 0, '2025-10-01 00:00:00', 'Program year open', 'The 2026 program year is open for applications.'),
+ (2, 2, '2025-10-15 00:00:00', 'Staff meeting', 'Monroe staff meeting Friday.');
+
+INSERT INTO IncomePeriods VALUES (1, 'Weekly', 52), (2, 'Bi-Weekly', 26), (3, 'Monthly', 12), (4, 'Annual', 1);
+INSERT INTO MobileCarriers VALUES (1, 'Sample Wireless', 'sms.example.net');

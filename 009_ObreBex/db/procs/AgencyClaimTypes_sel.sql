@@ -1,0 +1,11 @@
+-- The claim types an agency uses per fund program.
+SELECT a.AgencyClaimTypeKey, a.AgencyKey, f.EFPCTKey, f.EAPFPKey, f.ClaimTypeCK, c.CodeName, a.IsActive
+FROM AgencyClaimTypes a
+JOIN FundClaimTypes f ON f.EFPCTKey = a.EFPCTKey
+JOIN EAPFundPrograms p ON p.EAPFPKey = f.EAPFPKey
+LEFT JOIN Codes c ON c.CodeKey = f.ClaimTypeCK
+WHERE (@AgencyKey <= 0 OR a.AgencyKey = @AgencyKey)
+  AND (COALESCE(@EFPCTKey, 0) = 0 OR a.EFPCTKey = @EFPCTKey)
+  AND (COALESCE(@EAPFPKey, 0) = 0 OR f.EAPFPKey = @EAPFPKey)
+  AND (@JustActive = 0 OR a.IsActive = 1)
+  AND (@JustAgency = 0 OR p.AgencyKey = @AgencyKey);

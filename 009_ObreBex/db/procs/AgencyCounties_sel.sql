@@ -1,0 +1,6 @@
+-- The counties an agency serves (all agencies when @AgencyKey is 0 or less).
+SELECT ac.AgencyKey, c.CountyKey, c.CountyName, c.CountyState
+FROM AgencyCounties ac
+JOIN Counties c ON c.CountyKey = ac.CountyKey
+WHERE c.CountyState = @CountyState AND (@AgencyKey <= 0 OR ac.AgencyKey = @AgencyKey)
+ORDER BY c.CountyName;

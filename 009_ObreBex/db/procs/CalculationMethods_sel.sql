@@ -1,0 +1,1 @@
+SELECT CalcMethod, CalcDescription FROM CalculationMethods ORDER BY CalcMethod;

@@ -1,0 +1,10 @@
+-- Fiscal (annual budget) rows whose period meets @dteStart to @dteEnd, 0 keys leave those filters off.
+SELECT f.EAPAFPFiscalKey, f.EAPAFPKey, f.EAPFPKey, a.AgencyKey, f.ProgramYear, f.EAPVendorKey, f.dteStart, f.dteEnd,
+       f.TANFBudget, f.NonTANFBudget, f.MaxBenefitAmount, f.IsElectric, f.IsHeating, f.IsActive
+FROM EAPAFPFiscal f
+JOIN EAPAgencyFundPrograms a ON a.EAPAFPKey = f.EAPAFPKey
+WHERE (COALESCE(@EAPAFPFiscalKey, 0) = 0 OR f.EAPAFPFiscalKey = @EAPAFPFiscalKey)
+  AND (COALESCE(@EAPAFPKey, 0) = 0 OR f.EAPAFPKey = @EAPAFPKey)
+  AND (COALESCE(@EAPFPKey, 0) = 0 OR f.EAPFPKey = @EAPFPKey)
+  AND (@JustActive = 0 OR f.IsActive = 1)
+  AND f.dteStart <= @dteEnd AND f.dteEnd >= @dteStart;

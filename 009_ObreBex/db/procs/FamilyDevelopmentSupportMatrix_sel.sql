@@ -1,0 +1,2 @@
+SELECT FDMatrixThresholdKey, FDMatrixLifeAreaKey, Description, Points FROM FamilyDevelopmentSupportMatrix
+ORDER BY FDMatrixLifeAreaKey, Points DESC;

@@ -1,0 +1,1 @@
+SELECT MasterFundingProgramKey, ProgramName, ProgramYear, ADMS_DevelopmentProgramKey FROM MasterFundingPrograms ORDER BY ProgramYear, ProgramName;

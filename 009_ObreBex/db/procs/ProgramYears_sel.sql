@@ -1,0 +1,1 @@
+SELECT ProgramYear, StartDate, EndDate FROM ProgramYears ORDER BY ProgramYear;

@@ -1,0 +1,1 @@
+SELECT SecurityRoleKey, RoleCode, DisplayName FROM SecurityRoles ORDER BY DisplayName;

@@ -1,0 +1,1 @@
+SELECT TaxRateKey, TaxRate, dteEffective, dteEffectiveEndDate FROM TaxRates ORDER BY dteEffective;

@@ -1,0 +1,143 @@
+-- RIAA database for the SQL Server stand-in (stubs/SqlServer): SQLite tables with the columns the
+-- server classes and the client read. Declared types carry the SQL Server type to the client
+-- (BIT, INT, MONEY, DATETIME, UNIQUEIDENTIFIER, VARCHAR ...).
+
+CREATE TABLE ErrorCode (ErrorNmbr INT PRIMARY KEY, ErrorDesc VARCHAR(255));
+
+CREATE TABLE RIAALicense (License VARCHAR(50), CountyLabel VARCHAR(50), ActiveUsersAllowed INT);
+
+-- The program settings every user row carries (EAP program code, status category ...).
+CREATE TABLE EAPProgramSettings (ProgramCK INT, StatusCategoryKey INT, SummerFillCK INT, SummerCoolCK INT,
+    CentralAppCK INT, ElectricAdder MONEY, MatrixAdder MONEY, MatrixAmountPer MONEY);
+
+CREATE TABLE Codes (CodeKey INTEGER PRIMARY KEY, CategoryKey INT NOT NULL, CodeName VARCHAR(50),
+    CodeDescription VARCHAR(255), InternalID INT, ListOrder INT, IsActive BIT DEFAULT 1);
+
+CREATE TABLE Counties (CountyKey INTEGER PRIMARY KEY, CountyID VARCHAR(10), CountyName VARCHAR(50), CountyState VARCHAR(2));
+
+CREATE TABLE Agency (AgencyKey INTEGER PRIMARY KEY, AAANmbr VARCHAR(10), AgencyName VARCHAR(100), FedID VARCHAR(20),
+    IsState BIT DEFAULT 0, HouseNmbr VARCHAR(20), Address1 VARCHAR(100), Address2 VARCHAR(100), City VARCHAR(50),
+    State VARCHAR(2), ZipCode VARCHAR(5), Zip4 VARCHAR(4), CountyKey INT, PhoneArea VARCHAR(3), PhoneNmbr VARCHAR(8),
+    PhoneExt VARCHAR(6), MainLocationKey INT, dteFiscalStart DATETIME, ShowDetailedTransmittals BIT DEFAULT 0,
+    PrintSSNOnTransmittals BIT DEFAULT 0, EAPContact VARCHAR(100), LastApplicationKey INT DEFAULT 0,
+    LastBatchNmbr INT DEFAULT 0, GroupTransmittals BIT DEFAULT 0, ADMS_OrganizationKey INT,
+    EnableNotifications BIT DEFAULT 0, EnforceBudget BIT DEFAULT 0, AppealToPerson VARCHAR(100),
+    CurrentProgramYear INT, MatrixPoints INT DEFAULT 0);
+
+CREATE TABLE AgencyLocations (AgencyLocationKey INTEGER PRIMARY KEY, AgencyKey INT NOT NULL REFERENCES Agency,
+    LocationDesc VARCHAR(100), IsActive BIT DEFAULT 1, MainLocationKey BIT DEFAULT 0);
+
+CREATE TABLE AgencyCounties (AgencyKey INT NOT NULL REFERENCES Agency, CountyKey INT NOT NULL REFERENCES Counties,
+    PRIMARY KEY (AgencyKey, CountyKey));
+
+CREATE TABLE Users (UserKey INTEGER PRIMARY KEY, AgencyKey INT NOT NULL REFERENCES Agency, FirstName VARCHAR(50),
+    LastName VARCHAR(50), Login VARCHAR(50) NOT NULL, PWD VARCHAR(40), Initials VARCHAR(5), Active BIT DEFAULT 1,
+    Email VARCHAR(100), Roles VARCHAR(255), UserRoleKeys VARCHAR(255), UserPrograms VARCHAR(255),
+    ProgramsUserHasRolesFor VARCHAR(255), DefaultLocationKey INT, OnlySingleLocation BIT DEFAULT 0,
+    IsEAPUser BIT DEFAULT 1, EAPMessagesViewedDate DATETIME, ADMS_UserToken UNIQUEIDENTIFIER,
+    ADMS_WebServiceURL VARCHAR(255), ADMS_WebServiceAuthToken UNIQUEIDENTIFIER,
+    CymeNia_RIAAWServices_SupportData_URL VARCHAR(255));
+
+CREATE TABLE SecurityRoles (SecurityRoleKey INTEGER PRIMARY KEY, RoleCode VARCHAR(10), DisplayName VARCHAR(100));
+
+CREATE TABLE EAPVendor (EAPVendorKey INTEGER PRIMARY KEY, AgencyKey INT DEFAULT 0, VendorCode VARCHAR(20),
+    VendorName VARCHAR(100), Address1 VARCHAR(100), Address2 VARCHAR(100), City VARCHAR(50), State VARCHAR(2),
+    ZipCode VARCHAR(5), Zip4 VARCHAR(4), County INT, CountyState VARCHAR(2), CountyName VARCHAR(50),
+    ContactName VARCHAR(100), EmailAddress VARCHAR(100), VendorTypeCK INT, VendorTypeName VARCHAR(50),
+    VendorTypeDesc VARCHAR(100), BusinessArea VARCHAR(3), BusinessNmbr VARCHAR(8), BusinessExt VARCHAR(6),
+    TollFreeArea VARCHAR(3), TollFreeNmbr VARCHAR(8), TollFreeExt VARCHAR(6), FaxArea VARCHAR(3), FaxNmbr VARCHAR(8),
+    FaxExt VARCHAR(6), FileHeaderCompanyCode VARCHAR(20), BatchHeaderSourceCode VARCHAR(20),
+    BatchHeaderAgencyCode VARCHAR(20), BatchFooterSourceCode VARCHAR(20), BatchFooterAgencyCode VARCHAR(20),
+    PaymentDetailSourceCode VARCHAR(20), PaymentDetailAgencyCode VARCHAR(20), IsElectric BIT DEFAULT 0,
+    IsHeatingFuel BIT DEFAULT 0, IsBulkFuel BIT DEFAULT 0, IsActive BIT DEFAULT 1,
+    DoesElectronicTransmittals BIT DEFAULT 0, GroupTransmittals BIT DEFAULT 0, EAPVendorMasterKey INT);
+
+CREATE TABLE VendorSponsoredPrograms (VendorSponsoredProgramKey INTEGER PRIMARY KEY, EAPVendorKey INT REFERENCES EAPVendor,
+    ProgramName VARCHAR(100), ProgramYear INT, MaxParticipation INT, IsActive BIT DEFAULT 1);
+CREATE TABLE AgencyVendorSponsoredPrograms (AgencyKey INT REFERENCES Agency, VendorSponsoredProgramKey INT
+    REFERENCES VendorSponsoredPrograms, Sequence INT, PRIMARY KEY (AgencyKey, VendorSponsoredProgramKey));
+
+CREATE TABLE AgencyActions (ActionKey INTEGER PRIMARY KEY, AgencyKey INT DEFAULT 0, ActionDescription VARCHAR(100),
+    IsActive BIT DEFAULT 1);
+
+CREATE TABLE EAPFundPrograms (EAPFPKey INTEGER PRIMARY KEY, FundName VARCHAR(100), InternalID INT, AgencyKey INT DEFAULT 0,
+    CalcMethod INT, IsActive BIT DEFAULT 1);
+CREATE TABLE EAPAgencyFundPrograms (EAPAFPKey INTEGER PRIMARY KEY, AgencyKey INT REFERENCES Agency,
+    EAPFPKey INT REFERENCES EAPFundPrograms, dteStart DATETIME, dteEnd DATETIME, IsActive BIT DEFAULT 1);
+CREATE TABLE EAPAFPFiscal (EAPAFPFiscalKey INTEGER PRIMARY KEY, EAPAFPKey INT REFERENCES EAPAgencyFundPrograms,
+    EAPFPKey INT, ProgramYear INT, EAPVendorKey INT DEFAULT 0, dteStart DATETIME, dteEnd DATETIME,
+    TANFBudget MONEY DEFAULT 0, NonTANFBudget MONEY DEFAULT 0, MaxBenefitAmount MONEY DEFAULT 0,
+    IsElectric BIT DEFAULT 0, IsHeating BIT DEFAULT 0, IsActive BIT DEFAULT 1);
+CREATE TABLE EAPAFPFiscalCountyBudget (EAPAFPFCBKey INTEGER PRIMARY KEY, EAPAFPFiscalKey INT REFERENCES EAPAFPFiscal,
+    CountyKey INT REFERENCES Counties, TANFBudget MONEY DEFAULT 0, NonTANFBudget MONEY DEFAULT 0, IsActive BIT DEFAULT 1);
+CREATE TABLE FundClaimTypes (EFPCTKey INTEGER PRIMARY KEY, EAPFPKey INT REFERENCES EAPFundPrograms, ClaimTypeCK INT,
+    IsActive BIT DEFAULT 1);
+CREATE TABLE AgencyClaimTypes (AgencyClaimTypeKey INTEGER PRIMARY KEY, AgencyKey INT REFERENCES Agency,
+    EFPCTKey INT REFERENCES FundClaimTypes, IsActive BIT DEFAULT 1);
+CREATE TABLE MasterFundingPrograms (MasterFundingProgramKey INTEGER PRIMARY KEY, ProgramName VARCHAR(100),
+    ProgramYear INT, ADMS_DevelopmentProgramKey INT);
+CREATE TABLE CalculationMethods (CalcMethod INTEGER PRIMARY KEY, CalcDescription VARCHAR(100));
+
+CREATE TABLE EAPMatrix (EAPMatrixKey INTEGER PRIMARY KEY, EAPProgramYear INT, MatrixInternalId INT, MatrixCategoryDesc VARCHAR(100),
+    Factors VARCHAR(100), Sequence INT, PointValue INT, PointAward INT, AmountPer MONEY, BenefitAmount MONEY);
+CREATE TABLE FamilyDevelopmentSupportMatrix (FDMatrixThresholdKey INTEGER PRIMARY KEY, FDMatrixLifeAreaKey INT,
+    Description VARCHAR(255), Points INT);
+CREATE TABLE EAPFuelMatrix (EAPFuelMatrixKey INTEGER PRIMARY KEY, EAPProgramYear INT, HeatFuelCK INT, FuelDesc VARCHAR(50),
+    MinimumMembers INT, MaximumMembers INT, MinimumIncome MONEY, MaximumIncome MONEY, BenefitAmount MONEY);
+
+CREATE TABLE EAPPoverty (PovertyKey INTEGER PRIMARY KEY, Amount MONEY, PerPerson MONEY, dteEffective DATETIME,
+    dteEffectiveEndDate DATETIME, EffectiveDateString VARCHAR(10));
+
+CREATE TABLE RestrictedSSN (RestrictedSSNKey INTEGER PRIMARY KEY, AgencyKey INT, SSN INT NOT NULL UNIQUE);
+CREATE TABLE IneligibleClients (IneligiblePersonKey INTEGER PRIMARY KEY, AgencyKey INT, UserKey INT, SSN VARCHAR(9),
+    FirstName VARCHAR(50), LastName VARCHAR(50), DOB DATETIME, Reason VARCHAR(255), Ineligible BIT DEFAULT 1);
+
+CREATE TABLE ZipCodes (ZipCode VARCHAR(5) PRIMARY KEY, City VARCHAR(50), State VARCHAR(2), CountyKey INT REFERENCES Counties);
+CREATE TABLE TaxRates (TaxRateKey INTEGER PRIMARY KEY, TaxRate FLOAT, dteEffective DATETIME, dteEffectiveEndDate DATETIME);
+CREATE TABLE ProgramYears (ProgramYear INT PRIMARY KEY, StartDate DATETIME, EndDate DATETIME);
+CREATE TABLE Messages (MessageKey INTEGER PRIMARY KEY, AgencyKey INT DEFAULT 0, dteMessage DATETIME, Subject VARCHAR(100),
+    Message TEXT);
+
+-- One assistance application and its parts (GetBlankApplicationDataSet gives their columns).
+CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, LocationKey INT, UserKey INT,
+    dteApplication DATETIME, ProgramYear INT, VersionGUID UNIQUEIDENTIFIER, EAPApplicationStatus INT,
+    CentralAppStatus INT, SummerFillStatus INT, SummerCoolStatus INT, LocalFundStatus INT, HouseNmbr VARCHAR(20),
+    Address1 VARCHAR(100), Address2 VARCHAR(100), City VARCHAR(50), State VARCHAR(2), ZipCode VARCHAR(5),
+    Zip4 VARCHAR(4), CountyKey INT, Township VARCHAR(50), CongressionalDistrict VARCHAR(10), PhoneArea VARCHAR(3),
+    PhoneNmbr VARCHAR(8), PhoneExt VARCHAR(6), PhoneDesc VARCHAR(50), DwellingCK INT, OwnershipCK INT, HeatFuelCK INT,
+    SecondaryHeatCK INT, CoolingSourceKey INT, ElectricIncluded BIT, HeatIncluded BIT, Subsidized BIT,
+    HeatSourceisOperable BIT, BenefitRegular MONEY, BenefitCrisis MONEY, MatrixPoints INT, MatrixAdder MONEY,
+    RegionalDifferenceAdder MONEY, ElectricEAPVendorKey INT, HeatEAPVendorKey INT, ElectricAccountNumber VARCHAR(50),
+    HeatAccountNumber VARCHAR(50), VendorSponsoredProgramKey INT, HasEAPApp BIT, HasCentralApp BIT, AppliedAt INT,
+    NoMail BIT, OptInEmail BIT, OptInSMS BIT, NotificationEmailAddress VARCHAR(100), SMSAreaCode VARCHAR(3),
+    SMSNmbr VARCHAR(8), SMSCarrierKey INT, FamilyTypeCK INT, YearBuilt INT, SignedBy VARCHAR(100), dteSigned DATETIME,
+    NotifyLetterPrinted BIT, WaterBenefitAmount MONEY, dteWaterService DATETIME, PrevAppKey INT, Interviewer VARCHAR(100));
+CREATE TABLE ApplicationMembers (AppMemberKey INTEGER PRIMARY KEY, ApplicationKey INT REFERENCES Application,
+    PersonKey INT, FirstName VARCHAR(50), MiddleInitial VARCHAR(1), LastName VARCHAR(50), Suffix VARCHAR(5),
+    SSN VARCHAR(9), DOB DATETIME, Gender VARCHAR(1), IsHOH BIT, SignRelatCK INT, Race2CK INT, EthnicityCK INT,
+    Disabled BIT, Veteran BIT, HighSchoolDiplomaCK INT, EmploymentTypeCK INT, InsuranceTypeCK INT,
+    HealthInsurance BIT, Farmer BIT, Migrant BIT, SeasonalFarmer BIT, UseEarnedIncome BIT, Income MONEY);
+CREATE TABLE ApplicationMemberIncomeTypes (AppMembersIncomeTypeKey INTEGER PRIMARY KEY, ApplicationKey INT,
+    AppMemberKey INT REFERENCES ApplicationMembers, IncomeCK INT, IncomeLineTotal MONEY);
+CREATE TABLE ApplicationMemberIncomeDetails (ApplicationMemberIncomeDetailKey INTEGER PRIMARY KEY, ApplicationKey INT,
+    AppMemberKey INT REFERENCES ApplicationMembers, AppMembersIncomeTypeKey INT, IncomePeriodKey INT,
+    Amount MONEY, dteIncome DATETIME);
+CREATE TABLE MembertoAgencyRelationships (AppMemberKey INT, ApplicationKey INT, AgencyKey INT, SignRelatCK INT);
+CREATE TABLE ApplicationNotes (ApplicationNoteKey INTEGER PRIMARY KEY, ApplicationKey INT REFERENCES Application,
+    UserKey INT, dteNote DATETIME, Topic VARCHAR(100), Note TEXT);
+CREATE TABLE ApplicationActions (ApplicationActionKey INTEGER PRIMARY KEY, ApplicationKey INT REFERENCES Application,
+    ActionKey INT, UserKey INT, dteAction DATETIME, Notes TEXT);
+CREATE TABLE ApplicationClaims (ClaimKey INTEGER PRIMARY KEY, ApplicationKey INT REFERENCES Application, LocationKey INT,
+    EAPVendorKey INT, EAPFPKey INT, ClaimTypeCK INT, ClaimStatusCK INT, UserKey INT, BillToName VARCHAR(100),
+    BillToAppMemberKey INT, BillToFirstName VARCHAR(50), BillToLastName VARCHAR(50), IsLandLord BIT, IsPOA BIT,
+    IsThirdParty BIT, AccountNmbr VARCHAR(50), PremiseCode VARCHAR(50), dteClaim DATETIME, ClaimAmount MONEY,
+    TaxAmount MONEY, HasTaxAmount BIT, UnitCount INT, TransmittalKey INT, dtePaid DATETIME,
+    EVClaimDenialKey INT, HVClaimDenialKey INT);
+CREATE TABLE ApplicationReferrals (ApplicationReferralKey INTEGER PRIMARY KEY, ApplicationKey INT REFERENCES Application,
+    ReferralCK INT, dteReferral DATETIME, Notes TEXT);
+CREATE TABLE ApplicationTrashStickers (TrashStickerKey INTEGER PRIMARY KEY, ApplicationKey INT REFERENCES Application,
+    StickerCount INT, BagCount INT, dteDisbursed DATETIME);
+CREATE TABLE Transmittals (TransmittalKey INTEGER PRIMARY KEY, TransmittalNmbr VARCHAR(20), AgencyKey INT,
+    EAPVendorKey INT, dteTransmittal DATETIME, dtePaid DATETIME);
+CREATE TABLE IncomePeriods (IncomePeriodKey INTEGER PRIMARY KEY, PeriodDesc VARCHAR(50), Multiplier FLOAT);
+CREATE TABLE MobileCarriers (SMSCarrierKey INTEGER PRIMARY KEY, CarrierName VARCHAR(50), EmailDomain VARCHAR(100));
