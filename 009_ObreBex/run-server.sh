@@ -1,15 +1,16 @@
 #!/bin/sh
 # Starts the RIAA server on this machine: the SQL Server stand-in (stubs/SqlServer) with the
 # database of 009_ObreBex/db, and the web services of 009 ObreBex under the xsp4 stand-in
-# (stubs/Xsp; Debian's xsp4 4.2 does not start on Mono 6.8) at http://127.0.0.1:PORT/RIAAWService/.
-# It lays out the site in 009_ObreBex/site (the .asmx files, Web.config, Global.asax, bin/ from the
-# build output, AppFiles/ with the client update files), prints the URLs and a line "READY",
+# (stubs/XspHost, xsp4's options; Debian's xsp4 4.2 does not start on Mono 6.8) at
+# http://127.0.0.1:PORT/RIAAWService/. It lays out the site in 009_ObreBex/site (Web.config,
+# Global.asax, RIAAWService/*.asmx, bin/ from the build output, AppFiles/ with the client update
+# files), prints the URLs and a line "READY",
 # and runs until it gets SIGINT/SIGTERM, which stops both servers.
 #
 # usage: 009_ObreBex/run-server.sh [--port 8080] [--db-port 1433] [--adms-port 8090]
 #                                  [--appfiles DIR] [--build]
 #   --appfiles DIR  client files DLL.asmx offers as updates (default: none)
-#   --build         build 009, stubs/Xsp and stubs/SqlServer first (otherwise only when missing)
+#   --build         build 009, stubs/XspHost and stubs/SqlServer first (otherwise only when missing)
 set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
 ROOT=$(dirname "$HERE")
@@ -31,16 +32,15 @@ build() {   # project, output file
     fi
 }
 build 009_ObreBex/src/ObreBex.vbproj 009_ObreBex/src/bin/Debug/ObreBex.dll
-build stubs/Xsp/Xsp.csproj stubs/Xsp/bin/Debug/Xsp.exe
+build stubs/XspHost/XspHost.csproj stubs/XspHost/bin/Debug/XspHost.exe
 build stubs/SqlServer/SqlServer.csproj stubs/SqlServer/bin/Debug/SqlServer.exe
 
 # The site: web/ + the built assemblies + the update files; ports put into Web.config and data.
 SITE="$HERE/site"
 rm -rf "$SITE"
 mkdir -p "$SITE/bin" "$SITE/log" "$SITE/reports" "$SITE/documents"
-cp "$HERE"/web/* "$SITE/"
+cp -r "$HERE"/web/* "$SITE/"
 cp "$HERE"/src/bin/Debug/*.dll "$SITE/bin/"
-cp "$ROOT/stubs/Xsp/bin/Debug/Xsp.exe" "$SITE/bin/"
 sed -i "s|value=\"127.0.0.1,[0-9]*\"|value=\"127.0.0.1,$DB_PORT\"|" "$SITE/Web.config"
 python3 "$HERE/pack-appfiles.py" "$SITE/AppFiles" $APPFILES >&2
 sed -e "s|127.0.0.1:8080/|127.0.0.1:$PORT/|g" -e "s|127.0.0.1:8090/|127.0.0.1:$ADMS_PORT/|g" \
@@ -51,8 +51,8 @@ mono "$ROOT/stubs/SqlServer/bin/Debug/SqlServer.exe" --port "$DB_PORT" \
     --schema "$HERE/db/schema.sql" --data "$SITE/data.sql" --procs "$HERE/db/procs" \
     --db "$SITE/riaa.db" --user riaa --password riaa-db-secret &
 DB_PID=$!
-mono "$ROOT/stubs/Xsp/bin/Debug/Xsp.exe" --port "$PORT" --address 127.0.0.1 \
-    --applications "/RIAAWService:$SITE" --nonstop &
+mono "$ROOT/stubs/XspHost/bin/Debug/XspHost.exe" --port "$PORT" --address 127.0.0.1 \
+    --root "$SITE" --nonstop &
 WEB_PID=$!
 trap 'kill $WEB_PID $DB_PID 2>/dev/null; wait $WEB_PID $DB_PID 2>/dev/null; exit 0' INT TERM
 

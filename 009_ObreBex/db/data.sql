@@ -57,8 +57,8 @@ INSERT INTO Users (UserKey, AgencyKey, FirstName, LastName, Login, PWD, Initials
     'http://127.0.0.1:8090/ADMSDataService/Claims/RIAA/default.asmx', 'A3C1E7B9-5D2F-4A60-8B14-7E9D0C3F6A22',
     'http://127.0.0.1:8080/RIAAWService/SupportData.asmx'),
  (2, 2, 'Lee', 'Local', 'worker', '1EDFDD050D1F75B0E9B4D835C669792999A85CA3', 'LL', 1, 'worker@example.org', 'RSA,RETP,RECR', 2,
-    0, 1, '2025-10-01 00:00:00', NULL,
-    'http://127.0.0.1:8090/ADMSDataService/Claims/RIAA/default.asmx', NULL,
+    0, 1, '2025-10-01 00:00:00', '0B7C4E19-8A2D-4F35-9E61-C5D3A8F20B47',
+    'http://127.0.0.1:8090/ADMSDataService/Claims/RIAA/default.asmx', 'A3C1E7B9-5D2F-4A60-8B14-7E9D0C3F6A22',
     'http://127.0.0.1:8080/RIAAWService/SupportData.asmx'),
  (3, 2, 'Ina', 'Inactive', 'former', '1EDFDD050D1F75B0E9B4D835C669792999A85CA3', 'II', 0, NULL, 'RSA', 2,
     1, 1, '2025-10-01 00:00:00', NULL, NULL, NULL, NULL);
