@@ -31,7 +31,7 @@ namespace ZalvaRio
 
         public RestrictedSSN(bool bShouldDownload = false)
         {
-            bCanEdit = oUser.CanDoThis(DrateRex.BL.Security.RIAAIdentity.RIAAFunctions.EditRestrictedSSN);
+            bCanEdit = oUser.CanDoThis(DrateRex.BL.Security.RIAAIdentity.RIAAFunctions.SysUtilsRestrictedAppSetup);
             if (bShouldDownload)
             {
                 try
@@ -45,9 +45,9 @@ namespace ZalvaRio
                 }
             }
 
-            if (System.IO.File.Exists(Normetra.Utils.FileSystem.ApplicationPath() + oUser.get_ApplicationSettings("RestrictedSSN")))
+            if (System.IO.File.Exists(Normetra.Utils.FileSystem.ApplicationPath() + oUser["RestrictedSSN"]))
             {
-                oMyData = GetDT(Normetra.Utils.FileSystem.ApplicationPath() + oUser.get_ApplicationSettings("RestrictedSSN"), "");
+                oMyData = GetDT(Normetra.Utils.FileSystem.ApplicationPath() + oUser["RestrictedSSN"], "");
             }
         }
 
@@ -69,7 +69,7 @@ namespace ZalvaRio
                     }
                 }
 
-                strFile = AppPath + oUser.get_ApplicationSettings("RestrictedSSN");
+                strFile = AppPath + oUser["RestrictedSSN"];
                 if (System.IO.File.Exists(strFile))
                 {
                     oMyData = GetDT(strFile, "");
@@ -110,7 +110,7 @@ namespace ZalvaRio
 
         public void Save()
         {
-            string FileName = AppPath + oUser.get_ApplicationSettings("RestrictedSSN");
+            string FileName = AppPath + oUser["RestrictedSSN"];
             System.Data.DataSet ds;
             // A table built without a DataSet gets one here so the service receives a DataSet and
             // the later AcceptChanges and HasChanges calls have something to act on.
@@ -145,7 +145,7 @@ namespace ZalvaRio
         {
             bool bOnLine = default;
             var _KeyColumns = new System.Data.DataColumn[1];
-            string FileName = AppPath + oUser.get_ApplicationSettings("RestrictedSSN");
+            string FileName = AppPath + oUser["RestrictedSSN"];
             try
             {
                 bOnLine = DrateRex.BL.CymeNia.RIAAWServiceProxy.RemoveRestrictedSSNFromList(RestrictedSSNKey);
