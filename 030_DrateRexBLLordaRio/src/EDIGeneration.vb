@@ -437,7 +437,7 @@ Public Class EDIGeneration
     Private Function CreateClaimDetail(ByVal oDR As DataRow) As String
         Dim oSB As New StringBuilder
         Dim sTemp As String
-        Dim oAgency As New RIAAAgency.Agency
+        Dim oAgency As New AlleRix.Agency
         Dim sAcctNmbr As String
         Dim sPremCode As String
 

@@ -61,7 +61,7 @@ Friend Class TransBreakFrm
         Catch inoex As IsNotOnlineException
             MessageBox.Show(inoex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             'Render the form Not working
@@ -93,7 +93,7 @@ Friend Class TransBreakFrm
         Catch inoex As IsNotOnlineException
             MessageBox.Show(inoex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             'Render the form Not working

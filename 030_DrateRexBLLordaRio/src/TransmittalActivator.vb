@@ -42,7 +42,7 @@ Public Class TransmittalActivator
             oTransFrm.Focus()
         Catch ex As Exception
             'We need to display the error to the user
-            Dim oEvdelinEx As New DrateRex.RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
 
@@ -60,7 +60,7 @@ Public Class TransmittalActivator
             'Show the report parameter form
             oReportFrm.Show()
         Catch ex As Exception
-            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
     End Sub
@@ -74,7 +74,7 @@ Public Class TransmittalActivator
             oTransBreakDownFrm.MdiParent = oParent
             oTransBreakDownFrm.Show()
         Catch ex As Exception
-            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
     End Sub
@@ -91,7 +91,7 @@ Public Class TransmittalActivator
             oRptUnpaidTransmittals.RunUnpaidTransmittalsReport(oParent)
 
         Catch ex As Exception
-            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
     End Sub
@@ -100,7 +100,7 @@ Public Class TransmittalActivator
             Dim oRptLogic As New VendorResponse()
             oRptLogic.ProcessVendorResponse(oParent)
         Catch ex As Exception
-            Dim oEvdelinEx As New RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
     End Sub
@@ -133,7 +133,7 @@ Public Class TransmittalActivator
             oTransFrm.Focus()
         Catch ex As Exception
             'We need to display the error to the user
-            Dim oEvdelinEx As New DrateRex.RIAAException.RIAAException(ex)
+            Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try
 

@@ -13,11 +13,11 @@ Friend Class TransmittalSelect
     Public Sub New(ByRef oParent As Form, ByVal eType As TransmittalSelectType)
 
         ' The permission check runs before InitializeComponent, so a user without
-        ' VendorFundSourceTransmittals rights gets InvalidCredentialsException and no controls are
+        ' Transmittals rights gets InvalidCredentialsException and no controls are
         ' built.
         oUser = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
-        If Not (oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.VendorFundSourceTransmittals)) Then
-            Throw New Exceptions.InvalidCredentialsException()
+        If Not (oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.Transmittals)) Then
+            Throw New InvalidCredentialsException()
         End If
 
         ' This call is required by the Windows Form Designer.
@@ -46,7 +46,7 @@ Friend Class TransmittalSelect
     ''' not enforced as an upper limit.
     ''' </summary>
     Private Function GetLastBatchNumber() As Integer
-        Dim oData As New BL.EVDELINAgency.Agency
+        Dim oData As New BL.AlleRix.Agency
 
         Call oData.LoadExisting(False)
 
@@ -161,12 +161,12 @@ Friend Class TransmittalSelect
                     Me.Working()
                     Call MoratoriumBatch()
             End Select
-        Catch ex As Exceptions.InvalidCredentialsException
+        Catch ex As InvalidCredentialsException
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                            MessageBoxIcon.Exclamation, _
                            MessageBoxDefaultButton.Button1, _
                            MessageBoxOptions.DefaultDesktopOnly)
-        Catch ex As Exceptions.IsNotOnlineException
+        Catch ex As IsNotOnlineException
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                            MessageBoxIcon.Exclamation, _
                            MessageBoxDefaultButton.Button1, _
@@ -235,7 +235,7 @@ Friend Class TransmittalSelect
                     ' Pending window messages are processed so the screen redraws before the label
                     ' report starts.
                     Application.DoEvents()
-                    Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Trans)
+                    Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
                     ' The labels receive the vendor count returned by the transmittal run.
                     oData.PrintReport(Me.ParentForm, nvendors)
                 End If
@@ -257,7 +257,7 @@ Friend Class TransmittalSelect
             Else
                 If MessageBox.Show("Do you wish to print labels for these vendors?", "Print Labels", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.Yes Then
                     Application.DoEvents()
-                    Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Trans)
+                    Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
                     ' This differs from TransmittalBatch only in calling RunMoratorium and passing
                     ' True as the third PrintReport argument.
                     oData.PrintReport(Me.ParentForm, nvendors, True)

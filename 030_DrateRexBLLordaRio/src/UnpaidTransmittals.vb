@@ -20,12 +20,12 @@ Friend Class UnpaidTransmittals
             oUser.ChangeAppStatus(Me, "Generating the Transmittal Breakdown by Remote Location Detail Report")
             oTrans.UnpaidTransmittals()
             oTrans = Nothing 'destroy oTrans object
-        Catch ex As Exceptions.InvalidCredentialsException
+        Catch ex As InvalidCredentialsException
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, _
                             MessageBoxDefaultButton.Button1, _
                             MessageBoxOptions.DefaultDesktopOnly)
-        Catch ex As Exceptions.IsNotOnlineException
+        Catch ex As IsNotOnlineException
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
                            MessageBoxIcon.Exclamation, _
                            MessageBoxDefaultButton.Button1, _

@@ -78,7 +78,7 @@ Friend Class VendFundMoratoriumFrm
                     System.Windows.Forms.MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                 Application.DoEvents()
                 Working()
-                oVndRplLgc = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Label)
+                oVndRplLgc = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
                 oVndRplLgc.PrintReport(_oTrans.ParentForm, lngTCnt, True)
 
             End If

@@ -49,15 +49,15 @@ Friend Class VendFundTrans
 	''' <remarks></remarks>
 	Public Sub New(ByVal oParent As Windows.Forms.Form, ByVal eType As VendFundTransType)
 
-		' Running transmittals needs ProcessTransmittals; a reprint needs only AccessTransmittals.
+		' Running transmittals needs RunTransmittals; a reprint needs only Transmittals.
 		' The check comes before the online check, so missing rights are reported first.
 		If eType = VendFundTransType.RunTransmittals Then
-			If Not oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.ProcessTransmittals) Then
-				Throw New DrateRex.BL.Security.InvalidCredentialsException
+			If Not oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.RunTransmittals) Then
+				Throw New DrateRex.BL.InvalidCredentialsException
 			End If
 		Else
-			If Not oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.AccessTransmittals) Then
-				Throw New DrateRex.BL.Security.InvalidCredentialsException
+			If Not oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.Transmittals) Then
+				Throw New DrateRex.BL.InvalidCredentialsException
 			End If
 		End If
 
@@ -442,7 +442,7 @@ Friend Class VendFundTrans
 		' Raised after any report has been shown. The caller gets NoDataException whenever either
 		' set is empty, even if the other set was reported.
 		If sMsg <> "" Then
-			Throw New DrateRex.BL.Exceptions.NoDataException(sMsg)
+			Throw New DrateRex.BL.NoDataException(sMsg)
 		End If
 
 

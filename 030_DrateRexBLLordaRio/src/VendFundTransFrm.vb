@@ -128,7 +128,7 @@ Friend Class VendFundTransFrm
                         Application.DoEvents()
 
                         Me.Working()
-                        reports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.Labels)
+                        reports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
                         reports.PrintReport(_oTrans.ParentForm, rowID)
                     End If
 
