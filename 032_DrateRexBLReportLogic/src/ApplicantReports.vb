@@ -167,7 +167,7 @@ Public Class ApplicantReports
     ''' </summary>
     Public Function GetReferralTypes() As DataView
         Dim oCodes As New DrateRex.BL.QualeDor.Codes(DrateRex.BL.QualeDor.Codes.CodeCategories.ReferralOptions)
-        Return oCodes.get_ObjectData()
+        Return oCodes.ObjectData()
     End Function
 
 #End Region

@@ -70,7 +70,7 @@ Public Class ClientReports
     Public Sub LoadCodesListBox(ByRef clBox As CheckedListBox)
         Dim oCodes As New DrateRex.BL.QualeDor.Codes(DrateRex.BL.QualeDor.Codes.CodeCategories.EAPApplicationStatus, True, "All")
 
-        clBox.DataSource = oCodes.get_ObjectData()
+        clBox.DataSource = oCodes.ObjectData()
         clBox.DisplayMember = "CodeDescription"
         clBox.ValueMember = "CodeKey"
     End Sub

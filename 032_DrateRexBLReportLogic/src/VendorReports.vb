@@ -72,7 +72,7 @@ Public Class VendorReports
     Public Sub LoadVendorTypesComboBox(ByRef oCombo As ComboBox)
         Dim oCodes As New DrateRex.BL.QualeDor.Codes(DrateRex.BL.QualeDor.Codes.CodeCategories.EAPVendorTypes)
 
-        oCombo.DataSource = oCodes.get_ObjectData()
+        oCombo.DataSource = oCodes.ObjectData()
         oCombo.DisplayMember = "CodeDescription"
         oCombo.ValueMember = "CodeKey"
     End Sub
