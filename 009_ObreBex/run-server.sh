@@ -2,25 +2,26 @@
 # Starts the RIAA server on this machine: the SQL Server stand-in (stubs/SqlServer) with the
 # database of 009_ObreBex/db, and the web services of 009 ObreBex under the xsp4 stand-in
 # (stubs/XspHost, xsp4's options; Debian's xsp4 4.2 does not start on Mono 6.8) at
-# http://127.0.0.1:PORT/RIAAWService/. It lays out the site in 009_ObreBex/site (Web.config,
-# Global.asax, RIAAWService/*.asmx, bin/ from the build output, AppFiles/ with the client update
-# files), prints the URLs and a line "READY",
-# and runs until it gets SIGINT/SIGTERM, which stops both servers.
+# http://127.0.0.1:PORT/RIAAWService/. It lays out the site (Web.config, Global.asax,
+# RIAAWService/*.asmx, bin/ from the build output, AppFiles/ with the client update files),
+# prints the URLs and a line "READY", and runs until it gets SIGINT/SIGTERM, which stops both.
 #
 # usage: 009_ObreBex/run-server.sh [--port 8080] [--db-port 1433] [--adms-port 8090]
-#                                  [--appfiles DIR] [--build]
+#                                  [--appfiles DIR] [--site DIR] [--build]
 #   --appfiles DIR  client files DLL.asmx offers as updates (default: none)
+#   --site DIR      where to lay out the site and the database file (default: 009_ObreBex/site)
 #   --build         build 009, stubs/XspHost and stubs/SqlServer first (otherwise only when missing)
 set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
 ROOT=$(dirname "$HERE")
-PORT=8080; DB_PORT=1433; ADMS_PORT=8090; APPFILES=; BUILD=
+PORT=8080; DB_PORT=1433; ADMS_PORT=8090; APPFILES=; BUILD=; SITE="$HERE/site"
 while [ $# -gt 0 ]; do
     case "$1" in
         --port) PORT=$2; shift 2 ;;
         --db-port) DB_PORT=$2; shift 2 ;;
         --adms-port) ADMS_PORT=$2; shift 2 ;;
         --appfiles) APPFILES=$2; shift 2 ;;
+        --site) SITE=$2; shift 2 ;;
         --build) BUILD=1; shift ;;
         *) echo "unknown option $1" >&2; exit 2 ;;
     esac
@@ -36,7 +37,6 @@ build stubs/XspHost/XspHost.csproj stubs/XspHost/bin/Debug/XspHost.exe
 build stubs/SqlServer/SqlServer.csproj stubs/SqlServer/bin/Debug/SqlServer.exe
 
 # The site: web/ + the built assemblies + the update files; ports put into Web.config and data.
-SITE="$HERE/site"
 rm -rf "$SITE"
 mkdir -p "$SITE/bin" "$SITE/log" "$SITE/reports" "$SITE/documents"
 cp -r "$HERE"/web/* "$SITE/"
