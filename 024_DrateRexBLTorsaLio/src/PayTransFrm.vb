@@ -92,7 +92,7 @@ Public Class PayTransFrm
             .Columns("MyButton").CellAppearance.TextHAlign = HAlign.Right
             .Columns("MyButton").CellAppearance.TextVAlign = VAlign.Middle
             .Columns("MyButton").Style = ColumnStyle.Button
-            .Columns("MyButton").ButtonDisplayStyle = ButtonDisplayStyle.Always
+            .Columns("MyButton").ButtonDisplayStyle = Infragistics.Win.UltraWinGrid.ButtonDisplayStyle.Always
             .Columns("MyButton").Width = 50
 
             ' MyButton is left out so it keeps its fixed width of 50.

@@ -24,9 +24,9 @@ Public Class Payments
     Private _iClaimAmount As Double = 0
 
     Public Sub New(ByVal oParent As System.Windows.Forms.Form)
-        ' Construction fails when offline or when the user lacks the Payments function.
+        ' Construction fails when offline or when the user lacks the TransmittalPayments function.
         If Not Ping.IsOnline() Then Throw New IsNotOnlineException()
-        If Not oUser.CanDoThis(RIAAFunctions.Payments) Then Throw New InvalidCredentialsException()
+        If Not oUser.CanDoThis(RIAAFunctions.TransmittalPayments) Then Throw New InvalidCredentialsException()
 
         _oParent = oParent
     End Sub
@@ -148,16 +148,16 @@ Public Class Payments
 
     Public Sub SentToFiscalReport(ByVal dFiscal As Date)
         Dim oReport As New rptTransSentToFiscal
-        Dim oVS As New DrateRex.BL.EVDELINVendors.VendorSource
+        Dim oVS As New DrateRex.BL.DorvaTor.VendorSource
         Dim sVendorCodes() As String = Nothing
         Dim sKeep As String = ""
-        Dim oCodes As DrateRex.BL.EVDELINCodes.Codes
+        Dim oCodes As DrateRex.BL.QualeDor.Codes
         Dim oDS As DataSet
         Dim oDV As DataView
         Dim bFound As Boolean
         Dim sVC As String
 
-        oCodes = New DrateRex.BL.EVDELINCodes.Codes(EVDELINCodes.Codes.CodeCategories.NONE, False, "Select All", False, "IsSelected")
+        oCodes = New DrateRex.BL.QualeDor.Codes(QualeDor.Codes.CodeCategories.UseConstructor, False, "Select All", False, "IsSelected")
         oCodes.LoadExisting()
         oVS.LoadExisting(True)
         oDV = New System.Data.DataView(oVS.ObjectData)

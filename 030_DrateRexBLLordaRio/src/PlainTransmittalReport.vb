@@ -3,7 +3,8 @@
 ''' with the title, captioned header fields and one caption per detail column; a group header per
 ''' value of one column (a transmittal, a batch, a vendor) with that group's fields; a detail line
 ''' with one text box per column, bound by DataField to a column of the data the report is given;
-''' and the totals of the amount columns with the count of lines, per group and for the report.
+''' and, where the report has groups or totals, the totals of the amount columns with the count of
+''' lines, per group and for the report.
 ''' </summary>
 Public Class PlainTransmittalReport
     Inherits DataDynamics.ActiveReports.ActiveReport
@@ -49,7 +50,6 @@ Public Class PlainTransmittalReport
         Me.Sections.Add(Me.Detail)
         Me.Sections.Add(Me.GroupFooter1)
         Me.Sections.Add(Me.ReportFooter)
-        _txtReportCount = NewTotal(Me.ReportFooter, "txtReportCount", "Count")
     End Sub
 
     ''' <summary>
@@ -72,6 +72,7 @@ Public Class PlainTransmittalReport
         Next
         Me.GroupHeader1.Height = _nGroupTop
         _txtGroupCount = NewTotal(Me.GroupFooter1, "txtGroupCount", "Count")
+        If _txtReportCount Is Nothing Then _txtReportCount = NewTotal(Me.ReportFooter, "txtReportCount", "Count")
     End Sub
 
     ''' <summary>
@@ -92,6 +93,7 @@ Public Class PlainTransmittalReport
         Me.Detail.Controls.Add(oField)
         _nDetailLeft += nWidth
         If bTotal Then
+            If _txtReportCount Is Nothing Then _txtReportCount = NewTotal(Me.ReportFooter, "txtReportCount", "Count")
             _sTotalFields.Add(sDataField)
             If Not _txtGroupCount Is Nothing Then _oGroupTotals.Add(NewTotal(Me.GroupFooter1, "txtGroup" & sDataField, sCaption))
             _oReportTotals.Add(NewTotal(Me.ReportFooter, "txtTotal" & sDataField, sCaption))
@@ -178,6 +180,7 @@ Public Class PlainTransmittalReport
     End Sub
 
     Private Sub ReportFooter_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportFooter.Format
+        If _txtReportCount Is Nothing Then Exit Sub
         _txtReportCount.Text = CStr(_nReportCount)
         For i As Integer = 0 To _oReportTotals.Count - 1
             _oReportTotals(i).Text = Format(_nReportSums(i), "c")
