@@ -72,8 +72,8 @@ Public Class BegEndDtSelFrm
     Private Sub BegEndDtSelFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Exit Sub matters here. The report selection below raises handlers that use report
         ' objects that would not yet exist.
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.canWork) AndAlso _
-          Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.canRead) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ViewReportsAgencyLevel) AndAlso _
+          Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ViewReportsStateLevel) Then
             Me.Close()
             Exit Sub
         End If
