@@ -74,7 +74,12 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
         internal void LayoutButtons()
         {
             pad.Controls.Clear();
-            foreach (var b in Buttons.Where(b => b.Visible))
+            var shown = Buttons.Where(b => b.Visible).ToList();
+            pad.RowCount = Math.Max(1, (shown.Count + pad.ColumnCount - 1) / pad.ColumnCount);
+            pad.ColumnStyles.Clear(); pad.RowStyles.Clear();
+            for (int i = 0; i < pad.ColumnCount; i++) pad.ColumnStyles.Add(new ColumnStyle(SizeType.Percent, 100f / pad.ColumnCount));
+            for (int i = 0; i < pad.RowCount; i++) pad.RowStyles.Add(new RowStyle(SizeType.Percent, 100f / pad.RowCount));
+            foreach (var b in shown)
             {
                 var btn = new Button { Text = b.Text ?? b.Key, Dock = DockStyle.Fill, Margin = new Padding(1) };
                 var cb = b;

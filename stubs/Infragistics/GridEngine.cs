@@ -167,7 +167,8 @@ namespace Infragistics.Win.UltraWinGrid
             if (watched != null) { watched.ListChanged -= OnListChanged; watched = null; }
             string dm = dataMember;
             if (dataSource is DataSet set && string.IsNullOrEmpty(dm) && set.Tables.Count > 0) dm = set.Tables[0].TableName;
-            list = dataSource == null ? null : ListBindingHelper.GetList(dataSource, dm) as IList;
+            try { list = dataSource == null ? null : ListBindingHelper.GetList(dataSource, dm) as IList; }
+            catch (ArgumentException) { list = null; }   // a DataMember the source does not have shows no rows
             watched = list as IBindingList;
             if (watched != null) watched.ListChanged += OnListChanged;
 

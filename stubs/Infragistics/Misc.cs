@@ -23,6 +23,12 @@ namespace Infragistics.Win.Misc
         Appearance appearance = new Appearance();
         public Appearance Appearance { get { return appearance; } set { appearance = value ?? new Appearance(); appearance.ApplyTo(this); } }
         public Color BackColorInternal { get { return BackColor; } set { BackColor = value; } }
+        // Space between the border and the text, horizontally and vertically.
+        public new Size Padding
+        {
+            get { return new Size(base.Padding.Left, base.Padding.Top); }
+            set { base.Padding = new System.Windows.Forms.Padding(value.Width, value.Height, value.Width, value.Height); }
+        }
         public UIElementBorderStyle BorderStyleInner { get; set; }
         public UIElementBorderStyle BorderStyleOuter { get; set; }
         public bool UseAppStyling { get; set; }

@@ -107,10 +107,12 @@ namespace Infragistics.Win.UltraWinTabControl
     {
         UltraTab previous;
         bool syncing;
-        public UltraTabControl() { Tabs = new UltraTabsCollection(this); }
+        public UltraTabControl() { Tabs = new UltraTabsCollection(this); TabPageMargins = new Margins(ApplyMargins); }
         public UltraTabsCollection Tabs { get; }
         public UltraTabSharedControlsPage SharedControlsPage { get; set; }
-        public Padding TabPageMargins { get; set; }
+        public Margins TabPageMargins { get; }
+        // The margins are the padding of each tab page.
+        internal void ApplyMargins() { foreach (var t in Tabs.List) if (t.Host != null) t.Host.Padding = new Padding(TabPageMargins.Left, TabPageMargins.Top, TabPageMargins.Right, TabPageMargins.Bottom); }
         public UltraTabControlStyle Style { get; set; }
         public Infragistics.Win.UltraWinTabs.TabStyle TabStyle { get; set; }
         public Infragistics.Win.UltraWinTabs.TabOrientation TabOrientation { get; set; }
@@ -183,6 +185,6 @@ namespace Infragistics.Win.UltraWinTabControl
         }
 
         public void BeginInit() { }
-        public void EndInit() { SyncTabs(); }
+        public void EndInit() { SyncTabs(); ApplyMargins(); }
     }
 }

@@ -103,6 +103,17 @@ namespace Infragistics.Win
         }
     }
 
+    public class Margins
+    {
+        readonly Action changed;
+        internal Margins(Action onChange) { changed = onChange; }
+        int l, r, t, b;
+        public int Left { get { return l; } set { l = value; changed?.Invoke(); } }
+        public int Right { get { return r; } set { r = value; changed?.Invoke(); } }
+        public int Top { get { return t; } set { t = value; changed?.Invoke(); } }
+        public int Bottom { get { return b; } set { b = value; changed?.Invoke(); } }
+    }
+
     public class PropertyChangedEventArgs : EventArgs
     {
         public PropertyChangedEventArgs(string name) { PropertyName = name; }
