@@ -250,9 +250,12 @@ Public Class AwardBalancesFrm
         For Each row As UltraGridRow In Me.LineItemsGrd.Rows
 
             DevelopmentProgramKey = CInt(row.Cells.Item("ProgramLineItemKey").Value)
-            ' Only the first matching obligated row is used, and a line item with no match keeps
-            ' whatever its ObligatedFunds cell already held.
-            ObligatedRows = Me.ObligatedFunds.Select("EAPFPKey = " + DevelopmentProgramKey.ToString)
+            ' The obligated amounts are keyed by funding program, so the line item's funding
+            ' program is found first. Only the first matching obligated row is used, and a line
+            ' item with no match keeps whatever its ObligatedFunds cell already held.
+            Dim oProgram As EAPFundingProgram = EAPFundingPrograms.Find(Function(p) p.LineItemKey = DevelopmentProgramKey)
+            If oProgram Is Nothing Then Continue For
+            ObligatedRows = Me.ObligatedFunds.Select("EAPFPKey = " + oProgram.EAPFPKey.ToString)
 
             If ObligatedRows.Length > 0 Then
                 row.Cells.Item("ObligatedFunds").Value = ObligatedRows(0).Item("Obligated")

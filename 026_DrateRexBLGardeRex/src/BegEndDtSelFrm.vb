@@ -146,6 +146,10 @@ Public Class BegEndDtSelFrm
                 rbTrashBagsRpt.Checked = True
             Case "rptWaterProgramReport"
                 rbWaterProgramRpt.Checked = True
+            Case "rptWaterProgramSummaryReport"
+                rbWaterProgramSummaryRpt.Checked = True
+            Case "rptWaterProgramTotalsReport"
+                rbWaterProgramTotalsRpt.Checked = True
             Case "rptClaimsByDateRange"
                 rbClaimsByDateRange.Checked = True
             Case "rptClientProgramsReport"
