@@ -6,7 +6,7 @@ Public Class BatchClaimsFrm
 #Region " Windows Form Designer generated code "
 
 
-    Private WithEvents oAgency As New BL.RIAAAgency.Agency
+    Private WithEvents oAgency As New BL.AlleRix.Agency
     Dim SvcPrxy As New BL.CymeNia.RIAAWServiceProxy
     ''' <summary>
     ''' Separate instances give the existing and allocated combos separate binding currency, so a
@@ -14,9 +14,9 @@ Public Class BatchClaimsFrm
     ''' </summary>
     Private WithEvents _oClaimTypes As New BL.ObtaTro.ClaimTypeSupport
     Private WithEvents _oClaimTypesA As New BL.ObtaTro.ClaimTypeSupport
-    Private WithEvents _oFundPrograms As New BL.RIAAFundSrc.FundingSource
-    Dim Codes As New BL.RIAACodes.Codes(BL.RIAACodes.Codes.CodeCategories.HeatSrc, True, "(Heat Source)", False, "IsSelected")
-    Dim OwnershipCodes As New BL.RIAACodes.Codes(BL.RIAACodes.Codes.CodeCategories.OwnershipType, True, "(Ownership Type)", False, "IsSelected")
+    Private WithEvents _oFundPrograms As New BL.DalvoNex.FundingSource
+    Dim Codes As New BL.QualeDor.Codes(BL.QualeDor.Codes.CodeCategories.Fuel, True, "(Heat Source)", False, "IsSelected")
+    Dim OwnershipCodes As New BL.QualeDor.Codes(BL.QualeDor.Codes.CodeCategories.EAPOwnerShip, True, "(Ownership Type)", False, "IsSelected")
     Dim oDS As New DataSet
     Dim oDT As New DataTable
     Dim oDC As DataColumn

@@ -1418,7 +1418,7 @@ Public Class MonitorFrm
         ' CriteriaCodeKey selects which criterium, with its selectable values, fills the values
         ' grid.
         Dim CriteriaID As Integer = CType(CType(_CriteriaCurrencyMgr.Current, DataRowView).Item("CriteriaCodeKey"), Integer)
-        Dim c As Monitor.Session.Criterium = _Monitor.CurrentSession.Item(CriteriaID)
+        Dim c As DataView = _Monitor.CurrentSession.CriteriaValues(CriteriaID)
 
         grdCriteriaValues.DataSource = c
         grdCriteriaValues.DataBind()

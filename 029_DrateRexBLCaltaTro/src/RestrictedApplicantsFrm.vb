@@ -33,8 +33,8 @@ Public Class RestrictedApplicantsFrm
         If rowCount > 0 Then
             ' The text box and the list use the same source, so the SSN shown for editing follows
             ' the list selection.
-            Me.BindField(umeSSN, "text", oRestrictedSSN.RestrictedSSN, "SSN")
-            lbRestApps.DataSource = oRestrictedSSN.RestrictedSSN
+            Me.BindField(umeSSN, "text", oRestrictedSSN.a, "SSN")
+            lbRestApps.DataSource = oRestrictedSSN.a
             lbRestApps.DisplayMember = "SSN"
             lbRestApps.ValueMember = "RestrictedSSNKey"
             ' Select the last row, which is where a row from Add New is expected to land; with 3
