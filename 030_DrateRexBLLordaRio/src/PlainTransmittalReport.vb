@@ -67,7 +67,8 @@ Public Class PlainTransmittalReport
     Protected Sub GroupBy(ByVal sDataField As String, ByVal ParamArray sFieldsAndCaptions() As String)
         Me.GroupHeader1.DataField = sDataField
         For i As Integer = 0 To sFieldsAndCaptions.Length - 2 Step 2
-            NewField(Me.GroupHeader1, "txt" & sFieldsAndCaptions(i), sFieldsAndCaptions(i + 1), _nGroupTop, sFieldsAndCaptions(i))
+            Dim oField As DataDynamics.ActiveReports.TextBox = NewField(Me.GroupHeader1, "txt" & sFieldsAndCaptions(i), sFieldsAndCaptions(i + 1), _nGroupTop, sFieldsAndCaptions(i))
+            If sFieldsAndCaptions(i).StartsWith("dte") OrElse sFieldsAndCaptions(i).EndsWith("Date") Then oField.OutputFormat = "d"
             _nGroupTop += 0.2!
         Next
         Me.GroupHeader1.Height = _nGroupTop
@@ -142,11 +143,13 @@ Public Class PlainTransmittalReport
     End Function
 
     ''' <summary>
-    ''' The column captions go below the header fields.
+    ''' The column captions go below the header fields; a report that prints no detail lines
+    ''' prints no captions.
     ''' </summary>
     Private Sub PlainTransmittalReport_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         For Each oCaption As DataDynamics.ActiveReports.Label In _oCaptions
             oCaption.Top = _nHeaderTop
+            oCaption.Visible = Me.Detail.Visible
         Next
         Me.PageHeader.Height = _nHeaderTop + 0.2!
         _nReportCount = 0
