@@ -133,3 +133,14 @@ INSERT INTO Messages (MessageKey, AgencyKey, dteMessage, Subject, Message) VALUE
 
 INSERT INTO IncomePeriods VALUES (1, 'Weekly', 52), (2, 'Bi-Weekly', 26), (3, 'Monthly', 12), (4, 'Annual', 1);
 INSERT INTO MobileCarriers VALUES (1, 'Sample Wireless', 'sms.example.net');
+
+-- Setup and administration (issue 13).
+INSERT INTO CodeCategories VALUES (1, 'Claim Types'), (4, 'Family Types'), (5, 'Heating Fuels'), (7, 'Income Types'),
+ (8, 'Races'), (9, 'Referrals'), (10, 'Claim Status'), (16, 'Dwelling Types'), (17, 'Ownership'), (18, 'Relationships'),
+ (20, 'Programs'), (29, 'EAP Application Status'), (30, 'Vendor Types'), (35, 'Summer Fill Status'),
+ (36, 'Summer Cool Status'), (43, 'Races (new)'), (44, 'Ethnicity');
+INSERT INTO EAPVendorMaster VALUES (1, '-- No master vendor --'), (2, 'Hoosier Power & Light (all offices)');
+INSERT INTO Settings VALUES (1, 'DocumentStorage', 'documents');
+INSERT INTO EntityTypes VALUES (1, 'Application'), (2, 'Vendor'), (3, 'Agency');
+INSERT INTO DocumentTypes VALUES (1, 'Proof of income', 1), (2, 'Utility bill', 1);
+INSERT INTO DocumentTypeEntityTypes VALUES (1, 1, 1, 1), (2, 2, 1, 0), (3, 2, 2, 0);

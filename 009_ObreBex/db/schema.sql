@@ -141,3 +141,22 @@ CREATE TABLE Transmittals (TransmittalKey INTEGER PRIMARY KEY, TransmittalNmbr V
     EAPVendorKey INT, dteTransmittal DATETIME, dtePaid DATETIME);
 CREATE TABLE IncomePeriods (IncomePeriodKey INTEGER PRIMARY KEY, PeriodDesc VARCHAR(50), Multiplier FLOAT);
 CREATE TABLE MobileCarriers (SMSCarrierKey INTEGER PRIMARY KEY, CarrierName VARCHAR(50), EmailDomain VARCHAR(100));
+
+-- Setup and administration (issue 13): code categories, master vendors, notifications, settings,
+-- user system versions, application exceptions and document management.
+CREATE TABLE CodeCategories (CategoryKey INTEGER PRIMARY KEY, CategoryDesc VARCHAR(100));
+CREATE TABLE EAPVendorMaster (EAPVendorMasterKey INTEGER PRIMARY KEY, MasterVendorName VARCHAR(100));
+CREATE TABLE Notifications (NotificationKey INTEGER PRIMARY KEY, ADMS_DrawKey INT, TransmittalKeyList TEXT,
+    ApplicationKeyList TEXT, MessageTypeCK INT, AgencyKey INT, ProgramYear INT, dteCreated DATETIME);
+CREATE TABLE Settings (SettingKey INT, AppSetting VARCHAR(100), SettingValue VARCHAR(255), PRIMARY KEY (SettingKey, AppSetting));
+CREATE TABLE UserSystemVersions (UserKey INT PRIMARY KEY, WindowsVersion VARCHAR(255), FrameworkVersions VARCHAR(255),
+    dteUpdated DATETIME);
+CREATE TABLE ApplicationExceptions (ApplicationExceptionKey INTEGER PRIMARY KEY, ApplicationKey INT, ExceptionCode VARCHAR(20),
+    UserKey INT, AgencyKey INT, ExceptionReason VARCHAR(255), dteException DATETIME);
+CREATE TABLE EntityTypes (EntityTypeKey INTEGER PRIMARY KEY, EntityTypeName VARCHAR(100));
+CREATE TABLE DocumentTypes (DocumentTypeKey INTEGER PRIMARY KEY, DocumentTypeName VARCHAR(100), IsActive BIT DEFAULT 1);
+CREATE TABLE DocumentTypeEntityTypes (DocumentTypeEntityTypeKey INTEGER PRIMARY KEY, DocumentTypeKey INT REFERENCES DocumentTypes,
+    EntityTypeKey INT REFERENCES EntityTypes, IsRequired BIT DEFAULT 0);
+CREATE TABLE DocumentEntities (DocumentEntityKey INTEGER PRIMARY KEY, EntityKey INT, EntityTypeKey INT, DocumentKey INT);
+CREATE TABLE Documents (DocumentKey INTEGER PRIMARY KEY, DocumentTypeKey INT REFERENCES DocumentTypes, EntityKey INT,
+    DocumentName VARCHAR(255), RelativeStoragePath VARCHAR(255), FileName VARCHAR(255), dteAdded DATETIME);
