@@ -43,7 +43,6 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
         public CalculatorButtonEventArgs(CalculatorButton button) { Button = button; }
         public CalculatorButton Button { get; }
     }
-    public delegate void CalculatorButtonEventHandler(object sender, CalculatorButtonEventArgs e);
 
     public class UltraCalculator : Control, ISupportInitialize
     {
@@ -69,7 +68,6 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
             get { return decimal.TryParse(display.Text, NumberStyles.Number, CultureInfo.CurrentCulture, out var d) ? d : 0m; }
         }
         public object Value { get { return DisplayValue; } set { Text = Convert.ToString(value); } }
-        public event CalculatorButtonEventHandler AfterButtonClicked;
 
         internal void LayoutButtons()
         {
@@ -108,7 +106,6 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
                 pendingOp = k == "=" ? null : k;
                 fresh = true;
             }
-            AfterButtonClicked?.Invoke(this, new CalculatorButtonEventArgs(b));
         }
 
         static decimal Apply(decimal a, string op, decimal b)

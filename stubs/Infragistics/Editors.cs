@@ -20,7 +20,6 @@ namespace Infragistics.Win
         internal Action<object> Set;
         internal Control Owner;
         public object Value { get { return Get?.Invoke(); } set { Set?.Invoke(value); } }
-        public bool IsInEditMode { get { return Owner != null && Owner.Focused; } }
     }
 
     public class EditorWithMask : EmbeddableEditorBase
@@ -77,7 +76,6 @@ namespace Infragistics.Win.UltraWinEditors
         {
             return c != null && hosts.TryGetValue(c, out var b) ? b : null;
         }
-        public bool IsDroppedDown { get { return dropDown != null && dropDown.Visible; } }
         public void DropDown()
         {
             if (Owner == null) return;
@@ -111,7 +109,6 @@ namespace Infragistics.Win.UltraWinEditors
     {
         public EditorButtonEventArgs(EditorButtonBase button) { Button = button; }
         public EditorButtonBase Button { get; }
-        public object Context { get { return Button?.Owner; } }
     }
     public delegate void EditorButtonEventHandler(object sender, EditorButtonEventArgs e);
 
@@ -154,7 +151,6 @@ namespace Infragistics.Win.UltraWinEditors
         public string NullText { get; set; }
         public ScrollBars Scrollbars { get { return ScrollBars; } set { ScrollBars = value; } }
         public new UIElementBorderStyle BorderStyle { get; set; }
-        public bool UseAppStyling { get; set; }
         public bool UseFlatMode { get; set; }
         public EditorButtonsCollection ButtonsLeft { get; }
         public EditorButtonsCollection ButtonsRight { get; }
@@ -372,7 +368,6 @@ namespace Infragistics.Win.UltraWinEditors
         public string MaskInput { get; set; }
         public string FormatString { get { return CustomFormat; } set { } }
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
-        public bool UseAppStyling { get; set; }
         public int NonAutoSizeHeight { get; set; }
         public void SelectAll() { }
         public void BeginInit() { }
@@ -389,14 +384,11 @@ namespace Infragistics.Win.UltraWinEditors
         public new Appearance Appearance { get { return appearance; } set { appearance = value ?? new Appearance(); appearance.ApplyTo(this); } }
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
         public GlyphStyle Style { get; set; }
-        public bool UseAppStyling { get; set; }
         public object Value
         {
             get { return CheckState == CheckState.Indeterminate ? null : (object)Checked; }
             set { if (value == null || value is DBNull) CheckState = ThreeState ? CheckState.Indeterminate : CheckState.Unchecked; else Checked = Convert.ToBoolean(value); }
         }
-        public event EventHandler CheckedValueChanged;
-        protected override void OnCheckStateChanged(EventArgs e) { base.OnCheckStateChanged(e); CheckedValueChanged?.Invoke(this, e); }
         public void BeginInit() { }
         public void EndInit() { }
     }
@@ -425,7 +417,6 @@ namespace Infragistics.Win.UltraWinEditors
         public int TextIndentation { get; set; }
         public new UIElementBorderStyle BorderStyle { get; set; }
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
-        public bool UseAppStyling { get; set; }
 
         void Rebuild()
         {
@@ -533,17 +524,14 @@ namespace Infragistics.Win.UltraWinEditors
         public EmbeddableElementDisplayStyle DisplayStyle { get; set; }
         public bool ReadOnly { get; set; }
         public string NullText { get; set; }
-        public bool UseAppStyling { get; set; }
         public new AutoCompleteMode AutoCompleteMode { get; set; }
         public event EventHandler ValueChanged;
         public event EventHandler<PropertyChangedEventArgs> PropertyChanged;
-        public event EventHandler SelectionChanged;
         public event CancelEventHandler BeforeDropDown;
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
             base.OnSelectedIndexChanged(e);
             if (loading) return;
-            SelectionChanged?.Invoke(this, e);
             RaiseValueChanged();
         }
         protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); if (!loading && SelectedIndex < 0) RaiseValueChanged(); }

@@ -126,14 +126,13 @@ namespace Infragistics.Win.UltraWinExplorerBar
         Appearance appearance = new Appearance();
         public Appearance Appearance { get { return appearance; } set { appearance = value ?? new Appearance(); appearance.ApplyTo(this); } }
         public event ItemClickEventHandler ItemClick;
-        public event EventHandler SelectedGroupChanged;
 
         internal IEnumerable<UltraExplorerBarItem> AllItems() { return Groups.SelectMany(g => g.Items); }
         public UltraExplorerBarItem CheckedItem { get { return AllItems().FirstOrDefault(i => i.Checked); } }
         public UltraExplorerBarGroup SelectedGroup
         {
             get { return selected != null && selected.Visible ? selected : Groups.FirstOrDefault(g => g.Visible); }
-            set { if (value == selected) return; selected = value; Rebuild(); SelectedGroupChanged?.Invoke(this, EventArgs.Empty); }
+            set { if (value == selected) return; selected = value; Rebuild(); }
         }
 
         bool pending;

@@ -21,9 +21,8 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class InitializeRowEventArgs : EventArgs
     {
-        public InitializeRowEventArgs(UltraGridRow row, bool reInitialize) { Row = row; ReInitialize = reInitialize; }
+        public InitializeRowEventArgs(UltraGridRow row, bool reInitialize) { Row = row; }
         public UltraGridRow Row { get; }
-        public bool ReInitialize { get; }
     }
     public delegate void InitializeRowEventHandler(object sender, InitializeRowEventArgs e);
 
@@ -33,13 +32,6 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridCell Cell { get; }
     }
     public delegate void CellEventHandler(object sender, CellEventArgs e);
-
-    public class CancelableCellEventArgs : CancelEventArgs
-    {
-        public CancelableCellEventArgs(UltraGridCell cell) { Cell = cell; }
-        public UltraGridCell Cell { get; }
-    }
-    public delegate void CancelableCellEventHandler(object sender, CancelableCellEventArgs e);
 
     public class BeforeCellUpdateEventArgs : CancelEventArgs
     {
@@ -56,33 +48,12 @@ namespace Infragistics.Win.UltraWinGrid
     }
     public delegate void RowEventHandler(object sender, RowEventArgs e);
 
-    public class CancelableRowEventArgs : CancelEventArgs
-    {
-        public CancelableRowEventArgs(UltraGridRow row) { Row = row; }
-        public UltraGridRow Row { get; }
-    }
-    public delegate void CancelableRowEventHandler(object sender, CancelableRowEventArgs e);
-
     public class DoubleClickRowEventArgs : EventArgs
     {
         public DoubleClickRowEventArgs(UltraGridRow row) { Row = row; }
         public UltraGridRow Row { get; }
     }
     public delegate void DoubleClickRowEventHandler(object sender, DoubleClickRowEventArgs e);
-
-    public class DoubleClickCellEventArgs : EventArgs
-    {
-        public DoubleClickCellEventArgs(UltraGridCell cell) { Cell = cell; }
-        public UltraGridCell Cell { get; }
-    }
-    public delegate void DoubleClickCellEventHandler(object sender, DoubleClickCellEventArgs e);
-
-    public class ClickCellEventArgs : EventArgs
-    {
-        public ClickCellEventArgs(UltraGridCell cell) { Cell = cell; }
-        public UltraGridCell Cell { get; }
-    }
-    public delegate void ClickCellEventHandler(object sender, ClickCellEventArgs e);
 
     public class BeforeRowsDeletedEventArgs : CancelEventArgs
     {
@@ -106,20 +77,9 @@ namespace Infragistics.Win.UltraWinGrid
     }
     public delegate void RowSelectedEventHandler(object sender, RowSelectedEventArgs e);
 
-    public enum ErrorType { Data, MaskInput, Generic }
-    public class DataErrorInfo
-    {
-        internal DataErrorInfo(Exception ex, UltraGridCell cell) { Exception = ex; Cell = cell; Row = cell?.Row; }
-        public Exception Exception { get; }
-        public UltraGridCell Cell { get; }
-        public UltraGridRow Row { get; }
-    }
     public class ErrorEventArgs : CancelEventArgs
     {
-        public ErrorEventArgs(Exception ex, UltraGridCell cell) { ErrorText = ex?.Message; DataErrorInfo = new DataErrorInfo(ex, cell); }
-        public string ErrorText { get; set; }
-        public ErrorType ErrorType { get { return ErrorType.Data; } }
-        public DataErrorInfo DataErrorInfo { get; }
+        public ErrorEventArgs(Exception ex) { }
     }
     public delegate void ErrorEventHandler(object sender, ErrorEventArgs e);
 

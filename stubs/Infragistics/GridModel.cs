@@ -51,7 +51,6 @@ namespace Infragistics.Win.UltraWinGrid
     public enum RowScrollAction { LineUp, LineDown, PageUp, PageDown, Top, Bottom }
     public enum UltraGridAction { EnterEditMode, ExitEditMode, NextCell, PrevCell, NextRow, PrevRow, FirstRowInBand, LastRowInBand, ActivateCell, ToggleCheckbox, DeleteRows, CommitRow }
     public enum UltraComboStyle { DropDown, DropDownList }
-    public enum ChildRow { First, Last }
 
     // ---------------------------------------------------------------- layout and override
 
@@ -82,15 +81,12 @@ namespace Infragistics.Win.UltraWinGrid
         public SummaryDisplayAreas SummaryDisplayArea { get; set; }
         public DefaultableBoolean GroupByColumnsHidden { get; set; }
         public UIElementBorderStyle BorderStyleCell { get; set; }
-        public UIElementBorderStyle BorderStyleRow { get; set; }
         public Appearance ActiveRowAppearance { get; set; } = new Appearance();
         public Appearance HeaderAppearance { get; set; } = new Appearance();
         public Appearance RowAppearance { get; set; } = new Appearance();
         public Appearance CellAppearance { get; set; } = new Appearance();
         public Appearance SelectedRowAppearance { get; set; } = new Appearance();
         public Appearance AddRowCellAppearance { get; set; } = new Appearance();
-        public Appearance AddRowAppearance { get; set; } = new Appearance();
-        public Appearance RowAlternateAppearance { get; set; } = new Appearance();
     }
 
     public class GroupByBox
@@ -118,7 +114,6 @@ namespace Infragistics.Win.UltraWinGrid
             set { layout.Grid?.ScrollRowIntoView(value, true); }
         }
         public void Scroll(RowScrollAction action) { layout.Grid?.ScrollRows(action); }
-        public void ScrollRowIntoView(UltraGridRow row) { layout.Grid?.ScrollRowIntoView(row, false); }
     }
 
     public class RowScrollRegionsCollection
@@ -168,7 +163,6 @@ namespace Infragistics.Win.UltraWinGrid
         public AddNewBox AddNewBox { get; } = new AddNewBox();
         public RowScrollRegionsCollection RowScrollRegions { get; private set; }
         public int MaxColScrollRegions { get; set; }
-        public int MaxRowScrollRegions { get; set; }
         public ValueListsCollection ValueLists { get; } = new ValueListsCollection();
         public NewColumnLoadStyle NewColumnLoadStyle { get; set; }
         public UIElementBorderStyle BorderStyle { get; set; }
@@ -226,10 +220,8 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class SummarySettings
     {
-        public SummarySettings(SummaryType type, UltraGridColumn column) { SummaryType = type; SourceColumn = column; }
+        public SummarySettings(SummaryType type, UltraGridColumn column) { SummaryType = type; }
         public SummaryType SummaryType { get; set; }
-        public UltraGridColumn SourceColumn { get; set; }
-        public string DisplayFormat { get; set; }
         public SummaryDisplayAreas SummaryDisplayArea { get; set; }
         public Appearance Appearance { get; set; } = new Appearance();
         public string Key { get; set; }
@@ -286,7 +278,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal UltraGridLayout Layout;
         internal PropertyDescriptor RelationDescriptor;   // how a parent row gives this band's rows
         public int Index { get { return Layout == null ? 0 : Layout.Bands.List.IndexOf(this); } }
-        public UltraGridBand ParentBand { get; internal set; }
+        internal UltraGridBand ParentBand;
         public ColumnsCollection Columns { get; }
         public GroupsCollection Groups { get; }
         public SortedColumnsCollection SortedColumns { get; }
@@ -330,7 +322,6 @@ namespace Infragistics.Win.UltraWinGrid
     public class RowLayoutColumnInfo
     {
         public Size PreferredCellSize { get; set; }
-        public Size PreferredLabelSize { get; set; }
         public int OriginX { get; set; }
         public int OriginY { get; set; }
         public int SpanX { get; set; }
@@ -338,7 +329,6 @@ namespace Infragistics.Win.UltraWinGrid
         public LabelPosition LabelPosition { get; set; }
         public bool AllowLabelSizing { get; set; }
         public bool AllowCellSizing { get; set; }
-        public RowLayoutSizing AllowLabelSizingMode { get; set; }
     }
 
     public class UltraGridColumn
@@ -355,7 +345,7 @@ namespace Infragistics.Win.UltraWinGrid
         public ColumnHeader Header { get; }
         public UltraGridBand Band { get; internal set; }
         internal PropertyDescriptor Descriptor;
-        public bool IsBound { get { return Descriptor != null; } }
+        internal bool IsBound { get { return Descriptor != null; } }
         public int Index { get { return Band == null ? -1 : Band.Columns.IndexOf(this); } }
         internal void Changed() { Band?.Layout?.Grid?.ColumnChanged(this); }
 
@@ -491,7 +481,6 @@ namespace Infragistics.Win.UltraWinGrid
         public Appearance CellAppearance { get; set; } = new Appearance();
         public bool Hidden { get; set; }
         public int Width { get; set; }
-        public RowLayoutColumnInfo RowLayoutGroupInfo { get; } = new RowLayoutColumnInfo();
     }
 
     public class GroupsCollection : IEnumerable<UltraGridGroup>
@@ -523,7 +512,6 @@ namespace Infragistics.Win.UltraWinGrid
         internal object UnboundValue;
         public Activation Activation { get; set; }
         public Appearance Appearance { get; set; } = new Appearance();
-        public Appearance ButtonAppearance { get; set; } = new Appearance();
         IValueList valueList; ColumnStyle style; object editor;
         public IValueList ValueList { get { return valueList; } set { valueList = value; Row.Grid?.CellEditorChanged(this); } }
         public ColumnStyle Style { get { return style; } set { style = value; Row.Grid?.CellEditorChanged(this); } }
@@ -584,10 +572,8 @@ namespace Infragistics.Win.UltraWinGrid
             set { Row.Grid?.SelectCell(this, value); }
         }
         public void Activate() { Row.Grid?.ActivateCell(this); }
-        public bool IsActiveCell { get { return Row.Grid?.ActiveCell == this; } }
         public void Refresh() { Row.Refresh(); }
         public bool DataChanged { get; internal set; }
-        public object OriginalValue { get { return Value; } }
     }
 
     public class CellsCollection : IEnumerable<UltraGridCell>
@@ -681,30 +667,17 @@ namespace Infragistics.Win.UltraWinGrid
         public Activation Activation { get; set; }
         public bool Hidden { get; set; }
         public object Tag { get; set; }
-        public bool Expanded { get; set; }
-        public bool IsAddRow { get { return false; } }
-        public bool IsDataRow { get { return true; } }
-        public bool IsGroupByRow { get { return false; } }
+        internal bool Expanded;
         public int Index { get { return Owner == null ? -1 : Owner.IndexOf(this); } }
-        public int ListIndex { get { return Index; } }
-        public bool HasChild() { return ChildBands.FirstRow != null; }
         public bool HasParent() { return ParentRow != null; }
         public UltraGridRow GetParentRow() { return ParentRow; }
-        public UltraGridRow GetChild(ChildRow which)
-        {
-            var f = ChildBands.Count > 0 ? ChildBands[0].Rows : null;
-            if (f == null || f.Count == 0) return null;
-            return which == ChildRow.First ? f[0] : f[f.Count - 1];
-        }
         public bool Selected
         {
             get { return Grid != null && Grid.IsRowSelected(this); }
             set { Grid?.SelectRow(this, value); }
         }
         public bool Activate() { Grid?.ActivateRow(this); return true; }
-        public bool IsActiveRow { get { return Grid?.ActiveRow == this; } }
         public void ExpandAll() { Expanded = true; }
-        public void CollapseAll() { Expanded = false; }
         public bool Delete() { return Delete(true); }
         public bool Delete(bool displayPrompt) { return Grid != null && Grid.DeleteRows(new[] { this }, displayPrompt); }
         public bool Update()
@@ -712,7 +685,6 @@ namespace Infragistics.Win.UltraWinGrid
             if (ListObject is IEditableObject e) e.EndEdit();
             return true;
         }
-        public void CancelUpdate() { if (ListObject is IEditableObject e) e.CancelEdit(); }
         public void Refresh() { Grid?.RefreshRow(this); }
         public void Refresh(RefreshRow how) { Refresh(); }
     }
@@ -781,11 +753,9 @@ namespace Infragistics.Win.UltraWinGrid
         public int IndexOf(object listObject) { return List.FindIndex(r => Equals(r.ListObject, listObject)); }
         public RowEnumerator GetEnumerator() { return new RowEnumerator(List.ToList()); }
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
-        public UltraGridRow GetRowWithListIndex(int listIndex) { return listIndex >= 0 && listIndex < Count ? List[listIndex] : null; }
         public UltraGridRow[] All { get { return List.ToArray(); } }
         public void Refresh(RefreshRow how) { Reset(); grid?.RowsChanged(); }
         public void ExpandAll(bool recursive) { foreach (var r in List) r.Expanded = true; }
-        public void CollapseAll(bool recursive) { foreach (var r in List) r.Expanded = false; }
     }
 
     // ---------------------------------------------------------------- selection

@@ -1,6 +1,6 @@
 // Stand-in for Infragistics.Win.UltraWinMaskedEdit (Infragistics WinForms masked editor): a
 // MaskedTextBox; the Infragistics input mask is turned into a .NET mask, Value/Text follow
-// DataMode/DisplayMode and EditAs.
+// DataMode and EditAs.
 using System;
 using System.ComponentModel;
 using System.Globalization;
@@ -14,9 +14,6 @@ namespace Infragistics.Win.UltraWinMaskedEdit
 
     public class MaskChangedEventArgs : EventArgs
     {
-        public MaskChangedEventArgs(string oldMask, string newMask) { OldMask = oldMask; NewMask = newMask; }
-        public string OldMask { get; }
-        public string NewMask { get; }
     }
     public delegate void MaskChangedEventHandler(object sender, MaskChangedEventArgs e);
 
@@ -24,7 +21,7 @@ namespace Infragistics.Win.UltraWinMaskedEdit
     {
         string inputMask = "";
         EditAsType editAs;
-        MaskMode dataMode, displayMode;
+        MaskMode dataMode = MaskMode.IncludeLiterals;
 
         public UltraMaskedEdit() { PromptChar = '_'; }
 
@@ -61,7 +58,7 @@ namespace Infragistics.Win.UltraWinMaskedEdit
                 string old = inputMask;
                 inputMask = value ?? "";
                 Mask = ToNetMask(inputMask);
-                if (old != inputMask) MaskChanged?.Invoke(this, new MaskChangedEventArgs(old, inputMask));
+                if (old != inputMask) MaskChanged?.Invoke(this, new MaskChangedEventArgs());
             }
         }
         public EditAsType EditAs
@@ -75,15 +72,12 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             }
         }
         public MaskMode DataMode { get { return dataMode; } set { dataMode = value; } }
-        public MaskMode DisplayMode { get { return displayMode; } set { displayMode = value; } }
-        public MaskMode ClipMode { get; set; }
         public Appearance Appearance { get; set; } = new Appearance();
         public Appearance MaskLiteralsAppearance { get; set; } = new Appearance();
         public Appearance PromptCharacterAppearance { get; set; } = new Appearance();
         public bool UseFlatMode { get; set; }
         public object MinValue { get; set; }
         public object MaxValue { get; set; }
-        public bool UseAppStyling { get; set; }
         public new UIElementBorderStyle BorderStyle { get; set; }
 
         string TextAs(MaskMode mode)
@@ -98,10 +92,10 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             return t;
         }
 
-        // Text as DisplayMode gives it (MaskMode.Raw gives the characters typed, no literals).
+        // Text with the mask's literals, without prompt characters.
         public override string Text
         {
-            get { return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(displayMode); }
+            get { return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(MaskMode.IncludeLiterals); }
             set { base.Text = value; }
         }
 

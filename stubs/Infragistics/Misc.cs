@@ -13,9 +13,6 @@ namespace Infragistics.Win.Misc
         public Appearance Appearance { get { return appearance; } set { appearance = value ?? new Appearance(); appearance.ApplyTo(this); } }
         public UIElementButtonStyle ButtonStyle { get; set; }
         public Color BackColorInternal { get { return BackColor; } set { BackColor = value; } }
-        public bool ShowFocusRect { get; set; } = true;
-        public bool ShowOutline { get; set; } = true;
-        public bool UseAppStyling { get; set; }
     }
 
     public class UltraLabel : Label
@@ -31,32 +28,12 @@ namespace Infragistics.Win.Misc
         }
         public UIElementBorderStyle BorderStyleInner { get; set; }
         public UIElementBorderStyle BorderStyleOuter { get; set; }
-        public bool UseAppStyling { get; set; }
         public bool WrapText { get; set; } = true;
     }
 
-    // Shows its PopupControl in a drop-down next to a control.
+    // Created by the designer; the forms show nothing through it.
     public class UltraPopupControlContainer : Component
     {
-        ToolStripDropDown dropDown;
-        public UltraPopupControlContainer() { }
         public UltraPopupControlContainer(IContainer container) { container?.Add(this); }
-        public Control PopupControl { get; set; }
-        public bool IsDisplayed { get { return dropDown != null && dropDown.Visible; } }
-        public void Show(Control owner) { Show(owner, new Point(0, owner.Height)); }
-        public void Show(Control owner, Point location)
-        {
-            if (PopupControl == null) return;
-            Close();
-            dropDown = new ToolStripDropDown { Padding = Padding.Empty };
-            dropDown.Items.Add(new ToolStripControlHost(PopupControl) { Margin = Padding.Empty, Padding = Padding.Empty, AutoSize = false, Size = PopupControl.Size });
-            dropDown.Closed += (s, e) => Closed?.Invoke(this, EventArgs.Empty);
-            Opening?.Invoke(this, new CancelEventArgs());
-            dropDown.Show(owner, location);
-        }
-        public void Show() { if (PopupControl != null) Show(PopupControl.Parent ?? PopupControl, Point.Empty); }
-        public void Close() { dropDown?.Close(); }
-        public event CancelEventHandler Opening;
-        public event EventHandler Closed;
     }
 }

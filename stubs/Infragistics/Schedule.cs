@@ -35,8 +35,6 @@ namespace Infragistics.Win.UltraWinSchedule
     {
         public CalendarCombo.DateButtonsCollection DateButtons { get; } = new CalendarCombo.DateButtonsCollection();
         public event CancelEventHandler BeforeDropDown;
-        public event EventHandler AfterCloseUp;
         protected override void OnDropDown(EventArgs e) { BeforeDropDown?.Invoke(this, new CancelEventArgs()); base.OnDropDown(e); }
-        protected override void OnCloseUp(EventArgs e) { base.OnCloseUp(e); AfterCloseUp?.Invoke(this, e); }
     }
 }

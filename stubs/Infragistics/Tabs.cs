@@ -1,4 +1,4 @@
-// Stand-in for Infragistics.Win.UltraWinTabControl and UltraWinTabs (Infragistics WinForms tab
+// Stand-in for Infragistics.Win.UltraWinTabControl (Infragistics WinForms tab
 // control): a TabControl whose tabs (UltraTab) each show an UltraTabPageControl.
 using System;
 using System.Collections;
@@ -7,12 +7,6 @@ using System.ComponentModel;
 using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
-
-namespace Infragistics.Win.UltraWinTabs
-{
-    public enum TabStyle { Default, Flat, PropertyPage, Office2003, VisualStudio2005, Wizard }
-    public enum TabOrientation { Default, TopLeft, TopRight, BottomLeft, BottomRight, LeftTop, LeftBottom, RightTop, RightBottom }
-}
 
 namespace Infragistics.Win.UltraWinTabControl
 {
@@ -58,8 +52,6 @@ namespace Infragistics.Win.UltraWinTabControl
         public bool Active { get { return Owner?.SelectedTab == this; } }
         public bool Selected { get { return Active; } set { if (value && Owner != null) Owner.SelectedTab = this; } }
         public Appearance Appearance { get; set; } = new Appearance();
-        public Appearance ActiveAppearance { get; set; } = new Appearance();
-        public Appearance SelectedAppearance { get; set; } = new Appearance();
         public UltraTabControl TabControl { get { return Owner; } }
     }
 
@@ -88,21 +80,6 @@ namespace Infragistics.Win.UltraWinTabControl
         IEnumerator IEnumerable.GetEnumerator() { return List.GetEnumerator(); }
     }
 
-    public class SelectedTabChangedEventArgs : EventArgs
-    {
-        public SelectedTabChangedEventArgs(UltraTab previous, UltraTab tab) { PreviousSelectedTab = previous; Tab = tab; }
-        public UltraTab PreviousSelectedTab { get; }
-        public UltraTab Tab { get; }
-    }
-    public delegate void SelectedTabChangedEventHandler(object sender, SelectedTabChangedEventArgs e);
-
-    public class SelectedTabChangingEventArgs : CancelEventArgs
-    {
-        public SelectedTabChangingEventArgs(UltraTab tab) { Tab = tab; }
-        public UltraTab Tab { get; }
-    }
-    public delegate void SelectedTabChangingEventHandler(object sender, SelectedTabChangingEventArgs e);
-
     public class UltraTabControl : TabControl, ISupportInitialize
     {
         UltraTab previous;
@@ -114,13 +91,8 @@ namespace Infragistics.Win.UltraWinTabControl
         // The margins are the padding of each tab page.
         internal void ApplyMargins() { foreach (var t in Tabs.List) if (t.Host != null) t.Host.Padding = new Padding(TabPageMargins.Left, TabPageMargins.Top, TabPageMargins.Right, TabPageMargins.Bottom); }
         public UltraTabControlStyle Style { get; set; }
-        public Infragistics.Win.UltraWinTabs.TabStyle TabStyle { get; set; }
-        public Infragistics.Win.UltraWinTabs.TabOrientation TabOrientation { get; set; }
         public Appearance Appearance { get; set; } = new Appearance();
-        public Appearance ClientAreaAppearance { get; set; } = new Appearance();
         public Appearance ActiveTabAppearance { get; set; } = new Appearance();
-        public Appearance SelectedTabAppearance { get; set; } = new Appearance();
-        public bool UseAppStyling { get; set; }
 
         // Tab pages arrive through the tabs; the designer's Controls.Add of pages is absorbed here.
         protected override Control.ControlCollection CreateControlsInstance() { return new PageCollection(this); }
@@ -160,28 +132,14 @@ namespace Infragistics.Win.UltraWinTabControl
             get { return SelectedTabOf(); }
             set { if (value != null && value.Visible) base.SelectedTab = value.EnsureHost(); }
         }
-        public UltraTab ActiveTab { get { return SelectedTab; } set { SelectedTab = value; } }
 
-        public event SelectedTabChangedEventHandler SelectedTabChanged;
-        public event SelectedTabChangingEventHandler SelectedTabChanging;
-        public event EventHandler ActiveTabChanged;
 
-        protected override void OnSelecting(TabControlCancelEventArgs e)
-        {
-            base.OnSelecting(e);
-            if (syncing || e.TabPage == null) return;
-            var a = new SelectedTabChangingEventArgs(e.TabPage.Tag as UltraTab);
-            SelectedTabChanging?.Invoke(this, a);
-            if (a.Cancel) e.Cancel = true;
-        }
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
             base.OnSelectedIndexChanged(e);
             var now = SelectedTabOf();
             if (now == previous) return;
             var was = previous; previous = now;
-            SelectedTabChanged?.Invoke(this, new SelectedTabChangedEventArgs(was, now));
-            ActiveTabChanged?.Invoke(this, EventArgs.Empty);
         }
 
         public void BeginInit() { }

@@ -23,14 +23,12 @@ namespace Infragistics.Win.UltraWinToolbars
         public bool Visible { get { return visible; } set { visible = value; Raise(); } }
         public string Category { get; set; }
         public string ToolTipText { get; set; }
-        public Shortcut Shortcut { get; set; }
         public object Tag { get; set; }
     }
 
     public class InstanceProps
     {
         public string Caption { get; set; }
-        public bool IsFirstInGroup { get; set; }
         public bool Visible { get; set; } = true;
     }
 
@@ -81,7 +79,6 @@ namespace Infragistics.Win.UltraWinToolbars
         public bool Exists(string key) { return List.Any(x => string.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase)); }
         public void Add(ToolBase t) { List.Add(t); }
         public void AddRange(ToolBase[] tools) { List.AddRange(tools); }
-        public void AddTool(string key) { List.Add(new ButtonTool(key)); }
         public void Remove(ToolBase t) { List.Remove(t); }
         public void Clear() { List.Clear(); }
         public IEnumerator<ToolBase> GetEnumerator() { return List.GetEnumerator(); }
@@ -162,7 +159,6 @@ namespace Infragistics.Win.UltraWinToolbars
         public int ShowFullMenusDelay { get; set; }
         public int DesignerFlags { get; set; }
         public bool Visible { get; set; } = true;
-        public object ImageListSmall { get; set; }
         public UltraToolbarsCollection Toolbars { get; } = new UltraToolbarsCollection();
         public ToolsCollection Tools { get; } = new ToolsCollection();
         public event ToolClickEventHandler ToolClick;

@@ -97,11 +97,8 @@ namespace Infragistics.Win.UltraWinGrid
         public new AutoCompleteMode AutoCompleteMode { get; set; }
         public bool ReadOnly { get; set; }
         public UIElementBorderStyle BorderStyle { get; set; }
-        public bool UseAppStyling { get; set; }
         public bool UseFlatMode { get; set; }
         public string NullText { get; set; }
-        public bool IsDroppedDown { get { return DroppedDown; } }
-        public void ToggleDropdown() { DroppedDown = !DroppedDown; }
 
         public void BeginInit() { }
         public void EndInit() { }
@@ -111,8 +108,6 @@ namespace Infragistics.Win.UltraWinGrid
         public event EventHandler ValueChanged;
         public event RowSelectedEventHandler RowSelected;
         public event CancelEventHandler BeforeDropDown;
-        public event EventHandler AfterDropDown;
-        public event EventHandler AfterCloseUp;
 
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
@@ -146,9 +141,7 @@ namespace Infragistics.Win.UltraWinGrid
             BeforeDropDown?.Invoke(this, c);
             if (c.Cancel) { BeginInvoke((Action)(() => DroppedDown = false)); return; }
             base.OnDropDown(e);
-            AfterDropDown?.Invoke(this, EventArgs.Empty);
         }
-        protected override void OnDropDownClosed(EventArgs e) { base.OnDropDownClosed(e); AfterCloseUp?.Invoke(this, EventArgs.Empty); }
 
         public System.Collections.Generic.IList<ValueListItem> GetItems() { return engine.Items(base.ValueMember, base.DisplayMember); }
     }

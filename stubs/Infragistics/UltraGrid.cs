@@ -51,7 +51,12 @@ namespace Infragistics.Win.UltraWinGrid
         public Selected Selected { get; }
         public UltraGridRow ActiveRow { get { return engine.ActiveRow; } set { engine.ActivateRow(value); } }
         public UltraGridCell ActiveCell { get { return engine.ActiveCell; } set { engine.ActivateCell(value); } }
-        public bool UpdateData() { View.EndEdit(); (View.DataSource as CurrencyManager)?.EndCurrentEdit(); engine.CommitCurrentRow(); return true; }
+        public bool UpdateData()
+        {
+            View.EndEdit();
+            if (ActiveRow?.ListObject is IEditableObject row) row.EndEdit();
+            return true;
+        }
         public void BeginUpdate() { View.SuspendLayout(); }
         public void EndUpdate() { View.ResumeLayout(); View.Invalidate(); }
         public void EndUpdate(bool invalidate) { EndUpdate(); }
@@ -62,10 +67,6 @@ namespace Infragistics.Win.UltraWinGrid
             return false;
         }
         public bool PerformAction(UltraGridAction action, bool shift, bool ctrl) { return PerformAction(action); }
-        public bool IsInEditMode { get { return View.IsCurrentCellInEditMode; } }
-        public void DeleteSelectedRows() { DeleteSelectedRows(true); }
-        public void DeleteSelectedRows(bool displayPrompt) { engine.DeleteRows(engine.SelectedRowList().ToArray(), displayPrompt); }
-        public UltraGridRow GetRow(ChildRow which) { return Rows.Count == 0 ? null : which == ChildRow.First ? Rows[0] : Rows[Rows.Count - 1]; }
 
         public override string Text
         {
@@ -73,7 +74,6 @@ namespace Infragistics.Win.UltraWinGrid
             set { base.Text = value; caption.Text = value; caption.Visible = !string.IsNullOrEmpty(value); }
         }
         public UIElementBorderStyle BorderStyle { get; set; }
-        public bool UseAppStyling { get; set; }
         public DefaultableBoolean UseOsThemes { get; set; }
         public bool UseFlatMode { get; set; }
 
@@ -87,48 +87,28 @@ namespace Infragistics.Win.UltraWinGrid
         public event CellEventHandler AfterCellUpdate { add { engine.AfterCellUpdate += value; } remove { engine.AfterCellUpdate -= value; } }
         public event CellEventHandler CellChange;
         public event CellEventHandler ClickCellButton;
-        public event ClickCellEventHandler ClickCell;
-        public event CancelableCellEventHandler BeforeCellActivate;
-        public event EventHandler AfterCellActivate;
         public event RowEventHandler BeforeRowActivate;
         public event EventHandler AfterRowActivate;
         public event RowEventHandler AfterRowInsert;
-        public event RowEventHandler AfterRowUpdate;
-        public event CancelableRowEventHandler BeforeRowUpdate;
         public event DoubleClickRowEventHandler DoubleClickRow;
-        public event DoubleClickCellEventHandler DoubleClickCell;
         public event BeforeRowsDeletedEventHandler BeforeRowsDeleted;
-        public event EventHandler AfterRowsDeleted;
         public event AfterSelectChangeEventHandler AfterSelectChange;
         public event ErrorEventHandler Error;
-        public event CancelableCellEventHandler BeforeEnterEditMode;
-        public event EventHandler AfterEnterEditMode;
-        public event EventHandler AfterExitEditMode;
 
         internal void OnCellChange(UltraGridCell c) { CellChange?.Invoke(this, new CellEventArgs(c)); }
         internal void OnClickCellButton(UltraGridCell c) { ClickCellButton?.Invoke(this, new CellEventArgs(c)); }
-        internal void OnClickCell(UltraGridCell c) { ClickCell?.Invoke(this, new ClickCellEventArgs(c)); }
-        internal bool OnBeforeCellActivate(UltraGridCell c) { var e = new CancelableCellEventArgs(c); BeforeCellActivate?.Invoke(this, e); return e.Cancel; }
-        internal void OnAfterCellActivate() { AfterCellActivate?.Invoke(this, EventArgs.Empty); }
         internal void OnBeforeRowActivate(UltraGridRow r) { BeforeRowActivate?.Invoke(this, new RowEventArgs(r)); }
         internal void OnAfterRowActivate() { AfterRowActivate?.Invoke(this, EventArgs.Empty); }
         internal void OnAfterRowInsert(UltraGridRow r) { AfterRowInsert?.Invoke(this, new RowEventArgs(r)); }
-        internal bool OnBeforeRowUpdate(UltraGridRow r) { var e = new CancelableRowEventArgs(r); BeforeRowUpdate?.Invoke(this, e); return e.Cancel; }
-        internal void OnAfterRowUpdate(UltraGridRow r) { AfterRowUpdate?.Invoke(this, new RowEventArgs(r)); }
         internal void OnDoubleClickRow(UltraGridRow r) { DoubleClickRow?.Invoke(this, new DoubleClickRowEventArgs(r)); }
-        internal void OnDoubleClickCell(UltraGridCell c) { DoubleClickCell?.Invoke(this, new DoubleClickCellEventArgs(c)); }
         internal BeforeRowsDeletedEventArgs OnBeforeRowsDeleted(UltraGridRow[] rows, bool prompt)
         { var e = new BeforeRowsDeletedEventArgs(rows, prompt); BeforeRowsDeleted?.Invoke(this, e); return e; }
-        internal void OnAfterRowsDeleted() { AfterRowsDeleted?.Invoke(this, EventArgs.Empty); }
         internal void OnAfterSelectChange(Type t) { AfterSelectChange?.Invoke(this, new AfterSelectChangeEventArgs(t)); }
         internal bool OnError(Exception ex, UltraGridCell cell)
         {
             if (Error == null) return false;
-            var e = new ErrorEventArgs(ex, cell); Error(this, e); return true;
+            Error(this, new ErrorEventArgs(ex)); return true;
         }
-        internal bool OnBeforeEnterEditMode(UltraGridCell c) { var e = new CancelableCellEventArgs(c); BeforeEnterEditMode?.Invoke(this, e); return e.Cancel; }
-        internal void OnAfterEnterEditMode() { AfterEnterEditMode?.Invoke(this, EventArgs.Empty); }
-        internal void OnAfterExitEditMode() { AfterExitEditMode?.Invoke(this, EventArgs.Empty); }
         internal void ForwardMouseDown(MouseEventArgs e) { OnMouseDown(e); }
         internal void ForwardMouseUp(MouseEventArgs e) { OnMouseUp(e); }
         internal void ForwardMouseClick(MouseEventArgs e) { OnMouseClick(e); }
@@ -148,7 +128,6 @@ namespace Infragistics.Win.UltraWinGrid
         readonly Dictionary<DataGridViewColumn, UltraGridColumn> colMap = new Dictionary<DataGridViewColumn, UltraGridColumn>();
         bool building;
         UltraGridRow lastActive;
-        UltraGridRow pendingCommit;
         Control editingControl;
 
         public DgvEngine(UltraGrid g) : base(g)
@@ -157,21 +136,18 @@ namespace Infragistics.Win.UltraWinGrid
             var v = V;
             v.DataError += OnDataError;
             v.CellBeginEdit += OnCellBeginEdit;
-            v.CellEndEdit += (s, e) => grid.OnAfterExitEditMode();
             v.EditingControlShowing += OnEditingControlShowing;
             v.CellValidating += OnCellValidating;
             v.CellValueChanged += OnCellValueChanged;
             v.CurrentCellDirtyStateChanged += OnDirtyStateChanged;
             v.CellContentClick += OnCellContentClick;
-            v.CellClick += (s, e) => { var c = CellAt(e.RowIndex, e.ColumnIndex); if (c != null) grid.OnClickCell(c); };
             v.CurrentCellChanged += OnCurrentCellChanged;
             v.CellDoubleClick += OnCellDoubleClick;
             v.UserDeletingRow += OnUserDeletingRow;
-            v.UserDeletedRow += (s, e) => { Rows.Reset(); grid.OnAfterRowsDeleted(); };
+            v.UserDeletedRow += (s, e) => Rows.Reset();
             v.UserAddedRow += (s, e) => { Rows.Reset(); var r = RowAt(e.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
             v.SelectionChanged += OnSelectionChanged;
             v.CellFormatting += OnCellFormatting;
-            v.RowValidated += OnRowValidated;
             v.MouseDown += (s, e) => grid.ForwardMouseDown(e);
             v.MouseUp += (s, e) => grid.ForwardMouseUp(e);
             v.MouseClick += (s, e) => grid.ForwardMouseClick(e);
@@ -370,8 +346,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             var c = CellAt(e.RowIndex, e.ColumnIndex);
             if (c == null) return;
-            if (EffectiveActivation(c) != Activation.AllowEdit || grid.OnBeforeEnterEditMode(c)) { e.Cancel = true; return; }
-            grid.OnAfterEnterEditMode();
+            if (EffectiveActivation(c) != Activation.AllowEdit) e.Cancel = true;
         }
 
         void OnEditingControlShowing(object s, DataGridViewEditingControlShowingEventArgs e)
@@ -429,22 +404,8 @@ namespace Infragistics.Win.UltraWinGrid
             if (c == null) return;
             if (!c.Column.IsBound) c.UnboundValue = V.Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
             c.DataChanged = true;
-            pendingCommit = c.Row;
             FireAfterCellUpdate(c);
             (c.Column.ValueList as UltraDropDown)?.OnValueChosen(c.Value);
-        }
-
-        void OnRowValidated(object s, DataGridViewCellEventArgs e)
-        {
-            if (pendingCommit == null) return;
-            var r = pendingCommit; pendingCommit = null;
-            if (Rows.IsKnown(r) || Rows.IndexOf(r) >= 0) grid.OnAfterRowUpdate(r);
-        }
-
-        internal void CommitCurrentRow()
-        {
-            if (pendingCommit?.ListObject is IEditableObject ed) ed.EndEdit();
-            if (pendingCommit != null) { var r = pendingCommit; pendingCommit = null; grid.OnAfterRowUpdate(r); }
         }
 
         void OnCellContentClick(object s, DataGridViewCellEventArgs e)
@@ -465,15 +426,12 @@ namespace Infragistics.Win.UltraWinGrid
                 lastActive = row;
                 if (row != null) grid.OnAfterRowActivate();
             }
-            if (cur != null && row != null) grid.OnAfterCellActivate();
         }
 
         void OnCellDoubleClick(object s, DataGridViewCellEventArgs e)
         {
             var r = RowAt(e.RowIndex);
             if (r == null) return;
-            var c = CellAt(e.RowIndex, e.ColumnIndex);
-            if (c != null) grid.OnDoubleClickCell(c);
             grid.OnDoubleClickRow(r);
         }
 
@@ -495,7 +453,6 @@ namespace Infragistics.Win.UltraWinGrid
             if (args.DisplayPromptMsg && MessageBox.Show("You have selected " + rows.Length + " row(s) for deletion.\nChoose Yes to delete or No to exit.", "Delete Rows", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) != DialogResult.Yes)
                 return false;
             base.DeleteRows(rows, prompt);
-            grid.OnAfterRowsDeleted();
             return true;
         }
 
@@ -538,7 +495,7 @@ namespace Infragistics.Win.UltraWinGrid
             var row = hit.Type == DataGridViewHitTestType.Cell || hit.Type == DataGridViewHitTestType.RowHeader ? RowAt(hit.RowIndex) : null;
             if (row != null)
             {
-                var re = new RowUIElement { Parent = el, Context = row, Rect = V.GetRowDisplayRectangle(hit.RowIndex, false) };
+                var re = new RowUIElement { Parent = el, Context = row };
                 var cell = CellAt(hit.RowIndex, hit.ColumnIndex);
                 el.LastElementEntered = cell == null ? (UIElement)re : new UIElement { Parent = re, Context = cell };
             }

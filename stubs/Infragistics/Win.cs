@@ -25,8 +25,6 @@ namespace Infragistics.Win
         public string Name { get; set; }
         public float SizeInPoints { get; set; }
         public DefaultableBoolean Bold { get; set; }
-        public DefaultableBoolean Italic { get; set; }
-        public DefaultableBoolean Underline { get; set; }
         public string BoldAsString
         {
             get { return Bold.ToString(); }
@@ -36,13 +34,10 @@ namespace Infragistics.Win
         // The font these settings give on top of a base font (null when nothing is set).
         internal Font Apply(Font baseFont)
         {
-            if (string.IsNullOrEmpty(Name) && SizeInPoints <= 0 && Bold == DefaultableBoolean.Default
-                && Italic == DefaultableBoolean.Default && Underline == DefaultableBoolean.Default)
+            if (string.IsNullOrEmpty(Name) && SizeInPoints <= 0 && Bold == DefaultableBoolean.Default)
                 return null;
             FontStyle style = baseFont.Style;
             if (Bold != DefaultableBoolean.Default) style = Bold == DefaultableBoolean.True ? style | FontStyle.Bold : style & ~FontStyle.Bold;
-            if (Italic != DefaultableBoolean.Default) style = Italic == DefaultableBoolean.True ? style | FontStyle.Italic : style & ~FontStyle.Italic;
-            if (Underline != DefaultableBoolean.Default) style = Underline == DefaultableBoolean.True ? style | FontStyle.Underline : style & ~FontStyle.Underline;
             return new Font(string.IsNullOrEmpty(Name) ? baseFont.FontFamily.Name : Name,
                 SizeInPoints > 0 ? SizeInPoints : baseFont.SizeInPoints, style);
         }
@@ -54,7 +49,6 @@ namespace Infragistics.Win
         public Appearance(string key) { Key = key; }
         public string Key { get; set; }
         public Color BackColor { get; set; }
-        public Color BackColor2 { get; set; }
         public Color BackColorDisabled { get; set; }
         public Color BackColorDisabled2 { get; set; }
         public Color ForeColor { get; set; }
@@ -176,7 +170,6 @@ namespace Infragistics.Win
         public ValueListItemsCollection ValueListItems { get; } = new ValueListItemsCollection();
         public Appearance Appearance { get; set; } = new Appearance();
         public ValueListDisplayStyle DisplayStyle { get; set; }
-        public int SortStyle { get; set; }
         public IList<ValueListItem> GetItems() { return ValueListItems.List; }
     }
 
@@ -201,7 +194,6 @@ namespace Infragistics.Win
     public class UIElement
     {
         public UIElement Parent { get; internal set; }
-        public Rectangle Rect { get; internal set; }
         internal object Context;
         public virtual object GetContext(Type type)
         {
