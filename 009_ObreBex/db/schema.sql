@@ -160,3 +160,5 @@ CREATE TABLE DocumentTypeEntityTypes (DocumentTypeEntityTypeKey INTEGER PRIMARY 
 CREATE TABLE DocumentEntities (DocumentEntityKey INTEGER PRIMARY KEY, EntityKey INT, EntityTypeKey INT, DocumentKey INT);
 CREATE TABLE Documents (DocumentKey INTEGER PRIMARY KEY, DocumentTypeKey INT REFERENCES DocumentTypes, EntityKey INT,
     DocumentName VARCHAR(255), RelativeStoragePath VARCHAR(255), FileName VARCHAR(255), dteAdded DATETIME);
+-- The DMS line item an agency fund program is linked to.
+ALTER TABLE EAPAgencyFundPrograms ADD COLUMN ProgramLineItemKey INT;
