@@ -144,3 +144,12 @@ INSERT INTO Settings VALUES (1, 'DocumentStorage', 'documents');
 INSERT INTO EntityTypes VALUES (1, 'Application'), (2, 'Vendor'), (3, 'Agency');
 INSERT INTO DocumentTypes VALUES (1, 'Proof of income', 1), (2, 'Utility bill', 1);
 INSERT INTO DocumentTypeEntityTypes VALUES (1, 1, 1, 1), (2, 2, 1, 0), (3, 2, 2, 0);
+
+-- ===== Issue 12: the application (intake) data =====================================================
+-- Audit questions an application audit answers (state questions: AgencyKey 0).
+INSERT INTO AuditQuestionCategories VALUES (1, 'Eligibility', 1), (2, 'Documentation', 2);
+INSERT INTO AuditQuestions VALUES (1, 1, 'Was household income verified for all members?', 0, 0, 1, 1),
+ (2, 1, 'Is the benefit amount the one the matrix gives?', 0, 0, 1, 2),
+ (3, 2, 'Is a copy of the utility bill on file?', 0, 0, 1, 1);
+INSERT INTO AuditQuestionAnswers VALUES (1, 1, 'Yes', 1, 1), (2, 1, 'No', 0, 2), (3, 2, 'Yes', 1, 1), (4, 2, 'No', 0, 2),
+ (5, 3, 'Yes', 1, 1), (6, 3, 'No', 0, 2);

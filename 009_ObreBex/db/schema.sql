@@ -162,3 +162,108 @@ CREATE TABLE Documents (DocumentKey INTEGER PRIMARY KEY, DocumentTypeKey INT REF
     DocumentName VARCHAR(255), RelativeStoragePath VARCHAR(255), FileName VARCHAR(255), dteAdded DATETIME);
 -- The DMS line item an agency fund program is linked to.
 ALTER TABLE EAPAgencyFundPrograms ADD COLUMN ProgramLineItemKey INT;
+
+-- ===== Issue 12: the application (intake) data =====================================================
+-- The application tables again, with the columns the client's application classes (019 App) and the
+-- server's validation read and write (they replace the first outline of these tables above), and the
+-- tables of the intake jobs: saved warnings, SSN views, notifications, family development (matrix
+-- assessments, action plans with goals and notes) and application audits.
+DROP TABLE IF EXISTS Application; DROP TABLE IF EXISTS ApplicationMembers;
+DROP TABLE IF EXISTS ApplicationMemberIncomeTypes; DROP TABLE IF EXISTS ApplicationMemberIncomeDetails;
+DROP TABLE IF EXISTS MembertoAgencyRelationships; DROP TABLE IF EXISTS ApplicationNotes;
+DROP TABLE IF EXISTS ApplicationActions; DROP TABLE IF EXISTS ApplicationClaims;
+DROP TABLE IF EXISTS ApplicationReferrals; DROP TABLE IF EXISTS ApplicationTrashStickers;
+CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, LocationKey INT, UserKey INT, dteApplication DATETIME,
+    ProgramYear INT, VersionGUID UNIQUEIDENTIFIER, EAPApplicationStatus INT, CentralAppStatus INT,
+    SummerFillStatus INT, SummerCoolStatus INT, LocalFundStatus INT, HouseNmbr VARCHAR(20), Address1
+    VARCHAR(100), Address2 VARCHAR(100), City VARCHAR(50), State VARCHAR(2), ZipCode VARCHAR(5), Zip4
+    VARCHAR(4), CountyKey INT, Township VARCHAR(50), CongressionalDistrict VARCHAR(10), PhoneArea VARCHAR(3),
+    PhoneNmbr VARCHAR(8), PhoneExt VARCHAR(6), PhoneDesc VARCHAR(50), DwellingCK INT, OwnershipCK INT,
+    HeatFuelCK INT, SecondaryHeatCK INT, CoolingSourceKey INT, ElectricIncluded BIT, HeatIncluded BIT,
+    Subsidized BIT, HeatSourceisOperable BIT, BenefitRegular MONEY, BenefitCrisis MONEY, MatrixPoints INT,
+    MatrixAdder MONEY, RegionalDifferenceAdder MONEY, ElectricEAPVendorKey INT, HeatEAPVendorKey INT,
+    ElectricAccountNumber VARCHAR(50), HeatAccountNumber VARCHAR(50), VendorSponsoredProgramKey INT, HasEAPApp
+    BIT, HasCentralApp BIT, AppliedAt VARCHAR(10), NoMail BIT, OptInEmail BIT, OptInSMS BIT,
+    NotificationEmailAddress VARCHAR(100), SMSAreaCode VARCHAR(3), SMSNmbr VARCHAR(8), SMSCarrierKey INT,
+    FamilyTypeCK INT, YearBuilt INT, SignedBy VARCHAR(100), dteSigned DATETIME, NotifyLetterPrinted BIT,
+    WaterBenefitAmount MONEY, dteWaterService DATETIME, PrevAppKey INT, Interviewer VARCHAR(100), AccountNmbr VARCHAR(100), AnnualUnitUsage MONEY, AnyoneUseIllegalDrugs BIT, AppliedForWAP BIT,
+    AttendedEnergyConservationWorkShop BIT, AttendedProfessionalTraining BIT, AverageUnitRate MONEY,
+    BeenAssistedThisYear BIT, BeenExposedToDomesticViolence BIT, BeenInvolvedInSubstanceAbuse BIT, BudgetBilling
+    INT, CCDF BIT, CanAccessServices BIT, CanObtainPrescriptions BIT, CaseManagement BIT, CentralDwellingCK INT,
+    CentralOwnershipCK INT, ChildAttendsDayCare BIT, ChildAttendsHeadStart BIT, ChildAttendsSchool BIT,
+    ChildDevelopmentConcerns BIT, ChildScholarshipprogram BIT, ChildrenAttendSchoolRegularly BIT,
+    ChildrenHavePrimaryCareDoctor BIT, ChildrenImmunizationsCurrent BIT, ChildrenPrimaryLanguageCK INT,
+    ChildrenSchoolPerformance VARCHAR(100), CoPaymentsPaid BIT, CurrentJobYears INT, DoesDrive BIT,
+    DriversLicenseCurrent BIT, DwellingMonthlyCost FLOAT, DwellingPaymentPaidConsistantly BIT,
+    DwellingPreviouselyWeatherized BIT, DwellingSafeAndSecure BIT, EF_SP BIT, EVClaimDenialKey INT,
+    ElectricAdder MONEY, EmergencyShelter BIT, EmploymentTypeCK INT, EnergyClassAttended VARCHAR(100),
+    EverSeekAssistance BIT, ExceptionCode VARCHAR(100), FSS BIT, FamilyBeenExposedToDomesticViolence BIT, Farmer
+    BIT, FoodPantry BIT, FoodStamps BIT, Gender VARCHAR(1), HOHHasPrimaryCareDoctor BIT, HVClaimDenialKey INT,
+    HadRecourseFromSubstanceAbuse BIT, HaveBenefits BIT, HaveDriversLicense BIT,
+    HavePositiveInteractionWithChildren BIT, HaveSoughtCounselingForAbuse BIT, HaveVehicleInsurance BIT,
+    HeatSourceInstallationyear INT, HighSchoolDiplomaCK INT, HoosierRX BIT, IDA BIT,
+    ImmediateMedicalAttentionMet BIT, IncomeMeetsBasicExpenses BIT, IncomeTypesString VARCHAR(100),
+    IntakeLocationDescription VARCHAR(100), IsHouseholdWithinCityLimits BIT, LackOftransportation BIT,
+    LifeLineLinkup BIT, LocationDesc VARCHAR(100), MatrixAmountPer MONEY, Migrant BIT,
+    MostTransportationNeedsMet BIT, NameOnAccount VARCHAR(100), OwnVehicle BIT, PrevAppIncomeCodes VARCHAR(100),
+    PreviousSummerFill MONEY, PublicTransportationAvailable BIT, ReceiveDayCareBooksSchoolLunchAssistance BIT,
+    ReceiveMedSelectInfoCK INT, ReceivedMedicaidSelectInfo BIT, ReceivedUtilityAssistance BIT,
+    RelyOnOthersToAccessServices BIT, ReturnedMedicaidSelectInfo BIT, Safetynet BIT, SalvationArmy BIT,
+    SchoolName VARCHAR(100), SeasonalFarmer BIT, Section8 BIT, SeekAssistanceFromCK INT, SignRelatCK INT,
+    SocialGroups VARCHAR(100), SpecialReview BIT, SpecialSkills VARCHAR(100), ThreeMonthsOverdue BIT,
+    TotalAnnualUtilityCost MONEY, TransportationNeedsDescription VARCHAR(100), UseEarnedIncome BIT,
+    UseFreeClinics BIT, UtilitiesOn BIT, UtilityCompanyKey INT, UtilityProviders VARCHAR(100),
+    VehicleRegisteredByHOH BIT, VehiclesCurrentlyRegistered BIT, VehiclesReliable BIT, WIC BIT,
+    WaterBenefitAmount2 FLOAT, WaterHeaterInstallationYear INT, WaterProgramKey INT, dteWaterService2 DATETIME);
+CREATE TABLE ApplicationMembers (AppMemberKey INTEGER PRIMARY KEY, ApplicationKey INT, PersonKey INT, FirstName VARCHAR(50), MiddleInitial
+    VARCHAR(1), LastName VARCHAR(50), Suffix VARCHAR(5), SSN VARCHAR(9), DOB DATETIME, Gender VARCHAR(1), IsHOH
+    BIT, SignRelatCK INT, Race2CK INT, EthnicityCK INT, Disabled BIT, Veteran BIT, HighSchoolDiplomaCK INT,
+    EmploymentTypeCK INT, InsuranceTypeCK INT, HealthInsurance BIT, Farmer BIT, Migrant BIT, SeasonalFarmer BIT,
+    UseEarnedIncome BIT, Income MONEY, EMailAddress VARCHAR(100), SchoolYears INT, UniqueKey UNIQUEIDENTIFIER);
+CREATE TABLE ApplicationMemberIncomeTypes (AppMembersIncomeTypeKey INTEGER PRIMARY KEY, ApplicationKey INT, AppMemberKey INT, CodeKey INT, IncomeTypeCK
+    INT, IncomeDesc VARCHAR(100), IsSelected BIT);
+CREATE TABLE ApplicationMemberIncomeDetails (ApplicationMemberIncomeDetailKey INTEGER PRIMARY KEY, ApplicationKey INT, AppMemberKey INT, FullName
+    VARCHAR(100), IncomeTypeAbbrev VARCHAR(20), IncomeDesc VARCHAR(100), IncomeAmount MONEY, PayCount FLOAT,
+    FrequencyCount FLOAT, FrequencyDesc VARCHAR(50), StartDate DATETIME, EndDate DATETIME, PayPeriodCount FLOAT,
+    IncomeLineTotal MONEY, IncomeTypeCK INT, IncomeFrequencyTypeKey INT, LineTotalWasOverridden BIT, IsSelected
+    BIT);
+CREATE TABLE MembertoAgencyRelationships (AppMemberKey INT, ApplicationKey INT, AgencyKey INT, SignRelatCK INT);
+CREATE TABLE ApplicationNotes (ApplicationNoteKey INTEGER PRIMARY KEY, ApplicationKey INT, UserKey INT, dteNote DATETIME, Topic VARCHAR(100),
+    Notes TEXT, Internal BIT, UniqueKey UNIQUEIDENTIFIER);
+CREATE TABLE ApplicationActions (ApplicationActionKey INTEGER PRIMARY KEY, ApplicationKey INT, ActionKey INT, UserKey INT, dteAction DATETIME,
+    Notes TEXT, UniqueKey UNIQUEIDENTIFIER);
+CREATE TABLE ApplicationClaims (ClaimKey INTEGER PRIMARY KEY, ApplicationKey INT, LocationKey INT, EAPVendorKey INT, EAPFPKey INT, ClaimTypeCK
+    INT, ClaimStatusCK INT, UserKey INT, BillToName VARCHAR(100), BillToAppMemberKey INT, BillToFirstName
+    VARCHAR(50), BillToLastName VARCHAR(50), IsLandLord BIT, IsPOA BIT, IsThirdParty BIT, AccountNmbr
+    VARCHAR(50), PremiseCode VARCHAR(50), dteClaim DATETIME, ClaimAmount MONEY, TaxAmount MONEY, HasTaxAmount
+    BIT, UnitCount INT, TransmittalKey INT, dtePaid DATETIME, dteFiscal DATETIME, EVClaimDenialKey INT,
+    HVClaimDenialKey INT, UniqueKey UNIQUEIDENTIFIER);
+CREATE TABLE ApplicationReferrals (ApplicationReferralKey INTEGER PRIMARY KEY, ApplicationKey INT, ReferralCK INT, dteReferral DATETIME, Notes
+    TEXT, UniqueKey UNIQUEIDENTIFIER);
+CREATE TABLE ApplicationTrashStickers (TrashStickerKey INTEGER PRIMARY KEY, ApplicationKey INT, StickerCount INT, BagCount INT, dteDisbursed DATETIME,
+    UniqueKey UNIQUEIDENTIFIER);
+CREATE TABLE ApplicationMatrix (ApplicationKey INT, MatrixInternalId INT, PointValue INT, PointAward INT, BenefitAmount MONEY);
+CREATE TABLE ApplicationWarnings (ApplicationWarningKey INTEGER PRIMARY KEY, ApplicationKey INT, RuleDesc VARCHAR(500), dteWarning DATETIME);
+CREATE TABLE SSNViewingLog (SSNViewingLogKey INTEGER PRIMARY KEY, ApplicationKey INT, AppMemberKey INT, UserKey INT, dteViewed DATETIME,
+    Reason VARCHAR(500));
+CREATE TABLE ApplicationNotifications (ApplicationNotificationKey INTEGER PRIMARY KEY, ApplicationKey INT, MessageTypeCK INT, dteCreated DATETIME,
+    dteSent DATETIME);
+CREATE TABLE FDMatrixAssessment (FDMatrixAssessmentKey INTEGER PRIMARY KEY, ApplicationKey INT, FDMatrixLifeAreaKey INT, FDMatrixThresholdKey
+    INT, Points INT, Note TEXT, AssessmentDate DATETIME, Score INT, Description VARCHAR(500), AssessmentTypeKey
+    INT);
+CREATE TABLE FDActionPlan (FDActionPlanKey INTEGER PRIMARY KEY, ApplicationKey INT, ActionPlanDate DATETIME, GoalNumber INT, RevisionNumber
+    INT, FDMatrixLifeAreaKey INT, GoalThresholdNumber INT, InitialThresholdNumber INT);
+CREATE TABLE FDActionPlanGoals (FDActionPlanGoalKey INTEGER PRIMARY KEY, FDActionPlanKey INT, GoalDurationNumber INT, GoalLetter VARCHAR(5),
+    Narrative TEXT, TargetDate DATETIME, CompletedDate DATETIME);
+CREATE TABLE FDActionPlanNotes (FDActionPlanNoteKey INTEGER PRIMARY KEY, FDActionPlanKey INT, NoteDate DATETIME, Narrative TEXT, UserKey INT);
+CREATE TABLE AuditQuestionCategories (QuestionCategoryKey INTEGER PRIMARY KEY, CategoryDescription VARCHAR(100), ListOrder INT);
+CREATE TABLE AuditQuestions (QuestionKey INTEGER PRIMARY KEY, QuestionCategoryKey INT, QuestionText VARCHAR(500), AgencyKey INT DEFAULT 0,
+    StateOnly BIT DEFAULT 0, IsActive BIT DEFAULT 1, ListOrder INT);
+CREATE TABLE AuditQuestionAnswers (QuestionAnswerKey INTEGER PRIMARY KEY, QuestionKey INT, Answer VARCHAR(100), IsPositive BIT, ListOrder INT);
+-- The answers and comments an application's audit gave, per question (agency and state side).
+CREATE TABLE AuditQuestionsAnswered (ApplicationKey INT, QuestionKey INT, AgencyQuestionAnswerKey INT, StateQuestionAnswerKey INT,
+    AgencyComment VARCHAR(500), StateComment VARCHAR(500), PRIMARY KEY (ApplicationKey, QuestionKey));
+-- An application's audit: pulled and completed on the agency and the state side.
+CREATE TABLE ApplicationAudits (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, AgencyPulled BIT DEFAULT 0, StatePulled BIT DEFAULT 0,
+    DateAgencyPulled DATETIME, DateStatePulled DATETIME, AgencyCompleted BIT DEFAULT 0, StateCompleted BIT DEFAULT 0,
+    DateAgencyCompleted DATETIME, DateStateCompleted DATETIME, AgencyUserKey INT, StateUserKey INT);
