@@ -393,7 +393,7 @@ namespace Infragistics.Win.UltraWinEditors
         public void EndInit() { }
     }
 
-    public enum GlyphStyle { Default, Standard, Flat }
+    public enum GlyphStyle { Default }
 
     // Radio buttons, one per item; Value is the checked item's DataValue.
     public class UltraOptionSet : Panel, ISupportInitialize

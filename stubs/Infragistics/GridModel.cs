@@ -13,43 +13,43 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinGrid
 {
-    public enum AutoFitStyle { None, ResizeAllColumns, ExtendLastColumn }
+    public enum AutoFitStyle { None, ResizeAllColumns }
     public enum ScrollBounds { ScrollToLastItem, ScrollToFill }
-    public enum RowConnectorStyle { Default, None, Dotted, Dashed, Solid, Inset, Raised }
-    public enum AllowColSwapping { Default, NotAllowed, WithinBand, WithinGroup }
-    public enum AllowColMoving { Default, NotAllowed, WithinBand, WithinGroup }
+    public enum RowConnectorStyle { Default, None }
+    public enum AllowColSwapping { Default, NotAllowed }
+    public enum AllowColMoving { Default, NotAllowed }
     public enum AllowGroupSwapping { Default, NotAllowed, WithinBand }
     public enum AllowGroupMoving { Default, NotAllowed, WithinBand }
-    public enum AllowColSizing { Default, None, Free, Synchronized }
-    public enum AllowAddNew { Default, No, Yes, TemplateOnBottom, TemplateOnTop, TemplateOnTopWithTabRepeat, FixedAddRowOnTop, FixedAddRowOnBottom }
-    public enum ShowExpansionIndicator { Default, Always, Never, CheckOnExpand, CheckOnDisplay }
+    public enum AllowColSizing { Default, None, Free }
+    public enum AllowAddNew { Default, No, Yes, TemplateOnBottom, TemplateOnTop, FixedAddRowOnTop }
+    public enum ShowExpansionIndicator { Default, Never, CheckOnExpand }
     public enum Activation { AllowEdit, ActivateOnly, NoEdit, Disabled }
-    public enum SortIndicator { Default, None, Ascending, Descending, Disabled }
-    public enum ColumnStyle { Default, Edit, EditButton, CheckBox, TriStateCheckBox, DropDown, DropDownList, DropDownValidate, Button, DropDownCalendar, Date, DateTime, Time, Currency, Double, Integer, URL, Color, Image }
-    public enum ButtonDisplayStyle { Always, OnMouseEnter, OnCellActivate, OnRowActivate }
+    public enum SortIndicator { Default, None, Ascending, Descending }
+    public enum ColumnStyle { Default, EditButton, CheckBox, TriStateCheckBox, DropDownList, Button, Currency }
+    public enum ButtonDisplayStyle { Always, OnMouseEnter }
     public enum ViewStyle { SingleBand, MultiBand }
-    public enum ViewStyleBand { Vertical, Horizontal, OutlookGroupBy, Card }
-    public enum Scrollbars { Default, None, Horizontal, Vertical, Both, Automatic }
+    public enum ViewStyleBand { Vertical, OutlookGroupBy }
+    public enum Scrollbars { Default, Horizontal, Vertical, Automatic }
     public enum ScrollStyle { Deferred, Immediate }
-    public enum SelectType { Default, None, Single, Extended, SingleAutoDrag, ExtendedAutoDrag }
-    public enum CellClickAction { Default, Edit, EditAndSelectText, RowSelect, CellSelect }
-    public enum HeaderClickAction { Default, Select, SortSingle, SortMulti, ExternalSortSingle, ExternalSortMulti }
-    public enum RowSizing { Default, Fixed, Free, Sychronized, AutoFixed, AutoFree }
-    public enum RowLayoutSizing { None, Horizontal, Vertical, Both }
-    public enum LabelPosition { Default, None, Top, Bottom, Left, Right, LabelOnly }
+    public enum SelectType { Default, None, Single, SingleAutoDrag }
+    public enum CellClickAction { Default, EditAndSelectText, RowSelect }
+    public enum HeaderClickAction { Default, Select, SortSingle, SortMulti }
+    public enum RowSizing { Default, Fixed, AutoFree }
+    public enum RowLayoutSizing { None }
+    public enum LabelPosition { Default, None, Left }
     public enum RowLayoutLabelStyle { Separate, WithCellData }
     public enum AddNewBoxStyle { Full, Compact }
     public enum GroupByBoxStyle { Full, Compact }
     public enum NewColumnLoadStyle { Show, Hide }
-    public enum PerformAutoSizeType { None, VisibleRows, AllRowsInBand }
-    public enum ColumnAutoSizeMode { Default, None, VisibleRows, SiblingRowsOnly, AllRowsInBand }
-    public enum CellDisplayStyle { Default, FullEditorDisplay, FormattedText, PlainText }
-    public enum SummaryDisplayAreas { Default, None, Top = 1, TopFixed = 2, Bottom = 4, BottomFixed = 8, InGroupByRows = 16, GroupByRowsFooter = 32, RootRowsFootersOnly = 64 }
-    public enum AllowRowSummaries { Default, False, True, SingleSummary, BasedOnDataType, SingleSummaryBasedOnDataType }
-    public enum SummaryType { Sum, Average, Minimum, Maximum, Count, Formula, Custom }
-    public enum TabNavigation { NextCell, NextControl, NextControlOnLastCell }
+    public enum PerformAutoSizeType { None, AllRowsInBand }
+    public enum ColumnAutoSizeMode { Default, None }
+    public enum CellDisplayStyle { Default, FullEditorDisplay, FormattedText }
+    public enum SummaryDisplayAreas { Default, BottomFixed = 8 }
+    public enum AllowRowSummaries { Default, True }
+    public enum SummaryType { Sum }
+    public enum TabNavigation { NextCell, NextControlOnLastCell }
     public enum RowScrollAction { LineUp, LineDown, PageUp, PageDown, Top, Bottom }
-    public enum UltraGridAction { EnterEditMode, ExitEditMode, NextCell, PrevCell, NextRow, PrevRow, FirstRowInBand, LastRowInBand, ActivateCell, ToggleCheckbox, DeleteRows, CommitRow }
+    public enum UltraGridAction { EnterEditMode, ExitEditMode }
     public enum UltraComboStyle { DropDown, DropDownList }
 
     // ---------------------------------------------------------------- layout and override
@@ -689,7 +689,7 @@ namespace Infragistics.Win.UltraWinGrid
         public void Refresh(RefreshRow how) { Refresh(); }
     }
 
-    public enum RefreshRow { RefreshDisplay, ReloadData, FireInitializeRow }
+    public enum RefreshRow { RefreshDisplay }
 
     public class RowEnumerator : IEnumerator
     {

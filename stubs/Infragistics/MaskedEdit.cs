@@ -9,8 +9,8 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinMaskedEdit
 {
-    public enum EditAsType { UseSpecifiedMask, String, Text, Date, DateTime, DateWithDefaultMask, Time, Integer, Double, Currency, Decimal }
-    public enum MaskMode { Raw, IncludeLiterals, IncludePromptChars, IncludeBoth, IncludeLiteralsWithPadding }
+    public enum EditAsType { UseSpecifiedMask, String, Text, Date, DateTime, DateWithDefaultMask }
+    public enum MaskMode { Raw, IncludeLiterals, IncludePromptChars, IncludeLiteralsWithPadding }
 
     public class MaskChangedEventArgs : EventArgs
     {

@@ -8,7 +8,7 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinSchedule.CalendarCombo
 {
-    public enum DateButtonAction { SelectDay, ActivateDay, Today, None }
+    public enum DateButtonAction { SelectDay }
 
     public class DateButton
     {

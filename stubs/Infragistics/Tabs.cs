@@ -10,7 +10,7 @@ using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinTabControl
 {
-    public enum UltraTabControlStyle { Default, Flat, PropertyPage, Office2003, VisualStudio2005, Wizard, Excel, OneNote }
+    public enum UltraTabControlStyle { Default, VisualStudio2005 }
 
     // The panel a tab shows.
     public class UltraTabPageControl : Panel

@@ -10,15 +10,15 @@ using System.Drawing;
 namespace Infragistics.Win
 {
     public enum DefaultableBoolean { Default, True, False }
-    public enum AutoCompleteMode { Default, None, Append, Suggest, SuggestAppend }
+    public enum AutoCompleteMode { Default, None, Append }
     public enum VAlign { Default, Top, Middle, Bottom }
     public enum HAlign { Default, Left, Center, Right }
-    public enum UIElementBorderStyle { Default, None, Solid, Dotted, Dashed, Raised, Inset, RaisedSoft, InsetSoft, Rounded1, Rounded4, Etched, Underline, WindowsVista, TwoColor }
-    public enum EmbeddableElementDisplayStyle { Default, Standard, Office2000, OfficeXP, Office2003, VisualStudio2005, Office2007, WindowsVista, ScenicRibbon }
+    public enum UIElementBorderStyle { Default, None, Solid, Dotted, Inset, RaisedSoft, Rounded1, Etched, Underline }
+    public enum EmbeddableElementDisplayStyle { Default, Standard, Office2000 }
     public enum DropDownStyle { Default, DropDown, DropDownList }
-    public enum UIElementButtonStyle { Default, Flat, Button, Button3D, Borderless, PopupBorderless, Popup, Office2003ToolbarButton, Office2007RibbonButton, WindowsVistaButton, ButtonSoft, ScenicRibbonButton }
-    public enum ButtonDisplayStyle { Always, OnMouseEnter, OnMouseHover, OnFocus, OnMouseEnterOrFocus, Never }
-    public enum Alpha { Default, Opaque, Transparent, UseAlphaLevel }
+    public enum UIElementButtonStyle { Default, Button3D }
+    public enum ButtonDisplayStyle { Always, OnMouseEnter }
+    public enum Alpha { Default, Opaque }
 
     public class FontData
     {
@@ -173,7 +173,7 @@ namespace Infragistics.Win
         public IList<ValueListItem> GetItems() { return ValueListItems.List; }
     }
 
-    public enum ValueListDisplayStyle { Default, DisplayText, DataValue, Picture, DisplayTextAndPicture }
+    public enum ValueListDisplayStyle { Default }
 
     public class ValueListsCollection : IEnumerable<ValueList>
     {
