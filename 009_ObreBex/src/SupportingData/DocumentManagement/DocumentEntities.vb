@@ -43,7 +43,7 @@ Partial Public Class DocumentEntities
         Try
             oTr = GetTransaction(IsolationLevel.ReadCommitted)
 
-            SaveDocumentEntities(oMyDataSet.Tables("Documents"), oTr)
+            SaveDocumentEntities(oMyDataSet.Tables("DocumentEntities"), oTr)
 
 
             oTr.Commit()

@@ -17,12 +17,12 @@ Partial Public Class DocumentManagement
     End Sub
 
     ''' <summary>
-    ''' Throws unless the decompressed set has a DocumentTypes table.
+    ''' Throws unless the decompressed set has a Documents table.
     ''' </summary>
     Public Sub LoadExisting(ByRef bData As Byte())
         Dim ds As DataSet = Compression.DecompressDataSet(bData)
 
-        If ds.Tables.Contains("DocumentTypes") = False Then
+        If ds.Tables.Contains("Documents") = False Then
             Throw New Exception("Could not find DataTable 'Documents' in passed in DataSet.")
         End If
 

@@ -1,0 +1,1 @@
+SELECT DocumentEntityKey, EntityKey, EntityTypeKey, DocumentKey FROM DocumentEntities;

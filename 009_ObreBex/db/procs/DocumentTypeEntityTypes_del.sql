@@ -1,0 +1,1 @@
+DELETE FROM DocumentTypeEntityTypes WHERE DocumentTypeEntityTypeKey = @DocumentTypeEntityTypeKey;

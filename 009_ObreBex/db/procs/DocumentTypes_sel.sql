@@ -1,0 +1,1 @@
+SELECT DocumentTypeKey, DocumentTypeName, IsActive FROM DocumentTypes ORDER BY DocumentTypeName;

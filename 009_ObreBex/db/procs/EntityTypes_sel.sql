@@ -1,0 +1,1 @@
+SELECT EntityTypeKey, EntityTypeName FROM EntityTypes ORDER BY EntityTypeName;

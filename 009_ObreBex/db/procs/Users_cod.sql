@@ -1,0 +1,8 @@
+-- Saves one user (a new one when @UserKey is 0); the role keys follow the role codes in @Roles.
+UPDATE Users SET AgencyKey = @AgencyKey, FirstName = @FirstName, LastName = @LastName, Login = @Login, PWD = @PWD, Initials = @Initials, Active = @Active, Email = @Email, Roles = @Roles, UserPrograms = @UserPrograms, ProgramsUserHasRolesFor = @ProgramsUserHasRolesFor, DefaultLocationKey = @DefaultLocationKey, OnlySingleLocation = @OnlySingleLocation, IsEAPUser = @IsEAPUser WHERE UserKey = @UserKey;
+INSERT INTO Users (AgencyKey, FirstName, LastName, Login, PWD, Initials, Active, Email, Roles, UserPrograms, ProgramsUserHasRolesFor, DefaultLocationKey, OnlySingleLocation, IsEAPUser) SELECT @AgencyKey, @FirstName, @LastName, @Login, @PWD, @Initials, @Active, @Email, @Roles, @UserPrograms, @ProgramsUserHasRolesFor, @DefaultLocationKey, @OnlySingleLocation, @IsEAPUser
+WHERE COALESCE(@UserKey, 0) = 0 OR NOT EXISTS (SELECT 1 FROM Users WHERE UserKey = @UserKey);
+SELECT last_insert_rowid() AS "@UserKey" WHERE changes() = 1;
+UPDATE Users SET UserRoleKeys = (SELECT group_concat(SecurityRoleKey, ',') FROM SecurityRoles
+    WHERE (',' || COALESCE(Users.Roles, '') || ',') LIKE ('%,' || RoleCode || ',%'))
+WHERE UserKey = @UserKey;
