@@ -341,7 +341,7 @@ namespace Infragistics.Win.UltraWinEditors
                     }
                 }
                 finally { setting = false; }
-                OnValueChanged(EventArgs.Empty);
+                base.OnValueChanged(EventArgs.Empty);
             }
         }
         public DateTime DateTime { get { return base.Value; } set { Value = value; } }

@@ -161,6 +161,7 @@ namespace Infragistics.Win.UltraWinExplorerBar
                 {
                     var item = it;
                     var b = new CheckBox { Appearance = System.Windows.Forms.Appearance.Button, Text = it.Text, Checked = it.Checked, Dock = DockStyle.Top, Height = 24, Enabled = g.Enabled, TextAlign = ContentAlignment.MiddleCenter, FlatStyle = FlatStyle.Flat };
+                    if (it.Checked) { b.BackColor = SystemColors.Highlight; b.ForeColor = SystemColors.HighlightText; }
                     if (!string.IsNullOrEmpty(it.ToolTipText)) tips.SetToolTip(b, it.ToolTipText);
                     b.Click += (s, e) => { item.Checked = true; ItemClick?.Invoke(this, new ItemEventArgs(item)); };
                     made.Add(b);

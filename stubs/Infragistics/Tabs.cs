@@ -112,14 +112,13 @@ namespace Infragistics.Win.UltraWinTabControl
             try
             {
                 var want = Tabs.List.Where(t => t.Visible).Select(t => t.EnsureHost()).ToList();
-                var current = TabPages.Cast<TabPage>().ToList();
-                if (!want.SequenceEqual(current))
-                {
-                    var sel = base.SelectedTab;
-                    TabPages.Clear();
-                    foreach (var p in want) TabPages.Add(p);
-                    if (sel != null && want.Contains(sel)) base.SelectedTab = sel;
-                }
+                foreach (var p in TabPages.Cast<TabPage>().Where(p => !want.Contains(p)).ToList()) TabPages.Remove(p);
+                for (int i = 0; i < want.Count; i++)
+                    if (i >= TabPages.Count || TabPages[i] != want[i])
+                    {
+                        if (TabPages.Contains(want[i])) TabPages.Remove(want[i]);
+                        TabPages.Insert(i, want[i]);
+                    }
             }
             finally { syncing = false; }
             if (SelectedTabOf() != previous) OnSelectedIndexChanged(EventArgs.Empty);
