@@ -153,3 +153,79 @@ INSERT INTO AuditQuestions VALUES (1, 1, 'Was household income verified for all 
  (3, 2, 'Is a copy of the utility bill on file?', 0, 0, 1, 1);
 INSERT INTO AuditQuestionAnswers VALUES (1, 1, 'Yes', 1, 1), (2, 1, 'No', 0, 2), (3, 2, 'Yes', 1, 1), (4, 2, 'No', 0, 2),
  (5, 3, 'Yes', 1, 1), (6, 3, 'No', 0, 2);
+
+-- ===== Issue 15: report sample data ================================================================
+-- Five applications (keys 1501-1505) the reports filter between: two of Monroe Community Action in
+-- program year 2026 at different locations, dates, vendors and ownership, one of its previous year,
+-- one of the state agency, and one that shares an SSN and address with the first; their members,
+-- claims (sent, paid, unsent), referrals, actions, trash bags, exceptions, warnings, audits and
+-- notification letters. A TANF income code and a vendor under master vendor 2 with its own program.
+INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
+ (1525, 7, 'TANF', 'TANF', 1525, 9);
+INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, VendorTypeCK,
+    VendorTypeName, IsElectric, IsHeatingFuel, IsBulkFuel, IsActive, EAPVendorMasterKey) VALUES
+ (1501, 0, 'E150', 'Hoosier Power & Light South', '5 Grid Ln', 'Bloomington', 'IN', '47404', 300, 'Utility', 1, 0, 0, 1, 2);
+INSERT INTO VendorSponsoredPrograms VALUES (1501, 1501, 'Appliance Rebate', 2026, 20, 1);
+INSERT INTO Application (ApplicationKey, AgencyKey, LocationKey, UserKey, dteApplication, ProgramYear, EAPApplicationStatus,
+    HouseNmbr, Address1, City, State, ZipCode, CountyKey, PhoneArea, PhoneNmbr, OwnershipCK, HeatFuelCK, Subsidized,
+    BenefitRegular, BenefitCrisis, MatrixPoints, ElectricEAPVendorKey, HeatEAPVendorKey, ElectricAccountNumber,
+    HeatAccountNumber, VendorSponsoredProgramKey, HasEAPApp, AppliedAt, NotifyLetterPrinted, WaterBenefitAmount,
+    dteWaterService, SpecialReview) VALUES
+ (1501, 2, 2, 2, '2025-11-05 09:00:00', 2026, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '555-1501',
+    80, 2, 0, 400, 0, 6, 1, 2, 'E-1001', 'G-1001', 1501, 1, 'OFFC', 1, 100, '2025-11-20 00:00:00', 0),
+ (1502, 2, 3, 2, '2026-02-10 10:30:00', 2026, 160, '20', 'Oak Ave', 'Ellettsville', 'IN', '47429', 4, '812', '555-1502',
+    81, 13, 1, 600, 200, 4, 1, 3, 'E-2002', 'P-2002', NULL, 1, 'MAIL', 0, 0, NULL, 1),
+ (1503, 2, 2, 2, '2024-12-01 09:00:00', 2025, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '555-1501',
+    80, 2, 0, 350, 0, 6, 1, 2, 'E-1001', 'G-1001', NULL, 1, 'OFFC', 1, 0, NULL, 0),
+ (1504, 1, 1, 1, '2025-12-01 11:00:00', 2026, 160, '30', 'Pine Rd', 'Indianapolis', 'IN', '46204', 3, '317', '555-1504',
+    80, 17, 0, 300, 0, 5, 1, NULL, 'E-4004', NULL, NULL, 1, 'HOME', 0, 0, NULL, 0),
+ (1505, 2, 2, 2, '2026-01-15 14:00:00', 2026, 162, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '555-1505',
+    81, 2, 0, 0, 0, 3, 1, 2, 'E-5005', 'G-5005', NULL, 0, 'OFFC', 0, 0, NULL, 0);
+INSERT INTO ApplicationMembers (AppMemberKey, ApplicationKey, FirstName, LastName, SSN, DOB, Gender, IsHOH, Race2CK,
+    EthnicityCK, Disabled, Income) VALUES
+ (1501, 1501, 'Ann', 'Able', '111223333', '1950-03-01 00:00:00', 'F', 1, 291, 295, 0, 9000),
+ (1502, 1501, 'Al', 'Able', '111224444', '1948-06-01 00:00:00', 'M', 0, 291, 295, 1, 3000),
+ (1503, 1502, 'Bob', 'Baker', '444556666', '1985-07-07 00:00:00', 'M', 1, 291, 295, 0, 30000),
+ (1504, 1502, 'Bea', 'Baker', '444557777', '1987-08-08 00:00:00', 'F', 0, 291, 295, 0, 0),
+ (1505, 1502, 'Bo', 'Baker', '444558888', '2022-01-01 00:00:00', 'M', 0, 291, 295, 0, 0),
+ (1506, 1503, 'Ann', 'Able', '111223333', '1950-03-01 00:00:00', 'F', 1, 291, 295, 0, 8800),
+ (1507, 1504, 'Dee', 'Dunn', '777889999', '1970-04-04 00:00:00', 'F', 1, 291, 295, 0, 15000),
+ (1508, 1505, 'Carl', 'Cole', '111223333', '1980-09-09 00:00:00', 'M', 1, 291, 295, 0, 20000);
+INSERT INTO ApplicationMemberIncomeTypes (AppMembersIncomeTypeKey, ApplicationKey, AppMemberKey, CodeKey, IncomeTypeCK,
+    IncomeDesc, IsSelected) VALUES
+ (1501, 1501, 1501, 24, 24, 'SSI', 1), (1502, 1502, 1503, 1525, 1525, 'TANF', 1);
+INSERT INTO Transmittals (TransmittalKey, TransmittalNmbr, AgencyKey, EAPVendorKey, dteTransmittal, dtePaid) VALUES
+ (1501, 'T-1501', 2, 2, '2025-11-20 00:00:00', '2025-12-15 00:00:00'),
+ (1502, 'T-1502', 2, 3, '2026-02-20 00:00:00', NULL);
+INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorKey, EAPFPKey, ClaimTypeCK, ClaimStatusCK,
+    UserKey, BillToName, AccountNmbr, dteClaim, ClaimAmount, TransmittalKey, dtePaid, EVClaimDenialKey) VALUES
+ (1501, 1501, 2, 1, 1, 45, 31, 2, 'Ann Able', 'E-1001', '2025-11-10 00:00:00', 250, NULL, NULL, NULL),
+ (1502, 1501, 2, 2, 1, 46, 31, 2, 'Ann Able', 'G-1001', '2025-11-10 00:00:00', 150, 1501, '2025-12-15 00:00:00', NULL),
+ (1503, 1502, 3, 3, 2, 46, 31, 2, 'Bob Baker', 'P-2002', '2026-02-15 00:00:00', 600, 1502, NULL, NULL),
+ (1504, 1502, 3, 1, 5, 48, 31, 2, 'Bob Baker', 'E-2002', '2026-06-01 00:00:00', 200, NULL, NULL, NULL),
+ (1505, 1504, 1, 1, 1, 45, 31, 1, 'Dee Dunn', 'E-4004', '2025-12-05 00:00:00', 300, NULL, NULL, NULL),
+ (1506, 1501, 2, 1, 1, 45, 31, 2, 'Ann Able', 'E-1001', '2026-01-05 00:00:00', 120, NULL, NULL, NULL),
+ (1507, 1505, 2, 1, 1, 45, 31, 2, 'Carl Cole', 'E-5005', '2026-01-20 00:00:00', 100, NULL, NULL, 161);
+INSERT INTO ApplicationReferrals (ApplicationReferralKey, ApplicationKey, ReferralCK, dteReferral) VALUES
+ (1501, 1501, 57, '2025-11-05 00:00:00'), (1502, 1502, 58, '2026-02-10 00:00:00');
+INSERT INTO ApplicationActions (ApplicationActionKey, ApplicationKey, ActionKey, UserKey, dteAction, Notes) VALUES
+ (1501, 1501, 3, 2, '2025-11-06 00:00:00', 'Visited'), (1502, 1502, 3, 2, '2026-02-11 00:00:00', 'Visited'),
+ (1503, 1502, 1, 2, '2026-02-10 00:00:00', 'Mailed');
+INSERT INTO ApplicationTrashStickers (TrashStickerKey, ApplicationKey, StickerCount, BagCount, dteDisbursed) VALUES
+ (1501, 1501, 0, 2, '2025-11-07 00:00:00'), (1502, 1502, 3, 0, '2026-02-11 00:00:00');
+INSERT INTO ApplicationExceptions (ApplicationExceptionKey, ApplicationKey, ExceptionCode, UserKey, AgencyKey, ExceptionReason,
+    dteException) VALUES
+ (1501, 1501, 'INC', 2, 2, 'Income verified by letter', '2025-11-05 00:00:00'),
+ (1502, 1502, 'ADR', 2, 2, 'Address differs from ID', '2026-02-10 00:00:00');
+INSERT INTO ApplicationWarnings (ApplicationWarningKey, ApplicationKey, RuleDesc, dteWarning) VALUES
+ (1501, 1501, 'Household received a benefit last year', '2025-11-05 09:05:00'),
+ (1502, 1502, 'Zero income member', '2026-02-10 10:35:00');
+INSERT INTO ApplicationClaimsAudit (ClaimAuditKey, ClaimKey, ApplicationKey, UserKey, dteAudit, AuditAction, ClaimAmount,
+    ClaimStatusCK) VALUES
+ (1501, 1501, 1501, 2, '2025-11-10 09:00:00', 'Added', 250, 31),
+ (1502, 1503, 1502, 2, '2026-02-15 09:00:00', 'Added', 600, 31);
+INSERT INTO ApplicationMatrixAudit (MatrixAuditKey, ApplicationKey, UserKey, dteAudit, MatrixPoints, MatrixAdder,
+    BenefitRegular) VALUES
+ (1501, 1501, 2, '2025-11-05 09:00:00', 6, 0, 400), (1502, 1502, 2, '2026-02-10 10:30:00', 4, 0, 600);
+INSERT INTO NotificationLetters (NotificationLetterKey, ApplicationKey, AgencyKey, BatchNmbr, PrintNmbr, dtePrinted) VALUES
+ (1501, 1501, 2, 1, 1, '2025-11-21 00:00:00');

@@ -267,3 +267,30 @@ CREATE TABLE AuditQuestionsAnswered (ApplicationKey INT, QuestionKey INT, Agency
 CREATE TABLE ApplicationAudits (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, AgencyPulled BIT DEFAULT 0, StatePulled BIT DEFAULT 0,
     DateAgencyPulled DATETIME, DateStatePulled DATETIME, AgencyCompleted BIT DEFAULT 0, StateCompleted BIT DEFAULT 0,
     DateAgencyCompleted DATETIME, DateStateCompleted DATETIME, AgencyUserKey INT, StateUserKey INT);
+
+-- ===== Issue 15: report data ======================================================================
+-- Audit trails of claims and matrix scores, the notification letters printed (one row a print, in
+-- batches), and one view of the application with the head of household, location, county and status
+-- that the report procedures (procs/rpt*_sel.sql) share.
+CREATE TABLE ApplicationClaimsAudit (ClaimAuditKey INTEGER PRIMARY KEY, ClaimKey INT, ApplicationKey INT, UserKey INT,
+    dteAudit DATETIME, AuditAction VARCHAR(50), ClaimAmount MONEY, ClaimStatusCK INT);
+CREATE TABLE ApplicationMatrixAudit (MatrixAuditKey INTEGER PRIMARY KEY, ApplicationKey INT, UserKey INT, dteAudit DATETIME,
+    MatrixPoints INT, MatrixAdder MONEY, BenefitRegular MONEY);
+CREATE TABLE NotificationLetters (NotificationLetterKey INTEGER PRIMARY KEY, ApplicationKey INT, AgencyKey INT, BatchNmbr INT,
+    PrintNmbr INT, dtePrinted DATETIME);
+CREATE VIEW rptApplicants AS
+SELECT a.ApplicationKey, a.AgencyKey, g.AgencyName, a.LocationKey, l.LocationDesc AS LocationDesc, a.UserKey, a.ProgramYear,
+    a.dteApplication AS ApplicationDate, a.EAPApplicationStatus, s.CodeDescription AS StatusDesc,
+    h.LastName || ', ' || h.FirstName AS HOHName, h.FirstName, h.LastName, h.SSN, h.DOB, a.HouseNmbr, a.Address1, a.Address2,
+    a.City, a.State, a.ZipCode, a.CountyKey, c.CountyName, a.PhoneArea, a.PhoneNmbr, a.OwnershipCK, a.HeatFuelCK,
+    a.ElectricEAPVendorKey, a.HeatEAPVendorKey, a.ElectricAccountNumber, a.HeatAccountNumber, a.Subsidized, a.AppliedAt,
+    a.SpecialReview, a.HasEAPApp, a.MatrixPoints AS MatrixScore, a.BenefitRegular, a.BenefitCrisis,
+    a.VendorSponsoredProgramKey, a.WaterBenefitAmount, a.dteWaterService, a.NotifyLetterPrinted,
+    (SELECT COUNT(*) FROM ApplicationMembers x WHERE x.ApplicationKey = a.ApplicationKey) AS HouseholdSize,
+    (SELECT COALESCE(SUM(x.Income), 0) FROM ApplicationMembers x WHERE x.ApplicationKey = a.ApplicationKey) AS HouseholdIncome
+FROM Application a
+LEFT JOIN ApplicationMembers h ON h.ApplicationKey = a.ApplicationKey AND h.IsHOH = 1
+LEFT JOIN Agency g ON g.AgencyKey = a.AgencyKey
+LEFT JOIN AgencyLocations l ON l.AgencyLocationKey = a.LocationKey
+LEFT JOIN Codes s ON s.CodeKey = a.EAPApplicationStatus
+LEFT JOIN Counties c ON c.CountyKey = a.CountyKey;
