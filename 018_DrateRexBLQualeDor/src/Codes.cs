@@ -157,6 +157,32 @@ namespace DrateRex.BL.QualeDor
         }
 
         /// <summary>
+        /// Income sources as the client characteristics report checks a member's income code keys
+        /// (code keys equal internal IDs). Codes this tree's codes table lacks take free IDs of the
+        /// income range (20 to 30).
+        /// </summary>
+        public enum IncomeType
+        {
+            Wages = CommonInternalIDs.IncomeEmploymentEarnings,
+            AFDC = 21,
+            Fundally = 22,
+            OtherWelfare = 23,
+            SSI = CommonInternalIDs.IncomeSSI,
+            UnemploymentCompensation = 25
+        }
+
+        /// <summary>
+        /// Diploma codes (CentralEdTypes) as the client characteristics report checks the
+        /// application's HighSchoolDiplomaCK.
+        /// </summary>
+        public enum HighSchoolDiplomaType
+        {
+            GED = 380,
+            HSGraduate = 381,
+            Assoc = 382
+        }
+
+        /// <summary>
         /// Calendar months as Month() returns them (1 to 12), for date rules on claims.
         /// </summary>
         public enum Months

@@ -198,7 +198,7 @@ Public Class ActionPlanFrm
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
 
         ' Users without edit rights get a warning and the form closes without any save.
-        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FamilyDevelopment_Edit) Then
+        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
 
             formclose()
 
@@ -891,7 +891,7 @@ Public Class ActionPlanFrm
 
         ' Without edit rights every entry control and button is disabled. The only remaining
         ' actions are print and close.
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FamilyDevelopment_Edit) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
 
             Me.cmdAddGoal.Enabled = False
             Me.cmdAddNote.Enabled = False

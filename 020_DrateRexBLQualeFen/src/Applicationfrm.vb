@@ -441,7 +441,7 @@ Partial Public Class Applicationfrm
     ''' </summary>
     Dim oUser As RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
     Dim oClientReports As New ClientReports
-    Dim oCodes As New Codes(Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
+    Dim oCodes As New Codes(Codes.CodeCategories.UseConstructor, False, "Select All", False, "IsSelected")
     Dim _bForceClearBindings As Boolean = False
 
     ''' <summary>
@@ -468,6 +468,7 @@ Partial Public Class Applicationfrm
     ''' </summary>
     Public ActiveMaskValidate As Boolean = False
     Private _Load As Boolean = True
+    Private g As Boolean
 
     ''' <summary>
     ''' These tables start empty and belong to this form instance alone, so other forms never see
@@ -1797,7 +1798,7 @@ Partial Public Class Applicationfrm
     End Sub
     Private Sub LoadApp(ByVal nApplicationKey As Integer)
         Try
-            _oApplication = New Application(nApplicationKey)
+            _oApplication = New App.Application(nApplicationKey)
             ' An older application keeps its own program year. For example, agency year 5 and
             ' application year 3 give ProgramYears(3).
             _ProgramYears = New ProgramYears(Math.Min(_Agency.CurrentProgramYear, _oApplication.ProgramYear))
@@ -1844,7 +1845,7 @@ Partial Public Class Applicationfrm
         Try
             ' The False argument is for the first attempt. RIAAPossibleImportException means a
             ' matching earlier record may exist and should be offered for import.
-            _oApplication = New Application(sSSN, sFirstName, sLastName, DOB, nProgramType, sMidInitial, sSuffix, False, ProgramYear)
+            _oApplication = New App.Application(sSSN, sFirstName, sLastName, DOB, nProgramType, sMidInitial, sSuffix, False, ProgramYear)
             ' _ProgramYears is set here only on the path with no import exception.
             _ProgramYears = New ProgramYears(_Agency.CurrentProgramYear)
         Catch ex As DrateRex.BL.App.RIAAPossibleImportException
@@ -1862,7 +1863,7 @@ Partial Public Class Applicationfrm
             fiiImportSelect.Dispose()
             fiiImportSelect = Nothing
             If dtSelectedApp <> 0 Then 'This isn't a user import
-                _oApplication = New Application(dtSelectedApp, bIsNotesImport, nProgramType, ProgramYear)
+                _oApplication = New App.Application(dtSelectedApp, bIsNotesImport, nProgramType, ProgramYear)
 
                 ' The label reflects the vendor sponsorship of the imported source record.
                 If _oApplication.VendorSponsoredProgramKey > 0 Then
@@ -1878,7 +1879,7 @@ Partial Public Class Applicationfrm
                 _oApplication.VendorSponsoredProgramKey = 0
             Else
                 ' Retried with the same values, but True in place of False.
-                _oApplication = New Application(sSSN, sFirstName, sLastName, DOB, nProgramType, sMidInitial, sSuffix, True, ProgramYear)
+                _oApplication = New App.Application(sSSN, sFirstName, sLastName, DOB, nProgramType, sMidInitial, sSuffix, True, ProgramYear)
             End If
             SetNavigationSecurity()
             ' The starting group follows the program type: ProgramCK selects group 0 and
@@ -1899,7 +1900,7 @@ Partial Public Class Applicationfrm
 
     Public Sub New(ByVal FileName As String)
         MyClass.New()
-        _oApplication = New Application(FileName)
+        _oApplication = New App.Application(FileName)
         ' Same program-year rule as for an application opened by key.
         _ProgramYears = New ProgramYears(Math.Min(_Agency.CurrentProgramYear, _oApplication.ProgramYear))
         Me.BindField(Me.chkIsDirty, "checked", _oApplication, "IsDirty")
@@ -2449,7 +2450,7 @@ Partial Public Class Applicationfrm
                 Next
             End If
             'Add Blank Answer
-            dtb.AddQuestionAnswersRow(Nothing, Nothing, Nothing, Nothing, Nothing)
+            dtb.Rows.Add(Nothing, Nothing, Nothing, Nothing, Nothing)
             ' AcceptChanges marks the copied and blank rows as unchanged, so this lookup table
             ' never looks edited.
             dtb.AcceptChanges()
@@ -3978,7 +3979,7 @@ Partial Public Class Applicationfrm
             ' Adding is allowed only when at least one EAP status is approved or the EAP status is
             ' On Hold. And evaluates both conditions.
             If _oApplication.AnyEapStatusApproved = False And _
-                _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(BL.WelleFen.ECodeInternalIDs.OnHold) Then
+                _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.EAPStatusOnHold) Then
                 MessageBox.Show("You cannot add claims at this time. One of the application's statuses must be APPROVED or On Hold.  Please set the appropriate status to APPROVED or On Hold to add claims.", "Alert", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
@@ -4522,8 +4523,8 @@ Partial Public Class Applicationfrm
         If Not uebNavigation Is Nothing Then
             With uebNavigation
                 If .Groups.Count >= 3 Then
-                    .Groups(0).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.RetailerFunctions)
-                    .Groups(1).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.StateFunctions)
+                    .Groups(0).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.VendorMaintenance)
+                    .Groups(1).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ViewReportsStateLevel)
                     ' Group 2 shows for users who are not state users and for super users.
                     .Groups(2).Visible = Not oUser.IsState Or oUser.IsSuperUser
                 End If
@@ -4825,7 +4826,7 @@ Partial Public Class Applicationfrm
             End If
 
             rptAppLetter.Run()
-            ReportViewer.ViewReport(rptAppLetter.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppLetter.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -4862,7 +4863,7 @@ Partial Public Class Applicationfrm
 
             ' Same as PrintAppLetter apart from calling Run with True.
             rptAppLetter.Run(True)
-            ReportViewer.ViewReport(rptAppLetter.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppLetter.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -4887,7 +4888,7 @@ Partial Public Class Applicationfrm
             oUser.ChangeAppStatus(Me, "Printing Application Notificaton Letter")
 
             rptAppNotificationLetter.Run()
-            ReportViewer.ViewReport(rptAppNotificationLetter.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppNotificationLetter.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -4931,7 +4932,7 @@ Partial Public Class Applicationfrm
         Try
             oUser.ChangeAppStatus(Me, "Printing Application Notes Report")
             rptAppNotes.Run()
-            ReportViewer.ViewReport(rptAppNotes.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppNotes.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -4995,7 +4996,7 @@ Partial Public Class Applicationfrm
             oUser.ChangeAppStatus(Me, "Printing Application Actions Report")
             rptAppActions.DataSource = dtPx
             rptAppActions.Run()
-            ReportViewer.ViewReport(rptAppActions.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppActions.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -5017,7 +5018,7 @@ Partial Public Class Applicationfrm
         Try
             oUser.ChangeAppStatus(Me, "Printing Central Intake Report")
             rptAppCI.Run()
-            ReportViewer.ViewReport(rptAppCI.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppCI.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -5039,7 +5040,7 @@ Partial Public Class Applicationfrm
         Try
             oUser.ChangeAppStatus(Me, "Printing Client Characteristics In-Take Report")
             rptAppCC.Run()
-            ReportViewer.ViewReport(rptAppCC.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAppCC.Document)
         Catch ex As Exception
             Throw ex
         Finally
@@ -5072,66 +5073,66 @@ Partial Public Class Applicationfrm
         'The first word of the name of the report will also identify it as an ACT or EAP
         'report respectively. i.e. 'EAP Client Group Data', 'ACT HOH')
         If (_oApplication.ApplicationDate <= CDate("5/31/2005")) Then
-            Dim EapTypeApp As Application
+            Dim EapTypeApp As App.Application
             EapTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix(EapTypeApp)
             _oApplication = EapTypeApp
         ElseIf (_oApplication.ApplicationDate > CDate("5/31/2005") And _oApplication.ApplicationDate <= CDate("09/30/2005")) Then
-            Dim EapTypeApp As Application
+            Dim EapTypeApp As App.Application
             EapTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2005(EapTypeApp)
             _oApplication = EapTypeApp
         ElseIf (_oApplication.ApplicationDate >= CDate("10/01/2005") And _oApplication.ApplicationDate <= CDate("5/31/2006")) Then
-            Dim EapTypeApp As Application
+            Dim EapTypeApp As App.Application
             EapTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2006(EapTypeApp)
             _oApplication = EapTypeApp
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2006") And _oApplication.ApplicationDate <= CDate("5/31/2007")) Then
-            Dim EapTypeApp As Application
+            Dim EapTypeApp As App.Application
             EapTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2007(EapTypeApp)
             _oApplication = EapTypeApp
             'NEW ADDITION 
             '2008
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2007") And _oApplication.ProgramYear = 2008) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2008(EAPTypeApp)
             _oApplication = EAPTypeApp
             'NEW ADDITION 
             '2009
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2008") And _oApplication.ProgramYear = 2009) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2009(EAPTypeApp)
             _oApplication = EAPTypeApp
             'NEW ADDITION 
             '2010
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2009") And _oApplication.ProgramYear = 2010) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2010(EAPTypeApp)
             _oApplication = EAPTypeApp
             'NEW ADDITION 
             '2011
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2010") And _oApplication.ProgramYear = 2011) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2011(EAPTypeApp)
             _oApplication = EAPTypeApp
             '2012
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2011") And _oApplication.ProgramYear = 2012) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2012(EAPTypeApp)
             _oApplication = EAPTypeApp
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2012") And _oApplication.ProgramYear = 2013) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2013(EAPTypeApp)
             _oApplication = EAPTypeApp
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2013") And _oApplication.ProgramYear = 2014) Then
-            Dim EAPTypeApp As Application
+            Dim EAPTypeApp As App.Application
             EAPTypeApp = _oApplication
             rptEAPBenefitMatrix = New rptEAPBenefitMatrix2014(EAPTypeApp)
             _oApplication = EAPTypeApp
@@ -5142,7 +5143,7 @@ Partial Public Class Applicationfrm
             Working()
             oUser.ChangeAppStatus(Me, "Printing EAP Benefit Matrix")
             rptEAPBenefitMatrix.Run()
-            ReportViewer.ViewReport(rptEAPBenefitMatrix.Document)
+            ZennoLio.ReportViewer.ViewReport(rptEAPBenefitMatrix.Document)
         Catch nex As NullReferenceException
             MessageBox.Show("Report contains an error.  Please check application date and program year for correctness!", "Information", Windows.Forms.MessageBoxButtons.OK)
 
@@ -5175,7 +5176,7 @@ Partial Public Class Applicationfrm
             oUser.ChangeAppStatus(Me, "Printing audit report")
 
             rptAudit.Run()
-            ReportViewer.ViewReport(rptAudit.Document)
+            ZennoLio.ReportViewer.ViewReport(rptAudit.Document)
 
         Catch ex As Exception
             Throw ex
@@ -5219,7 +5220,7 @@ Partial Public Class Applicationfrm
             oUser.ChangeAppStatus(Me, "Printing cooling voucher")
 
             rptCoolVoucher.Run()
-            ReportViewer.ViewReport(rptCoolVoucher.Document)
+            ZennoLio.ReportViewer.ViewReport(rptCoolVoucher.Document)
 
         Catch ex As Exception
             Throw ex
@@ -5262,7 +5263,7 @@ Partial Public Class Applicationfrm
             oUser.ChangeAppStatus(Me, "Printing utility bill")
 
             rptUtilBill.Run()
-            ReportViewer.ViewReport(rptUtilBill.Document)
+            ZennoLio.ReportViewer.ViewReport(rptUtilBill.Document)
 
         Catch ex As Exception
             Throw ex
@@ -5326,7 +5327,7 @@ Partial Public Class Applicationfrm
                 rpt.ApplicationDate = _oApplication.ApplicationDate
                 rpt.Run()
 
-                ReportViewer.ViewReport(rpt.Document)
+                ZennoLio.ReportViewer.ViewReport(rpt.Document)
             Else
                 MessageBox.Show("Please complete the Income Calculator first.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
@@ -5785,7 +5786,7 @@ Partial Public Class Applicationfrm
     ''' joined, for example "12345" &amp; "A1" gives "12345A1". The result is stored with the
     ''' vendor on the heat or electric side of the application.
     ''' </summary>
-    Protected Sub UpdateApplticationProvidersFromClaim()
+    Protected Sub UpdateApplticationProvidersFromClaim() Handles cboVendorName.ValueChanged, txtClaimAccountNumber.ValueChanged, txtPremiseCode.ValueChanged
         If _oApplication Is Nothing Then
             Exit Sub
         End If
@@ -6245,7 +6246,7 @@ Partial Public Class Applicationfrm
     Private Sub SetCentralPropertiesVisibility()
         Try
             ' Township fields are shown for every central status except Inactive.
-            If _oApplication.CentralAppStatus <> _oApplication.Codes.KeyByInternalID(Application.CentralApplicationStatus.Inactive) Then
+            If _oApplication.CentralAppStatus <> _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.CentralAppStatusNotApplyingFor) Then
                 chkIsHouseholdWithinCityLimits.Visible = True
                 lblTownship.Visible = True
                 txtTownship.Visible = True
@@ -7210,12 +7211,13 @@ Partial Public Class Applicationfrm
         End If
     End Sub
 
-    Private Sub VendorMaskCheck_ValueChange()
+    Private Sub VendorMaskCheck_ValueChange() Handles cboVendorName.ValueChanged
         ' The vendor list is loaded only on first use. The lookup is limited to vendors of the
         ' agency the user is acting as.
         If _oVendors.Vendors Is Nothing Then
             _oVendors.LoadExisting()
         End If
+        EditVendor.VendorKey = cboVendorName.Value
         Dim oVend As Vendor = _oVendors.AllVendors(oUser.ActAsAgencyKey).Find(AddressOf EditVendor.ChkEsco)
 
         If Not oVend Is Nothing AndAlso Not oVend.PremiseCodeMask Is Nothing AndAlso _
@@ -7251,7 +7253,7 @@ Partial Public Class Applicationfrm
 
 #Region "Family Development Matrix Assessment and Action Plans"
     Private Sub btnRemoveAssessment_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveAssessmentbtn.Click
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AppFamilyDevelopmentMatrix) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
             MessageBox.Show("You cannot remove an assessment! No permission granted by system administrator", _
                  "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -7294,7 +7296,7 @@ Partial Public Class Applicationfrm
     End Sub
 
     Private Sub btnRemoveActionPlan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveActionPlanbtn.Click
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AppFamilyDevelopmentMatrix) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
             MessageBox.Show("You cannot remove an action plan! No permission granted by system administrator", _
                  "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -7442,7 +7444,7 @@ Partial Public Class Applicationfrm
         Dim drow As DataRow
         Dim DTable As DataTable
         Dim ActionPlanFrm As ActionPlanFrm = Nothing
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AppFamilyDevelopmentMatrix) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
             MessageBox.Show("You cannot add an action plan! No permission granted by system administrator", _
                  "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -7505,7 +7507,7 @@ Partial Public Class Applicationfrm
         Dim drow As DataRow
         Dim DTable As DataTable
         Dim MatrixAssessmentFrm As MatrixAssessmentFrm = Nothing
-        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.AppFamilyDevelopmentMatrix) Then
+        If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
             MessageBox.Show("You cannot add an assessment! No permission granted by system administrator", _
                  "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -7531,7 +7533,7 @@ Partial Public Class Applicationfrm
             DTable.Rows.Add(drow)
             Me.FDAssessmentgrd.DataSource = DTable
 
-            MatrixAssessmentFrm = New WelleFen.MatrixAssessmentFrm(-1, _oApplication, _Agency)
+            MatrixAssessmentFrm = New MatrixAssessmentFrm(-1, _oApplication, _Agency)
 
             MatrixAssessmentFrm.ShowDialog()
             ' to refresh the datagrids, and get keys if def new
@@ -7764,7 +7766,7 @@ Partial Public Class Applicationfrm
 
         rep.Run()
 
-        ReportViewer.ViewReport(rep.Document)
+        ZennoLio.ReportViewer.ViewReport(rep.Document)
 
         'if no rows were selected and you just selected them for the report then
         'unselect them now

@@ -321,7 +321,7 @@ Public Class MatrixAssessmentFrm
     End Sub
 
     Private Sub save()
-        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FDMatrix) Then
+        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
 
             If returnDT IsNot Nothing OrElse returnDT.Rows.Count = 0 Then
 
@@ -442,7 +442,7 @@ Public Class MatrixAssessmentFrm
     Private Sub setSecurity()
         ' Without the permission, every editing control is disabled, so reloadTable cannot be
         ' triggered from the screen.
-        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.FDMatrix) = False Then
+        If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) = False Then
             cmdSave.Enabled = False
             uTxtDate.Enabled = False
             uTxtDescription.Enabled = False

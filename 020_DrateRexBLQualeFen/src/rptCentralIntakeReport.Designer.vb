@@ -11,7 +11,7 @@ Partial Public Class rptCentralIntakeReport
 
     Private oUser As BL.Security.RIAAIdentity = System.Threading.Thread.CurrentPrincipal.Identity
 
-    Private oCodes As New QualeDor.Codes(QualeDor.Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
+    Private oCodes As New QualeDor.Codes(QualeDor.Codes.CodeCategories.UseConstructor, False, "Select All", False, "IsSelected")
 
     'Other controls
     Private oHHMember(6) As DataDynamics.ActiveReports.TextBox

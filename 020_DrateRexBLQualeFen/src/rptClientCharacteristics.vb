@@ -20,7 +20,7 @@ Public Class rptClientCharacteristics
     ''' This one code table serves every lookup in the report: housing, race, ethnicity and
     ''' insurance descriptions.
     ''' </summary>
-    Private oCodes As New BL.QualeDor.Codes(BL.QualeDor.Codes.CodeCategories.None, False, "Select All", False, "IsSelected")
+    Private oCodes As New BL.QualeDor.Codes(BL.QualeDor.Codes.CodeCategories.UseConstructor, False, "Select All", False, "IsSelected")
 
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptClientCharacteristics))
@@ -1956,7 +1956,7 @@ Public Class rptClientCharacteristics
 
 
         'set Housing type(rent, own, other things)
-        txtHousing.Text = oCodes.get_CodeDescByInternalID(_oApplication.OwnershipType)
+        txtHousing.Text = oCodes.CodeDescByInternalID(_oApplication.OwnershipType)
 
         'sets checks for household family type
         txtSingleParent.Text = ""
@@ -1995,10 +1995,10 @@ Public Class rptClientCharacteristics
         ' Any Ethnicity code other than "B" is counted as Hispanic whatever the race, and any
         ' Race2 code other than A, B, C or E goes to Other. Each person therefore lands in exactly
         ' one of the six boxes.
-        Select Case oCodes.get_CodeNameByKey(_oApplication.HOH.Race2)
+        Select Case oCodes.CodeNameByKey(_oApplication.HOH.Race2)
             Case "A"
                 'White
-                If oCodes.get_CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
+                If oCodes.CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
                     'Not Hispanic
                     intWhiteNotHispanic = intWhiteNotHispanic + 1
                 Else
@@ -2007,7 +2007,7 @@ Public Class rptClientCharacteristics
                 End If
             Case "B"
                 'Black
-                If oCodes.get_CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
+                If oCodes.CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
                     'Not Hispanic
                     intBlackNotHispanic = intBlackNotHispanic + 1
                 Else
@@ -2016,7 +2016,7 @@ Public Class rptClientCharacteristics
                 End If
             Case "C"
                 'asian
-                If oCodes.get_CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
+                If oCodes.CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
                     'Not Hispanic
                     intAsianPacificIslander = intAsianPacificIslander + 1
                 Else
@@ -2025,7 +2025,7 @@ Public Class rptClientCharacteristics
                 End If
             Case "E"
                 'native american
-                If oCodes.get_CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
+                If oCodes.CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
                     'Not Hispanic
                     intNativeAmericanAlaskan = intNativeAmericanAlaskan + 1
                 Else
@@ -2034,7 +2034,7 @@ Public Class rptClientCharacteristics
                 End If
             Case Else
                 'other
-                If oCodes.get_CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
+                If oCodes.CodeNameByKey(_oApplication.HOH.Ethnicity).Equals("B") Then
                     'Not Hispanic
                     intOtherEthnRace = intOtherEthnRace + 1
                 Else
@@ -2075,7 +2075,7 @@ Public Class rptClientCharacteristics
 
         ' A person counts as insured whenever the insurance description is anything other than
         ' exactly "None". The comparison is case-sensitive.
-        intHealthInsurance = intHealthInsurance + IIf(oCodes.get_CodeDescByInternalID(_oApplication.HOH.InsuranceType) = "None", 0, 1)
+        intHealthInsurance = intHealthInsurance + IIf(oCodes.CodeDescByInternalID(_oApplication.HOH.InsuranceType) = "None", 0, 1)
 
         ''populates income sources on form with X
         txtWages.Text = ""
@@ -2189,7 +2189,7 @@ Public Class rptClientCharacteristics
                 End Select
 
                 intDisabled = intDisabled + IIf(Members.Disabled = True, 1, 0)
-                intHealthInsurance = intHealthInsurance + IIf(oCodes.get_CodeDescByInternalID(Members.InsuranceType) = "None", 0, 1)
+                intHealthInsurance = intHealthInsurance + IIf(oCodes.CodeDescByInternalID(Members.InsuranceType) = "None", 0, 1)
 
 
                 Select Case Members.Age
@@ -2241,11 +2241,11 @@ Public Class rptClientCharacteristics
 
                 ' Members use the same one-box-per-person rule as the head of household: a non-"B"
                 ' Ethnicity goes to Hispanic, and an unlisted Race2 goes to Other.
-                ethnRace = oCodes.get_CodeNameByKey(Members.Race2)
+                ethnRace = oCodes.CodeNameByKey(Members.Race2)
                 Select Case ethnRace
                     Case "A"
                         'White
-                        If oCodes.get_CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intWhiteNotHispanic = intWhiteNotHispanic + 1
                         Else
@@ -2254,7 +2254,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case "B"
                         'Black
-                        If oCodes.get_CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intBlackNotHispanic = intBlackNotHispanic + 1
                         Else
@@ -2263,7 +2263,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case "C"
                         'asian
-                        If oCodes.get_CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intAsianPacificIslander = intAsianPacificIslander + 1
                         Else
@@ -2272,7 +2272,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case "E"
                         'native american
-                        If oCodes.get_CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intNativeAmericanAlaskan = intNativeAmericanAlaskan + 1
                         Else
@@ -2281,7 +2281,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case Else
                         'other
-                        If oCodes.get_CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intOtherEthnRace = intOtherEthnRace + 1
                         Else

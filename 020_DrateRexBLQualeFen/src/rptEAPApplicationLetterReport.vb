@@ -1703,19 +1703,19 @@ Partial Public Class rptEAPApplicationLetterReport
             ' to 6 in collection order.
             For Each oMember In _oApplication.Members
                 If oMember.IsHOH = False Then
-                    oHHMember.Item(iMember).Value = oMember.FullName
-                    oHealthIns.Item(iMember).Value = IIf(oMember.HealthInsurance, "X", "")
-                    oSexMember.Item(iMember).Value = oMember.Gender
-                    oDOBMember.Item(iMember).Value = oMember.BirthdateString
-                    oAgeMember.Item(iMember).Value = oMember.Age
-                    oEducationMember.Item(iMember).Value = oMember.SchoolYears
-                    oDisMember.Item(iMember).Value = IIf(oMember.Disabled, "X", "")
-                    oSSNMember.Item(iMember).Value = oMember.SSNFormatted
-                    oVetMember.Item(iMember).Value = IIf(oMember.Veteran, "X", "")
-                    oIncomeCodeMember.Item(iMember).Value = oMember.IncomeTypesString
-                    oAnnualIncMember.Item(iMember).Value = oMember.AnnualIncome
-                    oEthnicityMember.Item(iMember).Value = _oApplication.Codes.CodeNameByKey(oMember.Ethnicity)
-                    oRacemember.Item(iMember).Value = _oApplication.Codes.CodeNameByKey(oMember.Race2)
+                    oHHMember(iMember).Value = oMember.FullName
+                    oHealthIns(iMember).Value = IIf(oMember.HealthInsurance, "X", "")
+                    oSexMember(iMember).Value = oMember.Gender
+                    oDOBMember(iMember).Value = oMember.BirthdateString
+                    oAgeMember(iMember).Value = oMember.Age
+                    oEducationMember(iMember).Value = oMember.SchoolYears
+                    oDisMember(iMember).Value = IIf(oMember.Disabled, "X", "")
+                    oSSNMember(iMember).Value = oMember.SSNFormatted
+                    oVetMember(iMember).Value = IIf(oMember.Veteran, "X", "")
+                    oIncomeCodeMember(iMember).Value = oMember.IncomeTypesString
+                    oAnnualIncMember(iMember).Value = oMember.AnnualIncome
+                    oEthnicityMember(iMember).Value = _oApplication.Codes.CodeNameByKey(oMember.Ethnicity)
+                    oRacemember(iMember).Value = _oApplication.Codes.CodeNameByKey(oMember.Race2)
                     iMember += 1
                     ' After slot 6 is filled, iMember is 7 and the loop stops. Any further members
                     ' are not printed, so each control array needs at least seven entries.
@@ -1802,7 +1802,7 @@ Partial Public Class rptEAPApplicationLetterReport
 
             ' The WX claim owns the heating vendor, billing and account fields. The CR claim below
             ' writes them only when no WX claim was returned.
-            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.WX)
+            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.HeatingRegular)
             Dim bWeatherizationFound As Boolean = False
             If Not oClaims Is Nothing Then
                 Me.txtVendorName.Value = oClaims.VendorName
@@ -1819,7 +1819,7 @@ Partial Public Class rptEAPApplicationLetterReport
                 bWeatherizationFound = True
             End If
 
-            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.CR)
+            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.HeatingCrisis)
             If Not oClaims Is Nothing Then
                 If bWeatherizationFound = True Then
                     'since there were no weatherization claims able to be used move the vendor name and billing name up
@@ -1836,7 +1836,7 @@ Partial Public Class rptEAPApplicationLetterReport
             End If
 
             Dim bElectricFound As Boolean = False
-            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.EL)
+            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.ElectricRegular)
             If Not oClaims Is Nothing Then
                 Me.txtElecVendorName.Value = oClaims.VendorName
                 Me.txtElecBillingName.Value = oClaims.BillToLastName + IIf(oClaims.BillToFirstName = "", "", ", " & oClaims.BillToFirstName)
@@ -1850,7 +1850,7 @@ Partial Public Class rptEAPApplicationLetterReport
                 ' electric vendor fields.
                 bElectricFound = True
             End If
-            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.ER)
+            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.ElectricCrisis)
             If Not oClaims Is Nothing Then
                 If bElectricFound = True Then
                     'since there were no electric claims able to be used move the vendor name and billing name up
@@ -1863,7 +1863,7 @@ Partial Public Class rptEAPApplicationLetterReport
                 Me.txtElecCrisisTax.Value = oClaims.TaxAmount
                 Me.txtElecCrisisDate.Value = oClaims.dteClaim
             End If
-            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.CL)
+            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.SummerCool)
             If Not oClaims Is Nothing Then
                 Me.txtCooling.Value = oClaims.ClaimAmount
                 Me.txtCoolingDate.Value = oClaims.dteClaim
@@ -1879,7 +1879,7 @@ Partial Public Class rptEAPApplicationLetterReport
                     Me.txtElecAccountNmbr.Value = oClaims.AccountNmbr & oClaims.PremiseCode
                 End If
             End If
-            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.SF)
+            oClaims = Me._oApplication.Claims.GetPrintClaim(DrateRex.BL.App.Claims.PrintClaimType.SummerFill)
             If Not oClaims Is Nothing Then
                 Me.txtSummerFillVendor.Value = oClaims.VendorName
                 Me.txtSummerFillBillingName.Value = oClaims.BillToLastName + IIf(oClaims.BillToFirstName = "", "", ", " & oClaims.BillToFirstName)

@@ -2343,14 +2343,18 @@ Public Property UtilityProviders() As String
         End Property
 
         ''' <summary>
-        ''' Read-only here. A null column reads as an empty string without being written back.
+        ''' A null column reads as an empty string without being written back.
         ''' </summary>
         <ChangesData(True), AppType(AppTypes.EAPApp)> _
-        Public ReadOnly Property ElectricAccountNumber() As String
+        Public Property ElectricAccountNumber() As String
             Get
                 If _oMyRow.Item("ElectricAccountNumber") Is DBNull.Value Then Return ""
                 Return CType(_oMyRow.Item("ElectricAccountNumber"), String)
             End Get
+            Set(ByVal Value As String)
+                _oMyRow.Item("ElectricAccountNumber") = Value
+                MarkDirty()
+            End Set
         End Property
 
         <ChangesData(True), AppType(AppTypes.EAPApp)> _
