@@ -244,13 +244,16 @@ CREATE TABLE ApplicationTrashStickers (TrashStickerKey INTEGER PRIMARY KEY, Appl
     UniqueKey UNIQUEIDENTIFIER);
 CREATE TABLE ApplicationMatrix (ApplicationKey INT, MatrixInternalId INT, PointValue INT, PointAward INT, BenefitAmount MONEY);
 CREATE TABLE ApplicationWarnings (ApplicationWarningKey INTEGER PRIMARY KEY, ApplicationKey INT, RuleDesc VARCHAR(500), dteWarning DATETIME);
-CREATE TABLE SSNViewingLog (SSNViewingLogKey INTEGER PRIMARY KEY, ApplicationKey INT, AppMemberKey INT, UserKey INT, dteViewed DATETIME,
-    Reason VARCHAR(500));
+-- Who viewed the SSNs of an application, and when.
+CREATE TABLE SSNViewingLog (SSNViewingLogKey INTEGER PRIMARY KEY, UserKey INT, ApplicationKey INT, dteApplication DATETIME,
+    HohSSN VARCHAR(9), MemberSSNs VARCHAR(500), dteViewed DATETIME);
 CREATE TABLE ApplicationNotifications (ApplicationNotificationKey INTEGER PRIMARY KEY, ApplicationKey INT, MessageTypeCK INT, dteCreated DATETIME,
     dteSent DATETIME);
-CREATE TABLE FDMatrixAssessment (FDMatrixAssessmentKey INTEGER PRIMARY KEY, ApplicationKey INT, FDMatrixLifeAreaKey INT, FDMatrixThresholdKey
-    INT, Points INT, Note TEXT, AssessmentDate DATETIME, Score INT, Description VARCHAR(500), AssessmentTypeKey
-    INT);
+CREATE TABLE FDMatrixAssessment (FDMatrixAssessmentKey INTEGER PRIMARY KEY, ApplicationKey INT, AssessmentDate DATETIME, Score INT,
+    Description VARCHAR(500), AssessmentTypeKey INT);
+-- The threshold a matrix assessment gives each life area, with its points and note.
+CREATE TABLE FDMatrixAssessmentDetails (FDMatrixAssessmentKey INT, FDMatrixLifeAreaKey INT, FDMatrixThresholdKey INT, Points INT, Note TEXT,
+    PRIMARY KEY (FDMatrixAssessmentKey, FDMatrixLifeAreaKey));
 CREATE TABLE FDActionPlan (FDActionPlanKey INTEGER PRIMARY KEY, ApplicationKey INT, ActionPlanDate DATETIME, GoalNumber INT, RevisionNumber
     INT, FDMatrixLifeAreaKey INT, GoalThresholdNumber INT, InitialThresholdNumber INT);
 CREATE TABLE FDActionPlanGoals (FDActionPlanGoalKey INTEGER PRIMARY KEY, FDActionPlanKey INT, GoalDurationNumber INT, GoalLetter VARCHAR(5),

@@ -864,6 +864,26 @@ Public Class Application
         runSP(oCmd, oTrans)
     End Sub
 
+    ''' <summary>
+    ''' Deletes a stored application with all its parts.
+    ''' </summary>
+    Public Sub Delete(ByVal nApplicationKey As Integer)
+        Dim oCmd As SqlClient.SqlCommand = getRoeCommand()
+        oCmd.CommandText = "Application_del"
+        oCmd.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
+        runSP(oCmd)
+    End Sub
+
+    ''' <summary>
+    ''' Records who viewed the SSNs of an application: bData is the compressed table the client sends
+    ''' (UserKey, ApplicationKey, dteApplication, HohSSN, MemberSSNs), one row a view.
+    ''' </summary>
+    Public Sub SaveSSNViewingInfo(ByRef bData As Byte())
+        For Each oRow As DataRow In Normetra.Utils.Compression.DecompressDataTable(bData, "").Rows
+            RunSPForRow("SSNViewingLog_ins", oRow, "")
+        Next
+    End Sub
+
     Public Sub ClearSaveLog()
         Dim sPath As String = System.Web.HttpRuntime.AppDomainAppPath.ToString() + "reports\RIAASaveLog.dts"
         Dim ds As New DataSet

@@ -19,10 +19,11 @@ Public Class Matrix
 	Public Sub Save(Optional ByRef oTrans As SqlTransaction = Nothing)
 		If (oMyData Is Nothing) Then Exit Sub
 
+		If Not oMyData.Columns.Contains("ApplicationKey") Then oMyData.Columns.Add("ApplicationKey", GetType(Integer))
 		For Each row As DataRow In oMyData.Rows
 			Select Case row.RowState
 				Case DataRowState.Added, DataRowState.Modified
-					If oMyData.Columns.Contains("ApplicationKey") Then row("ApplicationKey") = _nApplicationKey
+					row("ApplicationKey") = _nApplicationKey
 					RunSPForRow("ApplicationMatrix_cod", row, "", oTrans)
 				Case DataRowState.Deleted
 					RunSPForRow("ApplicationMatrix_del", row, "", oTrans)

@@ -84,6 +84,52 @@ Public Class ValidationServer
         Return RunSearch(oCmd)
     End Function
 
+    Public Function GetHOHByMembersSSN(ByVal sSSN As String, ByVal AgencyKey As Integer, ByVal JustThisAgency As Boolean, _
+                                       ByVal ApplicationKeyToSkip As Integer, Optional ByVal ProgramYear As Integer = 0) As Byte()
+        Return GetMembersBySSN(sSSN, AgencyKey, JustThisAgency, ApplicationKeyToSkip, ProgramYear)
+    End Function
+
+    ''' <summary>
+    ''' The applications whose head of household has this SSN, in every agency (ForThisAgency marks
+    ''' the agency's own); 0 for ProgramYear gives every year.
+    ''' </summary>
+    Public Function GetApplicationByHOH(ByVal sSSN As String, ByVal AgencyKey As Integer, ByVal ProgramYear As Integer) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "ApplicationByHOH_sel"
+        oCmd.Parameters.Add("@SSN", SqlDbType.VarChar, 9).Value = sSSN
+        oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = AgencyKey
+        oCmd.Parameters.Add("@ProgramYear", SqlDbType.Int).Value = ProgramYear
+        Return RunSearch(oCmd)
+    End Function
+
+    ''' <summary>
+    ''' The client search: table Persons (PersonKey, LastName, FirstName, SSN, DOB) and table
+    ''' Applications (ApplicationKey, PersonKey, AuditKey, dteApplication, ProgramYear, address, IsHOH)
+    ''' joined on PersonKey.
+    ''' </summary>
+    Public Function GetClientSearch(ByVal sSSN As String, ByVal sFirstName As String, ByVal sLastName As String, ByVal sHouseNmbr As String, _
+                                    ByVal sStreetAddress As String, ByVal bOnlyCurrentFiscalYear As Boolean, ByVal bOnlyHOH As Boolean, _
+                                    ByVal AgencyKey As Integer, ByVal IsState As Boolean) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        With oCmd
+            .CommandText = "ClientSearch_sel"
+            .Parameters.Add("@SSN", SqlDbType.VarChar, 11).Value = (sSSN & "").Replace("-", "").Trim()
+            .Parameters.Add("@FirstName", SqlDbType.VarChar, 50).Value = sFirstName & ""
+            .Parameters.Add("@LastName", SqlDbType.VarChar, 50).Value = sLastName & ""
+            .Parameters.Add("@HouseNmbr", SqlDbType.VarChar, 20).Value = sHouseNmbr & ""
+            .Parameters.Add("@StreetAddress", SqlDbType.VarChar, 100).Value = sStreetAddress & ""
+            .Parameters.Add("@OnlyCurrentFiscalYear", SqlDbType.Bit).Value = bOnlyCurrentFiscalYear
+            .Parameters.Add("@OnlyHOH", SqlDbType.Bit).Value = bOnlyHOH
+            .Parameters.Add("@AgencyKey", SqlDbType.Int).Value = AgencyKey
+            .Parameters.Add("@IsState", SqlDbType.Bit).Value = IsState
+        End With
+        Dim oDS As DataSet = runSPDS(oCmd, Nothing, True)
+        oDS.Tables(0).TableName = "Persons"
+        oDS.Tables(1).TableName = "Applications"
+        oDS.Relations.Add("Persons_Applications", oDS.Tables(0).Columns("PersonKey"), oDS.Tables(1).Columns("PersonKey"), False)
+        Return Normetra.Utils.Compression.CompressDataSet(oDS, XmlWriteMode.WriteSchema)
+    End Function
+
     ''' <summary>
     ''' The summer fill already paid this program year to the household (HOH or any member SSN in
     ''' the comma list).
@@ -104,7 +150,7 @@ Public Class ValidationServer
 
     ''' <summary>
     ''' The date of the household's last air conditioner claim on another application
-    ''' (1/1/1900 when none).
+    ''' (Date.MinValue when none).
     ''' </summary>
     Public Function GetPreviousAirConditioner(ByVal AgencyKey As Integer, ByVal ApplicationKey As Integer, ByVal sHOHSSN As String) As Date
         Dim oCmd As SqlCommand = getRoeCommand()
@@ -116,7 +162,7 @@ Public Class ValidationServer
             .Parameters.Add("@dteClaim", SqlDbType.DateTime).Direction = ParameterDirection.Output
         End With
         runSP(oCmd, Nothing, True)
-        Return CDate(IIf(IsDBNull(oCmd.Parameters("@dteClaim").Value), #1/1/1900#, oCmd.Parameters("@dteClaim").Value))
+        Return CDate(IIf(IsDBNull(oCmd.Parameters("@dteClaim").Value), Date.MinValue, oCmd.Parameters("@dteClaim").Value))
     End Function
 
     ''' <summary>

@@ -39,8 +39,13 @@ Public MustInherit Class DAC
     Private _sConfigSettingUserName As String = "UserName"
     Private _sConfigSettingPwd As String = "Pwd"
 
-    Declare Function QueryPerformanceCounter Lib "Kernel32" (ByRef X As Long) As Short
-    Declare Function QueryPerformanceFrequency Lib "Kernel32" (ByRef X As Long) As Short
+    ' The performance counter and its frequency, read through Stopwatch (Kernel32 is not there under Mono on Linux).
+    Public Shared Function QueryPerformanceCounter(ByRef X As Long) As Short
+        X = System.Diagnostics.Stopwatch.GetTimestamp() : Return 1
+    End Function
+    Public Shared Function QueryPerformanceFrequency(ByRef X As Long) As Short
+        X = System.Diagnostics.Stopwatch.Frequency : Return 1
+    End Function
 
     Protected Property EncryptionLevel() As Int32
         Get

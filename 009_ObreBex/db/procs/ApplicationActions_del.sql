@@ -1,0 +1,2 @@
+-- Removes one action.
+DELETE FROM ApplicationActions WHERE ApplicationActionKey = @ApplicationActionKey;

@@ -1,0 +1,5 @@
+-- Saves one claim of an application.
+-- A new row (key not above 0) is added and its key sent back in @ClaimKey; a stored row is replaced.
+INSERT OR REPLACE INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorKey, EAPFPKey, ClaimTypeCK, ClaimStatusCK, UserKey, BillToName, BillToAppMemberKey, BillToFirstName, BillToLastName, IsLandLord, IsPOA, IsThirdParty, AccountNmbr, PremiseCode, dteClaim, ClaimAmount, TaxAmount, HasTaxAmount, UnitCount, TransmittalKey, dtePaid, dteFiscal, EVClaimDenialKey, HVClaimDenialKey, UniqueKey)
+VALUES (CASE WHEN @ClaimKey > 0 THEN @ClaimKey END, @ApplicationKey, @LocationKey, @EAPVendorKey, @EAPFPKey, @ClaimTypeCK, @ClaimStatusCK, @UserKey, @BillToName, @BillToAppMemberKey, @BillToFirstName, @BillToLastName, @IsLandLord, @IsPOA, @IsThirdParty, @AccountNmbr, @PremiseCode, @dteClaim, @ClaimAmount, @TaxAmount, @HasTaxAmount, @UnitCount, @TransmittalKey, @dtePaid, @dteFiscal, @EVClaimDenialKey, @HVClaimDenialKey, @UniqueKey);
+SELECT last_insert_rowid() AS "@ClaimKey";

@@ -1,0 +1,2 @@
+-- Removes one claim.
+DELETE FROM ApplicationClaims WHERE ClaimKey = @ClaimKey;

@@ -1,0 +1,5 @@
+-- Saves one income detail line of a member (under the member's application).
+-- A new row (key not above 0) is added and its key sent back in @ApplicationMemberIncomeDetailKey; a stored row is replaced.
+INSERT OR REPLACE INTO ApplicationMemberIncomeDetails (ApplicationMemberIncomeDetailKey, ApplicationKey, AppMemberKey, FullName, IncomeTypeAbbrev, IncomeDesc, IncomeAmount, PayCount, FrequencyCount, FrequencyDesc, StartDate, EndDate, PayPeriodCount, IncomeLineTotal, IncomeTypeCK, IncomeFrequencyTypeKey, LineTotalWasOverridden, IsSelected)
+VALUES (CASE WHEN @ApplicationMemberIncomeDetailKey > 0 THEN @ApplicationMemberIncomeDetailKey END, (SELECT ApplicationKey FROM ApplicationMembers WHERE AppMemberKey = @AppMemberKey), @AppMemberKey, @FullName, @IncomeTypeAbbrev, @IncomeDesc, @IncomeAmount, @PayCount, @FrequencyCount, @FrequencyDesc, @StartDate, @EndDate, @PayPeriodCount, @IncomeLineTotal, @IncomeTypeCK, @IncomeFrequencyTypeKey, @LineTotalWasOverridden, @IsSelected);
+SELECT last_insert_rowid() AS "@ApplicationMemberIncomeDetailKey";

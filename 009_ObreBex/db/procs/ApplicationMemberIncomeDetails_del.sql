@@ -1,0 +1,2 @@
+-- Removes one income detail line.
+DELETE FROM ApplicationMemberIncomeDetails WHERE ApplicationMemberIncomeDetailKey = @ApplicationMemberIncomeDetailKey;

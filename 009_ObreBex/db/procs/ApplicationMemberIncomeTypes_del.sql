@@ -1,0 +1,2 @@
+-- Removes one income type row.
+DELETE FROM ApplicationMemberIncomeTypes WHERE AppMembersIncomeTypeKey = @AppMembersIncomeTypeKey;

@@ -1,0 +1,6 @@
+-- Saves one member. A member new to the system is the same person as a stored member with the same SSN (PersonKey), else a person of its own.
+-- A new row (key not above 0) is added and its key sent back in @AppMemberKey; a stored row is replaced.
+INSERT OR REPLACE INTO ApplicationMembers (AppMemberKey, ApplicationKey, PersonKey, FirstName, MiddleInitial, LastName, Suffix, SSN, DOB, Gender, IsHOH, SignRelatCK, Race2CK, EthnicityCK, Disabled, Veteran, HighSchoolDiplomaCK, EmploymentTypeCK, InsuranceTypeCK, HealthInsurance, Farmer, Migrant, SeasonalFarmer, UseEarnedIncome, Income, EMailAddress, SchoolYears, UniqueKey)
+VALUES (CASE WHEN @AppMemberKey > 0 THEN @AppMemberKey END, @ApplicationKey, COALESCE(@PersonKey, (SELECT PersonKey FROM ApplicationMembers WHERE SSN = @SSN AND COALESCE(@SSN, '') <> '' AND PersonKey IS NOT NULL LIMIT 1)), @FirstName, @MiddleInitial, @LastName, @Suffix, @SSN, @DOB, @Gender, @IsHOH, @SignRelatCK, @Race2CK, @EthnicityCK, @Disabled, @Veteran, @HighSchoolDiplomaCK, @EmploymentTypeCK, @InsuranceTypeCK, @HealthInsurance, @Farmer, @Migrant, @SeasonalFarmer, @UseEarnedIncome, @Income, @EMailAddress, @SchoolYears, @UniqueKey);
+SELECT last_insert_rowid() AS "@AppMemberKey";
+UPDATE ApplicationMembers SET PersonKey = AppMemberKey WHERE AppMemberKey = @AppMemberKey AND PersonKey IS NULL;

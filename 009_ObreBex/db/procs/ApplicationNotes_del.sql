@@ -1,0 +1,2 @@
+-- Removes one note.
+DELETE FROM ApplicationNotes WHERE ApplicationNoteKey = @ApplicationNoteKey;

@@ -1,0 +1,2 @@
+-- Removes one referral.
+DELETE FROM ApplicationReferrals WHERE ApplicationReferralKey = @ApplicationReferralKey;

@@ -1,0 +1,2 @@
+-- Removes one trash sticker row.
+DELETE FROM ApplicationTrashStickers WHERE TrashStickerKey = @TrashStickerKey;

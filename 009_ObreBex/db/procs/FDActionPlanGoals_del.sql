@@ -1,0 +1,2 @@
+-- Deletes a goal of an action plan.
+DELETE FROM FDActionPlanGoals WHERE FDActionPlanGoalKey = @FDActionPlanGoalKey;

@@ -1,0 +1,2 @@
+-- Deletes a note of an action plan.
+DELETE FROM FDActionPlanNotes WHERE FDActionPlanNoteKey = @FDActionPlanNoteKey;

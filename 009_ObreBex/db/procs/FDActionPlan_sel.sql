@@ -1,0 +1,2 @@
+-- One action plan.
+SELECT * FROM FDActionPlan WHERE FDActionPlanKey = @FDActionPlanKey;
