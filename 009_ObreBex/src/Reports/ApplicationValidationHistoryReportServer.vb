@@ -1,14 +1,23 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 
 ''' <summary>
-''' Keeps its own ReportDisplay for exports; adds nothing else to Base.
+''' Report data: each method runs its report procedure with the filters given and returns
+''' the rows as a compressed DataSet.
 ''' </summary>
 Public Class ApplicationValidationHistoryReportServer
     Inherits Base
 
     Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+    Public Function ValidationHistory(ByVal AppKey As Integer) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "rptValidationHistory_sel"
+        oCmd.Parameters.AddWithValue("@ApplicationKey", AppKey)
+        Return RunSPCompressedDS(oCmd)
+    End Function
 
 End Class
 End namespace

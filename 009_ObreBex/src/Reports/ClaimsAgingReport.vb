@@ -1,14 +1,23 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 ''' <summary>
-''' Keeps its own ReportDisplay for exports; adds nothing else to Base.
+''' Report data: each method runs its report procedure with the filters given and returns
+''' the rows as a compressed DataSet.
 ''' </summary>
 Public Class ClaimsAgingReport
     Inherits Base
 
 
     Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+    Public Function ClaimsAging(ByVal nAgencyKey As Integer) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "rptClaimsAging_sel"
+        oCmd.Parameters.AddWithValue("@AgencyKey", nAgencyKey)
+        Return RunSPCompressedDS(oCmd)
+    End Function
 
 End Class
 

@@ -1,9 +1,11 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 
     ''' <summary>
-    ''' Holds a private ReportDisplay for export; no other members beyond Base.
+    ''' Report data: each method runs its report procedure with the filters given and returns
+''' the rows as a compressed DataSet.
     ''' </summary>
     Public Class ClientsReceivingACReport
         Inherits Base
@@ -11,5 +13,14 @@ Namespace Reports
 
         Private _oRptDsply As ReportDisplay = New ReportDisplay
 
-    End Class
+        Public Function ClientsReceivingAC(ByVal nAgencyKey As Integer, ByVal dteStart As String, ByVal dteEnd As String) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "rptClientsReceivingAC_sel"
+        oCmd.Parameters.AddWithValue("@AgencyKey", nAgencyKey)
+        oCmd.Parameters.AddWithValue("@StartDate", DateParam(dteStart))
+        oCmd.Parameters.AddWithValue("@EndDate", DateParam(dteEnd))
+        Return RunSPCompressedDS(oCmd)
+    End Function
+
+End Class
 End namespace

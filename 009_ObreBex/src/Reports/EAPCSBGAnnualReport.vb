@@ -1,13 +1,26 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 ''' <summary>
-''' Holds a private ReportDisplay for export; no other members beyond Base.
+''' Report data: each method runs its report procedure with the filters given and returns
+''' the rows as a compressed DataSet.
 ''' </summary>
 Public Class EAPCSBGAnnualReport
     Inherits Base
 
     Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+    Public Function CSBGAnnual(ByVal nAgencyKey As Integer, ByVal dteStart As String, ByVal dteEnd As String, ByVal nProgramYear As Integer, ByVal bEAPOnly As Boolean) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "rptCSBGAnnual_sel"
+        oCmd.Parameters.AddWithValue("@AgencyKey", nAgencyKey)
+        oCmd.Parameters.AddWithValue("@StartDate", DateParam(dteStart))
+        oCmd.Parameters.AddWithValue("@EndDate", DateParam(dteEnd))
+        oCmd.Parameters.AddWithValue("@ProgramYear", nProgramYear)
+        oCmd.Parameters.AddWithValue("@EAPOnly", bEAPOnly)
+        Return RunSPCompressedDS(oCmd)
+    End Function
 
 End Class
 

@@ -1,14 +1,26 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 ''' <summary>
-''' Keeps its own ReportDisplay for exports; adds nothing else to Base.
+''' Report data: each method runs its report procedure with the filters given and returns
+''' the rows as a compressed DataSet.
 ''' </summary>
 Public Class EAPCountyClaimsReport
     Inherits Base
 
 
     Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+    Public Function CountyClaims(ByVal sAgencyKeys As String, ByVal dteStart As String, ByVal dteEnd As String, ByVal nProgramYear As Integer) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "rptCountyClaims_sel"
+        oCmd.Parameters.AddWithValue("@AgencyKeys", KeysParam(sAgencyKeys))
+        oCmd.Parameters.AddWithValue("@StartDate", DateParam(dteStart))
+        oCmd.Parameters.AddWithValue("@EndDate", DateParam(dteEnd))
+        oCmd.Parameters.AddWithValue("@ProgramYear", nProgramYear)
+        Return RunSPCompressedDS(oCmd)
+    End Function
 
 End Class
 

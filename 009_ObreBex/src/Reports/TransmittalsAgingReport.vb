@@ -1,14 +1,23 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 ''' <summary>
-''' Holds a private ReportDisplay for export; no other members beyond Base.
+''' Report data: each method runs its report procedure with the filters given and returns
+''' the rows as a compressed DataSet.
 ''' </summary>
 Public Class TransmittalsAgingReport
     Inherits Base
 
 
     Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+    Public Function TransmittalsAging(ByVal nAgencyKey As Integer) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "rptTransmittalsAging_sel"
+        oCmd.Parameters.AddWithValue("@AgencyKey", nAgencyKey)
+        Return RunSPCompressedDS(oCmd)
+    End Function
 
 End Class
 End Namespace

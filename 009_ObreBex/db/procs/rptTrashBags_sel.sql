@@ -1,0 +1,7 @@
+-- The trash bags given to the agency's applicants in a date range.
+SELECT r.HOHName, r.Address1, r.ZipCode, r.LocationDesc, t.dteDisbursed, t.BagCount
+FROM ApplicationTrashStickers t
+JOIN rptApplicants r ON r.ApplicationKey = t.ApplicationKey
+WHERE (COALESCE(@AgencyKey, 0) <= 0 OR r.AgencyKey = @AgencyKey) AND t.BagCount > 0
+  AND (@StartDate IS NULL OR date(t.dteDisbursed) >= date(@StartDate)) AND (@EndDate IS NULL OR date(t.dteDisbursed) <= date(@EndDate))
+ORDER BY t.dteDisbursed, r.HOHName;

@@ -1,0 +1,8 @@
+-- Mailing labels of the vendors rptVendorList_sel lists.
+SELECT v.VendorName, COALESCE(v.ContactName, '') AS ContactName, v.Address1, v.City || ', ' || v.State || ' ' || v.ZipCode AS CityStateZip
+FROM EAPVendor v
+WHERE (v.AgencyKey = 0 OR v.AgencyKey = @AgencyKey) AND v.IsActive = 1
+  AND (COALESCE(@VendorTypeCK, -1) <= 0 OR v.VendorTypeCK = @VendorTypeCK)
+  AND (COALESCE(@FuelType, 0) = 0 OR (@FuelType = 1 AND v.IsElectric = 1) OR (@FuelType = 2 AND v.IsHeatingFuel = 1)
+       OR (@FuelType = 3 AND v.IsBulkFuel = 1))
+ORDER BY CASE WHEN @SortOrder = 'VendorCode' THEN v.VendorCode ELSE v.VendorName END;
