@@ -50,7 +50,7 @@ namespace Infragistics.Win.UltraWinEditors
         public Appearance Appearance { get; set; } = new Appearance();
         public EmbeddableEditorBase Editor { get { return Owner?.Editor; } }
         internal TextEditorBase Owner;
-        internal Button View;
+        internal Label View;
     }
 
     public class EditorButton : EditorButtonBase
@@ -163,20 +163,86 @@ namespace Infragistics.Win.UltraWinEditors
         internal void OnBeforeEditorButtonDropDown(BeforeEditorButtonDropDownEventArgs e) { BeforeEditorButtonDropDown?.Invoke(this, e); }
         internal void OnAfterEditorButtonCloseUp(EditorButtonEventArgs e) { AfterEditorButtonCloseUp?.Invoke(this, e); }
 
+        // Editor buttons stand beside the text box, inside the bounds the form gives the editor.
+        readonly List<Tuple<EditorButtonBase, bool>> buttons = new List<Tuple<EditorButtonBase, bool>>();
+        Rectangle outer;
+        bool placing;
+        int Reserved(bool right) { return buttons.Where(t => t.Item2 == right && t.Item1.Visible).Sum(t => t.Item1.View.Width); }
+
         internal void AddButton(EditorButtonBase b, bool right)
         {
+            if (buttons.Count == 0) outer = Bounds;
             b.Owner = this;
-            var btn = new Button { Text = string.IsNullOrEmpty(b.Text) ? (b is DropDownEditorButton ? "▾" : "...") : b.Text, Dock = right ? DockStyle.Right : DockStyle.Left, Cursor = Cursors.Default, TabStop = false, FlatStyle = FlatStyle.Flat, Visible = b.Visible };
-            btn.Width = b.Width > 0 ? b.Width : Math.Max(18, TextRenderer.MeasureText(btn.Text, Font).Width + 8);
-            btn.Click += (s, e) =>
+            var lbl = new Label { Text = string.IsNullOrEmpty(b.Text) ? (b is DropDownEditorButton ? "v" : "...") : b.Text, TextAlign = ContentAlignment.MiddleCenter, BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle, BackColor = SystemColors.Control, Cursor = Cursors.Default, Visible = b.Visible };
+            lbl.Width = b.Width > 0 ? b.Width : Math.Max(18, TextRenderer.MeasureText(lbl.Text, Font).Width + 8);
+            lbl.Click += (s, e) =>
             {
+                if (!Enabled) return;
                 if (b is DropDownEditorButton dd) dd.DropDown();
                 else EditorButtonClick?.Invoke(this, new EditorButtonEventArgs(b));
             };
-            b.View = btn;
-            Controls.Add(btn);
+            b.View = lbl;
+            buttons.Add(Tuple.Create(b, right));
+            ApplyOuter();
         }
-        internal void RemoveButton(EditorButtonBase b) { if (b.View != null) Controls.Remove(b.View); }
+        internal void RemoveButton(EditorButtonBase b)
+        {
+            buttons.RemoveAll(t => t.Item1 == b);
+            b.View?.Parent?.Controls.Remove(b.View);
+            ApplyOuter();
+        }
+
+        void ApplyOuter()
+        {
+            placing = true;
+            int lw = Reserved(false), rw = Reserved(true);
+            base.SetBoundsCore(outer.X + lw, outer.Y, Math.Max(1, outer.Width - lw - rw), outer.Height, BoundsSpecified.All);
+            placing = false;
+            PlaceButtons();
+        }
+
+        void PlaceButtons()
+        {
+            if (Parent == null) return;
+            int x = Left - Reserved(false);
+            foreach (var t in buttons.Where(t => !t.Item2)) x = Place(t.Item1, x);
+            x = Right;
+            foreach (var t in buttons.Where(t => t.Item2)) x = Place(t.Item1, x);
+        }
+
+        int Place(EditorButtonBase b, int x)
+        {
+            var v = b.View;
+            if (v.Parent != Parent) Parent.Controls.Add(v);
+            v.Anchor = Anchor;
+            v.Visible = b.Visible && Visible;
+            v.Enabled = Enabled;
+            v.SetBounds(x, Top, v.Width, Height);
+            v.BringToFront();
+            return b.Visible ? x + v.Width : x;
+        }
+
+        // Location/Size the form sets are the whole editor's; bounds from layout and scaling
+        // (None/All) are the text box's.
+        protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
+        {
+            if (buttons.Count == 0 || placing) { base.SetBoundsCore(x, y, width, height, specified); return; }
+            if (specified == BoundsSpecified.None || specified == BoundsSpecified.All)
+            {
+                base.SetBoundsCore(x, y, width, height, specified);
+                outer = new Rectangle(Left - Reserved(false), Top, Width + Reserved(false) + Reserved(true), Height);
+                PlaceButtons();
+                return;
+            }
+            if ((specified & BoundsSpecified.X) != 0) outer.X = x;
+            if ((specified & BoundsSpecified.Y) != 0) outer.Y = y;
+            if ((specified & BoundsSpecified.Width) != 0) outer.Width = width;
+            if ((specified & BoundsSpecified.Height) != 0) outer.Height = height;
+            ApplyOuter();
+        }
+        protected override void OnParentChanged(EventArgs e) { base.OnParentChanged(e); PlaceButtons(); }
+        protected override void OnVisibleChanged(EventArgs e) { base.OnVisibleChanged(e); PlaceButtons(); }
+        protected override void OnEnabledChanged(EventArgs e) { base.OnEnabledChanged(e); PlaceButtons(); }
 
         protected override void OnTextChanged(EventArgs e)
         {
