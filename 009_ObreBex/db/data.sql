@@ -229,3 +229,16 @@ INSERT INTO ApplicationMatrixAudit (MatrixAuditKey, ApplicationKey, UserKey, dte
  (1501, 1501, 2, '2025-11-05 09:00:00', 6, 0, 400), (1502, 1502, 2, '2026-02-10 10:30:00', 4, 0, 600);
 INSERT INTO NotificationLetters (NotificationLetterKey, ApplicationKey, AgencyKey, BatchNmbr, PrintNmbr, dtePrinted) VALUES
  (1501, 1501, 2, 1, 1, '2025-11-21 00:00:00');
+INSERT INTO FDMatrixAssessment (FDMatrixAssessmentKey, ApplicationKey, AssessmentDate, Score, Description, AssessmentTypeKey) VALUES
+ (1501, 1501, '2025-11-05 00:00:00', 1, 'Intake', 1), (1502, 1501, '2026-02-01 00:00:00', 3, 'Follow-up', 2),
+ (1503, 1502, '2026-02-10 00:00:00', 3, 'Intake', 1);
+INSERT INTO FDMatrixAssessmentDetails (FDMatrixAssessmentKey, FDMatrixLifeAreaKey, FDMatrixThresholdKey, Points, Note) VALUES
+ (1501, 1, 2, 1, 'Behind on rent'), (1502, 1, 1, 3, 'Lease renewed'), (1503, 1, 1, 3, NULL);
+INSERT INTO FDActionPlan (FDActionPlanKey, ApplicationKey, ActionPlanDate, GoalNumber, RevisionNumber, FDMatrixLifeAreaKey,
+    GoalThresholdNumber, InitialThresholdNumber) VALUES
+ (1501, 1501, '2025-11-06 00:00:00', 1, 0, 1, 1, 2), (1502, 1502, '2026-02-11 00:00:00', 1, 0, 1, 1, 1);
+INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDurationNumber, GoalLetter, Narrative, TargetDate,
+    CompletedDate) VALUES
+ (1501, 1501, 3, 'A', 'Catch up on rent', '2026-01-31 00:00:00', '2026-01-20 00:00:00'),
+ (1502, 1501, 6, 'B', 'Attend a budgeting class', '2026-04-30 00:00:00', NULL),
+ (1503, 1502, 3, 'A', 'Keep the lease', '2026-05-31 00:00:00', NULL);

@@ -340,6 +340,27 @@ Partial Public Class Reports
     End Function
 
     <WebMethod(), SoapHeader("RIAACredentialsValue")> _
+    Public Function GetFamilyDevelopmentReport(ByVal MatrixAssessmentKey As Integer) As Byte()
+        UseCredentials()
+        Dim o As New Rpt.FamilyDevelopmentReports
+        Return o.FamilyDevelopmentReport(MatrixAssessmentKey)
+    End Function
+
+    <WebMethod(), SoapHeader("RIAACredentialsValue")> _
+    Public Function GetFamilyMatrixScoreSheet(ByVal MatrixAssessmentKey1 As Integer, ByVal MatrixAssessmentKey2 As Integer, ByVal MatrixAssessmentKey3 As Integer, ByVal MatrixAssessmentKey4 As Integer) As Byte()
+        UseCredentials()
+        Dim o As New Rpt.FamilyDevelopmentReports
+        Return o.MatrixScoreSheet(MatrixAssessmentKey1, MatrixAssessmentKey2, MatrixAssessmentKey3, MatrixAssessmentKey4)
+    End Function
+
+    <WebMethod(), SoapHeader("RIAACredentialsValue")> _
+    Public Function GetFDActionPlanReport(ByVal ActionPlanKey As Integer) As Byte()
+        UseCredentials()
+        Dim o As New Rpt.FamilyDevelopmentReports
+        Return o.ActionPlanReport(ActionPlanKey)
+    End Function
+
+    <WebMethod(), SoapHeader("RIAACredentialsValue")> _
     Public Function getEAPCountyClaimsReport(ByVal sAgencyKeys As String, ByVal dteStart As String, ByVal dteEnd As String, ByVal nProgramYear As Integer) As Byte()
         UseCredentials()
         Dim o As New Rpt.EAPCountyClaimsReport
