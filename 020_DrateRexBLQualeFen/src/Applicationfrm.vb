@@ -2039,6 +2039,46 @@ Partial Public Class Applicationfrm
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Only a warning can be acknowledged; an error stops the upload whatever its box says.
+    ''' </summary>
+    Private Sub grdProblems_InitializeRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeRowEventArgs) Handles grdProblems.InitializeRow
+        e.Row.Cells("Acknowledged").Activation = IIf(e.Row.Cells("Status").Value = "Warning", Activation.AllowEdit, Activation.Disabled)
+    End Sub
+
+    ''' <summary>
+    ''' The rules are found on a background thread, so the list is redrawn when the user turns to it.
+    ''' </summary>
+    Private Sub grdProblems_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdProblems.GotFocus
+        grdProblems.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' The date boxes show BirthdateString, which is not written back: a changed date is stored
+    ''' through BirthDate when the box is left, and the age beside it is read again.
+    ''' </summary>
+    Private Sub txtDOB_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDOB.Validated
+        If Not IsDate(txtDOB.Text) OrElse CDate(txtDOB.Text).ToString("d") = _oApplication.HOH.BirthdateString Then Exit Sub
+        _oApplication.HOH.BirthDate = CDate(txtDOB.Text)
+        BindField(lblAge, "text", _oApplication.HOH, "AgeString")
+    End Sub
+
+    Private Sub txtMembDOB_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMembDOB.Validated
+        Dim oMember As App.Member
+        If Not IsDate(txtMembDOB.Text) Then Exit Sub
+        oMember = CType(BindingContext(_oApplication.Members).Current, App.Member)
+        If CDate(txtMembDOB.Text).ToString("d") = oMember.BirthdateString Then Exit Sub
+        oMember.BirthDate = CDate(txtMembDOB.Text)
+        BindField(lblMembAge, "text", _oApplication.Members, "AgeString")
+    End Sub
+
+    ''' <summary>
+    ''' The household total is summed from the members, so it is read again after a member's income.
+    ''' </summary>
+    Private Sub txtMembAnnualIncome_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMembAnnualIncome.Validated
+        BindField(txtMembTotalAnnualIncome, "text", _oApplication, "AnnualIncome")
+    End Sub
+
     Private Sub grdMatrix_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles grdMatrix.InitializeLayout
 
         ' The arguments are descending = False and groupBy = False, so rows sort ascending by
@@ -2106,6 +2146,13 @@ Partial Public Class Applicationfrm
         Finally
             Call NotWorking()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' However the form is closed, the application lets go of its local file, as Cancel does.
+    ''' </summary>
+    Private Sub Applicationfrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+        If _oApplication IsNot Nothing Then _oApplication.Close()
     End Sub
 
     Private Sub Applicationfrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -7201,7 +7248,7 @@ Partial Public Class Applicationfrm
 #End Region
 
 
-    Private Sub mskMobileNumber_LostFocus()
+    Private Sub mskMobileNumber_LostFocus() Handles mskMobileNumber.Leave
 
         'ver 1.05 validate the carrier service is selected if a phone number is entered
         If cboMobileCarrier.SelectedValue < 0 AndAlso Not String.IsNullOrEmpty(mskMobileNumber.Text.ToString) Then
