@@ -113,7 +113,19 @@ namespace Infragistics.Win.UltraWinGrid
         public void SetDataBinding(object ds, string dm)
         {
             dataSource = ds; dataMember = dm ?? "";
+            if (initializing) bindPending = true; else Bind();
+        }
+
+        // Between BeginInit and EndInit (designer code) binding waits until the layout is complete.
+        bool initializing, bindPending;
+        internal void BeginInit() { initializing = true; }
+        internal bool EndInit()
+        {
+            initializing = false;
+            if (!bindPending) return false;
+            bindPending = false;
             Bind();
+            return true;
         }
 
         static bool IsChildList(PropertyDescriptor pd)

@@ -100,8 +100,8 @@ namespace Infragistics.Win.UltraWinGrid
         public bool UseFlatMode { get; set; }
         public string NullText { get; set; }
 
-        public void BeginInit() { }
-        public void EndInit() { }
+        public void BeginInit() { engine.BeginInit(); }
+        public void EndInit() { if (engine.EndInit()) Rebind(); }
 
         public event InitializeLayoutEventHandler InitializeLayout { add { engine.InitializeLayout += value; } remove { engine.InitializeLayout -= value; } }
         public event InitializeRowEventHandler InitializeRow { add { engine.InitializeRow += value; } remove { engine.InitializeRow -= value; } }
@@ -160,8 +160,8 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridLayout DisplayLayout { get { return engine.Layout; } }
         public UltraGridLayoutsCollection Layouts { get; }
         public RowsCollection Rows { get { return engine.Rows; } }
-        public void BeginInit() { }
-        public void EndInit() { }
+        public void BeginInit() { engine.BeginInit(); }
+        public void EndInit() { engine.EndInit(); }
         public event InitializeLayoutEventHandler InitializeLayout { add { engine.InitializeLayout += value; } remove { engine.InitializeLayout -= value; } }
         public event RowSelectedEventHandler RowSelected;
         public System.Collections.Generic.IList<ValueListItem> GetItems() { return engine.Items(ValueMember, DisplayMember); }

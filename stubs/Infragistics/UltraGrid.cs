@@ -77,8 +77,8 @@ namespace Infragistics.Win.UltraWinGrid
         public DefaultableBoolean UseOsThemes { get; set; }
         public bool UseFlatMode { get; set; }
 
-        public void BeginInit() { }
-        public void EndInit() { engine.ApplyPresetsToView(); }
+        public void BeginInit() { engine.BeginInit(); }
+        public void EndInit() { if (!engine.EndInit()) engine.ApplyPresetsToView(); }
 
         // ---- events
         public event InitializeLayoutEventHandler InitializeLayout { add { engine.InitializeLayout += value; } remove { engine.InitializeLayout -= value; } }
@@ -183,7 +183,10 @@ namespace Infragistics.Win.UltraWinGrid
             if (List == null && V.Columns.Count == 0 && Layout.BandsSerializer.Presets.Count > 0) { BuildColumns(); ApplyLayout(); }
         }
 
-        UltraGridBand Band0 { get { return Layout.Bands.Count > 0 ? Layout.Bands[0] : null; } }
+        UltraGridBand Band0
+        {
+            get { return Layout.Bands.Count > 0 ? Layout.Bands[0] : Layout.BandsSerializer.Presets.FirstOrDefault(); }
+        }
 
         void BuildColumns()
         {
