@@ -148,7 +148,7 @@ namespace Infragistics.Win.UltraWinGrid
             PropertyDescriptorCollection props = list == null ? PropertyDescriptorCollection.Empty : ListBindingHelper.GetListItemProperties(list);
             string rootKey = dm;
             if (string.IsNullOrEmpty(rootKey)) rootKey = list is DataView dv ? dv.Table?.TableName ?? "" : list?.GetType().Name ?? "";
-            BuildBand(rootKey, props, null, null, list, bands, 0);
+            BuildBand(rootKey, props, null, null, list as ITypedList, new PropertyDescriptor[0], bands, 0);
             Layout.Bands.List.Clear();
             Layout.Bands.List.AddRange(bands);
             bound = true;
@@ -158,8 +158,9 @@ namespace Infragistics.Win.UltraWinGrid
             var unused = Rows.List;  // creates the rows and fires InitializeRow
         }
 
+        // accessors: the chain of list properties from the root list down to this band (for ITypedList).
         UltraGridBand BuildBand(string key, PropertyDescriptorCollection props, UltraGridBand parent, PropertyDescriptor relation,
-            object parentList, List<UltraGridBand> bands, int depth)
+            ITypedList root, PropertyDescriptor[] accessors, List<UltraGridBand> bands, int depth)
         {
             int index = bands.Count;
             var presets = Layout.BandsSerializer.Presets;
@@ -185,10 +186,11 @@ namespace Infragistics.Win.UltraWinGrid
                 foreach (PropertyDescriptor pd in props)
                 {
                     if (!IsChildList(pd)) continue;
+                    var chain = accessors.Concat(new[] { pd }).ToArray();
                     PropertyDescriptorCollection childProps;
-                    if (parentList is ITypedList typed) childProps = typed.GetItemProperties(new[] { pd });
+                    if (root != null) childProps = root.GetItemProperties(chain);
                     else childProps = TypeDescriptor.GetProperties(ListBindingHelper.GetListItemType(pd.PropertyType));
-                    BuildBand(pd.Name, childProps, band, pd, null, bands, depth + 1);
+                    BuildBand(pd.Name, childProps, band, pd, root, chain, bands, depth + 1);
                 }
             return band;
         }

@@ -18,16 +18,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         public UltraGrid()
         {
-            View = new DataGridView
-            {
-                Dock = DockStyle.Fill,
-                AutoGenerateColumns = false,
-                AllowUserToAddRows = false,
-                AllowUserToResizeRows = false,
-                SelectionMode = DataGridViewSelectionMode.FullRowSelect,
-                RowHeadersWidth = 24,
-                BackgroundColor = SystemColors.Window,
-            };
+            View = NewView(DockStyle.Fill);
             caption = new Label { Dock = DockStyle.Top, Height = 18, Visible = false, TextAlign = ContentAlignment.MiddleCenter, BackColor = SystemColors.ActiveCaption, ForeColor = SystemColors.ActiveCaptionText };
             Controls.Add(View);
             Controls.Add(caption);
@@ -36,7 +27,34 @@ namespace Infragistics.Win.UltraWinGrid
             Layouts = new UltraGridLayoutsCollection();
         }
 
-        internal GridEngine Engine { get { return engine; } }
+        static DataGridView NewView(DockStyle dock)
+        {
+            return new DataGridView
+            {
+                Dock = dock,
+                AutoGenerateColumns = false,
+                AllowUserToAddRows = false,
+                AllowUserToResizeRows = false,
+                SelectionMode = DataGridViewSelectionMode.FullRowSelect,
+                RowHeadersWidth = 24,
+                BackgroundColor = SystemColors.Window,
+            };
+        }
+
+        // A child band's view goes below the views above it, with a splitter between.
+        internal DataGridView AddLevelView()
+        {
+            var v = NewView(DockStyle.Bottom);
+            v.Height = Math.Max(60, Height / 3);
+            var split = new Splitter { Dock = DockStyle.Bottom, Height = 4, Tag = v };
+            Controls.Add(split); Controls.SetChildIndex(caption, Controls.Count - 1);
+            Controls.Add(v); Controls.SetChildIndex(caption, Controls.Count - 1);
+            return v;
+        }
+        internal void RemoveLevelView(DataGridView v)
+        {
+            foreach (Control c in Controls.Cast<Control>().Where(c => c == v || c.Tag == v).ToList()) { Controls.Remove(c); c.Dispose(); }
+        }
 
         // ---- data
         [Bindable(true)]
@@ -120,20 +138,216 @@ namespace Infragistics.Win.UltraWinGrid
         internal void ForwardMouseMove(MouseEventArgs e) { OnMouseMove(e); }
     }
 
-    // Band 0 of the engine, shown in the grid's DataGridView.
+    // The engine's bands shown in DataGridViews: band 0 fills the grid; with a multi-band layout each
+    // first child band shows, below its parent, the child rows of the parent's active row.
     internal class DgvEngine : GridEngine
     {
         readonly UltraGrid grid;
-        DataGridView V { get { return grid.View; } }
-        readonly Dictionary<DataGridViewColumn, UltraGridColumn> colMap = new Dictionary<DataGridViewColumn, UltraGridColumn>();
-        bool building;
-        UltraGridRow lastActive;
-        Control editingControl;
+        internal readonly List<GridLevel> Levels = new List<GridLevel>();
+        internal GridLevel ActiveLevel;
+        internal bool Building;
 
         public DgvEngine(UltraGrid g) : base(g)
         {
             grid = g;
-            var v = V;
+            var top = new GridLevel(this, g, g.View, 0);
+            Levels.Add(top);
+            ActiveLevel = top;
+        }
+
+        internal GridLevel LevelOf(UltraGridBand band) { return band == null ? null : Levels.FirstOrDefault(l => l.Band == band); }
+        GridLevel Top { get { return Levels[0]; } }
+
+        // The chain of first child bands under band 0, when the layout shows more than one band and
+        // rows can be expanded.
+        List<UltraGridBand> ShownBands()
+        {
+            var list = new List<UltraGridBand>();
+            var b = Layout.Bands.Count > 0 ? Layout.Bands[0] : Layout.BandsSerializer.Presets.FirstOrDefault();
+            if (b != null) list.Add(b);
+            while (b != null && Layout.ViewStyle != ViewStyle.SingleBand && Layout.Bands.Count > 0)
+            {
+                var expand = b.Override.ExpansionIndicator != ShowExpansionIndicator.Default ? b.Override.ExpansionIndicator : Layout.Override.ExpansionIndicator;
+                if (expand == ShowExpansionIndicator.Never) break;
+                b = Layout.Bands.List.FirstOrDefault(x => x.ParentBand == b && !x.Hidden);
+                if (b != null) list.Add(b);
+            }
+            return list;
+        }
+
+        void Arrange()
+        {
+            var bands = ShownBands();
+            while (Levels.Count > Math.Max(1, bands.Count)) { var l = Levels[Levels.Count - 1]; Levels.RemoveAt(Levels.Count - 1); grid.RemoveLevelView(l.V); }
+            while (Levels.Count < bands.Count) Levels.Add(new GridLevel(this, grid, grid.AddLevelView(), Levels.Count));
+            for (int i = 0; i < Levels.Count; i++) Levels[i].Band = i < bands.Count ? bands[i] : null;
+            if (!Levels.Contains(ActiveLevel)) ActiveLevel = Top;
+        }
+
+        protected override void OnBound()
+        {
+            Building = true;
+            try
+            {
+                Arrange();
+                Top.SetSource(List);
+                for (int i = 1; i < Levels.Count; i++) Levels[i].SetSource(Levels[i].ChildList());
+            }
+            finally { Building = false; }
+            foreach (var l in Levels) l.LastActive = null;
+        }
+
+        // Designer columns show (empty) until data is bound.
+        internal void ApplyPresetsToView()
+        {
+            if (List == null && Top.V.Columns.Count == 0 && Layout.BandsSerializer.Presets.Count > 0)
+            {
+                Building = true;
+                try { Arrange(); Top.BuildColumns(); Top.ApplyLayout(); }
+                finally { Building = false; }
+            }
+        }
+
+        // The rows below a level follow its active row.
+        internal void ParentRowChanged(GridLevel parent)
+        {
+            int i = Levels.IndexOf(parent);
+            if (i < 0 || i + 1 >= Levels.Count) return;
+            var child = Levels[i + 1];
+            Building = true;
+            try { child.SetSource(child.ChildList()); }
+            finally { Building = false; }
+            child.LastActive = null;
+            ParentRowChanged(child);
+        }
+
+        internal override void LayoutChanged() { if (!Building) foreach (var l in Levels) l.ApplyLayout(); }
+        internal override void ColumnChanged(UltraGridColumn col) { LevelOf(col.Band)?.ColumnChanged(col); }
+        internal override void ColumnsChanged()
+        {
+            if (Building) return;
+            Building = true;
+            try { foreach (var l in Levels) if (!l.V.IsCurrentCellInEditMode) { l.BuildColumns(); l.ApplyLayout(); } }
+            finally { Building = false; }
+        }
+        internal override void RowsChanged()
+        {
+            foreach (var l in Levels) l.V.Invalidate();
+            if (Levels.Count > 1 && !Building) ParentRowChanged(Top);
+        }
+        internal override void RefreshRow(UltraGridRow row) { LevelOf(row?.Band)?.RefreshRow(row); }
+        internal override void CellEditorChanged(UltraGridCell cell) { LevelOf(cell.Band)?.CellEditorChanged(cell); }
+        internal override void AutoResizeColumn(UltraGridColumn col) { LevelOf(col.Band)?.AutoResizeColumn(col); }
+        internal override string EditingText(UltraGridCell cell) { return LevelOf(cell.Band)?.EditingText(cell); }
+
+        internal override bool DeleteRows(UltraGridRow[] rows, bool prompt)
+        {
+            if (rows.Length == 0) return false;
+            var args = grid.OnBeforeRowsDeleted(rows, prompt);
+            if (args.Cancel) return false;
+            if (args.DisplayPromptMsg && MessageBox.Show("You have selected " + rows.Length + " row(s) for deletion.\nChoose Yes to delete or No to exit.", "Delete Rows", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) != DialogResult.Yes)
+                return false;
+            base.DeleteRows(rows, prompt);
+            return true;
+        }
+
+        internal override void SortBy(List<UltraGridColumn> cols)
+        {
+            if (!Top.SortBy(cols)) base.SortBy(cols);
+        }
+
+        // ---- activation and selection
+        internal override UltraGridRow ActiveRow
+        {
+            get { return ActiveLevel.CurrentRow(); }
+            set { ActivateRow(value); }
+        }
+        internal override void ActivateRow(UltraGridRow row)
+        {
+            if (row == null) { ActiveLevel.V.CurrentCell = null; return; }
+            var level = LevelOf(row.Band);
+            if (level == null) return;
+            if (row.ParentRow != null && level.Index > 0) ActivateRow(row.ParentRow);
+            level.Activate(row);
+        }
+        internal override UltraGridCell ActiveCell
+        {
+            get { return ActiveLevel.CurrentCell(); }
+            set { ActivateCell(value); }
+        }
+        internal override void ActivateCell(UltraGridCell cell)
+        {
+            if (cell == null) return;
+            ActivateRow(cell.Row);
+            LevelOf(cell.Band)?.ActivateCell(cell);
+        }
+        internal override bool IsRowSelected(UltraGridRow row)
+        {
+            var l = LevelOf(row?.Band);
+            int i = l == null ? -1 : l.RowIndexOf(row);
+            return i >= 0 ? l.V.Rows[i].Selected : base.IsRowSelected(row);
+        }
+        internal override void SelectRow(UltraGridRow row, bool value)
+        {
+            var l = LevelOf(row?.Band);
+            int i = l == null ? -1 : l.RowIndexOf(row);
+            if (i >= 0) l.V.Rows[i].Selected = value; else base.SelectRow(row, value);
+        }
+        internal override List<UltraGridRow> SelectedRowList()
+        {
+            var rows = Levels.SelectMany(l => l.SelectedRows()).ToList();
+            rows.AddRange(base.SelectedRowList().Where(r => !rows.Contains(r)));
+            return rows;
+        }
+        internal override void ClearSelection() { foreach (var l in Levels) l.V.ClearSelection(); base.ClearSelection(); }
+        internal override bool IsCellSelected(UltraGridCell cell) { var vc = LevelOf(cell.Band)?.ViewCell(cell); return vc != null && vc.Selected; }
+        internal override void SelectCell(UltraGridCell cell, bool value) { var vc = LevelOf(cell.Band)?.ViewCell(cell); if (vc != null) vc.Selected = value; }
+        internal override List<UltraGridCell> SelectedCellList() { return Levels.SelectMany(l => l.SelectedCells()).ToList(); }
+        internal override UltraGridRow FirstDisplayedRow() { return Top.RowAt(Top.V.FirstDisplayedScrollingRowIndex); }
+        internal override void ScrollRowIntoView(UltraGridRow row, bool first)
+        {
+            var l = LevelOf(row?.Band);
+            int i = l == null ? -1 : l.RowIndexOf(row);
+            if (i >= 0) l.V.FirstDisplayedScrollingRowIndex = i;
+        }
+        internal override void ScrollRows(RowScrollAction action)
+        {
+            var V = Top.V;
+            if (V.Rows.Count == 0) return;
+            int i = Math.Max(0, V.FirstDisplayedScrollingRowIndex);
+            int page = Math.Max(1, V.DisplayedRowCount(false));
+            switch (action)
+            {
+                case RowScrollAction.LineDown: i++; break;
+                case RowScrollAction.LineUp: i--; break;
+                case RowScrollAction.PageDown: i += page; break;
+                case RowScrollAction.PageUp: i -= page; break;
+                case RowScrollAction.Top: i = 0; break;
+                case RowScrollAction.Bottom: i = V.Rows.Count - 1; break;
+            }
+            V.FirstDisplayedScrollingRowIndex = Math.Max(0, Math.Min(V.Rows.Count - 1, i));
+        }
+        internal bool FireBeforeUpdate(UltraGridCell c, object v) { return FireBeforeCellUpdate(c, v); }
+        internal void FireAfterUpdate(UltraGridCell c) { FireAfterCellUpdate(c); }
+    }
+
+    // One band's DataGridView: its columns, the rows it shows and the view events it turns into grid events.
+    internal class GridLevel
+    {
+        readonly DgvEngine eng;
+        readonly UltraGrid grid;
+        internal readonly DataGridView V;
+        internal readonly int Index;
+        internal UltraGridBand Band;
+        internal UltraGridRow LastActive;
+        readonly Dictionary<DataGridViewColumn, UltraGridColumn> colMap = new Dictionary<DataGridViewColumn, UltraGridColumn>();
+        Control editingControl;
+        UltraGridLayout Layout { get { return eng.Layout; } }
+        bool Building { get { return eng.Building; } }
+
+        public GridLevel(DgvEngine e, UltraGrid g, DataGridView v, int index)
+        {
+            eng = e; grid = g; V = v; Index = index;
             v.DataError += OnDataError;
             v.CellBeginEdit += OnCellBeginEdit;
             v.EditingControlShowing += OnEditingControlShowing;
@@ -142,58 +356,58 @@ namespace Infragistics.Win.UltraWinGrid
             v.CurrentCellDirtyStateChanged += OnDirtyStateChanged;
             v.CellContentClick += OnCellContentClick;
             v.CurrentCellChanged += OnCurrentCellChanged;
+            v.Enter += (s, a) => { if (eng.ActiveLevel != this) { eng.ActiveLevel = this; LastActive = null; OnCurrentCellChanged(s, a); } };
             v.CellDoubleClick += OnCellDoubleClick;
             v.UserDeletingRow += OnUserDeletingRow;
-            v.UserDeletedRow += (s, e) => Rows.Reset();
-            v.UserAddedRow += (s, e) => { Rows.Reset(); var r = RowAt(e.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
+            v.UserDeletedRow += (s, a) => ResetRows();
+            v.UserAddedRow += (s, a) => { ResetRows(); var r = RowAt(a.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
             v.SelectionChanged += OnSelectionChanged;
             v.CellFormatting += OnCellFormatting;
-            v.MouseDown += (s, e) => grid.ForwardMouseDown(e);
-            v.MouseUp += (s, e) => grid.ForwardMouseUp(e);
-            v.MouseClick += (s, e) => grid.ForwardMouseClick(e);
-            v.Click += (s, e) => grid.ForwardClick(e);
-            v.DoubleClick += (s, e) => grid.ForwardDoubleClick(e);
-            v.KeyDown += (s, e) => grid.ForwardKeyDown(e);
-            v.KeyPress += (s, e) => grid.ForwardKeyPress(e);
-            v.KeyUp += (s, e) => grid.ForwardKeyUp(e);
+            v.MouseDown += (s, a) => grid.ForwardMouseDown(a);
+            v.MouseUp += (s, a) => grid.ForwardMouseUp(a);
+            v.MouseClick += (s, a) => grid.ForwardMouseClick(a);
+            v.Click += (s, a) => grid.ForwardClick(a);
+            v.DoubleClick += (s, a) => grid.ForwardDoubleClick(a);
+            v.KeyDown += (s, a) => grid.ForwardKeyDown(a);
+            v.KeyPress += (s, a) => grid.ForwardKeyPress(a);
+            v.KeyUp += (s, a) => grid.ForwardKeyUp(a);
             v.MouseMove += OnMouseMove;
             v.ColumnHeaderMouseClick += OnHeaderClick;
         }
 
-        // ---- building the view
-        protected override void OnBound()
+        GridLevel Parent { get { return Index == 0 ? null : eng.Levels[Index - 1]; } }
+
+        // The rows this view shows: the root rows, or the child rows of the parent view's active row.
+        internal RowsCollection Rows
         {
-            building = true;
-            try
+            get
             {
-                V.DataSource = null;
-                V.Columns.Clear();
-                colMap.Clear();
-                V.DataSource = List;
-                BuildColumns();
-                ApplyLayout();
+                if (Index == 0) return eng.Rows;
+                var p = Parent.CurrentRow();
+                return p == null || Band == null ? null : p.ChildBands[Band]?.Rows;
             }
-            finally { building = false; }
-            lastActive = null;
+        }
+        void ResetRows() { if (Index == 0) eng.Rows.Reset(); }
+        internal System.Collections.IList ChildList()
+        {
+            var p = Parent?.CurrentRow();
+            return p == null || Band?.RelationDescriptor == null ? null : Band.RelationDescriptor.GetValue(p.ListObject) as System.Collections.IList;
+        }
+        internal void SetSource(System.Collections.IList list)
+        {
+            bool rebuild = V.Columns.Count == 0 || colMap.Values.Any(c => c.Band != Band);
+            V.DataSource = null;
+            if (rebuild) { V.Columns.Clear(); colMap.Clear(); }
+            V.DataSource = list;
+            if (rebuild) BuildColumns();
+            ApplyLayout();
         }
 
-        internal void ApplyPresetsToView()
+        internal void BuildColumns()
         {
-            // Designer columns show (empty) until data is bound.
-            if (List == null && V.Columns.Count == 0 && Layout.BandsSerializer.Presets.Count > 0) { BuildColumns(); ApplyLayout(); }
-        }
-
-        UltraGridBand Band0
-        {
-            get { return Layout.Bands.Count > 0 ? Layout.Bands[0] : Layout.BandsSerializer.Presets.FirstOrDefault(); }
-        }
-
-        void BuildColumns()
-        {
-            var band = Band0;
             V.Columns.Clear(); colMap.Clear();
-            if (band == null) return;
-            var cols = band.Columns.List.Select((c, i) => new { c, i })
+            if (Band == null) return;
+            var cols = Band.Columns.List.Select((c, i) => new { c, i })
                 .OrderBy(x => x.c.Header.VisiblePosition < 0 ? int.MaxValue : x.c.Header.VisiblePosition).ThenBy(x => x.i).Select(x => x.c).ToList();
             foreach (var col in cols)
             {
@@ -227,7 +441,7 @@ namespace Infragistics.Win.UltraWinGrid
             else dc = new DataGridViewTextBoxColumn();
             dc.Name = col.Key;
             if (col.Descriptor != null) dc.DataPropertyName = col.Descriptor.Name;
-            dc.SortMode = List is IBindingList bl && bl.SupportsSorting && !(dc is DataGridViewButtonColumn) ? DataGridViewColumnSortMode.Automatic : DataGridViewColumnSortMode.NotSortable;
+            dc.SortMode = V.DataSource is IBindingList bl && bl.SupportsSorting && !(dc is DataGridViewButtonColumn) ? DataGridViewColumnSortMode.Automatic : DataGridViewColumnSortMode.NotSortable;
             return dc;
         }
 
@@ -250,14 +464,14 @@ namespace Infragistics.Win.UltraWinGrid
             if (col.MaxLength > 0 && dc is DataGridViewTextBoxColumn tc) tc.MaxInputLength = col.MaxLength;
         }
 
-        void ApplyLayout()
+        internal void ApplyLayout()
         {
-            var band = Band0;
+            var band = Band;
             if (band != null) V.ColumnHeadersVisible = band.ColHeadersVisible;
             V.AutoSizeColumnsMode = Layout.AutoFitStyle == AutoFitStyle.ResizeAllColumns ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
             var o = band?.Override ?? Layout.Override;
             AllowAddNew add = o.AllowAddNew != AllowAddNew.Default ? o.AllowAddNew : Layout.Override.AllowAddNew;
-            V.AllowUserToAddRows = add != AllowAddNew.Default && add != AllowAddNew.No && List is IBindingList bl && bl.AllowNew;
+            V.AllowUserToAddRows = add != AllowAddNew.Default && add != AllowAddNew.No && V.DataSource is IBindingList bl && bl.AllowNew;
             DefaultableBoolean del = o.AllowDelete != DefaultableBoolean.Default ? o.AllowDelete : Layout.Override.AllowDelete;
             V.AllowUserToDeleteRows = del != DefaultableBoolean.False;
             SelectType sel = o.SelectTypeRow != SelectType.Default ? o.SelectTypeRow : Layout.Override.SelectTypeRow;
@@ -268,36 +482,27 @@ namespace Infragistics.Win.UltraWinGrid
             V.AllowUserToOrderColumns = Layout.Override.AllowColMoving != AllowColMoving.NotAllowed && Layout.Override.AllowColMoving != AllowColMoving.Default;
         }
 
-        internal override void LayoutChanged() { if (!building) ApplyLayout(); }
-        internal override void ColumnChanged(UltraGridColumn col)
+        internal void ColumnChanged(UltraGridColumn col)
         {
             var dc = colMap.FirstOrDefault(p => p.Value == col).Key;
             if (dc == null) return;
             bool structural = (dc is DataGridViewButtonColumn) != (col.Style == ColumnStyle.Button || col.Style == ColumnStyle.EditButton)
                 || (dc is DataGridViewComboBoxColumn) != (col.ValueList != null && !(dc is DataGridViewButtonColumn) && !(dc is DataGridViewCheckBoxColumn))
                 || (col.Style == ColumnStyle.CheckBox && !(dc is DataGridViewCheckBoxColumn));
-            if (structural || dc.DisplayIndex != DisplayIndexFor(col)) ColumnsChanged();
+            if (structural || dc.DisplayIndex != DisplayIndexFor(col)) eng.ColumnsChanged();
             else SyncColumn(col, dc);
         }
         int DisplayIndexFor(UltraGridColumn col)
         {
             return col.Header.VisiblePosition < 0 || col.Header.VisiblePosition >= V.Columns.Count ? V.Columns[col.Key]?.DisplayIndex ?? -1 : col.Header.VisiblePosition;
         }
-        internal override void ColumnsChanged()
-        {
-            if (building || V.IsCurrentCellInEditMode) return;
-            building = true;
-            try { BuildColumns(); ApplyLayout(); }
-            finally { building = false; }
-        }
-        internal override void RowsChanged() { V.Invalidate(); }
-        internal override void RefreshRow(UltraGridRow row)
+        internal void RefreshRow(UltraGridRow row)
         {
             int i = RowIndexOf(row);
-            if (i >= 0 && i < V.Rows.Count) V.InvalidateRow(i);
+            if (i >= 0) V.InvalidateRow(i);
         }
         // A cell given its own drop-down (ValueList/EditorControl) gets a combo box cell.
-        internal override void CellEditorChanged(UltraGridCell cell)
+        internal void CellEditorChanged(UltraGridCell cell)
         {
             var vc = ViewCell(cell);
             var vl = cell.ValueList ?? cell.EditorControl as IValueList;
@@ -306,27 +511,59 @@ namespace Infragistics.Win.UltraWinGrid
             cc.DataSource = vl.GetItems().ToList();
             V.Rows[vc.RowIndex].Cells[vc.ColumnIndex] = cc;
         }
-
-        internal override void AutoResizeColumn(UltraGridColumn col)
+        internal void AutoResizeColumn(UltraGridColumn col)
         {
-            var dc = V.Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => colMap.TryGetValue(c, out var u) && u == col);
+            var dc = colMap.FirstOrDefault(p => p.Value == col).Key;
             if (dc != null && V.AutoSizeColumnsMode != DataGridViewAutoSizeColumnsMode.Fill) V.AutoResizeColumn(dc.Index);
         }
 
         // ---- mapping between view rows/cells and the model
-        int RowIndexOf(UltraGridRow row) { return row == null || row.Band != Band0 ? -1 : Rows.IndexOf(row); }
-        UltraGridRow RowAt(int index) { return index >= 0 && index < Rows.Count && index < V.Rows.Count && !V.Rows[index].IsNewRow ? Rows[index] : null; }
+        internal int RowIndexOf(UltraGridRow row)
+        {
+            if (row == null || row.Band != Band) return -1;
+            var rows = Rows;
+            int i = rows == null ? -1 : rows.IndexOf(row);
+            return i < V.Rows.Count ? i : -1;
+        }
+        internal UltraGridRow RowAt(int index)
+        {
+            var rows = Rows;
+            return rows != null && index >= 0 && index < rows.Count && index < V.Rows.Count && !V.Rows[index].IsNewRow ? rows[index] : null;
+        }
         UltraGridCell CellAt(int row, int col)
         {
             var r = RowAt(row);
             if (r == null || col < 0 || !colMap.TryGetValue(V.Columns[col], out var uc)) return null;
             return r.Cells[uc];
         }
-        DataGridViewCell ViewCell(UltraGridCell cell)
+        internal DataGridViewCell ViewCell(UltraGridCell cell)
         {
             int i = RowIndexOf(cell.Row);
             var dc = colMap.FirstOrDefault(p => p.Value == cell.Column).Key;
-            return i < 0 || dc == null || i >= V.Rows.Count ? null : V.Rows[i].Cells[dc.Index];
+            return i < 0 || dc == null ? null : V.Rows[i].Cells[dc.Index];
+        }
+        internal UltraGridRow CurrentRow() { var cur = V.CurrentCell; return cur == null ? null : RowAt(cur.RowIndex); }
+        internal UltraGridCell CurrentCell() { var cur = V.CurrentCell; return cur == null ? null : CellAt(cur.RowIndex, cur.ColumnIndex); }
+        internal IEnumerable<UltraGridRow> SelectedRows()
+        {
+            return V.SelectedRows.Cast<DataGridViewRow>().Select(r => RowAt(r.Index)).Where(r => r != null).OrderBy(r => r.Index).ToList();
+        }
+        internal IEnumerable<UltraGridCell> SelectedCells()
+        {
+            return V.SelectedCells.Cast<DataGridViewCell>().Select(c => CellAt(c.RowIndex, c.ColumnIndex)).Where(c => c != null).ToList();
+        }
+        internal void Activate(UltraGridRow row)
+        {
+            int i = RowIndexOf(row);
+            if (i < 0) return;
+            var target = V.Rows[i].Cells.Cast<DataGridViewCell>().FirstOrDefault(c => c.Visible);
+            eng.ActiveLevel = this;
+            if (target != null && V.CurrentCell != target) V.CurrentCell = target;
+        }
+        internal void ActivateCell(UltraGridCell cell)
+        {
+            var vc = ViewCell(cell);
+            if (vc != null && vc.Visible) V.CurrentCell = vc;
         }
 
         Activation EffectiveActivation(UltraGridCell c)
@@ -348,8 +585,7 @@ namespace Infragistics.Win.UltraWinGrid
         void OnCellBeginEdit(object s, DataGridViewCellCancelEventArgs e)
         {
             var c = CellAt(e.RowIndex, e.ColumnIndex);
-            if (c == null) return;
-            if (EffectiveActivation(c) != Activation.AllowEdit) e.Cancel = true;
+            if (c != null && EffectiveActivation(c) != Activation.AllowEdit) e.Cancel = true;
         }
 
         void OnEditingControlShowing(object s, DataGridViewEditingControlShowingEventArgs e)
@@ -375,67 +611,63 @@ namespace Infragistics.Win.UltraWinGrid
             V.CommitEdit(DataGridViewDataErrorContexts.Commit);
         }
 
-        internal override string EditingText(UltraGridCell cell)
+        internal string EditingText(UltraGridCell cell)
         {
             if (!V.IsCurrentCellInEditMode || V.CurrentCell == null) return null;
             var vc = ViewCell(cell);
             if (vc == null || vc != V.CurrentCell) return null;
-            if (V.EditingControl is ComboBox cb) return cb.Text;
             if (V.EditingControl != null) return V.EditingControl.Text;
             return Convert.ToString(vc.EditedFormattedValue);
         }
 
         void OnCellValidating(object s, DataGridViewCellValidatingEventArgs e)
         {
-            if (building || !V.IsCurrentCellInEditMode) return;
+            if (Building || !V.IsCurrentCellInEditMode) return;
             if (Convert.ToString(e.FormattedValue) == Convert.ToString(V[e.ColumnIndex, e.RowIndex].FormattedValue)) return;
             var c = CellAt(e.RowIndex, e.ColumnIndex);
             if (c == null) return;
             object nv = e.FormattedValue;
-            if (V.Columns[e.ColumnIndex] is DataGridViewComboBoxColumn cc)
+            if (V[e.ColumnIndex, e.RowIndex] is DataGridViewComboBoxCell)
             {
-                var item = c.Column.ValueList?.GetItems().FirstOrDefault(i => i.DisplayText == Convert.ToString(e.FormattedValue));
-                nv = item?.DataValue;
+                var vl = c.ValueList ?? c.EditorControl as IValueList ?? c.Column.ValueList;
+                nv = vl?.GetItems().FirstOrDefault(i => i.DisplayText == Convert.ToString(e.FormattedValue))?.DataValue;
             }
-            if (FireBeforeCellUpdate(c, nv)) { e.Cancel = true; V.CancelEdit(); V.EndEdit(); }
+            if (eng.FireBeforeUpdate(c, nv)) { e.Cancel = true; V.CancelEdit(); V.EndEdit(); }
         }
 
         void OnCellValueChanged(object s, DataGridViewCellEventArgs e)
         {
-            if (building) return;
+            if (Building) return;
             var c = CellAt(e.RowIndex, e.ColumnIndex);
             if (c == null) return;
             if (!c.Column.IsBound) c.UnboundValue = V.Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
             c.DataChanged = true;
-            FireAfterCellUpdate(c);
+            eng.FireAfterUpdate(c);
             (c.Column.ValueList as UltraDropDown)?.OnValueChosen(c.Value);
         }
 
         void OnCellContentClick(object s, DataGridViewCellEventArgs e)
         {
-            if (!(V.Columns[e.ColumnIndex] is DataGridViewButtonColumn)) return;
+            if (e.ColumnIndex < 0 || !(V.Columns[e.ColumnIndex] is DataGridViewButtonColumn)) return;
             var c = CellAt(e.RowIndex, e.ColumnIndex);
             if (c != null && EffectiveActivation(c) != Activation.Disabled) grid.OnClickCellButton(c);
         }
 
         void OnCurrentCellChanged(object s, EventArgs e)
         {
-            if (building) return;
-            var cur = V.CurrentCell;
-            var row = cur == null ? null : RowAt(cur.RowIndex);
-            if (row != lastActive)
-            {
-                if (row != null) grid.OnBeforeRowActivate(row);
-                lastActive = row;
-                if (row != null) grid.OnAfterRowActivate();
-            }
+            if (Building) return;
+            var row = CurrentRow();
+            if (row == LastActive) return;
+            if (row != null) { eng.ActiveLevel = this; grid.OnBeforeRowActivate(row); }
+            LastActive = row;
+            eng.ParentRowChanged(this);
+            if (row != null) grid.OnAfterRowActivate();
         }
 
         void OnCellDoubleClick(object s, DataGridViewCellEventArgs e)
         {
             var r = RowAt(e.RowIndex);
-            if (r == null) return;
-            grid.OnDoubleClickRow(r);
+            if (r != null) grid.OnDoubleClickRow(r);
         }
 
         void OnUserDeletingRow(object s, DataGridViewRowCancelEventArgs e)
@@ -448,22 +680,11 @@ namespace Infragistics.Win.UltraWinGrid
                 e.Cancel = true;
         }
 
-        internal override bool DeleteRows(UltraGridRow[] rows, bool prompt)
-        {
-            if (rows.Length == 0) return false;
-            var args = grid.OnBeforeRowsDeleted(rows, prompt);
-            if (args.Cancel) return false;
-            if (args.DisplayPromptMsg && MessageBox.Show("You have selected " + rows.Length + " row(s) for deletion.\nChoose Yes to delete or No to exit.", "Delete Rows", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) != DialogResult.Yes)
-                return false;
-            base.DeleteRows(rows, prompt);
-            return true;
-        }
-
         // The view clears and then sets the selection; the grid reports the change once.
         bool selectPending;
         void OnSelectionChanged(object s, EventArgs e)
         {
-            if (building) return;
+            if (Building) return;
             if (!V.IsHandleCreated) { grid.OnAfterSelectChange(typeof(UltraGridRow)); return; }
             if (selectPending) return;
             selectPending = true;
@@ -509,91 +730,19 @@ namespace Infragistics.Win.UltraWinGrid
         void OnHeaderClick(object s, DataGridViewCellMouseEventArgs e)
         {
             // The DataGridView sorts bound IBindingLists itself; record the indicator.
-            var dc = V.Columns[e.ColumnIndex];
-            if (!colMap.TryGetValue(dc, out var col)) return;
+            if (!colMap.TryGetValue(V.Columns[e.ColumnIndex], out var col)) return;
             foreach (var c in colMap.Values) c.SortIndicator = SortIndicator.None;
             col.SortIndicator = V.SortOrder == SortOrder.Descending ? SortIndicator.Descending : SortIndicator.Ascending;
-            Rows.Reset();
+            ResetRows();
         }
 
-        internal override void SortBy(List<UltraGridColumn> cols)
+        internal bool SortBy(List<UltraGridColumn> cols)
         {
-            var dc = cols.Count == 0 ? null : V.Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => colMap.TryGetValue(c, out var u) && u == cols[cols.Count - 1]);
-            if (cols.Count == 1 && dc != null && dc.SortMode != DataGridViewColumnSortMode.NotSortable)
-            {
-                V.Sort(dc, cols[0].SortIndicator == SortIndicator.Descending ? ListSortDirection.Descending : ListSortDirection.Ascending);
-                Rows.Reset();
-            }
-            else base.SortBy(cols);
-        }
-
-        // ---- activation and selection
-        internal override UltraGridRow ActiveRow
-        {
-            get { var cur = V.CurrentCell; return cur == null ? null : RowAt(cur.RowIndex); }
-            set { ActivateRow(value); }
-        }
-        internal override void ActivateRow(UltraGridRow row)
-        {
-            int i = RowIndexOf(row);
-            if (i < 0 || i >= V.Rows.Count) { if (row == null) V.CurrentCell = null; return; }
-            var target = V.Rows[i].Cells.Cast<DataGridViewCell>().FirstOrDefault(c => c.Visible);
-            if (target != null && V.CurrentCell != target) V.CurrentCell = target;
-        }
-        internal override UltraGridCell ActiveCell
-        {
-            get { var cur = V.CurrentCell; return cur == null ? null : CellAt(cur.RowIndex, cur.ColumnIndex); }
-            set { ActivateCell(value); }
-        }
-        internal override void ActivateCell(UltraGridCell cell)
-        {
-            var vc = cell == null ? null : ViewCell(cell);
-            if (vc != null && vc.Visible) V.CurrentCell = vc; else ActivateRow(cell?.Row);
-        }
-        internal override bool IsRowSelected(UltraGridRow row)
-        {
-            int i = RowIndexOf(row);
-            return i >= 0 && i < V.Rows.Count ? V.Rows[i].Selected : base.IsRowSelected(row);
-        }
-        internal override void SelectRow(UltraGridRow row, bool value)
-        {
-            int i = RowIndexOf(row);
-            if (i >= 0 && i < V.Rows.Count) V.Rows[i].Selected = value; else base.SelectRow(row, value);
-        }
-        internal override List<UltraGridRow> SelectedRowList()
-        {
-            var rows = V.SelectedRows.Cast<DataGridViewRow>().Select(r => RowAt(r.Index)).Where(r => r != null).OrderBy(r => r.Index).ToList();
-            rows.AddRange(base.SelectedRowList().Where(r => !rows.Contains(r)));
-            return rows;
-        }
-        internal override void ClearSelection() { V.ClearSelection(); base.ClearSelection(); }
-        internal override bool IsCellSelected(UltraGridCell cell) { var vc = ViewCell(cell); return vc != null && vc.Selected; }
-        internal override void SelectCell(UltraGridCell cell, bool value) { var vc = ViewCell(cell); if (vc != null) vc.Selected = value; }
-        internal override List<UltraGridCell> SelectedCellList()
-        {
-            return V.SelectedCells.Cast<DataGridViewCell>().Select(c => CellAt(c.RowIndex, c.ColumnIndex)).Where(c => c != null).ToList();
-        }
-        internal override UltraGridRow FirstDisplayedRow() { return RowAt(V.FirstDisplayedScrollingRowIndex); }
-        internal override void ScrollRowIntoView(UltraGridRow row, bool first)
-        {
-            int i = RowIndexOf(row);
-            if (i >= 0 && i < V.Rows.Count) V.FirstDisplayedScrollingRowIndex = i;
-        }
-        internal override void ScrollRows(RowScrollAction action)
-        {
-            if (V.Rows.Count == 0) return;
-            int i = Math.Max(0, V.FirstDisplayedScrollingRowIndex);
-            int page = Math.Max(1, V.DisplayedRowCount(false));
-            switch (action)
-            {
-                case RowScrollAction.LineDown: i++; break;
-                case RowScrollAction.LineUp: i--; break;
-                case RowScrollAction.PageDown: i += page; break;
-                case RowScrollAction.PageUp: i -= page; break;
-                case RowScrollAction.Top: i = 0; break;
-                case RowScrollAction.Bottom: i = V.Rows.Count - 1; break;
-            }
-            V.FirstDisplayedScrollingRowIndex = Math.Max(0, Math.Min(V.Rows.Count - 1, i));
+            var dc = cols.Count == 1 ? colMap.FirstOrDefault(p => p.Value == cols[0]).Key : null;
+            if (dc == null || dc.SortMode == DataGridViewColumnSortMode.NotSortable) return false;
+            V.Sort(dc, cols[0].SortIndicator == SortIndicator.Descending ? ListSortDirection.Descending : ListSortDirection.Ascending);
+            ResetRows();
+            return true;
         }
     }
 }
