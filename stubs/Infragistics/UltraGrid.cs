@@ -295,14 +295,15 @@ namespace Infragistics.Win.UltraWinGrid
         }
         internal override List<UltraGridRow> SelectedRowList()
         {
-            var rows = Levels.SelectMany(l => l.SelectedRows()).ToList();
+            // As in one grid, a selection holds rows of one band: the band last worked in.
+            var rows = ActiveLevel.SelectedRows().ToList();
             rows.AddRange(base.SelectedRowList().Where(r => !rows.Contains(r)));
             return rows;
         }
         internal override void ClearSelection() { foreach (var l in Levels) l.V.ClearSelection(); base.ClearSelection(); }
         internal override bool IsCellSelected(UltraGridCell cell) { var vc = LevelOf(cell.Band)?.ViewCell(cell); return vc != null && vc.Selected; }
         internal override void SelectCell(UltraGridCell cell, bool value) { var vc = LevelOf(cell.Band)?.ViewCell(cell); if (vc != null) vc.Selected = value; }
-        internal override List<UltraGridCell> SelectedCellList() { return Levels.SelectMany(l => l.SelectedCells()).ToList(); }
+        internal override List<UltraGridCell> SelectedCellList() { return ActiveLevel.SelectedCells().ToList(); }
         internal override UltraGridRow FirstDisplayedRow() { return Top.RowAt(Top.V.FirstDisplayedScrollingRowIndex); }
         internal override void ScrollRowIntoView(UltraGridRow row, bool first)
         {
