@@ -257,18 +257,21 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         // ---- activation and selection
+        // A row activated before its view shows rows (no binding context yet) stays the active row.
+        internal UltraGridRow PendingActive;
         internal override UltraGridRow ActiveRow
         {
-            get { return ActiveLevel.CurrentRow(); }
+            get { return ActiveLevel.CurrentRow() ?? PendingActive; }
             set { ActivateRow(value); }
         }
         internal override void ActivateRow(UltraGridRow row)
         {
+            PendingActive = null;
             if (row == null) { ActiveLevel.V.CurrentCell = null; return; }
             var level = LevelOf(row.Band);
             if (level == null) return;
             if (row.ParentRow != null && level.Index > 0) ActivateRow(row.ParentRow);
-            level.Activate(row);
+            if (!level.Activate(row)) PendingActive = row;
         }
         internal override UltraGridCell ActiveCell
         {
@@ -359,6 +362,11 @@ namespace Infragistics.Win.UltraWinGrid
             v.CurrentCellChanged += OnCurrentCellChanged;
             v.Enter += (s, a) => { if (eng.ActiveLevel != this) { eng.ActiveLevel = this; LastActive = null; OnCurrentCellChanged(s, a); } };
             v.CellDoubleClick += OnCellDoubleClick;
+            v.DataBindingComplete += (s, a) =>
+            {
+                var r = eng.PendingActive;
+                if (r != null && r.Band == Band && RowIndexOf(r) >= 0) { eng.PendingActive = null; Activate(r); }
+            };
             v.UserDeletingRow += OnUserDeletingRow;
             v.UserDeletedRow += (s, a) => ResetRows();
             v.UserAddedRow += (s, a) => { ResetRows(); var r = RowAt(a.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
@@ -553,13 +561,14 @@ namespace Infragistics.Win.UltraWinGrid
         {
             return V.SelectedCells.Cast<DataGridViewCell>().Select(c => CellAt(c.RowIndex, c.ColumnIndex)).Where(c => c != null).ToList();
         }
-        internal void Activate(UltraGridRow row)
+        internal bool Activate(UltraGridRow row)
         {
             int i = RowIndexOf(row);
-            if (i < 0) return;
+            if (i < 0) return false;
             var target = V.Rows[i].Cells.Cast<DataGridViewCell>().FirstOrDefault(c => c.Visible);
             eng.ActiveLevel = this;
             if (target != null && V.CurrentCell != target) V.CurrentCell = target;
+            return target != null;
         }
         internal void ActivateCell(UltraGridCell cell)
         {
