@@ -59,24 +59,6 @@ Public Class SecurityTests
         Return New RIAAIdentity()
     End Function
 
-    ' Types into the login form once it is shown, as a user would, and presses OK.
-    Private Shared Sub AnswerLoginForm(ByVal sLogin As String, ByVal sPassword As String)
-        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler oTimer.Tick,
-            Sub()
-                For Each oForm As Form In Application.OpenForms
-                    If oForm.GetType().Name = "RIAALoginForm" AndAlso oForm.Visible Then
-                        oForm.Controls.Find("txtUserName", True)(0).Text = sLogin
-                        oForm.Controls.Find("txtPassword", True)(0).Text = sPassword
-                        CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
-                        If Not oForm.Visible Then oTimer.Stop()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        oTimer.Start()
-    End Sub
-
     <Fact>
     Public Sub LoginWithTheRightPasswordSignsTheUserIn()
         Dim oIdentity As RIAAIdentity = NewIdentity()

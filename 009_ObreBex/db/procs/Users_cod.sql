@@ -3,6 +3,8 @@ UPDATE Users SET AgencyKey = @AgencyKey, FirstName = @FirstName, LastName = @Las
 INSERT INTO Users (AgencyKey, FirstName, LastName, Login, PWD, Initials, Active, Email, Roles, UserPrograms, ProgramsUserHasRolesFor, DefaultLocationKey, OnlySingleLocation, IsEAPUser) SELECT @AgencyKey, @FirstName, @LastName, @Login, @PWD, @Initials, @Active, @Email, @Roles, @UserPrograms, @ProgramsUserHasRolesFor, @DefaultLocationKey, @OnlySingleLocation, @IsEAPUser
 WHERE COALESCE(@UserKey, 0) = 0 OR NOT EXISTS (SELECT 1 FROM Users WHERE UserKey = @UserKey);
 SELECT last_insert_rowid() AS "@UserKey" WHERE changes() = 1;
+-- A new user has no messages left to read from before.
+UPDATE Users SET EAPMessagesViewedDate = datetime('now') WHERE UserKey = @UserKey AND EAPMessagesViewedDate IS NULL;
 UPDATE Users SET UserRoleKeys = (SELECT group_concat(SecurityRoleKey, ',') FROM SecurityRoles
     WHERE (',' || COALESCE(Users.Roles, '') || ',') LIKE ('%,' || RoleCode || ',%'))
 WHERE UserKey = @UserKey;

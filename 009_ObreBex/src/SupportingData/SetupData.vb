@@ -8,18 +8,32 @@ Imports System.Collections.Generic
 Partial Public MustInherit Class Base
     ''' <summary>
     ''' Saves every row of oDT in one transaction: deleted rows through sDelProc (when given), the
-    ''' others through sCodProc, each column going in as @ColumnName. Returns the key each saved
-    ''' row got back in sKeyColumn (0 where none), in row order.
+    ''' others through sCodProc, each column going in as @ColumnName (only those named in
+    ''' sColumns when given, comma-separated). The key column goes in and out: returns the key
+    ''' each saved row got back (0 where none), in row order.
     ''' </summary>
-    Protected Function SaveRows(ByVal oDT As DataTable, ByVal sCodProc As String, ByVal sKeyColumn As String, Optional ByVal sDelProc As String = "") As Integer()
+    Protected Function SaveRows(ByVal oDT As DataTable, ByVal sCodProc As String, ByVal sKeyColumn As String, Optional ByVal sDelProc As String = "", Optional ByVal sColumns As String = "") As Integer()
         Dim aKeys As New List(Of Integer)
+        Dim aColumns As String() = Split(sColumns, ",")
         Dim oTr As SqlTransaction = GetTransaction(IsolationLevel.ReadCommitted)
         Try
             For Each oRow As DataRow In oDT.Rows
-                If oRow.RowState = DataRowState.Deleted Then
-                    If sDelProc <> "" Then RunSPForRow(sDelProc, oRow, "", oTr)
-                Else
-                    aKeys.Add(RunSPForRow(sCodProc, oRow, sKeyColumn, oTr))
+                Dim bDeleted As Boolean = (oRow.RowState = DataRowState.Deleted)
+                If bDeleted AndAlso sDelProc = "" Then Continue For
+                Dim oCmd As SqlCommand = getRoeCommand()
+                oCmd.CommandText = IIf(bDeleted, sDelProc, sCodProc)
+                For Each oCol As DataColumn In oDT.Columns
+                    If sColumns <> "" AndAlso Array.IndexOf(aColumns, oCol.ColumnName) < 0 AndAlso oCol.ColumnName <> sKeyColumn Then Continue For
+                    Dim oParam As SqlParameter = oCmd.Parameters.AddWithValue("@" & oCol.ColumnName, oRow(oCol, IIf(bDeleted, DataRowVersion.Original, DataRowVersion.Default)))
+                    If oCol.ColumnName = sKeyColumn Then oParam.Direction = ParameterDirection.InputOutput
+                Next
+                runSP(oCmd, oTr)
+                If Not bDeleted Then
+                    If sKeyColumn = "" OrElse IsDBNull(oCmd.Parameters("@" & sKeyColumn).Value) Then
+                        aKeys.Add(0)
+                    Else
+                        aKeys.Add(CInt(oCmd.Parameters("@" & sKeyColumn).Value))
+                    End If
                 End If
             Next
             oTr.Commit()
@@ -165,7 +179,8 @@ End Class
 
 Partial Public Class Users
     Public Sub Save()
-        SaveRows(oMyData, "Users_cod", "UserKey")
+        ' The row also carries the agency's and the program's values; the user's own go in.
+        SaveRows(oMyData, "Users_cod", "UserKey", "", "AgencyKey,FirstName,LastName,Login,PWD,Initials,Active,Email,Roles,UserPrograms,ProgramsUserHasRolesFor,DefaultLocationKey,OnlySingleLocation,IsEAPUser")
     End Sub
 
     Public Sub LoadSystemVersions(ByVal nUserKey As Integer)

@@ -1,0 +1,81 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DrateRex.BL.CymeNia
+Imports DrateRex.BL.DrateRexData
+Imports DrateRex.BL.RIAAInitData
+Imports DrateRex.BL.Security
+Imports Normetra.Utils
+
+''' <summary>
+''' The client's start as the program makes it, for the tests that go through the client's classes:
+''' the program's settings file (rappset.riaa), identity and principal, the agency, users and
+''' locations from the server (RIAAInit), the login and the download of the cached support data.
+''' The forms of the start are answered as a user would.
+''' </summary>
+Public Module ClientStart
+
+    ''' <summary>
+    ''' Starts the client against the running server and signs the user in for the agency.
+    ''' </summary>
+    Public Function SignIn(ByVal nAgencyKey As Integer, ByVal sLogin As String, ByVal sPassword As String) As RIAAIdentity
+        Dim sAppPath As String = FileSystem.ApplicationPath()
+        Dim sSettings As String = sAppPath & "riaa.settings.config"
+        If File.Exists(sSettings) Then File.SetAttributes(sSettings, FileAttributes.Normal)
+        File.Copy(sAppPath & "rappset.riaa", sSettings, True)
+
+        ' The program asks the server first (the update, Ping.IsOnline), which also sets up the web
+        ' client classes before the principal is put in place.
+        Ping.IsOnline()
+        Dim oIdentity As RIAAIdentity = RIAAIdentity.LoadIdentity()
+        RIAAPrincipal.Start(oIdentity)
+        AnswerSelectAgency(nAgencyKey)
+        RIAAInit.InitDataPull()
+        AnswerLoginForm(sLogin, sPassword)
+        RIAAPrincipal.Login()
+        DataDownload.DownloadAll()
+        Return oIdentity
+    End Function
+
+    ''' <summary>
+    ''' Types into the login form once it is shown, as a user would, and presses OK.
+    ''' </summary>
+    Public Sub AnswerLoginForm(ByVal sLogin As String, ByVal sPassword As String)
+        WhenShown("RIAALoginForm",
+            Sub(oForm)
+                oForm.Controls.Find("txtUserName", True)(0).Text = sLogin
+                oForm.Controls.Find("txtPassword", True)(0).Text = sPassword
+                CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Picks the agency in the first start's agency list and presses Continue.
+    ''' </summary>
+    Public Sub AnswerSelectAgency(ByVal nAgencyKey As Integer)
+        WhenShown("SelectAgency",
+            Sub(oForm)
+                Dim lv As ListView = CType(oForm.Controls.Find("lvAgency", True)(0), ListView)
+                For Each oItem As ListViewItem In lv.Items
+                    oItem.Selected = (oItem.Text = nAgencyKey.ToString)
+                Next
+                CType(oForm.Controls.Find("btnContinue", True)(0), Button).PerformClick()
+            End Sub)
+    End Sub
+
+    ' Runs the answer once the form of that name is visible, until it has closed.
+    Private Sub WhenShown(ByVal sFormName As String, ByVal oAnswer As Action(Of Form))
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oForm As Form In System.Windows.Forms.Application.OpenForms
+                    If oForm.GetType().Name = sFormName AndAlso oForm.Visible Then
+                        oAnswer(oForm)
+                        If Not oForm.Visible Then oTimer.Stop()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        oTimer.Start()
+    End Sub
+
+End Module

@@ -1,0 +1,111 @@
+Imports System.Threading
+Imports System.Windows.Forms
+Imports DrateRex.BL.DorvaTor
+Imports DrateRex.BL.QualeDor
+Imports RIAAUser
+Imports SyraBex
+Imports Xunit
+
+''' <summary>
+''' The setup and administration jobs through the client's supporting-data classes against the
+''' running server, signed in as the sample state user: a vendor, a poverty guideline, a user with
+''' a role and a code.
+''' </summary>
+<Collection("Desktop")>
+Public Class SetupTests
+
+    ' A name no earlier run has used, so a rerun against the same database finds its own rows.
+    Private Shared ReadOnly sRun As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    <Fact>
+    Public Sub AVendorSavedOnTheVendorsScreenIsReadBack()
+        SignIn(1, "admin", "riaa")
+        Dim oVendors As New VendorSource
+        oVendors.LoadExisting(True, 0, -1, True, True)
+        ' The screen adds a vendor by filling in its first row, "-- Add A Vendor --".
+        Dim oNew As Vendor = CType(oVendors.Vendors(1), Vendor)
+        oNew.VendorCode = "T" & sRun.Substring(0, 3)
+        oNew.VendorName = "Fuel " & sRun
+        oNew.VendorTypeCK = 301
+        oNew.IsHeatingFuel = True
+        oNew.IsActive = True
+        Dim bCompleted, bNewVendor As Boolean
+
+        oVendors.Save(0, bCompleted, bNewVendor)
+
+        Dim oReread As New VendorSource
+        oReread.LoadExisting(True, 0, -1, False, True)
+        Dim oSaved As Vendor = oReread.Vendors.OfType(Of Vendor)().Single(Function(v) v.VendorName = "Fuel " & sRun)
+        Assert.True(oSaved.EAPVendorKey > 0)
+        Assert.Equal("T" & sRun.Substring(0, 3), oSaved.VendorCode)
+        Assert.True(oSaved.IsHeatingFuel)
+        Assert.Equal(1, oSaved.EAPVendorMasterKey)
+    End Sub
+
+    <Fact>
+    Public Sub APovertyGuidelineSavedIsUsedByTheLookupFromItsDate()
+        SignIn(1, "admin", "riaa")
+        Dim oGuidelines As New PovGuidelines
+        oGuidelines.LoadExisting(True)
+        oGuidelines.addnewyear()
+        Dim oNew As PovDetail = CType(oGuidelines.PovertyDetails(oGuidelines.PovertyDetails.Count), PovDetail)
+        oNew.Amount = 16320
+        oNew.PerPerson = 5680
+        oNew.EffectiveDateString = "1/1/2027"
+
+        oGuidelines.Save()
+
+        Dim oLookup As New PovGuidelines
+        oLookup.LoadExisting(True)
+        Assert.Equal(16320, oLookup.GetItem(#3/1/2027#).Amount)
+        Assert.Equal(5680, oLookup.GetItem(#3/1/2027#).PerPerson)
+        ' The guideline before it now ends the day before.
+        Assert.Equal(15650, oLookup.GetItem(#12/31/2026#).Amount)
+    End Sub
+
+    <Fact>
+    Public Sub AUserAddedWithARoleSignsInHoldingIt()
+        SignIn(1, "admin", "riaa")
+        Dim oUsers As New UserSupport
+        oUsers.LoadExisting(True)
+        Dim oNew As User = oUsers.Users.OfType(Of User)().First(Function(u) u.FullName = "-- Add A User --")
+        oNew.FirstName = "Terry"
+        oNew.LastName = "Tester"
+        oNew.Login = "tt" & sRun
+        oNew.PWD = "Secret9"
+        oNew.Roles = "RSS"
+        oNew.IsActive = True
+        oNew.IsEAPUser = True
+        Dim oRow As DataRow = oNew.MyRow
+        Dim bCompleted, bNewUser As Boolean
+
+        oUsers.Save(oRow, bCompleted, bNewUser)
+
+        Dim oIdentity = SignIn(1, "tt" & sRun, "Secret9")
+        Assert.Equal("Terry", oIdentity.FirstName)
+        Assert.True(Thread.CurrentPrincipal.IsInRole("RSS"))
+        Assert.False(Thread.CurrentPrincipal.IsInRole("RSU"))
+    End Sub
+
+    <Fact>
+    Public Sub ACodeChangedOnTheCodesScreenIsReadBack()
+        SignIn(1, "admin", "riaa")
+        Dim oCodes As New VariousCodesSupport
+        oCodes.LoadExisting(True, -1, -1)
+        ' The screen lists a category's codes, then saves the one picked (1-based).
+        Dim lbCodes As New ListBox With {.Name = "lbCodes"}
+        oCodes.LoadListBox(lbCodes, 30)
+        Dim nIndex As Integer = oCodes.Codes.OfType(Of ACode)().ToList().FindIndex(Function(c) c.CodeKey = 301) + 1
+        CType(oCodes.Codes(nIndex), ACode).CodeDescription = "Bulk fuel dealer " & sRun
+        Dim bCompleted, bNewCode As Boolean
+
+        oCodes.Save(nIndex, bCompleted, bNewCode)
+
+        Dim oReread As New VariousCodesSupport
+        oReread.LoadExisting(True, -1, -1)
+        Dim oSaved As ACode = oReread.Codes.OfType(Of ACode)().Single(Function(c) c.CodeKey = 301)
+        Assert.Equal("Bulk fuel dealer " & sRun, oSaved.CodeDescription)
+        Assert.Equal(30, oSaved.CategoryKey)
+    End Sub
+
+End Class
