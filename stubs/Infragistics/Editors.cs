@@ -561,17 +561,37 @@ namespace Infragistics.Win.UltraWinEditors
             get { return base.DataSource == null ? base.SelectedItem as ValueListItem : (SelectedIndex < 0 ? null : new ValueListItem(Value, Text) { ListObject = base.SelectedItem }); }
             set { if (base.DataSource == null) base.SelectedItem = value; else Value = value?.DataValue; }
         }
+        // The items fill (and refill) when the combo gets a binding context; the value set in code or
+        // chosen last is put back then, and a combo nobody set starts empty.
+        object intended; bool hasIntended;
+        protected override void OnBindingContextChanged(EventArgs e)
+        {
+            loading = true;
+            try { base.OnBindingContextChanged(e); }
+            finally { loading = false; }
+            if (base.DataSource == null || base.Items.Count == 0) return;
+            object v = hasIntended ? intended : null;
+            loading = true;
+            try { SelectedIndex = -1; }
+            finally { loading = false; }
+            lastValue = null;
+            if (v != null) Value = v;
+        }
+
         public object Value
         {
             get
             {
+                if (hasIntended && base.DataSource != null && base.Items.Count == 0) return intended;
                 if (SelectedIndex < 0) return base.DropDownStyle == ComboBoxStyle.DropDownList || string.IsNullOrEmpty(Text) ? null : Text;
                 if (base.DataSource != null) return string.IsNullOrEmpty(ValueMember) ? base.SelectedItem : SelectedValue;
                 return (base.SelectedItem as ValueListItem)?.DataValue;
             }
             set
             {
+                intended = value; hasIntended = true;
                 if (value == null || value is DBNull) { SelectedIndex = -1; return; }
+                if (base.DataSource != null && base.Items.Count == 0) return;
                 if (base.DataSource != null) { SelectedValue = value; return; }
                 int i = Items.List.FindIndex(it => Equals(it.DataValue, value) || (it.DataValue != null && it.DataValue.ToString() == value.ToString()));
                 if (i >= 0) SelectedIndex = i; else if (base.DropDownStyle != ComboBoxStyle.DropDownList) Text = Convert.ToString(value); else SelectedIndex = -1;
@@ -598,6 +618,7 @@ namespace Infragistics.Win.UltraWinEditors
         {
             base.OnSelectedIndexChanged(e);
             if (loading) return;
+            intended = Value; hasIntended = true;
             RaiseValueChanged();
         }
         protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); if (!loading && SelectedIndex < 0) RaiseValueChanged(); }

@@ -67,17 +67,37 @@ namespace Infragistics.Win.UltraWinGrid
         }
         public UltraGridRow ActiveRow { get { return SelectedRow; } set { SelectedRow = value; } }
 
+        // The items fill (and refill) when the combo gets a binding context; the value set in code or
+        // chosen last is put back then, and a combo nobody set starts empty.
+        object intended; bool hasIntended;
+        protected override void OnBindingContextChanged(EventArgs e)
+        {
+            binding = true;
+            try { base.OnBindingContextChanged(e); }
+            finally { binding = false; }
+            if (base.DataSource == null || base.Items.Count == 0) return;
+            object v = hasIntended ? intended : null;
+            binding = true;
+            try { SelectedIndex = -1; }
+            finally { binding = false; }
+            lastValue = null;
+            if (v != null) Value = v;
+        }
+
         public object Value
         {
             get
             {
+                if (hasIntended && base.DataSource != null && base.Items.Count == 0) return intended;
                 if (SelectedIndex < 0) return string.IsNullOrEmpty(Text) || base.DataSource != null ? null : Text;
                 return string.IsNullOrEmpty(base.ValueMember) ? SelectedItem : SelectedValue;
             }
             set
             {
+                intended = value; hasIntended = true;
                 if (value == null || value is DBNull) { SelectedIndex = -1; if (base.DropDownStyle == ComboBoxStyle.DropDown) Text = ""; return; }
                 if (base.DataSource == null) { Text = Convert.ToString(value); return; }
+                if (base.Items.Count == 0) return;
                 var items = engine.Items(base.ValueMember, base.DisplayMember);
                 int i = items.ToList().FindIndex(it => Equals(it.DataValue, value) || (it.DataValue != null && it.DataValue.ToString() == value.ToString()));
                 SelectedIndex = i;
@@ -113,6 +133,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             base.OnSelectedIndexChanged(e);
             if (binding) return;
+            intended = Value; hasIntended = true;
             RowSelected?.Invoke(this, new RowSelectedEventArgs(SelectedRow));
             RaiseValueChanged();
         }
