@@ -162,6 +162,10 @@ CREATE TABLE Documents (DocumentKey INTEGER PRIMARY KEY, DocumentTypeKey INT REF
     DocumentName VARCHAR(255), RelativeStoragePath VARCHAR(255), FileName VARCHAR(255), dteAdded DATETIME);
 -- The DMS line item an agency fund program is linked to.
 ALTER TABLE EAPAgencyFundPrograms ADD COLUMN ProgramLineItemKey INT;
+-- What kind of help an agency action records (the actions screen's columns).
+ALTER TABLE AgencyActions ADD COLUMN EnergyEducation BIT DEFAULT 0;
+ALTER TABLE AgencyActions ADD COLUMN EnergyKits BIT DEFAULT 0;
+ALTER TABLE AgencyActions ADD COLUMN FamilyDevelopment BIT DEFAULT 0;
 
 -- ===== Issue 12: the application (intake) data =====================================================
 -- The application tables again, with the columns the client's application classes (019 App) and the
@@ -219,7 +223,7 @@ CREATE TABLE ApplicationMembers (AppMemberKey INTEGER PRIMARY KEY, ApplicationKe
     VARCHAR(1), LastName VARCHAR(50), Suffix VARCHAR(5), SSN VARCHAR(9), DOB DATETIME, Gender VARCHAR(1), IsHOH
     BIT, SignRelatCK INT, Race2CK INT, EthnicityCK INT, Disabled BIT, Veteran BIT, HighSchoolDiplomaCK INT,
     EmploymentTypeCK INT, InsuranceTypeCK INT, HealthInsurance BIT, Farmer BIT, Migrant BIT, SeasonalFarmer BIT,
-    UseEarnedIncome BIT, Income MONEY, EMailAddress VARCHAR(100), SchoolYears INT, UniqueKey UNIQUEIDENTIFIER);
+    UseEarnedIncome BIT, Income MONEY, EMailAddress VARCHAR(100), SchoolYears INT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationMemberIncomeTypes (AppMembersIncomeTypeKey INTEGER PRIMARY KEY, ApplicationKey INT, AppMemberKey INT, CodeKey INT, IncomeTypeCK
     INT, IncomeDesc VARCHAR(100), IsSelected BIT);
 CREATE TABLE ApplicationMemberIncomeDetails (ApplicationMemberIncomeDetailKey INTEGER PRIMARY KEY, ApplicationKey INT, AppMemberKey INT, FullName
@@ -229,19 +233,19 @@ CREATE TABLE ApplicationMemberIncomeDetails (ApplicationMemberIncomeDetailKey IN
     BIT);
 CREATE TABLE MembertoAgencyRelationships (AppMemberKey INT, ApplicationKey INT, AgencyKey INT, SignRelatCK INT);
 CREATE TABLE ApplicationNotes (ApplicationNoteKey INTEGER PRIMARY KEY, ApplicationKey INT, UserKey INT, dteNote DATETIME, Topic VARCHAR(100),
-    Notes TEXT, Internal BIT, UniqueKey UNIQUEIDENTIFIER);
+    Notes TEXT, Internal BIT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationActions (ApplicationActionKey INTEGER PRIMARY KEY, ApplicationKey INT, ActionKey INT, UserKey INT, dteAction DATETIME,
-    Notes TEXT, UniqueKey UNIQUEIDENTIFIER);
+    Notes TEXT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationClaims (ClaimKey INTEGER PRIMARY KEY, ApplicationKey INT, LocationKey INT, EAPVendorKey INT, EAPFPKey INT, ClaimTypeCK
     INT, ClaimStatusCK INT, UserKey INT, BillToName VARCHAR(100), BillToAppMemberKey INT, BillToFirstName
     VARCHAR(50), BillToLastName VARCHAR(50), IsLandLord BIT, IsPOA BIT, IsThirdParty BIT, AccountNmbr
     VARCHAR(50), PremiseCode VARCHAR(50), dteClaim DATETIME, ClaimAmount MONEY, TaxAmount MONEY, HasTaxAmount
     BIT, UnitCount INT, TransmittalKey INT, dtePaid DATETIME, dteFiscal DATETIME, EVClaimDenialKey INT,
-    HVClaimDenialKey INT, UniqueKey UNIQUEIDENTIFIER);
+    HVClaimDenialKey INT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationReferrals (ApplicationReferralKey INTEGER PRIMARY KEY, ApplicationKey INT, ReferralCK INT, dteReferral DATETIME, Notes
-    TEXT, UniqueKey UNIQUEIDENTIFIER);
+    TEXT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationTrashStickers (TrashStickerKey INTEGER PRIMARY KEY, ApplicationKey INT, StickerCount INT, BagCount INT, dteDisbursed DATETIME,
-    UniqueKey UNIQUEIDENTIFIER);
+    UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationMatrix (ApplicationKey INT, MatrixInternalId INT, PointValue INT, PointAward INT, BenefitAmount MONEY);
 CREATE TABLE ApplicationWarnings (ApplicationWarningKey INTEGER PRIMARY KEY, ApplicationKey INT, RuleDesc VARCHAR(500), dteWarning DATETIME);
 -- Who viewed the SSNs of an application, and when.
