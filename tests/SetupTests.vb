@@ -1,15 +1,17 @@
 Imports System.Threading
 Imports System.Windows.Forms
+Imports DrateRex.BL.AlleRix
 Imports DrateRex.BL.DorvaTor
 Imports DrateRex.BL.QualeDor
+Imports DrateRex.BL.RIAAActionsSetup
 Imports RIAAUser
 Imports SyraBex
 Imports Xunit
 
 ''' <summary>
 ''' The setup and administration jobs through the client's supporting-data classes against the
-''' running server, signed in as the sample state user: a vendor, a poverty guideline, a user with
-''' a role and a code.
+''' running server, signed in as the sample state user: the agency profile, an action, a vendor, a
+''' poverty guideline, a user with a role and a code.
 ''' </summary>
 <Collection("Desktop")>
 Public Class SetupTests
@@ -106,6 +108,41 @@ Public Class SetupTests
         Dim oSaved As ACode = oReread.Codes.OfType(Of ACode)().Single(Function(c) c.CodeKey = 301)
         Assert.Equal("Bulk fuel dealer " & sRun, oSaved.CodeDescription)
         Assert.Equal(30, oSaved.CategoryKey)
+    End Sub
+
+    <Fact>
+    Public Sub TheAgencyProfileSavedOnEAPSetupIsReadBack()
+        SignIn(1, "admin", "riaa")
+        Dim oAgency As New Agency(True)
+        oAgency.EAPContact = "Contact " & sRun
+        oAgency.EnforceBudget = True
+
+        oAgency.Save()
+
+        Dim oReread As New Agency()
+        oReread.LoadExisting(True)
+        Assert.Equal("Contact " & sRun, oReread.EAPContact)
+        Assert.True(oReread.EnforceBudget)
+        Assert.Equal("State Energy Office", oReread.AgencyName)
+    End Sub
+
+    <Fact>
+    Public Sub AnActionAddedOnActionsSetupIsReadBackWithItsKey()
+        SignIn(1, "admin", "riaa")
+        Dim oActions As New ActionsSupport
+        oActions.LoadExisting(True)
+        oActions.AddNew("Energy class " & sRun)
+        CType(oActions.Actions(oActions.Actions.Count), Action).EnergyEducation = True
+
+        oActions.Save()
+
+        Dim oReread As New ActionsSupport
+        oReread.LoadExisting(True)
+        Dim oSaved As Action = oReread.Actions.OfType(Of Action)().Single(Function(a) a.ActionDescription = "Energy class " & sRun)
+        Assert.True(oSaved.ActionKey > 0)
+        Assert.Equal(1, oSaved.AgencyKey)
+        Assert.True(oSaved.EnergyEducation)
+        Assert.True(oSaved.IsActive)
     End Sub
 
 End Class
