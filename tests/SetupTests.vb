@@ -2,6 +2,7 @@ Imports System.Threading
 Imports System.Windows.Forms
 Imports DrateRex.BL.AlleRix
 Imports DrateRex.BL.DorvaTor
+Imports DrateRex.BL.ObtaTro
 Imports DrateRex.BL.QualeDor
 Imports DrateRex.BL.RIAAActionsSetup
 Imports RIAAUser
@@ -10,8 +11,8 @@ Imports Xunit
 
 ''' <summary>
 ''' The setup and administration jobs through the client's supporting-data classes against the
-''' running server, signed in as the sample state user: the agency profile, an action, a vendor, a
-''' poverty guideline, a user with a role and a code.
+''' running server, signed in as the sample state user: the agency profile, an action, a claim type,
+''' a vendor, a poverty guideline, a user with a role and a code.
 ''' </summary>
 <Collection("Desktop")>
 Public Class SetupTests
@@ -143,6 +144,24 @@ Public Class SetupTests
         Assert.Equal(1, oSaved.AgencyKey)
         Assert.True(oSaved.EnergyEducation)
         Assert.True(oSaved.IsActive)
+    End Sub
+
+    <Fact>
+    Public Sub AClaimTypeAddedOnClaimTypeSetupIsPaidByTheFundProgram()
+        SignIn(1, "admin", "riaa")
+        Dim oClaimTypes As New ClaimTypeSupport
+        oClaimTypes.LoadExisting(True)
+        oClaimTypes.AddNew("Furnace repair " & sRun)
+
+        ' Saved for the Regular EAP fund program (1), the new claim type selected.
+        oClaimTypes.Save(1)
+
+        Dim oReread As New ClaimTypeSupport
+        oReread.LoadExisting(True)
+        Dim oSaved As AgencyClaimType = oReread.AgencyClaimTypes.OfType(Of AgencyClaimType)().Single(Function(c) c.CodeName = "Furnace repair " & sRun)
+        Assert.True(oSaved.AgencyClaimTypeKey > 0)
+        Assert.True(oReread.IsFundClaimTypeActive(oSaved.ClaimTypeCK, 1))
+        Assert.False(oReread.IsFundClaimTypeActive(oSaved.ClaimTypeCK, 2))
     End Sub
 
 End Class
