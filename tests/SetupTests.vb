@@ -5,14 +5,15 @@ Imports DrateRex.BL.DorvaTor
 Imports DrateRex.BL.ObtaTro
 Imports DrateRex.BL.QualeDor
 Imports DrateRex.BL.RIAAActionsSetup
+Imports DrateRex.BL.RenvaTor
 Imports RIAAUser
 Imports SyraBex
 Imports Xunit
 
 ''' <summary>
 ''' The setup and administration jobs through the client's supporting-data classes against the
-''' running server, signed in as the sample state user: the agency profile, an action, a claim type,
-''' a vendor, a poverty guideline, a user with a role and a code.
+''' running server, signed in as the sample state user: the agency profile, a location, an action, a
+''' claim type, a vendor, a poverty guideline, a user with a role and a code.
 ''' </summary>
 <Collection("Desktop")>
 Public Class SetupTests
@@ -162,6 +163,30 @@ Public Class SetupTests
         Assert.True(oSaved.AgencyClaimTypeKey > 0)
         Assert.True(oReread.IsFundClaimTypeActive(oSaved.ClaimTypeCK, 1))
         Assert.False(oReread.IsFundClaimTypeActive(oSaved.ClaimTypeCK, 2))
+    End Sub
+
+    <Fact>
+    Public Sub ANewMainLocationSavedOnLocationsReplacesTheOldMainOne()
+        SignIn(1, "admin", "riaa")
+        Dim oLocations As New RemoteLocations
+        oLocations.LoadExisting(True)
+        oLocations.AddNew()
+        ' The screen hands its grid rows back to Update, the new one with key 0.
+        Dim oGrid As DataTable = oLocations.ObjectData
+        Dim oNew As DataRow = oGrid.Select("AgencyLocationKey = 0")(0)
+        oNew("LocationDesc") = "Annex " & sRun
+        oNew("MainLocationKey") = True
+        oLocations.Update(oGrid)
+
+        oLocations.Save()
+
+        Dim oReread As New RemoteLocations
+        oReread.LoadExisting(True)
+        Dim oRows As DataTable = oReread.ObjectData
+        Dim oSaved As DataRow = oRows.Select("LocationDesc = 'Annex " & sRun & "'").Single()
+        Assert.True(CInt(oSaved("AgencyLocationKey")) > 0)
+        Assert.Equal(1, oRows.Select("MainLocationKey = True").Length)
+        Assert.True(CBool(oSaved("MainLocationKey")))
     End Sub
 
 End Class
