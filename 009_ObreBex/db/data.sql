@@ -146,6 +146,9 @@ INSERT INTO DocumentTypes VALUES (1, 'Proof of income', 1), (2, 'Utility bill', 
 INSERT INTO DocumentTypeEntityTypes VALUES (1, 1, 1, 1), (2, 2, 1, 0), (3, 2, 2, 0);
 
 -- ===== Issue 12: the application (intake) data =====================================================
+-- Every code has its internal ID (= CodeKey): the client's code lookup (018 Codes) keys a table on
+-- it and finds nothing when two codes share a NULL one.
+UPDATE Codes SET InternalID = CodeKey WHERE InternalID IS NULL;
 -- Audit questions an application audit answers (state questions: AgencyKey 0).
 INSERT INTO AuditQuestionCategories VALUES (1, 'Eligibility', 1), (2, 'Documentation', 2);
 INSERT INTO AuditQuestions VALUES (1, 1, 'Was household income verified for all members?', 0, 0, 1, 1),
@@ -242,3 +245,32 @@ INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDuratio
  (1501, 1501, 3, 'A', 'Catch up on rent', '2026-01-31 00:00:00', '2026-01-20 00:00:00'),
  (1502, 1501, 6, 'B', 'Attend a budgeting class', '2026-04-30 00:00:00', NULL),
  (1503, 1502, 3, 'A', 'Keep the lease', '2026-05-31 00:00:00', NULL);
+
+-- ===== Issue 14: transmittals, payments, batch claims, monitoring ==================================
+-- The ADMS award and line items the sample fund programs draw from (stubs/ADMS/seed.xml), one
+-- electric vendor with two approved claims not yet on a transmittal (application 1401, Eve Evans of
+-- Monroe Community Action), the monitoring criteria, severities, categories and interview questions.
+UPDATE MasterFundingPrograms SET ADMS_PI_DevelopmentProgramKey = 1002 WHERE ADMS_DevelopmentProgramKey = 1001;
+UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 601, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 1;
+UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 602, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 2;
+INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, ContactName,
+    EmailAddress, VendorTypeCK, VendorTypeName, BusinessArea, BusinessNmbr, IsElectric, IsHeatingFuel, IsBulkFuel, IsActive,
+    DoesElectronicTransmittals) VALUES
+ (1401, 0, 'E140', 'Wabash Valley Electric', '14 Line Rd', 'Spencer', 'IN', '47460', 'Billing', 'billing@wve.example',
+    300, 'Utility', '812', '555-1400', 1, 0, 0, 1, 0);
+INSERT INTO Application (ApplicationKey, AgencyKey, LocationKey, UserKey, dteApplication, ProgramYear, EAPApplicationStatus,
+    HouseNmbr, Address1, City, State, ZipCode, CountyKey, OwnershipCK, HeatFuelCK, ElectricIncluded, Subsidized,
+    BenefitRegular, MatrixPoints, ElectricEAPVendorKey, ElectricAccountNumber, HasEAPApp, AppliedAt) VALUES
+ (1401, 2, 3, 2, '2026-01-08 10:00:00', 2026, 160, '14', 'Maple Ct', 'Ellettsville', 'IN', '47429', 4, 80, 17, 1, 0,
+    300, 5, 1401, 'W-1401', 1, 'OFFC');
+INSERT INTO ApplicationMembers (AppMemberKey, ApplicationKey, FirstName, LastName, SSN, DOB, Gender, IsHOH, Disabled, Income) VALUES
+ (1401, 1401, 'Eve', 'Evans', '222334444', '1955-02-02 00:00:00', 'F', 1, 0, 14000);
+INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorKey, EAPFPKey, ClaimTypeCK, ClaimStatusCK,
+    UserKey, BillToName, BillToFirstName, BillToLastName, AccountNmbr, PremiseCode, dteClaim, ClaimAmount, HasTaxAmount) VALUES
+ (1401, 1401, 3, 1401, 1, 45, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'W-1401', '01', '2026-01-10 00:00:00', 210, 0),
+ (1402, 1401, 3, 1401, 1, 45, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'W-1401', '01', '2026-01-12 00:00:00', 90, 0);
+INSERT INTO MonitorCriteria VALUES (1, 'Location', -1, 1, 1), (2, 'Application Status', -1, 1, 2), (3, 'Heating Fuel', -1, 1, 3);
+INSERT INTO MonitorSeverityTypes VALUES (1, 'Observation'), (2, 'Concern'), (3, 'Finding');
+INSERT INTO MonitorCategories VALUES (1, 'Eligibility'), (2, 'Documentation'), (3, 'Vendor Payments');
+INSERT INTO MonitorInterviewQuestions VALUES (1, 'How are applicants told about the program?', 1),
+ (2, 'How are income documents checked?', 1);

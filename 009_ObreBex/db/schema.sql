@@ -301,3 +301,44 @@ LEFT JOIN Agency g ON g.AgencyKey = a.AgencyKey
 LEFT JOIN AgencyLocations l ON l.AgencyLocationKey = a.LocationKey
 LEFT JOIN Codes s ON s.CodeKey = a.EAPApplicationStatus
 LEFT JOIN Counties c ON c.CountyKey = a.CountyKey;
+
+-- ===== Issue 14: transmittals, payments, batch claims, monitoring ==================================
+-- A transmittal's batch (one run of an agency), whether it is a moratorium run, who ran it, when it
+-- went to fiscal and came back from the vendor, and the ADMS draw its claims became.
+ALTER TABLE Transmittals ADD COLUMN BatchNmbr INT;
+ALTER TABLE Transmittals ADD COLUMN IsMoratorium BIT DEFAULT 0;
+ALTER TABLE Transmittals ADD COLUMN UserKey INT;
+ALTER TABLE Transmittals ADD COLUMN dteFiscal DATETIME;
+ALTER TABLE Transmittals ADD COLUMN DateReturnedFromVendor DATETIME;
+ALTER TABLE Transmittals ADD COLUMN ADMS_DrawKey INT;
+-- ADMS: the award returns of funds go to, and the line items an agency fund program draws from.
+ALTER TABLE MasterFundingPrograms ADD COLUMN ADMS_PI_DevelopmentProgramKey INT;
+ALTER TABLE EAPAgencyFundPrograms ADD COLUMN PI_ProgramLineItemKey INT;
+-- Claims created together for many applications (batch claims).
+CREATE TABLE BatchClaims (BatchClaimKey INTEGER PRIMARY KEY, BatchClaimID VARCHAR(50) UNIQUE, AgencyKey INT, UserKey INT,
+    dteCreated DATETIME, TtlClaims INT, TtlAllocatedAmt MONEY);
+ALTER TABLE ApplicationClaims ADD COLUMN BatchClaimKey INT;
+-- Monitoring: the criteria a session pulls applications by, the sessions with their applications,
+-- transmittals, comments, required actions, findings and interview responses.
+CREATE TABLE MonitorCriteria (CriteriaCodeKey INTEGER PRIMARY KEY, CriteriaDescription VARCHAR(100), DefaultValue INT,
+    AllowMultiSelect BIT, ListOrder INT);
+CREATE TABLE MonitorSeverityTypes (SeverityKey INTEGER PRIMARY KEY, SeverityText VARCHAR(50));
+CREATE TABLE MonitorCategories (CategoryKey INTEGER PRIMARY KEY, CategoryName VARCHAR(100));
+CREATE TABLE MonitorInterviewQuestions (InterviewQuestionKey INTEGER PRIMARY KEY, QuestionText VARCHAR(500), IsActive BIT DEFAULT 1);
+CREATE TABLE MonitorSessions (SessionKey INTEGER PRIMARY KEY, AgencyKey INT, UserKey INT, DatePulled DATETIME, DateOnSite DATETIME,
+    SessionTitle VARCHAR(100), AppCount INT, AppStartDate DATETIME, AppEndDate DATETIME, SuggestedImprovements TEXT,
+    ResponseRequiredBy DATETIME);
+CREATE TABLE MonitorSessionCriteria (SessionKey INT, CriteriaCodeKey INT, SelectedValue INT);
+CREATE TABLE MonitorSessionApplications (SessionKey INT, ApplicationKey INT, Income MONEY, MatrixPoints INT,
+    PRIMARY KEY (SessionKey, ApplicationKey));
+CREATE TABLE MonitorApplicationComments (ApplicationCommentKey INTEGER PRIMARY KEY, SessionKey INT, ApplicationKey INT,
+    Comment TEXT, SeverityKey INT);
+CREATE TABLE MonitorSessionTransmittals (SessionKey INT, TransmittalKey INT, VendorPaidOnTime BIT,
+    PRIMARY KEY (SessionKey, TransmittalKey));
+CREATE TABLE MonitorTransmittalComments (TransmittalCommentKey INTEGER PRIMARY KEY, SessionKey INT, TransmittalKey INT,
+    Comment TEXT, SeverityKey INT);
+CREATE TABLE MonitorRequiredActions (RequiredActionKey INTEGER PRIMARY KEY, SessionKey INT, CategoryKey INT, ActionText TEXT);
+CREATE TABLE MonitorFindings (SessionKey INT, CategoryKey INT, SeverityKey INT, PRIMARY KEY (SessionKey, CategoryKey));
+CREATE TABLE MonitorSessionComments (SessionCommentKey INTEGER PRIMARY KEY, SessionKey INT, Comment TEXT, SeverityKey INT);
+CREATE TABLE MonitorInterviewResponses (InterviewResponseKey INTEGER PRIMARY KEY, SessionKey INT, InterviewQuestionKey INT,
+    RespondentFirstName VARCHAR(50), RespondentLastName VARCHAR(50), ResponseText TEXT);
