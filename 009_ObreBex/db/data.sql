@@ -250,7 +250,7 @@ INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDuratio
 -- The ADMS award and line items the sample fund programs draw from (stubs/ADMS/seed.xml), one
 -- electric vendor with two approved claims not yet on a transmittal (application 1401, Eve Evans of
 -- Monroe Community Action), the monitoring criteria, severities, categories and interview questions.
-UPDATE MasterFundingPrograms SET ADMS_PI_DevelopmentProgramKey = 1002 WHERE ADMS_DevelopmentProgramKey = 1001;
+INSERT INTO MasterFundingProgramPIAwards SELECT MasterFundingProgramKey, 1002 FROM MasterFundingPrograms WHERE ADMS_DevelopmentProgramKey = 1001;
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 601, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 1;
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 602, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 2;
 INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, ContactName,

@@ -311,8 +311,9 @@ ALTER TABLE Transmittals ADD COLUMN UserKey INT;
 ALTER TABLE Transmittals ADD COLUMN dteFiscal DATETIME;
 ALTER TABLE Transmittals ADD COLUMN DateReturnedFromVendor DATETIME;
 ALTER TABLE Transmittals ADD COLUMN ADMS_DrawKey INT;
--- ADMS: the award returns of funds go to, and the line items an agency fund program draws from.
-ALTER TABLE MasterFundingPrograms ADD COLUMN ADMS_PI_DevelopmentProgramKey INT;
+-- ADMS: the award a master funding program's returns of funds go to, and the line items an agency
+-- fund program draws from.
+CREATE TABLE MasterFundingProgramPIAwards (MasterFundingProgramKey INT PRIMARY KEY, ADMS_PI_DevelopmentProgramKey INT);
 ALTER TABLE EAPAgencyFundPrograms ADD COLUMN PI_ProgramLineItemKey INT;
 -- Claims created together for many applications (batch claims).
 CREATE TABLE BatchClaims (BatchClaimKey INTEGER PRIMARY KEY, BatchClaimID VARCHAR(50) UNIQUE, AgencyKey INT, UserKey INT,
