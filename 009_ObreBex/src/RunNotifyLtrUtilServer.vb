@@ -1,10 +1,17 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 ''' <summary>
-''' Declares no members of its own; all behavior comes from Base.
+''' The notify letter utility: marks the applications whose notification letter was printed.
 ''' </summary>
 Public Class RunNotifyLtrUtilServer
     Inherits Base
 
 
+
+    Public Sub RunNotifyLtrUtil()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "NotifyLetterFlags_upd"
+        runSP(oCmd)
+    End Sub
 End Class

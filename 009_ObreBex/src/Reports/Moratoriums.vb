@@ -1,14 +1,42 @@
 Imports DrateRex.BL
+Imports System.Data.SqlClient
 
 Namespace Reports
 ''' <summary>
-''' Keeps its own ReportDisplay for exports; adds nothing else to Base.
+''' Moratoriums: runs of the approved zero-amount claims, their batch summaries and vendor lists.
 ''' </summary>
 Public Class Moratoriums
     Inherits Base
 
 
     Private _oRptDsply As ReportDisplay = New ReportDisplay
+
+    ''' <summary>
+    ''' A moratorium run (the approved zero-amount claims not yet sent) or its reprint, as
+    ''' Transmittals.RunTransmittals.
+    ''' </summary>
+    Public Function RunMoratorium(ByVal nAgencyKey As Integer, ByVal bSelectAll As Boolean, ByVal sSelected As String, ByVal nSortOrder As Integer, _
+                                  ByVal bIsReprint As Boolean, ByVal nBatchNumber As Integer, ByVal nEAPVendorKey As Integer, ByVal sEndClaimDate As String) As Byte()
+        Return New Transmittals().RunTransmittals(nAgencyKey, bSelectAll, sSelected, nSortOrder, bIsReprint, nBatchNumber, nEAPVendorKey, sEndClaimDate, True)
+    End Function
+
+    Public Function MoratoriumSummary(ByVal nAgencyKey As Integer, ByVal nBatchNumber As Integer) As Byte()
+        Return New Transmittals().TransmittalSummary(nAgencyKey, nBatchNumber, True)
+    End Function
+
+    ''' <summary>
+    ''' The vendors of a moratorium batch (0: all the agency's moratorium runs) with their addresses,
+    ''' by name or by ZIP code (sSortOrder "Zip...").
+    ''' </summary>
+    Public Function MoratoriumVendorList(ByVal nAgencyKey As Integer, ByVal sSortOrder As String, ByVal nBatchNumber As Integer) As Byte()
+        Dim oCmd As SqlCommand = getRoeCommand()
+        oCmd.CommandText = "MoratoriumVendorList_sel"
+        oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
+        oCmd.Parameters.Add("@SortOrder", SqlDbType.VarChar, 50).Value = sSortOrder & ""
+        oCmd.Parameters.Add("@BatchNmbr", SqlDbType.Int).Value = nBatchNumber
+        Return RunSPCompressedDS(oCmd)
+    End Function
+
 
 End Class
 

@@ -27,7 +27,8 @@ Public Class MonitorServer
         Dim oCmd As SqlCommand = getRoeCommand()
         Dim oDS As DataSet = Nothing
         With oCmd
-            .CommandText = "dbo.EAPMonitorSession_sel"
+            ' Key 0 with an agency: the agency's sessions and the lists a session uses.
+            .CommandText = IIf(SessionKey = 0, "dbo.EAPMonitorSessionList_sel", "dbo.EAPMonitorSession_sel")
             .Parameters.Add(New SqlParameter("@SessionKey", SqlDbType.Int, 4, ParameterDirection.Input, False, 0, 0, Nothing, DataRowVersion.Current, SessionKey))
             .Parameters.Add(New SqlParameter("@AgencyKey", SqlDbType.Int, 4, ParameterDirection.Input, False, 0, 0, Nothing, DataRowVersion.Current, AgencyKey))
         End With

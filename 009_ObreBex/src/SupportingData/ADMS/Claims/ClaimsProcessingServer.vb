@@ -22,5 +22,18 @@ Namespace SupportingData.ADMS.Claims
 			Return RunSPCompressedDS(oCmd)
 		End Function
 
+		''' <summary>
+		''' Records the ADMS draw a transmittal's claims became.
+		''' </summary>
+		Public Sub SetDrawKeyForTransmittal(ByVal TransmittalKey As Integer, ByVal ADMS_DrawKey As Integer)
+			Dim oCmd As SqlCommand = getRoeCommand()
+			With oCmd
+				.CommandText = "TransmittalDrawKey_upd"
+				.Parameters.Add("@TransmittalKey", SqlDbType.Int).Value = TransmittalKey
+				.Parameters.Add("@ADMS_DrawKey", SqlDbType.Int).Value = ADMS_DrawKey
+			End With
+			runSP(oCmd)
+		End Sub
+
 	End Class
 End Namespace

@@ -1,0 +1,2 @@
+UPDATE AuditQuestionAnswers SET Answer = @Answer, IsPositive = @IsPositive, ListOrder = @ListOrder
+WHERE QuestionAnswerKey = @QuestionAnswerKey;

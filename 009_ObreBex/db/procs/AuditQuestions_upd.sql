@@ -1,0 +1,2 @@
+UPDATE AuditQuestions SET QuestionText = @QuestionText, StateOnly = @StateOnly, IsActive = @IsActive, ListOrder = @ListOrder
+WHERE QuestionKey = @QuestionKey;

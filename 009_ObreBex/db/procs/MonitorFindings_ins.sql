@@ -1,0 +1,1 @@
+INSERT OR REPLACE INTO MonitorFindings (SessionKey, CategoryKey, SeverityKey) VALUES (@SessionKey, @CategoryKey, @SeverityKey);

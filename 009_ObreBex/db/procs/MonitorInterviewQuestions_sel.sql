@@ -1,0 +1,1 @@
+SELECT InterviewQuestionKey, QuestionText, IsActive FROM MonitorInterviewQuestions ORDER BY InterviewQuestionKey;

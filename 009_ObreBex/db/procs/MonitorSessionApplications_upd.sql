@@ -1,0 +1,2 @@
+UPDATE MonitorSessionApplications SET Income = @Income, MatrixPoints = @MatrixPoints
+WHERE SessionKey = @SessionKey AND ApplicationKey = @ApplicationKey;

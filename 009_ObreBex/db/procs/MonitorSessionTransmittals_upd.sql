@@ -1,0 +1,2 @@
+UPDATE MonitorSessionTransmittals SET VendorPaidOnTime = @VendorPaidOnTime
+WHERE SessionKey = @SessionKey AND TransmittalKey = @TransmittalKey;
