@@ -2609,9 +2609,13 @@ Public Class MainForm
     End Sub
 
     Private Sub mnuDocumentTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDocumentTypes.Click
-        Dim oFrm As New DocumentTypesFrm
-        oFrm.MdiParent = Me
-        oFrm.Show()
+        Try
+            Dim oFrm As New DocumentTypesFrm
+            oFrm.MdiParent = Me
+            oFrm.Show()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
     End Sub
 
     Private Sub mnuViewMessages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewMessages.Click
