@@ -37,12 +37,12 @@ INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, 
 INSERT INTO Counties (CountyKey, CountyID, CountyName, CountyState) VALUES
  (1, '01', 'Adams', 'IN'), (2, '02', 'Allen', 'IN'), (3, '49', 'Marion', 'IN'), (4, '53', 'Monroe', 'IN');
 
-INSERT INTO Agency (AgencyKey, AAANmbr, AgencyName, FedID, IsState, HouseNmbr, Address1, City, State, ZipCode, CountyKey,
-    PhoneArea, PhoneNmbr, MainLocationKey, dteFiscalStart, EAPContact, ADMS_OrganizationKey, CurrentProgramYear) VALUES
- (1, '000', 'State Energy Office', '35-0000001', 1, '100', 'N Senate Ave', 'Indianapolis', 'IN', '46204', 3,
-    '317', '555-0100', 1, '2025-10-01 00:00:00', 'State Contact', 1, 2026),
- (2, '101', 'Monroe Community Action', '35-0000002', 0, '200', 'W Kirkwood Ave', 'Bloomington', 'IN', '47404', 4,
-    '812', '555-0200', 2, '2025-10-01 00:00:00', 'Local Contact', 2, 2026);
+INSERT INTO Agency (AgencyKey, AAANmbr, AgencyName, FedID, IsState, HouseNmbr, Address1, Address2, City, State, ZipCode, Zip4, CountyKey,
+    PhoneArea, PhoneNmbr, PhoneExt, MainLocationKey, dteFiscalStart, EAPContact, AppealToPerson, ADMS_OrganizationKey, CurrentProgramYear) VALUES
+ (1, '000', 'State Energy Office', '35-0000001', 1, '100', 'N Senate Ave', '', 'Indianapolis', 'IN', '46204', '', 3,
+    '317', '555-0100', '', 1, '2025-10-01 00:00:00', 'State Contact', '', 1, 2026),
+ (2, '101', 'Monroe Community Action', '35-0000002', 0, '200', 'W Kirkwood Ave', '', 'Bloomington', 'IN', '47404', '', 4,
+    '812', '555-0200', '', 2, '2025-10-01 00:00:00', 'Local Contact', '', 2, 2026);
 
 INSERT INTO AgencyLocations (AgencyLocationKey, AgencyKey, LocationDesc, IsActive, MainLocationKey) VALUES
  (1, 1, 'State Office', 1, 1), (2, 2, 'Bloomington Main Office', 1, 1), (3, 2, 'Ellettsville Outreach', 1, 0);
