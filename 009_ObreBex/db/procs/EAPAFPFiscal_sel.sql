@@ -1,6 +1,6 @@
 -- Fiscal (annual budget) rows whose period meets @dteStart to @dteEnd, 0 keys leave those filters off.
 SELECT f.EAPAFPFiscalKey, f.EAPAFPKey, f.EAPFPKey, a.AgencyKey, f.ProgramYear, f.EAPVendorKey, f.dteStart, f.dteEnd,
-       f.TANFBudget, f.NonTANFBudget, f.MaxBenefitAmount, f.IsElectric, f.IsHeating, f.IsActive
+       f.TANFBudget AS BudgetAmountTANF, f.NonTANFBudget AS BudgetAmountNonTANF, f.MaxBenefitAmount, f.IsElectric, f.IsHeating, f.IsActive
 FROM EAPAFPFiscal f
 JOIN EAPAgencyFundPrograms a ON a.EAPAFPKey = f.EAPAFPKey
 WHERE (COALESCE(@EAPAFPFiscalKey, 0) = 0 OR f.EAPAFPFiscalKey = @EAPAFPFiscalKey)
