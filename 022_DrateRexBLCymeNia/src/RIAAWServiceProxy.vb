@@ -28,10 +28,15 @@ Public Class RIAAWServiceProxy
 #Region "QueryPerformanceCounter"
     ''' <summary>
     ''' These return a raw tick count and the number of ticks per second. TransactionTrace divides
-    ''' one by the other to get seconds.
+    ''' one by the other to get seconds. Read through Stopwatch, which gives the same counter on
+    ''' Windows and under Mono (no Kernel32).
     ''' </summary>
-    Public Declare Function QueryPerformanceCounter Lib "Kernel32" (ByRef X As Long) As Short
-    Public Declare Function QueryPerformanceFrequency Lib "Kernel32" (ByRef X As Long) As Short
+    Public Shared Function QueryPerformanceCounter(ByRef X As Long) As Short
+        X = System.Diagnostics.Stopwatch.GetTimestamp() : Return 1
+    End Function
+    Public Shared Function QueryPerformanceFrequency(ByRef X As Long) As Short
+        X = System.Diagnostics.Stopwatch.Frequency : Return 1
+    End Function
 #End Region
     ''' <summary>
     ''' Runs once, before the class is first used. Timeout is in milliseconds, so 200000 gives each
