@@ -181,7 +181,7 @@ CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, Loc
     ProgramYear INT, VersionGUID UNIQUEIDENTIFIER, EAPApplicationStatus INT, CentralAppStatus INT,
     SummerFillStatus INT, SummerCoolStatus INT, LocalFundStatus INT, HouseNmbr VARCHAR(20), Address1
     VARCHAR(100), Address2 VARCHAR(100), City VARCHAR(50), State VARCHAR(2), ZipCode VARCHAR(5), Zip4
-    VARCHAR(4), CountyKey INT, Township VARCHAR(50), CongressionalDistrict VARCHAR(10), PhoneArea VARCHAR(3),
+    VARCHAR(4), CountyKey INT, CountyName VARCHAR(50), Township VARCHAR(50), CongressionalDistrict VARCHAR(10), PhoneArea VARCHAR(3),
     PhoneNmbr VARCHAR(8), PhoneExt VARCHAR(6), PhoneDesc VARCHAR(50), DwellingCK INT, OwnershipCK INT,
     HeatFuelCK INT, SecondaryHeatCK INT, CoolingSourceKey INT, ElectricIncluded BIT, HeatIncluded BIT,
     Subsidized BIT, HeatSourceisOperable BIT, BenefitRegular MONEY, BenefitCrisis MONEY, MatrixPoints INT,
@@ -274,6 +274,8 @@ CREATE TABLE AuditQuestionsAnswered (ApplicationKey INT, QuestionKey INT, Agency
 CREATE TABLE ApplicationAudits (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, AgencyPulled BIT DEFAULT 0, StatePulled BIT DEFAULT 0,
     DateAgencyPulled DATETIME, DateStatePulled DATETIME, AgencyCompleted BIT DEFAULT 0, StateCompleted BIT DEFAULT 0,
     DateAgencyCompleted DATETIME, DateStateCompleted DATETIME, AgencyUserKey INT, StateUserKey INT);
+-- The matrix adder of each county's region (the client's application takes it as its MatrixAdder).
+ALTER TABLE Counties ADD COLUMN RegionalDifferenceAdder MONEY DEFAULT 0;
 
 -- ===== Issue 15: report data ======================================================================
 -- Audit trails of claims and matrix scores, the notification letters printed (one row a print, in

@@ -1,1 +1,1 @@
-SELECT CountyKey, CountyID, CountyName, CountyState FROM Counties WHERE CountyState = @CountyState ORDER BY CountyName;
+SELECT CountyKey, CountyID, CountyName, CountyState, RegionalDifferenceAdder FROM Counties WHERE CountyState = @CountyState ORDER BY CountyName;

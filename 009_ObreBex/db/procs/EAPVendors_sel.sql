@@ -1,5 +1,5 @@
 -- The vendor key comes first: the vendors screen (006 VendorSource) keys its rows on column 0.
--- The vendors an agency uses (its own and the state-wide ones, AgencyKey 0), 0 for @EAPVendorKey
+-- The vendors an agency uses (its own and the state-wide ones, AgencyKey 0), 0 or -1 for @EAPVendorKey
 -- and '' for @VendorCode leave those filters off.
 SELECT v.EAPVendorKey, v.VendorCode, v.VendorName, v.Address1, v.Address2, v.City, v.State, v.ZipCode, v.Zip4, v.CountyState, v.CountyName,
        v.ContactName, v.EmailAddress, v.VendorTypeName, v.VendorTypeDesc, v.BusinessArea, v.BusinessNmbr, v.BusinessExt,
@@ -10,6 +10,6 @@ SELECT v.EAPVendorKey, v.VendorCode, v.VendorName, v.Address1, v.Address2, v.Cit
        v.EAPVendorMasterKey
 FROM EAPVendor v
 WHERE (@AgencyKey <= 0 OR v.AgencyKey IN (0, @AgencyKey))
-  AND (COALESCE(@EAPVendorKey, 0) = 0 OR v.EAPVendorKey = @EAPVendorKey)
+  AND (COALESCE(@EAPVendorKey, 0) <= 0 OR v.EAPVendorKey = @EAPVendorKey)
   AND (COALESCE(@VendorCode, '') = '' OR v.VendorCode = @VendorCode)
 ORDER BY v.VendorName;

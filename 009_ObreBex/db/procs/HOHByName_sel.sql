@@ -1,8 +1,10 @@
 -- Other applications whose head of household has this first and last name.
 SELECT a.ApplicationKey, a.AgencyKey, g.AgencyName, g.EAPContact,
        CASE WHEN a.AgencyKey = @AgencyKey THEN 1 ELSE 0 END AS ForThisAgency,
-       h.FirstName || ' ' || h.LastName AS HOHName, h.SSN AS HOHSSN, h.DOB AS HOHDOB, h.PersonKey AS HOHPersonKey,
-       a.HouseNmbr, a.Address1, a.Address2, a.City, a.State, a.ZipCode, a.Zip4, a.dteApplication, a.ProgramYear,
+       COALESCE(h.FirstName, '') || ' ' || COALESCE(h.LastName, '') AS HOHName, h.SSN AS HOHSSN, h.DOB AS HOHDOB, h.PersonKey AS HOHPersonKey,
+       COALESCE(a.HouseNmbr, '') AS HouseNmbr, COALESCE(a.Address1, '') AS Address1,
+       COALESCE(a.Address2, '') AS Address2, COALESCE(a.City, '') AS City, COALESCE(a.State, '') AS State,
+       COALESCE(a.ZipCode, '') AS ZipCode, COALESCE(a.Zip4, '') AS Zip4, a.dteApplication, a.ProgramYear,
        COALESCE(s.CodeName, '') AS AppStatus
 FROM Application a
 JOIN ApplicationMembers h ON h.ApplicationKey = a.ApplicationKey AND h.IsHOH = 1

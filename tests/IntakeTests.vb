@@ -1,0 +1,135 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Windows.Forms
+Imports DrateRex.BL
+Imports DrateRex.BL.CymeNia
+Imports DrateRex.BL.Security
+Imports Normetra.Utils
+Imports Xunit
+
+''' <summary>
+''' The intake jobs through the client's application classes (019 App) against the running server:
+''' a new application saved and read back, a save the server's rules block, the client search,
+''' a delete.
+''' </summary>
+<Collection("Desktop")>
+Public Class IntakeTests
+
+    ' A new EAP application for a head of household as the intake form starts it, with the address,
+    ' a second member and the HOH's income filled in.
+    Private Shared Function NewApplication(ByVal oUser As RIAAIdentity, ByVal sSSN As String, ByVal sFirstName As String, ByVal sLastName As String) As App.Application
+        Dim oApp As New App.Application(sSSN, sFirstName, sLastName, #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
+        WaitForValidation(oApp)
+        oApp.HouseNumber = "12"
+        oApp.Address1 = "Maple St"
+        oApp.City = "Bloomington"
+        oApp.ZipCode = "47404"
+        oApp.County = 4
+        oApp.AppliedAt = "MAIL"
+        oApp.DwellingType = 77
+        oApp.OwnershipType = 80
+        oApp.HeatFuelType = 2
+        oApp.BudgetBilling = 0
+        oApp.HOH.Race2 = 291
+        oApp.HOH.MyRow("Gender") = "F"
+        WaitForValidation(oApp)
+        oApp.Members.ValidAddNew = True
+        Dim oMember As App.Member = CType(oApp.Members.AddNew(), App.Member)
+        oMember.FirstName = "Sam"
+        oMember.LastName = sLastName
+        oMember.SSN = "3" & sSSN.Substring(1, 7) & "9"
+        oMember.BirthDate = #5/6/2010#
+        oApp.IncomeDetails.SaveNewDetailRow(oApp.HOH.FullName, "EMP", "Wages", 500D, 1D, 1D, "Monthly", #10/1/2025#, #9/30/2026#, 12D, 6000D,
+                                            oApp.HOH.AppMemberKey, 20, 3, False)
+        WaitForValidation(oApp)
+        Return oApp
+    End Function
+
+    ' The application validates in the background after a change (the user types on meanwhile).
+    Private Shared Sub WaitForValidation(ByVal oApp As App.Application)
+        Thread.Sleep(300)
+        Do While oApp.Validating
+            Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ' As the user saves: the problems validated again (Re-Validate) with the warnings acknowledged, then
+    ' Save. SaveEAPApp tells its outcome with a RIAAInformationException (Halt = False: saved); the
+    ' problems left go into the message.
+    Private Shared Function Save(ByVal oApp As App.Application) As RIAAInformationException
+        WaitForValidation(oApp)
+        oApp.AcknowledgeAllBrokenRules = True
+        oApp.ReValidate()
+        Try
+            oApp.SaveEAPApp()
+        Catch ex As RIAAInformationException
+            If ex.Halt Then
+                Dim sRules As String = ""
+                For Each oRow As DataRow In oApp.BrokenRules.Rows
+                    sRules &= vbCrLf & CStr(oRow("RuleDesc")) & " (uploadable " & CStr(oRow("IsUploadable")) & ")"
+                Next
+                Return New RIAAInformationException(ex.Message & sRules, "", MessageBoxIcon.Error, True)
+            End If
+            Return ex
+        End Try
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub ANewApplicationIsSavedAndReadBackWithItsMembersIncomeAndClaim()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oApp As App.Application = NewApplication(oUser, "301550001", "Rita", "Rowe")
+
+        ' A claim to the electric vendor from the regular fund, as the Claims tab adds it.
+        oApp.Claims.ValidAddNew = True
+        Dim oClaim As App.Claim = CType(oApp.Claims.AddNew(), App.Claim)
+        oClaim.ClaimTypeCK = 45
+        oClaim.EAPFPKey = 1
+        oClaim.EAPVendorKey = 1
+        oClaim.AccountNmbr = "E-3015"
+        oClaim.BillToAppMemberKey = oApp.HOH.AppMemberKey
+        oClaim.ClaimAmount = 20
+        Dim exSaved = Save(oApp)
+
+        Assert.False(exSaved.Halt, exSaved.Message)
+        Assert.True(oApp.ApplicationKey > 0)
+        Dim oRead As New App.Application(oApp.ApplicationKey)
+        Assert.Equal("Rita Rowe", oRead.HOH.FullName)
+        Assert.Equal(2, oRead.Members.Count)
+        Assert.Equal(6000D, oRead.HOH.AnnualIncome)
+        Assert.Equal(1, oRead.Claims.Count)
+        Assert.Equal(20.0, CType(oRead.Claims(0), App.Claim).ClaimAmount)
+        Assert.Equal("Hoosier Power & Light", CType(oRead.Claims(0), App.Claim).VendorName)
+    End Sub
+
+    <Fact>
+    Public Sub ASaveTheServersRulesBlockComesBackAsTheBrokenRulesOnly()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oApp As App.Application = NewApplication(oUser, "301550002", "Rick", "Rowe")
+        ' Another agency's key on the application: the server refuses it.
+        Dim oDS As DataSet = Compression.DecompressDataSet(oApp.CompressedObjectData)
+
+        Dim oReply As DataSet = Compression.DecompressDataSet(RIAAWServiceProxy.SaveApplication(Compression.CompressDataSet(oDS, XmlWriteMode.WriteSchema)))
+
+        Assert.Equal(1, oReply.Tables.Count)
+        Assert.Equal("BrokenRules", oReply.Tables(0).TableName)
+    End Sub
+
+    <Fact>
+    Public Sub TheClientSearchFindsASavedApplicationByNameAndBySSNAndADeleteRemovesIt()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oApp As App.Application = NewApplication(oUser, "301550003", "Rosa", "Rudd")
+        Assert.False(Save(oApp).Halt)
+        Dim oSearch As New QualeFen.SearchApp
+
+        Dim oByName As DataSet = oSearch.Search("Rudd", "Rosa", "", "", "", False, True)
+        Dim oBySSN As DataSet = oSearch.Search("", "", "301-55-0003", "", "", False, False)
+        oApp.Delete()
+        Dim oAfterDelete As DataSet = oSearch.Search("Rudd", "Rosa", "", "", "", False, True)
+
+        Assert.Equal(oApp.ApplicationKey, CInt(oByName.Tables(1).Rows(0)("ApplicationKey")))
+        Assert.Equal("301550003", CStr(oBySSN.Tables(0).Rows(0)("SSN")))
+        Assert.Equal(0, oAfterDelete.Tables(1).Rows.Count)
+    End Sub
+
+End Class
