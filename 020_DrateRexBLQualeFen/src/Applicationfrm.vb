@@ -2160,6 +2160,9 @@ Partial Public Class Applicationfrm
 
             Working()
 
+            ' The form opens on its first page (HOH), bound before the combos below are sized.
+            BindTab(utcApp.Tabs(0).TabPage)
+
             'bind the defaults
             With Me.uceClaimAmount
                 ' The mask allows a negative sign and amounts up to 999,999.99, for example
