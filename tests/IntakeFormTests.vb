@@ -1,0 +1,76 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DrateRex.BL
+Imports DrateRex.BL.Security
+Imports Infragistics.Win.UltraWinGrid
+Imports Infragistics.Win.UltraWinTabControl
+Imports Xunit
+
+''' <summary>
+''' The intake screens (020) run as a user drives them, against the running server: the application
+''' form on a new application and its navigation bar, the income codes form, the application letter.
+''' </summary>
+<Collection("Desktop")>
+Public Class IntakeFormTests
+
+    ' The sample state user signed in as the program starts (ClientStart).
+    Private Shared Function SignIn() As RIAAIdentity
+        Return ClientStart.SignIn(1, "admin", "riaa")
+    End Function
+
+    ' A user's click on a control.
+    Private Shared Sub Click(ByVal oControl As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub TheApplicationFormOpensOnANewApplicationAndItsNavigationBarShowsTheMembersPage()
+        Dim oUser As RIAAIdentity = SignIn()
+        Using oForm As New QualeFen.Applicationfrm("301550101", "Nora", "Nash", #2/3/1970#, oUser.ProgramCK, "", "", 2026)
+            oForm.Show()
+            System.Windows.Forms.Application.DoEvents()
+
+            Click(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Members"))
+
+            Assert.Equal("Nora", oForm.Controls.Find("txtFirstName", True)(0).Text)
+            Assert.Equal("tpcMembers", CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab.TabPage.Name)
+            Assert.Equal("Nash", oForm.Controls.Find("txtMembLastName", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheIncomeCodeTickedOnTheIncomeTypesFormIsTheMembersIncomeType()
+        Dim oUser As RIAAIdentity = SignIn()
+        Dim oApp As New App.Application("301550102", "Otto", "Olds", #7/8/1965#, oUser.ProgramCK, "", "", True, 2026)
+        Dim oType As App.IncomeType
+        Using oForm As New QualeFen.IncomeTypes(oApp.HOH)
+            oForm.Show()
+            Dim oGrid As UltraGrid = CType(oForm.Controls.Find("grdIncomeCodes", True)(0), UltraGrid)
+            oType = CType(oGrid.Rows(0).ListObject, App.IncomeType)
+
+            oGrid.Rows(0).Cells("IsSelected").Value = True
+            CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+        End Using
+
+        Assert.Equal(oType.IncomeName, oApp.HOH.IncomeTypesString)
+        Assert.Equal(oType.IncomeTypeCK.ToString(), oApp.HOH.IncomeTypeKeysString)
+    End Sub
+
+    <Fact>
+    Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
+        Dim oUser As RIAAIdentity = SignIn()
+        Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
+        oApp.HOH.AnnualIncome = 6000D
+        ' The application validates itself on a thread of its own after a change.
+        Do While oApp.Validating : Threading.Thread.Sleep(20) : Loop
+
+        Using oReport As New QualeFen.rptEAPApplicationLetterReport(oApp, False)
+            oReport.Run()
+            Dim sPage As String = oReport.Document.Pages(0).Text
+
+            Assert.Contains(oApp.HOH.FullNameReversed, sPage)
+            Assert.Contains((6000D).ToString("c"), sPage)
+        End Using
+    End Sub
+
+End Class
