@@ -54,25 +54,31 @@ Public Class IntakeTests
     End Sub
 
     ' As the user saves: the problems validated again (Re-Validate) with the warnings acknowledged, then
-    ' Save. SaveEAPApp tells its outcome with a RIAAInformationException (Halt = False: saved); the
-    ' problems left go into the message.
+    ' Save; warnings the server adds are acknowledged too and the application saved again. SaveEAPApp
+    ' tells its outcome with a RIAAInformationException (Halt = False: saved); the problems left go
+    ' into the message.
     Private Shared Function Save(ByVal oApp As App.Application) As RIAAInformationException
         WaitForValidation(oApp)
         oApp.AcknowledgeAllBrokenRules = True
         oApp.ReValidate()
-        Try
-            oApp.SaveEAPApp()
-        Catch ex As RIAAInformationException
-            If ex.Halt Then
-                Dim sRules As String = ""
-                For Each oRow As DataRow In oApp.BrokenRules.Rows
-                    sRules &= vbCrLf & CStr(oRow("RuleDesc")) & " (uploadable " & CStr(oRow("IsUploadable")) & ")"
-                Next
-                Return New RIAAInformationException(ex.Message & sRules, "", MessageBoxIcon.Error, True)
-            End If
-            Return ex
-        End Try
-        Return Nothing
+        Dim exSave As RIAAInformationException = Nothing
+        For nTry As Integer = 1 To 2
+            Try
+                oApp.SaveEAPApp()
+            Catch ex As RIAAInformationException
+                exSave = ex
+            End Try
+            If Not exSave.Halt OrElse oApp.BrokenRules.Select("IsUploadable = False").Length > 0 Then Exit For
+            For Each oRow As DataRow In oApp.BrokenRules.Rows
+                oRow("Acknowledged") = True
+            Next
+        Next
+        If Not exSave.Halt Then Return exSave
+        Dim sRules As String = ""
+        For Each oRow As DataRow In oApp.BrokenRules.Rows
+            sRules &= vbCrLf & CStr(oRow("RuleDesc")) & " (uploadable " & CStr(oRow("IsUploadable")) & ")"
+        Next
+        Return New RIAAInformationException(exSave.Message & sRules, "", MessageBoxIcon.Error, True)
     End Function
 
     <Fact>
@@ -103,27 +109,39 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
-    Public Sub ASaveTheServersRulesBlockComesBackAsTheBrokenRulesOnly()
+    Public Sub ASaveTheServersRulesRefuseComesBackWithTheirBrokenRulesAndStoresNothing()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
-        Dim oApp As App.Application = NewApplication(oUser, "301550002", "Rick", "Rowe")
-        ' Another agency's key on the application: the server refuses it.
-        Dim oDS As DataSet = Compression.DecompressDataSet(oApp.CompressedObjectData)
+        ' Two households take the electric vendor's sponsored program while its one place is free.
+        Dim oFirst As App.Application = NewApplication(oUser, "301550002", "Rick", "Rowe")
+        oFirst.ElectricEAPVendorKey = 1201
+        oFirst.ElectricAccountNumber = "R-1"
+        oFirst.YearDwellingBuilt = 1970
+        oFirst.SetVendorSponsoredProgram(True)
+        Dim oSecond As App.Application = NewApplication(oUser, "301550004", "Ruth", "Rhee")
+        oSecond.ElectricEAPVendorKey = 1201
+        oSecond.ElectricAccountNumber = "R-2"
+        oSecond.YearDwellingBuilt = 1970
+        oSecond.SetVendorSponsoredProgram(True)
+        Dim exFirst = Save(oFirst)
+        Assert.False(exFirst.Halt, exFirst.Message)
 
-        Dim oReply As DataSet = Compression.DecompressDataSet(RIAAWServiceProxy.SaveApplication(Compression.CompressDataSet(oDS, XmlWriteMode.WriteSchema)))
+        Dim exRefused = Save(oSecond)
 
-        Assert.Equal(1, oReply.Tables.Count)
-        Assert.Equal("BrokenRules", oReply.Tables(0).TableName)
+        Assert.True(exRefused.Halt)
+        Assert.Contains("Program completely filled.", exRefused.Message)
+        Assert.True(oSecond.ApplicationKey < 0)
     End Sub
 
     <Fact>
     Public Sub TheClientSearchFindsASavedApplicationByNameAndBySSNAndADeleteRemovesIt()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oApp As App.Application = NewApplication(oUser, "301550003", "Rosa", "Rudd")
-        Assert.False(Save(oApp).Halt)
+        Dim exSaved = Save(oApp)
+        Assert.False(exSaved.Halt, exSaved.Message)
         Dim oSearch As New QualeFen.SearchApp
 
         Dim oByName As DataSet = oSearch.Search("Rudd", "Rosa", "", "", "", False, True)
-        Dim oBySSN As DataSet = oSearch.Search("", "", "301-55-0003", "", "", False, False)
+        Dim oBySSN As DataSet = oSearch.Search("", "", "301550003", "", "", False, False)
         oApp.Delete()
         Dim oAfterDelete As DataSet = oSearch.Search("Rudd", "Rosa", "", "", "", False, True)
 

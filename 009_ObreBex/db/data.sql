@@ -149,6 +149,12 @@ INSERT INTO DocumentTypeEntityTypes VALUES (1, 1, 1, 1), (2, 2, 1, 0), (3, 2, 2,
 -- Every code has its internal ID (= CodeKey): the client's code lookup (018 Codes) keys a table on
 -- it and finds nothing when two codes share a NULL one.
 UPDATE Codes SET InternalID = CodeKey WHERE InternalID IS NULL;
+-- An electric vendor with a sponsored program of Monroe Community Action that has one place.
+INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, VendorTypeCK,
+    VendorTypeName, IsElectric, IsHeatingFuel, IsBulkFuel, IsActive) VALUES
+ (1201, 0, 'E120', 'Ridge Electric Coop', '3 Ridge Rd', 'Bloomington', 'IN', '47404', 300, 'Utility', 1, 0, 0, 1);
+INSERT INTO VendorSponsoredPrograms VALUES (1201, 1201, 'Weatherization Kit', 2026, 1, 1);
+INSERT INTO AgencyVendorSponsoredPrograms VALUES (2, 1201, 2);
 -- Audit questions an application audit answers (state questions: AgencyKey 0).
 INSERT INTO AuditQuestionCategories VALUES (1, 'Eligibility', 1), (2, 'Documentation', 2);
 INSERT INTO AuditQuestions VALUES (1, 1, 'Was household income verified for all members?', 0, 0, 1, 1),
