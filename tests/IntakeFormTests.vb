@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports Timer = System.Windows.Forms.Timer
 Imports DrateRex.BL
 Imports DrateRex.BL.Security
 Imports Infragistics.Win.UltraWinGrid
@@ -23,18 +24,52 @@ Public Class IntakeFormTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {EventArgs.Empty})
     End Sub
 
+    ' The message boxes the forms' own error handling shows are closed and their captions kept, so
+    ' a test fails on them instead of waiting for a user.
+    Private Shared Function CloseMessageBoxes(ByVal oShown As List(Of String)) As Timer
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oForm As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                    If oForm.GetType().Name = "MessageBoxForm" Then oShown.Add(oForm.Text) : oForm.Close()
+                Next
+            End Sub
+        oTimer.Start()
+        Return oTimer
+    End Function
+
     <Fact>
     Public Sub TheApplicationFormOpensOnANewApplicationAndItsNavigationBarShowsTheMembersPage()
         Dim oUser As RIAAIdentity = SignIn()
-        Using oForm As New QualeFen.Applicationfrm("301550101", "Nora", "Nash", #2/3/1970#, oUser.ProgramCK, "", "", 2026)
+        Dim oShown As New List(Of String)
+        Using oForm As New QualeFen.Applicationfrm("301550101", "Nora", "Nash", #2/3/1970#, oUser.ProgramCK, "", "", 2026),
+              oGuard As Timer = CloseMessageBoxes(oShown)
             oForm.Show()
             System.Windows.Forms.Application.DoEvents()
 
             Click(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Members"))
 
+            Assert.Empty(oShown)
             Assert.Equal("Nora", oForm.Controls.Find("txtFirstName", True)(0).Text)
             Assert.Equal("tpcMembers", CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab.TabPage.Name)
             Assert.Equal("Nash", oForm.Controls.Find("txtMembLastName", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSearchFormListsTheApplicantsOfTheName()
+        SignIn()
+        Dim oShown As New List(Of String)
+        Using oForm As New QualeFen.ApplicantSearchFrm(True), oGuard As Timer = CloseMessageBoxes(oShown)
+            oForm.Show()
+            oForm.Controls.Find("txtLastName", True)(0).Text = "Able"
+
+            CType(oForm.Controls.Find("cmdFind", True)(0), Button).PerformClick()
+
+            Assert.Empty(oShown)
+            Dim oRow As UltraGridRow = CType(oForm.Controls.Find("grdClientSearch", True)(0), UltraGrid).Rows(0)
+            Assert.Equal("Able", CStr(oRow.Cells("LastName").Value))
+            Assert.Equal("Ann", CStr(oRow.Cells("FirstName").Value))
         End Using
     End Sub
 
