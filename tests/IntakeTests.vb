@@ -150,4 +150,62 @@ Public Class IntakeTests
         Assert.Equal(0, oAfterDelete.Tables(1).Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub AFamilyDevelopmentAssessmentAndActionPlanWithGoalAndNoteAreSavedAndReadBack()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oFD As New App.FamilyDevelopmentMatrix
+        ' The housing life area of application 1501 assessed "at risk" (the form's table of an assessment).
+        Dim dtAssessment As DataTable = oFD.LoadMatrixData(0)
+        dtAssessment.Rows.Add(dtAssessment.NewRow())
+        With dtAssessment.Rows(0)
+            .Item("ApplicationKey") = 1501 : .Item("AssessmentDate") = #11/20/2025# : .Item("Score") = 1
+            .Item("Description") = "Intake" : .Item("AssessmentTypeKey") = 1 : .Item("FDMatrixLifeAreaKey") = 1
+            .Item("FDMatrixThresholdKey") = 2 : .Item("Points") = 1 : .Item("Note") = "Behind on rent"
+        End With
+
+        Dim nAssessmentKey As Integer = oFD.SaveFDMatrixAssessment(dtAssessment)
+        Dim nPlanKey As Integer = oFD.SaveNewActionPlan(-1, 1501, #11/21/2025#, 1, 0, 1, 3, 1)
+        Dim dtGoals As DataTable = oFD.LoadActionPlanGoalsData(nPlanKey)
+        dtGoals.Rows.Add(dtGoals.NewRow())
+        With dtGoals.Rows(0)
+            .Item("FDActionPlanKey") = nPlanKey : .Item("GoalDurationNumber") = 3 : .Item("GoalLetter") = "A"
+            .Item("GoalNarrative") = "Pay the rent arrears" : .Item("TargetDate") = #2/1/2026#
+        End With
+        oFD.UpdateActionPlanGoals(dtGoals)
+        Dim dtNotes As DataTable = oFD.LoadNoteData(nPlanKey)
+        dtNotes.Rows.Add(dtNotes.NewRow())
+        With dtNotes.Rows(0)
+            .Item("FDActionPlanNoteKey") = 0 : .Item("FDActionPlanKey") = nPlanKey : .Item("NoteDate") = #12/1/2025#
+            .Item("UserKey") = oUser.UserKey : .Item("Narrative") = "First payment made"
+        End With
+        oFD.UpdateActionPlanNotes(dtNotes)
+
+        Dim dtRead As DataTable = oFD.LoadMatrixData(nAssessmentKey)
+        Assert.Equal(2, CInt(dtRead.Rows(0)("FDMatrixThresholdKey")))
+        Assert.Equal("Behind on rent", CStr(dtRead.Rows(0)("Note")))
+        Assert.Equal(3, CInt(oFD.GetActionPlan(nPlanKey).Rows(0)("GoalThresholdNumber")))
+        Assert.Equal("Pay the rent arrears", CStr(oFD.LoadActionPlanGoalsData(nPlanKey).Rows(0)("GoalNarrative")))
+        Assert.Equal("First payment made", CStr(oFD.LoadNoteData(nPlanKey).Rows(0)("Narrative")))
+        oFD.DeleteActionPlan(nPlanKey)
+        Assert.Equal(0, oFD.LoadNoteData(nPlanKey).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AnAuditAnswerIsKeptForTheApplicationAndItsCompletionCounts()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        ' As the audit tab of the application form saves a question's answer and the auditing screen
+        ' marks the audit complete.
+        RIAAWServiceProxy.oSupp.UpdQuestionsAnswered(1502, 1, 2, -1, "Pay stubs missing", "")
+        RIAAWServiceProxy.UpdApplicationCompleted(1502, True, False, oUser.UserKey)
+
+        Dim dtQuestions As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionsAnswered(1502, 2, True, False)).Tables(0)
+        Dim oAnswered As DataRow = dtQuestions.Select("QuestionKey = 1")(0)
+        Dim dtStats As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetApplicationStats(2, 2026)).Tables(0)
+
+        Assert.Equal(2, CInt(oAnswered("AgencyQuestionAnswerKey")))
+        Assert.Equal("No", CStr(oAnswered("AgencyAnswer")))
+        Assert.Equal("Pay stubs missing", CStr(oAnswered("AgencyComment")))
+        Assert.Equal(1, CInt(dtStats.Select("Descr = 'Agency completed'")(0)("AppCount")))
+    End Sub
+
 End Class

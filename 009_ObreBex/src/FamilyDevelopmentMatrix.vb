@@ -47,7 +47,7 @@ Public Class FamilyDevelopmentMatrix
                                          ByVal nScore As Integer, ByVal sDescription As String, ByVal nAssessmentTypeKey As Integer) As Integer
         Dim oCmd As SqlCommand = Command("FDMatrixAssessment_cod", "FDMatrixAssessmentKey", nFDMatrixAssessmentKey)
         With oCmd.Parameters
-            .Item(0).Direction = ParameterDirection.InputOutput
+            .Item("@FDMatrixAssessmentKey").Direction = ParameterDirection.InputOutput
             .Add("@FDMatrixLifeAreaKey", SqlDbType.Int).Value = nFDMatrixLifeAreaKey
             .Add("@FDMatrixThresholdKey", SqlDbType.Int).Value = nFDMatrixThresholdKey
             .Add("@Points", SqlDbType.Int).Value = nPoints
@@ -82,7 +82,7 @@ Public Class FamilyDevelopmentMatrix
                                    ByVal nInitialThresholdNumber As Integer) As Integer
         Dim oCmd As SqlCommand = Command("FDActionPlan_cod", "FDActionPlanKey", nFDActionPlanKey)
         With oCmd.Parameters
-            .Item(0).Direction = ParameterDirection.InputOutput
+            .Item("@FDActionPlanKey").Direction = ParameterDirection.InputOutput
             .Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
             .Add("@ActionPlanDate", SqlDbType.DateTime).Value = dteActionPlan
             .Add("@GoalNumber", SqlDbType.Int).Value = nGoalNumber
