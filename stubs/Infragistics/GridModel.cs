@@ -340,7 +340,10 @@ namespace Infragistics.Win.UltraWinGrid
         {
             if (valueList is IValueList vl) ValueList = vl;
             foreach (object o in settings) if (o is SortIndicator si) SortIndicator = si;
+            // then the id of the designer group the column stands in and its place there
+            if (settings.Length > 1 && settings[0] is int id && settings[1] is int pos) { GroupId = id; GroupPosition = pos; }
         }
+        internal int GroupId, GroupPosition;
         public string Key { get; set; }
         public ColumnHeader Header { get; }
         public UltraGridBand Band { get; internal set; }
@@ -384,7 +387,8 @@ namespace Infragistics.Win.UltraWinGrid
         public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskDisplayMode { get; set; }
         public SortIndicator SortIndicator { get; set; }
         public ColumnAutoSizeMode AutoSizeMode { get; set; }
-        public UltraGridGroup Group { get; set; }
+        UltraGridGroup group;
+        public UltraGridGroup Group { get { return group ?? Band?.Groups.FirstOrDefault(g => g.Id != 0 && g.Id == GroupId); } set { group = value; } }
         public bool TabStop { get; set; } = true;
         public object Tag { get; set; }
         public void PerformAutoResize() { Band?.Layout?.Grid?.AutoResizeColumn(this); }
@@ -458,22 +462,23 @@ namespace Infragistics.Win.UltraWinGrid
     {
         readonly UltraGridGroup group;
         internal GroupColumnsCollection(UltraGridGroup g) { group = g; }
-        List<UltraGridColumn> Cols { get { return group.Band == null ? new List<UltraGridColumn>() : group.Band.Columns.List.Where(c => c.Group == group).ToList(); } }
+        List<UltraGridColumn> Cols { get { return group.Band == null ? new List<UltraGridColumn>() : group.Band.Columns.List.Where(c => c.Group == group).OrderBy(c => c.GroupPosition).ToList(); } }
         public int Count { get { return Cols.Count; } }
         public UltraGridColumn this[int i] { get { return Cols[i]; } }
         public UltraGridColumn this[string key] { get { return group.Band.Columns[key]; } }
-        public void Add(UltraGridColumn col) { col.Group = group; }
-        public void Add(UltraGridColumn col, int pos) { col.Group = group; }
-        public void Add(UltraGridColumn col, int pos, int level) { col.Group = group; }
-        public void Add(string key) { group.Band.Columns[key].Group = group; }
+        public void Add(UltraGridColumn col) { Add(col, Count); }
+        public void Add(UltraGridColumn col, int pos) { col.Group = group; col.GroupPosition = pos; }
+        public void Add(UltraGridColumn col, int pos, int level) { Add(col, pos); }
+        public void Add(string key) { Add(group.Band.Columns[key]); }
         public IEnumerator GetEnumerator() { return Cols.GetEnumerator(); }
     }
 
     public class UltraGridGroup
     {
         public UltraGridGroup() { Columns = new GroupColumnsCollection(this); }
-        public UltraGridGroup(int key) : this() { Key = key.ToString(); }
-        public UltraGridGroup(string key, int id) : this() { Key = key; }
+        public UltraGridGroup(int id) : this() { Key = id.ToString(); Id = id; }
+        public UltraGridGroup(string key, int id) : this() { Key = key; Id = id; }
+        internal int Id;   // the designer's id, which its columns name
         public string Key { get; set; }
         public UltraGridBand Band { get; internal set; }
         public GroupHeader Header { get; } = new GroupHeader();
