@@ -336,6 +336,16 @@ namespace Infragistics.Win.UltraWinGrid
     }
 
     // One band's DataGridView: its columns, the rows it shows and the view events it turns into grid events.
+    // A cell whose bound getter throws shows empty, and the grid goes on painting.
+    internal class SafeTextCell : DataGridViewTextBoxCell
+    {
+        protected override object GetValue(int rowIndex)
+        {
+            try { return base.GetValue(rowIndex); }
+            catch (System.Reflection.TargetInvocationException) { return null; }
+        }
+    }
+
     internal class GridLevel
     {
         readonly DgvEngine eng;
@@ -447,7 +457,7 @@ namespace Infragistics.Win.UltraWinGrid
                 cc.ValueMember = "DataValue"; cc.DisplayMember = "DisplayText";
                 dc = cc;
             }
-            else dc = new DataGridViewTextBoxColumn();
+            else dc = new DataGridViewTextBoxColumn { CellTemplate = new SafeTextCell() };
             dc.Name = col.Key;
             if (col.Descriptor != null) dc.DataPropertyName = col.Descriptor.Name;
             dc.SortMode = V.DataSource is IBindingList bl && bl.SupportsSorting && !(dc is DataGridViewButtonColumn) ? DataGridViewColumnSortMode.Automatic : DataGridViewColumnSortMode.NotSortable;
