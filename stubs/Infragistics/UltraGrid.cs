@@ -414,7 +414,9 @@ namespace Infragistics.Win.UltraWinGrid
         }
         internal void SetSource(System.Collections.IList list)
         {
-            bool rebuild = V.Columns.Count == 0 || colMap.Values.Any(c => c.Band != Band);
+            // designer columns shown before the data came have no data property yet
+            bool rebuild = V.Columns.Count == 0 || colMap.Values.Any(c => c.Band != Band)
+                || colMap.Any(p => p.Key.DataPropertyName != (p.Value.Descriptor?.Name ?? ""));
             V.DataSource = null;
             if (rebuild) { V.Columns.Clear(); colMap.Clear(); }
             V.DataSource = list;
