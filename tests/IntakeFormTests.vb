@@ -19,9 +19,9 @@ Public Class IntakeFormTests
         Return ClientStart.SignIn(1, "admin", "riaa")
     End Function
 
-    ' A user's click on a control.
-    Private Shared Sub Click(ByVal oControl As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {EventArgs.Empty})
+    ' What a user's click on a control, or leaving it, raises (OnClick, OnValidated).
+    Private Shared Sub Raise(ByVal oControl As Control, ByVal sOn As String)
+        GetType(Control).GetMethod(sOn, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {EventArgs.Empty})
     End Sub
 
     ' The message boxes the forms' own error handling shows are closed and their captions kept, so
@@ -39,7 +39,7 @@ Public Class IntakeFormTests
     End Function
 
     <Fact>
-    Public Sub TheApplicationFormOpensOnANewApplicationAndItsNavigationBarShowsTheMembersPage()
+    Public Sub TheApplicationFormTakesTheHeadOfHouseholdsBirthDateAndItsNavigationBarShowsTheMembersPage()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oShown As New List(Of String)
         Using oForm As New QualeFen.Applicationfrm("301550101", "Nora", "Nash", #2/3/1970#, oUser.ProgramCK, "", "", 2026),
@@ -47,10 +47,15 @@ Public Class IntakeFormTests
             oForm.Show()
             System.Windows.Forms.Application.DoEvents()
 
-            Click(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Members"))
+            Dim oDOB As Control = oForm.Controls.Find("txtDOB", True)(0)
+            oDOB.Text = "02/03/1980"
+            Raise(oDOB, "OnValidated")
+            Dim sAge As String = oForm.Controls.Find("lblAge", True)(0).Text
+            Raise(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Members"), "OnClick")
 
             Assert.Empty(oShown)
             Assert.Equal("Nora", oForm.Controls.Find("txtFirstName", True)(0).Text)
+            Assert.Equal(CInt(Math.Floor(Today.Subtract(#2/3/1980#).Days / 365.25)).ToString(), sAge)
             Assert.Equal("tpcMembers", CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab.TabPage.Name)
             Assert.Equal("Nash", oForm.Controls.Find("txtMembLastName", True)(0).Text)
         End Using
