@@ -183,11 +183,10 @@ CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, Loc
     VARCHAR(100), Address2 VARCHAR(100), City VARCHAR(50), State VARCHAR(2), ZipCode VARCHAR(5), Zip4
     VARCHAR(4), CountyKey INT, CountyName VARCHAR(50), Township VARCHAR(50), CongressionalDistrict VARCHAR(10), PhoneArea VARCHAR(3),
     PhoneNmbr VARCHAR(8), PhoneExt VARCHAR(6), PhoneDesc VARCHAR(50), DwellingCK INT, OwnershipCK INT,
-    HeatFuelCK INT, SecondaryHeatCK INT, CoolingSourceKey INT, ElectricIncluded BIT, HeatIncluded BIT,
+    HeatFuelCK INT, SecondaryHeatCK INT, CoolingSourceKey INT, ElectricIncluded BIT DEFAULT 0, HeatIncluded BIT DEFAULT 0,
     Subsidized BIT, HeatSourceisOperable BIT, BenefitRegular MONEY, BenefitCrisis MONEY, MatrixPoints INT,
-    MatrixAdder MONEY, RegionalDifferenceAdder MONEY, ElectricEAPVendorKey INT, HeatEAPVendorKey INT,
-    ElectricAccountNumber VARCHAR(50), HeatAccountNumber VARCHAR(50), VendorSponsoredProgramKey INT, HasEAPApp
-    BIT, HasCentralApp BIT, AppliedAt VARCHAR(10), NoMail BIT, OptInEmail BIT, OptInSMS BIT,
+    MatrixAdder MONEY DEFAULT 0, RegionalDifferenceAdder MONEY, ElectricEAPVendorKey INT, HeatEAPVendorKey INT,
+    ElectricAccountNumber VARCHAR(50), HeatAccountNumber VARCHAR(50), VendorSponsoredProgramKey INT, HasEAPApp BIT DEFAULT 0, HasCentralApp BIT DEFAULT 0, AppliedAt VARCHAR(10), NoMail BIT, OptInEmail BIT, OptInSMS BIT,
     NotificationEmailAddress VARCHAR(100), SMSAreaCode VARCHAR(3), SMSNmbr VARCHAR(8), SMSCarrierKey INT,
     FamilyTypeCK INT, YearBuilt INT, SignedBy VARCHAR(100), dteSigned DATETIME, NotifyLetterPrinted BIT,
     WaterBenefitAmount MONEY, dteWaterService DATETIME, PrevAppKey INT, Interviewer VARCHAR(100), AccountNmbr VARCHAR(100), AnnualUnitUsage MONEY, AnyoneUseIllegalDrugs BIT, AppliedForWAP BIT,
@@ -200,7 +199,7 @@ CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, Loc
     ChildrenSchoolPerformance VARCHAR(100), CoPaymentsPaid BIT, CurrentJobYears INT, DoesDrive BIT,
     DriversLicenseCurrent BIT, DwellingMonthlyCost FLOAT, DwellingPaymentPaidConsistantly BIT,
     DwellingPreviouselyWeatherized BIT, DwellingSafeAndSecure BIT, EF_SP BIT, EVClaimDenialKey INT,
-    ElectricAdder MONEY, EmergencyShelter BIT, EmploymentTypeCK INT, EnergyClassAttended VARCHAR(100),
+    ElectricAdder MONEY DEFAULT 0, EmergencyShelter BIT, EmploymentTypeCK INT, EnergyClassAttended VARCHAR(100),
     EverSeekAssistance BIT, ExceptionCode VARCHAR(100), FSS BIT, FamilyBeenExposedToDomesticViolence BIT, Farmer
     BIT, FoodPantry BIT, FoodStamps BIT, Gender VARCHAR(1), HOHHasPrimaryCareDoctor BIT, HVClaimDenialKey INT,
     HadRecourseFromSubstanceAbuse BIT, HaveBenefits BIT, HaveDriversLicense BIT,
@@ -208,7 +207,7 @@ CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, Loc
     HeatSourceInstallationyear INT, HighSchoolDiplomaCK INT, HoosierRX BIT, IDA BIT,
     ImmediateMedicalAttentionMet BIT, IncomeMeetsBasicExpenses BIT, IncomeTypesString VARCHAR(100),
     IntakeLocationDescription VARCHAR(100), IsHouseholdWithinCityLimits BIT, LackOftransportation BIT,
-    LifeLineLinkup BIT, LocationDesc VARCHAR(100), MatrixAmountPer MONEY, Migrant BIT,
+    LifeLineLinkup BIT, LocationDesc VARCHAR(100), MatrixAmountPer MONEY DEFAULT 0, Migrant BIT,
     MostTransportationNeedsMet BIT, NameOnAccount VARCHAR(100), OwnVehicle BIT, PrevAppIncomeCodes VARCHAR(100),
     PreviousSummerFill MONEY, PublicTransportationAvailable BIT, ReceiveDayCareBooksSchoolLunchAssistance BIT,
     ReceiveMedSelectInfoCK INT, ReceivedMedicaidSelectInfo BIT, ReceivedUtilityAssistance BIT,
