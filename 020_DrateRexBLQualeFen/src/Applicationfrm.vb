@@ -4573,8 +4573,8 @@ Partial Public Class Applicationfrm
         If Not uebNavigation Is Nothing Then
             With uebNavigation
                 If .Groups.Count >= 3 Then
-                    .Groups(0).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.VendorMaintenance)
-                    .Groups(1).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ViewReportsStateLevel)
+                    .Groups(0).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ViewOnlyApplications)
+                    .Groups(1).Visible = oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ViewOnlyCIApplications)
                     ' Group 2 shows for users who are not state users and for super users.
                     .Groups(2).Visible = Not oUser.IsState Or oUser.IsSuperUser
                 End If
