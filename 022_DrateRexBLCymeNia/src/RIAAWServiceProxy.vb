@@ -2108,6 +2108,15 @@ Public Class RIAAWServiceProxy
         Private ClaimsAsyncStack As New System.Collections.Stack
 
         ''' <summary>
+        ''' The service refused the login with HTTP 401. Mono's message leaves the status out, so
+        ''' the response's status code is read as well.
+        ''' </summary>
+        Private Shared Function IsStatus401(ByVal ex As System.Net.WebException) As Boolean
+            Dim oResponse As System.Net.HttpWebResponse = TryCast(ex.Response, System.Net.HttpWebResponse)
+            Return ex.Message.ToLower.IndexOf("status 401") > 0 OrElse (oResponse IsNot Nothing AndAlso oResponse.StatusCode = System.Net.HttpStatusCode.Unauthorized)
+        End Function
+
+        ''' <summary>
         ''' The Url and both tokens are read from the identity here, once. Later changes to oUser
         ''' are not seen until a new instance is built, except the user token, which AuthorizeUser
         ''' sets on both.
@@ -2138,7 +2147,7 @@ Public Class RIAAWServiceProxy
                 oUser.ADMS_UserToken = New Guid(AuthToken.UserToken)
                 Return oUser.ADMS_UserToken
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
@@ -2373,7 +2382,7 @@ Public Class RIAAWServiceProxy
                 ' The 401 case is detected from the message text. A 401 becomes
                 ' InvalidCredentialsException; any other WebException becomes
                 ' IsNotOnlineException.
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     LogAction(sLogfilePath, "GenerateClaimsFromTransmittals: Claim Iteration WebException 401")
                     Throw New InvalidCredentialsException
                 Else
@@ -2407,7 +2416,7 @@ Public Class RIAAWServiceProxy
             Try
                 ClaimsService.RetractTransmittal(AuthToken, ADMS_DrawKey)
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
@@ -2455,7 +2464,7 @@ Public Class RIAAWServiceProxy
                 Return ClaimsService.GetAwardInfoForRIAA(AuthToken, FundingProgramKey).AwardInfo
 
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
@@ -2478,7 +2487,7 @@ Public Class RIAAWServiceProxy
                 Return tempRIAAAwardsData.AwardList
 
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
@@ -2498,7 +2507,7 @@ Public Class RIAAWServiceProxy
                 Return ClaimsService.GetLineItemsByProgramKeyForRIAA(AuthToken, ProgramKey).LineItemsByProgram
 
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
@@ -2518,7 +2527,7 @@ Public Class RIAAWServiceProxy
                 Return ClaimsService.GetLineItemsAndBudgetDetailsForRIAA(AuthToken, DevelopmentProgramKey).LineItems
 
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
@@ -2539,7 +2548,7 @@ Public Class RIAAWServiceProxy
                 Return ClaimsService.GetAvailableRiaaEapAwards(AuthToken, String.Join(",", ProgramKeys.ToArray), ADMSOrganizationKey)
 
             Catch ex As System.Net.WebException
-                If ex.Message.ToLower.IndexOf("status 401") > 0 Then
+                If IsStatus401(ex) Then
                     Throw New InvalidCredentialsException
                 Else
                     Throw New IsNotOnlineException()
