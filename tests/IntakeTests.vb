@@ -151,6 +151,25 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AnApplicationSavedMeanwhileByAnotherUserIsNotOverwritten()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oApp As App.Application = NewApplication(oUser, "301550005", "Rhea", "Ross")
+        Assert.False(Save(oApp).Halt)
+        ' Two users open it; the first saves a change, then the second.
+        Dim oFirst As New App.Application(oApp.ApplicationKey)
+        Dim oSecond As New App.Application(oApp.ApplicationKey)
+        WaitForValidation(oSecond)
+        oFirst.City = "Ellettsville"
+        Assert.False(Save(oFirst).Halt)
+        oSecond.City = "Spencer"
+
+        Dim ex As ConcurrencyException = Assert.Throws(Of ConcurrencyException)(Sub() Save(oSecond))
+
+        Assert.False(ex.IsDeleted)
+        Assert.Equal("Ellettsville", New App.Application(oApp.ApplicationKey).City)
+    End Sub
+
+    <Fact>
     Public Sub AFamilyDevelopmentAssessmentAndActionPlanWithGoalAndNoteAreSavedAndReadBack()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oFD As New App.FamilyDevelopmentMatrix
