@@ -16,9 +16,14 @@ until grep -q READY testresults/server.log; do
     kill -0 "${pids[2]}" 2>/dev/null || { cat testresults/server.log; exit 1; }
     sleep 1
 done
-runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+# The runner runs beside the tests with their config as its own and no AppDomain of its own: under
+# Mono, System.Web's configuration (started by the first SOAP client) reads the process's config
+# file, not the config of a test AppDomain.
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48"
+cp "$runner"/xunit.console.exe "$runner"/xunit.runner.*.dll tests/bin/Debug/
+cp tests/bin/Debug/RIAA.Tests.dll.config tests/bin/Debug/xunit.console.exe.config
 status=0
-(cd tests/bin/Debug && xvfb-run -a mono "$runner" RIAA.Tests.dll -noshadow -xml ../../../testresults/results.xml) || status=$?
+(cd tests/bin/Debug && xvfb-run -a mono xunit.console.exe RIAA.Tests.dll -noshadow -noappdomain -xml ../../../testresults/results.xml) || status=$?
 python3 - <<'PY'
 import xml.etree.ElementTree as ET
 a = ET.parse('testresults/results.xml').getroot().find('assembly')
