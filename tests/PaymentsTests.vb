@@ -1,0 +1,127 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DrateRex.BL.CymeNia
+Imports DrateRex.BL.LordaRio
+Imports DrateRex.BL.TorsaLio
+Imports Normetra.Utils
+Imports Xunit
+
+''' <summary>
+''' What the payment and transmittal parts (024, 030) do without a person, through their own classes
+''' against the running server, signed in as the worker of Monroe Community Action on the sample
+''' data: the EDI file of a transmittal run, the vendor's response file read back into its corrected
+''' and rejected claims reports, and the fiscal summary's totals.
+''' </summary>
+<Collection("Desktop")>
+Public Class PaymentsTests
+
+    <Fact>
+    Public Sub TheEDIFileOfATransmittalRunHoldsEachClaimAndTheBatchTotals()
+        ClientStart.SignIn(2, "worker", "riaa")
+        ' The approved regular fund claims of Hoosier Power & Light (vendor 1, electronic
+        ' transmittals): Ann Able's 250 and 120 dollars; as VendFundTrans.RunTransmittals hands
+        ' the run to the EDI generation.
+        Dim oRun As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(2, False, "1", 0, False, -1, 1, "")).Tables(0)
+        Dim sNmbr As String = CStr(oRun.Rows(0)("TransmittalNmbr")).Trim
+        Dim sFolder As String = FileSystem.ApplicationPath() & "vendoredi" & Path.DirectorySeparatorChar
+        If Directory.Exists(sFolder) Then Directory.Delete(sFolder, True)
+
+        Dim oEDI As New EDIGeneration(oRun)
+        oEDI.GenerateTransmittalEDIFiles()
+
+        Dim aLines As String() = File.ReadAllLines(sFolder & sNmbr & ".txt")
+        Assert.All(aLines, Sub(s) Assert.Equal(75, s.Length))
+        ' File and batch headers, per claim its address, bill-to, claim and tax records, then the
+        ' batch and file footers.
+        Assert.Equal("126738673845", String.Concat(aLines.Select(Function(s) s.Substring(0, 1))))
+        Dim aClaims As String() = aLines.Where(Function(s) s.StartsWith("3")).ToArray()
+        Assert.Equal(New String() {"0000012000", "0000025000"}, aClaims.Select(Function(s) s.Substring(33, 10)).OrderBy(Function(s) s).ToArray())
+        Assert.StartsWith("6Ann            Able", aLines(2))
+        ' Batch footer: 370 dollars in cents at 12-23 and two claims at 24-29; file footer: two
+        ' claims, one batch, 370 dollars.
+        Assert.Equal("000000037000000002", aLines(aLines.Length - 2).Substring(11, 18))
+        Assert.Equal("5000002001000000037000", aLines(aLines.Length - 1).Substring(0, 22))
+        Assert.True(File.Exists(sFolder & sNmbr & " for Hoosier Power & Light.pdf"))
+        Assert.True(File.Exists(sFolder & sNmbr & " for Hoosier Power & Light  Signature Sheet.pdf"))
+    End Sub
+
+    ' A record of a response file: the text put at its (1-based) positions, blanks elsewhere.
+    Private Shared Function Record(ByVal sType As String, ParamArray aFields As Object()) As String
+        Dim oLine As New System.Text.StringBuilder(sType.PadRight(75))
+        For i As Integer = 0 To aFields.Length - 1 Step 2
+            Dim sText As String = CStr(aFields(i + 1))
+            oLine.Remove(CInt(aFields(i)) - 1, sText.Length).Insert(CInt(aFields(i)) - 1, sText)
+        Next
+        Return oLine.ToString()
+    End Function
+
+    <Fact>
+    Public Sub AVendorResponseFileShowsItsCorrectedAndItsRejectedClaims()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim sFile As String = Path.Combine(Path.GetTempPath(), "riaa-response-" & Guid.NewGuid().ToString("N") & ".txt")
+        ' Batch 7 of transmittal T-77 answered on 03/02/26 (day 02, month 03); Ann Able's claim of
+        ' 250 dollars corrected, Bob Baker's of 600 rejected for an invalid account (code 86).
+        File.WriteAllLines(sFile, New String() {
+            Record("1"),
+            Record("2", 7, "00007", 12, "020326", 18, "T-77"),
+            Record("6", 2, "Ann", 17, "Able", 32, "10", 42, "Elm St", 67, "Bloomingt"),
+            Record("3", 18, "E-1001", 34, "0000025000", 45, "111223333", 65, "1", 66, "OK"),
+            Record("6", 2, "Bob", 17, "Baker", 32, "20", 42, "Oak Ave", 67, "Ellettsvi"),
+            Record("3", 18, "E-2002", 34, "0000060000", 45, "444556666", 65, "2", 66, "86"),
+            Record("4"), Record("5")})
+        Dim oShown As New List(Of String)
+        Dim aReports As List(Of String)
+        Try
+            ' As the vendor response menu item does once the file is chosen (VendorResponse).
+            aReports = ReportLogicTests.ReportsShown(
+                Sub(oMain)
+                    Dim tTrans As Type = GetType(TransmittalActivator).Assembly.GetType("DrateRex.BL.LordaRio.VendFundTrans")
+                    Dim oTrans As Object = Activator.CreateInstance(tTrans, oMain, [Enum].ToObject(tTrans.GetNestedType("VendFundTransType"), 1))
+                    tTrans.GetMethod("TransmittalResponse").Invoke(oTrans, New Object() {sFile})
+                End Sub)
+        Finally
+            File.Delete(sFile)
+        End Try
+
+        Assert.Equal(2, aReports.Count)
+        Dim sCorrected As String = aReports.Single(Function(s) Not s.Contains("Baker"))
+        Dim sRejected As String = aReports.Single(Function(s) s.Contains("Baker"))
+        Assert.Contains("Able", sCorrected)
+        Assert.Contains((250D).ToString("c"), sCorrected)
+        Assert.DoesNotContain("Able", sRejected)
+        Assert.Contains("Invalid Account-number", sRejected)
+        Assert.Contains((600D).ToString("c"), sRejected)
+        Assert.Contains("03/02/2026", sRejected)
+    End Sub
+
+    <Fact>
+    Public Sub TheFiscalSummaryTotalsTheTransmittalsSentToFiscalThatDayByFund()
+        ClientStart.SignIn(2, "worker", "riaa")
+        ' T-1501 (Central Gas Utility, 150 dollars of Regular EAP) and T-1502 (600 dollars of
+        ' Crisis) sent to fiscal today as the payments screen marks them.
+        Dim oPay As New Payments(Nothing)
+        oPay.AddToList(1501)
+        oPay.AddToList(1502)
+        Assert.Equal("", oPay.SendToFiscal())
+        Dim oSent As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getFiscalSummary(2, Today.ToShortDateString)).Tables(0)
+        Dim nRegular As Decimal = oSent.Select("FundName = 'Regular EAP'").Sum(Function(r) CDec(r("TransmittalAmount")))
+
+        Dim sText As String = ReportLogicTests.ReportShown(
+            Sub(oMain)
+                PaymentActivator.ShowFiscalSummaryFrm(oMain)
+                Dim oFrm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "FiscalSummary")
+                CType(oFrm.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                oFrm.Close()
+            End Sub)
+
+        Assert.Contains("T-1501", sText)
+        Assert.Contains("Count: " & oSent.Rows.Count, sText)
+        Dim sTotals As String = sText.Substring(sText.IndexOf("Totals by Funding Program"))
+        Assert.Contains("Crisis: ", sTotals)
+        Assert.Contains((600D).ToString("c"), sTotals)
+        Assert.Contains(nRegular.ToString("c"), sTotals)
+        Assert.Contains((600D + nRegular).ToString("c"), sTotals.Substring(sTotals.IndexOf("Grand Total:")))
+    End Sub
+
+End Class

@@ -1,0 +1,127 @@
+Imports System.Windows.Forms
+Imports Timer = System.Windows.Forms.Timer
+Imports DrateRex.BL.RIAAReportLogic
+Imports Xunit
+
+''' <summary>
+''' The report logic (032) as the menus and option screens call it: each Print method fetches its
+''' report's data from the running server, sorts it, binds it to its report and shows the report in
+''' the viewer (027) as an MDI child of the main form, whose page text the tests read. Signed in as
+''' the worker of Monroe Community Action on the sample data of 009_ObreBex/db/data.sql.
+''' </summary>
+<Collection("Desktop")>
+Public Class ReportLogicTests
+
+    ' Runs a Print method with an MDI main form as its parent and returns the text of the report it
+    ' showed (the last, when it showed several); the viewers and the main form are closed. Message
+    ' boxes fail the test instead of waiting for a user.
+    Friend Shared Function ReportShown(ByVal oPrint As Action(Of Form)) As String
+        Return ReportsShown(oPrint).Last()
+    End Function
+
+    Friend Shared Function ReportsShown(ByVal oPrint As Action(Of Form)) As List(Of String)
+        Dim oShown As New List(Of String)
+        Dim oTexts As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = CloseMessageBoxes(oShown)
+            oMain.Show()
+            oPrint(oMain)
+            Application.DoEvents()
+            Assert.Empty(oShown)
+            For Each oViewerFrm As Form In oMain.MdiChildren.Where(Function(f) f.GetType().Name = "ReportViewerFrm").ToList()
+                oTexts.Add(CType(oViewerFrm.Controls.Find("oViewer", True)(0), DataDynamics.ActiveReports.Viewer.Viewer).Document.ToString())
+                oViewerFrm.Close()
+            Next
+        End Using
+        Return oTexts
+    End Function
+
+    Friend Shared Function CloseMessageBoxes(ByVal oShown As List(Of String)) As Timer
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If oForm.GetType().Name = "MessageBoxForm" Then oShown.Add(oForm.Text) : oForm.Close()
+                Next
+            End Sub
+        oTimer.Start()
+        Return oTimer
+    End Function
+
+    ' Asserts that the names stand in the text in this order.
+    Private Shared Sub InOrder(ByVal sText As String, ParamArray aNames As String())
+        For i As Integer = 1 To aNames.Length - 1
+            Assert.True(sText.IndexOf(aNames(i - 1)) >= 0 AndAlso sText.IndexOf(aNames(i - 1)) < sText.IndexOf(aNames(i)), aNames(i - 1) & " before " & aNames(i) & vbLf & sText)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TheApplicationDateReportListsTheApplicantsOfTheDateRangeByLocation()
+        ClientStart.SignIn(2, "worker", "riaa")
+        ' As the date range screen sets it with "order by location" ticked; the service sends the
+        ' applications by date (Able, Evans, Cole, Baker).
+        Dim oReports As New ApplicantReports With {.FromDate = #10/1/2025#, .ToDate = #9/30/2026#, .ProgramYear = 0, .SortOrder = "location"}
+
+        Dim sText As String = ReportShown(Sub(oMain) oReports.PrintApplicationDateReport(oMain))
+
+        Assert.Contains("From 10/01/2025 To 09/30/2026", sText)
+        ' Bloomington Main Office (Able, Cole) before Ellettsville Outreach (Evans, Baker); Ann
+        ' Able's application of 2024 is outside the range.
+        InOrder(sText, "Able, Ann", "Cole, Carl", "Evans, Eve")
+        Assert.Contains("Baker, Bob", sText)
+        Assert.Equal(1, (sText.Length - sText.Replace("Able, Ann", "").Length) \ "Able, Ann".Length)
+    End Sub
+
+    <Fact>
+    Public Sub TheClientLabelsFollowTheOrderChosenOnTheLabelOrderScreen()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim Labels = Function(sOrder As String) ReportShown(
+            Sub(oMain)
+                Using oFrm As New LabelSortOrderFrm(oMain, "ALL")
+                    oFrm.Show()
+                    CType(oFrm.Controls.Find(sOrder, True)(0), RadioButton).Checked = True
+                    CType(oFrm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+                End Using
+            End Sub)
+
+        ' Baker (47429) and Cole (47404): by name Baker first, by zip code Cole first.
+        InOrder(Labels("rbName"), "Baker, Bob", "Cole, Carl")
+        InOrder(Labels("rbZipCode"), "Cole, Carl", "Baker, Bob")
+    End Sub
+
+    <Fact>
+    Public Sub TheCountyClaimsReportTotalsTheAgencysClaimsOfTheRangeByCounty()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim oReports As New StateReports With {.FromDate = #10/1/2025#, .ToDate = #9/30/2026#, .ProgramYear = 2026}
+
+        Dim sText As String = ReportShown(Sub(oMain) oReports.PrintEAPCountyClaimsReport(oMain))
+
+        Assert.Contains("From 10/01/2025 To 09/30/2026  Program Year 2026", sText)
+        Assert.Contains("Monroe", sText.Substring(sText.IndexOf("CountyName")))
+        Assert.DoesNotContain("Marion", sText)
+    End Sub
+
+    <Fact>
+    Public Sub TheElderlyLabelsAreAddressedToTheCurrentResidentToo()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim oReports As New EDReports
+
+        ' Elderly households only: Ann Able (born 1950) and Eve Evans (born 1955), not the Bakers.
+        Dim sText As String = ReportShown(Sub(oMain) oReports.PrintElderlyDisbledRiskReport(oMain, "EDRiskLabel", #10/1/2025#, #9/30/2026#, 2026, True, False, False, False, "", True, True))
+
+        Assert.DoesNotContain("Baker", sText)
+        InOrder(sText, "Able, Ann", "Or Current Resident", "Evans, Eve", "Or Current Resident")
+        Assert.Equal(2, (sText.Length - sText.Replace("Or Current Resident", "").Length) \ "Or Current Resident".Length)
+    End Sub
+
+    <Fact>
+    Public Sub TheVendorListIsOrderedByNameOrByVendorCode()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim oReports As New VendorReports(VendorReports.VendorFrmType.VendorList)
+
+        ' Central Gas Utility is G200, Wabash Valley Electric E140.
+        InOrder(ReportShown(Sub(oMain) oReports.PrintReport(oMain)), "Central Gas Utility", "Wabash Valley Electric")
+        oReports.SortOrder = 1
+        InOrder(ReportShown(Sub(oMain) oReports.PrintReport(oMain)), "Wabash Valley Electric", "Central Gas Utility")
+    End Sub
+
+End Class
