@@ -3,7 +3,7 @@
 ''' The caller hands the rows (PossibleActions joined with the recorded dates) in as DataSource.
 ''' </summary>
 Public Class rptAppActionsReport
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New(ByVal oApplication As DrateRex.BL.App.Application)
         MyBase.New("Application Actions")

@@ -3,7 +3,7 @@
 ''' household's name and the application key.
 ''' </summary>
 Public Class rptAppNotesReport
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New(ByVal oApplication As DrateRex.BL.App.Application)
         MyBase.New("Application Notes")

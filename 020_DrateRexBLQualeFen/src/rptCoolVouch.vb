@@ -3,7 +3,7 @@
 ''' name, address and phone, which the caller sets before Run.
 ''' </summary>
 Public Class rptCoolVouch
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend txtAppKey As DataDynamics.ActiveReports.TextBox
     Friend txtSSN As DataDynamics.ActiveReports.TextBox

@@ -4,7 +4,7 @@
 ''' also get the state's answer and comment.
 ''' </summary>
 Public Class rptEAPApplicationAudit
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New(ByVal dsAudit As AuditDS, ByVal bState As Boolean)
         MyBase.New("Application Audit")

@@ -4,7 +4,7 @@
 ''' and IncomeTypeStr).
 ''' </summary>
 Public Class rptEAPApplicationMembers
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Household Members")

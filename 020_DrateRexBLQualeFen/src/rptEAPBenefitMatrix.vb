@@ -4,7 +4,7 @@
 ''' the matrix gave.
 ''' </summary>
 Public Class rptEAPBenefitMatrix
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New(ByVal oApplication As DrateRex.BL.App.Application)
         MyBase.New("EAP Benefit Matrix")

@@ -4,7 +4,7 @@
 ''' table handed in as DataSource. The notes (gridTable) print in rptFDActionPlanSubReport.
 ''' </summary>
 Public Class rptFDActionPlan
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend txtActionPlanDate As DataDynamics.ActiveReports.TextBox
     Friend txtHOH As DataDynamics.ActiveReports.TextBox

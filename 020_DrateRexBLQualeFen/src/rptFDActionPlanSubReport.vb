@@ -3,7 +3,7 @@
 ''' as DataSource (date, narrative, who wrote it). Its pages follow the plan's.
 ''' </summary>
 Public Class rptFDActionPlanSubReport
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Action Plan Notes")

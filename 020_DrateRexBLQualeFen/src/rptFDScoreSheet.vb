@@ -4,7 +4,7 @@
 ''' assessment, which the form puts in the first row (Totals2 to Totals5).
 ''' </summary>
 Public Class rptFDScoreSheet
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend txtAgencyName As DataDynamics.ActiveReports.TextBox
     Friend txtName As DataDynamics.ActiveReports.TextBox

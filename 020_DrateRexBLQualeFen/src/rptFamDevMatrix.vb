@@ -4,7 +4,7 @@
 ''' DataSource (group, life area, threshold, points, note).
 ''' </summary>
 Public Class rptFamDevMatrix
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend txtAssessmentDate As DataDynamics.ActiveReports.TextBox
     Friend txtHOH As DataDynamics.ActiveReports.TextBox

@@ -4,7 +4,7 @@
 ''' the address and the application date, which the caller sets before Run.
 ''' </summary>
 Public Class rptIncCalc
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend txtHOH As DataDynamics.ActiveReports.TextBox
     Friend txtAddress As DataDynamics.ActiveReports.TextBox

@@ -3,7 +3,7 @@
 ''' address it goes to, the application's date and key, its EAP status and the EAP benefit.
 ''' </summary>
 Public Class rptIndividualApplicantNotificationReport
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Private oUser As RIAAIdentity = Threading.Thread.CurrentPrincipal.Identity
 

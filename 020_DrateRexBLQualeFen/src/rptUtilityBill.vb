@@ -3,7 +3,7 @@
 ''' names the heating and electric claims bill to, which the caller sets before Run.
 ''' </summary>
 Public Class rptUtilityBill
-    Inherits PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend txtApplicationDate As DataDynamics.ActiveReports.TextBox
     Friend txtHOH As DataDynamics.ActiveReports.TextBox

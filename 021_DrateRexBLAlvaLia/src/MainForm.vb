@@ -2581,7 +2581,7 @@ Public Class MainForm
         Try
             Working()
             oUser.ChangeAppStatus(Me, "Generating " & sTitle)
-            Dim oReport As New PlainReport(sTitle)
+            Dim oReport As New ZennoLio.PlainReport(sTitle)
             oReport.AgencyName = oUser.ActAsAgencyName
             oReport.DataSource = Normetra.Utils.Compression.DecompressDataSet(oFetch()).Tables(0)
             oReport.Run()

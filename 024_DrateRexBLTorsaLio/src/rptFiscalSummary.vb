@@ -4,7 +4,7 @@
 ''' the totals by funding program and the grand total), in line number order.
 ''' </summary>
 Public Class rptFiscalSummary
-    Inherits DrateRex.BL.LordaRio.PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New(ByVal dtSummary As DataTable, ByVal sAgencyName As String, ByVal sDate As String)
         MyBase.New("Fiscal Summary")

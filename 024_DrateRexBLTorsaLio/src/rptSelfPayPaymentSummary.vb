@@ -3,7 +3,7 @@
 ''' for each vendor its transmittals with batch, date and amount, and the vendor's total.
 ''' </summary>
 Public Class rptSelfPayPaymentSummary
-    Inherits DrateRex.BL.LordaRio.PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Self-Pay Vendor Payment Summary")

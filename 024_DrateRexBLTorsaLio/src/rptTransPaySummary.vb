@@ -4,7 +4,7 @@
 ''' amount, and the vendor's total.
 ''' </summary>
 Public Class rptTransPaySummary
-    Inherits DrateRex.BL.LordaRio.PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittal Payment Summary")

@@ -3,7 +3,7 @@
 ''' with its batch, number, vendor, date and amount, and the total sent.
 ''' </summary>
 Public Class rptTransSentToFiscal
-    Inherits DrateRex.BL.LordaRio.PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittals Sent to Fiscal")

@@ -3,7 +3,7 @@
 ''' getBenefitsByPoverty, one line per row.
 ''' </summary>
 Public Class rptBenefitsbyPovertyReport
-    Inherits DrateRex.BL.RIAAReportLogic.PlainReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Friend Agency As DataDynamics.ActiveReports.TextBox = HeaderField("Agency", "Agency:")
     Friend FundingProgram As DataDynamics.ActiveReports.TextBox = HeaderField("FundingProgram", "Funding Program:")

@@ -4,7 +4,7 @@
 ''' whole DataSet in oMyData.
 ''' </summary>
 Public Class rptStatewideHouseholdsServed
-    Inherits DrateRex.BL.RIAAReportLogic.PlainReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public oMyData As DataSet
     Friend ReportDate As DataDynamics.ActiveReports.TextBox = HeaderField("ReportDate", "Report Date:")

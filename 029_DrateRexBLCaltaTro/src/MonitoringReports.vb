@@ -6,7 +6,7 @@
 ''' The applications of a monitoring session (GetMonitorSessionListofApplicationsRpt).
 ''' </summary>
 Public Class rptMonitoringListforAgency
-    Inherits DrateRex.BL.RIAAReportLogic.PlainReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Monitoring Session - List of Applications")
@@ -17,7 +17,7 @@ End Class
 ''' The transmittals of a monitoring session (GetMonitorSessionListofTransmittalsRpt).
 ''' </summary>
 Public Class rptMonitoringListofTransmittals
-    Inherits DrateRex.BL.RIAAReportLogic.PlainReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Monitoring Session - List of Transmittals")
@@ -28,7 +28,7 @@ End Class
 ''' The claims of a batch of claims (GetBatchClaimsByBatchId).
 ''' </summary>
 Public Class rptBatchClaimsById
-    Inherits DrateRex.BL.RIAAReportLogic.PlainReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Batch Claims")
@@ -42,7 +42,7 @@ End Class
 ''' the three tables.
 ''' </summary>
 Public Class rptMonitoringSummaryLetter
-    Inherits DrateRex.BL.RIAAReportLogic.PlainReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Private _txtProgram As New DataDynamics.ActiveReports.TextBox
 

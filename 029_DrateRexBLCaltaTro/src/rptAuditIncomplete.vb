@@ -4,7 +4,7 @@
 ''' was pulled, the auditor and the findings so far. AuditingFrm hands in the rows it selected.
 ''' </summary>
 Public Class rptAuditIncomplete
-    Inherits DrateRex.BL.QualeFen.PlainAppReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New(ByVal dtApplications As DataTable, ByVal bState As Boolean)
         MyBase.New("Incomplete Application Audits - " & IIf(bState, "State", "Agency"))

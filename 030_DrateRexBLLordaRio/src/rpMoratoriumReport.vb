@@ -4,7 +4,7 @@
 ''' claim with the account, the bill-to name and the service address, and the count of claims.
 ''' </summary>
 Public Class rpMoratoriumReport
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Moratorium Report")

@@ -4,7 +4,7 @@
 ''' location's total.
 ''' </summary>
 Public Class rptTransmittalBreakdownDetail
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittal Breakdown by Remote Location - Detail")

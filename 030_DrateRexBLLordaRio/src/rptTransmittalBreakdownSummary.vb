@@ -4,7 +4,7 @@
 ''' location's totals.
 ''' </summary>
 Public Class rptTransmittalBreakdownSummary
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittal Breakdown by Remote Location - Summary")

@@ -4,7 +4,7 @@
 ''' location and fund, each transmittal with its lines per location and fund and its totals.
 ''' </summary>
 Public Class rptTransmittalBreakdownSummaryTotals
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittal Breakdown by Remote Location")

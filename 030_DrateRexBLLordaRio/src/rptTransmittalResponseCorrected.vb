@@ -4,7 +4,7 @@
 ''' address, the account and premise, and the amount.
 ''' </summary>
 Public Class rptTransmittalResponseCorrected
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         Me.New("Vendor Transmittal Response - Corrected Claims")

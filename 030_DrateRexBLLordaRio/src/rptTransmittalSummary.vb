@@ -3,7 +3,7 @@
 ''' fund, count of claims and amount, and the batch totals.
 ''' </summary>
 Public Class rptTransmittalSummary
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittal Batch Summary")

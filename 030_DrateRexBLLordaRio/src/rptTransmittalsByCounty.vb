@@ -3,7 +3,7 @@
 ''' with transmittal, vendor, account, client and amount, and the county's total.
 ''' </summary>
 Public Class rptTransmittalsByCounty
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Transmittal Batch Claims by County")

@@ -6,7 +6,7 @@
 ''' transmittal.
 ''' </summary>
 Public Class rptTransmittalsReport
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         Me.New("Transmittals")

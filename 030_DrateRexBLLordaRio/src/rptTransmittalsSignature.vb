@@ -3,7 +3,7 @@
 ''' vendor, batch and date, its count of claims and total amount, and the lines to sign.
 ''' </summary>
 Public Class rptTransmittalsSignature
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         Me.New("Transmittal Signature Sheet", True)

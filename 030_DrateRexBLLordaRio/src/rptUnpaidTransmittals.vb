@@ -3,7 +3,7 @@
 ''' with its batch, date, vendor and amount, and the total unpaid.
 ''' </summary>
 Public Class rptUnpaidTransmittals
-    Inherits PlainTransmittalReport
+    Inherits DrateRex.BL.ZennoLio.PlainReport
 
     Public Sub New()
         MyBase.New("Unpaid Transmittals")
