@@ -1,5 +1,5 @@
 ' The report classes of the monitoring session and batch claims jobs, each the plain layout of
-' the report logic's PlainReport under its own title: one line per record of the data the report
+' ZennoLio's PlainReport under its own title: one line per record of the data the report
 ' is given, one text box bound to each of its columns.
 
 ''' <summary>
