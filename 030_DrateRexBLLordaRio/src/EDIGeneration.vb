@@ -426,7 +426,7 @@ Public Class EDIGeneration
         oSB.Append(" ", 15 - sTemp.Length)
 
         ' The landlord flag is "1" only when IsLandlord is True; DBNull and False give "0".
-        sTemp = IIf(IsDBNull(oDR.Item("IsLandlord")), "0", IIf(oDR.Item("IsLandlord") = True, "1", "0"))
+        sTemp = If(IsDBNull(oDR.Item("IsLandlord")), "0", IIf(oDR.Item("IsLandlord") = True, "1", "0"))
         oSB.Append(sTemp)
 
         oSB.Append(" ", 43)
