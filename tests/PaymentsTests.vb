@@ -111,6 +111,7 @@ Public Class PaymentsTests
             Sub(oMain)
                 PaymentActivator.ShowFiscalSummaryFrm(oMain)
                 Dim oFrm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "FiscalSummary")
+                CType(oFrm.Controls.Find("cboDate", True)(0), Infragistics.Win.UltraWinSchedule.UltraCalendarCombo).Value = Today
                 CType(oFrm.Controls.Find("btnOk", True)(0), Button).PerformClick()
                 oFrm.Close()
             End Sub)

@@ -26,7 +26,7 @@ Public Class ReportLogicTests
             oMain.Show()
             oPrint(oMain)
             Application.DoEvents()
-            Assert.Empty(oShown)
+            Assert.True(oShown.Count = 0, String.Join(vbLf, oShown))
             For Each oViewerFrm As Form In oMain.MdiChildren.Where(Function(f) f.GetType().Name = "ReportViewerFrm").ToList()
                 oTexts.Add(CType(oViewerFrm.Controls.Find("oViewer", True)(0), DataDynamics.ActiveReports.Viewer.Viewer).Document.ToString())
                 oViewerFrm.Close()
@@ -40,7 +40,11 @@ Public Class ReportLogicTests
         AddHandler oTimer.Tick,
             Sub()
                 For Each oForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If oForm.GetType().Name = "MessageBoxForm" Then oShown.Add(oForm.Text) : oForm.Close()
+                    If oForm.GetType().Name = "MessageBoxForm" Then
+                        Dim oText As Reflection.FieldInfo = oForm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        oShown.Add(oForm.Text & ": " & If(oText Is Nothing, "", CStr(oText.GetValue(oForm))))
+                        oForm.Close()
+                    End If
                 Next
             End Sub
         oTimer.Start()
@@ -109,7 +113,9 @@ Public Class ReportLogicTests
         Dim sText As String = ReportShown(Sub(oMain) oReports.PrintElderlyDisbledRiskReport(oMain, "EDRiskLabel", #10/1/2025#, #9/30/2026#, 2026, True, False, False, False, "", True, True))
 
         Assert.DoesNotContain("Baker", sText)
-        InOrder(sText, "Able, Ann", "Or Current Resident", "Evans, Eve", "Or Current Resident")
+        ' Each label ends with the line.
+        InOrder(sText, "Able, Ann", "Or Current Resident", "Evans, Eve")
+        Assert.EndsWith("Or Current Resident", sText.TrimEnd())
         Assert.Equal(2, (sText.Length - sText.Replace("Or Current Resident", "").Length) \ "Or Current Resident".Length)
     End Sub
 
