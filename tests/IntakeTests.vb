@@ -212,19 +212,25 @@ Public Class IntakeTests
     <Fact>
     Public Sub AnAuditAnswerIsKeptForTheApplicationAndItsCompletionCounts()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim nCompletedBefore As Integer = AgencyAuditsCompleted()
         ' As the audit tab of the application form saves a question's answer and the auditing screen
         ' marks the audit complete.
-        RIAAWServiceProxy.oSupp.UpdQuestionsAnswered(1502, 1, 2, -1, "Pay stubs missing", "")
-        RIAAWServiceProxy.UpdApplicationCompleted(1502, True, False, oUser.UserKey)
+        RIAAWServiceProxy.oSupp.UpdQuestionsAnswered(1503, 1, 2, -1, "Pay stubs missing", "")
+        RIAAWServiceProxy.UpdApplicationCompleted(1503, True, False, oUser.UserKey)
 
-        Dim dtQuestions As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionsAnswered(1502, 2, True, False)).Tables(0)
+        Dim dtQuestions As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionsAnswered(1503, 2, True, False)).Tables(0)
         Dim oAnswered As DataRow = dtQuestions.Select("QuestionKey = 1")(0)
-        Dim dtStats As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetApplicationStats(2, 2026)).Tables(0)
 
         Assert.Equal(2, CInt(oAnswered("AgencyQuestionAnswerKey")))
         Assert.Equal("No", CStr(oAnswered("AgencyAnswer")))
         Assert.Equal("Pay stubs missing", CStr(oAnswered("AgencyComment")))
-        Assert.Equal(1, CInt(dtStats.Select("Descr = 'Agency completed'")(0)("AppCount")))
+        Assert.Equal(nCompletedBefore + 1, AgencyAuditsCompleted())
     End Sub
+
+    ' The agency's completed audits of program year 2025 in the auditing screen's statistics.
+    Private Shared Function AgencyAuditsCompleted() As Integer
+        Dim dtStats As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetApplicationStats(2, 2025)).Tables(0)
+        Return CInt(dtStats.Select("Descr = 'Agency completed'")(0)("AppCount"))
+    End Function
 
 End Class
