@@ -1,5 +1,6 @@
 Imports System.Windows.Forms
 Imports Timer = System.Windows.Forms.Timer
+Imports DrateRex.BL.GardeRex
 Imports DrateRex.BL.RIAAReportLogic
 Imports Xunit
 
@@ -128,6 +129,64 @@ Public Class ReportLogicTests
         InOrder(ReportShown(Sub(oMain) oReports.PrintReport(oMain)), "Central Gas Utility", "Wabash Valley Electric")
         oReports.SortOrder = 1
         InOrder(ReportShown(Sub(oMain) oReports.PrintReport(oMain)), "Wabash Valley Electric", "Central Gas Utility")
+    End Sub
+
+    <Fact>
+    Public Sub EveryReportOptionScreenOpensFromItsMenuItemWithItsOptions()
+        ClientStart.SignIn(2, "worker", "riaa")
+        ' The report menu items of MainForm (021), each as its handler calls the launchers of 026.
+        Dim aMenu As New List(Of KeyValuePair(Of String, Action(Of Form)))
+        For Each sReport As String In New String() {"rptAppActionsReport", "rptApplicantBalanceReport", "rptApplicantStatusReport", "rptApplicationDateReport",
+                "rptClaimsAuditTrail", "rptClaimsByDateRange", "rptClientProgramsReport", "rptClientUnpaidClaimsReport", "rptClientsReceivingAC",
+                "rptEAPCSBGAnnualReport", "rptEAPCountyClaims", "rptEAPDuplicateAddress", "rptEAPDuplicateNames", "rptEAPDuplicateSSN",
+                "rptMatrixAuditTrail", "rptPaymentProcess", "rptSpecialReviewReport", "rptTANFSummer", "rptTANFWinter", "rptTrashBagsReport",
+                "rptUnobligatedBalanceReport", "rptWaterProgramReport", "rptWaterProgramSummaryReport", "rptWaterProgramTotalsReport",
+                "rptWeeklyCallIn", "rptWeeklyPerformance"}
+            Dim sName As String = sReport
+            aMenu.Add(New KeyValuePair(Of String, Action(Of Form))(sName, Sub(f) ReportFrms.ShowBegEndDtSelFrm(f, sName)))
+        Next
+        For Each sReport As String In New String() {"rptBenefitsbyPovertyReport", "rptSecondaryBenefitReport"}
+            Dim sName As String = sReport
+            aMenu.Add(New KeyValuePair(Of String, Action(Of Form))(sName, Sub(f) ReportFrms.ShowBenefitsFrm(f, sName)))
+        Next
+        For Each sReport As String In New String() {"Budget", "EDRiskLabel", "EDRiskReport"}
+            Dim sName As String = sReport
+            aMenu.Add(New KeyValuePair(Of String, Action(Of Form))(sName, Sub(f) ReportFrms.ShowMultiOptRptFrm(f, sName)))
+        Next
+        For Each sReport As String In New String() {"Quarterly", "StatisticsReport"}
+            Dim sName As String = sReport
+            aMenu.Add(New KeyValuePair(Of String, Action(Of Form))(sName, Sub(f) ReportFrms.ShowQuarterStatOptFrm(f, sName)))
+        Next
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("rptApplicantListByReferral", Sub(f) ReportFrms.ShowApplicantByReferralRptFrm(f, "rptApplicantListByReferral")))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("rptApplicantListByVendor", Sub(f) ReportFrms.ShowApplicantByVendorRptFrm(f, "rptApplicantListByVendor")))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("rptApplicantProviderList", Sub(f) ReportFrms.ShowApplicantByVendorRptFrm(f, "rptApplicantProviderList")))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("RptName", Sub(f) ReportFrms.ShowAgencyCountyDateFrm(f, "RptName")))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("AwardBalances", Sub(f) ReportFrms.ShowAwardBalancesFrm(f)))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("HomeownersByFundingSource", Sub(f) ReportFrms.ShowHomeownersByFundingSourceForm(f)))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("NotifLetters", Sub(f) ReportFrms.ShowNotifLettersFrm(f)))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("VendorLabel", Sub(f) ReportFrms.ShowVendorLstAndLbl(f, VendorReports.VendorFrmType.VendorLabel)))
+        aMenu.Add(New KeyValuePair(Of String, Action(Of Form))("VendorList", Sub(f) ReportFrms.ShowVendorLstAndLbl(f, VendorReports.VendorFrmType.VendorList)))
+
+        Dim oFailed As New List(Of String)
+        For Each oItem As KeyValuePair(Of String, Action(Of Form)) In aMenu
+            Dim oShown As New List(Of String)
+            ' What the screen's load throws (an option list it could not fill) is told as well.
+            Dim oThrown As Threading.ThreadExceptionEventHandler = Sub(sender, e) oShown.Add(e.Exception.GetType().Name & ": " & e.Exception.Message)
+            AddHandler Application.ThreadException, oThrown
+            Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = CloseMessageBoxes(oShown)
+                oMain.Show()
+                oItem.Value.Invoke(oMain)
+                Application.DoEvents()
+                RemoveHandler Application.ThreadException, oThrown
+                Dim oOpened As Form() = oMain.MdiChildren
+                If oOpened.Length <> 1 OrElse Not oOpened(0).Visible OrElse oShown.Count > 0 Then oFailed.Add(oItem.Key & ": " & String.Join(" | ", oShown))
+                For Each oFrm As Form In oOpened
+                    oFrm.Close()
+                Next
+            End Using
+        Next
+
+        Assert.True(oFailed.Count = 0, String.Join(vbLf, oFailed))
     End Sub
 
 End Class
