@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Windows.Forms
+Imports Timer = System.Windows.Forms.Timer
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.DrateRexData
 Imports DrateRex.BL.RIAAInitData
@@ -28,10 +29,18 @@ Public Module ClientStart
         Ping.IsOnline()
         Dim oIdentity As RIAAIdentity = RIAAIdentity.LoadIdentity()
         RIAAPrincipal.Start(oIdentity)
-        AnswerSelectAgency(nAgencyKey)
+        Dim oAgencyAnswer As Timer = AnswerSelectAgency(nAgencyKey)
         RIAAInit.InitDataPull()
-        AnswerLoginForm(sLogin, sPassword)
-        RIAAPrincipal.Login()
+        Dim oLocationAnswer As Timer = AnswerSelectLocation()
+        Dim oLoginAnswer As Timer = AnswerLoginForm(sLogin, sPassword)
+        Try
+            RIAAPrincipal.Login()
+        Finally
+            ' A form that did not come up is not waited for any longer.
+            oAgencyAnswer.Stop()
+            oLocationAnswer.Stop()
+            oLoginAnswer.Stop()
+        End Try
         DataDownload.DownloadAll()
         Return oIdentity
     End Function
@@ -39,20 +48,20 @@ Public Module ClientStart
     ''' <summary>
     ''' Types into the login form once it is shown, as a user would, and presses OK.
     ''' </summary>
-    Public Sub AnswerLoginForm(ByVal sLogin As String, ByVal sPassword As String)
-        WhenShown("RIAALoginForm",
+    Public Function AnswerLoginForm(ByVal sLogin As String, ByVal sPassword As String) As Timer
+        Return WhenShown("RIAALoginForm",
             Sub(oForm)
                 oForm.Controls.Find("txtUserName", True)(0).Text = sLogin
                 oForm.Controls.Find("txtPassword", True)(0).Text = sPassword
                 CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
             End Sub)
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Picks the agency in the first start's agency list and presses Continue.
     ''' </summary>
-    Public Sub AnswerSelectAgency(ByVal nAgencyKey As Integer)
-        WhenShown("SelectAgency",
+    Public Function AnswerSelectAgency(ByVal nAgencyKey As Integer) As Timer
+        Return WhenShown("SelectAgency",
             Sub(oForm)
                 Dim lv As ListView = CType(oForm.Controls.Find("lvAgency", True)(0), ListView)
                 For Each oItem As ListViewItem In lv.Items
@@ -60,10 +69,22 @@ Public Module ClientStart
                 Next
                 CType(oForm.Controls.Find("btnContinue", True)(0), Button).PerformClick()
             End Sub)
-    End Sub
+    End Function
+
+    ''' <summary>
+    ''' Keeps the location the login offers (the user's default one, else the first) and presses OK.
+    ''' </summary>
+    Public Function AnswerSelectLocation() As Timer
+        Return WhenShown("SelectLocation",
+            Sub(oForm)
+                Dim lv As ListView = CType(oForm.Controls.Find("lvAgencyLocations", True)(0), ListView)
+                If lv.SelectedItems.Count = 0 AndAlso lv.Items.Count > 0 Then lv.Items(0).Selected = True
+                CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+            End Sub)
+    End Function
 
     ' Runs the answer once the form of that name is visible, until it has closed.
-    Private Sub WhenShown(ByVal sFormName As String, ByVal oAnswer As Action(Of Form))
+    Private Function WhenShown(ByVal sFormName As String, ByVal oAnswer As Action(Of Form)) As Timer
         Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler oTimer.Tick,
             Sub()
@@ -76,6 +97,7 @@ Public Module ClientStart
                 Next
             End Sub
         oTimer.Start()
-    End Sub
+        Return oTimer
+    End Function
 
 End Module
