@@ -140,10 +140,14 @@ Public Class Member
             Return s
         End Get
     End Property
-    Public ReadOnly Property Gender() As String
+    Public Property Gender() As String
         Get
             Return CStr(_oMyRow("Gender") + "")
         End Get
+        Set(ByVal Value As String)
+            _oMyRow("Gender") = Value
+            MarkDirty()
+        End Set
     End Property
     Public Property Race2() As Integer
         Get
