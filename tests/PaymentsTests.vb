@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports DrateRex.BL.CaltaTro
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.LordaRio
 Imports DrateRex.BL.TorsaLio
@@ -123,6 +124,35 @@ Public Class PaymentsTests
         Assert.Contains((600D).ToString("c"), sTotals)
         Assert.Contains(nRegular.ToString("c"), sTotals)
         Assert.Contains((600D + nRegular).ToString("c"), sTotals.Substring(sTotals.IndexOf("Grand Total:")))
+    End Sub
+
+    <Fact>
+    Public Sub AnApplicationPulledForAuditStaysOnTheAuditingScreensList()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            ' As the System Utilities menu opens the auditing screen; the user pulls Bob Baker's
+            ' application of 2026 by its key.
+            SysUtils.ShowAuditingFrm(oMain)
+            Dim oFrm As Form = oMain.MdiChildren.Single()
+            CType(oFrm.Controls.Find("cboYear", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = 2026
+            oFrm.Controls.Find("txtApplicationKey", True)(0).Text = "1502"
+            CType(oFrm.Controls.Find("cmdPull", True)(0), Button).PerformClick()
+            oFrm.Close()
+
+            ' Opened again, the screen reads the pulled application back from the server.
+            SysUtils.ShowAuditingFrm(oMain)
+            oFrm = oMain.MdiChildren.Single()
+            CType(oFrm.Controls.Find("cboYear", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = 2026
+            CType(oFrm.Controls.Find("cmdRefresh", True)(0), Button).PerformClick()
+            Dim oGrid As Infragistics.Win.UltraWinGrid.UltraGrid = CType(oFrm.Controls.Find("grdApps", True)(0), Infragistics.Win.UltraWinGrid.UltraGrid)
+            Dim oRow As Infragistics.Win.UltraWinGrid.UltraGridRow = oGrid.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)().Single(Function(r) CInt(r.Cells("ApplicationKey").Value) = 1502)
+            Assert.Equal("Baker, Bob", CStr(oRow.Cells("HOHName").Value))
+            Assert.True(CBool(oRow.Cells("AgencyPulled").Value))
+            oFrm.Close()
+        End Using
+        Assert.True(oShown.Count = 0, String.Join(vbLf, oShown))
     End Sub
 
 End Class
