@@ -130,10 +130,7 @@ Namespace App
 
         Private _oRestricedSSN As RestrictedSSN
 
-        ''' <summary>
-        ''' Shared by all Application instances.
-        ''' </summary>
-        Private Shared _oValidator As AppValidationProvider
+        Private _oValidator As AppValidationProvider
 
         Private _oZipCodes As ZipCodes
         Private _oAgencyCounties As New AgencyCounties
