@@ -224,6 +224,33 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TheReportViewerShowsTheDocumentFittedToTheWindowUntilItIsClosed()
+        Dim oDocument As New DataDynamics.ActiveReports.Document.Document("Letters")
+        Dim oShown As DataDynamics.ActiveReports.Document.Document = Nothing
+        Dim nZoom As Single
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oForm As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
+                    If oForm.GetType().Name = "ReportViewerFrm" AndAlso oForm.Visible Then
+                        oTimer.Stop()
+                        Dim oViewer = CType(oForm.Controls.Find("oViewer", True)(0), DataDynamics.ActiveReports.Viewer.Viewer)
+                        oShown = oViewer.Document
+                        nZoom = oViewer.ReportViewer.Zoom
+                        oForm.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        oTimer.Start()
+
+        ZennoLio.ReportViewer.ViewReport(oDocument)
+
+        Assert.Same(oDocument, oShown)
+        Assert.Equal(-1.0F, nZoom)
+    End Sub
+
+    <Fact>
     Public Sub ARestrictedSSNIsFoundInTheCachedList()
         Dim oIdentity As RIAAIdentity = NewIdentity("2")
         Cache(oIdentity, "restrictedssn", Table("RestrictedSSNKey Int32, AgencyKey Int32, SSN Int32", {1, 2, 123456789}))
