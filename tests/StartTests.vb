@@ -125,6 +125,19 @@ Public Class StartTests
         Assert.Equal("admin", CStr(Compression.DecompressDataSet(bForced).Tables(0).Rows(0)("Login")))
     End Sub
 
+    <Fact>
+    Public Sub TheFundProgramDownloadJoinsEachAgencyFundProgramWithItsFiscalYears()
+        Dim oIdentity As RIAAIdentity = ClientStart.SignIn(1, "admin", "riaa")
+
+        DataDownload.FundProgramsData(True)
+
+        Dim oAll As DataTable = Compression.DecompressDataSet(CachedFile(oIdentity, "afpfiscaldata") & ".all").Tables(0)
+        Dim oCrisis As DataRow = oAll.Rows.Find(New Object() {2, 2026, 0})
+        Assert.Equal("Crisis", CStr(oCrisis("FundName")))
+        Assert.Equal(400D, CDec(oCrisis("MaxBenefitAmount")))
+        Assert.Equal(2, CInt(oCrisis("EAPAFPKey")))
+    End Sub
+
     ' ---- without the server: the cached files alone ----
 
     <Fact>
