@@ -237,6 +237,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub OnlyTheActiveActionsAreOffered()
+        Dim oIdentity As RIAAIdentity = NewIdentity("2")
+        Cache(oIdentity, "agencyactions", Table("ActionKey Int32, AgencyKey Int32, ActionDescription String, IsActive Boolean",
+                                                {3, 2, "Home visit", True}, {4, 2, "Old action", False}))
+
+        Dim oView As DataView = New RIAAActionsSetup.ActionsSupport().GetActiveAgencyActions()
+
+        Assert.Equal({"Home visit"}, oView.Cast(Of DataRowView).Select(Function(r) CStr(r("ActionDescription"))))
+    End Sub
+
+    <Fact>
     Public Sub TheReportViewerShowsTheDocumentFittedToTheWindowUntilItIsClosed()
         Dim oDocument As New DataDynamics.ActiveReports.Document.Document("Letters")
         Dim oShown As DataDynamics.ActiveReports.Document.Document = Nothing
