@@ -248,6 +248,20 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ALocationMadeMainTakesThatPlaceFromTheOtherOne()
+        Dim oIdentity As RIAAIdentity = NewIdentity("2")
+        Cache(oIdentity, "agencylocationsdata", Table("AgencyLocationKey Int32, AgencyKey Int32, LocationDesc String, IsActive Boolean, MainLocationKey Boolean",
+                                                      {2, 2, "Bloomington Main Office", True, True}, {3, 2, "Ellettsville Outreach", True, False}))
+        Dim oLocations As New RenvaTor.RemoteLocations
+        oLocations.LoadExisting()
+
+        CallByName(oLocations.ObjectDataCollection(2), "MainLocationKey", CallType.Let, True)
+
+        Assert.Equal({False, True}, oLocations.ObjectData.Rows.Cast(Of DataRow).Select(Function(r) CBool(r("MainLocationKey"))))
+        Assert.True(oLocations.IsDirty)
+    End Sub
+
+    <Fact>
     Public Sub TheReportViewerShowsTheDocumentFittedToTheWindowUntilItIsClosed()
         Dim oDocument As New DataDynamics.ActiveReports.Document.Document("Letters")
         Dim oShown As DataDynamics.ActiveReports.Document.Document = Nothing
