@@ -138,6 +138,14 @@ Public Class StartTests
         Assert.Equal(2, CInt(oCrisis("EAPAFPKey")))
     End Sub
 
+    <Fact>
+    Public Sub AfterTheStartAMessageSinceTheUsersLastViewIsActive()
+        ' The sample user last viewed the messages on 10/1/2025, the day the state-wide one was sent.
+        ClientStart.SignIn(1, "admin", "riaa")
+
+        Assert.True(New RIAAUser.Messages().HasActiveMessages)
+    End Sub
+
     ' ---- without the server: the cached files alone ----
 
     <Fact>
