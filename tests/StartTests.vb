@@ -146,6 +146,17 @@ Public Class StartTests
         Assert.True(New RIAAUser.Messages().HasActiveMessages)
     End Sub
 
+    <Fact>
+    Public Sub AClaimTypeIsActiveForAFundProgramOnlyWhereTheFundLinksIt()
+        ClientStart.SignIn(1, "admin", "riaa")
+        Dim oClaimTypes As New ObtaTro.ClaimTypeSupport
+        oClaimTypes.LoadExisting()
+
+        ' The sample Regular EAP fund (1) pays electric (45) and heating fuel (46) claims, not fans (47).
+        Assert.True(oClaimTypes.IsFundClaimTypeActive(45, 1))
+        Assert.False(oClaimTypes.IsFundClaimTypeActive(47, 1))
+    End Sub
+
     ' ---- without the server: the cached files alone ----
 
     <Fact>
