@@ -273,6 +273,8 @@ Public Class DataDownload
         bData1 = RIAAWServiceProxy.getMatrix(ForceDownload)
 
         bData2 = RIAAWServiceProxy.getFamilyDevelopmentMatrix(ForceDownload)
+        ' Nothing = unchanged on the server: the old file stays, as in the other downloads.
+        If bData1 Is Nothing OrElse bData2 Is Nothing Then Exit Sub
 
         Dim ds As DataSet = New DataSet()
         ds.Merge(Utils.Compression.DecompressDataTable(bData1, ""))
