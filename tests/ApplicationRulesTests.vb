@@ -1,6 +1,4 @@
-Imports System.Reflection
 Imports System.Threading
-Imports System.Windows.Forms
 Imports DrateRex.BL
 Imports DrateRex.BL.Security
 Imports Xunit
@@ -14,23 +12,8 @@ Imports Xunit
 <Collection("Desktop")>
 Public Class ApplicationRulesTests
 
-    ' The worker works at more than one location: the login asks where, and the default one is
-    ' taken, as a user would.
     Private Shared Function SignIn() As RIAAIdentity
-        StartTests.KeepTheAppConfiguration()
-        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler oTimer.Tick,
-            Sub()
-                For Each oForm As Form In System.Windows.Forms.Application.OpenForms
-                    If oForm.GetType().Name = "SelectLocation" AndAlso oForm.Visible Then
-                        oTimer.Stop()
-                        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oForm.Controls.Find("cmdOK", True)(0), New Object() {EventArgs.Empty})
-                        Exit For
-                    End If
-                Next
-            End Sub
-        oTimer.Start()
-        Return ClientStart.SignIn(2, "worker", "riaa")
+        Return StartTests.SignIn("2", "worker", "riaa")
     End Function
 
     ' A new EAP application of the program year as the intake form starts it (never saved), with

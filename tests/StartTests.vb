@@ -45,6 +45,37 @@ Public Class StartTests
         File.WriteAllText(sSettings, File.ReadAllText(sAppPath & "rappset.riaa").Replace("key=""agencykey"" value=""-1""", "key=""agencykey"" value=""" & sAgencyKey & """"))
         Dim oIdentity As RIAAIdentity = RIAAIdentity.LoadIdentity()
         RIAAPrincipal.Start(oIdentity)
+        ' The download and the web-service wrapper keep the identity of the program's start in
+        ' shared fields: a new start gets them on its own identity.
+        Dim nStatic As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
+        GetType(DataDownload).GetField("oUser", nStatic).SetValue(Nothing, oIdentity)
+        GetType(RIAAWServiceProxy).GetProperty("oUser", nStatic).SetValue(Nothing, oIdentity)
+        Return oIdentity
+    End Function
+
+    ' The start as the program makes it (ClientStart), on a new identity: the user signs in at the
+    ' agency and takes the default location where the login asks for one.
+    Friend Shared Function SignIn(ByVal sAgencyKey As String, ByVal sLogin As String, ByVal sPassword As String) As RIAAIdentity
+        KeepTheAppConfiguration()
+        Ping.IsOnline()
+        Dim oIdentity As RIAAIdentity = NewIdentity(sAgencyKey)
+        RIAAInit.InitDataPull()
+        ClientStart.AnswerLoginForm(sLogin, sPassword)
+        Dim oTimer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oForm As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
+                    If oForm.GetType().Name = "SelectLocation" AndAlso oForm.Visible Then
+                        oTimer.Stop()
+                        GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oForm.Controls.Find("cmdOK", True)(0), New Object() {EventArgs.Empty})
+                        Exit For
+                    End If
+                Next
+            End Sub
+        oTimer.Start()
+        RIAAPrincipal.Login()
+        oTimer.Stop()
+        DataDownload.DownloadAll()
         Return oIdentity
     End Function
 
@@ -127,7 +158,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub TheFundProgramDownloadJoinsEachAgencyFundProgramWithItsFiscalYears()
-        Dim oIdentity As RIAAIdentity = ClientStart.SignIn(1, "admin", "riaa")
+        Dim oIdentity As RIAAIdentity = SignIn("1", "admin", "riaa")
 
         DataDownload.FundProgramsData(True)
 
@@ -141,14 +172,14 @@ Public Class StartTests
     <Fact>
     Public Sub AfterTheStartAMessageSinceTheUsersLastViewIsActive()
         ' The sample user last viewed the messages on 10/1/2025, the day the state-wide one was sent.
-        ClientStart.SignIn(1, "admin", "riaa")
+        SignIn("1", "admin", "riaa")
 
         Assert.True(New RIAAUser.Messages().HasActiveMessages)
     End Sub
 
     <Fact>
     Public Sub AClaimTypeIsActiveForAFundProgramOnlyWhereTheFundLinksIt()
-        ClientStart.SignIn(1, "admin", "riaa")
+        SignIn("1", "admin", "riaa")
         Dim oClaimTypes As New ObtaTro.ClaimTypeSupport
         oClaimTypes.LoadExisting()
 
