@@ -134,7 +134,11 @@ Public Class PaymentsTests
             oMain.Show()
             ' As the System Utilities menu opens the auditing screen; the user pulls Bob Baker's
             ' application of 2026 by its key.
+            Dim oThrown As Threading.ThreadExceptionEventHandler = Sub(sender, e) oShown.Add(e.Exception.GetType().Name & ": " & e.Exception.Message)
+            AddHandler Application.ThreadException, oThrown
             SysUtils.ShowAuditingFrm(oMain)
+            RemoveHandler Application.ThreadException, oThrown
+            Assert.True(oShown.Count = 0, String.Join(vbLf, oShown))
             Dim oFrm As Form = oMain.MdiChildren.Single()
             CType(oFrm.Controls.Find("cboYear", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = 2026
             oFrm.Controls.Find("txtApplicationKey", True)(0).Text = "1502"
