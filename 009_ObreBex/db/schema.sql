@@ -344,3 +344,7 @@ CREATE TABLE MonitorFindings (SessionKey INT, CategoryKey INT, SeverityKey INT, 
 CREATE TABLE MonitorSessionComments (SessionCommentKey INTEGER PRIMARY KEY, SessionKey INT, Comment TEXT, SeverityKey INT);
 CREATE TABLE MonitorInterviewResponses (InterviewResponseKey INTEGER PRIMARY KEY, SessionKey INT, InterviewQuestionKey INT,
     RespondentFirstName VARCHAR(50), RespondentLastName VARCHAR(50), ResponseText TEXT);
+
+-- ===== Main window (issue 10): messages carry their sender and expiry (001 Messages, 029 View Messages) =====
+ALTER TABLE Messages ADD COLUMN FromUserKey INT;
+ALTER TABLE Messages ADD COLUMN dteExpire DATETIME;

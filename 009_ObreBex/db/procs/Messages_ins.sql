@@ -1,2 +1,2 @@
 -- Sends a message to an agency (0: every agency).
-INSERT INTO Messages (AgencyKey, dteMessage, Subject, Message) VALUES (@AgencyKey, @dteSent, @Subject, @MessageText);
+INSERT INTO Messages (AgencyKey, FromUserKey, dteMessage, dteExpire, Subject, Message) VALUES (@AgencyKey, @UserKey, @dteSent, @dteExpire, @Subject, @MessageText);
