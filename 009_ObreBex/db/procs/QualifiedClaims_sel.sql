@@ -1,8 +1,9 @@
 -- The applications of an agency's program year that have an approved claim of a fund and claim type
 -- and match the household filters (NULL: not filtered): heating fuel, ownership, head of household 60
 -- or older, members at risk (under 6), disabled or elderly (60 or older), electric included and
--- subsidized. One row a qualifying claim, with the vendor and account a batch claim goes to.
-SELECT c.ApplicationKey, c.ClaimKey, a.dteApplication, h.LastName || ', ' || h.FirstName AS HoHName,
+-- subsidized. One row an application, with its first such claim and the vendor and account of it,
+-- where a batch claim goes.
+SELECT c.ApplicationKey, MIN(c.ClaimKey) AS ClaimKey, a.dteApplication, h.LastName || ', ' || h.FirstName AS HoHName,
     c.EAPVendorKey, v.VendorName, c.AccountNmbr, c.PremiseCode, a.LocationKey, h.FirstName AS BillToFirstName,
     h.LastName AS BillToLastName, '' AS Remove
 FROM ApplicationClaims c
@@ -23,4 +24,5 @@ WHERE a.AgencyKey = @AgencyKey AND a.ProgramYear = @ProgramYear AND c.EAPFPKey =
         AND m.Disabled = 1)) = @TtlDisabledGT0)
   AND (@TtlElderlyGT0 IS NULL OR (EXISTS (SELECT 1 FROM ApplicationMembers m WHERE m.ApplicationKey = a.ApplicationKey
         AND julianday(a.dteApplication) - julianday(m.DOB) >= 60 * 365.25)) = @TtlElderlyGT0)
-ORDER BY c.ApplicationKey, c.ClaimKey;
+GROUP BY c.ApplicationKey
+ORDER BY c.ApplicationKey;

@@ -22,7 +22,10 @@ Public Class BatchClaims
         oCmd.CommandText = "QualifiedClaims_sel"
         oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
         For Each oCol As DataColumn In oDS.Tables(0).Columns
-            oCmd.Parameters.AddWithValue("@" & oCol.ColumnName, oCriteria(oCol))
+            ' The form's key columns are UInt32, which SqlClient does not take.
+            Dim oValue As Object = oCriteria(oCol)
+            If TypeOf oValue Is UInteger Then oValue = CLng(oValue)
+            oCmd.Parameters.AddWithValue("@" & oCol.ColumnName, oValue)
         Next
         Return RunSPCompressedDS(oCmd)
     End Function

@@ -1,0 +1,154 @@
+Imports DrateRex.BL.CaltaTro
+Imports DrateRex.BL.CymeNia
+Imports DrateRex.BL.TorsaLio
+Imports Normetra.Utils
+Imports Xunit
+
+''' <summary>
+''' Transmittals, payments, batch claims and monitoring through the client's classes against the
+''' running server (and the ADMS stand-in), signed in as the worker of Monroe Community Action on the
+''' sample data: Eve Evans (application 1401) with two approved regular-fund electric claims of
+''' Wabash Valley Electric (vendor 1401, 210 and 90 dollars) not yet on a transmittal.
+''' </summary>
+<Collection("Desktop")>
+Public Class TransmittalsTests
+
+    ' The batch of the one transmittal run of the vendor's claims, shared by the tests that need it.
+    Private Shared _nBatch As Integer
+    Private Shared _oRun As DataTable
+
+    ' Runs the transmittals of the regular fund for vendor 1401 as VendFundTrans.RunTransmittals does
+    ' (not a reprint, the batch argument is the form's checkbox), once.
+    Private Shared Function RunBatch() As DataTable
+        If _oRun Is Nothing Then
+            _oRun = Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(2, False, "1", 0, False, -1, 1401, "")).Tables(0)
+            _nBatch = CInt(_oRun.Rows(0)("BatchNmbr"))
+        End If
+        Return _oRun
+    End Function
+
+    <Fact>
+    Public Sub ATransmittalRunSendsTheApprovedClaimsOnceAndTheReprintReadsTheBatchBack()
+        SignIn(2, "worker", "riaa")
+        Dim oRun As DataTable = RunBatch()
+
+        Assert.Equal(New Integer() {1401, 1402}, oRun.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("ClaimKey"))).OrderBy(Function(n) n).ToArray())
+        Assert.Single(oRun.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("TransmittalNmbr"))).Distinct())
+        Assert.Equal("Evans", oRun.Rows(0)("BillToLastName"))
+        ' The claims are on a transmittal now: a second run finds nothing to send.
+        Assert.Null(RIAAReportProxy.getRunTransmittals(2, False, "1", 0, False, -1, 1401, ""))
+
+        Dim oReprint As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(2, False, "", 0, True, _nBatch, 0, "")).Tables(0)
+        Assert.Equal(300D, oReprint.Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("ClaimAmount"))))
+        Assert.All(oReprint.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(_nBatch, CInt(r("BatchNmbr"))))
+        Dim oSummary As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getTransmittalSummary(_nBatch)).Tables(0)
+        Assert.Equal(2, CInt(oSummary.Rows(0)("ClaimCount")))
+    End Sub
+
+    <Fact>
+    Public Sub ATransmittalSentToFiscalBecomesAnADMSDrawAndOnceMarkedPaidLeavesTheList()
+        SignIn(2, "worker", "riaa")
+        Dim nKey As Integer = CInt(RunBatch().Rows(0)("TransmittalKey"))
+        Dim oPay As New Payments(Nothing)
+
+        ' As the Send to Fiscal button does: the transmittal's claims go to ADMS as one draw.
+        Assert.Equal("", oPay.SendToFiscal(nKey, CStr(_nBatch), 300))
+        Assert.True(oPay.DrawKey > 0)
+        Dim oSent As DataRow = Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(True)).Select("TransmittalKey = " & nKey).Single()
+        Assert.Equal(oPay.DrawKey, CInt(oSent("ADMS_DrawKey")))
+        Assert.Empty(Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(False)).Select("TransmittalKey = " & nKey))
+
+        oPay.AddToList(nKey)
+        oPay.MarkDatePaid(#12/20/2026#)
+
+        Assert.Empty(Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(True)).Select("TransmittalKey = " & nKey))
+        Dim oPaid As DataSet = Compression.DecompressDataSet(RIAAReportProxy.getTransPaySummary(#12/20/2026#, "1401", True))
+        Assert.Equal(300D, CDec(oPaid.Tables("TransPaySummary").Select("TransmittalKey = " & nKey).Single()("TotalClaimAmount")))
+        Assert.Equal(2, oPaid.Tables("TransPaySummaryAttach").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ABatchOfClaimsCreatedForTheQualifiedApplicationsIsReadBackByItsBatch()
+        SignIn(2, "worker", "riaa")
+        Dim sBatch As String = "Crisis top-up " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        ' The criteria row as BatchClaimsFrm builds it: regular-fund electric claims of 2026 in
+        ' electrically heated homes, the other filters ignored.
+        Dim oCriteria As New DataTable
+        For Each sColumn As String In New String() {"ProgramYear", "ClaimTypeCK", "EAPFPKey", "HeatFuelCK", "OwnershipCK"}
+            oCriteria.Columns.Add(sColumn, GetType(UInt32))
+        Next
+        For Each sColumn As String In New String() {"ElectricIncluded", "Subsidized", "TtlElderlyGT0", "TtlDisabledGT0", "TtlAtRiskGT0", "HoHIsOld"}
+            oCriteria.Columns.Add(sColumn, GetType(Boolean))
+        Next
+        Dim oCriteriaDS As New DataSet
+        oCriteriaDS.Tables.Add(oCriteria)
+        oCriteria.Rows.Add(2026UI, 45UI, 1UI, 17UI)
+
+        Dim oQualified As DataTable = RIAAWServiceProxy.GetQualifiedClaimsList(oCriteriaDS)
+        Assert.Equal(New Integer() {1401}, oQualified.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("ApplicationKey"))).ToArray())
+        Assert.Empty(RIAAWServiceProxy.ChkBatchClaimID(sBatch).Rows)
+
+        ' The claims as the form sends them: crisis fund, 50 dollars each, one unit, today.
+        Dim oClaims As DataTable = oQualified.Copy()
+        oClaims.Columns.Add("dteClaim", GetType(DateTime))
+        oClaims.Columns.Add("ClaimAmount", GetType(Decimal))
+        oClaims.Columns.Add("UnitCount", GetType(Int32))
+        oClaims.Columns.Add("EAPFPKey", GetType(Int32))
+        oClaims.Columns.Add("ClaimTypeCK", GetType(Int32))
+        oClaims.Columns.Add("BatchClaimID", GetType(String))
+        For Each oRow As DataRow In oClaims.Rows
+            oRow("EAPFPKey") = 2
+            oRow("ClaimTypeCK") = 45
+            oRow("BatchClaimID") = sBatch
+            oRow("ClaimAmount") = 50D
+            oRow("UnitCount") = 1
+            oRow("dteClaim") = Date.Today
+        Next
+        Dim oClaimsDS As New DataSet
+        oClaimsDS.Tables.Add(oClaims)
+
+        Assert.Equal(New Double() {1, 50}, RIAAWServiceProxy.CreateBatchClaims(oClaimsDS, 1, 50D))
+
+        ' The batch report finds the batch in the list of batches and reads its claims by its key.
+        Dim oBatch As DataRow = RIAAWServiceProxy.ChkBatchClaimID("").Select("BatchClaimID = '" & sBatch & "'").Single()
+        Dim oRead As DataTable = RIAAWServiceProxy.GetBatchClaimsByBatchId(CStr(oBatch("BatchClaimKey")))
+        Assert.Equal("Evans, Eve", oRead.Rows.Cast(Of DataRow)().Single()("HoHName"))
+        Assert.Equal(50D, CDec(oRead.Rows(0)("ClaimAmount")))
+    End Sub
+
+    <Fact>
+    Public Sub AMonitoringSessionPulledByItsCriteriaIsSavedWithItsComment()
+        SignIn(2, "worker", "riaa")
+        Dim sTitle As String = "Visit " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim oMonitor As New Monitor(2)
+        ' A new session on the sessions grid: two applications taken in program year 2026.
+        Dim oHeader As DataRow = oMonitor.AgencySessions.SessionsList.NewRow()
+        oHeader("SessionTitle") = sTitle
+        oHeader("AppCount") = 2
+        oHeader("AppStartDate") = #10/1/2025#
+        oHeader("AppEndDate") = #9/30/2026#
+        oMonitor.AgencySessions.SessionsList.Rows.Add(oHeader)
+        oMonitor.SessionKey = CInt(oHeader("SessionKey"))
+
+        Dim nKey As Integer = oMonitor.AgencySessions.PullCurrentSession()
+
+        Assert.True(nKey > 0)
+        ' As MonitorFrm does after a pull: the row takes the new key and the session is opened.
+        oHeader("SessionKey") = nKey
+        oHeader.Table.AcceptChanges()
+        oMonitor.SessionKey = nKey
+        Assert.Equal(2, oMonitor.CurrentSession.Applications.Rows.Count)
+        Dim oComment As DataRow = oMonitor.CurrentSession.Comments.NewRow()
+        oComment("Comment") = "Files complete"
+        oComment("SeverityKey") = 1
+        oMonitor.CurrentSession.Comments.Rows.Add(oComment)
+        oMonitor.AgencySessions.SaveCurrentSession()
+
+        Dim oReread As New Monitor(2)
+        Assert.Equal(sTitle, oReread.AgencySessions.GetSession(nKey)("SessionTitle"))
+        oReread.SessionKey = nKey
+        Assert.Equal("Files complete", oReread.CurrentSession.Comments.Rows.Cast(Of DataRow)().Single()("Comment"))
+        Assert.Equal(2, oReread.CurrentSession.Applications.Rows.Count)
+    End Sub
+
+End Class
