@@ -11,10 +11,15 @@ Imports Xunit
 ''' </summary>
 <Collection("Desktop")>
 Public Class ApplicationRulesTests
+    Implements IDisposable
 
     Private Shared Function SignIn() As RIAAIdentity
         Return StartTests.SignIn("2", "worker", "riaa")
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StartTests.PutBackTheEarlierStart()
+    End Sub
 
     ' A new EAP application of the program year as the intake form starts it (never saved), with
     ' the HOH's gender and race, the address and the home filled in.

@@ -17,6 +17,7 @@ Imports Xunit
 ''' </summary>
 <Collection("Desktop")>
 Public Class StartTests
+    Implements IDisposable
 
     ' Under Mono the first SOAP proxy starts System.Web's runtime, whose configuration system takes
     ' the application's place (the appSettings then come from machine.config only): let it happen
@@ -46,12 +47,28 @@ Public Class StartTests
         Dim oIdentity As RIAAIdentity = RIAAIdentity.LoadIdentity()
         RIAAPrincipal.Start(oIdentity)
         ' The download and the web-service wrapper keep the identity of the program's start in
-        ' shared fields: a new start gets them on its own identity.
-        Dim nStatic As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
-        GetType(DataDownload).GetField("oUser", nStatic).SetValue(Nothing, oIdentity)
-        GetType(RIAAWServiceProxy).GetProperty("oUser", nStatic).SetValue(Nothing, oIdentity)
+        ' shared fields: a new start gets them on its own identity (the ones before are put back
+        ' after the test, for the other tests of this process).
+        If _aBeforeStart Is Nothing Then _aBeforeStart = {DownloadUser.GetValue(Nothing), ProxyUser.GetValue(Nothing)}
+        DownloadUser.SetValue(Nothing, oIdentity)
+        ProxyUser.SetValue(Nothing, oIdentity)
         Return oIdentity
     End Function
+
+    Private Shared ReadOnly DownloadUser As Reflection.FieldInfo = GetType(DataDownload).GetField("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+    Private Shared ReadOnly ProxyUser As Reflection.PropertyInfo = GetType(RIAAWServiceProxy).GetProperty("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+    Private Shared _aBeforeStart As Object()
+
+    Friend Shared Sub PutBackTheEarlierStart()
+        If _aBeforeStart Is Nothing Then Exit Sub
+        DownloadUser.SetValue(Nothing, _aBeforeStart(0))
+        ProxyUser.SetValue(Nothing, _aBeforeStart(1))
+        _aBeforeStart = Nothing
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PutBackTheEarlierStart()
+    End Sub
 
     ' The start as the program makes it (ClientStart), on a new identity: the user signs in at the
     ' agency and takes the default location where the login asks for one.
@@ -132,10 +149,13 @@ Public Class StartTests
         Assert.Equal("County", oIdentity.UserCountyLabel)
         Dim oAgencies As DataTable = Compression.DecompressDataSet(CachedFile(oIdentity, "agenciesdata")).Tables(0)
         Assert.Equal({"Monroe Community Action", "State Energy Office"}, oAgencies.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("AgencyName"))).OrderBy(Function(s) s))
+        ' The users and locations of the agency chosen, only.
         Dim oUsers As DataTable = Compression.DecompressDataSet(CachedFile(oIdentity, "usersdata")).Tables(0)
-        Assert.Equal("admin", CStr(oUsers.Rows.Cast(Of DataRow).Single()("Login")))
+        Assert.Contains("admin", oUsers.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Login"))))
+        Assert.All(oUsers.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(1, CInt(r("AgencyKey"))))
         Dim oLocations As DataTable = Compression.DecompressDataSet(CachedFile(oIdentity, "agencylocationsdata")).Tables(0)
-        Assert.Equal("State Office", CStr(oLocations.Rows.Cast(Of DataRow).Single()("LocationDesc")))
+        Assert.Contains("State Office", oLocations.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("LocationDesc"))))
+        Assert.All(oLocations.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(1, CInt(r("AgencyKey"))))
     End Sub
 
     <Fact>
