@@ -255,7 +255,8 @@ INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDuratio
 -- ===== Issue 14: transmittals, payments, batch claims, monitoring ==================================
 -- The ADMS award and line items the sample fund programs draw from (stubs/ADMS/seed.xml), one
 -- electric vendor with two approved claims not yet on a transmittal (application 1401, Eve Evans of
--- Monroe Community Action), the monitoring criteria, severities, categories and interview questions.
+-- Monroe Community Action) and a gas vendor with one claim and one of no amount (a moratorium) for
+-- her, the monitoring criteria, severities, categories and interview questions.
 INSERT INTO MasterFundingProgramPIAwards SELECT MasterFundingProgramKey, 1002 FROM MasterFundingPrograms WHERE ADMS_DevelopmentProgramKey = 1001;
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 601, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 1;
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 602, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 2;
@@ -263,7 +264,9 @@ INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1
     EmailAddress, VendorTypeCK, VendorTypeName, BusinessArea, BusinessNmbr, IsElectric, IsHeatingFuel, IsBulkFuel, IsActive,
     DoesElectronicTransmittals) VALUES
  (1401, 0, 'E140', 'Wabash Valley Electric', '14 Line Rd', 'Spencer', 'IN', '47460', 'Billing', 'billing@wve.example',
-    300, 'Utility', '812', '555-1400', 1, 0, 0, 1, 0);
+    300, 'Utility', '812', '555-1400', 1, 0, 0, 1, 0),
+ (1402, 0, 'G140', 'Owen County Gas', '2 Main St', 'Spencer', 'IN', '47460', 'Accounts', 'accounts@ocg.example',
+    300, 'Utility', '812', '555-1410', 0, 1, 0, 1, 0);
 INSERT INTO Application (ApplicationKey, AgencyKey, LocationKey, UserKey, dteApplication, ProgramYear, EAPApplicationStatus,
     HouseNmbr, Address1, City, State, ZipCode, CountyKey, OwnershipCK, HeatFuelCK, ElectricIncluded, Subsidized,
     BenefitRegular, MatrixPoints, ElectricEAPVendorKey, ElectricAccountNumber, HasEAPApp, AppliedAt) VALUES
@@ -274,7 +277,9 @@ INSERT INTO ApplicationMembers (AppMemberKey, ApplicationKey, FirstName, LastNam
 INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorKey, EAPFPKey, ClaimTypeCK, ClaimStatusCK,
     UserKey, BillToName, BillToFirstName, BillToLastName, AccountNmbr, PremiseCode, dteClaim, ClaimAmount, HasTaxAmount) VALUES
  (1401, 1401, 3, 1401, 1, 45, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'W-1401', '01', '2026-01-10 00:00:00', 210, 0),
- (1402, 1401, 3, 1401, 1, 45, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'W-1401', '01', '2026-01-12 00:00:00', 90, 0);
+ (1402, 1401, 3, 1401, 1, 45, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'W-1401', '01', '2026-01-12 00:00:00', 90, 0),
+ (1403, 1401, 3, 1402, 1, 46, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'G-1401', '02', '2026-01-15 00:00:00', 75, 0),
+ (1404, 1401, 3, 1402, 1, 46, 31, 2, 'Eve Evans', 'Eve', 'Evans', 'G-1401', '02', '2026-01-20 00:00:00', 0, 0);
 INSERT INTO MonitorCriteria VALUES (1, 'Location', -1, 1, 1), (2, 'Application Status', -1, 1, 2), (3, 'Heating Fuel', -1, 1, 3);
 INSERT INTO MonitorSeverityTypes VALUES (1, 'Observation'), (2, 'Concern'), (3, 'Finding');
 INSERT INTO MonitorCategories VALUES (1, 'Eligibility'), (2, 'Documentation'), (3, 'Vendor Payments');
