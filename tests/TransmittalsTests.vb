@@ -8,7 +8,8 @@ Imports Xunit
 ''' Transmittals, payments, batch claims and monitoring through the client's classes against the
 ''' running server (and the ADMS stand-in), signed in as the worker of Monroe Community Action on the
 ''' sample data: Eve Evans (application 1401) with two approved regular-fund electric claims of
-''' Wabash Valley Electric (vendor 1401, 210 and 90 dollars) not yet on a transmittal.
+''' Wabash Valley Electric (vendor 1401, 210 and 90 dollars) and two gas claims of Owen County Gas
+''' (vendor 1402, 75 dollars and none) not yet on a transmittal.
 ''' </summary>
 <Collection("Desktop")>
 Public Class TransmittalsTests
@@ -65,6 +66,33 @@ Public Class TransmittalsTests
         Dim oPaid As DataSet = Compression.DecompressDataSet(RIAAReportProxy.getTransPaySummary(#12/20/2026#, "1401", True))
         Assert.Equal(300D, CDec(oPaid.Tables("TransPaySummary").Select("TransmittalKey = " & nKey).Single()("TotalClaimAmount")))
         Assert.Equal(2, oPaid.Tables("TransPaySummaryAttach").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ARetractedTransmittalGoesBackToTheTransmittalsNotSentToFiscal()
+        SignIn(2, "worker", "riaa")
+        ' Eve Evans's 75-dollar gas claim of Owen County Gas (vendor 1402), run and sent to fiscal.
+        Dim oRun As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(2, False, "1", 0, False, -1, 1402, "")).Tables(0)
+        Dim nKey As Integer = CInt(oRun.Rows.Cast(Of DataRow)().Single()("TransmittalKey"))
+        Dim oPay As New Payments(Nothing)
+        Assert.Equal("", oPay.SendToFiscal(nKey, "", 75))
+
+        ' As the Retract button does: the ADMS draw is retracted, then the transmittal.
+        oPay.Retract(nKey, oPay.DrawKey)
+
+        Dim oNotSent As DataRow = Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(False)).Select("TransmittalKey = " & nKey).Single()
+        Assert.True(IsDBNull(oNotSent("ADMS_DrawKey")))
+        Assert.Empty(Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(True)).Select("TransmittalKey = " & nKey))
+    End Sub
+
+    <Fact>
+    Public Sub AMoratoriumRunTakesOnlyTheClaimsOfNoAmount()
+        SignIn(2, "worker", "riaa")
+        ' Owen County Gas has a 75-dollar claim and one of no amount for Eve Evans.
+        Dim oRun As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunMoratoriums(2, False, "1", 0, False, -1, 1402, "")).Tables(0)
+
+        Assert.Equal(1404, CInt(oRun.Rows.Cast(Of DataRow)().Single()("ClaimKey")))
+        Assert.Null(RIAAReportProxy.getRunMoratoriums(2, False, "1", 0, False, -1, 1402, ""))
     End Sub
 
     <Fact>
