@@ -348,3 +348,6 @@ CREATE TABLE MonitorInterviewResponses (InterviewResponseKey INTEGER PRIMARY KEY
 -- ===== Main window (issue 10): messages carry their sender and expiry (001 Messages, 029 View Messages) =====
 ALTER TABLE Messages ADD COLUMN FromUserKey INT;
 ALTER TABLE Messages ADD COLUMN dteExpire DATETIME;
+-- Vendors carry the account number and premise code masks the claim entry uses (006 Vendor, 020 claims).
+ALTER TABLE EAPVendor ADD COLUMN AccountNumberMask VARCHAR(50);
+ALTER TABLE EAPVendor ADD COLUMN PremiseMask VARCHAR(50);

@@ -7,7 +7,7 @@ SELECT v.EAPVendorKey, v.VendorCode, v.VendorName, v.Address1, v.Address2, v.Cit
        v.BatchHeaderSourceCode, v.BatchHeaderAgencyCode, v.BatchFooterSourceCode, v.BatchFooterAgencyCode,
        v.PaymentDetailSourceCode, v.PaymentDetailAgencyCode, v.AgencyKey, v.VendorTypeCK, v.County,
        v.IsElectric, v.IsHeatingFuel, v.IsBulkFuel, v.IsActive, v.DoesElectronicTransmittals, v.GroupTransmittals,
-       v.EAPVendorMasterKey
+       v.EAPVendorMasterKey, v.AccountNumberMask, v.PremiseMask
 FROM EAPVendor v
 WHERE (@AgencyKey <= 0 OR v.AgencyKey IN (0, @AgencyKey))
   AND (COALESCE(@EAPVendorKey, 0) <= 0 OR v.EAPVendorKey = @EAPVendorKey)
