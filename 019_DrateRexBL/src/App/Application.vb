@@ -5410,6 +5410,9 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
 
             End If
 
+        Catch ex As NullReferenceException When oMyDataSet Is Nothing
+            ' The application was disposed (its form closed) while this run was still going.
+
         Finally
 
             Try
