@@ -285,3 +285,17 @@ INSERT INTO MonitorSeverityTypes VALUES (1, 'Observation'), (2, 'Concern'), (3, 
 INSERT INTO MonitorCategories VALUES (1, 'Eligibility'), (2, 'Documentation'), (3, 'Vendor Payments');
 INSERT INTO MonitorInterviewQuestions VALUES (1, 'How are applicants told about the program?', 1),
  (2, 'How are income documents checked?', 1);
+
+-- ===== Main window (issue 10): the sample vendors have empty text where none was given, as the vendor
+-- class (006 Vendor) reads its fields without a null check (Vendors screen).
+UPDATE EAPVendor SET Address2 = COALESCE(Address2, ''), Zip4 = COALESCE(Zip4, ''), County = COALESCE(County, 0),
+    CountyState = COALESCE(CountyState, ''), CountyName = COALESCE(CountyName, ''), ContactName = COALESCE(ContactName, ''),
+    EmailAddress = COALESCE(EmailAddress, ''), VendorTypeName = COALESCE(VendorTypeName, ''), VendorTypeDesc = COALESCE(VendorTypeDesc, ''),
+    BusinessArea = COALESCE(BusinessArea, ''), BusinessNmbr = COALESCE(BusinessNmbr, ''), BusinessExt = COALESCE(BusinessExt, ''),
+    TollFreeArea = COALESCE(TollFreeArea, ''), TollFreeNmbr = COALESCE(TollFreeNmbr, ''), TollFreeExt = COALESCE(TollFreeExt, ''),
+    FaxArea = COALESCE(FaxArea, ''), FaxNmbr = COALESCE(FaxNmbr, ''), FaxExt = COALESCE(FaxExt, ''),
+    FileHeaderCompanyCode = COALESCE(FileHeaderCompanyCode, ''), BatchHeaderSourceCode = COALESCE(BatchHeaderSourceCode, ''),
+    BatchHeaderAgencyCode = COALESCE(BatchHeaderAgencyCode, ''), BatchFooterSourceCode = COALESCE(BatchFooterSourceCode, ''),
+    BatchFooterAgencyCode = COALESCE(BatchFooterAgencyCode, ''), PaymentDetailSourceCode = COALESCE(PaymentDetailSourceCode, ''),
+    PaymentDetailAgencyCode = COALESCE(PaymentDetailAgencyCode, ''), VendorCode = COALESCE(VendorCode, ''),
+    DoesElectronicTransmittals = COALESCE(DoesElectronicTransmittals, 0), GroupTransmittals = COALESCE(GroupTransmittals, 0);
