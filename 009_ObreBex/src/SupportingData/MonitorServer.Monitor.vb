@@ -52,7 +52,18 @@ Partial Public Class MonitorServer
             .Parameters.Add("@AgencyKey", SqlDbType.Int).Value = AgencyKey
             .Parameters.Add("@PullTime", SqlDbType.DateTime).Value = IIf(oPullTime Is Nothing, DBNull.Value, oPullTime)
         End With
-        Return RunSPCompressedDS(oCmd)
+        ' The findings counts are Int32 in the auditing screen's typed table, also when no row gives
+        ' them a type.
+        Dim oDT As DataTable = runSPDS(oCmd, Nothing, True).Tables(0)
+        Dim oTyped As DataTable = oDT.Clone()
+        oTyped.Columns("AgencyFindingsCount").DataType = GetType(Integer)
+        oTyped.Columns("StateFindingsCount").DataType = GetType(Integer)
+        For Each oRow As DataRow In oDT.Rows
+            oTyped.ImportRow(oRow)
+        Next
+        Dim oDS As New DataSet
+        oDS.Tables.Add(oTyped)
+        Return Normetra.Utils.Compression.CompressDataSet(oDS, XmlWriteMode.WriteSchema)
     End Function
 
     Public Sub UnPullApplication(ByVal ApplicationKey As Integer, ByVal AgencyKey As Integer, ByVal IsState As Boolean)
