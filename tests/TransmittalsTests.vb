@@ -47,13 +47,17 @@ Public Class TransmittalsTests
     End Sub
 
     <Fact>
-    Public Sub ATransmittalSentToFiscalBecomesAnADMSDrawAndOnceMarkedPaidLeavesTheList()
+    Public Sub ATransmittalReturnedSentToFiscalBecomesAnADMSDrawAndOnceMarkedPaidLeavesTheList()
         SignIn(2, "worker", "riaa")
         Dim nKey As Integer = CInt(RunBatch().Rows(0)("TransmittalKey"))
         Dim oPay As New Payments(Nothing)
+        ' The screen sends a transmittal once the vendor has returned it.
+        oPay.SetDateReturnedFromVendor(nKey, #12/18/2026#)
+        Dim oNotSent As DataRow = Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(False)).Select("TransmittalKey = " & nKey).Single()
+        Assert.Equal(#12/18/2026#, CDate(oNotSent("DateReturnedFromVendor")))
 
         ' As the Send to Fiscal button does: the transmittal's claims go to ADMS as one draw.
-        Assert.Equal("", oPay.SendToFiscal(nKey, CStr(_nBatch), 300))
+        Assert.Equal("", oPay.SendToFiscal(nKey, CStr(oNotSent("BatchNmbr")), CDbl(oNotSent("TotalClaimAmount"))))
         Assert.True(oPay.DrawKey > 0)
         Dim oSent As DataRow = Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(True)).Select("TransmittalKey = " & nKey).Single()
         Assert.Equal(oPay.DrawKey, CInt(oSent("ADMS_DrawKey")))
