@@ -5,7 +5,7 @@ Imports Normetra.Utils
 Imports Xunit
 
 ''' <summary>
-''' Transmittals, payments, batch claims and monitoring through the client's classes against the
+''' Transmittals, payments, batch claims, audit setup and monitoring through the client's classes against the
 ''' running server (and the ADMS stand-in), signed in as the worker of Monroe Community Action on the
 ''' sample data: Eve Evans (application 1401) with two approved regular-fund electric claims of
 ''' Wabash Valley Electric (vendor 1401, 210 and 90 dollars) and two gas claims of Owen County Gas
@@ -146,6 +146,25 @@ Public Class TransmittalsTests
         Dim oRead As DataTable = RIAAWServiceProxy.GetBatchClaimsByBatchId(CStr(oBatch("BatchClaimKey")))
         Assert.Equal("Evans, Eve", oRead.Rows.Cast(Of DataRow)().Single()("HoHName"))
         Assert.Equal(50D, CDec(oRead.Rows(0)("ClaimAmount")))
+    End Sub
+
+    <Fact>
+    Public Sub AnAuditQuestionSetUpWithItsAnswerIsAskedUntilItIsDeletedWithIt()
+        SignIn(2, "worker", "riaa")
+        ' As the audit setup screen saves a new question of the agency and then its answer.
+        Dim nQuestion As Integer = RIAAWServiceProxy.AddAuditQuestions(2, "Is the lease on file?", 2, False, True, 9)
+        Dim nAnswer As Integer = RIAAWServiceProxy.oSupp.AddAuditQuestionAnswers(nQuestion, "Yes", True, 1)
+        RIAAWServiceProxy.UpdAuditQuestions(nQuestion, "Is the signed lease on file?", False, True, 9)
+
+        Dim oQuestions As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestions(2, False, True)).Tables(0)
+        Assert.Equal("Is the signed lease on file?", oQuestions.Select("QuestionKey = " & nQuestion).Single()("QuestionText"))
+        Dim oAnswers As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, True)).Tables(0)
+        Assert.Equal(nQuestion, CInt(oAnswers.Select("QuestionAnswerKey = " & nAnswer).Single()("QuestionKey")))
+
+        RIAAWServiceProxy.DelAuditQuestions(nQuestion)
+
+        Assert.Empty(Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestions(2, False, False)).Tables(0).Select("QuestionKey = " & nQuestion))
+        Assert.Empty(Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, False)).Tables(0).Select("QuestionAnswerKey = " & nAnswer))
     End Sub
 
     <Fact>
