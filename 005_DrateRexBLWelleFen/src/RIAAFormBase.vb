@@ -94,6 +94,15 @@ Partial Public Class RIAAFormBase
     End Sub
 
 #End Region
+    ''' <summary>
+    ''' Mono validates every control of a closing form, not only the active one, and a combo bound
+    ''' to a number with nothing chosen fails that check: the close would be refused with no word.
+    ''' This handler runs first, so the form's own Closing handlers still decide.
+    ''' </summary>
+    Private Sub RIAAFormBase_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        e.Cancel = False
+    End Sub
+
     Private Sub RIAAFormBase_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         Dim oControl As Control
         ' Only the form's direct children are visited, so controls inside containers keep their
