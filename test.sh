@@ -18,12 +18,13 @@ until grep -q READY testresults/server.log; do
 done
 # The runner runs beside the tests with their config as its own and no AppDomain of its own: under
 # Mono, System.Web's configuration (started by the first SOAP client) reads the process's config
-# file, not the config of a test AppDomain.
+# file, not the config of a test AppDomain. The tests run one at a time: they share the client's
+# files beside the exe and the server's data.
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48"
 cp "$runner"/xunit.console.exe "$runner"/xunit.runner.*.dll tests/bin/Debug/
 cp tests/bin/Debug/RIAA.Tests.dll.config tests/bin/Debug/xunit.console.exe.config
 status=0
-(cd tests/bin/Debug && xvfb-run -a mono xunit.console.exe RIAA.Tests.dll -noshadow -noappdomain -xml ../../../testresults/results.xml) || status=$?
+(cd tests/bin/Debug && xvfb-run -a mono xunit.console.exe RIAA.Tests.dll -noshadow -noappdomain -parallel none -xml ../../../testresults/results.xml) || status=$?
 python3 - <<'PY'
 import xml.etree.ElementTree as ET
 a = ET.parse('testresults/results.xml').getroot().find('assembly')

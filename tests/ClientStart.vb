@@ -29,6 +29,7 @@ Public Module ClientStart
         Ping.IsOnline()
         Dim oIdentity As RIAAIdentity = RIAAIdentity.LoadIdentity()
         RIAAPrincipal.Start(oIdentity)
+        UseIdentity(oIdentity)
         Dim oAgencyAnswer As Timer = AnswerSelectAgency(nAgencyKey)
         RIAAInit.InitDataPull()
         Dim oLocationAnswer As Timer = AnswerSelectLocation()
@@ -44,6 +45,16 @@ Public Module ClientStart
         DataDownload.DownloadAll()
         Return oIdentity
     End Function
+
+    ''' <summary>
+    ''' The download and the web-service wrapper keep the identity of the program's start in shared
+    ''' fields (the program starts once a process, the tests once a test): a new start gets them on
+    ''' its own identity.
+    ''' </summary>
+    Public Sub UseIdentity(ByVal oIdentity As RIAAIdentity)
+        GetType(DataDownload).GetField("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, oIdentity)
+        GetType(RIAAWServiceProxy).GetProperty("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, oIdentity)
+    End Sub
 
     ''' <summary>
     ''' Types into the login form once it is shown, as a user would, and presses OK.
