@@ -10,6 +10,9 @@ Partial Public Class DocumentManagement
     Private Sub SaveDocuments(ByVal oDT As DataTable, ByRef oTr As SqlTransaction)
         For Each row As DataRow In oDT.Rows
             RunSPForRow("Documents_cod", row, "", oTr)
+            If oDT.Columns.Contains("DocumentStream") AndAlso Not IsDBNull(row("DocumentStream")) Then
+                RIAADocsIntegration.ObreBex.StoreRIAADocs(New RIAADocsIntegration.RIAADocsServiceSettings(), row("RelativeStoragePath"), row("FileName"), row("DocumentStream"))
+            End If
         Next
     End Sub
 End Class

@@ -25,6 +25,17 @@ Public Class ObreBex
         oResults.DocumentStream = File.ReadAllBytes(sPath)
         Return True
     End Function
+
+    ''' <summary>
+    ''' Stores a document's bytes where RetrieveRIAADocs reads them back: RelativeStoragePath\FileName
+    ''' under the storage root.
+    ''' </summary>
+    Public Shared Sub StoreRIAADocs(ByVal oSettings As RIAADocsServiceSettings, ByVal RelativeStoragePath As String, _
+                                    ByVal FileName As String, ByVal DocumentStream As Byte())
+        Dim sPath As String = Path.Combine(oSettings.StorageRoot, RelativeStoragePath.Replace("\", Path.DirectorySeparatorChar), FileName)
+        Directory.CreateDirectory(Path.GetDirectoryName(sPath))
+        File.WriteAllBytes(sPath, DocumentStream)
+    End Sub
 End Class
 
 Namespace RIAADocsServiceReference
