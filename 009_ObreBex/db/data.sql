@@ -301,3 +301,5 @@ UPDATE EAPVendor SET Address2 = COALESCE(Address2, ''), Zip4 = COALESCE(Zip4, ''
     DoesElectronicTransmittals = COALESCE(DoesElectronicTransmittals, 0), GroupTransmittals = COALESCE(GroupTransmittals, 0);
 -- The EDI file header takes a two-character company code, unique for the cycle (030 EDIGeneration).
 UPDATE EAPVendor SET FileHeaderCompanyCode = printf('%02d', EAPVendorKey % 100) WHERE FileHeaderCompanyCode = '';
+-- ===== The sample fund programs are described by their names (015 FundProgram) =====
+UPDATE EAPFundPrograms SET FundDescription = FundName;

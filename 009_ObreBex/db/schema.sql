@@ -351,3 +351,7 @@ ALTER TABLE Messages ADD COLUMN dteExpire DATETIME;
 -- Vendors carry the account number and premise code masks the claim entry uses (006 Vendor, 020 claims).
 ALTER TABLE EAPVendor ADD COLUMN AccountNumberMask VARCHAR(50);
 ALTER TABLE EAPVendor ADD COLUMN PremiseMask VARCHAR(50);
+
+-- ===== Fund programs keep their description, annual budgets the agencies a new one is added for (015 FundProgram, AnnualBudget) =====
+ALTER TABLE EAPFundPrograms ADD COLUMN FundDescription VARCHAR(255);
+ALTER TABLE EAPAFPFiscal ADD COLUMN InsertAgencyKeys VARCHAR(500);

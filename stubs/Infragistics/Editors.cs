@@ -561,6 +561,14 @@ namespace Infragistics.Win.UltraWinEditors
             get { return base.DataSource == null ? base.SelectedItem as ValueListItem : (SelectedIndex < 0 ? null : new ValueListItem(Value, Text) { ListObject = base.SelectedItem }); }
             set { if (base.DataSource == null) base.SelectedItem = value; else Value = value?.DataValue; }
         }
+        // Mono's combo picks the current row when the display member changes; the chosen item stays.
+        protected override void OnDisplayMemberChanged(EventArgs e)
+        {
+            int i = SelectedIndex;
+            loading = true;
+            try { base.OnDisplayMemberChanged(e); SelectedIndex = i; }
+            finally { loading = false; }
+        }
         // The items fill (and refill) when the combo gets a binding context; the value set in code or
         // chosen last is put back then, and a combo nobody set starts empty.
         object intended; bool hasIntended;

@@ -1,6 +1,6 @@
 -- The fund programs an agency uses: the state-wide ones (AgencyKey 0) and its own (all when
 -- @AgencyKey is 0 or less), @JustAgency keeps only its own.
-SELECT p.EAPFPKey, p.FundName, p.InternalID, p.AgencyKey, p.CalcMethod, m.CalcDescription, p.IsActive
+SELECT p.EAPFPKey, p.FundName, p.FundDescription, p.InternalID, p.AgencyKey, p.CalcMethod, m.CalcDescription, p.IsActive
 FROM EAPFundPrograms p
 LEFT JOIN CalculationMethods m ON m.CalcMethod = p.CalcMethod
 WHERE (@AgencyKey <= 0 OR p.AgencyKey IN (0, @AgencyKey))
