@@ -866,7 +866,7 @@ Public Class RIAAIdentity
 
 
                 If drUser.Table.Columns.Contains("CymeNia_RIAAWServices_SupportData_URL") Then
-                    _CymeNia_RIAAWServices_SupportData_URL = IIf(IsDBNull(.Item("CymeNia_RIAAWServices_SupportData_URL")), Nothing, .Item("CymeNia_RIAAWServices_SupportData_URL"))
+                    _CymeNia_RIAAWServices_SupportData_URL = IIf(IsDBNull(.Item("CymeNia_RIAAWServices_SupportData_URL")), "", .Item("CymeNia_RIAAWServices_SupportData_URL"))
                 End If
                 _EnableDocuments = False
 
