@@ -71,9 +71,10 @@ Public Class ReportsTests
     Public Sub ClientLabelsAreForTheClientsWhoAppliedAsAsked()
         UseWorker()
         Dim oLabels As DataTable = Compression.DecompressDataTable(RIAAReportProxy.getClientLabels(2, "MAIL", ""))
-        Assert.Equal(1, oLabels.Rows.Count)
-        Assert.Equal("Baker, Bob", oLabels.Rows(0)("HOHName"))
-        Assert.Equal("Ellettsville, IN 47429", oLabels.Rows(0)("CityStateZip"))
+        ' Other tests add MAIL applications of their own: the sample client who applied by mail is
+        ' among the labels, the one who applied otherwise is not.
+        Assert.Equal("Ellettsville, IN 47429", oLabels.Select("HOHName = 'Baker, Bob'").Single()("CityStateZip"))
+        Assert.Empty(oLabels.Select("HOHName = 'Able, Ann'"))
     End Sub
 
     <Fact>
