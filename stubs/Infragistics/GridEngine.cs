@@ -197,6 +197,11 @@ namespace Infragistics.Win.UltraWinGrid
 
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
+            // A list changed on another thread (the application's rules are found on a background
+            // thread) is shown on the control's own thread, as WinForms binding requires.
+            var control = Owner as System.Windows.Forms.Control;
+            if (control != null && control.IsHandleCreated && control.InvokeRequired)
+            { control.BeginInvoke(new ListChangedEventHandler(OnListChanged), sender, e); return; }
             if (e.ListChangedType == ListChangedType.PropertyDescriptorAdded || e.ListChangedType == ListChangedType.PropertyDescriptorDeleted
                 || e.ListChangedType == ListChangedType.PropertyDescriptorChanged)
             { Bind(); return; }
