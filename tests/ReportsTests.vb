@@ -19,29 +19,11 @@ Public Class ReportsTests
     Private Shared Sub UseWorker()
         Dim sSettings As String = FileSystem.ApplicationPath() & "riaa.settings.config"
         If Not File.Exists(sSettings) Then File.WriteAllText(sSettings, "<?xml version=""1.0""?><configuration><appSettings /></configuration>")
-        StartProxy()
         Dim oUser As New RIAAIdentity()
         oUser.UserKey = 2
         oUser.AgencyKey = 2
         oUser.DefaultLocationKey = 2
         Thread.CurrentPrincipal = New GenericPrincipal(oUser, Nothing)
-    End Sub
-
-    Private Shared _bProxyStarted As Boolean
-
-    ' Under Mono the program's first SOAP proxy starts System.Web's runtime, whose configuration
-    ' system takes the application's place (the appSettings then come from machine.config only), and
-    ' the first use of 022's settings makes its My.Application, which puts the Windows principal on
-    ' the thread. Both are let happen here, once, before the caller's identity is set and the report
-    ' proxy reads its address, and the application's configuration system is put back.
-    Private Shared Sub StartProxy()
-        If _bProxyStarted Then Exit Sub
-        _bProxyStarted = True
-        Dim oProxy As New DrateRex.BL.CymeNia.RIAAReports.Reports
-        Dim tManager As Type = GetType(System.Configuration.ConfigurationManager)
-        Dim tAppConfig As Type = tManager.Assembly.GetType("System.Configuration.ClientConfigurationSystem")
-        If tAppConfig Is Nothing Then Exit Sub
-        tManager.GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Activator.CreateInstance(tAppConfig, True))
     End Sub
 
     Private Shared Function Names(ByVal bData As Byte(), ByVal sColumn As String) As List(Of String)

@@ -19,24 +19,6 @@ Imports Xunit
 Public Class StartTests
     Implements IDisposable
 
-    ' Under Mono the first SOAP proxy starts System.Web's runtime, whose configuration system takes
-    ' the application's place (the appSettings then come from machine.config only): let it happen
-    ' once, then put the test assembly's configuration back (as ReportsTests does).
-    Friend Shared Sub KeepTheAppConfiguration()
-        Static bDone As Boolean
-        If bDone Then Exit Sub
-        bDone = True
-        Dim oProxy As New RIAAPing.Ping
-        Dim tManager As Type = GetType(System.Configuration.ConfigurationManager)
-        Dim tAppConfig As Type = tManager.Assembly.GetType("System.Configuration.ClientConfigurationSystem")
-        If tAppConfig Is Nothing Then Exit Sub
-        tManager.GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Activator.CreateInstance(tAppConfig, True))
-    End Sub
-
-    Public Sub New()
-        KeepTheAppConfiguration()
-    End Sub
-
     ' The program's settings file (rappset.riaa) as the first start finds it, with the agency the
     ' user chose, and the identity and principal the program starts on it.
     Private Shared Function NewIdentity(ByVal sAgencyKey As String) As RIAAIdentity
@@ -73,7 +55,6 @@ Public Class StartTests
     ' The start as the program makes it (ClientStart), on a new identity: the user signs in at the
     ' agency and takes the default location where the login asks for one.
     Friend Shared Function SignIn(ByVal sAgencyKey As String, ByVal sLogin As String, ByVal sPassword As String) As RIAAIdentity
-        KeepTheAppConfiguration()
         Ping.IsOnline()
         Dim oIdentity As RIAAIdentity = NewIdentity(sAgencyKey)
         RIAAInit.InitDataPull()
