@@ -1,0 +1,62 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' The rows of one table of an application (Notes, Referrals, TrashStickers ...), loaded and saved
+''' through the Application&lt;Table&gt;_sel, _cod and _del procedures under the rows' key column.
+''' </summary>
+Public MustInherit Class ApplicationRows
+	Inherits Base
+	Private ReadOnly _sTable As String
+	Private ReadOnly _sKeyColumn As String
+	Private _nApplicationKey As Integer = 0
+
+	Protected Sub New(ByVal sTable As String, ByVal sKeyColumn As String, ByVal ApplicationKey As Integer, ByRef oDT As DataTable)
+		MyBase.New(oDT)
+		_sTable = sTable
+		_sKeyColumn = sKeyColumn
+		_nApplicationKey = ApplicationKey
+	End Sub
+
+	Protected Sub New(ByVal sTable As String, ByVal sKeyColumn As String)
+		MyBase.New()
+		_sTable = sTable
+		_sKeyColumn = sKeyColumn
+	End Sub
+
+	''' <summary>
+	''' An empty table with the stored columns.
+	''' </summary>
+	Public Sub LoadNew()
+		LoadExisting(-999, 0)
+	End Sub
+
+	''' <summary>
+	''' The rows of one application; 0 for nRowKey gives all of them.
+	''' </summary>
+	Public Sub LoadExisting(ByVal nApplicationKey As Integer, ByVal nRowKey As Integer)
+		Dim oCmd As SqlCommand = getRoeCommand()
+		With oCmd
+			.CommandText = "Application" & _sTable & "_sel"
+			.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
+			.Parameters.Add("@" & _sKeyColumn, SqlDbType.Int).Value = nRowKey
+		End With
+		FillFromSP(oCmd, _sTable)
+	End Sub
+
+	''' <summary>
+	''' Added and changed rows are saved under the application's key, deleted rows are removed.
+	''' </summary>
+	Public Sub Save(Optional ByRef oTrans As SqlTransaction = Nothing)
+		If (oMyData Is Nothing) Then Throw New NoDataException
+
+		For Each row As DataRow In oMyData.Rows
+			Select Case row.RowState
+				Case DataRowState.Added, DataRowState.Modified
+					row("ApplicationKey") = _nApplicationKey
+					row(_sKeyColumn) = RunSPForRow("Application" & _sTable & "_cod", row, _sKeyColumn, oTrans)
+				Case DataRowState.Deleted
+					RunSPForRow("Application" & _sTable & "_del", row, "", oTrans)
+			End Select
+		Next
+	End Sub
+End Class
