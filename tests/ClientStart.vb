@@ -21,6 +21,8 @@ Public Module ClientStart
     Public Function SignIn(ByVal nAgencyKey As Integer, ByVal sLogin As String, ByVal sPassword As String) As RIAAIdentity
         Dim sAppPath As String = FileSystem.ApplicationPath()
         Dim sSettings As String = sAppPath & "riaa.settings.config"
+        ' The settings of an earlier start are written when finalized: that is over before the file is reset.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         If File.Exists(sSettings) Then File.SetAttributes(sSettings, FileAttributes.Normal)
         File.Copy(sAppPath & "rappset.riaa", sSettings, True)
 

@@ -29,4 +29,19 @@ Public Class NormetraTests
         Assert.Equal("4711", oBackDT.ExtendedProperties("CheckSum"))
     End Sub
 
+    ' The agency picked at the first start is set in the settings and never disposed (the identity
+    ' keeps them to the program's end): it is in the file once the settings are finalized.
+    <Fact>
+    Public Sub ASettingChangedAndNeverDisposedIsWrittenWhenTheSettingsAreFinalized()
+        Dim sFile As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(sFile, "<?xml version=""1.0""?>" & vbCrLf & "<configuration><appSettings>" & vbCrLf & "<add key=""AgencyKey"" value=""-1"" />" & vbCrLf & "</appSettings></configuration>")
+
+        ' Made on a thread of its own, so that no stack keeps the settings after it.
+        Dim oThread As New Threading.Thread(Sub() Call New AppSettings(sFile).SetValue("AgencyKey", "2"))
+        oThread.Start() : oThread.Join()
+        GC.Collect() : GC.WaitForPendingFinalizers()
+
+        Assert.Equal("2", New AppSettings(sFile).GetValue("AgencyKey"))
+    End Sub
+
 End Class

@@ -19,6 +19,8 @@ Public Class ReportsTests
     Private Shared Sub UseWorker()
         Dim sSettings As String = FileSystem.ApplicationPath() & "riaa.settings.config"
         If Not File.Exists(sSettings) Then File.WriteAllText(sSettings, "<?xml version=""1.0""?><configuration><appSettings /></configuration>")
+        ' An identity writes its settings file when finalized: none is written while one is read.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         Dim oUser As New RIAAIdentity()
         oUser.UserKey = 2
         oUser.AgencyKey = 2

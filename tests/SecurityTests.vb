@@ -11,6 +11,8 @@ Public Class SecurityTests
     Private Shared Function NewIdentity() As RIAAIdentity
         Dim sAppPath As String = FileSystem.ApplicationPath()
         Dim sSettings As String = sAppPath & "riaa.settings.config"
+        ' An identity writes its settings file when finalized: that is over before the file is reset.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         If File.Exists(sSettings) Then File.SetAttributes(sSettings, FileAttributes.Normal)
         File.WriteAllText(sSettings, "<?xml version=""1.0""?><configuration><appSettings>" &
             "<add key=""usersdata"" value=""suppdata\rusers.riaa"" />" &
@@ -56,6 +58,7 @@ Public Class SecurityTests
         oLoc.Rows.Add(11, "Main Office")
         Compression.CompressDataSetToFile(oLocations, sAppPath & "suppdata\rlocations.riaa")
 
+        GC.Collect() : GC.WaitForPendingFinalizers()
         Return New RIAAIdentity()
     End Function
 

@@ -24,6 +24,8 @@ Public Class StartTests
     Private Shared Function NewIdentity(ByVal sAgencyKey As String) As RIAAIdentity
         Dim sAppPath As String = FileSystem.ApplicationPath()
         Dim sSettings As String = sAppPath & "riaa.settings.config"
+        ' The settings of an earlier start are written when finalized: that is over before the file is reset.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         If File.Exists(sSettings) Then File.SetAttributes(sSettings, FileAttributes.Normal)
         File.WriteAllText(sSettings, File.ReadAllText(sAppPath & "rappset.riaa").Replace("key=""agencykey"" value=""-1""", "key=""agencykey"" value=""" & sAgencyKey & """"))
         Dim oIdentity As RIAAIdentity = RIAAIdentity.LoadIdentity()

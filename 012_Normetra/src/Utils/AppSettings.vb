@@ -1,7 +1,7 @@
 Namespace Utils
     ''' <summary>
     ''' Holds the appSettings of an XML config file in a sorted list keyed by lower-cased key.
-    ''' Pending changes are written on Dispose, and the file is set read-only after every write.
+    ''' Pending changes are written on Dispose (or when finalized), and the file is set read-only after every write.
     ''' </summary>
     Public Class AppSettings
         Implements IDisposable
@@ -48,7 +48,7 @@ Namespace Utils
         End Function
 
         ''' <summary>
-        ''' Changes stay in memory until Dispose or RemoveKey writes them to the file.
+        ''' Changes stay in memory until Dispose, finalization or RemoveKey writes them to the file.
         ''' </summary>
         Public Sub SetValue(ByVal sKey As String, _
                             ByVal sValue As String)
@@ -69,6 +69,14 @@ Namespace Utils
             saveConfigDoc()
             _bDisposed = True
             GC.SuppressFinalize(Me)
+        End Sub
+
+        ''' <summary>
+        ''' Settings never disposed (the program's identity keeps its own to the end) are written
+        ''' when the object is finalized.
+        ''' </summary>
+        Protected Overrides Sub Finalize()
+            Dispose()
         End Sub
 
         Public Sub RemoveKey(ByVal sKey As String)
