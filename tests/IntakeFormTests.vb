@@ -31,7 +31,7 @@ Public Class IntakeFormTests
         AddHandler oTimer.Tick,
             Sub()
                 For Each oForm As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
-                    If oForm.GetType().Name = "MessageBoxForm" Then oShown.Add(oForm.Text) : oForm.Close()
+                    If oForm.GetType().Name = "MessageBoxForm" Then oShown.Add(oForm.Text & ": " & CStr(oForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(oForm))) : oForm.Close()
                 Next
             End Sub
         oTimer.Start()

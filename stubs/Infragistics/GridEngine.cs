@@ -91,6 +91,7 @@ namespace Infragistics.Win.UltraWinGrid
         IList list;
         IBindingList watched;
         bool bound;
+        internal bool IsBound { get { return bound; } }
         public UltraGridLayout Layout { get; private set; }
         public RowsCollection Rows { get; }
 
@@ -134,7 +135,17 @@ namespace Infragistics.Win.UltraWinGrid
             return typeof(IList).IsAssignableFrom(t) && !t.IsArray;
         }
 
-        public virtual void Bind()
+        // The application's rules are found on a background thread that changes the bound list
+        // (WinForms binding in the grid view hears those changes on that thread): a bind that
+        // meets such a change is made again.
+        public void Bind()
+        {
+            for (int tries = 1; ; tries++)
+                try { BindList(); return; }
+                catch (InvalidOperationException) when (tries < 5) { System.Threading.Thread.Sleep(50); }
+        }
+
+        void BindList()
         {
             if (watched != null) { watched.ListChanged -= OnListChanged; watched = null; }
             string dm = dataMember;
