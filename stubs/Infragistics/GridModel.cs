@@ -417,7 +417,10 @@ namespace Infragistics.Win.UltraWinGrid
         {
             get
             {
-                var c = List.FirstOrDefault(x => string.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase));
+                var c = Find(key);
+                // a column the bound tables gained after the bind (a DataSet merge adds the columns it brings)
+                var grid = band.Layout?.Grid;
+                if (c == null && grid != null && grid.IsBound) { grid.Bind(); c = Find(key); }
                 if (c == null) throw new ArgumentException("Key not found: " + key, nameof(key));
                 return c;
             }

@@ -57,7 +57,9 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             {
                 string old = inputMask;
                 inputMask = value ?? "";
-                Mask = ToNetMask(inputMask);
+                // a new mask shows the same value another way: no ValueChanged for it
+                maskSetting = true;
+                try { Mask = ToNetMask(inputMask); } finally { maskSetting = false; }
                 if (old != inputMask) MaskChanged?.Invoke(this, new MaskChangedEventArgs());
             }
         }
@@ -121,7 +123,8 @@ namespace Infragistics.Win.UltraWinMaskedEdit
 
         public event MaskChangedEventHandler MaskChanged;
         public event EventHandler ValueChanged;
-        protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); ValueChanged?.Invoke(this, e); }
+        bool maskSetting;
+        protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); if (!maskSetting) ValueChanged?.Invoke(this, e); }
         public void BeginInit() { }
         public void EndInit() { }
     }

@@ -204,8 +204,8 @@ Partial Public Class Settings
 End Class
 
 Partial Public Class MessagesServer
-    Public Function Send(ByVal nToAgencyKey As Integer, ByVal nFromUserKey As Integer, ByVal dteSent As Date, ByVal sSubject As String, ByVal sMessageText As String) As Boolean
-        RunSPWith("Messages_ins", "@AgencyKey", nToAgencyKey, "@UserKey", nFromUserKey, "@dteSent", dteSent, "@Subject", sSubject, "@MessageText", sMessageText)
+    Public Function Send(ByVal nToAgencyKey As Integer, ByVal nFromUserKey As Integer, ByVal dteSent As Date, ByVal dteExpire As Date, ByVal sSubject As String, ByVal sMessageText As String) As Boolean
+        RunSPWith("Messages_ins", "@AgencyKey", nToAgencyKey, "@UserKey", nFromUserKey, "@dteSent", dteSent, "@dteExpire", dteExpire, "@Subject", sSubject, "@MessageText", sMessageText)
         Return True
     End Function
 End Class

@@ -263,14 +263,14 @@ Partial Public Class SupportData
     Public Function SendAMessage(ByVal ToAgencyKey As Integer, ByVal FromUserKey As Integer, ByVal dteSent As Date, ByVal dteExpire As Date, ByVal Subject As String, ByVal MessageText As String) As Boolean
         UseCredentials()
         Dim o As New SupportingData.MessagesServer
-        Return o.Send(ToAgencyKey, FromUserKey, dteSent, Subject, MessageText)
+        Return o.Send(ToAgencyKey, FromUserKey, dteSent, dteExpire, Subject, MessageText)
     End Function
 
     <WebMethod(), SoapHeader("RIAACredentialsValue")> _
     Public Function SendAMessage2(ByVal ToAgencyKey As Integer, ByVal FromUserKey As Integer, ByVal dteSent As String, ByVal dteExpire As String, ByVal Subject As String, ByVal MessageText As String) As Boolean
         UseCredentials()
         Dim o As New SupportingData.MessagesServer
-        Return o.Send(ToAgencyKey, FromUserKey, CDate(dteSent), Subject, MessageText)
+        Return o.Send(ToAgencyKey, FromUserKey, CDate(dteSent), CDate(dteExpire), Subject, MessageText)
     End Function
 
     <WebMethod(), SoapHeader("RIAACredentialsValue")> _
