@@ -166,6 +166,26 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub AFundProgramsCalculationMethodIsSavedAndOneWithClaimsCannotBeDeleted()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        Program(oFunding, "Summer Cool").CalculationMethod = "MTRXR"
+
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Equal("MTRXR", Program(oReread, "Summer Cool").CalculationMethod)
+        Assert.True(Program(oReread, "Summer Cool").UserCanDelete)
+        Assert.False(Program(oReread, "Regular EAP").UserCanDelete)
+    End Sub
+
+    Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
+        Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
+    End Function
+
+    <Fact>
     Public Sub ANewMainLocationSavedOnLocationsReplacesTheOldMainOne()
         SignIn(1, "admin", "riaa")
         Dim oLocations As New RemoteLocations

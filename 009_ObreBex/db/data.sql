@@ -85,8 +85,8 @@ INSERT INTO AgencyActions (ActionKey, AgencyKey, ActionDescription, IsActive) VA
  (1, 0, 'Application mailed', 1), (2, 0, 'Client called', 1), (3, 2, 'Home visit', 1), (4, 2, 'Old action', 0);
 
 INSERT INTO EAPFundPrograms (EAPFPKey, FundName, InternalID, AgencyKey, CalcMethod, IsActive) VALUES
- (1, 'Regular EAP', 1, 0, 1, 1), (2, 'Crisis', 2, 0, 1, 1), (3, 'Summer Fill', 3, 0, 2, 1),
- (4, 'Summer Cool', 4, 0, 2, 1), (5, 'Monroe Local Fund', 10, 2, 1, 1);
+ (1, 'Regular EAP', 1, 0, 'MTRXR', 1), (2, 'Crisis', 2, 0, 'MTRXR', 1), (3, 'Summer Fill', 3, 0, 'Flat', 1),
+ (4, 'Summer Cool', 4, 0, 'Flat', 1), (5, 'Monroe Local Fund', 10, 2, 'MTRXR', 1);
 INSERT INTO EAPAgencyFundPrograms (EAPAFPKey, AgencyKey, EAPFPKey, dteStart, dteEnd) VALUES
  (1, 2, 1, '2025-10-01 00:00:00', '2026-09-30 00:00:00'), (2, 2, 2, '2025-10-01 00:00:00', '2026-09-30 00:00:00'),
  (3, 2, 5, '2025-10-01 00:00:00', '2026-09-30 00:00:00');
@@ -100,7 +100,7 @@ INSERT INTO EAPAFPFiscalCountyBudget (EAPAFPFCBKey, EAPAFPFiscalKey, CountyKey, 
 INSERT INTO FundClaimTypes (EFPCTKey, EAPFPKey, ClaimTypeCK) VALUES (1, 1, 45), (2, 1, 46), (3, 2, 45), (4, 2, 46), (5, 5, 46);
 INSERT INTO AgencyClaimTypes (AgencyClaimTypeKey, AgencyKey, EFPCTKey) VALUES (1, 2, 1), (2, 2, 2), (3, 2, 3), (4, 2, 4), (5, 2, 5);
 INSERT INTO MasterFundingPrograms VALUES (1, 'LIHEAP 2026', 2026, 1001);
-INSERT INTO CalculationMethods VALUES (1, 'Matrix'), (2, 'Flat amount');
+INSERT INTO CalculationMethods VALUES ('MTRXR', 'Matrix'), ('Flat', 'Flat');
 
 INSERT INTO EAPMatrix (EAPMatrixKey, EAPProgramYear, MatrixInternalId, MatrixCategoryDesc, Factors, Sequence, PointValue,
     PointAward, AmountPer, BenefitAmount) VALUES

@@ -61,7 +61,7 @@ CREATE TABLE AgencyActions (ActionKey INTEGER PRIMARY KEY, AgencyKey INT DEFAULT
     IsActive BIT DEFAULT 1);
 
 CREATE TABLE EAPFundPrograms (EAPFPKey INTEGER PRIMARY KEY, FundName VARCHAR(100), InternalID INT, AgencyKey INT DEFAULT 0,
-    CalcMethod INT, IsActive BIT DEFAULT 1);
+    CalcMethod VARCHAR(10), IsActive BIT DEFAULT 1, ADMSProgramKey INT);
 CREATE TABLE EAPAgencyFundPrograms (EAPAFPKey INTEGER PRIMARY KEY, AgencyKey INT REFERENCES Agency,
     EAPFPKey INT REFERENCES EAPFundPrograms, dteStart DATETIME, dteEnd DATETIME, IsActive BIT DEFAULT 1);
 CREATE TABLE EAPAFPFiscal (EAPAFPFiscalKey INTEGER PRIMARY KEY, EAPAFPKey INT REFERENCES EAPAgencyFundPrograms,
@@ -76,7 +76,7 @@ CREATE TABLE AgencyClaimTypes (AgencyClaimTypeKey INTEGER PRIMARY KEY, AgencyKey
     EFPCTKey INT REFERENCES FundClaimTypes, IsActive BIT DEFAULT 1);
 CREATE TABLE MasterFundingPrograms (MasterFundingProgramKey INTEGER PRIMARY KEY, ProgramName VARCHAR(100),
     ProgramYear INT, ADMS_DevelopmentProgramKey INT);
-CREATE TABLE CalculationMethods (CalcMethod INTEGER PRIMARY KEY, CalcDescription VARCHAR(100));
+CREATE TABLE CalculationMethods (CalcMethod VARCHAR(10) PRIMARY KEY, CalcDescription VARCHAR(100));
 
 CREATE TABLE EAPMatrix (EAPMatrixKey INTEGER PRIMARY KEY, EAPProgramYear INT, MatrixInternalId INT, MatrixCategoryDesc VARCHAR(100),
     Factors VARCHAR(100), Sequence INT, PointValue INT, PointAward INT, AmountPer MONEY, BenefitAmount MONEY);

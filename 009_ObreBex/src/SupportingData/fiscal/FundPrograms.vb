@@ -48,7 +48,9 @@ Partial Public Class FundPrograms
         For Each row As DataRow In oDTFundPrograms.Rows
             Dim nOldKey As Integer = CInt(row("EAPFPKey"))
             Dim nNewKey As Integer = RunSPForRow("EAPFundPrograms_cod", row, "EAPFPKey", oTr)
-            ' Budgets of a new fund program follow its new key.
+            ' Budgets of a new fund program follow its new key (no budget changed: the client sends
+            ' a table without columns).
+            If Not oDTAnnualBudgets.Columns.Contains("EAPFPKey") Then Continue For
             For Each oBudget As DataRow In oDTAnnualBudgets.Select("EAPFPKey = " & nOldKey.ToString)
                 oBudget("EAPFPKey") = nNewKey
             Next
