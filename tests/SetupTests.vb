@@ -33,6 +33,7 @@ Public Class SetupTests
         oNew.VendorTypeCK = 301
         oNew.IsHeatingFuel = True
         oNew.IsActive = True
+        oNew.AccountNumberMask = "####-####"
         Dim bCompleted, bNewVendor As Boolean
 
         oVendors.Save(0, bCompleted, bNewVendor)
@@ -44,6 +45,7 @@ Public Class SetupTests
         Assert.Equal("T" & sRun.Substring(0, 3), oSaved.VendorCode)
         Assert.True(oSaved.IsHeatingFuel)
         Assert.Equal(1, oSaved.EAPVendorMasterKey)
+        Assert.Equal("####-####", oSaved.AccountNumberMask)
     End Sub
 
     <Fact>
