@@ -63,7 +63,10 @@ namespace Infragistics.Win.UltraWinDock
         public DockAreasCollection DockAreas { get; } = new DockAreasCollection();
         public ContainerControl HostControl { get; set; }
         public bool ShowCloseButton { get; set; } = true;
-        public bool Visible { get; set; } = true;
+        // The manager's docking areas show its panes: hiding the manager hides them.
+        public bool Visible { get { return visible; } set { visible = value; foreach (var a in Areas) a.Visible = value; } }
+        bool visible = true;
+        internal readonly List<WindowDockingArea> Areas = new List<WindowDockingArea>();
         internal DockableControlPane PaneOf(Control c)
         {
             return DockAreas.SelectMany(a => a.Panes).OfType<DockableControlPane>().FirstOrDefault(p => p.Control == c);
@@ -74,7 +77,12 @@ namespace Infragistics.Win.UltraWinDock
 
     public class DockAreaControlBase : Panel
     {
-        public UltraDockManager Owner { get; set; }
+        public UltraDockManager Owner
+        {
+            get { return owner; }
+            set { owner = value; if (value != null && this is WindowDockingArea area) { value.Areas.Add(area); Visible = value.Visible; } }
+        }
+        UltraDockManager owner;
     }
 
     public class UnpinnedTabArea : DockAreaControlBase { }
