@@ -24,26 +24,12 @@ Public Class IntakeFormTests
         GetType(Control).GetMethod(sOn, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {EventArgs.Empty})
     End Sub
 
-    ' The message boxes the forms' own error handling shows are closed and their captions kept, so
-    ' a test fails on them instead of waiting for a user.
-    Private Shared Function CloseMessageBoxes(ByVal oShown As List(Of String)) As Timer
-        Dim oTimer As New Timer With {.Interval = 100}
-        AddHandler oTimer.Tick,
-            Sub()
-                For Each oForm As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
-                    If oForm.GetType().Name = "MessageBoxForm" Then oShown.Add(oForm.Text & ": " & CStr(oForm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(oForm))) : oForm.Close()
-                Next
-            End Sub
-        oTimer.Start()
-        Return oTimer
-    End Function
-
     <Fact>
     Public Sub TheApplicationFormTakesTheHeadOfHouseholdsBirthDateAndItsNavigationBarShowsTheMembersPage()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oShown As New List(Of String)
         Using oForm As New QualeFen.Applicationfrm("301550101", "Nora", "Nash", #2/3/1970#, oUser.ProgramCK, "", "", 2026),
-              oGuard As Timer = CloseMessageBoxes(oShown)
+              oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
             oForm.Show()
             System.Windows.Forms.Application.DoEvents()
 
@@ -65,7 +51,7 @@ Public Class IntakeFormTests
     Public Sub TheSearchFormListsTheApplicantsOfTheName()
         SignIn()
         Dim oShown As New List(Of String)
-        Using oForm As New QualeFen.ApplicantSearchFrm(True), oGuard As Timer = CloseMessageBoxes(oShown)
+        Using oForm As New QualeFen.ApplicantSearchFrm(True), oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
             oForm.Show()
             oForm.Controls.Find("txtLastName", True)(0).Text = "Able"
 
