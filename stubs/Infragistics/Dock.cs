@@ -64,9 +64,17 @@ namespace Infragistics.Win.UltraWinDock
         public ContainerControl HostControl { get; set; }
         public bool ShowCloseButton { get; set; } = true;
         // The manager's docking areas show its panes: hiding the manager hides them.
-        public bool Visible { get { return visible; } set { visible = value; foreach (var a in Areas) a.Visible = value; } }
+        public bool Visible
+        {
+            get { return visible; }
+            set
+            {
+                visible = value;
+                if (HostControl != null)
+                    foreach (var a in HostControl.Controls.OfType<WindowDockingArea>().Where(a => a.Owner == this)) a.Visible = value;
+            }
+        }
         bool visible = true;
-        internal readonly List<WindowDockingArea> Areas = new List<WindowDockingArea>();
         internal DockableControlPane PaneOf(Control c)
         {
             return DockAreas.SelectMany(a => a.Panes).OfType<DockableControlPane>().FirstOrDefault(p => p.Control == c);
@@ -80,7 +88,7 @@ namespace Infragistics.Win.UltraWinDock
         public UltraDockManager Owner
         {
             get { return owner; }
-            set { owner = value; if (value != null && this is WindowDockingArea area) { value.Areas.Add(area); Visible = value.Visible; } }
+            set { owner = value; if (value != null && this is WindowDockingArea) Visible = value.Visible; }
         }
         UltraDockManager owner;
     }
