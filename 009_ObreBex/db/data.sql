@@ -303,3 +303,53 @@ UPDATE EAPVendor SET Address2 = COALESCE(Address2, ''), Zip4 = COALESCE(Zip4, ''
 UPDATE EAPVendor SET FileHeaderCompanyCode = printf('%02d', EAPVendorKey % 100) WHERE FileHeaderCompanyCode = '';
 -- ===== The sample fund programs are described by their names (015 FundProgram) =====
 UPDATE EAPFundPrograms SET FundDescription = FundName;
+
+-- ===== Issue 11: codes of every category the client lists (018 Codes.CodeCategories) and of every
+-- internal ID it looks a code up by (Codes.CommonInternalIDs, HighSchoolDiplomaType, the employment
+-- option set's 228/229 of the application form). A code the client finds by its internal ID keeps
+-- that ID as its key; the others take keys from 1101 up. Disconnect is a claim status: the claim's
+-- connect status (ClaimStatusCK) is checked against it.
+UPDATE Codes SET CategoryKey = 10, ListOrder = 2 WHERE CodeKey = 32;
+INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
+ (1101, 2, 'INC', 'Over income guidelines', 1101, 1), (1102, 2, 'DOC', 'Missing documentation', 1102, 2),
+ (1103, 2, 'RES', 'Not responsible for energy costs', 1103, 3),
+ (10200, 5, 'CORN', 'Corn Pellets', 10200, 8),
+ (1104, 6, '30D', 'Last 30 days annualized', 1104, 1), (1105, 6, '90D', 'Last 90 days annualized', 1105, 2),
+ (1106, 6, '12M', 'Last 12 months', 1106, 3),
+ (401, 10, 'DNOT', 'Disconnect Notice', 401, 3),
+ (1107, 14, 'HOME', 'Home', 1107, 1), (1108, 14, 'CELL', 'Cell', 1108, 2), (1109, 14, 'WORK', 'Work', 1109, 3),
+ (400, 16, 'RV', 'Camper/RV', 400, 4),
+ (1110, 21, 'ELD', 'Elderly member (60 or older)', 1110, 1), (1111, 21, 'DIS', 'Disabled member', 1111, 2),
+ (1112, 21, 'YC', 'Child under 6', 1112, 3),
+ (366, 29, 'HOLD', 'On Hold', 366, 6),
+ (173, 30, 'SELF', 'Self Pay', 173, 3),
+ (164, 31, 'POV', 'Poverty Points', 164, 1), (167, 31, 'HOUS', 'Housing Status', 167, 2), (169, 31, 'FUEL', 'Fuel Source', 169, 3),
+ (312, 31, 'INC', 'Income Status', 312, 4), (314, 31, 'DWEL', 'Dwelling', 314, 5), (315, 31, 'RISK', 'At Risk', 315, 6),
+ (1113, 32, '1', 'File Header', 1113, 1), (1114, 32, '2', 'Batch Header', 1114, 2), (1115, 32, '3', 'Payment Detail', 1115, 3),
+ (1116, 32, '4', 'Batch Footer', 1116, 4), (1117, 32, '5', 'File Footer', 1117, 5),
+ (1118, 33, 'HSE', 'House', 1118, 1), (1119, 33, 'APT', 'Apartment', 1119, 2), (1120, 33, 'MH', 'Mobile Home', 1120, 3),
+ (1121, 33, 'OTH', 'Other', 1121, 4),
+ (1122, 34, 'OWN', 'Owns home', 1122, 1), (1123, 34, 'RENT', 'Rents', 1123, 2),
+ (1124, 34, 'FAM', 'Lives with family or friends', 1124, 3),
+ (192, 35, 'DEN', 'Denied', 192, 2), (194, 35, 'INC', 'Incomplete', 194, 3), (200, 35, 'NA', 'Not Applying For', 200, 4),
+ (196, 36, 'DEN', 'Denied', 196, 2), (198, 36, 'INC', 'Incomplete', 198, 3), (201, 36, 'NA', 'Not Applying For', 201, 4),
+ (1125, 37, 'MCD', 'Medicaid', 1125, 1), (1126, 37, 'MCR', 'Medicare', 1126, 2), (1127, 37, 'PRIV', 'Private insurance', 1127, 3),
+ (1128, 37, 'NONE', 'No insurance', 1128, 4),
+ (1129, 38, 'NONE', 'No diploma', 1129, 1), (380, 38, 'GED', 'GED', 380, 2), (381, 38, 'HS', 'High School Graduate', 381, 3),
+ (382, 38, 'ASSOC', 'Associate Degree', 382, 4),
+ (1130, 39, 'PERM', 'Permanent residence', 1130, 1), (1131, 39, 'TEMP', 'Temporary residence', 1131, 2),
+ (1132, 39, 'HMLS', 'Homeless', 1132, 3),
+ (228, 40, 'FT', 'Full-time', 228, 1), (229, 40, 'PT', 'Part-time', 229, 2),
+ (231, 41, 'APP', 'Approved', 231, 1), (1133, 41, 'DEN', 'Denied', 1133, 2), (233, 41, 'NA', 'Not Applying For', 233, 3),
+ (1134, 42, 'TWP', 'Township Trustee', 1134, 1), (1135, 42, 'CHUR', 'Church', 1135, 2), (1136, 42, 'PANT', 'Food Pantry', 1136, 3),
+ (1137, 42, 'OTH', 'Other agency', 1137, 4),
+ (308, 43, 'E', 'Native American', 308, 2),
+ (1138, 45, 'ENG', 'English', 1138, 1), (1139, 45, 'SPA', 'Spanish', 1139, 2), (1140, 45, 'OTH', 'Other', 1140, 3),
+ (1141, 51, 'CAC', 'Central Air', 1141, 1), (1142, 51, 'WIN', 'Window Unit', 1142, 2), (1143, 51, 'FAN', 'Fans', 1143, 3),
+ (1144, 51, 'NONE', 'None', 1144, 4),
+ (1145, 52, 'INC', 'Over income', 1145, 1), (1146, 52, 'DOC', 'Missing documentation', 1146, 2),
+ (1147, 52, 'DUP', 'Duplicate claim', 1147, 3), (1148, 52, 'ACCT', 'Account not in the client''s name', 1148, 4);
+INSERT INTO CodeCategories VALUES (2, 'Denial'), (6, 'How Calculated'), (14, 'Phone Types'), (21, 'PSI'),
+ (31, 'Matrix Categories'), (32, 'Vendor EDI Record Types'), (33, 'Central Intake Dwelling'), (34, 'Central Intake Ownership'),
+ (37, 'Insurance Types'), (38, 'Education'), (39, 'Residency Types'), (40, 'Employment Types'), (41, 'Local Fund Status'),
+ (42, 'Referral Options'), (45, 'Languages'), (51, 'Cooling Sources'), (52, 'Denial Reasons');
