@@ -14,7 +14,6 @@ INSERT INTO EAPProgramSettings VALUES (158, 29, 191, 195, 160, 25, 0, 0);
 INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
  (45, 1, 'ELC', 'Electric', 45, 1), (46, 1, 'HF', 'Heating Fuel', 46, 2), (47, 1, 'FAN', 'Fans', 47, 3),
  (48, 1, 'AC', 'Air Conditioner', 48, 4), (49, 1, 'SF', 'Summer Fill', 49, 5), (56, 1, 'CEL', 'Cooling Electric', 56, 6),
- (32, 1, 'DIS', 'Disconnect', 32, 7),
  (35, 4, 'SF', 'Single Female', 35, 1), (36, 4, 'SM', 'Single Male', 36, 2), (37, 4, 'TP', 'Two Parent', 37, 3),
  (38, 4, 'TA', 'Two Adults', 38, 4), (39, 4, 'SP', 'Single Person', 39, 5), (40, 4, 'OT', 'Other', 40, 6),
  (2, 5, 'NG', 'Natural Gas', 2, 1), (12, 5, 'KER', 'Kerosene', 12, 2), (13, 5, 'LP', 'LP Gas', 13, 3),
@@ -23,7 +22,7 @@ INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, 
  (30, 7, 'OTH', 'Other Income', 30, 4),
  (7, 8, 'W', 'White', 7, 1),
  (57, 9, 'WAP', 'Weatherization', 57, 1), (58, 9, 'REACH', 'Reach', 58, 2), (59, 9, 'OTH', 'Other', 59, 3),
- (31, 10, 'ACT', 'Active', 31, 1),
+ (31, 10, 'ACT', 'Active', 31, 1), (32, 10, 'DIS', 'Disconnect', 32, 2),
  (76, 16, 'MH', 'Mobile Home', 76, 1), (77, 16, 'SBS', 'Site Built Single', 77, 2), (78, 16, 'SBM', 'Site Built Multi-Unit', 78, 3),
  (80, 17, 'OWN', 'Own', 80, 1), (81, 17, 'RENT', 'Rent', 81, 2), (82, 17, 'SHEL', 'Shelter', 82, 3),
  (98, 18, 'SELF', 'Self', 98, 1),
@@ -304,12 +303,10 @@ UPDATE EAPVendor SET FileHeaderCompanyCode = printf('%02d', EAPVendorKey % 100) 
 -- ===== The sample fund programs are described by their names (015 FundProgram) =====
 UPDATE EAPFundPrograms SET FundDescription = FundName;
 
--- ===== Issue 11: codes of every category the client lists (018 Codes.CodeCategories) and of every
+-- ===== Codes of every category the client lists (018 Codes.CodeCategories) and of every
 -- internal ID it looks a code up by (Codes.CommonInternalIDs, HighSchoolDiplomaType, the employment
 -- option set's 228/229 of the application form). A code the client finds by its internal ID keeps
--- that ID as its key; the others take keys from 1101 up. Disconnect is a claim status: the claim's
--- connect status (ClaimStatusCK) is checked against it.
-UPDATE Codes SET CategoryKey = 10, ListOrder = 2 WHERE CodeKey = 32;
+-- that ID as its key; the others take keys from 1101 up.
 INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
  (1101, 2, 'INC', 'Over income guidelines', 1101, 1), (1102, 2, 'DOC', 'Missing documentation', 1102, 2),
  (1103, 2, 'RES', 'Not responsible for energy costs', 1103, 3),
