@@ -109,6 +109,35 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AMemberAndAClaimRemovedFromASavedApplicationAreGoneWhenItIsReadBack()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oApp As App.Application = NewApplication(oUser, "301550006", "Rosa", "Ruiz")
+        oApp.Claims.ValidAddNew = True
+        Dim oClaim As App.Claim = CType(oApp.Claims.AddNew(), App.Claim)
+        oClaim.ClaimTypeCK = 45
+        oClaim.EAPFPKey = 1
+        oClaim.EAPVendorKey = 1
+        oClaim.AccountNmbr = "E-3016"
+        oClaim.BillToAppMemberKey = oApp.HOH.AppMemberKey
+        oClaim.ClaimAmount = 20
+        Assert.False(Save(oApp).Halt)
+
+        ' Opened again, as from the search: the second member and the claim are removed.
+        Dim oOpened As New App.Application(oApp.ApplicationKey)
+        For Each oMember As App.Member In oOpened.Members
+            If oMember.FirstName = "Sam" Then oOpened.Members.Remove(oMember) : Exit For
+        Next
+        oOpened.Claims.Remove(CType(oOpened.Claims(0), App.Claim))
+        Dim exSaved = Save(oOpened)
+
+        Assert.False(exSaved.Halt, exSaved.Message)
+        Dim oRead As New App.Application(oApp.ApplicationKey)
+        Assert.Equal(1, oRead.Members.Count)
+        Assert.Equal("Rosa Ruiz", oRead.HOH.FullName)
+        Assert.Equal(0, oRead.Claims.Count)
+    End Sub
+
+    <Fact>
     Public Sub ASaveTheServersRulesRefuseComesBackWithTheirBrokenRulesAndStoresNothing()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         ' Two households take the electric vendor's sponsored program while its one place is free.

@@ -34,28 +34,32 @@ Public MustInherit Class ApplicationRows
 	''' The rows of one application; 0 for nRowKey gives all of them.
 	''' </summary>
 	Public Sub LoadExisting(ByVal nApplicationKey As Integer, ByVal nRowKey As Integer)
+		FillFromSP(SelCommand(nApplicationKey, nRowKey), _sTable)
+	End Sub
+
+	Private Function SelCommand(ByVal nApplicationKey As Integer, ByVal nRowKey As Integer) As SqlCommand
 		Dim oCmd As SqlCommand = getRoeCommand()
 		With oCmd
 			.CommandText = "Application" & _sTable & "_sel"
 			.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = nApplicationKey
 			.Parameters.Add("@" & _sKeyColumn, SqlDbType.Int).Value = nRowKey
 		End With
-		FillFromSP(oCmd, _sTable)
-	End Sub
+		Return oCmd
+	End Function
 
 	''' <summary>
-	''' Added and changed rows are saved under the application's key, deleted rows are removed.
+	''' Stored rows the client no longer posts are removed, then added and changed rows are saved
+	''' under the application's key.
 	''' </summary>
 	Public Sub Save(Optional ByRef oTrans As SqlTransaction = Nothing)
 		If (oMyData Is Nothing) Then Throw New NoDataException
 
+		DeleteRowsNotPosted(runSPDS(SelCommand(_nApplicationKey, 0), oTrans).Tables(0), oMyData, _sKeyColumn, "Application" & _sTable & "_del", oTrans)
 		For Each row As DataRow In oMyData.Rows
 			Select Case row.RowState
 				Case DataRowState.Added, DataRowState.Modified
 					row("ApplicationKey") = _nApplicationKey
 					row(_sKeyColumn) = RunSPForRow("Application" & _sTable & "_cod", row, _sKeyColumn, oTrans)
-				Case DataRowState.Deleted
-					RunSPForRow("Application" & _sTable & "_del", row, "", oTrans)
 			End Select
 		Next
 	End Sub

@@ -150,6 +150,17 @@ Public MustInherit Class Base
         Return CInt(oCmd.Parameters("@" & sKeyColumn).Value)
     End Function
 
+    ''' <summary>
+    ''' Removes through sDelProc each stored row (oStored) whose key oPosted no longer holds: the
+    ''' client posts the rows it keeps (not as a DiffGram), so a row it deleted is a missing one.
+    ''' </summary>
+    Protected Sub DeleteRowsNotPosted(ByVal oStored As DataTable, ByVal oPosted As DataTable, ByVal sKeyColumn As String, ByVal sDelProc As String, ByRef oTrans As SqlTransaction)
+        If oPosted Is Nothing Then Exit Sub
+        For Each oRow As DataRow In oStored.Rows
+            If oPosted.Select(sKeyColumn & " = " & CInt(oRow(sKeyColumn))).Length = 0 Then RunSPForRow(sDelProc, oRow, "", oTrans)
+        Next
+    End Sub
+
 End Class
 
 Namespace SupportingData

@@ -37,11 +37,17 @@ Public Class Claims
 
 	''' <summary>
 	''' Added and changed claims are saved under the application's key; a bill-to member that was
-	''' new gets the key Members.Save gave it (dictTempMembers). Deleted claims are removed.
+	''' new gets the key Members.Save gave it (dictTempMembers). Stored claims the client no longer
+	''' posts are removed.
 	''' </summary>
 	Public Sub Save(ByRef dictTempMembers As Dictionary(Of Integer, Integer), Optional ByRef oTrans As SqlTransaction = Nothing)
 		If (oMyData Is Nothing) Then Throw New NoDataException
 
+		Dim oCmd As SqlCommand = getRoeCommand()
+		oCmd.CommandText = "ApplicationClaims_sel"
+		oCmd.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = _nApplicationKey
+		oCmd.Parameters.Add("@ClaimKey", SqlDbType.Int).Value = 0
+		DeleteRowsNotPosted(runSPDS(oCmd, oTrans).Tables(0), oMyData, "ClaimKey", "ApplicationClaims_del", oTrans)
 		For Each row As DataRow In oMyData.Rows
 			Select Case row.RowState
 				Case DataRowState.Added, DataRowState.Modified
@@ -51,8 +57,6 @@ Public Class Claims
 						row("BillToAppMemberKey") = dictTempMembers(CInt(row("BillToAppMemberKey")))
 					End If
 					row("ClaimKey") = RunSPForRow("ApplicationClaims_cod", row, "ClaimKey", oTrans)
-				Case DataRowState.Deleted
-					RunSPForRow("ApplicationClaims_del", row, "", oTrans)
 			End Select
 		Next
 	End Sub

@@ -62,10 +62,19 @@ Public Class Members
 	''' <summary>
 	''' Saves members first, so new members get their keys; each new member's temporary
 	''' (negative) key and stored key go into dictTempMembers, and its income rows follow it
-	''' (the tables' foreign keys cascade the new key). Deleted rows are removed.
+	''' (the tables' foreign keys cascade the new key). Stored rows the client no longer posts are
+	''' removed first.
 	''' </summary>
 	Public Sub Save(ByRef dictTempMembers As Dictionary(Of Integer, Integer), Optional ByRef oTrans As SqlTransaction = Nothing)
 		If (oMyData Is Nothing) Then Throw New NoDataException
+
+		Dim oCmd As SqlCommand = getRoeCommand()
+		oCmd.CommandText = "ApplicationMembers_sel"
+		oCmd.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = _nApplicationKey
+		Dim oStored As DataSet = runSPDS(oCmd, oTrans)
+		DeleteRowsNotPosted(oStored.Tables(1), _oIncomeTypes, "AppMembersIncomeTypeKey", "ApplicationMemberIncomeTypes_del", oTrans)
+		DeleteRowsNotPosted(oStored.Tables(2), _oIncomeDetails, "ApplicationMemberIncomeDetailKey", "ApplicationMemberIncomeDetails_del", oTrans)
+		DeleteRowsNotPosted(oStored.Tables(0), oMyData, "AppMemberKey", "ApplicationMembers_del", oTrans)
 
 		For Each row As DataRow In oMyData.Rows
 			Select Case row.RowState
@@ -81,10 +90,6 @@ Public Class Members
 		SaveChildRows(_oIncomeTypes, "ApplicationMemberIncomeTypes", "AppMembersIncomeTypeKey", dictTempMembers, oTrans)
 		SaveChildRows(_oIncomeDetails, "ApplicationMemberIncomeDetails", "ApplicationMemberIncomeDetailKey", dictTempMembers, oTrans)
 		SaveChildRows(_oMembertoAgencyRelationships, "MembertoAgencyRelationships", "", dictTempMembers, oTrans)
-
-		For Each row As DataRow In oMyData.Select("", "", DataViewRowState.Deleted)
-			RunSPForRow("ApplicationMembers_del", row, "", oTrans)
-		Next
 	End Sub
 
 	Private Sub SaveChildRows(ByVal oDT As DataTable, ByVal sProcName As String, ByVal sKeyColumn As String, _
@@ -99,8 +104,6 @@ Public Class Members
 					End If
 					Dim nKey As Integer = RunSPForRow(sProcName & "_cod", row, sKeyColumn, oTrans)
 					If sKeyColumn <> "" Then row(sKeyColumn) = nKey
-				Case DataRowState.Deleted
-					RunSPForRow(sProcName & "_del", row, "", oTrans)
 			End Select
 		Next
 	End Sub
