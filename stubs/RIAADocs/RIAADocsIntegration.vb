@@ -1,3 +1,6 @@
+' Stands in for the RIAA document storage service (RIAADocsIntegration, its service reference
+' RIAADocsServiceReference and its settings RIAADocsServiceSettings) that 009's DocumentManagement
+' calls: it keeps each document's bytes in a folder of the web site and gives them back by path.
 Imports System.IO
 Imports System.Web
 
