@@ -1,19 +1,19 @@
 #!/usr/bin/env bash
 # Builds every part in RIAA.sln, starts the server (009_ObreBex/run-server.sh: the web services on
-# 127.0.0.1:8080 and the SQL Server stand-in on 127.0.0.1,1433) and the outside-service stand-ins
-# (ADMS on 8090, error log on 8091), runs the xunit tests under Mono and Xvfb, and stops them all.
+# 127.0.0.1:8080, the SQL Server stand-in on 127.0.0.1,1433 with a new sample database, and the
+# outside-service stand-ins: ADMS on 8090, error log on 8091), runs the xunit tests under Mono and
+# Xvfb, and stops them all.
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build RIAA.sln -nologo -clp:ErrorsOnly
+rm -rf testresults
 mkdir -p testresults
-pids=()
-trap 'kill "${pids[@]}" 2>/dev/null || true; wait 2>/dev/null || true' EXIT
-stubs/ADMS/run.sh 8090 testresults/adms > testresults/adms.log 2>&1 & pids+=($!)
-stubs/EDCSvc/run.sh 8091 testresults/edcsvc > testresults/edcsvc.log 2>&1 & pids+=($!)
-009_ObreBex/run-server.sh --port 8080 --db-port 1433 --site "$PWD/testresults/site" > testresults/server.log 2>&1 & pids+=($!)
+009_ObreBex/run-server.sh --port 8080 --db-port 1433 --site "$PWD/testresults/site" > testresults/server.log 2>&1 &
+server=$!
+trap 'kill $server 2>/dev/null || true; wait 2>/dev/null || true' EXIT
 until grep -q READY testresults/server.log; do
-    kill -0 "${pids[2]}" 2>/dev/null || { cat testresults/server.log; exit 1; }
+    kill -0 $server 2>/dev/null || { cat testresults/server.log; exit 1; }
     sleep 1
 done
 # The runner runs beside the tests with their config as its own and no AppDomain of its own: under

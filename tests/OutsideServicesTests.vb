@@ -61,7 +61,7 @@ Public Class OutsideServicesTests
     <Fact>
     Public Sub AnErrorRaisedOnTheClientReachesTheErrorLog()
         SignIn(1, "admin", "riaa")
-        Dim sLog As String = Path.Combine(FileSystem.ApplicationPath(), "../../../testresults/edcsvc/App_Data/EDCErrors.log")
+        Dim sLog As String = Path.Combine(FileSystem.ApplicationPath(), "../../../testresults/site/edcsvc/App_Data/EDCErrors.log")
 
         Dim oException As New RIAAException("Test error " & sRun)
 

@@ -38,15 +38,15 @@ namespace SqlServerStandin
             }
             SQLitePCL.Batteries_V2.Init();
 
-            // A fresh database file on every start: the schema, then the sample data.
-            foreach (string f in new[] { Opt.Db, Opt.Db + "-wal", Opt.Db + "-shm", Opt.Db + "-journal" })
-                if (File.Exists(f)) File.Delete(f);
+            // The database file is made on the first start, from the schema and then the sample
+            // data; later starts serve the file as they find it.
+            bool bFirstStart = !File.Exists(Opt.Db);
             using (var db = Open())
             {
                 using (var cmd = db.CreateCommand()) { cmd.CommandText = "PRAGMA journal_mode=WAL"; cmd.ExecuteNonQuery(); }
                 foreach (string f in new[] { Opt.Schema, Opt.Data })
                 {
-                    if (string.IsNullOrEmpty(f)) continue;
+                    if (!bFirstStart || string.IsNullOrEmpty(f)) continue;
                     using (var cmd = db.CreateCommand())
                     {
                         cmd.CommandText = File.ReadAllText(f);
