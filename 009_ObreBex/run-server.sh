@@ -7,7 +7,7 @@
 # Global.asax, RIAAWService/*.asmx, bin/ from the build output, AppFiles/ with the client update
 # files), prints the URLs and a line "READY", and runs until it gets SIGINT/SIGTERM, which stops
 # them all. The database file (SITE/riaa.db) is made from the schema and sample data on the first
-# start and kept by later ones; delete it to begin again.
+# start and kept by later ones, with the stored documents (SITE/documents); delete both to begin again.
 #
 # usage: 009_ObreBex/run-server.sh [--port 8080] [--db-port 1433] [--adms-port 8090] [--edc-port 8091]
 #                                  [--appfiles DIR] [--site DIR] [--build]
@@ -44,7 +44,7 @@ build stubs/EDCSvc/EDCSvc.csproj stubs/EDCSvc/bin/Debug/EDCSvc.dll
 
 # The site: web/ + the built assemblies + the update files; ports put into Web.config and data.
 mkdir -p "$SITE"
-find "$SITE" -mindepth 1 -maxdepth 1 ! -name 'riaa.db*' -exec rm -rf {} +
+find "$SITE" -mindepth 1 -maxdepth 1 ! -name 'riaa.db*' ! -name documents -exec rm -rf {} +
 mkdir -p "$SITE/bin" "$SITE/log" "$SITE/reports" "$SITE/documents"
 cp -r "$HERE"/web/* "$SITE/"
 cp "$HERE"/src/bin/Debug/*.dll "$SITE/bin/"
