@@ -1,7 +1,9 @@
 Imports System.Windows.Forms
 Imports Timer = System.Windows.Forms.Timer
+Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.GardeRex
 Imports DrateRex.BL.RIAAReportLogic
+Imports Normetra.Utils
 Imports Xunit
 
 ''' <summary>
@@ -121,7 +123,7 @@ Public Class ReportLogicTests
     End Sub
 
     <Fact>
-    Public Sub TheVendorListIsOrderedByNameOrByVendorCode()
+    Public Sub TheVendorListIsOrderedByNameOrByVendorCodeAndOfABatchListsItsVendorsOnly()
         ClientStart.SignIn(2, "worker", "riaa")
         Dim oReports As New VendorReports(VendorReports.VendorFrmType.VendorList)
 
@@ -129,6 +131,12 @@ Public Class ReportLogicTests
         InOrder(ReportShown(Sub(oMain) oReports.PrintReport(oMain)), "Central Gas Utility", "Wabash Valley Electric")
         oReports.SortOrder = 1
         InOrder(ReportShown(Sub(oMain) oReports.PrintReport(oMain)), "Wabash Valley Electric", "Central Gas Utility")
+
+        ' Bob Baker's local fund claim of Hoosier Power & Light (vendor 1) run as a batch of its own.
+        Dim nBatch As Integer = CInt(Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(2, False, "5", 0, False, -1, 1, "")).Tables(0).Rows(0)("BatchNmbr"))
+        Dim sBatch As String = ReportShown(Sub(oMain) oReports.PrintReport(oMain, nBatch))
+        Assert.Contains("Hoosier Power & Light", sBatch)
+        Assert.DoesNotContain("Central Gas Utility", sBatch)
     End Sub
 
     <Fact>
