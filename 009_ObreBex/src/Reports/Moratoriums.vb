@@ -26,7 +26,7 @@ Public Class Moratoriums
 
     ''' <summary>
     ''' The vendors of a moratorium batch (0: all the agency's moratorium runs) with their addresses,
-    ''' by name or by ZIP code (sSortOrder "Zip...").
+    ''' by name or by vendor code (sSortOrder "VendorCode").
     ''' </summary>
     Public Function MoratoriumVendorList(ByVal nAgencyKey As Integer, ByVal sSortOrder As String, ByVal nBatchNumber As Integer) As Byte()
         Dim oCmd As SqlCommand = getRoeCommand()
