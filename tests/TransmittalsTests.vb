@@ -1,5 +1,6 @@
 Imports DrateRex.BL.CaltaTro
 Imports DrateRex.BL.CymeNia
+Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.TorsaLio
 Imports Normetra.Utils
 Imports Xunit
@@ -90,13 +91,16 @@ Public Class TransmittalsTests
     End Sub
 
     <Fact>
-    Public Sub AMoratoriumRunTakesOnlyTheClaimsOfNoAmount()
+    Public Sub AMoratoriumRunTakesOnlyTheClaimsOfNoAmountAndItsVendorsGetMailingLabels()
         SignIn(2, "worker", "riaa")
         ' Owen County Gas has a 75-dollar claim and one of no amount for Eve Evans.
         Dim oRun As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunMoratoriums(2, False, "1", 0, False, -1, 1402, "")).Tables(0)
 
         Assert.Equal(1404, CInt(oRun.Rows.Cast(Of DataRow)().Single()("ClaimKey")))
         Assert.Null(RIAAReportProxy.getRunMoratoriums(2, False, "1", 0, False, -1, 1402, ""))
+        ' The labels of the batch as the moratorium screen prints them.
+        Dim oLabels As New VendorReports(VendorReports.VendorFrmType.VendorLabel)
+        Assert.Contains("Spencer, IN 47460", ReportLogicTests.ReportShown(Sub(oMain) oLabels.PrintReport(oMain, CInt(oRun.Rows(0)("BatchNmbr")), True)))
     End Sub
 
     <Fact>

@@ -26,11 +26,11 @@ Public Class Moratoriums
 
     ''' <summary>
     ''' The vendors of a moratorium batch (0: all the agency's moratorium runs) with their addresses,
-    ''' by name or by vendor code (sSortOrder "VendorCode").
+    ''' as a list (bGetList) or as mailing labels, by name or by vendor code (sSortOrder "VendorCode").
     ''' </summary>
-    Public Function MoratoriumVendorList(ByVal nAgencyKey As Integer, ByVal sSortOrder As String, ByVal nBatchNumber As Integer) As Byte()
+    Public Function MoratoriumVendorList(ByVal bGetList As Boolean, ByVal nAgencyKey As Integer, ByVal sSortOrder As String, ByVal nBatchNumber As Integer) As Byte()
         Dim oCmd As SqlCommand = getRoeCommand()
-        oCmd.CommandText = "MoratoriumVendorList_sel"
+        oCmd.CommandText = IIf(bGetList, "MoratoriumVendorList_sel", "MoratoriumVendorLabels_sel")
         oCmd.Parameters.Add("@AgencyKey", SqlDbType.Int).Value = nAgencyKey
         oCmd.Parameters.Add("@SortOrder", SqlDbType.VarChar, 50).Value = sSortOrder & ""
         oCmd.Parameters.Add("@BatchNmbr", SqlDbType.Int).Value = nBatchNumber

@@ -90,7 +90,7 @@ Partial Public Class Reports
     <WebMethod(), SoapHeader("RIAACredentialsValue")> _
     Public Function getMoratoriumVendorList(ByVal bGetList As Boolean, ByVal nAgencyKey As Integer, ByVal sSortOrder As String, ByVal nBatchNumber As Integer) As Byte()
         UseCredentials()
-        Return New Rpt.Moratoriums().MoratoriumVendorList(nAgencyKey, sSortOrder, nBatchNumber)
+        Return New Rpt.Moratoriums().MoratoriumVendorList(bGetList, nAgencyKey, sSortOrder, nBatchNumber)
     End Function
 #End Region
 
