@@ -280,6 +280,13 @@ Partial Public Class AgencyFundPrograms
     Public Sub LoadEAPAgencyFundPrograms(ByVal nEAPFPKey As Integer)
         FillWith("EAPAgencyFundProgramYears_sel", "EAPAgencyFundPrograms", "@EAPFPKey", nEAPFPKey)
     End Sub
+
+    ''' <summary>
+    ''' Links the fund program's agency programs of the program year to a DMS line item.
+    ''' </summary>
+    Public Sub UpdateProgramLineItem(ByVal sProgramYear As String, ByVal nEAPFPKey As Integer, ByVal nProgramLineItemKey As Integer)
+        RunSPWith("EAPAgencyFundPrograms_upd", "@ProgramYear", sProgramYear, "@EAPFPKey", nEAPFPKey, "@ProgramLineItemKey", nProgramLineItemKey)
+    End Sub
 End Class
 
 End Namespace

@@ -142,6 +142,13 @@ Partial Public Class SupportData
     End Function
 
     <WebMethod(), SoapHeader("RIAACredentialsValue")> _
+    Public Sub UpdEAPAgencyFundPrograms(ByVal ProgramYear As String, ByVal EAPFPKey As Integer, ByVal ProgramLineItemKey As Integer)
+        UseCredentials()
+        Dim o As New SupportingData.fiscal.AgencyFundPrograms
+        o.UpdateProgramLineItem(ProgramYear, EAPFPKey, ProgramLineItemKey)
+    End Sub
+
+    <WebMethod(), SoapHeader("RIAACredentialsValue")> _
     Public Function GetCurrentBudgetAmounts(ByVal AgencyKey As Integer) As Byte()
         UseCredentials()
         Dim o As New SupportingData.fiscal.FundPrograms
