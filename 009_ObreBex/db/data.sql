@@ -257,6 +257,7 @@ INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDuratio
 -- Monroe Community Action) and a gas vendor with one claim and one of no amount (a moratorium) for
 -- her, the monitoring criteria, severities, categories and interview questions.
 INSERT INTO MasterFundingProgramPIAwards SELECT MasterFundingProgramKey, 1002 FROM MasterFundingPrograms WHERE ADMS_DevelopmentProgramKey = 1001;
+UPDATE EAPFundPrograms SET ADMSProgramKey = 501 WHERE EAPFPKey IN (1, 2);
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 601, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 1;
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 602, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 2;
 INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, ContactName,

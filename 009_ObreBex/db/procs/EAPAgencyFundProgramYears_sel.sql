@@ -1,8 +1,8 @@
 -- The program years of a fund program with their line-item links (DMS line items).
-SELECT f.ProgramYear, m.ADMS_DevelopmentProgramKey AS ADMSProgramKey, MIN(a.ProgramLineItemKey) AS ProgramLineItemKey, f.EAPFPKey
+SELECT f.ProgramYear, p.ADMSProgramKey, MIN(a.ProgramLineItemKey) AS ProgramLineItemKey, f.EAPFPKey
 FROM EAPAFPFiscal f
 JOIN EAPAgencyFundPrograms a ON a.EAPAFPKey = f.EAPAFPKey
-LEFT JOIN MasterFundingPrograms m ON m.ProgramYear = f.ProgramYear
+JOIN EAPFundPrograms p ON p.EAPFPKey = f.EAPFPKey
 WHERE f.EAPFPKey = @EAPFPKey
-GROUP BY f.ProgramYear, m.ADMS_DevelopmentProgramKey, f.EAPFPKey
+GROUP BY f.ProgramYear, p.ADMSProgramKey, f.EAPFPKey
 ORDER BY f.ProgramYear;
