@@ -1,11 +1,14 @@
 Imports System.Threading
 Imports System.Windows.Forms
+Imports Infragistics.Win.UltraWinGrid
 Imports DrateRex.BL.AlleRix
+Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.DorvaTor
 Imports DrateRex.BL.ObtaTro
 Imports DrateRex.BL.QualeDor
 Imports DrateRex.BL.RIAAActionsSetup
 Imports DrateRex.BL.RenvaTor
+Imports Normetra.Utils
 Imports RIAAUser
 Imports SyraBex
 Imports Xunit
@@ -13,7 +16,8 @@ Imports Xunit
 ''' <summary>
 ''' The setup and administration jobs through the client's supporting-data classes against the
 ''' running server, signed in as the sample state user: the agency profile, a location, an action, a
-''' claim type, a vendor, a poverty guideline, a user with a role and a code.
+''' claim type, a vendor, a poverty guideline, a user with a role, a code, a document type, a fund
+''' program's DMS line item and (as the agency's worker) a county's budget.
 ''' </summary>
 <Collection("Desktop")>
 Public Class SetupTests
@@ -186,6 +190,80 @@ Public Class SetupTests
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function
+
+    <Fact>
+    Public Sub ACountysBudgetSavedOnCountyBudgetsIsReadBack()
+        SignIn(2, "worker", "riaa")
+        Dim oCountyBudgets As New DrateRex.BL.DalvoNex.CountyBudgetSupport
+        oCountyBudgets.LoadExisting(True)
+        ' The screen shows Crisis (2) of 2026: the county's row, then the totals row it sums into.
+        oCountyBudgets.dsdataview(2, 2026)
+        oCountyBudgets.oBudgets(1).TANFBudget = 12500
+        oCountyBudgets.oBudgets(oCountyBudgets.oBudgets.Count).TANFBudget = 12500
+
+        oCountyBudgets.Save(2)
+
+        Dim oReread As New DrateRex.BL.DalvoNex.CountyBudgetSupport
+        oReread.LoadExisting(True)
+        oReread.dsdataview(2, 2026)
+        Assert.Equal(2, oReread.oBudgets.Count)
+        Assert.Equal(12500.0, oReread.oBudgets(1).TANFBudget)
+        Assert.Equal(40000.0, oReread.oBudgets(1).NonTANFBudget)
+    End Sub
+
+    <Fact>
+    Public Sub ALineItemPickedOnDMSLineItemsIsListedForTheFundProgramsYear()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown), oList As New DrateRex.BL.MileRio.LineItemMgmtFrm
+            oList.Show()
+            Dim cboProgram As ComboBox = CType(oList.Controls.Find("cboEVDELINFundingProgram", True)(0), ComboBox)
+            Dim grdList As UltraGrid = CType(oList.Controls.Find("grdLineItems", True)(0), UltraGrid)
+            ' The list opens on Crisis (2), first by name, and lists a program's years once one is picked.
+            cboProgram.SelectedValue = 1
+            cboProgram.SelectedValue = 2
+            ' Clicking the 2026 row enables Search, which opens the picker of its line items.
+            grdList.ActiveRow = grdList.Rows.Cast(Of UltraGridRow)().Single(Function(r) CInt(r.Cells("ProgramYear").Value) = 2026)
+            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grdList, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+            CType(oList.Controls.Find("btnSearch", True)(0), Button).PerformClick()
+            Dim oPicker As Form = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "LineItemSearchFrm")
+            Dim grdPicker As UltraGrid = CType(oPicker.Controls.Find("grdLineItems", True)(0), UltraGrid)
+            grdPicker.ActiveRow = grdPicker.Rows.Cast(Of UltraGridRow)().Single(Function(r) CInt(r.Cells("ProgramLineItemKey").Value) = 601)
+
+            CType(oPicker.Controls.Find("btnSave", True)(0), Button).PerformClick()
+
+            oPicker.Close()
+            cboProgram.SelectedValue = 1
+            cboProgram.SelectedValue = 2
+            Dim oSaved As UltraGridRow = grdList.Rows.Cast(Of UltraGridRow)().Single(Function(r) CInt(r.Cells("ProgramYear").Value) = 2026)
+            Assert.Equal(601, CInt(oSaved.Cells("ProgramLineItemKey").Value))
+            Assert.Equal("Energy Assistance Benefits", oSaved.Cells("LineItemTypeDesc").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADocumentTypeAddedOnDocumentTypesIsReadBackAndACopyKeepsItsEntityTypes()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown), oForm As New DrateRex.BL.AlvaLia.DocumentTypesFrm
+            oForm.Show()
+            ' As a user fills in the grid's new row.
+            Dim oNew As DataRow = CType(CType(oForm.Controls.Find("grdDocumentTypes", True)(0), DataGridView).DataSource, DataTable).Rows.Add()
+            oNew("DocumentTypeName") = "Lease " & sRun
+            oNew("IsActive") = True
+
+            CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+        End Using
+        ' Utility bill (2) is for applications and vendors.
+        Dim nCopy As Integer = RIAAWServiceProxy.CopyDocumentType(2, "Bill copy " & sRun)
+
+        Assert.Empty(oShown)
+        Dim oTypes As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.GetDocumentTypes()).Tables("DocumentTypes")
+        Assert.True(CInt(oTypes.Select("DocumentTypeName = 'Lease " & sRun & "'").Single()("DocumentTypeKey")) > 0)
+        Assert.Equal("Bill copy " & sRun, oTypes.Select("DocumentTypeKey = " & nCopy).Single()("DocumentTypeName"))
+        Dim oEntityTypes As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.GetDocumentTypeEntityTypes(nCopy)).Tables(0)
+        Assert.Equal({1, 2}, oEntityTypes.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("EntityTypeKey"))).OrderBy(Function(k) k))
+    End Sub
 
     <Fact>
     Public Sub ANewMainLocationSavedOnLocationsReplacesTheOldMainOne()
