@@ -346,6 +346,81 @@ namespace Infragistics.Win.UltraWinGrid
         }
     }
 
+    // What a level's DataGridView binds for a table: the table's rows as last seen on the view's
+    // thread. The application's rules change its tables on a background thread; the view hears
+    // those changes on its own thread (a view that changes its rows on another thread paints cells
+    // that have left it). Everything else goes to the bound list. Lists of the project's own
+    // classes are bound as they are: their current row is shared with the form's other bindings.
+    internal sealed class ViewList : IBindingList, ITypedList, ICancelAddNew
+    {
+        readonly System.Collections.IList inner;
+        readonly IBindingList binding;
+        readonly Control view;
+        List<object> items;
+        public event ListChangedEventHandler ListChanged;
+
+        public ViewList(System.Collections.IList list, Control v)
+        {
+            inner = list; binding = (IBindingList)list; view = v;
+            items = inner.Cast<object>().ToList();
+            binding.ListChanged += OnInnerChanged;
+        }
+        internal void Detach() { binding.ListChanged -= OnInnerChanged; }
+
+        void OnInnerChanged(object sender, ListChangedEventArgs e)
+        {
+            if (view.IsHandleCreated && view.InvokeRequired)
+            {
+                view.BeginInvoke((Action)(() => OnInnerChanged(sender, new ListChangedEventArgs(ListChangedType.Reset, -1))));
+                return;
+            }
+            for (int tries = 1; ; tries++)
+                try { items = inner.Cast<object>().ToList(); break; }
+                catch (InvalidOperationException) when (tries < 5) { System.Threading.Thread.Sleep(50); }
+            ListChanged?.Invoke(this, e);
+        }
+
+        public object this[int index] { get { return items[index]; } set { inner[index] = value; } }
+        public int Count { get { return items.Count; } }
+        public System.Collections.IEnumerator GetEnumerator() { return items.GetEnumerator(); }
+        public void CopyTo(Array array, int index) { ((System.Collections.ICollection)items).CopyTo(array, index); }
+        public bool IsSynchronized { get { return false; } }
+        public object SyncRoot { get { return this; } }
+        public bool IsFixedSize { get { return inner.IsFixedSize; } }
+        public bool IsReadOnly { get { return inner.IsReadOnly; } }
+        public int Add(object value) { return inner.Add(value); }
+        public void Clear() { inner.Clear(); }
+        public bool Contains(object value) { return items.Contains(value); }
+        public int IndexOf(object value) { return items.IndexOf(value); }
+        public void Insert(int index, object value) { inner.Insert(index, value); }
+        public void Remove(object value) { inner.Remove(value); }
+        public void RemoveAt(int index) { inner.Remove(items[index]); }
+
+        public object AddNew() { return binding.AddNew(); }
+        public bool AllowNew { get { return binding.AllowNew; } }
+        public bool AllowEdit { get { return binding.AllowEdit; } }
+        public bool AllowRemove { get { return binding.AllowRemove; } }
+        public bool SupportsChangeNotification { get { return true; } }
+        public bool SupportsSearching { get { return binding.SupportsSearching; } }
+        public bool SupportsSorting { get { return binding.SupportsSorting; } }
+        public bool IsSorted { get { return binding.IsSorted; } }
+        public PropertyDescriptor SortProperty { get { return binding.SortProperty; } }
+        public ListSortDirection SortDirection { get { return binding.SortDirection; } }
+        public void AddIndex(PropertyDescriptor property) { binding.AddIndex(property); }
+        public void ApplySort(PropertyDescriptor property, ListSortDirection direction) { binding.ApplySort(property, direction); }
+        public int Find(PropertyDescriptor property, object key) { return binding.Find(property, key); }
+        public void RemoveIndex(PropertyDescriptor property) { binding.RemoveIndex(property); }
+        public void RemoveSort() { binding.RemoveSort(); }
+
+        public PropertyDescriptorCollection GetItemProperties(PropertyDescriptor[] listAccessors)
+        {
+            return inner is ITypedList typed ? typed.GetItemProperties(listAccessors) : ListBindingHelper.GetListItemProperties(inner);
+        }
+        public string GetListName(PropertyDescriptor[] listAccessors) { return (inner as ITypedList)?.GetListName(listAccessors) ?? ""; }
+        public void CancelNew(int itemIndex) { (inner as ICancelAddNew)?.CancelNew(itemIndex); }
+        public void EndNew(int itemIndex) { (inner as ICancelAddNew)?.EndNew(itemIndex); }
+    }
+
     internal class GridLevel
     {
         readonly DgvEngine eng;
@@ -407,6 +482,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
         void ResetRows() { if (Index == 0) eng.Rows.Reset(); }
+        ViewList viewList;
         internal System.Collections.IList ChildList()
         {
             var p = Parent?.CurrentRow();
@@ -418,8 +494,10 @@ namespace Infragistics.Win.UltraWinGrid
             bool rebuild = V.Columns.Count == 0 || colMap.Values.Any(c => c.Band != Band)
                 || colMap.Any(p => p.Key.DataPropertyName != (p.Value.Descriptor?.Name ?? ""));
             V.DataSource = null;
+            viewList?.Detach();
+            viewList = list is System.Data.DataView ? new ViewList(list, V) : null;
             if (rebuild) { V.Columns.Clear(); colMap.Clear(); }
-            V.DataSource = list;
+            V.DataSource = (object)viewList ?? list;
             if (rebuild) BuildColumns();
             ApplyLayout();
         }
