@@ -55,6 +55,36 @@ Partial Public Class RIAAFormBase
         ' Any earlier binding on this property was removed above, because WinForms throws when a
         ' second binding targets the same property.
         control.DataBindings.Add(propertyName, dataSource, dataMember)
+        ShowChangesInAllBindings(dataSource, dataMember)
+    End Sub
+
+    ' A change the object reports for one bound property (e.g. IsDirtyChanged) is shown in every
+    ' binding to that object, as the .NET binding manager does; Mono's refreshes only the
+    ' changed property's own binding.
+    Private _bReadingBindings As Boolean
+    Private Sub ShowChangesInAllBindings(ByVal dataSource As Object, ByVal dataMember As String)
+        If TypeOf dataSource Is IList OrElse TypeOf dataSource Is System.ComponentModel.IListSource Then Exit Sub
+        Dim oProperty As System.ComponentModel.PropertyDescriptor = System.ComponentModel.TypeDescriptor.GetProperties(dataSource).Find(dataMember, True)
+        If oProperty Is Nothing Then Exit Sub
+        oProperty.RemoveValueChanged(dataSource, AddressOf DataSourceValueChanged)
+        oProperty.AddValueChanged(dataSource, AddressOf DataSourceValueChanged)
+    End Sub
+
+    Private Sub DataSourceValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If Me.IsDisposed Then Exit Sub
+        If Me.InvokeRequired Then
+            If Me.IsHandleCreated Then Me.BeginInvoke(New EventHandler(AddressOf DataSourceValueChanged), sender, e)
+            Exit Sub
+        End If
+        If _bReadingBindings Then Exit Sub
+        _bReadingBindings = True
+        Try
+            For Each oBinding As Binding In BindingContext(sender).Bindings
+                If oBinding.IsBinding Then oBinding.ReadValue()
+            Next
+        Finally
+            _bReadingBindings = False
+        End Try
     End Sub
 
 #End Region
