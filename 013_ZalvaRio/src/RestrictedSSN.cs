@@ -127,11 +127,13 @@ namespace ZalvaRio
             // The service save comes first and is not caught, so a failure there leaves the local
             // file, the pending changes and the dirty flag untouched.
             DrateRex.BL.CymeNia.RIAAWServiceProxy.SaveRestrictedSSN(ds);
-            // Re-downloading refreshes the local copy from the service; being offline is ignored
-            // and the in-memory table is written to the file instead.
+            // Re-downloading refreshes the local copy from the service and the list is read back
+            // from it, so new SSNs get their keys; being offline is ignored and the in-memory
+            // table is written to the file instead.
             try
             {
                 DrateRex.BL.DrateRexData.DataDownload.RestrictedSSN(false);
+                LoadExisting(false);
             }
             catch (DrateRex.BL.IsNotOnlineException exOffline)
             {
