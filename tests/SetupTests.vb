@@ -1,6 +1,6 @@
 Imports System.Threading
 Imports System.Windows.Forms
-Imports Infragistics.Win.UltraWinGrid
+Imports Timer = System.Windows.Forms.Timer
 Imports DrateRex.BL.AlleRix
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.DorvaTor
@@ -8,6 +8,8 @@ Imports DrateRex.BL.ObtaTro
 Imports DrateRex.BL.QualeDor
 Imports DrateRex.BL.RIAAActionsSetup
 Imports DrateRex.BL.RenvaTor
+Imports Infragistics.Win.UltraWinGrid
+Imports Infragistics.Win.UltraWinToolbars
 Imports Normetra.Utils
 Imports RIAAUser
 Imports SyraBex
@@ -17,7 +19,8 @@ Imports Xunit
 ''' The setup and administration jobs through the client's supporting-data classes against the
 ''' running server, signed in as the sample state user: the agency profile, a location, an action, a
 ''' claim type, a vendor, a poverty guideline, a user with a role, a code, a document type, a fund
-''' program's DMS line item and (as the agency's worker) a county's budget.
+''' program's DMS line item and (as the agency's worker) a county's budget; and the system
+''' utilities' screens: restricted SSNs, messages, application exceptions and ineligible clients.
 ''' </summary>
 <Collection("Desktop")>
 Public Class SetupTests
@@ -287,6 +290,131 @@ Public Class SetupTests
         Assert.True(CInt(oSaved("AgencyLocationKey")) > 0)
         Assert.Equal(1, oRows.Select("MainLocationKey = True").Length)
         Assert.True(CBool(oSaved("MainLocationKey")))
+    End Sub
+
+    ' A nine-digit SSN no earlier run has used.
+    Private Shared ReadOnly sSSN As String = (300000000 + New Random().Next(99999999)).ToString()
+
+    ' Presses the button of that text on each message box the screen shows, as a user answers it.
+    Private Shared Function AnswerMessageBoxes(ByVal sButton As String, ByVal oShown As List(Of String)) As Timer
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oForm As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                    If oForm.GetType().Name = "MessageBoxForm" AndAlso oForm.Visible Then
+                        oShown.Add(CStr(oForm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(oForm)))
+                        oForm.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = sButton).PerformClick()
+                    End If
+                Next
+            End Sub
+        oTimer.Start()
+        Return oTimer
+    End Function
+
+    <Fact>
+    Public Sub AnSSNAddedOnRestrictedApplicantsIsRestrictedAtIntakeUntilRemoved()
+        SignIn(1, "admin", "riaa")
+        Dim bAdded, bRemoved As Boolean
+        Dim oShown As New List(Of String)
+        Using oForm As New DrateRex.BL.CaltaTro.RestrictedApplicantsFrm, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oForm.Show()
+            CType(oForm.Controls.Find("cmdAddNew", True)(0), Button).PerformClick()
+            oForm.Controls.Find("umeSSN", True)(0).Text = sSSN
+            oForm.ValidateChildren()
+            CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+            ' The intake checks a new applicant against the cached list (App.Application).
+            bAdded = New ZalvaRio.RestrictedSSN(False).IsRestricted(sSSN)
+
+            ' The list's popup menu removes the SSN selected in it.
+            Dim lbRestApps As ListBox = CType(oForm.Controls.Find("lbRestApps", True)(0), ListBox)
+            lbRestApps.SelectedIndex = lbRestApps.FindStringExact(sSSN)
+            Dim utmPopUps As UltraToolbarsManager = CType(oForm.GetType().GetField("_utmPopUps", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(oForm), UltraToolbarsManager)
+            oForm.GetType().GetMethod("utmPopUps_ToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oForm, New Object() {utmPopUps, New ToolClickEventArgs(utmPopUps.Tools("RemoveRestricted"))})
+            bRemoved = Not New ZalvaRio.RestrictedSSN(False).IsRestricted(sSSN)
+        End Using
+
+        Assert.Empty(oShown)
+        Assert.True(bAdded)
+        Assert.True(bRemoved)
+        Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted("123456789"))
+    End Sub
+
+    <Fact>
+    Public Sub AMessageSentToAnAgencyIsReadByItsUser()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oForm As New DrateRex.BL.CaltaTro.SendMessageFrm, oGuard As Timer = AnswerMessageBoxes("No", oShown)
+            oForm.Show()
+            CType(oForm.Controls.Find("cboAgencyKey", True)(0), UltraCombo).Value = 2
+            oForm.Controls.Find("txtSubject", True)(0).Text = "Meeting " & sRun
+            oForm.Controls.Find("txtMessage", True)(0).Text = "Staff meeting moved to Monday."
+
+            CType(oForm.Controls.Find("cmdSend", True)(0), Button).PerformClick()
+        End Using
+
+        SignIn(2, "worker", "riaa")
+        Dim oMessages As New Messages
+        oMessages.LoadExisting(True)
+        Dim oRead As DataRow = oMessages.ObjectData.Select("Subject = 'Meeting " & sRun & "'").Single()
+        Assert.Equal("Staff meeting moved to Monday.", CStr(oRead("MessageText")))
+        Assert.Equal("Sam State", CStr(oRead("UserFullName")))
+        Assert.Equal(Today, CDate(oRead("dteSent")).Date)
+        Assert.True(oMessages.HasActiveMessages)
+        Assert.Equal({"Message sent successfully would you like to sent another?"}, oShown)
+    End Sub
+
+    <Fact>
+    Public Sub AnApplicationExceptionAddedIsListedWithAnEightCharacterCode()
+        SignIn(1, "admin", "riaa")
+        Using oForm As New DrateRex.BL.MileRio.ApplicationExceptionsFrm
+            oForm.Show()
+            oForm.Controls.Find("ApplicationNumberTxt", True)(0).Text = "1503"
+            oForm.Controls.Find("ReasonTxt", True)(0).Text = "Reason " & sRun
+            oForm.ValidateChildren()
+
+            CType(oForm.Controls.Find("AddBtn", True)(0), Button).PerformClick()
+
+            Dim oGrid As UltraGrid = CType(oForm.Controls.Find("grdExceptions", True)(0), UltraGrid)
+            Dim oRow As UltraGridRow = oGrid.Rows.Cast(Of UltraGridRow)().Single(Function(r) CStr(r.Cells("ExceptionReason").Value) = "Reason " & sRun)
+            Assert.Equal(1503, CInt(oRow.Cells("ApplicationKey").Value))
+            Assert.Matches("^[A-Z0-9]{8}$", CStr(oRow.Cells("ExceptionCode").Value))
+            Assert.Equal("Sam State", CStr(oRow.Cells("UserFullName").Value))
+            Assert.Equal(1, CInt(oRow.Cells("AgencyKey").Value))
+            Assert.True(CInt(oRow.Cells("EAPApplicationExceptionKey").Value) > 0)
+            Assert.IsType(Of Date)(oRow.Cells("CreatedDate").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnIneligibleClientSavedIsListedForTheAgencyUntilRemoved()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oForm As New DrateRex.BL.MileRio.IneligibleClientsFrm, oGuard As Timer = AnswerMessageBoxes("Yes", oShown)
+            oForm.Show()
+            Dim oGrid As UltraGrid = CType(oForm.Controls.Find("ClientGrd", True)(0), UltraGrid)
+            ' A new client is a new row of the grid, which the user clicks to fill in.
+            CType(oForm.Controls.Find("NewUpdateClientBtn", True)(0), Button).PerformClick()
+            oGrid.ActiveRow = oGrid.Rows(oGrid.Rows.Count - 1)
+            oForm.Controls.Find("FirstNameTxt", True)(0).Text = "Ivy"
+            oForm.Controls.Find("LastNameTxt", True)(0).Text = "Ineligible " & sRun
+            oForm.Controls.Find("SSNMtb", True)(0).Text = sSSN
+            oForm.Controls.Find("ReasonTxt", True)(0).Text = "Fraud finding"
+            oForm.ValidateChildren()
+            CType(oForm.Controls.Find("SaveBtn", True)(0), Button).PerformClick()
+
+            Dim oSaved As UltraGridRow = oGrid.Rows.Cast(Of UltraGridRow)().Single(Function(r) CStr(r.Cells("LastName").Value) = "Ineligible " & sRun)
+            Assert.True(CInt(oSaved.Cells("IneligiblePersonKey").Value) > 0)
+            Assert.Equal(sSSN, CStr(oSaved.Cells("SSN").Value))
+            Assert.Equal("State Energy Office", CStr(oSaved.Cells("AgencyName").Value))
+            Assert.False(oSaved.Hidden)
+
+            oGrid.ActiveRow = oSaved
+            CType(oForm.Controls.Find("RemoveClientBtn", True)(0), Button).PerformClick()
+
+            Assert.Empty(oGrid.Rows.Cast(Of UltraGridRow)().Where(Function(r) CStr(r.Cells("LastName").Value) = "Ineligible " & sRun))
+            Assert.Equal(1, oGrid.Rows.Cast(Of UltraGridRow)().Count(Function(r) CStr(r.Cells("LastName").Value) = "Sample"))
+            Assert.Equal({"Are you sure you want to remove: Ivy Ineligible " & sRun & " from the ineligible clients list?"}, oShown)
+        End Using
     End Sub
 
 End Class
