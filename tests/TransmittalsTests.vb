@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports DrateRex.BL.CaltaTro
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.RIAAReportLogic
@@ -104,7 +105,7 @@ Public Class TransmittalsTests
     End Sub
 
     <Fact>
-    Public Sub ABatchOfClaimsCreatedForTheQualifiedApplicationsIsReadBackByItsBatch()
+    Public Sub ABatchOfClaimsCreatedForTheQualifiedApplicationsIsPrintedByItsName()
         SignIn(2, "worker", "riaa")
         Dim sBatch As String = "Crisis top-up " & Guid.NewGuid().ToString("N").Substring(0, 6)
         ' The criteria row as BatchClaimsFrm builds it: regular-fund electric claims of 2026 in
@@ -145,11 +146,16 @@ Public Class TransmittalsTests
 
         Assert.Equal(New Double() {1, 50}, RIAAWServiceProxy.CreateBatchClaims(oClaimsDS, 1, 50D))
 
-        ' The batch report finds the batch in the list of batches and reads its claims by its key.
-        Dim oBatch As DataRow = RIAAWServiceProxy.ChkBatchClaimID("").Select("BatchClaimID = '" & sBatch & "'").Single()
-        Dim oRead As DataTable = RIAAWServiceProxy.GetBatchClaimsByBatchId(CStr(oBatch("BatchClaimKey")))
-        Assert.Equal("Evans, Eve", oRead.Rows.Cast(Of DataRow)().Single()("HoHName"))
-        Assert.Equal(50D, CDec(oRead.Rows(0)("ClaimAmount")))
+        ' As the batch claims screen's Print does: the batch report screen opens on the batch by its
+        ' name and prints its claims.
+        Dim sText As String = ReportLogicTests.ReportShown(
+            Sub(oMain)
+                SysUtils.ShowBatchClaimsReportFrm(oMain, "BatchClaimsFrm", sBatch)
+                CType(oMain.MdiChildren.Single().Controls.Find("cmdPrint", True)(0), Button).PerformClick()
+            End Sub)
+        Assert.Contains(sBatch, sText)
+        Assert.Equal(1, (sText.Length - sText.Replace("Evans, Eve", "").Length) \ "Evans, Eve".Length)
+        Assert.Contains("Crisis", sText)
     End Sub
 
     <Fact>

@@ -28,9 +28,9 @@ Public Class BatchClaimsReportFrm
             cboMassClaimBatches.DataSource = tblMC
             cboMassClaimBatches.DisplayMember = "BatchClaimID"
             cboMassClaimBatches.ValueMember = "BatchClaimKey"
-            ' Must follow the ValueMember assignment, because the caller's batch is matched
-            ' against the BatchClaimKey column.
-            cboMassClaimBatches.SelectedValue = _BatchID
+            ' The caller names its batch (BatchClaimsFrm passes the batch name), so the batch is
+            ' found by the BatchClaimID shown.
+            cboMassClaimBatches.SelectedIndex = cboMassClaimBatches.FindStringExact(_BatchID)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
