@@ -17,15 +17,16 @@ Public Class ReportLogicTests
 
     ' Runs a Print method with an MDI main form as its parent and returns the text of the report it
     ' showed (the last, when it showed several); the viewers and the main form are closed. Message
-    ' boxes fail the test instead of waiting for a user.
+    ' boxes fail the test instead of waiting for a user, but for a question containing sYesTo, which
+    ' is answered Yes.
     Friend Shared Function ReportShown(ByVal oPrint As Action(Of Form)) As String
         Return ReportsShown(oPrint).Last()
     End Function
 
-    Friend Shared Function ReportsShown(ByVal oPrint As Action(Of Form)) As List(Of String)
+    Friend Shared Function ReportsShown(ByVal oPrint As Action(Of Form), Optional ByVal sYesTo As String = Nothing) As List(Of String)
         Dim oShown As New List(Of String)
         Dim oTexts As New List(Of String)
-        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = CloseMessageBoxes(oShown)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = CloseMessageBoxes(oShown, sYesTo)
             oMain.Show()
             oPrint(oMain)
             Application.DoEvents()
@@ -38,14 +39,19 @@ Public Class ReportLogicTests
         Return oTexts
     End Function
 
-    Friend Shared Function CloseMessageBoxes(ByVal oShown As List(Of String)) As Timer
+    Friend Shared Function CloseMessageBoxes(ByVal oShown As List(Of String), Optional ByVal sYesTo As String = Nothing) As Timer
         Dim oTimer As New Timer With {.Interval = 100}
         AddHandler oTimer.Tick,
             Sub()
                 For Each oForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If oForm.GetType().Name = "MessageBoxForm" Then
                         Dim oText As Reflection.FieldInfo = oForm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                        oShown.Add(oForm.Text & ": " & If(oText Is Nothing, "", CStr(oText.GetValue(oForm))))
+                        Dim sText As String = If(oText Is Nothing, "", CStr(oText.GetValue(oForm)))
+                        If sYesTo IsNot Nothing AndAlso sText.Contains(sYesTo) Then
+                            oForm.DialogResult = DialogResult.Yes
+                            Continue For
+                        End If
+                        oShown.Add(oForm.Text & ": " & sText)
                         oForm.Close()
                     End If
                 Next

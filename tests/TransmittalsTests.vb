@@ -1,15 +1,16 @@
 Imports System.Windows.Forms
 Imports DrateRex.BL.CaltaTro
 Imports DrateRex.BL.CymeNia
+Imports DrateRex.BL.LordaRio
 Imports DrateRex.BL.RIAAReportLogic
 Imports DrateRex.BL.TorsaLio
 Imports Normetra.Utils
 Imports Xunit
 
 ''' <summary>
-''' Transmittals, payments, batch claims, audit setup and monitoring through the client's classes against the
-''' running server (and the ADMS stand-in), signed in as the worker of Monroe Community Action on the
-''' sample data: Eve Evans (application 1401) with two approved regular-fund electric claims of
+''' Transmittals, payments, batch claims, audit setup and monitoring, and their reports, through the client's
+''' classes against the running server (and the ADMS stand-in), signed in as the worker of Monroe Community
+''' Action on the sample data: Eve Evans (application 1401) with two approved regular-fund electric claims of
 ''' Wabash Valley Electric (vendor 1401, 210 and 90 dollars) and two gas claims of Owen County Gas
 ''' (vendor 1402, 75 dollars and none) not yet on a transmittal.
 ''' </summary>
@@ -210,6 +211,52 @@ Public Class TransmittalsTests
         oReread.SessionKey = nKey
         Assert.Equal("Files complete", oReread.CurrentSession.Comments.Rows.Cast(Of DataRow)().Single()("Comment"))
         Assert.Equal(2, oReread.CurrentSession.Applications.Rows.Count)
+    End Sub
+
+    ' Prints from the transmittal select screen of the type as its menu item opens it, for the number
+    ' typed in.
+    Private Shared Sub PrintSelected(ByVal oMain As Form, ByVal eType As TransmittalSelectType, ByVal sNumber As String)
+        TransmittalActivator.ShowTransmittalSelectFrm(oMain, eType)
+        Dim oFrm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "TransmittalSelect")
+        oFrm.Controls.Find("txtSelect", True)(0).Text = sNumber
+        CType(oFrm.Controls.Find("bthPrint", True)(0), Button).PerformClick()
+        oFrm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheTransmittalOfARunIsReprintedWithItsBreakdownByLocationAndItsBatchByCounty()
+        SignIn(2, "worker", "riaa")
+        Dim sNmbr As String = CStr(RunBatch().Rows(0)("TransmittalNmbr")).Trim
+
+        ' Reprint Individual Transmittal, the breakdown by remote location asked for too.
+        Dim aTrans As List(Of String) = ReportLogicTests.ReportsShown(Sub(oMain) PrintSelected(oMain, TransmittalSelectType.IndividualTransmittal, sNmbr), "Breakdown by Remote Location")
+        Dim sCounty As String = ReportLogicTests.ReportShown(Sub(oMain) PrintSelected(oMain, TransmittalSelectType.TransmittalsByCounty, CStr(_nBatch)))
+
+        Assert.Equal(2, aTrans.Count)
+        Assert.Contains("Evans", aTrans(0))
+        Assert.Contains((210D).ToString("c"), aTrans(0))
+        Assert.Contains((90D).ToString("c"), aTrans(0))
+        ' Both claims were taken at Eve Evans's location, from the regular fund.
+        Assert.Contains(sNmbr, aTrans(1))
+        Assert.Contains("Ellettsville Outreach  Regular EAP  2  " & (300D).ToString("c"), aTrans(1))
+        Assert.Contains("Claims:  2" & vbLf, aTrans(1))
+        Assert.Contains("Monroe", sCounty)
+        Assert.Contains(sNmbr, sCounty)
+        Assert.Contains((300D).ToString("c"), sCounty)
+        Assert.DoesNotContain("Able", sCounty)
+    End Sub
+
+    <Fact>
+    Public Sub TheUnpaidTransmittalsReportLeavesOutThePaidOnes()
+        SignIn(2, "worker", "riaa")
+
+        ' As the Unpaid Transmittals menu item runs it.
+        Dim sText As String = ReportLogicTests.ReportShown(Sub(oMain) TransmittalActivator.ShowUnpaidTransmittalsRpt(oMain))
+
+        ' T-1502 (600 dollars of Monroe Propane) is unpaid; T-1501 was paid 12/15/2025.
+        Assert.Contains("T-1502", sText)
+        Assert.Contains((600D).ToString("c"), sText)
+        Assert.DoesNotContain("T-1501", sText)
     End Sub
 
 End Class

@@ -29,6 +29,7 @@ Public Class PlainReport
     Private _oHeaderRows As New List(Of DataDynamics.ActiveReports.ARControl)
     Private _oCaptions As New List(Of DataDynamics.ActiveReports.Label)
     Private _sTotalFields As New List(Of String)
+    Private _sTotalFormats As New List(Of String)
     Private _oGroupTotals As New List(Of DataDynamics.ActiveReports.TextBox)
     Private _oReportTotals As New List(Of DataDynamics.ActiveReports.TextBox)
     Private _nGroupSums() As Decimal = New Decimal() {}
@@ -134,7 +135,7 @@ Public Class PlainReport
 
     ''' <summary>
     ''' A detail column: a text box bound to sDataField, with its caption in the page header's
-    ''' caption line. A total column is summed per group and for the report.
+    ''' caption line. A total column is summed per group and for the report, in its own format.
     ''' </summary>
     Protected Function DetailField(ByVal sDataField As String, ByVal sCaption As String, ByVal nWidth As Single, Optional ByVal sOutputFormat As String = "", Optional ByVal bTotal As Boolean = False) As DataDynamics.ActiveReports.TextBox
         Dim oCaption As DataDynamics.ActiveReports.Label = NewLabel("lbl" & sDataField, sCaption, _nDetailLeft, 0.0!, nWidth)
@@ -148,6 +149,7 @@ Public Class PlainReport
         If bTotal Then
             If _txtReportCount Is Nothing Then _txtReportCount = NewTotal(Me.ReportFooter, "txtReportCount", "Count")
             _sTotalFields.Add(sDataField)
+            _sTotalFormats.Add(sOutputFormat)
             If Not _txtGroupCount Is Nothing Then _oGroupTotals.Add(NewTotal(Me.GroupFooter1, "txtGroup" & sDataField, sCaption))
             _oReportTotals.Add(NewTotal(Me.ReportFooter, "txtTotal" & sDataField, sCaption))
             ReDim Preserve _nGroupSums(_sTotalFields.Count - 1)
@@ -295,7 +297,7 @@ Public Class PlainReport
         If _txtGroupCount Is Nothing Then Exit Sub
         _txtGroupCount.Text = CStr(_nGroupCount)
         For i As Integer = 0 To _oGroupTotals.Count - 1
-            _oGroupTotals(i).Text = Format(_nGroupSums(i), "c")
+            _oGroupTotals(i).Text = Format(_nGroupSums(i), _sTotalFormats(i))
         Next
     End Sub
 
@@ -303,7 +305,7 @@ Public Class PlainReport
         If _txtReportCount Is Nothing Then Exit Sub
         _txtReportCount.Text = CStr(_nReportCount)
         For i As Integer = 0 To _oReportTotals.Count - 1
-            _oReportTotals(i).Text = Format(_nReportSums(i), "c")
+            _oReportTotals(i).Text = Format(_nReportSums(i), _sTotalFormats(i))
         Next
     End Sub
 
