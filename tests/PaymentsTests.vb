@@ -4,15 +4,18 @@ Imports System.Windows.Forms
 Imports DrateRex.BL.CaltaTro
 Imports DrateRex.BL.CymeNia
 Imports DrateRex.BL.LordaRio
+Imports DrateRex.BL.MileRio
 Imports DrateRex.BL.TorsaLio
+Imports Infragistics.Win.UltraWinGrid
 Imports Normetra.Utils
 Imports Xunit
 
 ''' <summary>
-''' What the payment and transmittal parts (024, 030) do without a person, through their own classes
-''' against the running server, signed in as the worker of Monroe Community Action on the sample
-''' data: the EDI file of a transmittal run, the vendor's response file read back into its corrected
-''' and rejected claims reports, and the fiscal summary's totals.
+''' What the payment, transmittal, setup and audit parts (024, 028, 029, 030) do without a person,
+''' through their own classes against the running server, signed in as the worker of Monroe Community
+''' Action on the sample data: the EDI file of a transmittal run, the vendor's response file read back
+''' into its corrected and rejected claims reports, the fiscal summary's totals, the report of the
+''' transmittals sent to fiscal, the budget utilization, the audit screen and the notify letter flags.
 ''' </summary>
 <Collection("Desktop")>
 Public Class PaymentsTests
@@ -157,6 +160,68 @@ Public Class PaymentsTests
             oFrm.Close()
         End Using
         Assert.True(oShown.Count = 0, String.Join(vbLf, oShown))
+    End Sub
+
+    <Fact>
+    Public Sub TheReportOfTheTransmittalsSentToFiscalPrintsTheSelfPayVendorsApartToo()
+        ClientStart.SignIn(2, "worker", "riaa")
+        ' T-1601 of Bob Baker's self-pay vendor (40 dollars) and T-1502 of Monroe Propane marked and
+        ' sent to fiscal today, then printed, as the Send to Fiscal screen's Print does.
+        Dim aReports As List(Of String) = ReportLogicTests.ReportsShown(
+            Sub(oMain)
+                Dim oPay As New Payments(oMain)
+                oPay.AddToList(1601)
+                oPay.AddToList(1502)
+                Assert.Equal("", oPay.SendToFiscal())
+                oPay.SentToFiscalReport(Today)
+            End Sub)
+
+        Assert.Equal(2, aReports.Count)
+        Assert.Contains("T-1502", aReports(0))
+        Assert.Contains("T-1601", aReports(0))
+        ' The self-pay summary: the self-pay vendor's transmittals only.
+        Assert.Contains("Baker Self Pay", aReports(1))
+        Assert.Contains("T-1601", aReports(1))
+        Assert.Contains((40D).ToString("c"), aReports(1))
+        Assert.DoesNotContain("T-1502", aReports(1))
+    End Sub
+
+    <Fact>
+    Public Sub TheBudgetUtilizationScreenShowsEachFundsBudgetWhatIsObligatedAndWhatRemains()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            ' As the Current Budget Utilization menu item opens it on the agency's program year.
+            SuppData.ShowCurrentBudgetUtilizationFrm(oMain, 2026)
+            Dim oFrm As Form = oMain.MdiChildren.Single()
+            Dim oRows As Dictionary(Of String, UltraGridRow) = CType(oFrm.Controls.Find("ugdBudgets", True)(0), UltraGrid).Rows.Cast(Of UltraGridRow)().ToDictionary(Function(r) CStr(r.Cells("FundName").Value))
+            oFrm.Close()
+
+            Assert.True(oShown.Count = 0, String.Join(vbLf, oShown))
+            Assert.Equal(New String() {"Crisis", "Monroe Local Fund", "Regular EAP"}, oRows.Keys.OrderBy(Function(s) s).ToArray())
+            Assert.Equal(200000D, CDec(oRows("Regular EAP").Cells("BudgetAmount").Value))
+            ' The local fund's one claim: Bob Baker's 200 dollars.
+            Assert.Equal(New Decimal() {5000D, 200D, 4800D}, New String() {"BudgetAmount", "ObligatedAmount", "RemainingAmount"}.Select(Function(c) CDec(oRows("Monroe Local Fund").Cells(c).Value)).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheNotifyLetterFlagUtilityFlagsTheApplicationsWhoseLetterWasPrinted()
+        ClientStart.SignIn(1, "admin", "riaa")
+        ' Dee Dunn's letter (application 1504) was printed but her application never flagged; Carl
+        ' Cole (1505) has had no letter.
+        Assert.False(New DrateRex.BL.App.Application(1504).NotifyLetterPrinted)
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            ' As the System Utilities menu's Set Notify Letter Flag does.
+            SysUtils.RunSetNotifyFlagUtil(oMain)
+        End Using
+
+        Assert.Equal(New String() {"EVDELIN: The notification letter flags have been set."}, oShown.ToArray())
+        Assert.True(New DrateRex.BL.App.Application(1504).NotifyLetterPrinted)
+        Assert.False(New DrateRex.BL.App.Application(1505).NotifyLetterPrinted)
     End Sub
 
 End Class

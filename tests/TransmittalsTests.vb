@@ -213,6 +213,51 @@ Public Class TransmittalsTests
         Assert.Equal(2, oReread.CurrentSession.Applications.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub AMonitoringSessionsListsAndSummaryLetterShowItsApplicationsTransmittalsAndFinding()
+        SignIn(2, "worker", "riaa")
+        Dim sTitle As String = "Letter " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        ' A session of the applications taken on 02/10/2026: Bob Baker's (1502), with his transmittals
+        ' T-1502 and T-1601.
+        Dim oMonitor As New Monitor(2)
+        Dim oHeader As DataRow = oMonitor.AgencySessions.SessionsList.NewRow()
+        oHeader("SessionTitle") = sTitle
+        oHeader("AppCount") = 5
+        oHeader("AppStartDate") = #2/10/2026#
+        oHeader("AppEndDate") = #2/10/2026#
+        oMonitor.AgencySessions.SessionsList.Rows.Add(oHeader)
+        oMonitor.SessionKey = CInt(oHeader("SessionKey"))
+        Dim nKey As Integer = oMonitor.AgencySessions.PullCurrentSession()
+        oHeader("SessionKey") = nKey
+        oHeader.Table.AcceptChanges()
+        oMonitor.SessionKey = nKey
+        ' A finding on vendor payments with the action it requires.
+        Dim oFinding As DataRow = oMonitor.CurrentSession.Findings.NewRow()
+        oFinding("CategoryKey") = 3
+        oFinding("SeverityKey") = 3
+        oMonitor.CurrentSession.Findings.Rows.Add(oFinding)
+        Dim oAction As DataRow = oMonitor.CurrentSession.RequiredActions.NewRow()
+        oAction("CategoryKey") = 3
+        oAction("ActionText") = "Pay vendors within 30 days"
+        oMonitor.CurrentSession.RequiredActions.Rows.Add(oAction)
+        oMonitor.AgencySessions.SaveCurrentSession()
+
+        ' As the monitoring screen's Print List and Print Letter do.
+        Dim oReports As New DrateRex.BL.CaltaTro.Reports
+        Dim aList As List(Of String) = ReportLogicTests.ReportsShown(Sub(oMain) oReports.PrintMonitorSessionApplicationListReport(oMain, nKey))
+        Dim sLetter As String = ReportLogicTests.ReportShown(Sub(oMain) oReports.PrintMonitorSessionSummaryLetterReport(oMain, nKey))
+
+        Assert.Equal(2, aList.Count)
+        Assert.Contains("Baker, Bob", aList(0))
+        Assert.DoesNotContain("Able", aList(0))
+        Assert.Contains("T-1502", aList(1))
+        Assert.Contains("T-1601", aList(1))
+        Assert.DoesNotContain("T-1501", aList(1))
+        Assert.Contains(sTitle, sLetter)
+        Assert.Contains("Vendor Payments", sLetter)
+        Assert.Contains("Pay vendors within 30 days", sLetter)
+    End Sub
+
     ' Prints from the transmittal select screen of the type as its menu item opens it, for the number
     ' typed in.
     Private Shared Sub PrintSelected(ByVal oMain As Form, ByVal eType As TransmittalSelectType, ByVal sNumber As String)

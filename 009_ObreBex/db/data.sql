@@ -286,6 +286,21 @@ INSERT INTO MonitorCategories VALUES (1, 'Eligibility'), (2, 'Documentation'), (
 INSERT INTO MonitorInterviewQuestions VALUES (1, 'How are applicants told about the program?', 1),
  (2, 'How are income documents checked?', 1);
 
+-- ===== Issue 9: a self-pay vendor (vendor type Self Pay, internal ID 173) with a transmittal of Bob
+-- Baker's 40-dollar claim not yet sent to fiscal (the self-pay summary of the transmittals sent to
+-- fiscal), and a letter printed for Dee Dunn (1504) whose application was never flagged (the notify
+-- letter flag utility).
+INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, VendorTypeCK,
+    VendorTypeName, IsElectric, IsHeatingFuel, IsBulkFuel, IsActive) VALUES
+ (1601, 2, 'S160', 'Baker Self Pay', '20 Oak Ave', 'Ellettsville', 'IN', '47429', 173, 'Self Pay', 0, 1, 1, 1);
+INSERT INTO Transmittals (TransmittalKey, TransmittalNmbr, AgencyKey, EAPVendorKey, dteTransmittal) VALUES
+ (1601, 'T-1601', 2, 1601, '2026-03-02 00:00:00');
+INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorKey, EAPFPKey, ClaimTypeCK, ClaimStatusCK,
+    UserKey, BillToName, AccountNmbr, dteClaim, ClaimAmount, TransmittalKey) VALUES
+ (1601, 1502, 3, 1601, 1, 46, 31, 2, 'Bob Baker', 'P-2002', '2026-03-01 00:00:00', 40, 1601);
+INSERT INTO NotificationLetters (NotificationLetterKey, ApplicationKey, AgencyKey, BatchNmbr, PrintNmbr, dtePrinted) VALUES
+ (1502, 1504, 1, 1, 1, '2025-12-10 00:00:00');
+
 -- ===== Main window (issue 10): the sample vendors have empty text where none was given, as the vendor
 -- class (006 Vendor) reads its fields without a null check (Vendors screen).
 UPDATE EAPVendor SET Address2 = COALESCE(Address2, ''), Zip4 = COALESCE(Zip4, ''), County = COALESCE(County, 0),
