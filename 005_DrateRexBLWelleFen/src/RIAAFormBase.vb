@@ -58,12 +58,12 @@ Partial Public Class RIAAFormBase
         ShowChangesInAllBindings(dataSource, dataMember)
     End Sub
 
-    ' A change the object reports for one bound property (e.g. IsDirtyChanged) is shown in every
-    ' binding to that object, as the .NET binding manager does; Mono's refreshes only the
-    ' changed property's own binding.
+    ' A change the object reports for one bound property through its <Property>Changed event (e.g.
+    ' IsDirtyChanged) is shown in every binding to that object, as the .NET binding manager does;
+    ' Mono's refreshes only the changed property's own binding.
     Private _bReadingBindings As Boolean
     Private Sub ShowChangesInAllBindings(ByVal dataSource As Object, ByVal dataMember As String)
-        If TypeOf dataSource Is IList OrElse TypeOf dataSource Is System.ComponentModel.IListSource Then Exit Sub
+        If dataSource Is Nothing OrElse dataSource.GetType().GetEvent(dataMember & "Changed") Is Nothing Then Exit Sub
         Dim oProperty As System.ComponentModel.PropertyDescriptor = System.ComponentModel.TypeDescriptor.GetProperties(dataSource).Find(dataMember, True)
         If oProperty Is Nothing Then Exit Sub
         oProperty.RemoveValueChanged(dataSource, AddressOf DataSourceValueChanged)
