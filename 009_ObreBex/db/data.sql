@@ -367,8 +367,7 @@ INSERT INTO CodeCategories VALUES (2, 'Denial'), (6, 'How Calculated'), (14, 'Ph
  (37, 'Insurance Types'), (38, 'Education'), (39, 'Residency Types'), (40, 'Employment Types'), (41, 'Local Fund Status'),
  (42, 'Referral Options'), (45, 'Languages'), (51, 'Cooling Sources'), (52, 'Denial Reasons');
 
--- ===== Each sample member is a person (PersonKey: the client search joins people to their applications
--- by it); members with the same SSN are the same person.
-UPDATE ApplicationMembers SET PersonKey = (SELECT MIN(m.AppMemberKey) FROM ApplicationMembers m WHERE m.SSN = ApplicationMembers.SSN)
-WHERE PersonKey IS NULL AND COALESCE(SSN, '') <> '';
-UPDATE ApplicationMembers SET PersonKey = AppMemberKey WHERE PersonKey IS NULL;
+-- ===== The sample members are people as saving a member makes them (ApplicationMembers_cod): the
+-- members of one SSN and name are one person, keyed by the first of them (client search).
+UPDATE ApplicationMembers SET PersonKey = (SELECT MIN(p.AppMemberKey) FROM ApplicationMembers p
+    WHERE (p.SSN, p.FirstName, p.LastName) = (ApplicationMembers.SSN, ApplicationMembers.FirstName, ApplicationMembers.LastName)) WHERE PersonKey IS NULL;
