@@ -662,7 +662,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             Grid = grid; Band = band; ListObject = item; ParentRow = parent;
             Cells = new CellsCollection(this);
-            ChildBands = new ChildBandsCollection(this);
+            childBands = new ChildBandsCollection(this);
         }
         internal GridEngine Grid;
         internal RowsCollection Owner;
@@ -670,7 +670,9 @@ namespace Infragistics.Win.UltraWinGrid
         public object ListObject { get; internal set; }
         public UltraGridRow ParentRow { get; }
         public CellsCollection Cells { get; }
-        public ChildBandsCollection ChildBands { get; }
+        // A row of a band without child bands has none (null).
+        readonly ChildBandsCollection childBands;
+        public ChildBandsCollection ChildBands { get { return childBands.Count == 0 ? null : childBands; } }
         public Appearance Appearance { get; set; } = new Appearance();
         public Activation Activation { get; set; }
         public bool Hidden { get; set; }
