@@ -231,8 +231,8 @@ CREATE TABLE ApplicationMemberIncomeDetails (ApplicationMemberIncomeDetailKey IN
     IncomeLineTotal MONEY, IncomeTypeCK INT, IncomeFrequencyTypeKey INT, LineTotalWasOverridden BIT, IsSelected
     BIT);
 CREATE TABLE MembertoAgencyRelationships (AppMemberKey INT, ApplicationKey INT, AgencyKey INT, SignRelatCK INT);
-CREATE TABLE ApplicationNotes (ApplicationNoteKey INTEGER PRIMARY KEY, ApplicationKey INT, UserKey INT, dteNote DATETIME, Topic VARCHAR(100),
-    Notes TEXT, Internal BIT, UniqueKey VARCHAR(36));
+CREATE TABLE ApplicationNotes (ApplicationNoteKey INTEGER PRIMARY KEY, ApplicationKey INT, Topic VARCHAR(100), Notes TEXT,
+    dteNote DATETIME, UserKey INT, Internal BIT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationActions (ApplicationActionKey INTEGER PRIMARY KEY, ApplicationKey INT, ActionKey INT, UserKey INT, dteAction DATETIME,
     Notes TEXT, UniqueKey VARCHAR(36));
 CREATE TABLE ApplicationClaims (ClaimKey INTEGER PRIMARY KEY, ApplicationKey INT, LocationKey INT, EAPVendorKey INT, EAPFPKey INT, ClaimTypeCK
