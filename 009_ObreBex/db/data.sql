@@ -166,7 +166,7 @@ INSERT INTO AuditQuestionAnswers VALUES (1, 1, 'Yes', 1, 1), (2, 1, 'No', 0, 2),
 -- Five applications (keys 1501-1505) the reports filter between: two of Monroe Community Action in
 -- program year 2026 at different locations, dates, vendors and ownership, one of its previous year,
 -- one of the state agency, and one that shares an SSN and address with the first; their members,
--- claims (sent, paid, unsent), referrals, actions, trash bags, exceptions, warnings, audits and
+-- claims (sent, paid, unsent), referrals, actions, a note, trash bags, exceptions, warnings, audits and
 -- notification letters. A TANF income code and a vendor under master vendor 2 with its own program.
 INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
  (1525, 7, 'TANF', 'TANF', 1525, 9);
@@ -179,15 +179,15 @@ INSERT INTO Application (ApplicationKey, AgencyKey, LocationKey, UserKey, dteApp
     BenefitRegular, BenefitCrisis, MatrixPoints, ElectricEAPVendorKey, HeatEAPVendorKey, ElectricAccountNumber,
     HeatAccountNumber, VendorSponsoredProgramKey, HasEAPApp, AppliedAt, NotifyLetterPrinted, WaterBenefitAmount,
     dteWaterService, SpecialReview) VALUES
- (1501, 2, 2, 2, '2025-11-05 09:00:00', 2026, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '555-1501',
+ (1501, 2, 2, 2, '2025-11-05 09:00:00', 2026, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '5551501',
     80, 2, 0, 400, 0, 6, 1, 2, 'E-1001', 'G-1001', 1501, 1, 'OFFC', 1, 100, '2025-11-20 00:00:00', 0),
- (1502, 2, 3, 2, '2026-02-10 10:30:00', 2026, 160, '20', 'Oak Ave', 'Ellettsville', 'IN', '47429', 4, '812', '555-1502',
+ (1502, 2, 3, 2, '2026-02-10 10:30:00', 2026, 160, '20', 'Oak Ave', 'Ellettsville', 'IN', '47429', 4, '812', '5551502',
     81, 13, 1, 600, 200, 4, 1, 3, 'E-2002', 'P-2002', NULL, 1, 'MAIL', 0, 0, NULL, 1),
- (1503, 2, 2, 2, '2024-12-01 09:00:00', 2025, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '555-1501',
+ (1503, 2, 2, 2, '2024-12-01 09:00:00', 2025, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '5551501',
     80, 2, 0, 350, 0, 6, 1, 2, 'E-1001', 'G-1001', NULL, 1, 'OFFC', 1, 0, NULL, 0),
- (1504, 1, 1, 1, '2025-12-01 11:00:00', 2026, 160, '30', 'Pine Rd', 'Indianapolis', 'IN', '46204', 3, '317', '555-1504',
+ (1504, 1, 1, 1, '2025-12-01 11:00:00', 2026, 160, '30', 'Pine Rd', 'Indianapolis', 'IN', '46204', 3, '317', '5551504',
     80, 17, 0, 300, 0, 5, 1, NULL, 'E-4004', NULL, NULL, 1, 'HOME', 0, 0, NULL, 0),
- (1505, 2, 2, 2, '2026-01-15 14:00:00', 2026, 162, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '555-1505',
+ (1505, 2, 2, 2, '2026-01-15 14:00:00', 2026, 162, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '5551505',
     81, 2, 0, 0, 0, 3, 1, 2, 'E-5005', 'G-5005', NULL, 0, 'OFFC', 0, 0, NULL, 0);
 INSERT INTO ApplicationMembers (AppMemberKey, ApplicationKey, FirstName, LastName, SSN, DOB, Gender, IsHOH, Race2CK,
     EthnicityCK, Disabled, Income) VALUES
@@ -219,6 +219,8 @@ INSERT INTO ApplicationReferrals (ApplicationReferralKey, ApplicationKey, Referr
 INSERT INTO ApplicationActions (ApplicationActionKey, ApplicationKey, ActionKey, UserKey, dteAction, Notes) VALUES
  (1501, 1501, 3, 2, '2025-11-06 00:00:00', 'Visited'), (1502, 1502, 3, 2, '2026-02-11 00:00:00', 'Visited'),
  (1503, 1502, 1, 2, '2026-02-10 00:00:00', 'Mailed');
+INSERT INTO ApplicationNotes (ApplicationNoteKey, ApplicationKey, UserKey, dteNote, Topic, Notes, Internal) VALUES
+ (1502, 1502, 2, '2026-02-11 00:00:00', 'Home visit', 'Furnace pilot out; landlord called', 0);
 INSERT INTO ApplicationTrashStickers (TrashStickerKey, ApplicationKey, StickerCount, BagCount, dteDisbursed) VALUES
  (1501, 1501, 0, 2, '2025-11-07 00:00:00'), (1502, 1502, 3, 0, '2026-02-11 00:00:00');
 INSERT INTO ApplicationExceptions (ApplicationExceptionKey, ApplicationKey, ExceptionCode, UserKey, AgencyKey, ExceptionReason,
