@@ -137,12 +137,13 @@ Public Class AuditingDS
         End Property
 
         ''' <summary>
-        ''' Adds a row with the values in column order. A date given as Nothing stays empty.
+        ''' Adds a row with the values in column order. A date given as Nothing stays empty, but for the
+        ''' audit dates, which the application form compares as dates.
         ''' </summary>
         Public Function AddApplicationsMonitoredRow(ByVal ApplicationKey As Integer, ByVal HOHFirstName As String, ByVal HOHLastName As String, ByVal HOHSSN As String, ByVal HOHDOB As Date, _
                                                     ByVal AgencyPulled As Boolean, ByVal StatePulled As Boolean, ByVal DateAgencyPulled As Object, ByVal DateStatePulled As Object, _
                                                     ByVal AgencyCompleted As Boolean, ByVal StateCompleted As Boolean, ByVal DateAgencyCompleted As Object, ByVal DateStateCompleted As Object, _
-                                                    ByVal HOHName As String, ByVal AgencyUser As String, ByVal StateUser As String, ByVal AgencyAuditDate As Object, ByVal StateAuditDate As Object, _
+                                                    ByVal HOHName As String, ByVal AgencyUser As String, ByVal StateUser As String, ByVal AgencyAuditDate As Date, ByVal StateAuditDate As Date, _
                                                     ByVal AgencyFindingsCount As Integer, ByVal StateFindingsCount As Integer, ByVal CountyName As String, ByVal dteApplication As Object) As ApplicationsMonitoredRow
             Dim oRow As ApplicationsMonitoredRow = CType(Me.NewRow, ApplicationsMonitoredRow)
             oRow.ItemArray = New Object() {ApplicationKey, HOHFirstName, HOHLastName, HOHSSN, HOHDOB, AgencyPulled, StatePulled, DateAgencyPulled, DateStatePulled, _

@@ -1,11 +1,11 @@
 -- The applications of an agency's program year pulled for audit (those of one pull when @PullTime is
--- given), with the head of household, county, who audited them on each side and the findings (answers
--- that are not positive) each side gave.
+-- given), with the head of household, county, who audited them on each side and when (1/1/1900 when not
+-- yet) and the findings (answers that are not positive) each side gave.
 SELECT a.ApplicationKey, h.FirstName AS HOHFirstName, h.LastName AS HOHLastName, h.SSN AS HOHSSN, h.DOB AS HOHDOB,
     x.AgencyPulled, x.StatePulled, x.DateAgencyPulled, x.DateStatePulled, x.AgencyCompleted, x.StateCompleted,
     x.DateAgencyCompleted, x.DateStateCompleted, h.LastName || ', ' || h.FirstName AS HOHName,
-    au.FirstName || ' ' || au.LastName AS AgencyUser, su.FirstName || ' ' || su.LastName AS StateUser,
-    x.DateAgencyCompleted AS AgencyAuditDate, x.DateStateCompleted AS StateAuditDate,
+    COALESCE(au.FirstName || ' ' || au.LastName, '') AS AgencyUser, COALESCE(su.FirstName || ' ' || su.LastName, '') AS StateUser,
+    COALESCE(x.DateAgencyCompleted, '1900-01-01 00:00:00') AS AgencyAuditDate, COALESCE(x.DateStateCompleted, '1900-01-01 00:00:00') AS StateAuditDate,
     (SELECT COUNT(*) FROM AuditQuestionsAnswered q JOIN AuditQuestionAnswers qa ON qa.QuestionAnswerKey = q.AgencyQuestionAnswerKey
         WHERE q.ApplicationKey = a.ApplicationKey AND qa.IsPositive = 0) AS AgencyFindingsCount,
     (SELECT COUNT(*) FROM AuditQuestionsAnswered q JOIN AuditQuestionAnswers qa ON qa.QuestionAnswerKey = q.StateQuestionAnswerKey

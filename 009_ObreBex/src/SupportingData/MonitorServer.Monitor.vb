@@ -52,12 +52,14 @@ Partial Public Class MonitorServer
             .Parameters.Add("@AgencyKey", SqlDbType.Int).Value = AgencyKey
             .Parameters.Add("@PullTime", SqlDbType.DateTime).Value = IIf(oPullTime Is Nothing, DBNull.Value, oPullTime)
         End With
-        ' The findings counts are Int32 in the auditing screen's typed table, also when no row gives
-        ' them a type.
+        ' The findings counts are Int32 and the audit dates Date in the auditing screen's typed table,
+        ' also when no row gives them a type.
         Dim oDT As DataTable = runSPDS(oCmd, Nothing, True).Tables(0)
         Dim oTyped As DataTable = oDT.Clone()
         oTyped.Columns("AgencyFindingsCount").DataType = GetType(Integer)
         oTyped.Columns("StateFindingsCount").DataType = GetType(Integer)
+        oTyped.Columns("AgencyAuditDate").DataType = GetType(Date)
+        oTyped.Columns("StateAuditDate").DataType = GetType(Date)
         For Each oRow As DataRow In oDT.Rows
             oTyped.ImportRow(oRow)
         Next
