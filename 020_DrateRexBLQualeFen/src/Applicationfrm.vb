@@ -2018,6 +2018,7 @@ Partial Public Class Applicationfrm
         Using frm As New IncomeTypes(_oApplication.HOH)
             frm.ShowDialog(Me)
         End Using
+        BindField(lblHOHIncomeCodes, "text", _oApplication.HOH, "IncomeTypesString")
     End Sub
 
     ''' <summary>
@@ -2028,6 +2029,7 @@ Partial Public Class Applicationfrm
         Using frm As New IncomeTypes(_oApplication.Members(ugdMembers.ActiveRow.Index))
             frm.ShowDialog(Me)
         End Using
+        BindField(lblMemberIncomeCodes, "text", _oApplication.Members, "IncomeTypesString")
     End Sub
 
     ''' <summary>
