@@ -9,7 +9,9 @@ Imports Xunit
 
 ''' <summary>
 ''' The intake screens (020) run as a user drives them, against the running server: the application
-''' form on a new application and its navigation bar, the income codes form, the application letter.
+''' form on a new application and its navigation bar, its Edit Codes buttons and problem details, the
+''' add screen, the import of an earlier application, the print and audit report items (the viewers'
+''' text), the application letter.
 ''' </summary>
 <Collection("Desktop")>
 Public Class IntakeFormTests
@@ -44,6 +46,60 @@ Public Class IntakeFormTests
         CType(oForm.Controls.Find("cmdFind", True)(0), Button).PerformClick()
         System.Windows.Forms.Application.DoEvents()
         Return oForm
+    End Function
+
+    ' Answers the form of that type once it shows, as a user would (a dialog the code waits on).
+    Private Shared Function WhenShown(ByVal sFormName As String, ByVal oAnswer As Action(Of Form)) As Timer
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick,
+            Sub()
+                Dim oShown As Form = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = sFormName AndAlso f.Visible)
+                If oShown Is Nothing Then Return
+                oTimer.Stop()
+                oAnswer(oShown)
+            End Sub
+        oTimer.Start()
+        Return oTimer
+    End Function
+
+    ' The application checks its rules on a thread of its own after a change; the user waits for
+    ' the list of problems.
+    Private Shared Sub WaitForValidation(ByVal oForm As Form)
+        Dim oApp As App.Application = CType(GetType(QualeFen.Applicationfrm).GetProperty("_oApplication", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oForm), App.Application)
+        Do While oApp.Validating
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        System.Windows.Forms.Application.DoEvents()
+    End Sub
+
+    ' A click on an item of the navigation bar, its group opened first.
+    Private Shared Sub ClickItem(ByVal oForm As Form, ByVal sGroup As String, ByVal sItem As String)
+        Dim oBar As Control = oForm.Controls.Find("uebNavigation", True)(0)
+        Raise(oBar.Controls.OfType(Of Button)().First(Function(b) b.Text = sGroup), "OnClick")
+        System.Windows.Forms.Application.DoEvents()
+        Raise(oBar.Controls.OfType(Of CheckBox)().First(Function(b) b.Text = sItem), "OnClick")
+    End Sub
+
+    ' Reads the text each report viewer shows (027's and the Reporting Services one of 026), and
+    ' closes it as the user would.
+    Private Shared Function ReadReports(ByVal oTexts As List(Of String)) As Timer
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick,
+            Sub()
+                For Each oViewer As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
+                    If oViewer.GetType().Name = "ReportViewerFrm" Then
+                        oTexts.Add(CType(oViewer.Controls.Find("oViewer", True)(0), DataDynamics.ActiveReports.Viewer.Viewer).Document.ToString())
+                    ElseIf TypeOf oViewer Is GardeRex.SSRS.ReportViewer Then
+                        oTexts.Add(oViewer.Controls.Find("rptView", True)(0).Controls(0).Text)
+                    Else
+                        Continue For
+                    End If
+                    oViewer.Close()
+                Next
+            End Sub
+        oTimer.Start()
+        Return oTimer
     End Function
 
     <Fact>
@@ -136,21 +192,184 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
-    Public Sub TheIncomeCodeTickedOnTheIncomeTypesFormIsTheMembersIncomeType()
+    Public Sub TheIncomeCodesTickedAfterEditCodesAreTheMembersIncomeTypes()
         Dim oUser As RIAAIdentity = SignIn()
-        Dim oApp As New App.Application("301550102", "Otto", "Olds", #7/8/1965#, oUser.ProgramCK, "", "", True, 2026)
-        Dim oType As App.IncomeType
-        Using oForm As New QualeFen.IncomeTypes(oApp.HOH)
+        Dim aTicked As New List(Of String)
+        ' Edit Codes opens the income codes of the member; the user ticks the next code and saves.
+        Dim Tick = Function() WhenShown("IncomeTypes",
+            Sub(oCodes)
+                Dim oRow As UltraGridRow = CType(oCodes.Controls.Find("grdIncomeCodes", True)(0), UltraGrid).Rows(aTicked.Count)
+                aTicked.Add(CType(oRow.ListObject, App.IncomeType).IncomeName)
+                oRow.Cells("IsSelected").Value = True
+                CType(oCodes.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+            End Sub)
+        Using oForm As New QualeFen.Applicationfrm("301550102", "Otto", "Olds", #7/8/1965#, oUser.ProgramCK, "", "", 2026)
             oForm.Show()
-            Dim oGrid As UltraGrid = CType(oForm.Controls.Find("grdIncomeCodes", True)(0), UltraGrid)
-            oType = CType(oGrid.Rows(0).ListObject, App.IncomeType)
 
-            oGrid.Rows(0).Cells("IsSelected").Value = True
-            CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+            Using oAnswer As Timer = Tick()
+                CType(oForm.Controls.Find("cmdSelectHOHIncomeCodes", True)(0), Button).PerformClick()
+            End Using
+            Assert.Equal(aTicked(0), oForm.Controls.Find("lblHOHIncomeCodes", True)(0).Text)
+
+            ' The head of household is the first row of the Members page.
+            Raise(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Members"), "OnClick")
+            Dim oMembers As UltraGrid = CType(oForm.Controls.Find("ugdMembers", True)(0), UltraGrid)
+            oMembers.ActiveRow = oMembers.Rows(0)
+            Using oAnswer As Timer = Tick()
+                CType(oForm.Controls.Find("cmdSelectMemberIncomeCodes", True)(0), Button).PerformClick()
+            End Using
+            Assert.Equal(String.Join(", ", aTicked), oForm.Controls.Find("lblMemberIncomeCodes", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheDetailsButtonOfAProblemShowsThatBrokenRule()
+        Dim oUser As RIAAIdentity = SignIn()
+        Dim sShown As String = Nothing
+        Using oForm As New QualeFen.Applicationfrm("301550104", "Pia", "Park", #5/6/1975#, oUser.ProgramCK, "", "", 2026),
+              oAnswer As Timer = WhenShown("BrokenRulesDetailsFrm",
+                Sub(oDetails)
+                    sShown = oDetails.Controls.Find("lblRuleDesc", True)(0).Text
+                    oDetails.Close()
+                End Sub)
+            oForm.Show()
+            WaitForValidation(oForm)
+            Dim oProblems As UltraGrid = CType(oForm.Controls.Find("grdProblems", True)(0), UltraGrid)
+
+            ' The user's click on the Details button of the second problem.
+            Dim oView As DataGridView = oProblems.Controls.OfType(Of DataGridView)().First()
+            Dim nButton As Integer = oView.Columns.OfType(Of DataGridViewButtonColumn)().First().Index
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oView, New Object() {New DataGridViewCellEventArgs(nButton, 1)})
+
+            Assert.Equal(CStr(oProblems.Rows(1).Cells("RuleDesc").Value), sShown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAddScreenAsksForTheWholeHeadOfHouseholdAndThenOpensItsApplication()
+        Dim oUser As RIAAIdentity = SignIn()
+        Dim aOpened As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True},
+              oAnswer As Timer = WhenShown("Applicationfrm",
+                Sub(oApp)
+                    aOpened.Add(oApp.Controls.Find("txtFirstName", True)(0).Text & " " & oApp.Controls.Find("txtLastName", True)(0).Text)
+                    ' The user closes it without saving, once it has checked the new household.
+                    WaitForValidation(oApp)
+                    Using oNoSave As Timer = WhenShown("MessageBoxForm", Sub(oBox) oBox.Controls.OfType(Of Button)().First(Function(b) b.Text = "No").PerformClick())
+                        oApp.Close()
+                    End Using
+                End Sub)
+            oMain.Show()
+            QualeFen.LoadAppForm.ShowAddNewAppFrm(oMain, oUser.ProgramCK)
+            Dim oAdd As Form = oMain.MdiChildren.Single(Function(f) f.Name = "AddNewAppFrm")
+            oAdd.Controls.Find("txtFirstName", True)(0).Text = "Quinn"
+            oAdd.Controls.Find("txtLastName", True)(0).Text = "Quill"
+            Dim oButton As Button = CType(oAdd.Controls.Find("cmdAdd", True)(0), Button)
+
+            oButton.PerformClick()
+            Dim sNotComplete As String = oAdd.Controls.Find("lblNotComplete", True)(0).Text
+            Dim nOpenedBefore As Integer = aOpened.Count
+            oAdd.Controls.Find("txtSSN", True)(0).Text = "301550105"
+            oAdd.Controls.Find("txtDOB", True)(0).Text = "09/10/1972"
+            oButton.PerformClick()
+
+            Assert.StartsWith("You must enter information for first and last name, date of birth and the SSN", sNotComplete)
+            Assert.Equal(0, nOpenedBefore)
+            Assert.Equal({"Quinn Quill"}, aOpened)
+            ' Back on the emptied add screen for the next household.
+            Assert.True(oAdd.Visible)
+            Assert.Equal("", oAdd.Controls.Find("txtLastName", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AHeadOfHouseholdWithAnEarlierApplicationGetsItsHouseholdImported()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim aOffered As New List(Of String)
+        ' Eve Evans's application 1401 has the same SSN and birth date; the user picks it to import.
+        Using oAnswer As Timer = WhenShown("ImportApplicationFrm",
+                Sub(oImport)
+                    Dim oGrid As UltraGrid = CType(oImport.Controls.Find("ugdApplications", True)(0), UltraGrid)
+                    aOffered.AddRange(oGrid.Rows.Cast(Of UltraGridRow)().Select(Function(r) CStr(r.Cells("ApplicationKey").Value) & " " & CStr(r.Cells("FullAddress").Value)))
+                    oGrid.Rows(0).Cells("DoImport").Value = True
+                    CType(oImport.Controls.Find("Button1", True)(0), Button).PerformClick()
+                End Sub),
+              oForm As New QualeFen.Applicationfrm("222334444", "Evelyn", "Evans", #2/2/1955#, oUser.ProgramCK, "", "", 2026)
+            oForm.Show()
+            Raise(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Dwelling / HH"), "OnClick")
+
+            Assert.Equal({"1401 14 Maple Ct  Ellettsville, IN 47429-"}, aOffered)
+            Assert.Equal("Ellettsville", oForm.Controls.Find("txtCity", True)(0).Text)
+            Assert.Equal("14", oForm.Controls.Find("txtHouseNmbr", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachPrintItemShowsItsReportOnTheApplicationsData()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Dim oTexts As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oReader As Timer = ReadReports(oTexts)
+            oMain.Show()
+            ' Bob Baker's application 1502 as the search opens it, and its print items.
+            QualeFen.LoadAppForm.ShowApplicationFrm(oMain, oUser.ProgramCK, 1502)
+            Dim oForm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "Applicationfrm")
+            For Each sItem As String In {"Notes", "Actions", "Cooling Voucher", "EAP Application (Letter Size)", "Landlord Affidavit"}
+                ClickItem(oForm, "Print", sItem)
+            Next
+            oForm.Dispose()
+
+            ' Ann Able's application 1501 pulled for audit (unless a run before pulled it on this
+            ' database), opened from the auditing screen's list as the pull leaves it and as the server
+            ' gives it again, and the report item of its Audit group.
+            CaltaTro.SysUtils.ShowAuditingFrm(oMain)
+            Dim oAuditing As Form = oMain.MdiChildren.Single(Function(f) f.Name = "AuditingFrm")
+            CType(oAuditing.Controls.Find("cboYear", True)(0), UltraCombo).Value = 2026
+            Dim oApps As UltraGrid = CType(oAuditing.Controls.Find("grdApps", True)(0), UltraGrid)
+            If Not oApps.Rows.Cast(Of UltraGridRow)().Any(Function(r) CInt(r.Cells("ApplicationKey").Value) = 1501) Then
+                oAuditing.Controls.Find("txtApplicationKey", True)(0).Text = "1501"
+                CType(oAuditing.Controls.Find("cmdPull", True)(0), Button).PerformClick()
+            End If
+            For Each bReread As Boolean In {False, True}
+                If bReread Then CType(oAuditing.Controls.Find("cmdRefresh", True)(0), Button).PerformClick()
+                oApps.ActiveRow = oApps.Rows.Cast(Of UltraGridRow)().Single(Function(r) CInt(r.Cells("ApplicationKey").Value) = 1501)
+                Using oAudit As Timer = WhenShown("Applicationfrm",
+                        Sub(oApp)
+                            Try
+                                ClickItem(oApp, "Audit", "Report")
+                            Finally
+                                WaitForValidation(oApp)
+                                oApp.DialogResult = DialogResult.Cancel
+                            End Try
+                        End Sub)
+                    CType(oAuditing.Controls.Find("cmdSelect", True)(0), Button).PerformClick()
+                End Using
+            Next
         End Using
 
-        Assert.Equal(oType.IncomeName, oApp.HOH.IncomeTypesString)
-        Assert.Equal(oType.IncomeTypeCK.ToString(), oApp.HOH.IncomeTypeKeysString)
+        ' The property of a landlord (ownership 81) asks for the affidavit.
+        Assert.Equal({"Warning: Landlord affidavit or lease required and received"}, oShown)
+        Assert.Equal(7, oTexts.Count)
+        Assert.Contains("Bob Baker", oTexts(0))
+        Assert.Contains("Home visit  Furnace pilot out; landlord called", oTexts(0))
+        ' Each recorded action with its own date.
+        Assert.Contains("Application mailed  " & #2/10/2026#.ToShortDateString(), oTexts(1))
+        Assert.Contains("Home visit  " & #2/11/2026#.ToShortDateString(), oTexts(1))
+        Assert.Contains("Baker, Bob", oTexts(2))
+        Assert.Contains("20 Oak Ave, Ellettsville, IN 47429", oTexts(2))
+        Assert.Contains("(812) 555-1502", oTexts(2))
+        ' The letter's members and its note.
+        Assert.Contains("Bea Baker", oTexts(3))
+        Assert.Contains("Bo Baker", oTexts(3))
+        Assert.Contains("Home visit: Furnace pilot out; landlord called", oTexts(3))
+        ' The affidavit: two adults and a child, heated by LP gas.
+        Assert.Contains("Bob Baker  20 Oak Ave", oTexts(4))
+        Assert.Contains("(812) 555-1502  2  1", oTexts(4))
+        Assert.Contains("LP Gas  True", oTexts(4))
+        For Each sAudit As String In oTexts.Skip(5)
+            Assert.Contains("Client  Ann Able", sAudit)
+            Assert.Contains("Was household income verified for all members?", sAudit)
+        Next
     End Sub
 
     <Fact>
