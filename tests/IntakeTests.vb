@@ -45,6 +45,19 @@ Public Class IntakeTests
         Return oApp
     End Function
 
+    ' A 20-dollar claim of the HOH to the electric vendor from the regular fund, as the Claims tab
+    ' adds it.
+    Private Shared Sub AddElectricClaim(ByVal oApp As App.Application, ByVal sAccount As String)
+        oApp.Claims.ValidAddNew = True
+        Dim oClaim As App.Claim = CType(oApp.Claims.AddNew(), App.Claim)
+        oClaim.ClaimTypeCK = 45
+        oClaim.EAPFPKey = 1
+        oClaim.EAPVendorKey = 1
+        oClaim.AccountNmbr = sAccount
+        oClaim.BillToAppMemberKey = oApp.HOH.AppMemberKey
+        oClaim.ClaimAmount = 20
+    End Sub
+
     ' The application validates in the background after a change (the user types on meanwhile).
     Private Shared Sub WaitForValidation(ByVal oApp As App.Application)
         Thread.Sleep(300)
@@ -86,15 +99,7 @@ Public Class IntakeTests
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oApp As App.Application = NewApplication(oUser, "301550001", "Rita", "Rowe")
 
-        ' A claim to the electric vendor from the regular fund, as the Claims tab adds it.
-        oApp.Claims.ValidAddNew = True
-        Dim oClaim As App.Claim = CType(oApp.Claims.AddNew(), App.Claim)
-        oClaim.ClaimTypeCK = 45
-        oClaim.EAPFPKey = 1
-        oClaim.EAPVendorKey = 1
-        oClaim.AccountNmbr = "E-3015"
-        oClaim.BillToAppMemberKey = oApp.HOH.AppMemberKey
-        oClaim.ClaimAmount = 20
+        AddElectricClaim(oApp, "E-3015")
         Dim exSaved = Save(oApp)
 
         Assert.False(exSaved.Halt, exSaved.Message)
@@ -112,14 +117,7 @@ Public Class IntakeTests
     Public Sub AMemberAndAClaimRemovedFromASavedApplicationAreGoneWhenItIsReadBack()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oApp As App.Application = NewApplication(oUser, "301550006", "Rosa", "Ruiz")
-        oApp.Claims.ValidAddNew = True
-        Dim oClaim As App.Claim = CType(oApp.Claims.AddNew(), App.Claim)
-        oClaim.ClaimTypeCK = 45
-        oClaim.EAPFPKey = 1
-        oClaim.EAPVendorKey = 1
-        oClaim.AccountNmbr = "E-3016"
-        oClaim.BillToAppMemberKey = oApp.HOH.AppMemberKey
-        oClaim.ClaimAmount = 20
+        AddElectricClaim(oApp, "E-3016")
         Assert.False(Save(oApp).Halt)
 
         ' Opened again, as from the search: the second member and the claim are removed.

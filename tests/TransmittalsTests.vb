@@ -178,27 +178,33 @@ Public Class TransmittalsTests
         Assert.Empty(Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, False)).Tables(0).Select("QuestionAnswerKey = " & nAnswer))
     End Sub
 
+    ' A new session on the sessions grid, pulled as MonitorFrm pulls it: the row takes the new key
+    ' and the session is opened. Gives the new key.
+    Private Shared Function PullNewSession(ByVal oMonitor As Monitor, ByVal sTitle As String, ByVal nAppCount As Integer,
+                                           ByVal dStart As Date, ByVal dEnd As Date) As Integer
+        Dim oHeader As DataRow = oMonitor.AgencySessions.SessionsList.NewRow()
+        oHeader("SessionTitle") = sTitle
+        oHeader("AppCount") = nAppCount
+        oHeader("AppStartDate") = dStart
+        oHeader("AppEndDate") = dEnd
+        oMonitor.AgencySessions.SessionsList.Rows.Add(oHeader)
+        oMonitor.SessionKey = CInt(oHeader("SessionKey"))
+        Dim nKey As Integer = oMonitor.AgencySessions.PullCurrentSession()
+        oHeader("SessionKey") = nKey
+        oHeader.Table.AcceptChanges()
+        oMonitor.SessionKey = nKey
+        Return nKey
+    End Function
+
     <Fact>
     Public Sub AMonitoringSessionPulledByItsCriteriaIsSavedWithItsComment()
         SignIn(2, "worker", "riaa")
         Dim sTitle As String = "Visit " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim oMonitor As New Monitor(2)
         ' A new session on the sessions grid: two applications taken in program year 2026.
-        Dim oHeader As DataRow = oMonitor.AgencySessions.SessionsList.NewRow()
-        oHeader("SessionTitle") = sTitle
-        oHeader("AppCount") = 2
-        oHeader("AppStartDate") = #10/1/2025#
-        oHeader("AppEndDate") = #9/30/2026#
-        oMonitor.AgencySessions.SessionsList.Rows.Add(oHeader)
-        oMonitor.SessionKey = CInt(oHeader("SessionKey"))
-
-        Dim nKey As Integer = oMonitor.AgencySessions.PullCurrentSession()
+        Dim nKey As Integer = PullNewSession(oMonitor, sTitle, 2, #10/1/2025#, #9/30/2026#)
 
         Assert.True(nKey > 0)
-        ' As MonitorFrm does after a pull: the row takes the new key and the session is opened.
-        oHeader("SessionKey") = nKey
-        oHeader.Table.AcceptChanges()
-        oMonitor.SessionKey = nKey
         Assert.Equal(2, oMonitor.CurrentSession.Applications.Rows.Count)
         Dim oComment As DataRow = oMonitor.CurrentSession.Comments.NewRow()
         oComment("Comment") = "Files complete"
@@ -220,17 +226,7 @@ Public Class TransmittalsTests
         ' A session of the applications taken on 02/10/2026: Bob Baker's (1502), with his transmittals
         ' T-1502 and T-1601.
         Dim oMonitor As New Monitor(2)
-        Dim oHeader As DataRow = oMonitor.AgencySessions.SessionsList.NewRow()
-        oHeader("SessionTitle") = sTitle
-        oHeader("AppCount") = 5
-        oHeader("AppStartDate") = #2/10/2026#
-        oHeader("AppEndDate") = #2/10/2026#
-        oMonitor.AgencySessions.SessionsList.Rows.Add(oHeader)
-        oMonitor.SessionKey = CInt(oHeader("SessionKey"))
-        Dim nKey As Integer = oMonitor.AgencySessions.PullCurrentSession()
-        oHeader("SessionKey") = nKey
-        oHeader.Table.AcceptChanges()
-        oMonitor.SessionKey = nKey
+        Dim nKey As Integer = PullNewSession(oMonitor, sTitle, 5, #2/10/2026#, #2/10/2026#)
         ' A finding on vendor payments with the action it requires.
         Dim oFinding As DataRow = oMonitor.CurrentSession.Findings.NewRow()
         oFinding("CategoryKey") = 3
