@@ -250,7 +250,8 @@ Public MustInherit Class Base
     End Function
 
     Protected Sub MarkDirty()
-        Dim sStackTrace As String = Environment.StackTrace
+        ' Mono writes "set_Name (String value)" where .NET writes "set_Name(String value)".
+        Dim sStackTrace As String = Environment.StackTrace.Replace(" (", "(")
         Dim sArray() As String
         Dim upperbound As Integer
         Dim iMarkDirtyCallerLine As Integer
