@@ -190,6 +190,27 @@ Public Class SetupTests
         Assert.False(Program(oReread, "Regular EAP").UserCanDelete)
     End Sub
 
+    <Fact>
+    Public Sub AnAnnualBudgetAddedOnFundingSourcesIsSaved()
+        SignIn(2, "worker", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        ' As Add Budget does for the agency's own program; the new row has the client's key -1.
+        Dim oBudgets As DrateRex.BL.DalvoNex.AnnualBudgetCollection = Program(oFunding, "Monroe Local Fund").AnnualBudgets
+        oBudgets.ValidAddNew = True
+        oBudgets.InsertAgencyKeys = "2"
+        Dim oNew As DrateRex.BL.DalvoNex.AnnualBudget = CType(oBudgets.AddNew(), DrateRex.BL.DalvoNex.AnnualBudget)
+        oNew.TANFBudgetAmount = 2500 : oNew.NonTANFBudgetAmount = 7500 : oNew.MaxBenefitAmount = 300
+
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Dim oSaved = Program(oReread, "Monroe Local Fund").AnnualBudgets.OfType(Of DrateRex.BL.DalvoNex.AnnualBudget)().Single(Function(b) b.ProgramYear = oNew.ProgramYear)
+        Assert.Equal({2500.0, 7500.0, 300.0}, {oSaved.TANFBudgetAmount, oSaved.NonTANFBudgetAmount, oSaved.MaxBenefitAmount})
+        Assert.True(oSaved.EAPAFPKey > 0)
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function
@@ -312,9 +333,10 @@ Public Class SetupTests
     End Function
 
     <Fact>
-    Public Sub AnSSNAddedOnRestrictedApplicantsIsRestrictedAtIntakeUntilRemoved()
+    Public Sub AnSSNAddedOrChangedOnRestrictedApplicantsIsRestrictedAtIntakeUntilRemoved()
         SignIn(1, "admin", "riaa")
-        Dim bAdded, bRemoved As Boolean
+        Dim bAdded, bEdited, bRemoved As Boolean
+        Dim sEdited As String = (CInt(sSSN) + 1).ToString()
         Dim oShown As New List(Of String)
         Using oForm As New DrateRex.BL.CaltaTro.RestrictedApplicantsFrm, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
             oForm.Show()
@@ -324,17 +346,24 @@ Public Class SetupTests
             CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
             ' The intake checks a new applicant against the cached list (App.Application).
             bAdded = New ZalvaRio.RestrictedSSN(False).IsRestricted(sSSN)
-
-            ' The list's popup menu removes the SSN selected in it.
+            ' An SSN picked in the list and typed over is changed, not added.
             Dim lbRestApps As ListBox = CType(oForm.Controls.Find("lbRestApps", True)(0), ListBox)
             lbRestApps.SelectedIndex = lbRestApps.FindStringExact(sSSN)
+            oForm.Controls.Find("umeSSN", True)(0).Text = sEdited
+            oForm.ValidateChildren()
+            CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+            bEdited = Not New ZalvaRio.RestrictedSSN(False).IsRestricted(sSSN) AndAlso New ZalvaRio.RestrictedSSN(False).IsRestricted(sEdited)
+
+            ' The list's popup menu removes the SSN selected in it.
+            lbRestApps.SelectedIndex = lbRestApps.FindStringExact(sEdited)
             Dim utmPopUps As UltraToolbarsManager = CType(oForm.GetType().GetField("_utmPopUps", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(oForm), UltraToolbarsManager)
             oForm.GetType().GetMethod("utmPopUps_ToolClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oForm, New Object() {utmPopUps, New ToolClickEventArgs(utmPopUps.Tools("RemoveRestricted"))})
-            bRemoved = Not New ZalvaRio.RestrictedSSN(False).IsRestricted(sSSN)
+            bRemoved = Not New ZalvaRio.RestrictedSSN(False).IsRestricted(sEdited)
         End Using
 
         Assert.Empty(oShown)
         Assert.True(bAdded)
+        Assert.True(bEdited)
         Assert.True(bRemoved)
         Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted("123456789"))
     End Sub

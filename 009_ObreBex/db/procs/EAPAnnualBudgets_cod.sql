@@ -1,8 +1,8 @@
 -- Saves one annual budget (fiscal row) of a fund program; the agency's fund program row it hangs on
--- is made when the budget has none.
+-- is made when the budget has none (a new budget comes with 0, NULL or the client's negative key).
 INSERT INTO EAPAgencyFundPrograms (AgencyKey, EAPFPKey, dteStart, dteEnd, IsActive)
 SELECT COALESCE(@AgencyKey, (SELECT AgencyKey FROM EAPFundPrograms WHERE EAPFPKey = @EAPFPKey)), @EAPFPKey, @dteStart, @dteEnd, 1
-WHERE COALESCE(@EAPAFPKey, 0) = 0;
+WHERE COALESCE(@EAPAFPKey, 0) <= 0;
 SELECT last_insert_rowid() AS "@EAPAFPKey" WHERE changes() = 1;
 UPDATE EAPAFPFiscal SET EAPAFPKey = @EAPAFPKey, EAPFPKey = @EAPFPKey, ProgramYear = @ProgramYear, EAPVendorKey = COALESCE(@EAPVendorKey, 0),
     dteStart = @dteStart, dteEnd = @dteEnd, TANFBudget = COALESCE(@BudgetAmountTANF, 0), NonTANFBudget = COALESCE(@BudgetAmountNonTANF, 0),
