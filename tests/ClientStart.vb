@@ -49,13 +49,14 @@ Public Module ClientStart
     End Function
 
     ''' <summary>
-    ''' The download and the web-service wrapper keep the identity of the program's start in shared
-    ''' fields (the program starts once a process, the tests once a test): a new start gets them on
-    ''' its own identity.
+    ''' The download and the web-service and report wrappers keep the identity of the program's start
+    ''' in shared fields (the program starts once a process, the tests once a test): a new start gets
+    ''' them on its own identity.
     ''' </summary>
     Public Sub UseIdentity(ByVal oIdentity As RIAAIdentity)
         GetType(DataDownload).GetField("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, oIdentity)
         GetType(RIAAWServiceProxy).GetProperty("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, oIdentity)
+        GetType(RIAAReportProxy).GetProperty("oUser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, oIdentity)
     End Sub
 
     ''' <summary>

@@ -81,6 +81,7 @@ Public Class TransmittalsTests
         ' Eve Evans's 75-dollar gas claim of Owen County Gas (vendor 1402), run and sent to fiscal.
         Dim oRun As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(2, False, "1", 0, False, -1, 1402, "")).Tables(0)
         Dim nKey As Integer = CInt(oRun.Rows.Cast(Of DataRow)().Single()("TransmittalKey"))
+        Assert.Equal(1, ClaimsOfNumber(oRun))
         Dim oPay As New Payments(Nothing)
         Assert.Equal("", oPay.SendToFiscal(nKey, "", 75))
 
@@ -92,6 +93,23 @@ Public Class TransmittalsTests
         Assert.Empty(Compression.DecompressDataTable(RIAAReportProxy.getSendToFiscalList(True)).Select("TransmittalKey = " & nKey))
     End Sub
 
+    ' The claims Reprint > Individual Transmittal finds under the number of the run's transmittal.
+    Private Shared Function ClaimsOfNumber(ByVal oRun As DataTable) As Integer
+        Return Compression.DecompressDataSet(RIAAReportProxy.getTransmittalReportByTransNumber(0, CStr(oRun.Rows(0)("TransmittalNmbr")))).Tables(0).Rows.Count
+    End Function
+
+    <Fact>
+    Public Sub TheStateAgencysOwnTransmittalIsSentToFiscal()
+        SignIn(1, "admin", "riaa")
+        ' Dee Dunn's 300-dollar regular fund claim of Hoosier Power & Light (vendor 1).
+        Dim oRun As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getRunTransmittals(1, False, "1", 0, False, -1, 1, "")).Tables(0)
+        Dim oPay As New Payments(Nothing)
+
+        ' As the Send to Fiscal button does: a draw on the fund program's ADMS line item.
+        Assert.Equal("", oPay.SendToFiscal(CInt(oRun.Rows(0)("TransmittalKey")), "", 300))
+        Assert.True(oPay.DrawKey > 0)
+    End Sub
+
     <Fact>
     Public Sub AMoratoriumRunTakesOnlyTheClaimsOfNoAmountAndItsVendorsGetMailingLabels()
         SignIn(2, "worker", "riaa")
@@ -100,6 +118,16 @@ Public Class TransmittalsTests
 
         Assert.Equal(1404, CInt(oRun.Rows.Cast(Of DataRow)().Single()("ClaimKey")))
         Assert.Null(RIAAReportProxy.getRunMoratoriums(2, False, "1", 0, False, -1, 1402, ""))
+        ' Its number is its own, though the vendor's 75-dollar claim goes on a transmittal that day too.
+        Assert.Equal(1, ClaimsOfNumber(oRun))
+        ' Reprint > Moratorium Batch offers the agency's last batch: this one.
+        Dim sOffered As String = ""
+        ReportLogicTests.ReportsShown(
+            Sub(oMain)
+                TransmittalActivator.ShowTransmittalSelectFrm(oMain, TransmittalSelectType.MoratoriumBatch)
+                sOffered = oMain.MdiChildren.Single(Function(f) f.Name = "TransmittalSelect").Controls.Find("txtSelect", True)(0).Text
+            End Sub)
+        Assert.Equal(CStr(oRun.Rows(0)("BatchNmbr")), sOffered)
         ' The labels of the batch as the moratorium screen prints them.
         Dim oLabels As New VendorReports(VendorReports.VendorFrmType.VendorLabel)
         Assert.Contains("Spencer, IN 47460", ReportLogicTests.ReportShown(Sub(oMain) oLabels.PrintReport(oMain, CInt(oRun.Rows(0)("BatchNmbr")), True)))

@@ -259,8 +259,12 @@ INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDuratio
 -- Monroe Community Action) and a gas vendor with one claim and one of no amount (a moratorium) for
 -- her, the monitoring criteria, severities, categories and interview questions.
 INSERT INTO MasterFundingProgramPIAwards SELECT MasterFundingProgramKey, 1002 FROM MasterFundingPrograms WHERE ADMS_DevelopmentProgramKey = 1001;
-UPDATE EAPFundPrograms SET ADMSProgramKey = 501 WHERE EAPFPKey IN (1, 2);
-UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 601, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 1;
+UPDATE EAPFundPrograms SET ADMSProgramKey = 501 WHERE EAPFPKey IN (1, 2, 5);
+-- The state agency's own Regular EAP (it carries Dee Dunn's claim); Regular EAP and Monroe Local Fund
+-- claims are benefits (601), Crisis claims crisis benefits (602).
+INSERT INTO EAPAgencyFundPrograms (EAPAFPKey, AgencyKey, EAPFPKey, dteStart, dteEnd) VALUES
+ (4, 1, 1, '2025-10-01 00:00:00', '2026-09-30 00:00:00');
+UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 601, PI_ProgramLineItemKey = 603 WHERE EAPFPKey IN (1, 5);
 UPDATE EAPAgencyFundPrograms SET ProgramLineItemKey = 602, PI_ProgramLineItemKey = 603 WHERE EAPFPKey = 2;
 INSERT INTO EAPVendor (EAPVendorKey, AgencyKey, VendorCode, VendorName, Address1, City, State, ZipCode, ContactName,
     EmailAddress, VendorTypeCK, VendorTypeName, BusinessArea, BusinessNmbr, IsElectric, IsHeatingFuel, IsBulkFuel, IsActive,

@@ -43,12 +43,13 @@ Friend Class TransmittalSelect
 #Region " Methods "
     ''' <summary>
     ''' The agency's last batch number is shown in the prompt and used as the default entry. It is
-    ''' not enforced as an upper limit.
+    ''' not enforced as an upper limit. The agency is downloaded again, as a run of this session
+    ''' sets a new last batch.
     ''' </summary>
     Private Function GetLastBatchNumber() As Integer
         Dim oData As New BL.AlleRix.Agency
 
-        Call oData.LoadExisting(False)
+        Call oData.LoadExisting(True)
 
         Return oData.LastBatchNmbr
     End Function
