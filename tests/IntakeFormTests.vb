@@ -139,6 +139,8 @@ Public Class IntakeFormTests
             Dim oRow As UltraGridRow = CType(oForm.Controls.Find("grdClientSearch", True)(0), UltraGrid).Rows(0)
             Assert.Equal("Able", CStr(oRow.Cells("LastName").Value))
             Assert.Equal("Ann", CStr(oRow.Cells("FirstName").Value))
+            ' The SSN shows masked but for its last four digits.
+            Assert.Equal("***-**-3333", CStr(oRow.Cells("MaskedSSN").Value))
         End Using
     End Sub
 

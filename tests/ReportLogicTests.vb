@@ -145,6 +145,31 @@ Public Class ReportLogicTests
         Assert.DoesNotContain("Central Gas Utility", sBatch)
     End Sub
 
+    ' Opens a report screen as its menu item does, lets oChoose set its options, presses sRun and
+    ' returns the text of the report shown.
+    Private Shared Function RunScreen(ByVal oOpen As Action(Of Form), ByVal oChoose As Action(Of Form), Optional ByVal sRun As String = "cmdPreviewPrint") As String
+        Return ReportShown(
+            Sub(oMain)
+                oOpen(oMain)
+                Dim oFrm As Form = oMain.MdiChildren(0)
+                oChoose(oFrm)
+                CType(oFrm.Controls.Find(sRun, True)(0), Button).PerformClick()
+            End Sub)
+    End Function
+
+    <Fact>
+    Public Sub TheApplicantListByVendorIsHeadedByTheVendorsName()
+        ClientStart.SignIn(2, "worker", "riaa")
+
+        Dim sText As String = RunScreen(Sub(f) ReportFrms.ShowApplicantByVendorRptFrm(f, "rptApplicantListByVendor"),
+            Sub(oFrm)
+                Dim lb As ListBox = CType(oFrm.Controls.Find("lbVendors", True)(0), ListBox)
+                lb.SelectedIndex = lb.FindStringExact("Central Gas Utility")
+            End Sub)
+
+        Assert.Contains("Central Gas Utility  From", sText)
+    End Sub
+
     <Fact>
     Public Sub EveryReportOptionScreenOpensFromItsMenuItemWithItsOptions()
         ClientStart.SignIn(2, "worker", "riaa")

@@ -103,7 +103,7 @@ Public Class ValidationServer
     End Function
 
     ''' <summary>
-    ''' The client search: table Persons (PersonKey, LastName, FirstName, SSN, DOB) and table
+    ''' The client search: table Persons (PersonKey, LastName, FirstName, SSN, MaskedSSN, DOB) and table
     ''' Applications (ApplicationKey, PersonKey, AuditKey, dteApplication, ProgramYear, address, IsHOH)
     ''' joined on PersonKey.
     ''' </summary>

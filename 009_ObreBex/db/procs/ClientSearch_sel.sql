@@ -1,8 +1,10 @@
 -- The client search: the people (household members) matching the SSN, names and address given (an empty
 -- criterion matches all; names and street match from their start), then their applications (PersonKey
 -- joins the two). Only the current program year when @OnlyCurrentFiscalYear, only heads of household when
--- @OnlyHOH, only the agency's applications unless the user is a state user.
-SELECT DISTINCT m.PersonKey, m.LastName, m.FirstName, m.SSN, m.DOB
+-- @OnlyHOH, only the agency's applications unless the user is a state user. MaskedSSN, which the search
+-- grid shows, keeps the last four digits of a nine-digit SSN (as the member's SSNMaskedFormatted).
+SELECT DISTINCT m.PersonKey, m.LastName, m.FirstName, m.SSN,
+       CASE WHEN length(m.SSN) = 9 THEN '***-**-' || substr(m.SSN, 6, 4) ELSE m.SSN END AS MaskedSSN, m.DOB
 FROM ApplicationMembers m JOIN Application a ON a.ApplicationKey = m.ApplicationKey
 WHERE (COALESCE(@SSN, '') = '' OR m.SSN = @SSN)
   AND (COALESCE(@FirstName, '') = '' OR lower(m.FirstName) LIKE lower(@FirstName) || '%')
