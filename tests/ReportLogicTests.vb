@@ -158,6 +158,21 @@ Public Class ReportLogicTests
     End Function
 
     <Fact>
+    Public Sub TheApplicantListByReferralListsTheApplicantsOfTheReferralTypeChosen()
+        ClientStart.SignIn(2, "worker", "riaa")
+
+        ' The types the application form offers: Bob Baker's application was referred to Reach.
+        Dim sText As String = RunScreen(Sub(f) ReportFrms.ShowApplicantByReferralRptFrm(f, "rptApplicantListByReferral"),
+            Sub(oFrm)
+                Dim cbo As ComboBox = CType(oFrm.Controls.Find("cboReferralDropDown", True)(0), ComboBox)
+                cbo.SelectedIndex = cbo.FindStringExact("Reach")
+            End Sub)
+
+        Assert.Contains("Baker, Bob", sText)
+        Assert.DoesNotContain("Able, Ann", sText)
+    End Sub
+
+    <Fact>
     Public Sub TheApplicantListByVendorIsHeadedByTheVendorsName()
         ClientStart.SignIn(2, "worker", "riaa")
 
@@ -168,6 +183,23 @@ Public Class ReportLogicTests
             End Sub)
 
         Assert.Contains("Central Gas Utility  From", sText)
+    End Sub
+
+    <Fact>
+    Public Sub AStateUserActingForAnAgencyGetsItsLocationsOnTheReportScreens()
+        Dim oUser As DrateRex.BL.Security.RIAAIdentity = ClientStart.SignIn(1, "admin", "riaa")
+        ' As the main window's agency box sets it.
+        oUser.ActAsAgencyKey = 2
+
+        Dim sText As String = RunScreen(Sub(f) ReportFrms.ShowBegEndDtSelFrm(f, "rptApplicationDateReport"),
+            Sub(oFrm)
+                CType(oFrm.Controls.Find("cboStartDt", True)(0), Infragistics.Win.UltraWinSchedule.UltraCalendarCombo).Value = #10/1/2025#
+                CType(oFrm.Controls.Find("cboEndDt", True)(0), Infragistics.Win.UltraWinSchedule.UltraCalendarCombo).Value = #9/30/2026#
+                ' All Locations.
+                CType(oFrm.Controls.Find("cbo1", True)(0), CheckedListBox).SetItemChecked(0, True)
+            End Sub, "cmdRunRpt")
+
+        Assert.Contains("Able, Ann", sText)
     End Sub
 
     <Fact>

@@ -128,15 +128,15 @@ Public Class ApplicantReports
 #Region " Option Lists "
 
     ''' <summary>
-    ''' The agency's remote locations, headed by an "All Locations" item whose key is -1.
+    ''' The remote locations of the agency the reports run for, headed by an "All Locations" item
+    ''' whose key is -1. They come from the service: the local locations file is the signed-in
+    ''' agency's, and a state user may act for another.
     ''' </summary>
     Public Sub LoadCodesListBox(ByRef clBox As CheckedListBox)
-        Dim oLocations As New DrateRex.BL.RenvaTor.RemoteLocations
         Dim oData As DataTable
         Dim oRow As DataRow
 
-        oLocations.LoadExisting()
-        oData = oLocations.ObjectData
+        oData = DeCompressDataTable(RIAAWServiceProxy.getAgencyLocations(oUser.ActAsAgencyKey, -1, -1, True))
         oRow = oData.NewRow
         oRow("AgencyLocationKey") = -1
         oRow("LocationDesc") = "All Locations"
@@ -163,10 +163,11 @@ Public Class ApplicantReports
     End Sub
 
     ''' <summary>
-    ''' The referral options an application can be referred to (CodeKey, CodeDescription).
+    ''' The referral types of an application's referrals, as the application form offers them
+    ''' (CodeKey, CodeDescription).
     ''' </summary>
     Public Function GetReferralTypes() As DataView
-        Dim oCodes As New DrateRex.BL.QualeDor.Codes(DrateRex.BL.QualeDor.Codes.CodeCategories.ReferralOptions)
+        Dim oCodes As New DrateRex.BL.QualeDor.Codes(DrateRex.BL.QualeDor.Codes.CodeCategories.Refer)
         Return oCodes.ObjectData()
     End Function
 
