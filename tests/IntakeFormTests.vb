@@ -189,8 +189,8 @@ Public Class IntakeFormTests
         Dim aLines As String() = IO.File.ReadAllLines(sFile)
         IO.File.Delete(sFile)
         Assert.Equal(2, aLines.Length)
-        Assert.Equal("LastName" & vbTab & "FirstName" & vbTab & "DOB", aLines(0))
-        Assert.StartsWith("Baker" & vbTab & "Bob" & vbTab & "07/07/1985", aLines(1))
+        Assert.Equal("LastName" & vbTab & "FirstName" & vbTab & "MaskedSSN" & vbTab & "DOB", aLines(0))
+        Assert.StartsWith("Baker" & vbTab & "Bob" & vbTab & "***-**-6666" & vbTab & "07/07/1985", aLines(1))
     End Sub
 
     <Fact>
