@@ -139,6 +139,8 @@ Public Class IntakeFormTests
             Dim oRow As UltraGridRow = CType(oForm.Controls.Find("grdClientSearch", True)(0), UltraGrid).Rows(0)
             Assert.Equal("Able", CStr(oRow.Cells("LastName").Value))
             Assert.Equal("Ann", CStr(oRow.Cells("FirstName").Value))
+            ' The SSN shows masked but for its last four digits.
+            Assert.Equal("***-**-3333", CStr(oRow.Cells("MaskedSSN").Value))
         End Using
     End Sub
 
@@ -187,8 +189,8 @@ Public Class IntakeFormTests
         Dim aLines As String() = IO.File.ReadAllLines(sFile)
         IO.File.Delete(sFile)
         Assert.Equal(2, aLines.Length)
-        Assert.Equal("LastName" & vbTab & "FirstName" & vbTab & "DOB", aLines(0))
-        Assert.StartsWith("Baker" & vbTab & "Bob" & vbTab & "07/07/1985", aLines(1))
+        Assert.Equal("LastName" & vbTab & "FirstName" & vbTab & "MaskedSSN" & vbTab & "DOB", aLines(0))
+        Assert.StartsWith("Baker" & vbTab & "Bob" & vbTab & "***-**-6666" & vbTab & "07/07/1985", aLines(1))
     End Sub
 
     <Fact>
