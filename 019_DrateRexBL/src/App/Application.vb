@@ -1325,6 +1325,7 @@ Namespace App
             Set(ByVal value As Int32)
                 _oMyRow("CountyKey") = value
                 MarkDirty()
+                If Not _oValidator Is Nothing Then _oValidator.CountyChanged()
             End Set
         End Property
 

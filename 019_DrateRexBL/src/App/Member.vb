@@ -92,6 +92,7 @@ Public Class Member
         Set(ByVal Value As String)
             _oMyRow("SSN") = Value
             MarkDirty()
+            SSNChanged()
         End Set
     End Property
     Public Property SSNMasked() As String
@@ -111,6 +112,7 @@ Public Class Member
         End Get
         Set(ByVal Value As String)
             _oMyRow("SSN") = Value
+            SSNChanged()
         End Set
     End Property
     Public ReadOnly Property SSNMaskedFormatted() As String
@@ -147,6 +149,7 @@ Public Class Member
         Set(ByVal Value As String)
             _oMyRow("Gender") = Value
             MarkDirty()
+            If Not _oMyApplication.Validator Is Nothing Then _oMyApplication.Validator.HOHGenderChanged()
         End Set
     End Property
     Public Property Race2() As Integer
@@ -161,6 +164,7 @@ Public Class Member
         Set(ByVal Value As Integer)
             _oMyRow("Race2CK") = Value
             MarkDirty()
+            If Not _oMyApplication.Validator Is Nothing Then _oMyApplication.Validator.HOHRaceChanged()
         End Set
     End Property
     Public Property Ethnicity() As Integer
@@ -174,7 +178,8 @@ Public Class Member
             _oMyRow("EthnicityCK") = Value
             MarkDirty()
             ' Ethnicity, Disabled and Veteran are the setters that recalculate the application's
-            ' household counts. The other setters only mark the record dirty.
+            ' household counts. The other setters mark the record dirty, and those of the SSN,
+            ' gender, race and income check the application's rules on them again.
             UpdateAppCounts()
         End Set
     End Property
@@ -342,6 +347,13 @@ Public Class Member
         Set(ByVal Value As Decimal)
             _oMyRow("Income") = Value
             MarkDirty()
+            ' The matrix is worked out again and the household's income rules are checked again,
+            ' as the income calculator does.
+            If Not _oMyApplication.Validator Is Nothing Then
+                _oMyApplication.Matrix.RecalcMatrix(False)
+                _oMyApplication.Validator.ValidateZeroIncome()
+                _oMyApplication.Validator.ValidateMembersIncome()
+            End If
         End Set
     End Property
     Public Property InsuranceType() As Integer
@@ -498,6 +510,15 @@ Public Class Member
     ''' </summary>
     Friend Sub MemberMarkDirty()
         MarkDirty()
+    End Sub
+    ''' <summary>
+    ''' The member's SSN rules are checked again with the new SSN, once the application has its
+    ''' validator (not while the members are loaded).
+    ''' </summary>
+    Private Sub SSNChanged()
+        If _oMyApplication.Validator Is Nothing Then Exit Sub
+        _oMyApplication.Validator.CurrentMember = Me
+        _oMyApplication.Validator.MemberSSNChanged()
     End Sub
     Private Sub UpdateAppCounts()
         _oMyApplication.CalculateCounts()
