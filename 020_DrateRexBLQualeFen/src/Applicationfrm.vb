@@ -2224,6 +2224,9 @@ Partial Public Class Applicationfrm
         Catch ex As RIAAInformationException
             If ex.Halt Then
                 System.Windows.Forms.MessageBox.Show(ex.Message, ex.Header, MessageBoxButtons.OK, ex.Icon)
+                ' A save the server refused leaves its rules in place of the application's own, so
+                ' the problems grid shows them (the warnings to acknowledge) from here on.
+                BindField(Me.grdProblems, "DataSource", Me._oApplication, "BrokenRules")
 
             Else
                 ' A RIAAInformationException without Halt is how SaveApplication reports a
