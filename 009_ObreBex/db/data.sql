@@ -373,3 +373,44 @@ INSERT INTO CodeCategories VALUES (2, 'Denial'), (6, 'How Calculated'), (14, 'Ph
 -- members of one SSN and name are one person, keyed by the first of them (client search).
 UPDATE ApplicationMembers SET PersonKey = (SELECT MIN(p.AppMemberKey) FROM ApplicationMembers p
     WHERE (p.SSN, p.FirstName, p.LastName) = (ApplicationMembers.SSN, ApplicationMembers.FirstName, ApplicationMembers.LastName)) WHERE PersonKey IS NULL;
+
+-- ===== The program year of the day the database is made (a program year runs from October 1 to
+-- September 30: the year of the day three months on), when it comes after 2026, with what a new
+-- application of that year reads as 2026 has it: the fund programs' budgets of the year (and
+-- their county budgets, the agency fund programs running on to its end), the benefit and fuel
+-- matrices and the master funding program with its award. The poverty guidelines of 2025 hold
+-- on. So "Current Year" searches and intake work on any day.
+CREATE TEMP TABLE NewProgramYear AS
+    SELECT CAST(strftime('%Y', 'now', 'localtime', '+3 months') AS INT) AS ProgramYear;
+DELETE FROM NewProgramYear WHERE ProgramYear <= 2026;
+INSERT INTO ProgramYears SELECT ProgramYear, (ProgramYear - 1) || '-10-01 00:00:00', ProgramYear || '-09-30 00:00:00'
+    FROM NewProgramYear;
+INSERT INTO EAPAFPFiscal (EAPAFPKey, EAPFPKey, ProgramYear, EAPVendorKey, dteStart, dteEnd, TANFBudget, NonTANFBudget,
+    MaxBenefitAmount, IsElectric, IsHeating, IsActive)
+    SELECT f.EAPAFPKey, f.EAPFPKey, n.ProgramYear, f.EAPVendorKey, y.StartDate, y.EndDate, f.TANFBudget, f.NonTANFBudget,
+        f.MaxBenefitAmount, f.IsElectric, f.IsHeating, f.IsActive
+    FROM EAPAFPFiscal f, NewProgramYear n JOIN ProgramYears y ON y.ProgramYear = n.ProgramYear WHERE f.ProgramYear = 2026;
+INSERT INTO EAPAFPFiscalCountyBudget (EAPAFPFiscalKey, CountyKey, TANFBudget, NonTANFBudget)
+    SELECT nf.EAPAFPFiscalKey, b.CountyKey, b.TANFBudget, b.NonTANFBudget
+    FROM EAPAFPFiscalCountyBudget b JOIN EAPAFPFiscal f ON f.EAPAFPFiscalKey = b.EAPAFPFiscalKey
+    JOIN EAPAFPFiscal nf ON nf.EAPAFPKey = f.EAPAFPKey AND nf.EAPFPKey = f.EAPFPKey
+    JOIN NewProgramYear n ON n.ProgramYear = nf.ProgramYear WHERE f.ProgramYear = 2026;
+UPDATE EAPAgencyFundPrograms SET dteEnd = (SELECT EndDate FROM ProgramYears JOIN NewProgramYear USING (ProgramYear))
+    WHERE dteEnd = '2026-09-30 00:00:00' AND EXISTS (SELECT 1 FROM NewProgramYear);
+INSERT INTO EAPMatrix (EAPProgramYear, MatrixInternalId, MatrixCategoryDesc, Factors, Sequence, PointValue, PointAward,
+    AmountPer, BenefitAmount)
+    SELECT n.ProgramYear, MatrixInternalId, MatrixCategoryDesc, Factors, Sequence, PointValue, PointAward, AmountPer,
+        BenefitAmount FROM EAPMatrix, NewProgramYear n WHERE EAPProgramYear = 2026;
+INSERT INTO EAPFuelMatrix (EAPProgramYear, HeatFuelCK, FuelDesc, MinimumMembers, MaximumMembers, MinimumIncome,
+    MaximumIncome, BenefitAmount)
+    SELECT n.ProgramYear, HeatFuelCK, FuelDesc, MinimumMembers, MaximumMembers, MinimumIncome, MaximumIncome, BenefitAmount
+    FROM EAPFuelMatrix, NewProgramYear n WHERE EAPProgramYear = 2026;
+INSERT INTO MasterFundingPrograms (ProgramName, ProgramYear, ADMS_DevelopmentProgramKey)
+    SELECT 'LIHEAP ' || n.ProgramYear, n.ProgramYear, ADMS_DevelopmentProgramKey FROM MasterFundingPrograms, NewProgramYear n
+    WHERE MasterFundingPrograms.ProgramYear = 2026;
+INSERT INTO MasterFundingProgramPIAwards
+    SELECT m.MasterFundingProgramKey, pi.ADMS_PI_DevelopmentProgramKey
+    FROM MasterFundingPrograms m JOIN NewProgramYear n ON n.ProgramYear = m.ProgramYear,
+        MasterFundingProgramPIAwards pi JOIN MasterFundingPrograms o ON o.MasterFundingProgramKey = pi.MasterFundingProgramKey
+    WHERE o.ProgramYear = 2026;
+DROP TABLE NewProgramYear;
