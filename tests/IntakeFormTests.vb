@@ -9,9 +9,9 @@ Imports Xunit
 
 ''' <summary>
 ''' The intake screens (020) run as a user drives them, against the running server: the application
-''' form on a new application and its navigation bar, its Edit Codes buttons and problem details, the
-''' add screen, the import of an earlier application, the print and audit report items (the viewers'
-''' text), the application letter.
+''' form on a new application and its navigation bar, a new household entered and saved, its Edit
+''' Codes buttons and problem details, the add screen, the import of an earlier application, the
+''' print and audit report items (the viewers' text), the application letter.
 ''' </summary>
 <Collection("Desktop")>
 Public Class IntakeFormTests
@@ -71,6 +71,14 @@ Public Class IntakeFormTests
             Threading.Thread.Sleep(20)
         Loop
         System.Windows.Forms.Application.DoEvents()
+    End Sub
+
+    ' What a user's entry in a box of the form does when the box is left: the value written back.
+    Private Shared Sub Enter(ByVal oForm As Form, ByVal sControl As String, ByVal oValue As Object)
+        Dim oControl As Object = oForm.Controls.Find(sControl, True)(0)
+        oControl.Value = oValue
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {New System.ComponentModel.CancelEventArgs()})
+        Raise(CType(oControl, Control), "OnValidated")
     End Sub
 
     ' A click on an item of the navigation bar, its group opened first.
@@ -386,6 +394,63 @@ Public Class IntakeFormTests
 
             Assert.Contains(oApp.HOH.FullNameReversed, sPage)
             Assert.Contains((6000D).ToString("c"), sPage)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ANewHouseholdEnteredOnTheFormIsSavedWithItsMemberAndClaimAndFoundInTheCurrentYear()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim nYear As Integer = New AlleRix.ProgramYears().ProgramYearFromDate(Today)
+        Dim oShown As New List(Of String)
+        Dim aErrors As List(Of String)
+        Using oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
+              oSaved As Timer = WhenShown("SuccessfulSaveFrm", Sub(oDone) CType(oDone.Controls.Find("cmdClose", True)(0), Button).PerformClick()),
+              oForm As New QualeFen.Applicationfrm("301550106", "Flo", "Fisk", #5/6/1961#, oUser.ProgramCK, "", "", nYear)
+            Dim Visit = Sub(sItem As String) Raise(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = sItem), "OnClick")
+            oForm.Show()
+            WaitForValidation(oForm)
+            Enter(oForm, "cboGender", "M") : Enter(oForm, "cboRace", 7) : Enter(oForm, "cboCounty", 4)
+            Visit("Dwelling / HH")
+            Enter(oForm, "cboDwellingtype", 77) : Enter(oForm, "cboOwnership", 80) : Enter(oForm, "cboHeatingFuel", 2)
+            Visit("Members")
+            CType(oForm.Controls.Find("btnAddMember", True)(0), Button).PerformClick()
+            Enter(oForm, "txtMembFirstName", "Fred") : Enter(oForm, "txtMembSSN", "301550107")
+            Enter(oForm, "txtMembDOB", "03/04/1965") : Enter(oForm, "txtMembAnnualIncome", 12000D)
+            Visit("Utilities")
+            Enter(oForm, "cboHeatingUtility", 2) : Enter(oForm, "cboElectricUtility", 1)
+            Visit("Claims")
+            CType(oForm.Controls.Find("cmdAddClaim", True)(0), Button).PerformClick()
+            Enter(oForm, "cboVendorName", 1) : Enter(oForm, "txtClaimAccountNumber", "E0106")
+            Dim oBillTo As ComboBox = CType(oForm.Controls.Find("ddClaimHHMember", True)(0), ComboBox)
+            oBillTo.SelectedIndex = 1
+            Enter(oForm, "ddClaimHHMember", oBillTo.SelectedValue)
+            Dim oProblems As UltraGrid = CType(oForm.Controls.Find("grdProblems", True)(0), UltraGrid)
+            aErrors = oProblems.Rows.Cast(Of UltraGridRow)().Where(Function(r) CStr(r.Cells("Status").Value) = "Error").Select(Function(r) CStr(r.Cells("RuleDesc").Value)).ToList()
+            ' Back on the HOH page the user ticks the warnings and saves; the server's own (the HOH's
+            ' income is not the highest) come into the grid, are ticked and the application is saved
+            ' again.
+            Visit("HOH")
+            For nSave As Integer = 1 To 2
+                For Each oRow As UltraGridRow In oProblems.Rows
+                    oRow.Cells("Acknowledged").Value = True
+                Next
+                ' The grid writes the ticks when the user leaves it for Save.
+                oProblems.UpdateData()
+                CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+            Next
+        End Using
+
+        Assert.Empty(aErrors)
+        Using oFind As New QualeFen.ApplicantSearchFrm(False)
+            oFind.Show()
+            oFind.Controls.Find("txtLastName", True)(0).Text = "Fisk"
+            CType(oFind.Controls.Find("cmdFind", True)(0), Button).PerformClick()
+            Dim oFound As DataTable = CType(CType(oFind.Controls.Find("grdClientSearch", True)(0), UltraGrid).DataSource, DataSet).Tables("Applications")
+            Dim oApp As New App.Application(CInt(oFound.Rows(0)("ApplicationKey")))
+
+            Assert.Equal(nYear, CInt(oFound.Rows(0)("ProgramYear")))
+            Assert.Equal({"Flo 0", "Fred 12000"}, oApp.Members.Cast(Of App.Member)().Select(Function(m) m.FirstName & " " & CInt(m.AnnualIncome)).ToArray())
+            Assert.Equal("1 E0106", String.Join(",", oApp.Claims.Cast(Of App.Claim)().Select(Function(c) c.EAPVendorKey & " " & c.AccountNmbr)))
         End Using
     End Sub
 
