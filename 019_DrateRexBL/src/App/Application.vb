@@ -229,7 +229,12 @@ Namespace App
             _bOkToValidate = False
             _bIsNew = False
 
+            ' As while a new application's defaults are written, property-changed events stay off
+            ' while the stored application is loaded, so loading it (the matrix worked out again)
+            ' does not mark it as changed.
+            bFirePropertyChangedEvent = False
             LoadExisting(nApplicationKey)
+            bFirePropertyChangedEvent = True
             _bOkToValidate = True
             StartValidation()
 
