@@ -229,7 +229,12 @@ Namespace App
             _bOkToValidate = False
             _bIsNew = False
 
+            ' As while a new application's defaults are written, property-changed events stay off
+            ' while the stored application is loaded, so loading it (the matrix worked out again)
+            ' does not mark it as changed.
+            bFirePropertyChangedEvent = False
             LoadExisting(nApplicationKey)
+            bFirePropertyChangedEvent = True
             _bOkToValidate = True
             StartValidation()
 
@@ -1325,6 +1330,7 @@ Namespace App
             Set(ByVal value As Int32)
                 _oMyRow("CountyKey") = value
                 MarkDirty()
+                If Not _oValidator Is Nothing Then _oValidator.CountyChanged()
             End Set
         End Property
 
