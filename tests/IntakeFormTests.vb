@@ -83,7 +83,7 @@ Public Class IntakeFormTests
 
     ' Reads the text each report viewer shows (027's and the Reporting Services one of 026), and
     ' closes it as the user would.
-    Private Shared Function ReadReports(ByVal oTexts As List(Of String)) As Timer
+    Friend Shared Function ReadReports(ByVal oTexts As List(Of String)) As Timer
         Dim oTimer As New Timer With {.Interval = 100}
         AddHandler oTimer.Tick,
             Sub()

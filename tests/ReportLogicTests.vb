@@ -146,6 +146,23 @@ Public Class ReportLogicTests
     End Sub
 
     <Fact>
+    Public Sub TheExceptionReportListsTheClaimsOfOneFundProgramMissingFromAnother()
+        ClientStart.SignIn(1, "admin", "riaa")
+        Dim oTexts As New List(Of String)
+        Using oForm As New ExceptionReportFrm, oReader As Timer = IntakeFormTests.ReadReports(oTexts)
+            oForm.Show()
+            ' Regular EAP (1) against Crisis (2), both lists of the same fund programs.
+            CType(oForm.Controls.Find("ddlFundingProgram", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = 1
+            CType(oForm.Controls.Find("ddlMissingFundProgram", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = 2
+            CType(oForm.Controls.Find("ddlProgramYear", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = 2026
+
+            CType(oForm.Controls.Find("GenerateRptBtn", True)(0), Button).PerformClick()
+        End Using
+
+        InOrder(oTexts.Single(), "Funding Program:  Regular EAP", "Missing Program:  Crisis", "Dunn, Dee")
+    End Sub
+
+    <Fact>
     Public Sub EveryReportOptionScreenOpensFromItsMenuItemWithItsOptions()
         ClientStart.SignIn(2, "worker", "riaa")
         ' The report menu items of MainForm (021), each as its handler calls the launchers of 026.

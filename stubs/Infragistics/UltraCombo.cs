@@ -31,6 +31,9 @@ namespace Infragistics.Win.UltraWinGrid
         public new string ValueMember { get { return valueMember; } set { valueMember = value ?? ""; Rebind(); } }
         public new string DisplayMember { get { return displayMember; } set { displayMember = value ?? ""; Rebind(); } }
 
+        // A table's rows are shown through a list of the combo's own, so that two combos on one
+        // table each keep their own selection (the form's binding context keeps one position a list).
+        ViewList view;
         void Rebind()
         {
             object keep = Value;
@@ -38,12 +41,14 @@ namespace Infragistics.Win.UltraWinGrid
             try
             {
                 base.DataSource = null;
+                view?.Detach(); view = null;
                 var list = engine.List;
                 if (list != null)
                 {
                     var props = ListBindingHelper.GetListItemProperties(list);
                     string dm = props.Find(displayMember, true) != null ? displayMember : props.Find(valueMember, true) != null ? valueMember : "";
-                    base.DataSource = list;
+                    if (list is System.Data.DataView) view = new ViewList(list, this);
+                    base.DataSource = (object)view ?? list;
                     base.DisplayMember = dm;
                     base.ValueMember = props.Find(valueMember, true) != null ? valueMember : dm;
                     SelectedIndex = -1;
