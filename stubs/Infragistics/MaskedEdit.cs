@@ -60,6 +60,9 @@ namespace Infragistics.Win.UltraWinMaskedEdit
                 // a new mask shows the same value another way: no ValueChanged for it
                 maskSetting = true;
                 try { Mask = ToNetMask(inputMask); } finally { maskSetting = false; }
+                // a character that is also the prompt character (a zip's 0 under PromptChar 0) is
+                // kept; Mono's box forgets this with each new mask
+                ResetOnPrompt = false;
                 if (old != inputMask) MaskChanged?.Invoke(this, new MaskChangedEventArgs());
             }
         }
