@@ -56,18 +56,40 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub APovertyGuidelineSavedIsUsedByTheLookupFromItsDate()
+    Public Sub AVendorOpenedOnTheVendorsScreenIsSavedUnchanged()
         SignIn(1, "admin", "riaa")
-        Dim oGuidelines As New PovGuidelines
-        oGuidelines.LoadExisting(True)
-        oGuidelines.addnewyear()
-        Dim oNew As PovDetail = CType(oGuidelines.PovertyDetails(oGuidelines.PovertyDetails.Count), PovDetail)
-        oNew.Amount = 16320
-        oNew.PerPerson = 5680
-        oNew.EffectiveDateString = "1/1/2027"
+        Dim oShown As New List(Of String)
+        Using oForm As New DrateRex.BL.DorvaTor.VendorFrm, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oForm.Show()
+            ' It opens on Central Gas Utility, a utility at zip 47404.
+            Assert.Equal("Utility", oForm.Controls.Find("cboVendorType", True)(0).Text)
+            Assert.StartsWith("47404", oForm.Controls.Find("meZip", True)(0).Text)
+            CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+        End Using
 
-        oGuidelines.Save()
+        Assert.Empty(oShown)
+        Dim oReread As New VendorSource
+        oReread.LoadExisting(True, 0, -1, False, True)
+        Dim oSaved As Vendor = oReread.Vendors.OfType(Of Vendor)().Single(Function(v) v.VendorName = "Central Gas Utility")
+        Assert.Equal(300, oSaved.VendorTypeCK)
+        Assert.Equal("47404", oSaved.ZipCode)
+    End Sub
 
+    <Fact>
+    Public Sub APovertyGuidelineAddedOnItsScreenIsUsedByTheLookupFromItsDate()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oForm As New DrateRex.BL.MileRio.PovertyGuidelinesFrm, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oForm.Show()
+            CType(oForm.Controls.Find("cmdAddNew", True)(0), Button).PerformClick()
+            oForm.Controls.Find("txtNewEffDate", True)(0).Text = "1/1/2027"
+            oForm.Controls.Find("txtAmount", True)(0).Text = "16320"
+            oForm.Controls.Find("txtPerPerson", True)(0).Text = "5680"
+            oForm.ValidateChildren()
+            CType(oForm.Controls.Find("cmdOk", True)(0), Button).PerformClick()
+        End Using
+
+        Assert.Empty(oShown)
         Dim oLookup As New PovGuidelines
         oLookup.LoadExisting(True)
         Assert.Equal(16320, oLookup.GetItem(#3/1/2027#).Amount)

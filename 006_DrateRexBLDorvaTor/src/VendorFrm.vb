@@ -42,6 +42,9 @@ Public Class VendorFrm
         Try
             Working()
             _oVendors.LoadExisting(True, 0, -1, True, True)
+            ' The combos hold their lists before their values are bound, so the vendor's own show.
+            _oVendors.LoadVendorTypesComboBox(cboVendorType)
+            _oVendors.LoadCountiesComboBox(cboCounty)
             BindTheFields()
 
             ' Its Position is the row passed to Save, and its CurrentChanged refreshes the Other
@@ -74,8 +77,6 @@ Public Class VendorFrm
                 MasterVendorCBO.Visible = False
                 MasterVendorLbl.Visible = False
             End If
-            _oVendors.LoadVendorTypesComboBox(cboVendorType)
-            _oVendors.LoadCountiesComboBox(cboCounty)
 
             ' Only saving is blocked. Add and editing stay available.
             If _bViewOnly = True Then

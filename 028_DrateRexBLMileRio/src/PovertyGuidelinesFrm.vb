@@ -60,6 +60,8 @@ Public Class PovertyGuidelinesFrm
         Try
             Me.Working()
             oPoverty.addnewyear()
+            ' The collection tells no one of the new year: the date list is read again to hold it.
+            ocurrencymgr.Refresh()
             ' Moves every field bound to PovertyDetails (amount, per person, new date) to the last
             ' row. This needs ocurrencymgr, which is only assigned in LoadPage.
             ocurrencymgr.Position = ocurrencymgr.Count - 1
