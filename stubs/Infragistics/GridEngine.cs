@@ -278,6 +278,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal virtual void ColumnsChanged() { }
         internal virtual void RowsChanged() { }
         internal virtual void RefreshRow(UltraGridRow row) { }
+        internal virtual void RowHiddenChanged(UltraGridRow row) { }
         internal virtual void CellEditorChanged(UltraGridCell cell) { }
         internal virtual void SortBy(List<UltraGridColumn> cols)
         {

@@ -675,7 +675,8 @@ namespace Infragistics.Win.UltraWinGrid
         public ChildBandsCollection ChildBands { get { return childBands.Count == 0 ? null : childBands; } }
         public Appearance Appearance { get; set; } = new Appearance();
         public Activation Activation { get; set; }
-        public bool Hidden { get; set; }
+        bool hidden;
+        public bool Hidden { get { return hidden; } set { if (hidden == value) return; hidden = value; Grid?.RowHiddenChanged(this); } }
         public object Tag { get; set; }
         internal bool Expanded;
         public int Index { get { return Owner == null ? -1 : Owner.IndexOf(this); } }
@@ -754,6 +755,8 @@ namespace Infragistics.Win.UltraWinGrid
         internal void Reset() { rows = null; }
         internal void SetBand(UltraGridBand b) { if (b != band) { band = b; known.Clear(); } rows = null; }
         internal bool IsKnown(UltraGridRow r) { return rows != null && rows.Contains(r); }
+        // The row made for a list item, if one was.
+        internal UltraGridRow RowOf(object item) { return item != null && known.TryGetValue(Identity(item), out var r) ? r : null; }
 
         public int Count { get { return List.Count; } }
         public UltraGridRow this[int index] { get { return List[index]; } }

@@ -29,7 +29,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         static DataGridView NewView(DockStyle dock)
         {
-            return new DataGridView
+            return new GridView
             {
                 Dock = dock,
                 AutoGenerateColumns = false,
@@ -236,6 +236,7 @@ namespace Infragistics.Win.UltraWinGrid
             if (Levels.Count > 1 && !Building) ParentRowChanged(Top);
         }
         internal override void RefreshRow(UltraGridRow row) { LevelOf(row?.Band)?.RefreshRow(row); }
+        internal override void RowHiddenChanged(UltraGridRow row) { LevelOf(row.Band)?.RowHiddenChanged(); }
         internal override void CellEditorChanged(UltraGridCell cell) { LevelOf(cell.Band)?.CellEditorChanged(cell); }
         internal override void AutoResizeColumn(UltraGridColumn col) { LevelOf(col.Band)?.AutoResizeColumn(col); }
         internal override string EditingText(UltraGridCell cell) { return LevelOf(cell.Band)?.EditingText(cell); }
@@ -335,6 +336,33 @@ namespace Infragistics.Win.UltraWinGrid
         internal void FireAfterUpdate(UltraGridCell c) { FireAfterCellUpdate(c); }
     }
 
+    // A band's DataGridView whose add row adds one item to the list when the user starts an edit
+    // there, through the view's currency manager: the item's row comes before the add row and
+    // takes the edit. (Mono's view swapped its add row for a new item as the add row was entered:
+    // the current cell was lost, and a Tab or click after an edit there added a second item.)
+    internal class GridView : DataGridView
+    {
+        internal Action<DataGridViewRow> RowAdded;
+        internal CurrencyManager Manager { get { return DataSource == null || BindingContext == null ? null : BindingContext[DataSource, DataMember] as CurrencyManager; } }
+
+        // Entering the add row leaves it the current row (the manager's position stays on the last item).
+        protected override void OnUserAddedRow(DataGridViewRowEventArgs e)
+        {
+            if (Manager == null) { base.OnUserAddedRow(e); return; }
+            if (CurrentCellAddress.Y != NewRowIndex) CurrentCell = Rows[NewRowIndex].Cells[Math.Max(0, CurrentCellAddress.X)];
+        }
+
+        protected override void OnCellBeginEdit(DataGridViewCellCancelEventArgs e)
+        {
+            var cm = Manager;
+            if (cm == null || e.RowIndex < 0 || e.RowIndex != NewRowIndex) { base.OnCellBeginEdit(e); return; }
+            e.Cancel = true;
+            cm.AddNew();
+            RowAdded?.Invoke(Rows[NewRowIndex]);
+            if (CurrentCellAddress.Y == NewRowIndex - 1) BeginEdit(true);
+        }
+    }
+
     // One band's DataGridView: its columns, the rows it shows and the view events it turns into grid events.
     // A cell whose bound getter throws shows empty, and the grid goes on painting.
     internal class SafeTextCell : DataGridViewTextBoxCell
@@ -351,21 +379,37 @@ namespace Infragistics.Win.UltraWinGrid
     // those changes on its own thread (a view that changes its rows on another thread paints cells
     // that have left it). Everything else goes to the bound list. Lists of the project's own
     // classes are bound as they are: their current row is shared with the form's other bindings.
+    // The rows hidden in the grid are left out (a DataGridView cannot hide its current row).
     internal sealed class ViewList : IBindingList, ITypedList, ICancelAddNew
     {
         readonly System.Collections.IList inner;
         readonly IBindingList binding;
         readonly Control view;
+        readonly Func<object, bool> hidden;
         List<object> items;
+        bool hiding;
         public event ListChangedEventHandler ListChanged;
 
-        public ViewList(System.Collections.IList list, Control v)
+        public ViewList(System.Collections.IList list, Control v, Func<object, bool> isHidden)
         {
-            inner = list; binding = (IBindingList)list; view = v;
-            items = inner.Cast<object>().ToList();
+            inner = list; binding = (IBindingList)list; view = v; hidden = isHidden;
+            Load();
             binding.ListChanged += OnInnerChanged;
         }
         internal void Detach() { binding.ListChanged -= OnInnerChanged; }
+
+        void Load()
+        {
+            List<object> all;
+            for (int tries = 1; ; tries++)
+                try { all = inner.Cast<object>().ToList(); break; }
+                catch (InvalidOperationException) when (tries < 5) { System.Threading.Thread.Sleep(50); }
+            items = all.Where(o => !hidden(o)).ToList();
+            hiding = items.Count < all.Count;
+        }
+
+        // A row hidden or shown again: the view shows the rows anew.
+        internal void Refilter() { Load(); ListChanged?.Invoke(this, new ListChangedEventArgs(ListChangedType.Reset, -1)); }
 
         void OnInnerChanged(object sender, ListChangedEventArgs e)
         {
@@ -374,10 +418,31 @@ namespace Infragistics.Win.UltraWinGrid
                 view.BeginInvoke((Action)(() => OnInnerChanged(sender, new ListChangedEventArgs(ListChangedType.Reset, -1))));
                 return;
             }
-            for (int tries = 1; ; tries++)
-                try { items = inner.Cast<object>().ToList(); break; }
-                catch (InvalidOperationException) when (tries < 5) { System.Threading.Thread.Sleep(50); }
-            ListChanged?.Invoke(this, e);
+            var before = items;
+            bool wasHiding = hiding;
+            Load();
+            // A view's new row going into its table is told as an added row of a list that did not
+            // grow: the view hears a change of that row, not one row more.
+            if (e.ListChangedType == ListChangedType.ItemAdded && items.Count == before.Count) e = new ListChangedEventArgs(ListChangedType.ItemChanged, e.NewIndex);
+            if (hiding || wasHiding) e = AtViewPosition(e, before);
+            if (e != null) ListChanged?.Invoke(this, e);
+        }
+
+        // While rows are hidden the list's positions are not the view's: a row changed, added or
+        // deleted is told at its place in the view (not at all if it is hidden), anything else as
+        // a new list.
+        ListChangedEventArgs AtViewPosition(ListChangedEventArgs e, List<object> before)
+        {
+            var t = e.ListChangedType;
+            object item = t != ListChangedType.ItemDeleted && e.NewIndex >= 0 && e.NewIndex < inner.Count ? inner[e.NewIndex] : null;
+            if (t == ListChangedType.ItemChanged && items.Count == before.Count)
+                return items.Contains(item) ? new ListChangedEventArgs(t, items.IndexOf(item)) : null;
+            if (t == ListChangedType.ItemAdded && items.Count == before.Count + 1 && items.Contains(item))
+                return new ListChangedEventArgs(t, items.IndexOf(item));
+            if (t == ListChangedType.ItemDeleted && items.Count == before.Count) return null;
+            if (t == ListChangedType.ItemDeleted && items.Count == before.Count - 1)
+                return new ListChangedEventArgs(t, before.FindIndex(o => !items.Contains(o)));
+            return new ListChangedEventArgs(ListChangedType.Reset, -1);
         }
 
         public object this[int index] { get { return items[index]; } set { inner[index] = value; } }
@@ -447,6 +512,9 @@ namespace Infragistics.Win.UltraWinGrid
             v.CurrentCellChanged += OnCurrentCellChanged;
             v.Enter += (s, a) => { if (eng.ActiveLevel != this) { eng.ActiveLevel = this; LastActive = null; OnCurrentCellChanged(s, a); } };
             v.CellDoubleClick += OnCellDoubleClick;
+            // As the grid updates the row being edited when it loses the focus: the edit and the row
+            // (a row added through the add row too) go into the list.
+            v.Leave += (s, a) => { V.EndEdit(DataGridViewDataErrorContexts.LeaveControl); ((GridView)V).Manager?.EndCurrentEdit(); };
             v.DataBindingComplete += (s, a) =>
             {
                 var r = eng.PendingActive;
@@ -454,7 +522,7 @@ namespace Infragistics.Win.UltraWinGrid
             };
             v.UserDeletingRow += OnUserDeletingRow;
             v.UserDeletedRow += (s, a) => ResetRows();
-            v.UserAddedRow += (s, a) => { ResetRows(); var r = RowAt(a.Row.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
+            ((GridView)v).RowAdded = added => { ResetRows(); var r = RowAt(added.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
             v.SelectionChanged += OnSelectionChanged;
             v.CellFormatting += OnCellFormatting;
             v.MouseDown += (s, a) => grid.ForwardMouseDown(a);
@@ -495,7 +563,7 @@ namespace Infragistics.Win.UltraWinGrid
                 || colMap.Any(p => p.Key.DataPropertyName != (p.Value.Descriptor?.Name ?? ""));
             V.DataSource = null;
             viewList?.Detach();
-            viewList = list is System.Data.DataView ? new ViewList(list, V) : null;
+            viewList = list is System.Data.DataView ? new ViewList(list, V, o => Rows?.RowOf(o)?.Hidden == true) : null;
             if (rebuild) { V.Columns.Clear(); colMap.Clear(); }
             V.DataSource = (object)viewList ?? list;
             if (rebuild) BuildColumns();
@@ -621,14 +689,16 @@ namespace Infragistics.Win.UltraWinGrid
         {
             if (row == null || row.Band != Band) return -1;
             var rows = Rows;
-            int i = rows == null ? -1 : rows.IndexOf(row);
+            int i = rows == null ? -1 : viewList != null ? viewList.IndexOf(row.ListObject) : rows.IndexOf(row);
             return i < V.Rows.Count ? i : -1;
         }
         internal UltraGridRow RowAt(int index)
         {
             var rows = Rows;
-            return rows != null && index >= 0 && index < rows.Count && index < V.Rows.Count && !V.Rows[index].IsNewRow ? rows[index] : null;
+            if (rows == null || index < 0 || index >= rows.Count || index >= V.Rows.Count || V.Rows[index].IsNewRow) return null;
+            return viewList == null ? rows[index] : index < viewList.Count ? rows.RowOf(viewList[index]) : null;
         }
+        internal void RowHiddenChanged() { viewList?.Refilter(); }
         UltraGridCell CellAt(int row, int col)
         {
             var r = RowAt(row);
@@ -761,7 +831,19 @@ namespace Infragistics.Win.UltraWinGrid
             if (row != null) { eng.ActiveLevel = this; grid.OnBeforeRowActivate(row); }
             LastActive = row;
             eng.ParentRowChanged(this);
-            if (row != null) grid.OnAfterRowActivate();
+            if (row != null) { MoveListPosition(row); grid.OnAfterRowActivate(); }
+        }
+
+        // The form reads the current row from the list's currency manager in its binding context; a
+        // table's view is shown through ViewList, which keeps a position of its own: the active row
+        // moves the form's.
+        void MoveListPosition(UltraGridRow row)
+        {
+            if (Index != 0 || eng.DataSource == null || grid.BindingContext == null) return;
+            var cm = grid.BindingContext[eng.DataSource, eng.DataMember] as CurrencyManager;
+            object item = (row.ListObject as System.Data.DataRowView)?.Row ?? row.ListObject;
+            for (int i = 0; cm != null && i < cm.Count; i++)
+                if (Equals((cm.List[i] as System.Data.DataRowView)?.Row ?? cm.List[i], item)) { cm.Position = i; return; }
         }
 
         void OnCellDoubleClick(object s, DataGridViewCellEventArgs e)
