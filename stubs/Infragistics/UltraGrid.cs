@@ -57,8 +57,10 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         // ---- data
+        // The grid binds again when it is given another source, not the one it shows (a form's
+        // binding reads the same list back into it whenever its owner reports a change).
         [Bindable(true)]
-        public object DataSource { get { return engine.DataSource; } set { engine.DataSource = value; } }
+        public object DataSource { get { return engine.DataSource; } set { if (value != engine.DataSource) engine.DataSource = value; } }
         public string DataMember { get { return engine.DataMember; } set { engine.DataMember = value; } }
         public void SetDataBinding(object dataSource, string dataMember) { engine.SetDataBinding(dataSource, dataMember); }
         public void SetDataBinding(object dataSource, string dataMember, bool hideNewColumns) { engine.SetDataBinding(dataSource, dataMember); }
