@@ -138,6 +138,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal void ForwardKeyPress(KeyPressEventArgs e) { OnKeyPress(e); }
         internal void ForwardKeyUp(KeyEventArgs e) { OnKeyUp(e); }
         internal void ForwardMouseMove(MouseEventArgs e) { OnMouseMove(e); }
+        internal void ForwardGotFocus(EventArgs e) { OnGotFocus(e); }
     }
 
     // The engine's bands shown in DataGridViews: band 0 fills the grid; with a multi-band layout each
@@ -535,6 +536,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.KeyDown += (s, a) => grid.ForwardKeyDown(a);
             v.KeyPress += (s, a) => grid.ForwardKeyPress(a);
             v.KeyUp += (s, a) => grid.ForwardKeyUp(a);
+            v.GotFocus += (s, a) => grid.ForwardGotFocus(a);
             v.MouseMove += OnMouseMove;
             v.ColumnHeaderMouseClick += OnHeaderClick;
         }
