@@ -215,6 +215,36 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub ACountysBudgetTypedOnCountyBudgetsIsTotalledAndSaved()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Dim nProgram, nYear As Integer
+        Dim nBudget As Double
+        Using oForm As New DrateRex.BL.MileRio.CountyBudgetsFrm, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oForm.Show()
+            nProgram = CInt(CType(oForm.Controls.Find("lbFundPrograms", True)(0), ListBox).SelectedValue)
+            nYear = CInt(CType(oForm.Controls.Find("lbEffectiveYear", True)(0), ListBox).SelectedValue)
+            nBudget = CDbl(oForm.Controls.Find("umeTANFBudget", True)(0).Text.TrimStart("$"c))
+            Dim oView As DataGridView = CType(oForm.Controls.Find("ugdCountiesServedBudgets", True)(0).Controls(0), DataGridView)
+            ' As the user types the county's TANF budget and tabs on, first one over the year's budget.
+            For Each nTyped As Double In {nBudget + 1234, nBudget}
+                oView.CurrentCell = oView.Rows(0).Cells("TANFBudget")
+                oView.BeginEdit(True)
+                oView.EditingControl.Text = nTyped.ToString()
+                oView.CurrentCell = oView.Rows(0).Cells("NonTANFBudget")
+                Assert.Equal(nTyped, CDbl(oView.Rows(1).Cells("TANFBudget").Value))
+            Next
+            CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+        End Using
+
+        Dim oReread As New DrateRex.BL.DalvoNex.CountyBudgetSupport
+        oReread.LoadExisting(True)
+        oReread.dsdataview(nProgram, nYear)
+        Assert.Equal(nBudget, oReread.oBudgets(1).TANFBudget)
+        Assert.Empty(oShown)
+    End Sub
+
+    <Fact>
     Public Sub ALineItemPickedOnDMSLineItemsIsListedForTheFundProgramsYear()
         SignIn(1, "admin", "riaa")
         Dim oShown As New List(Of String)
@@ -364,6 +394,42 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub TheMessageSelectedOnViewMessagesIsTheOneShownBelowTheList()
+        SignIn(2, "worker", "riaa")
+        Using oForm As New DrateRex.BL.CaltaTro.ViewMessagesFrm
+            oForm.Show()
+            Dim oGrid As UltraGrid = CType(oForm.Controls.Find("grdMessages", True)(0), UltraGrid)
+            Dim oOther As UltraGridRow = oGrid.Rows.Cast(Of UltraGridRow)().First(Function(r) r IsNot oGrid.ActiveRow)
+
+            oGrid.ActiveRow = oOther
+
+            Assert.Equal(CStr(oOther.Cells("Subject").Value), oForm.Controls.Find("txtSubject", True)(0).Text)
+            Assert.Equal(CStr(oOther.Cells("MessageText").Value), oForm.Controls.Find("txtMessageText", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AQuestionTypedIntoTheEmptyLastRowOfInterviewQuestionsIsSavedOnce()
+        SignIn(1, "admin", "riaa")
+        Dim sQuestion As String = "Is the lease on file " & sRun & "?"
+        Using oForm As New DrateRex.BL.CaltaTro.InterviewQuestionsFrm
+            oForm.Show()
+            Dim oView As DataGridView = CType(oForm.Controls.Find("grdQuestions", True)(0).Controls(0), DataGridView)
+            ' As the user clicks the grid's empty last row, types the question and clicks Save.
+            oView.CurrentCell = oView.Rows(oView.NewRowIndex).Cells("QuestionText")
+            oView.BeginEdit(True)
+            oView.EditingControl.Text = sQuestion
+            oView.EndEdit()
+            Dim cmdSave As Button = CType(oForm.Controls.Find("cmdSave", True)(0), Button)
+            cmdSave.Focus()
+            cmdSave.PerformClick()
+        End Using
+
+        Dim oSaved As DataTable = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.getMonitorInterviewQuestions()).Tables(0)
+        Assert.Single(oSaved.Select("QuestionText = '" & sQuestion & "'"))
+    End Sub
+
+    <Fact>
     Public Sub AnApplicationExceptionAddedIsListedWithAnEightCharacterCode()
         SignIn(1, "admin", "riaa")
         Using oForm As New DrateRex.BL.MileRio.ApplicationExceptionsFrm
@@ -392,6 +458,8 @@ Public Class SetupTests
         Using oForm As New DrateRex.BL.MileRio.IneligibleClientsFrm, oGuard As Timer = AnswerMessageBoxes("Yes", oShown)
             oForm.Show()
             Dim oGrid As UltraGrid = CType(oForm.Controls.Find("ClientGrd", True)(0), UltraGrid)
+            ' My Agency, as the screen opens, lists none of the local agency's clients to the state user.
+            Assert.DoesNotContain("Sample", CType(oGrid.Controls(0), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("LastName").FormattedValue)))
             ' A new client is a new row of the grid, which the user clicks to fill in.
             CType(oForm.Controls.Find("NewUpdateClientBtn", True)(0), Button).PerformClick()
             oGrid.ActiveRow = oGrid.Rows(oGrid.Rows.Count - 1)
