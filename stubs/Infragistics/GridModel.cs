@@ -748,6 +748,8 @@ namespace Infragistics.Win.UltraWinGrid
                     foreach (var k in known.Keys.Where(k => !seen.Contains(k)).ToList()) known.Remove(k);
                     rows = built;
                     grid?.RowsCreated(created);
+                    // InitializeRow may have read a child band's list again (which resets it).
+                    return built;
                 }
                 return rows;
             }

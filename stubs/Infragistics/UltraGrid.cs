@@ -698,8 +698,9 @@ namespace Infragistics.Win.UltraWinGrid
         }
         internal UltraGridRow RowAt(int index)
         {
+            if (index < 0 || index >= V.Rows.Count || V.Rows[index].IsNewRow) return null;
             var rows = Rows;
-            if (rows == null || index < 0 || index >= rows.Count || index >= V.Rows.Count || V.Rows[index].IsNewRow) return null;
+            if (rows == null || index >= rows.Count) return null;
             return viewList == null ? rows[index] : index < viewList.Count ? rows.RowOf(viewList[index]) : null;
         }
         internal void RowHiddenChanged() { viewList?.Refilter(); }
