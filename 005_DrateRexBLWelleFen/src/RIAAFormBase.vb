@@ -50,10 +50,11 @@ Partial Public Class RIAAFormBase
         ' visited.
         For i As Integer = control.DataBindings.Count - 1 To 0 Step -1
             oBinding = control.DataBindings.Item(i)
-            If oBinding.PropertyName = propertyName Then control.DataBindings.Remove(oBinding)
+            If String.Compare(oBinding.PropertyName, propertyName, True) = 0 Then control.DataBindings.Remove(oBinding)
         Next
-        ' Any earlier binding on this property was removed above, because WinForms throws when a
-        ' second binding targets the same property.
+        ' Any earlier binding on this property was removed above (a property's name in any case:
+        ' "Enabled" and "enabled" bind one property), because WinForms throws when a second binding
+        ' targets the same property.
         control.DataBindings.Add(propertyName, dataSource, dataMember)
         ShowChangesInAllBindings(dataSource, dataMember)
     End Sub

@@ -2000,15 +2000,34 @@ Partial Public Class Applicationfrm
             Case Else
                 For Each oTab As Infragistics.Win.UltraWinTabControl.UltraTab In utcApp.Tabs
                     If oTab.TabPage.Name.ToLower = sTag OrElse oTab.TabPage.Name.ToLower = sTag.TrimEnd("1"c, "2"c) Then
-                        utcApp.SelectedTab = oTab
-                        BindTab(oTab.TabPage)
-                        If sTag = "tcpfamilydevelopment" AndAlso _oApplication.IsOnline Then
-                            LoadFamilyDevelopmentData(_oApplication.ApplicationKey)
-                        End If
+                        ' A tab not showing yet is shown by its change (utcApp_SelectedTabChanged).
+                        If utcApp.SelectedTab Is oTab Then ShowTab(oTab) Else utcApp.SelectedTab = oTab
                         Exit For
                     End If
                 Next
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Binds the page of the tab shown, chosen on the navigation bar or by its own header; the
+    ''' family development page gets its data while online.
+    ''' </summary>
+    Private Sub ShowTab(ByVal oTab As Infragistics.Win.UltraWinTabControl.UltraTab)
+        BindTab(oTab.TabPage)
+        If oTab.TabPage.Name.ToLower = "tcpfamilydevelopment" AndAlso _oApplication.IsOnline Then
+            LoadFamilyDevelopmentData(_oApplication.ApplicationKey)
+        End If
+    End Sub
+
+    Private Sub utcApp_SelectedTabChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles utcApp.SelectedTabChanged
+        If _oApplication Is Nothing OrElse e.Tab Is Nothing Then Exit Sub
+        Try
+            ShowTab(e.Tab)
+        Catch ex As Exception
+            Dim ex2 As RIAAException = New RIAAException(ex)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            NotWorking()
+        End Try
     End Sub
 
     ''' <summary>

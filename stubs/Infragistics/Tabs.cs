@@ -80,6 +80,13 @@ namespace Infragistics.Win.UltraWinTabControl
         IEnumerator IEnumerable.GetEnumerator() { return List.GetEnumerator(); }
     }
 
+    public class SelectedTabChangedEventArgs : EventArgs
+    {
+        public SelectedTabChangedEventArgs(UltraTab tab) { Tab = tab; }
+        public UltraTab Tab { get; }
+    }
+    public delegate void SelectedTabChangedEventHandler(object sender, SelectedTabChangedEventArgs e);
+
     public class UltraTabControl : TabControl, ISupportInitialize
     {
         UltraTab previous;
@@ -93,6 +100,8 @@ namespace Infragistics.Win.UltraWinTabControl
         public UltraTabControlStyle Style { get; set; }
         public Appearance Appearance { get; set; } = new Appearance();
         public Appearance ActiveTabAppearance { get; set; } = new Appearance();
+        // The user's click on a tab's header, or the code's choice of a tab.
+        public event SelectedTabChangedEventHandler SelectedTabChanged;
 
         // Tab pages arrive through the tabs; the designer's Controls.Add of pages is absorbed here.
         protected override Control.ControlCollection CreateControlsInstance() { return new PageCollection(this); }
@@ -138,7 +147,8 @@ namespace Infragistics.Win.UltraWinTabControl
             base.OnSelectedIndexChanged(e);
             var now = SelectedTabOf();
             if (now == previous) return;
-            var was = previous; previous = now;
+            previous = now;
+            SelectedTabChanged?.Invoke(this, new SelectedTabChangedEventArgs(now));
         }
 
         public void BeginInit() { }
