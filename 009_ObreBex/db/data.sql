@@ -182,7 +182,7 @@ INSERT INTO Application (ApplicationKey, AgencyKey, LocationKey, UserKey, dteApp
  (1501, 2, 2, 2, '2025-11-05 09:00:00', 2026, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '5551501',
     80, 2, 0, 400, 0, 6, 1, 2, 'E-1001', 'G-1001', 1501, 1, 'OFFC', 1, 100, '2025-11-20 00:00:00', 0),
  (1502, 2, 3, 2, '2026-02-10 10:30:00', 2026, 160, '20', 'Oak Ave', 'Ellettsville', 'IN', '47429', 4, '812', '5551502',
-    81, 13, 1, 600, 200, 4, 1, 3, 'E-2002', 'P-2002', NULL, 1, 'MAIL', 0, 0, NULL, 1),
+    81, 13, 0, 600, 200, 4, 1, 3, 'E-2002', 'P-2002', NULL, 1, 'MAIL', 0, 0, NULL, 1),
  (1503, 2, 2, 2, '2024-12-01 09:00:00', 2025, 160, '10', 'Elm St', 'Bloomington', 'IN', '47404', 4, '812', '5551501',
     80, 2, 0, 350, 0, 6, 1, 2, 'E-1001', 'G-1001', NULL, 1, 'OFFC', 1, 0, NULL, 0),
  (1504, 1, 1, 1, '2025-12-01 11:00:00', 2026, 160, '30', 'Pine Rd', 'Indianapolis', 'IN', '46204', 3, '317', '5551504',
@@ -300,6 +300,14 @@ INSERT INTO Transmittals (TransmittalKey, TransmittalNmbr, AgencyKey, EAPVendorK
 INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorKey, EAPFPKey, ClaimTypeCK, ClaimStatusCK,
     UserKey, BillToName, AccountNmbr, dteClaim, ClaimAmount, TransmittalKey) VALUES
  (1601, 1502, 3, 1601, 1, 46, 31, 2, 'Bob Baker', 'P-2002', '2026-03-01 00:00:00', 40, 1601);
+-- Bob Baker's application 1502 as the application form saves it: a dwelling type, its claims billed
+-- to Bob, the air conditioner claim for one unit.
+UPDATE Application SET DwellingCK = 77 WHERE ApplicationKey = 1502;
+UPDATE ApplicationClaims SET BillToAppMemberKey = 1503 WHERE ApplicationKey = 1502;
+UPDATE ApplicationClaims SET UnitCount = 1 WHERE ClaimKey = 1504;
+-- Each sample application has the version a save of it checks (a save gives it a new one).
+UPDATE Application SET VersionGUID = hex(randomblob(4)) || '-' || hex(randomblob(2)) || '-' || hex(randomblob(2)) || '-'
+    || hex(randomblob(2)) || '-' || hex(randomblob(6)) WHERE VersionGUID IS NULL;
 INSERT INTO NotificationLetters (NotificationLetterKey, ApplicationKey, AgencyKey, BatchNmbr, PrintNmbr, dtePrinted) VALUES
  (1502, 1504, 1, 1, 1, '2025-12-10 00:00:00');
 

@@ -287,7 +287,9 @@ namespace Infragistics.Win.UltraWinEditors
 
         internal static bool TryParse(string text, out decimal d)
         {
-            string t = (text ?? "").Replace(CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol, "").Replace("_", "").Trim();
+            // the number of the text shown: no currency symbol, prompt or format literal ("$")
+            var nf = CultureInfo.CurrentCulture.NumberFormat;
+            string t = new string((text ?? "").Where(ch => char.IsDigit(ch) || (nf.NumberDecimalSeparator + nf.NumberGroupSeparator + nf.NegativeSign + "()").IndexOf(ch) >= 0).ToArray());
             bool neg = t.StartsWith("(") && t.EndsWith(")");
             if (neg) t = t.Trim('(', ')');
             bool ok = decimal.TryParse(t, NumberStyles.Number | NumberStyles.AllowCurrencySymbol, CultureInfo.CurrentCulture, out d);
@@ -554,7 +556,13 @@ namespace Infragistics.Win.UltraWinEditors
         public new object DataSource
         {
             get { return base.DataSource; }
-            set { loading = true; base.DataSource = value is DataSet ds && ds.Tables.Count > 0 ? ds.Tables[0] : value; loading = false; SelectedIndex = -1; }
+            set
+            {
+                // the list already shown keeps its selection, as a list control does
+                object list = value is DataSet ds && ds.Tables.Count > 0 ? ds.Tables[0] : value;
+                if (list != null && list == base.DataSource) return;
+                loading = true; base.DataSource = list; loading = false; SelectedIndex = -1;
+            }
         }
         public new ValueListItem SelectedItem
         {

@@ -12,9 +12,11 @@ namespace Infragistics.Win.UltraWinTabControl
 {
     public enum UltraTabControlStyle { Default, VisualStudio2005 }
 
-    // The panel a tab shows.
+    // The panel a tab shows. The tab row takes room from it that the designer gave the page: it
+    // scrolls to what lies below.
     public class UltraTabPageControl : Panel
     {
+        public UltraTabPageControl() { AutoScroll = true; }
         public UltraTab Tab { get; internal set; }
     }
 

@@ -493,6 +493,9 @@ namespace Infragistics.Win.UltraWinGrid
             // designer columns shown before the data came have no data property yet
             bool rebuild = V.Columns.Count == 0 || colMap.Values.Any(c => c.Band != Band)
                 || colMap.Any(p => p.Key.DataPropertyName != (p.Value.Descriptor?.Name ?? ""));
+            // A list that tells its changes and is shown already keeps its rows: the form binds it
+            // again while the view moves its current cell, which rows made anew would break.
+            if (!rebuild && list is IBindingList && !(list is System.Data.DataView) && V.DataSource == list) { ApplyLayout(); return; }
             V.DataSource = null;
             viewList?.Detach();
             viewList = list is System.Data.DataView ? new ViewList(list, V) : null;
