@@ -41,11 +41,12 @@ namespace Infragistics.Win.UltraWinGrid
             };
         }
 
-        // A child band's view goes below the views above it, with a splitter between.
+        // A child band's view goes below the views above it, with a splitter between; it takes a
+        // third of the grid, so a small grid's own rows keep their room.
         internal DataGridView AddLevelView()
         {
             var v = NewView(DockStyle.Bottom);
-            v.Height = Math.Max(60, Height / 3);
+            v.Height = Height / 3;
             var split = new Splitter { Dock = DockStyle.Bottom, Height = 4, Tag = v };
             Controls.Add(split); Controls.SetChildIndex(caption, Controls.Count - 1);
             Controls.Add(v); Controls.SetChildIndex(caption, Controls.Count - 1);
@@ -346,6 +347,26 @@ namespace Infragistics.Win.UltraWinGrid
         }
     }
 
+    // A drop-down cell of a value list: shows an item's text for its value and takes the value of
+    // the text chosen (Mono's combo cell shows and parses the value itself).
+    internal class ValueListCell : DataGridViewComboBoxCell
+    {
+        IEnumerable<ValueListItem> ListItems()
+        {
+            return ((DataSource ?? (OwningColumn as DataGridViewComboBoxColumn)?.DataSource) as System.Collections.IEnumerable)?.OfType<ValueListItem>() ?? Enumerable.Empty<ValueListItem>();
+        }
+        protected override object GetFormattedValue(object value, int rowIndex, ref DataGridViewCellStyle cellStyle, TypeConverter valueTypeConverter, TypeConverter formattedValueTypeConverter, DataGridViewDataErrorContexts context)
+        {
+            var item = value == null ? null : ListItems().FirstOrDefault(i => Equals(i.DataValue, value) || (i.DataValue != null && i.DataValue.ToString() == value.ToString()));
+            return item != null ? item.DisplayText : base.GetFormattedValue(value, rowIndex, ref cellStyle, valueTypeConverter, formattedValueTypeConverter, context);
+        }
+        public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter)
+        {
+            var item = ListItems().FirstOrDefault(i => i.DisplayText == Convert.ToString(formattedValue));
+            return item != null ? item.DataValue : base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+        }
+    }
+
     // What a level's DataGridView binds for a table: the table's rows as last seen on the view's
     // thread. The application's rules change its tables on a background thread; the view hears
     // those changes on its own thread (a view that changes its rows on another thread paints cells
@@ -535,7 +556,7 @@ namespace Infragistics.Win.UltraWinGrid
                 dc = new DataGridViewCheckBoxColumn { ThreeState = col.Style == ColumnStyle.TriStateCheckBox || !(col.Descriptor?.PropertyType == typeof(bool)) };
             else if (col.ValueList != null)
             {
-                var cc = new DataGridViewComboBoxColumn { DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton, FlatStyle = FlatStyle.Flat };
+                var cc = new DataGridViewComboBoxColumn { DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton, FlatStyle = FlatStyle.Flat, CellTemplate = new ValueListCell() };
                 cc.DataSource = col.ValueList.GetItems().ToList();
                 cc.ValueMember = "DataValue"; cc.DisplayMember = "DisplayText";
                 dc = cc;
@@ -550,7 +571,9 @@ namespace Infragistics.Win.UltraWinGrid
         void SyncColumn(UltraGridColumn col, DataGridViewColumn dc)
         {
             dc.HeaderText = col.Header.Caption ?? col.Key;
-            dc.Visible = !col.Hidden && !(col.Group != null && col.Group.Hidden);
+            // a band laid out in groups shows only the columns of its groups
+            bool outOfGroups = col.Group == null && col.Band != null && col.Band.Columns.List.Any(c => c.Group != null);
+            dc.Visible = !col.Hidden && !(col.Group != null && col.Group.Hidden) && !outOfGroups;
             if (col.Width > 0) dc.Width = col.Width;
             dc.DefaultCellStyle.Format = col.Format ?? "";
             if (col.NullText != null) dc.DefaultCellStyle.NullValue = col.NullText;
@@ -573,7 +596,8 @@ namespace Infragistics.Win.UltraWinGrid
             V.AutoSizeColumnsMode = Layout.AutoFitStyle == AutoFitStyle.ResizeAllColumns ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
             var o = band?.Override ?? Layout.Override;
             AllowAddNew add = o.AllowAddNew != AllowAddNew.Default ? o.AllowAddNew : Layout.Override.AllowAddNew;
-            V.AllowUserToAddRows = add != AllowAddNew.Default && add != AllowAddNew.No && V.DataSource is IBindingList bl && bl.AllowNew;
+            // only a template add-row lets the user add a row in the grid itself (Yes: by the code)
+            V.AllowUserToAddRows = (add == AllowAddNew.TemplateOnBottom || add == AllowAddNew.TemplateOnTop || add == AllowAddNew.FixedAddRowOnTop) && V.DataSource is IBindingList bl && bl.AllowNew;
             DefaultableBoolean del = o.AllowDelete != DefaultableBoolean.Default ? o.AllowDelete : Layout.Override.AllowDelete;
             V.AllowUserToDeleteRows = del != DefaultableBoolean.False;
             SelectType sel = o.SelectTypeRow != SelectType.Default ? o.SelectTypeRow : Layout.Override.SelectTypeRow;
@@ -609,7 +633,7 @@ namespace Infragistics.Win.UltraWinGrid
             var vc = ViewCell(cell);
             var vl = cell.ValueList ?? cell.EditorControl as IValueList;
             if (vc == null || vl == null || vc is DataGridViewButtonCell || vc is DataGridViewCheckBoxCell) return;
-            var cc = new DataGridViewComboBoxCell { DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton, FlatStyle = FlatStyle.Flat, ValueMember = "DataValue", DisplayMember = "DisplayText" };
+            var cc = new ValueListCell { DisplayStyle = DataGridViewComboBoxDisplayStyle.DropDownButton, FlatStyle = FlatStyle.Flat, ValueMember = "DataValue", DisplayMember = "DisplayText" };
             cc.DataSource = vl.GetItems().ToList();
             V.Rows[vc.RowIndex].Cells[vc.ColumnIndex] = cc;
         }
