@@ -81,7 +81,9 @@ Partial Public Class RIAAFormBase
         _bReadingBindings = True
         Try
             For Each oBinding As Binding In BindingContext(sender).Bindings
-                If oBinding.IsBinding Then oBinding.ReadValue()
+                ' Mono binds a control once it is created, and never creates a hidden one: a binding
+                ' of its Visible is read all the same.
+                If oBinding.IsBinding OrElse Not oBinding.Control.Created Then oBinding.ReadValue()
             Next
         Finally
             _bReadingBindings = False
