@@ -372,6 +372,113 @@ Public Class IntakeFormTests
         Next
     End Sub
 
+    ' Bob Baker's application 1502 opened as the search opens it, on the page the user clicks by
+    ' its tab's header, in edit mode if asked (the user waits for the rules the edit checks).
+    Private Shared Function OpenBakersApplication(ByVal oMain As Form, ByVal sPage As String, ByVal bEdit As Boolean) As Form
+        QualeFen.LoadAppForm.ShowApplicationFrm(oMain, ClientStart.SignIn(2, "worker", "riaa").ProgramCK, 1502)
+        Dim oForm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "Applicationfrm")
+        CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab = CType(oForm.Controls.Find(sPage, True)(0), UltraTabPageControl).Tab
+        If bEdit Then
+            Raise(oForm.Controls.Find("cmdEdit", True)(0), "OnClick")
+            WaitForValidation(oForm)
+        End If
+        Return oForm
+    End Function
+
+    ' A value put in a field and the field left, as the user does (Leave, then Validating).
+    Private Shared Sub Enter(ByVal oControl As Control, ByVal sProperty As String, ByVal oValue As Object)
+        CallByName(oControl, sProperty, CallType.Let, oValue)
+        Raise(oControl, "OnLeave")
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {New System.ComponentModel.CancelEventArgs()})
+    End Sub
+
+    ' The user's choice of an item in the drop-down cell of a grid's current row.
+    Private Shared Sub Choose(ByVal oGrid As Control, ByVal sColumn As String, ByVal sItem As String)
+        Dim oView As DataGridView = oGrid.Controls.OfType(Of DataGridView)().First()
+        oView.CurrentCell = oView.CurrentRow.Cells(sColumn)
+        oView.BeginEdit(True)
+        Dim oList As ComboBox = CType(oView.EditingControl, ComboBox)
+        oList.SelectedIndex = oList.FindStringExact(sItem)
+        oView.NotifyCurrentCellDirty(True)
+        oView.EndEdit()
+    End Sub
+
+    ' Every warning's box ticked and Save clicked; the user returns to the saved application.
+    Private Shared Sub AcknowledgeAndSave(ByVal oForm As Form)
+        Dim oView As DataGridView = oForm.Controls.Find("grdProblems", True)(0).Controls.OfType(Of DataGridView)().First()
+        For Each oRow As DataGridViewRow In oView.Rows
+            oView.CurrentCell = oRow.Cells("Acknowledged")
+            oView.BeginEdit(True)
+            CType(oView.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = True
+            oView.NotifyCurrentCellDirty(True)
+            oView.EndEdit()
+        Next
+        oView.CurrentCell = oView.Rows(0).Cells("Acknowledged")
+        Using oReturn As Timer = WhenShown("SuccessfulSaveFrm", Sub(f) CType(f.Controls.Find("cmdReturn", True)(0), Button).PerformClick())
+            Raise(oForm.Controls.Find("cmdSave", True)(0), "OnClick")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheClaimsTabOfAnOpenedApplicationListsItsClaims()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcEapClaims", False)
+            Dim oClaims As UltraGrid = CType(oForm.Controls.Find("grdClaims", True)(0), UltraGrid)
+
+            Assert.Empty(oShown)
+            Assert.Equal({1503, 1504, 1601}, oClaims.Rows.Cast(Of UltraGridRow)().Select(Function(r) CInt(r.Cells("ClaimKey").Value)))
+            ' The columns of the grid's layout, not every property of a claim.
+            Assert.Equal({"Claim Date", "Vendor", "Amount", "Fund Source", "Date Paid", "Account #"},
+                         oClaims.Controls.OfType(Of DataGridView)().First().Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+            oForm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AClaimAddedOnTheClaimsTabOfAnOpenedApplicationIsSaved()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcEapClaims", True)
+
+            Raise(oForm.Controls.Find("cmdAddClaim", True)(0), "OnClick")
+            Enter(oForm.Controls.Find("cboTypeOfClaim", True)(0), "Value", 45)
+            Enter(oForm.Controls.Find("cboVendorName", True)(0), "Value", 1)
+            Enter(oForm.Controls.Find("ddClaimHHMember", True)(0), "Value", 1503)
+            Enter(oForm.Controls.Find("uceClaimAmount", True)(0), "Text", "25")
+            Enter(oForm.Controls.Find("txtClaimAccountNumber", True)(0), "Text", "E-2002")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Dim oClaim As App.Claim = New App.Application(1502).Claims.Cast(Of App.Claim)().Single(Function(c) c.ClaimKey > 1601)
+        Assert.Equal({45.0, 1.0, 25.0, 1503.0}, {oClaim.ClaimTypeCK, oClaim.EAPVendorKey, oClaim.ClaimAmount, oClaim.BillToAppMemberKey})
+    End Sub
+
+    <Fact>
+    Public Sub AReferralAndAnActionChosenOnTheApplicationDetailsAreSaved()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcAppDet", True)
+
+            Raise(oForm.Controls.Find("cmdAddReferral", True)(0), "OnClick")
+            Choose(oForm.Controls.Find("grdReferrals", True)(0), "ReferralCK", "Reach")
+            Raise(oForm.Controls.Find("cmdAddAction", True)(0), "OnClick")
+            Choose(oForm.Controls.Find("grdActions", True)(0), "ActionKey", "Client called")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Dim oRead As New App.Application(1502)
+        Assert.Equal({58, 58}, oRead.Referrals.Cast(Of App.Referral)().Select(Function(r) r.ReferralCK))
+        Assert.Contains(2, oRead.Actions.Cast(Of App.Action)().Select(Function(a) a.ActionKey))
+    End Sub
+
     <Fact>
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
