@@ -47,7 +47,7 @@ namespace Infragistics.Win.UltraWinGrid
                 {
                     var props = ListBindingHelper.GetListItemProperties(list);
                     string dm = props.Find(displayMember, true) != null ? displayMember : props.Find(valueMember, true) != null ? valueMember : "";
-                    if (list is System.Data.DataView) view = new ViewList(list, this);
+                    if (list is System.Data.DataView) view = new ViewList(list, this, o => false);
                     base.DataSource = (object)view ?? list;
                     base.DisplayMember = dm;
                     base.ValueMember = props.Find(valueMember, true) != null ? valueMember : dm;
