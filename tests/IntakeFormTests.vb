@@ -490,6 +490,24 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub APhoneNumberTypedOnAnOpenedApplicationIsSavedAsAreaCodeAndNumber()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcHoh", True)
+
+            ' The number typed again over the one shown, which the box shows as (812)555-1502.
+            Enter(oForm.Controls.Find("mskPhone", True)(0), "Text", "8125551502")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Dim oRead As New App.Application(1502)
+        Assert.Equal({"812", "8125551502"}, {oRead.PhoneArea, oRead.PhoneNumber})
+    End Sub
+
+    <Fact>
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)

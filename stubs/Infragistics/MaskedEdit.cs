@@ -97,10 +97,11 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             return t;
         }
 
-        // Text with the mask's literals, without prompt characters.
+        // Text as DataMode gives it to the data source (Raw: the phone's binding stores the digits
+        // alone; the default, the mask's literals without prompt characters).
         public override string Text
         {
-            get { return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(MaskMode.IncludeLiterals); }
+            get { return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(dataMode); }
             set { base.Text = value; }
         }
 
