@@ -225,11 +225,17 @@ Namespace App
       Dim oDirectoryInfo As New DirectoryInfo(_sQueuedApplicationsPath)
       Dim oInfo As FileInfo
       For Each oInfo In oDirectoryInfo.GetFiles("*.riaa")
-        Add(New QueuedApplication(oInfo.FullName, Me))
+        If IsApplicationFile(oInfo.Name) Then Add(New QueuedApplication(oInfo.FullName, Me))
       Next
       ' This is raised once after the whole folder is read, not once per file.
       MarkDirty()
     End Sub
+
+    ' An application saved off line keeps its family development data in three files beside it
+    ' (its name & "FDMA.riaa", "FDAPG.riaa", "FDAPN.riaa"), which are no applications to upload.
+    Private Shared Function IsApplicationFile(ByVal sName As String) As Boolean
+      Return Not (sName.EndsWith("FDMA.riaa") OrElse sName.EndsWith("FDAPG.riaa") OrElse sName.EndsWith("FDAPN.riaa"))
+    End Function
 
     Private _bNewFile As Boolean = False
     Private _bDeletedFile As Boolean = False
@@ -246,7 +252,7 @@ Namespace App
       ' The watcher thread pauses one second here so the writing process can finish before the
       ' file is opened.
       System.Threading.Thread.Sleep(1000)
-      Add(New QueuedApplication(e.FullPath, Me))
+      If IsApplicationFile(e.Name) Then Add(New QueuedApplication(e.FullPath, Me))
       _bNewFile = False
 
     End Sub
