@@ -178,6 +178,30 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AnApplicationSavedOffLineIsUploadedFromTheQueueOfTheMainWindow()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        ' Test > OnLine unticked: the application is saved into the queue's folder.
+        oUser.ForceOffLine = True
+        Dim exSaved As RIAAInformationException
+        Try
+            exSaved = Save(NewApplication(oUser, "301660011", "Olga", "Offly"))
+        Finally
+            oUser.ForceOffLine = False
+        End Try
+
+        ' The main window's queue, as it is read at its start, and its Upload.
+        Dim oQueue As New App.QueuedApplications
+        Dim aQueued As String() = oQueue.Cast(Of App.QueuedApplication)().Select(Function(q) q.HOHName).ToArray()
+        oQueue.UploadQueuedApplications()
+
+        Assert.Equal("Local Save Complete", exSaved.Header)
+        Assert.Contains("Offly, Olga", aQueued)
+        Assert.Equal(aQueued.Length, oQueue.NumberSaved)
+        Assert.Equal(0, New App.QueuedApplications().Count)
+        Assert.Equal(1, New QualeFen.SearchApp().Search("Offly", "Olga", "", "", "", False, True).Tables(1).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub AnApplicationSavedMeanwhileByAnotherUserIsNotOverwritten()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oApp As App.Application = NewApplication(oUser, "301550005", "Rhea", "Ross")
