@@ -511,6 +511,10 @@ Public Class SetupTests
             Dim oGrid As UltraGrid = CType(oForm.Controls.Find("ClientGrd", True)(0), UltraGrid)
             ' My Agency, as the screen opens, lists none of the local agency's clients to the state user.
             Assert.DoesNotContain("Sample", CType(oGrid.Controls(0), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("LastName").FormattedValue)))
+            ' The local agency's client, viewed state-wide first, keeps its values when the new client is typed.
+            Dim oFilter As ComboBox = CType(oForm.Controls.Find("FilterCbo", True)(0), ComboBox)
+            oFilter.SelectedIndex = 1
+            Assert.Equal("Pat", oForm.Controls.Find("FirstNameTxt", True)(0).Text)
             ' A new client is a new row of the grid, which the user clicks to fill in.
             CType(oForm.Controls.Find("NewUpdateClientBtn", True)(0), Button).PerformClick()
             oGrid.ActiveRow = oGrid.Rows(oGrid.Rows.Count - 1)
@@ -520,6 +524,7 @@ Public Class SetupTests
             oForm.Controls.Find("ReasonTxt", True)(0).Text = "Fraud finding"
             oForm.ValidateChildren()
             CType(oForm.Controls.Find("SaveBtn", True)(0), Button).PerformClick()
+            oFilter.SelectedIndex = 0
 
             Dim oSaved As UltraGridRow = oGrid.Rows.Cast(Of UltraGridRow)().Single(Function(r) CStr(r.Cells("LastName").Value) = "Ineligible " & sRun)
             Assert.True(CInt(oSaved.Cells("IneligiblePersonKey").Value) > 0)
@@ -531,7 +536,7 @@ Public Class SetupTests
             CType(oForm.Controls.Find("RemoveClientBtn", True)(0), Button).PerformClick()
 
             Assert.Empty(oGrid.Rows.Cast(Of UltraGridRow)().Where(Function(r) CStr(r.Cells("LastName").Value) = "Ineligible " & sRun))
-            Assert.Equal(1, oGrid.Rows.Cast(Of UltraGridRow)().Count(Function(r) CStr(r.Cells("LastName").Value) = "Sample"))
+            Assert.Equal(1, oGrid.Rows.Cast(Of UltraGridRow)().Count(Function(r) CStr(r.Cells("LastName").Value) = "Sample" AndAlso CStr(r.Cells("FirstName").Value) = "Pat"))
             Assert.Equal({"Are you sure you want to remove: Ivy Ineligible " & sRun & " from the ineligible clients list?"}, oShown)
         End Using
     End Sub

@@ -50,7 +50,12 @@ Partial Public Class RIAAFormBase
         ' visited.
         For i As Integer = control.DataBindings.Count - 1 To 0 Step -1
             oBinding = control.DataBindings.Item(i)
-            If String.Compare(oBinding.PropertyName, propertyName, True) = 0 Then control.DataBindings.Remove(oBinding)
+            If String.Compare(oBinding.PropertyName, propertyName, True) = 0 Then
+                ' Mono leaves a removed binding on the control's Validating event, still writing the
+                ' control's value into its old object: it is told never to write again.
+                oBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                control.DataBindings.Remove(oBinding)
+            End If
         Next
         ' Any earlier binding on this property was removed above (a property's name in any case:
         ' "Enabled" and "enabled" bind one property), because WinForms throws when a second binding
@@ -115,12 +120,14 @@ Partial Public Class RIAAFormBase
 
 #Region " UnBindControl "
 
-    Private Sub UnBindControl(ByVal control As System.Windows.Forms.Control)
+    Protected Sub UnBindControl(ByVal control As System.Windows.Forms.Control)
 
         Dim oBinding As System.Windows.Forms.Binding
 
         For i As Integer = control.DataBindings.Count - 1 To 0 Step -1
             oBinding = control.DataBindings.Item(i)
+            ' As in BindField: Mono's removed binding would go on writing into its old object.
+            oBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
             control.DataBindings.Remove(oBinding)
         Next
 

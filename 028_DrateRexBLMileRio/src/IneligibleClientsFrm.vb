@@ -49,17 +49,17 @@ Public Class IneligibleClientsFrm
             ReasonTxt.Enabled = False
             chkIneligible.Enabled = False
 
-            FirstNameTxt.DataBindings.Clear()
+            UnBindControl(FirstNameTxt)
             FirstNameTxt.Clear()
-            LastNameTxt.DataBindings.Clear()
+            UnBindControl(LastNameTxt)
             LastNameTxt.Clear()
-            DOBDtp.DataBindings.Clear()
+            UnBindControl(DOBDtp)
             DOBDtp.Value = Today
-            SSNMtb.DataBindings.Clear()
+            UnBindControl(SSNMtb)
             SSNMtb.Clear()
-            ReasonTxt.DataBindings.Clear()
+            UnBindControl(ReasonTxt)
             ReasonTxt.Clear()
-            chkIneligible.DataBindings.Clear()
+            UnBindControl(chkIneligible)
             chkIneligible.Checked = True
         Else
             Dim rowView As DataRowView = CType(oActiveRow.ListObject, DataRowView)
