@@ -379,7 +379,10 @@ namespace Infragistics.Win.UltraWinGrid
         public DefaultableBoolean HiddenWhenGroupBy { get; set; }
         public DefaultableBoolean FilterClearButtonVisible { get; set; }
         public DefaultableBoolean CellMultiLine { get; set; }
-        public object EditorControl { get; set; }
+        // A drop-down given as the column's editor (UltraCombo) shows and chooses its values as a
+        // value list does.
+        object editorControl;
+        public object EditorControl { get { return editorControl; } set { editorControl = value; if (value is IValueList vl) ValueList = vl; } }
         public object DefaultCellValue { get; set; }
         public int MaxLength { get; set; }
         public CellDisplayStyle CellDisplayStyle { get; set; }
