@@ -490,6 +490,37 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub AFamilyDevelopmentAssessmentAddedInEditModeIsSavedWithTheApplication()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
+              oAssess As Timer = WhenShown("MatrixAssessmentFrm",
+                Sub(oFrm)
+                    ' The user gives each life area (a row of the grid) the type Follow-up and the
+                    ' score "6 - Stable", describes the assessment, saves and closes.
+                    Dim oGrid As UltraGrid = CType(oFrm.Controls.Find("grdLifeAreas", True)(0), UltraGrid)
+                    For nArea As Integer = 1 To 12
+                        ClickRow(oGrid.Controls.OfType(Of DataGridView)().First(), nArea - 1, MouseButtons.Left)
+                        Enter(oFrm.Controls.Find("cboAssessmentType", True)(0), "SelectedValue", 422)
+                        Enter(oFrm.Controls.Find("cboMatrixScore", True)(0), "SelectedValue", CStr(5 * nArea - 2))
+                    Next
+                    Enter(oFrm.Controls.Find("uTxtDescription", True)(0), "Text", "Follow-up visit")
+                    Raise(oFrm.Controls.Find("cmdSave", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
+                End Sub)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
+            Raise(oForm.Controls.Find("AddAssessmentbtn", True)(0), "OnClick")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        ' The application's assessments as the form lists them when the application is opened again.
+        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetMatrixAssessmentList(1502)).Tables(0).Select("Description = 'Follow-up visit'").Single()
+        Assert.Equal({"Follow-up", "6"}, {CStr(oRead("AssessmentType")), CStr(oRead("Score"))})
+    End Sub
+
+    <Fact>
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)

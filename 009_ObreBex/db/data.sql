@@ -108,7 +108,13 @@ INSERT INTO EAPMatrix (EAPMatrixKey, EAPProgramYear, MatrixInternalId, MatrixCat
  (3, 2026, 10, 'Elderly/Disabled', 'Any member', 3, 3, 3, 0, 0),
  (4, 2026, 20, 'Benefit', '0-5 points', 4, 5, 0, 0, 300),
  (5, 2026, 21, 'Benefit', '6+ points', 5, 10, 0, 0, 500);
-INSERT INTO FamilyDevelopmentSupportMatrix VALUES (1, 1, 'Housing: stable', 3), (2, 1, 'Housing: at risk', 1);
+-- The matrix's twelve life areas, each with five thresholds keyed as the assessment screen keys them
+-- (5 x area - 4 to 5 x area: 10, 8, 6, 4 and 0 points).
+INSERT INTO FamilyDevelopmentSupportMatrix SELECT 5 * a.column1 - t.column1, a.column1, t.column2, t.column3, a.column2, a.column2 || ': ' || t.column2
+FROM (VALUES (1, 'Income'), (2, 'Adult Education'), (3, 'Employment'), (4, 'Housing'), (5, 'Food'), (6, 'Child Care'),
+    (7, 'Health Care'), (8, 'Transportation'), (9, 'Utilities'), (10, 'Support Systems'), (11, 'Family Interaction'),
+    (12, 'Addictions')) a,
+    (VALUES (4, 'Thriving', 10), (3, 'Self-Sufficient', 8), (2, 'Stable', 6), (1, 'Vulnerable', 4), (0, 'Crisis', 0)) t;
 INSERT INTO EAPFuelMatrix (EAPFuelMatrixKey, EAPProgramYear, HeatFuelCK, FuelDesc, MinimumMembers, MaximumMembers,
     MinimumIncome, MaximumIncome, BenefitAmount) VALUES
  (1, 2026, 2, 'Natural Gas', 1, 3, 0, 20000, 350), (2, 2026, 17, 'Electric', 1, 3, 0, 20000, 400),

@@ -81,7 +81,7 @@ CREATE TABLE CalculationMethods (CalcMethod VARCHAR(10) PRIMARY KEY, CalcDescrip
 CREATE TABLE EAPMatrix (EAPMatrixKey INTEGER PRIMARY KEY, EAPProgramYear INT, MatrixInternalId INT, MatrixCategoryDesc VARCHAR(100),
     Factors VARCHAR(100), Sequence INT, PointValue INT, PointAward INT, AmountPer MONEY, BenefitAmount MONEY);
 CREATE TABLE FamilyDevelopmentSupportMatrix (FDMatrixThresholdKey INTEGER PRIMARY KEY, FDMatrixLifeAreaKey INT,
-    Description VARCHAR(255), Points INT);
+    Description VARCHAR(255), Points INT, MatrixLifeAreaDescription VARCHAR(50), CriteriaDescription VARCHAR(255));
 CREATE TABLE EAPFuelMatrix (EAPFuelMatrixKey INTEGER PRIMARY KEY, EAPProgramYear INT, HeatFuelCK INT, FuelDesc VARCHAR(50),
     MinimumMembers INT, MaximumMembers INT, MinimumIncome MONEY, MaximumIncome MONEY, BenefitAmount MONEY);
 

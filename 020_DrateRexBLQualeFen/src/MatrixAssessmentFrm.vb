@@ -79,7 +79,9 @@ Public Class MatrixAssessmentFrm
         returnDT.Columns.Add().ColumnName = "AssessmentDate"
         returnDT.Columns.Add().ColumnName = "Score"
         returnDT.Columns.Add().ColumnName = "Description"
-        returnDT.Columns.Add().ColumnName = "AssessmentTypeKey"
+        ' The type keeps the type of the codes' keys its list is matched by (Mono's combo box finds
+        ' no key 422 for the text "422", and the type chosen was lost at the next change).
+        returnDT.Columns.Add("AssessmentTypeKey", GetType(Integer))
         returnDT.Columns.Add().ColumnName = "Points"
         returnDT.Columns.Add().ColumnName = "Note"
         returnDT.Columns.Add().ColumnName = "ApplicationKey"
@@ -466,7 +468,8 @@ Public Class MatrixAssessmentFrm
     ''' returnDT is declared WithEvents, the handler moves to the new table.
     ''' </summary>
     Private Sub reloadTable() Handles returnDT.ColumnChanging
-        ' Requires an active grid row.
+        ' The rows LoadGrid fills before the grid shows them are no edit: there is no active row yet.
+        If Me.grdLifeAreas.ActiveRow Is Nothing Then Exit Sub
         Dim index As Integer = Me.grdLifeAreas.ActiveRow.Index
         Dim TotalScore As Integer = 0
 

@@ -348,6 +348,9 @@ namespace Infragistics.Win.UltraWinGrid
     {
         internal Action<DataGridViewRow> RowAdded;
         internal CurrencyManager Manager { get { return DataSource == null || BindingContext == null ? null : BindingContext[DataSource, DataMember] as CurrencyManager; } }
+        // The view binds its list as its window is made, and moves to the list's current row meanwhile.
+        internal bool Binding;
+        protected override void OnHandleCreated(EventArgs e) { Binding = true; try { base.OnHandleCreated(e); } finally { Binding = false; } }
 
         // Entering the add row leaves it the current row (the manager's position stays on the last item).
         protected override void OnUserAddedRow(DataGridViewRowEventArgs e)
@@ -421,6 +424,7 @@ namespace Infragistics.Win.UltraWinGrid
             binding.ListChanged += OnInnerChanged;
         }
         internal void Detach() { binding.ListChanged -= OnInnerChanged; }
+        internal bool Shows(System.Collections.IList list) { return inner == list; }
 
         void Load()
         {
@@ -589,6 +593,9 @@ namespace Infragistics.Win.UltraWinGrid
             // A list that tells its changes and is shown already keeps its rows: the form binds it
             // again while the view moves its current cell, which rows made anew would break.
             if (!rebuild && list is IBindingList && !(list is System.Data.DataView) && V.DataSource == list) { ApplyLayout(); return; }
+            // A table bound again keeps the row its view is on (the assessment screen binds its grid
+            // again as a row is activated, and reads the active row's index after).
+            int keep = viewList != null && viewList.Shows(list) ? V.CurrentCellAddress.Y : -1;
             V.DataSource = null;
             viewList?.Detach();
             viewList = list is System.Data.DataView ? new ViewList(list, V, o => Rows?.RowOf(o)?.Hidden == true) : null;
@@ -596,6 +603,7 @@ namespace Infragistics.Win.UltraWinGrid
             V.DataSource = (object)viewList ?? list;
             if (rebuild) BuildColumns();
             ApplyLayout();
+            if (keep > 0 && keep < V.Rows.Count) V.CurrentCell = V.Rows[keep].Cells.Cast<DataGridViewCell>().FirstOrDefault(c => c.Visible);
         }
 
         internal void BuildColumns()
@@ -788,6 +796,9 @@ namespace Infragistics.Win.UltraWinGrid
         {
             var c = CellAt(e.RowIndex, e.ColumnIndex);
             if (c != null && EffectiveActivation(c) != Activation.AllowEdit) e.Cancel = true;
+            // a click on a cell of a grid that selects rows selects its row and edits no cell
+            var click = c?.Band.Override.CellClickAction ?? CellClickAction.Default;
+            if ((click != CellClickAction.Default ? click : Layout.Override.CellClickAction) == CellClickAction.RowSelect) e.Cancel = true;
         }
 
         void OnEditingControlShowing(object s, DataGridViewEditingControlShowingEventArgs e)
@@ -858,6 +869,9 @@ namespace Infragistics.Win.UltraWinGrid
         void OnCurrentCellChanged(object s, EventArgs e)
         {
             if (Building) return;
+            // A row activated while the view binds as it is made is told once it is bound (a form
+            // that binds the grid again on AfterRowActivate took the rows from under the binding).
+            if (((GridView)V).Binding) { V.BeginInvoke((Action)(() => OnCurrentCellChanged(s, e))); return; }
             var row = CurrentRow();
             if (row == LastActive) return;
             if (row != null) { eng.ActiveLevel = this; grid.OnBeforeRowActivate(row); }

@@ -1,2 +1,3 @@
-SELECT FDMatrixThresholdKey, FDMatrixLifeAreaKey, Description, Points FROM FamilyDevelopmentSupportMatrix
+SELECT FDMatrixThresholdKey, FDMatrixLifeAreaKey AS FDMatrixLifeAreKey, MatrixLifeAreaDescription, Description AS ThresholdDescription,
+    CriteriaDescription, Points FROM FamilyDevelopmentSupportMatrix
 ORDER BY FDMatrixLifeAreaKey, Points DESC;
