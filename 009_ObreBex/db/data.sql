@@ -252,6 +252,10 @@ INSERT INTO FDMatrixAssessment (FDMatrixAssessmentKey, ApplicationKey, Assessmen
 INSERT INTO CodeCategories VALUES (56, 'Assessment Types');
 INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
  (421, 56, 'INIT', 'Initial', 421, 1), (422, 56, 'FOLL', 'Follow-up', 422, 2);
+-- The goal durations (category 55) the action plan screen lists.
+INSERT INTO CodeCategories VALUES (55, 'Goal Durations');
+INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
+ (423, 55, '30 Days', '30 Days', 423, 1), (424, 55, '60 Days', '60 Days', 424, 2), (425, 55, '90 Days', '90 Days', 425, 3);
 INSERT INTO FDMatrixAssessmentDetails (FDMatrixAssessmentKey, FDMatrixLifeAreaKey, FDMatrixThresholdKey, Points, Note) VALUES
  (1501, 1, 2, 1, 'Behind on rent'), (1502, 1, 1, 3, 'Lease renewed'), (1503, 1, 1, 3, NULL);
 INSERT INTO FDActionPlan (FDActionPlanKey, ApplicationKey, ActionPlanDate, GoalNumber, RevisionNumber, FDMatrixLifeAreaKey,

@@ -777,6 +777,8 @@ Public Class ActionPlanFrm
     Private Sub cboLifeArea_SelectionChangedCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLifeArea.SelectionChangeCommitted
         'This will fire only when the user selects the combo box and changes its selection
         _FDMatrixLifeArea = CInt(cboLifeArea.SelectedValue)
+        ' Mono's combo box tells the new value before the commit: the thresholds are read again.
+        cboLifeArea_SelectionChanged(sender, e)
         If _FDMatrixLifeArea > 0 Then
             cboInitialThreshold.Enabled = True
             cboGoalThreshold.Enabled = True
