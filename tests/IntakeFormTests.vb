@@ -521,6 +521,36 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub AnActionPlanAddedInEditModeIsSavedWithItsGoal()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
+              oPlan As Timer = WhenShown("ActionPlanFrm",
+                Sub(oFrm)
+                    ' Housing, from Vulnerable to Stable, with goal A in 90 days; closed and saved.
+                    Dim Pick = Sub(sCombo As String, nItem As Integer) CType(oFrm.Controls.Find(sCombo, True)(0), ComboBox).SelectedIndex = nItem
+                    Pick("cboLifeArea", 4)
+                    GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oFrm.Controls.Find("cboLifeArea", True)(0), New Object() {EventArgs.Empty})
+                    Pick("cboInitialThreshold", 3) : Pick("cboGoalThreshold", 2)
+                    Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    oFrm.Controls.Find("uTxtGoalLetter", True)(0).Text = "A" : Pick("cboGoalDuration", 2)
+                    oFrm.Controls.Find("uTxtGoal", True)(0).Text = "Pay the rent on time"
+                    oFrm.Controls.Find("uccTargetDate", True)(0).Text = "01/15/2027"
+                    Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
+                End Sub)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
+            Raise(oForm.Controls.Find("AddActionPlanbtn", True)(0), "OnClick")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetActionPlanList(1502)).Tables(0).Select("FDMatrixLifeAreaKey = 4").Single()
+        Assert.Equal("Pay the rent on time", CStr(New App.FamilyDevelopmentMatrix().LoadActionPlanGoalsData(CInt(oRead("FDActionPlanKey"))).Rows(0)("GoalNarrative")))
+    End Sub
+
+    <Fact>
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
