@@ -508,6 +508,67 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub AFamilyDevelopmentAssessmentAddedInEditModeIsSavedWithTheApplication()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
+              oAssess As Timer = WhenShown("MatrixAssessmentFrm",
+                Sub(oFrm)
+                    ' The user gives each life area (a row of the grid) the type Follow-up and the
+                    ' score "6 - Stable", describes the assessment, saves and closes.
+                    Dim oGrid As UltraGrid = CType(oFrm.Controls.Find("grdLifeAreas", True)(0), UltraGrid)
+                    For nArea As Integer = 1 To 12
+                        ClickRow(oGrid.Controls.OfType(Of DataGridView)().First(), nArea - 1, MouseButtons.Left)
+                        Enter(oFrm.Controls.Find("cboAssessmentType", True)(0), "SelectedValue", 422)
+                        Enter(oFrm.Controls.Find("cboMatrixScore", True)(0), "SelectedValue", CStr(5 * nArea - 2))
+                    Next
+                    Enter(oFrm.Controls.Find("uTxtDescription", True)(0), "Text", "Follow-up visit")
+                    Raise(oFrm.Controls.Find("cmdSave", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
+                End Sub)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
+            Raise(oForm.Controls.Find("AddAssessmentbtn", True)(0), "OnClick")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        ' The application's assessments as the form lists them when the application is opened again.
+        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetMatrixAssessmentList(1502)).Tables(0).Select("Description = 'Follow-up visit'").Single()
+        Assert.Equal({"Follow-up", "6"}, {CStr(oRead("AssessmentType")), CStr(oRead("Score"))})
+    End Sub
+
+    <Fact>
+    Public Sub AnActionPlanAddedInEditModeIsSavedWithItsGoal()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
+              oPlan As Timer = WhenShown("ActionPlanFrm",
+                Sub(oFrm)
+                    ' Housing, from Vulnerable to Stable, with goal A in 90 days; closed and saved.
+                    Dim Pick = Sub(sCombo As String, nItem As Integer) CType(oFrm.Controls.Find(sCombo, True)(0), ComboBox).SelectedIndex = nItem
+                    Pick("cboLifeArea", 4)
+                    GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oFrm.Controls.Find("cboLifeArea", True)(0), New Object() {EventArgs.Empty})
+                    Pick("cboInitialThreshold", 3) : Pick("cboGoalThreshold", 2)
+                    Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    oFrm.Controls.Find("uTxtGoalLetter", True)(0).Text = "A" : Pick("cboGoalDuration", 2)
+                    oFrm.Controls.Find("uTxtGoal", True)(0).Text = "Pay the rent on time"
+                    oFrm.Controls.Find("uccTargetDate", True)(0).Text = "01/15/2027"
+                    Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
+                End Sub)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
+            Raise(oForm.Controls.Find("AddActionPlanbtn", True)(0), "OnClick")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetActionPlanList(1502)).Tables(0).Select("FDMatrixLifeAreaKey = 4").Single()
+        Assert.Equal("Pay the rent on time", CStr(New App.FamilyDevelopmentMatrix().LoadActionPlanGoalsData(CInt(oRead("FDActionPlanKey"))).Rows(0)("GoalNarrative")))
+    End Sub
+
+    <Fact>
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
