@@ -233,6 +233,28 @@ Public Class SetupTests
         Assert.True(oSaved.EAPAFPKey > 0)
     End Sub
 
+    <Fact>
+    Public Sub ABudgetRowClickedOnFundingSourcesShowsItsAwardAndItsAmountIsEditedAsANumber()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            DrateRex.BL.MileRio.FundingSourcesV4.ShowFundingSources(oMain)
+            Dim oForm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "FundingSourcesV4")
+            Dim oView As DataGridView = CType(oForm.Controls.Find("grdAnnualBudgets", True)(0).Controls(0), DataGridView)
+            ' The screen opens on Crisis; the user clicks its 2027 row, then the 2026 row's TANF budget twice.
+            oView.CurrentCell = oView.Rows(1).Cells("TANFBudgetAmount")
+            oView.CurrentCell = oView.Rows(0).Cells("TANFBudgetAmount")
+            oView.BeginEdit(True)
+            Dim sEdited As String = oView.EditingControl.Text
+            oView.EndEdit()
+
+            Assert.StartsWith("DMS Award EA-2026-101", oForm.Controls.Find("DMSAwardLbl", True)(0).Text)
+            Assert.Equal("10000", sEdited)
+            Assert.Empty(oShown)
+        End Using
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function

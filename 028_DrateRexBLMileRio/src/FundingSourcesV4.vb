@@ -373,10 +373,10 @@ Public Class FundingSourcesV4
         Next
 
         ' Setting DataSource moves the selection, which is why callers restore or reset it
-        ' afterwards.
-        lbFundPrograms.DataSource = FundProgramCollectionView
+        ' afterwards. The members are set first: set after it, Mono's list drops the selection unannounced.
         lbFundPrograms.DisplayMember = "Name"
         lbFundPrograms.ValueMember = "FundProgramKey"
+        lbFundPrograms.DataSource = FundProgramCollectionView
 
     End Sub
 

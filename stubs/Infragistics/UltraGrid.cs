@@ -376,6 +376,15 @@ namespace Infragistics.Win.UltraWinGrid
             try { return base.GetValue(rowIndex); }
             catch (System.Reflection.TargetInvocationException) { return null; }
         }
+        // A column's Format shows only in a cell not in edit mode: a number is edited as the number
+        // (its formatted text, "$10,000.00", was no value to read back).
+        public override void InitializeEditingControl(int rowIndex, object initialFormattedValue, DataGridViewCellStyle dataGridViewCellStyle)
+        {
+            object v = GetValue(rowIndex);
+            if (!string.IsNullOrEmpty(dataGridViewCellStyle.Format) && v is IConvertible n && n.GetTypeCode() >= TypeCode.SByte && n.GetTypeCode() <= TypeCode.Decimal)
+                initialFormattedValue = n.ToString(null);
+            base.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle);
+        }
     }
 
     // A drop-down cell of a value list: shows an item's text for its value and takes the value of
