@@ -178,6 +178,24 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AnApplicationImportedFromAnotherAgencyIsSavedUnderTheUsersAgencyAndFoundByTheUser()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        ' Dee Dunn's application 1504 of agency 1, imported for 2027 with what the import leaves blank.
+        Dim oApp As New App.Application(1504, False, oUser.ProgramCK, 2027)
+        WaitForValidation(oApp)
+        oApp.County = 4
+        oApp.DwellingType = 77
+        oApp.AppliedAt = "OFFC"
+        oApp.ElectricEAPVendorKey = 1
+        oApp.ElectricAccountNumber = "E-7788"
+        Dim exSaved = Save(oApp)
+
+        Assert.False(exSaved.Halt, exSaved.Message)
+        Dim oFound As DataSet = New QualeFen.SearchApp().Search("Dunn", "Dee", "", "", "", False, True)
+        Assert.Contains(oApp.ApplicationKey, oFound.Tables(1).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("ApplicationKey"))))
+    End Sub
+
+    <Fact>
     Public Sub AnApplicationSavedOffLineIsUploadedFromTheQueueOfTheMainWindow()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         ' Test > OnLine unticked: the application is saved into the queue's folder.

@@ -510,6 +510,7 @@ Namespace App
 
                 ApplicationDate = Date.Today
                 AppliedAt = ""
+                _oMyRow.Item("AgencyKey") = oUser.ActAsAgencyKey
                 LocationKey = oUser.CurrentLocationKey
                 UserKey = oUser.UserKey
                 Interviewer = oUser.Initials
