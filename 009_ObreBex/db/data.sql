@@ -323,6 +323,8 @@ INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorK
 UPDATE Application SET DwellingCK = 77 WHERE ApplicationKey = 1502;
 UPDATE ApplicationClaims SET BillToAppMemberKey = 1503 WHERE ApplicationKey = 1502;
 UPDATE ApplicationClaims SET UnitCount = 1 WHERE ClaimKey = 1504;
+-- A claim saved by the client has a tax amount of 0 (the claims total adds it).
+UPDATE ApplicationClaims SET TaxAmount = 0;
 -- Each sample application has the version a save of it checks (a save gives it a new one).
 UPDATE Application SET VersionGUID = hex(randomblob(4)) || '-' || hex(randomblob(2)) || '-' || hex(randomblob(2)) || '-'
     || hex(randomblob(2)) || '-' || hex(randomblob(6)) WHERE VersionGUID IS NULL;
