@@ -120,6 +120,7 @@ Public Class IntakeFormTests
             System.Windows.Forms.Application.DoEvents()
 
             Dim oDOB As Control = oForm.Controls.Find("txtDOB", True)(0)
+            Assert.Equal("02/03/1970", oDOB.Text)
             oDOB.Text = "02/03/1980"
             Raise(oDOB, "OnValidated")
             Dim sAge As String = oForm.Controls.Find("lblAge", True)(0).Text
@@ -130,6 +131,7 @@ Public Class IntakeFormTests
             Assert.Equal(CInt(Math.Floor(Today.Subtract(#2/3/1980#).Days / 365.25)).ToString(), sAge)
             Assert.Equal("tpcMembers", CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab.TabPage.Name)
             Assert.Equal("Nash", oForm.Controls.Find("txtMembLastName", True)(0).Text)
+            Assert.Equal("02/03/1980", oForm.Controls.Find("txtMembDOB", True)(0).Text)
         End Using
     End Sub
 

@@ -102,7 +102,13 @@ namespace Infragistics.Win.UltraWinMaskedEdit
         public override string Text
         {
             get { return string.IsNullOrEmpty(Mask) ? base.Text : TextAs(dataMode); }
-            set { base.Text = value; }
+            set
+            {
+                // a date box given the culture's short date ("7/7/1985") shows it in its mask
+                if ((editAs == EditAsType.Date || editAs == EditAsType.DateTime || editAs == EditAsType.DateWithDefaultMask)
+                    && DateTime.TryParse(value, CultureInfo.CurrentCulture, DateTimeStyles.None, out var d)) { Value = d; return; }
+                base.Text = value;
+            }
         }
 
         public object Value
@@ -121,7 +127,7 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             {
                 if (value == null || value is DBNull) { base.Text = ""; return; }
                 if (value is DateTime d) { base.Text = d.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture); return; }
-                base.Text = Convert.ToString(value);
+                Text = Convert.ToString(value);
             }
         }
 
