@@ -6,6 +6,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# As the README's start: US formats ("$" amounts) and the forms' font (the client's fonts.conf).
+export LANG=en_US.UTF-8 FONTCONFIG_FILE="$PWD/021_DrateRexBLAlvaLia/src/bin/Debug/fonts.conf"
 dotnet build RIAA.sln -nologo -clp:ErrorsOnly
 rm -rf testresults
 mkdir -p testresults

@@ -200,7 +200,7 @@ Public Class IntakeFormTests
         IO.File.Delete(sFile)
         Assert.Equal(2, aLines.Length)
         Assert.Equal("LastName" & vbTab & "FirstName" & vbTab & "MaskedSSN" & vbTab & "DOB", aLines(0))
-        Assert.StartsWith("Baker" & vbTab & "Bob" & vbTab & "***-**-6666" & vbTab & "07/07/1985", aLines(1))
+        Assert.StartsWith("Baker" & vbTab & "Bob" & vbTab & "***-**-6666" & vbTab & #7/7/1985#.ToShortDateString(), aLines(1))
     End Sub
 
     <Fact>

@@ -96,7 +96,7 @@ Public Class PaymentsTests
         Assert.DoesNotContain("Able", sRejected)
         Assert.Contains("Invalid Account-number", sRejected)
         Assert.Contains((600D).ToString("c"), sRejected)
-        Assert.Contains("03/02/2026", sRejected)
+        Assert.Contains(#3/2/2026#.ToShortDateString(), sRejected)
     End Sub
 
     <Fact>
