@@ -161,13 +161,11 @@ namespace Infragistics.Win.UltraWinGrid
             lastValue = v;
             ValueChanged?.Invoke(this, EventArgs.Empty);
         }
-        protected override void OnDropDown(EventArgs e)
-        {
-            var c = new CancelEventArgs();
-            BeforeDropDown?.Invoke(this, c);
-            if (c.Cancel) { BeginInvoke((Action)(() => DroppedDown = false)); return; }
-            base.OnDropDown(e);
-        }
+        // Mono shows the list before it raises DropDown, so BeforeDropDown is asked at the press
+        // (mouse, or Alt+Down) that opens the list, and a cancel keeps the press from reaching it.
+        protected override void OnMouseDown(MouseEventArgs e) { if (DroppedDown || !DropDownCancelled()) base.OnMouseDown(e); }
+        protected override void OnKeyDown(KeyEventArgs e) { if (DroppedDown || !(e.Alt && e.KeyCode == Keys.Down) || !DropDownCancelled()) base.OnKeyDown(e); }
+        bool DropDownCancelled() { var c = new CancelEventArgs(); BeforeDropDown?.Invoke(this, c); return c.Cancel; }
 
         public System.Collections.Generic.IList<ValueListItem> GetItems() { return engine.Items(base.ValueMember, base.DisplayMember); }
     }
