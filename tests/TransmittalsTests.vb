@@ -316,6 +316,19 @@ Public Class TransmittalsTests
     End Sub
 
     <Fact>
+    Public Sub TheReprintOfABatchWithoutTransmittalsTellsTheUserNoneWereFound()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            PrintSelected(oMain, TransmittalSelectType.TransmittalBatch, "999")
+        End Using
+
+        Assert.Equal(New String() {"Reprint Transmittals: No records were found for the batch number entered."}, oShown)
+    End Sub
+
+    <Fact>
     Public Sub TheUnpaidTransmittalsReportLeavesOutThePaidOnes()
         SignIn(2, "worker", "riaa")
 

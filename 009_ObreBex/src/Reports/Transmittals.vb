@@ -35,7 +35,8 @@ Public Class Transmittals
     ''' A transmittal run (bIsMoratorium: a moratorium run) gives the agency's approved claims not
     ''' yet sent (of the funds in sSelected, or all with bSelectAll; of one vendor, 0 all; dated up to
     ''' sEndClaimDate, "" any) the agency's next batch number and returns their rows; Nothing when
-    ''' no claim qualified. A reprint (bIsReprint) returns the rows of batch nBatchNumber.
+    ''' no claim qualified. A reprint (bIsReprint) returns the rows of batch nBatchNumber; Nothing when
+    ''' it has none.
     ''' </summary>
     Public Function RunTransmittals(ByVal nAgencyKey As Integer, ByVal bSelectAll As Boolean, ByVal sSelected As String, ByVal nSortOrder As Integer, _
                                     ByVal bIsReprint As Boolean, ByVal nBatchNumber As Integer, ByVal nEAPVendorKey As Integer, _
@@ -58,7 +59,8 @@ Public Class Transmittals
             If CInt(oCmd.Parameters("@ClaimCount").Value) = 0 Then Return Nothing
             nBatchNumber = CInt(oCmd.Parameters("@BatchNmbr").Value)
         End If
-        Return ClaimRows(nAgencyKey, nBatchNumber, "", nSortOrder, nEAPVendorKey, bIsMoratorium)
+        Dim arrRows() As Byte = ClaimRows(nAgencyKey, nBatchNumber, "", nSortOrder, nEAPVendorKey, bIsMoratorium)
+        Return If(Normetra.Utils.Compression.DecompressDataSet(arrRows).Tables(0).Rows.Count = 0, Nothing, arrRows)
     End Function
 
     ''' <summary>
