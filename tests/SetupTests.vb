@@ -61,8 +61,9 @@ Public Class SetupTests
         Dim oShown As New List(Of String)
         Using oForm As New DrateRex.BL.DorvaTor.VendorFrm, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
             oForm.Show()
-            ' It opens on Central Gas Utility, a utility at zip 47404.
+            ' It opens on Central Gas Utility, a utility of Monroe county at zip 47404.
             Assert.Equal("Utility", oForm.Controls.Find("cboVendorType", True)(0).Text)
+            Assert.Equal("Monroe", oForm.Controls.Find("cboCounty", True)(0).Text)
             Assert.StartsWith("47404", oForm.Controls.Find("meZip", True)(0).Text)
             CType(oForm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
         End Using

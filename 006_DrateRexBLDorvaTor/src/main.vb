@@ -287,7 +287,7 @@ Public Class VendorSource
         ' Build a new DT to store values
         Dim oDT As New DataTable
         Dim oDT2 As New DataTable
-        Dim CountyIDColumn As New DataColumn("CountyID")
+        Dim CountyIDColumn As New DataColumn("CountyID", GetType(Integer))
         Dim ValueColumn As New DataColumn("CountyName")
         Dim oDR As DataRow
         Dim oCountyDR As DataRow
@@ -297,8 +297,8 @@ Public Class VendorSource
         oDR("CountyName") = "-- Select a County --"
         ' For the "EvvaRex" license the prompt reads "Community" instead of "County".
         oDR("CountyName") = IIf(oUser.UserLicense.Equals("EvvaRex"), oDR("CountyName").Replace("County", "Community"), oDR("CountyName"))
-        ' Columns created without a type hold strings, so the placeholder ID is the string "0".
-        oDR("CountyID") = "0"
+        ' Integer IDs, as the CountyKey the box is bound to: Mono's list search does not convert a key.
+        oDR("CountyID") = 0
         oDT.Rows.Add(oDR)
         ' Now lets load the countydata file
         Dim sCountyFile As String = AppPath & oUser.ApplicationSettings("countiesdata")
