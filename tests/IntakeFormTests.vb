@@ -485,8 +485,32 @@ Public Class IntakeFormTests
 
         Assert.Empty(oShown)
         Dim oRead As New App.Application(1502)
-        Assert.Equal({58, 58}, oRead.Referrals.Cast(Of App.Referral)().Select(Function(r) r.ReferralCK))
+        ' The referral added after the one 1502 has (which another test may change).
+        Assert.Equal({58}, oRead.Referrals.Cast(Of App.Referral)().Skip(1).Select(Function(r) r.ReferralCK))
         Assert.Contains(2, oRead.Actions.Cast(Of App.Action)().Select(Function(a) a.ActionKey))
+    End Sub
+
+    <Fact>
+    Public Sub TheReferralChangedToWeatherizationIsSavedOnceTheWarningsLeftAreAcknowledged()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcAppDet", True)
+            Dim oReferrals As Control = oForm.Controls.Find("grdReferrals", True)(0)
+            Dim oProblems As DataGridView = oForm.Controls.Find("grdProblems", True)(0).Controls.OfType(Of DataGridView)().First()
+
+            ' Chosen and chosen back, "WAP Referral Required" is the last problem; the user is on it
+            ' as Weatherization takes it out of the list.
+            Choose(oReferrals, "ReferralCK", "Weatherization") : WaitForValidation(oForm)
+            Choose(oReferrals, "ReferralCK", "Reach") : WaitForValidation(oForm)
+            ClickRow(oProblems, oProblems.Rows.Count - 1, MouseButtons.Left)
+            Choose(oReferrals, "ReferralCK", "Weatherization") : WaitForValidation(oForm)
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Assert.Equal(57, New App.Application(1502).Referrals(0).ReferralCK)
     End Sub
 
     <Fact>

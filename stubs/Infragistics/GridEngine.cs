@@ -200,7 +200,15 @@ namespace Infragistics.Win.UltraWinGrid
                     var chain = accessors.Concat(new[] { pd }).ToArray();
                     PropertyDescriptorCollection childProps;
                     if (root != null) childProps = root.GetItemProperties(chain);
-                    else childProps = TypeDescriptor.GetProperties(ListBindingHelper.GetListItemType(pd.PropertyType));
+                    else
+                    {
+                        // A list's items are of its typed indexer's type; a list of untyped items (a
+                        // Collection) makes no band. (ListBindingHelper, given the list's Type, took
+                        // the Type for the list and gave the properties of System.Type.)
+                        Type item = pd.PropertyType.GetProperties().FirstOrDefault(p => p.GetIndexParameters().Length == 1 && p.PropertyType != typeof(object))?.PropertyType;
+                        if (item == null) continue;
+                        childProps = TypeDescriptor.GetProperties(item);
+                    }
                     BuildBand(pd.Name, childProps, band, pd, root, chain, bands, depth + 1);
                 }
             return band;

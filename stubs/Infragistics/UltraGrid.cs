@@ -388,6 +388,12 @@ namespace Infragistics.Win.UltraWinGrid
                 initialFormattedValue = n.ToString(null);
             base.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle);
         }
+        // An "&" in a value is shown as it is, not taken for a mnemonic prefix (Mono's cell drew
+        // "Hoosier Power & Light" as "Hoosier Power  Light").
+        protected override void Paint(Graphics graphics, Rectangle clipBounds, Rectangle cellBounds, int rowIndex, DataGridViewElementStates cellState, object value, object formattedValue, string errorText, DataGridViewCellStyle cellStyle, DataGridViewAdvancedBorderStyle advancedBorderStyle, DataGridViewPaintParts paintParts)
+        {
+            base.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, (formattedValue as string)?.Replace("&", "&&") ?? formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts);
+        }
     }
 
     // A drop-down cell of a value list: shows an item's text for its value and takes the value of
@@ -607,6 +613,9 @@ namespace Infragistics.Win.UltraWinGrid
             int keep = viewList != null && viewList.Shows(list) ? V.CurrentCellAddress.Y : -1;
             V.DataSource = null;
             viewList?.Detach();
+            // The form's manager of the table hears of a row that leaves it before the view does
+            // (made after, it still stood past the rows left as the view moved it, and threw).
+            if (list is System.Data.DataView) ListManager();
             viewList = list is System.Data.DataView ? new ViewList(list, V, o => Rows?.RowOf(o)?.Hidden == true) : null;
             if (rebuild) { V.Columns.Clear(); colMap.Clear(); }
             V.DataSource = (object)viewList ?? list;
@@ -885,8 +894,33 @@ namespace Infragistics.Win.UltraWinGrid
             if (row == LastActive) return;
             if (row != null) { eng.ActiveLevel = this; grid.OnBeforeRowActivate(row); }
             LastActive = row;
+            Watch(row?.ListObject);
             eng.ParentRowChanged(this);
             if (row != null) { MoveListPosition(row); grid.OnAfterRowActivate(); }
+        }
+
+        // The form's boxes edit the active row's object, whose list does not tell of it: a change
+        // the object tells of through its properties (a box's value written back, or its own
+        // <Property>Changed event) draws the grid's rows anew.
+        object watched;
+        void Watch(object item)
+        {
+            if (item == watched) return;
+            if (watched != null) foreach (PropertyDescriptor pd in TypeDescriptor.GetProperties(watched)) pd.RemoveValueChanged(watched, OnWatchedChanged);
+            watched = item;
+            if (item != null) foreach (PropertyDescriptor pd in TypeDescriptor.GetProperties(item)) pd.AddValueChanged(item, OnWatchedChanged);
+        }
+        void OnWatchedChanged(object s, EventArgs e)
+        {
+            if (!V.InvokeRequired) V.Invalidate();
+            else if (V.IsHandleCreated) V.BeginInvoke((EventHandler)OnWatchedChanged, s, e);
+        }
+
+        // The currency manager of the grid's list in the form's binding context.
+        CurrencyManager ListManager()
+        {
+            if (Index != 0 || eng.DataSource == null || grid.BindingContext == null) return null;
+            return grid.BindingContext[eng.DataSource, eng.DataMember] as CurrencyManager;
         }
 
         // The form reads the current row from the list's currency manager in its binding context; a
@@ -894,8 +928,7 @@ namespace Infragistics.Win.UltraWinGrid
         // moves the form's.
         void MoveListPosition(UltraGridRow row)
         {
-            if (Index != 0 || eng.DataSource == null || grid.BindingContext == null) return;
-            var cm = grid.BindingContext[eng.DataSource, eng.DataMember] as CurrencyManager;
+            var cm = ListManager();
             object item = (row.ListObject as System.Data.DataRowView)?.Row ?? row.ListObject;
             for (int i = 0; cm != null && i < cm.Count; i++)
                 if (Equals((cm.List[i] as System.Data.DataRowView)?.Row ?? cm.List[i], item)) { cm.Position = i; return; }
