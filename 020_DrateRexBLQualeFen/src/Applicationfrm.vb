@@ -2181,6 +2181,13 @@ Partial Public Class Applicationfrm
 
             Working()
 
+            ' The rules of the loaded application run on their own thread (StartValidation in
+            ' App.Application) and write the rows the bindings read: the pages are bound once they
+            ' are done.
+            Do While _oApplication.Validating
+                Threading.Thread.Sleep(50)
+            Loop
+
             ' The form opens on its first page (HOH), bound before the combos below are sized.
             BindTab(utcApp.Tabs(0).TabPage)
 

@@ -5451,6 +5451,8 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
 
         objThreadValidate = New System.Threading.Thread(AddressOf ValidateAll)
 
+        ' Validating is True from the start, before the thread's first step.
+        _bValidating = True
         objThreadValidate.Start()
 
     End Sub
