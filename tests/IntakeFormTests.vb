@@ -466,7 +466,7 @@ Public Class IntakeFormTests
         End Using
 
         Assert.Empty(oShown)
-        Dim oClaim As App.Claim = New App.Application(1502).Claims.Cast(Of App.Claim)().Single(Function(c) c.ClaimKey > 1601)
+        Dim oClaim As App.Claim = IntakeTests.Opened(1502).Claims.Cast(Of App.Claim)().Single(Function(c) c.ClaimKey > 1601)
         Assert.Equal({45.0, 1.0, 25.0, 1503.0}, {oClaim.ClaimTypeCK, oClaim.EAPVendorKey, oClaim.ClaimAmount, oClaim.BillToAppMemberKey})
     End Sub
 
@@ -486,7 +486,7 @@ Public Class IntakeFormTests
         End Using
 
         Assert.Empty(oShown)
-        Dim oRead As New App.Application(1502)
+        Dim oRead As App.Application = IntakeTests.Opened(1502)
         ' The referral added after the one 1502 has (which another test may change).
         Assert.Equal({58}, oRead.Referrals.Cast(Of App.Referral)().Skip(1).Select(Function(r) r.ReferralCK))
         Assert.Contains(2, oRead.Actions.Cast(Of App.Action)().Select(Function(a) a.ActionKey))
@@ -512,7 +512,7 @@ Public Class IntakeFormTests
         End Using
 
         Assert.Empty(oShown)
-        Assert.Equal(57, New App.Application(1502).Referrals(0).ReferralCK)
+        Assert.Equal(57, IntakeTests.Opened(1502).Referrals(0).ReferralCK)
     End Sub
 
     <Fact>
@@ -529,7 +529,7 @@ Public Class IntakeFormTests
         End Using
 
         Assert.Empty(oShown)
-        Dim oRead As New App.Application(1502)
+        Dim oRead As App.Application = IntakeTests.Opened(1502)
         Assert.Equal({"812", "8125551502"}, {oRead.PhoneArea, oRead.PhoneNumber})
     End Sub
 
@@ -598,9 +598,9 @@ Public Class IntakeFormTests
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
+        ' The application validates itself on a thread of its own once made.
+        IntakeTests.WaitForValidation(oApp)
         oApp.HOH.AnnualIncome = 6000D
-        ' The application validates itself on a thread of its own after a change.
-        Do While oApp.Validating : Threading.Thread.Sleep(20) : Loop
 
         Using oReport As New QualeFen.rptEAPApplicationLetterReport(oApp, False)
             oReport.Run()
@@ -660,7 +660,7 @@ Public Class IntakeFormTests
             oFind.Controls.Find("txtLastName", True)(0).Text = "Fisk"
             CType(oFind.Controls.Find("cmdFind", True)(0), Button).PerformClick()
             Dim oFound As DataTable = CType(CType(oFind.Controls.Find("grdClientSearch", True)(0), UltraGrid).DataSource, DataSet).Tables("Applications")
-            Dim oApp As New App.Application(CInt(oFound.Rows(0)("ApplicationKey")))
+            Dim oApp As App.Application = IntakeTests.Opened(CInt(oFound.Rows(0)("ApplicationKey")))
 
             Assert.Equal(nYear, CInt(oFound.Rows(0)("ProgramYear")))
             Assert.Equal({"Flo 0", "Fred 12000"}, oApp.Members.Cast(Of App.Member)().Select(Function(m) m.FirstName & " " & CInt(m.AnnualIncome)).ToArray())

@@ -58,13 +58,20 @@ Public Class IntakeTests
         oClaim.ClaimAmount = 20
     End Sub
 
-    ' The application validates in the background after a change (the user types on meanwhile).
-    Private Shared Sub WaitForValidation(ByVal oApp As App.Application)
+    ' The application validates in the background once loaded or saved (and writes its rows meanwhile).
+    Friend Shared Sub WaitForValidation(ByVal oApp As App.Application)
         Thread.Sleep(300)
         Do While oApp.Validating
             Thread.Sleep(50)
         Loop
     End Sub
+
+    ' An application opened by key, as the form has it: once its rules are done.
+    Friend Shared Function Opened(ByVal nApplicationKey As Integer) As App.Application
+        Dim oApp As New App.Application(nApplicationKey)
+        WaitForValidation(oApp)
+        Return oApp
+    End Function
 
     ' As the user saves: the problems validated again (Re-Validate) with the warnings acknowledged, then
     ' Save; warnings the server adds are acknowledged too and the application saved again. SaveEAPApp
@@ -86,6 +93,7 @@ Public Class IntakeTests
                 oRow("Acknowledged") = True
             Next
         Next
+        WaitForValidation(oApp)
         If Not exSave.Halt Then Return exSave
         Dim sRules As String = ""
         For Each oRow As DataRow In oApp.BrokenRules.Rows
@@ -104,7 +112,7 @@ Public Class IntakeTests
 
         Assert.False(exSaved.Halt, exSaved.Message)
         Assert.True(oApp.ApplicationKey > 0)
-        Dim oRead As New App.Application(oApp.ApplicationKey)
+        Dim oRead As App.Application = Opened(oApp.ApplicationKey)
         Assert.Equal("Rita Rowe", oRead.HOH.FullName)
         Assert.Equal(2, oRead.Members.Count)
         Assert.Equal(6000D, oRead.HOH.AnnualIncome)
@@ -121,7 +129,7 @@ Public Class IntakeTests
         Assert.False(Save(oApp).Halt)
 
         ' Opened again, as from the search: the second member and the claim are removed.
-        Dim oOpened As New App.Application(oApp.ApplicationKey)
+        Dim oOpened As App.Application = Opened(oApp.ApplicationKey)
         For Each oMember As App.Member In oOpened.Members
             If oMember.FirstName = "Sam" Then oOpened.Members.Remove(oMember) : Exit For
         Next
@@ -129,7 +137,7 @@ Public Class IntakeTests
         Dim exSaved = Save(oOpened)
 
         Assert.False(exSaved.Halt, exSaved.Message)
-        Dim oRead As New App.Application(oApp.ApplicationKey)
+        Dim oRead As App.Application = Opened(oApp.ApplicationKey)
         Assert.Equal(1, oRead.Members.Count)
         Assert.Equal("Rosa Ruiz", oRead.HOH.FullName)
         Assert.Equal(0, oRead.Claims.Count)
@@ -225,9 +233,8 @@ Public Class IntakeTests
         Dim oApp As App.Application = NewApplication(oUser, "301550005", "Rhea", "Ross")
         Assert.False(Save(oApp).Halt)
         ' Two users open it; the first saves a change, then the second.
-        Dim oFirst As New App.Application(oApp.ApplicationKey)
-        Dim oSecond As New App.Application(oApp.ApplicationKey)
-        WaitForValidation(oSecond)
+        Dim oFirst As App.Application = Opened(oApp.ApplicationKey)
+        Dim oSecond As App.Application = Opened(oApp.ApplicationKey)
         oFirst.City = "Ellettsville"
         Assert.False(Save(oFirst).Halt)
         oSecond.City = "Spencer"
@@ -235,7 +242,7 @@ Public Class IntakeTests
         Dim ex As ConcurrencyException = Assert.Throws(Of ConcurrencyException)(Sub() Save(oSecond))
 
         Assert.False(ex.IsDeleted)
-        Assert.Equal("Ellettsville", New App.Application(oApp.ApplicationKey).City)
+        Assert.Equal("Ellettsville", Opened(oApp.ApplicationKey).City)
     End Sub
 
     <Fact>

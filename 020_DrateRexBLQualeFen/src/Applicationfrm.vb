@@ -2181,13 +2181,6 @@ Partial Public Class Applicationfrm
 
             Working()
 
-            ' The rules of the loaded application run on their own thread (StartValidation in
-            ' App.Application) and write the rows the bindings read: the pages are bound once they
-            ' are done.
-            Do While _oApplication.Validating
-                Threading.Thread.Sleep(50)
-            Loop
-
             ' The form opens on its first page (HOH), bound before the combos below are sized.
             BindTab(utcApp.Tabs(0).TabPage)
 
@@ -4454,6 +4447,15 @@ Partial Public Class Applicationfrm
 #End Region
 
 #Region "Bind"
+    ' The rules of the application run on their own thread once it is loaded or saved
+    ' (StartValidation in App.Application) and write the rows the bindings read: the form binds
+    ' once they are done.
+    Private Sub WaitForValidation()
+        Do While _oApplication.Validating
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
     Private Sub BindTab(ByRef oTab As UltraTabPageControl, Optional ByVal bNewHoH As Boolean = False)
         'Note: This sub DISPLAYS MULTIPLE TABS INFO ON A SINGLE CALL
         Static bBound As Boolean = False
@@ -4462,6 +4464,7 @@ Partial Public Class Applicationfrm
         'Filter unneeded tabs to avoid unnecesary calls to the server proxy
         sTabName = oTab.Name.ToLower
         MyBase.Working()
+        WaitForValidation()
         ' Setting _bForceClearBindings empties the cache, so every tab binds again on its next
         ' visit.
         If colCurrentBindings Is Nothing OrElse _bForceClearBindings Then
@@ -5745,6 +5748,7 @@ Partial Public Class Applicationfrm
     ''' ReBindCboVendor at the end, so the ones that remain are those set in ReBindCboVendor.
     ''' </summary>
     Private Sub BindCombos()
+        WaitForValidation()
         cboTypeOfClaim.DisplayMember = "ClaimTypeDesc"
         cboTypeOfClaim.ValueMember = "ClaimTypeCK"
         Me.BindField(cboTypeOfClaim, "Value", _oApplication.Claims, "ClaimTypeCK")
