@@ -25,7 +25,7 @@ Public Class ApplicationRulesTests
     ' the HOH's gender and race, the address and the home filled in.
     Private Shared Function NewApplication(ByVal oUser As RIAAIdentity, ByVal sSSN As String) As App.Application
         Dim oApp As New App.Application(sSSN, "Gail", "Green", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
-        WaitForValidation(oApp)
+        IntakeTests.WaitForValidation(oApp)
         oApp.HOH.MyRow("Gender") = "F"
         oApp.HOH.Race2 = 291
         oApp.HouseNumber = "12"
@@ -38,7 +38,7 @@ Public Class ApplicationRulesTests
         oApp.OwnershipType = 80
         oApp.HeatFuelType = 2
         oApp.BudgetBilling = 0
-        WaitForValidation(oApp)
+        IntakeTests.WaitForValidation(oApp)
         Return oApp
     End Function
 
@@ -48,15 +48,7 @@ Public Class ApplicationRulesTests
         oApp.IncomeDetails.SaveNewDetailRow(oApp.HOH.FullName, "EMP", "Wages", nYearly / 12D, 1D, 1D, "Monthly", #10/1/2025#, #9/30/2026#, 12D, nYearly,
                                             oApp.HOH.AppMemberKey, 20, 3, False)
         oApp.IncomeDetails.UpdateMemberTotalIncome(oApp.HOH.AppMemberKey)
-        WaitForValidation(oApp)
-    End Sub
-
-    ' The application validates in the background after a change.
-    Private Shared Sub WaitForValidation(ByVal oApp As App.Application)
-        Thread.Sleep(300)
-        Do While oApp.Validating
-            Thread.Sleep(50)
-        Loop
+        IntakeTests.WaitForValidation(oApp)
     End Sub
 
     Private Shared Function Rules(ByVal oApp As App.Application) As List(Of String)
@@ -67,7 +59,7 @@ Public Class ApplicationRulesTests
     Public Sub ANewApplicationStartsIncompleteWithTheHOHAsSignerAndTakesAMember()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301660001", "Gail", "Green", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
-        WaitForValidation(oApp)
+        IntakeTests.WaitForValidation(oApp)
 
         oApp.Members.ValidAddNew = True
         Dim oMember As App.Member = CType(oApp.Members.AddNew(), App.Member)
@@ -110,7 +102,7 @@ Public Class ApplicationRulesTests
 
         oApp.Claims.ValidAddNew = True
         Dim oClaim As App.Claim = CType(oApp.Claims.AddNew(), App.Claim)
-        WaitForValidation(oApp)
+        IntakeTests.WaitForValidation(oApp)
 
         ' The first claim is the electric one, for the electric adder.
         Assert.Equal(45, oClaim.ClaimTypeCK)

@@ -59,8 +59,9 @@ Public Class Transmittals
             If CInt(oCmd.Parameters("@ClaimCount").Value) = 0 Then Return Nothing
             nBatchNumber = CInt(oCmd.Parameters("@BatchNmbr").Value)
         End If
-        Dim arrRows() As Byte = ClaimRows(nAgencyKey, nBatchNumber, "", nSortOrder, nEAPVendorKey, bIsMoratorium)
-        Return If(Normetra.Utils.Compression.DecompressDataSet(arrRows).Tables(0).Rows.Count = 0, Nothing, arrRows)
+        Dim oRows As DataSet = runSPDS(ClaimRowsCommand(nAgencyKey, nBatchNumber, "", nSortOrder, nEAPVendorKey, bIsMoratorium))
+        If oRows.Tables(0).Rows.Count = 0 Then Return Nothing
+        Return Normetra.Utils.Compression.CompressDataSet(oRows, XmlWriteMode.WriteSchema)
     End Function
 
     ''' <summary>
@@ -70,6 +71,11 @@ Public Class Transmittals
     ''' </summary>
     Public Function ClaimRows(ByVal nAgencyKey As Integer, ByVal nBatchNumber As Integer, ByVal sTransNumber As String, ByVal nSortOrder As Integer, _
                               Optional ByVal nEAPVendorKey As Integer = 0, Optional ByVal oIsMoratorium As Object = Nothing) As Byte()
+        Return RunSPCompressedDS(ClaimRowsCommand(nAgencyKey, nBatchNumber, sTransNumber, nSortOrder, nEAPVendorKey, oIsMoratorium))
+    End Function
+
+    Private Function ClaimRowsCommand(ByVal nAgencyKey As Integer, ByVal nBatchNumber As Integer, ByVal sTransNumber As String, ByVal nSortOrder As Integer, _
+                                      ByVal nEAPVendorKey As Integer, ByVal oIsMoratorium As Object) As SqlCommand
         Dim oCmd As SqlCommand = getRoeCommand()
         With oCmd
             .CommandText = "TransmittalsReport_sel"
@@ -80,7 +86,7 @@ Public Class Transmittals
             .Parameters.Add("@EAPVendorKey", SqlDbType.Int).Value = nEAPVendorKey
             .Parameters.Add("@IsMoratorium", SqlDbType.Bit).Value = IIf(oIsMoratorium Is Nothing, DBNull.Value, oIsMoratorium)
         End With
-        Return RunSPCompressedDS(oCmd)
+        Return oCmd
     End Function
 
     ''' <summary>
