@@ -206,6 +206,35 @@ Public Class TransmittalsTests
         Assert.Empty(Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, False)).Tables(0).Select("QuestionAnswerKey = " & nAnswer))
     End Sub
 
+    <Fact>
+    Public Sub AnAnswerTypedOnTheAuditQuestionSetupScreenIsSavedAfterTheQuestionsOthers()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            SysUtils.ShowAuditAdminFrm(oMain)
+            Dim oForm As Form = oMain.MdiChildren.Single()
+            ' The grid shows Eligibility's questions, each with its list order before its text, and
+            ' the answers of the first (Yes, No); the user types Maybe in the answers' add row, goes
+            ' back to Yes and clicks Save.
+            Dim aViews As List(Of DataGridView) = oForm.Controls.Find("grdQuestions", True)(0).Controls.OfType(Of DataGridView)().ToList()
+            Assert.Equal({"StateOrAgency", "ListOrder", "QuestionText"}, aViews(1).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Take(3).Select(Function(c) c.Name))
+            Dim oAnswers As DataGridView = aViews(2)
+            oAnswers.CurrentCell = oAnswers.Rows(oAnswers.NewRowIndex).Cells("Answer")
+            oAnswers.BeginEdit(True)
+            oAnswers.EditingControl.Text = "Maybe"
+            oAnswers.EndEdit()
+            oAnswers.CurrentCell = oAnswers.Rows(0).Cells("Answer")
+            CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+            oForm.Close()
+        End Using
+
+        Assert.Empty(oShown)
+        Dim oAnswer As DataRow = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, False)).Tables(0).Select("QuestionKey = 1 AND Answer = 'Maybe'").Single()
+        Assert.Equal(3, CInt(oAnswer("ListOrder")))
+        RIAAWServiceProxy.DelAuditQuestionAnswers(CInt(oAnswer("QuestionAnswerKey")))
+    End Sub
+
     ' A new session on the sessions grid, pulled as MonitorFrm pulls it: the row takes the new key
     ' and the session is opened. Gives the new key.
     Private Shared Function PullNewSession(ByVal oMonitor As Monitor, ByVal sTitle As String, ByVal nAppCount As Integer,

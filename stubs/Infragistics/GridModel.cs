@@ -319,10 +319,14 @@ namespace Infragistics.Win.UltraWinGrid
         public string ToolTipText { get; set; }
     }
 
+    // A column of a band laid out in rows is placed by OriginX (-1: after the placed ones) and
+    // sized by PreferredCellSize.
     public class RowLayoutColumnInfo
     {
-        public Size PreferredCellSize { get; set; }
-        public int OriginX { get; set; }
+        internal UltraGridColumn Column;
+        Size size; int originX = -1;
+        public Size PreferredCellSize { get { return size; } set { size = value; Column?.Changed(); } }
+        public int OriginX { get { return originX; } set { originX = value; Column?.Changed(); } }
         public int OriginY { get; set; }
         public int SpanX { get; set; }
         public int SpanY { get; set; }
@@ -333,7 +337,7 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class UltraGridColumn
     {
-        public UltraGridColumn(string key) { Key = key; Header = new ColumnHeader { Column = this }; }
+        public UltraGridColumn(string key) { Key = key; Header = new ColumnHeader { Column = this }; RowLayoutColumnInfo = new RowLayoutColumnInfo { Column = this }; }
         public UltraGridColumn(string key, int index) : this(key) { }
         // Designer form: key, index, value list, then sort and grouping settings.
         public UltraGridColumn(string key, int index, object valueList, params object[] settings) : this(key)
@@ -370,7 +374,7 @@ namespace Infragistics.Win.UltraWinGrid
         public Type DataType { get { return dataType ?? Descriptor?.PropertyType ?? typeof(string); } set { dataType = value; } }
         public ButtonDisplayStyle ButtonDisplayStyle { get; set; }
         public AutoCompleteMode AutoCompleteMode { get; set; }
-        public RowLayoutColumnInfo RowLayoutColumnInfo { get; } = new RowLayoutColumnInfo();
+        public RowLayoutColumnInfo RowLayoutColumnInfo { get; }
         public Appearance CellAppearance { get; set; } = new Appearance();
         public Appearance CellButtonAppearance { get; set; } = new Appearance();
         public bool ProportionalResize { get; set; }

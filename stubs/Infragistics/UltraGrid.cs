@@ -565,7 +565,7 @@ namespace Infragistics.Win.UltraWinGrid
             };
             v.UserDeletingRow += OnUserDeletingRow;
             v.UserDeletedRow += (s, a) => ResetRows();
-            ((GridView)v).RowAdded = added => { ResetRows(); var r = RowAt(added.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
+            ((GridView)v).RowAdded = added => { ResetRows(); var r = RowAt(added.Index - 1) ?? AddedChildRow(added.Index - 1); if (r != null) grid.OnAfterRowInsert(r); };
             v.SelectionChanged += OnSelectionChanged;
             v.CellFormatting += OnCellFormatting;
             v.MouseDown += (s, a) => grid.ForwardMouseDown(a);
@@ -594,6 +594,13 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
         void ResetRows() { if (Index == 0) eng.Rows.Reset(); }
+        // A child band's new item is not among its parent's child rows until it is ended (they are
+        // read from the relation anew): its row is made here.
+        UltraGridRow AddedChildRow(int index)
+        {
+            var p = Parent?.CurrentRow();
+            return p == null || viewList == null || index < 0 || index >= viewList.Count ? null : new UltraGridRow(eng, Band, viewList[index], p);
+        }
         ViewList viewList;
         internal System.Collections.IList ChildList()
         {
@@ -628,15 +635,22 @@ namespace Infragistics.Win.UltraWinGrid
         {
             V.Columns.Clear(); colMap.Clear();
             if (Band == null) return;
-            var cols = Band.Columns.List.Select((c, i) => new { c, i })
-                .OrderBy(x => x.c.Header.VisiblePosition < 0 ? int.MaxValue : x.c.Header.VisiblePosition).ThenBy(x => x.i).Select(x => x.c).ToList();
-            foreach (var col in cols)
+            foreach (var col in Ordered())
             {
                 var dc = MakeColumn(col);
                 V.Columns.Add(dc);
                 colMap[dc] = col;
                 SyncColumn(col, dc);
             }
+        }
+
+        // The band's columns in their order: by OriginX in a band laid out in rows, then by VisiblePosition.
+        List<UltraGridColumn> Ordered()
+        {
+            Func<int, int> place = p => p < 0 ? int.MaxValue : p;
+            return Band.Columns.List.Select((c, i) => new { c, i })
+                .OrderBy(x => Band.UseRowLayout ? place(x.c.RowLayoutColumnInfo.OriginX) : 0)
+                .ThenBy(x => place(x.c.Header.VisiblePosition)).ThenBy(x => x.i).Select(x => x.c).ToList();
         }
 
         static bool IsBool(UltraGridColumn col)
@@ -672,7 +686,8 @@ namespace Infragistics.Win.UltraWinGrid
             // a band laid out in groups shows only the columns of its groups
             bool outOfGroups = col.Group == null && col.Band != null && col.Band.Columns.List.Any(c => c.Group != null);
             dc.Visible = !col.Hidden && !(col.Group != null && col.Group.Hidden) && !outOfGroups;
-            if (col.Width > 0) dc.Width = col.Width;
+            int width = col.Band != null && col.Band.UseRowLayout && col.RowLayoutColumnInfo.PreferredCellSize.Width > 0 ? col.RowLayoutColumnInfo.PreferredCellSize.Width : col.Width;
+            if (width > 0) dc.Width = width;
             dc.DefaultCellStyle.Format = col.Format ?? "";
             if (col.NullText != null) dc.DefaultCellStyle.NullValue = col.NullText;
             else if (Layout.Override.NullText != null && !(dc is DataGridViewCheckBoxColumn)) dc.DefaultCellStyle.NullValue = Layout.Override.NullText;
@@ -718,6 +733,7 @@ namespace Infragistics.Win.UltraWinGrid
         }
         int DisplayIndexFor(UltraGridColumn col)
         {
+            if (Band != null && Band.UseRowLayout) return Ordered().IndexOf(col);
             return col.Header.VisiblePosition < 0 || col.Header.VisiblePosition >= V.Columns.Count ? V.Columns[col.Key]?.DisplayIndex ?? -1 : col.Header.VisiblePosition;
         }
         internal void RefreshRow(UltraGridRow row)
@@ -969,7 +985,7 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 object v = c.UnboundValue ?? c.Column.DefaultCellValue;
                 if (V.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) e.Value = v;
-                else e.Value = v == null ? null : c.FormatValue(v);
+                else e.Value = v == null ? c.Column.NullText : c.FormatValue(v);   // an empty cell shows its NullText (a label column)
                 e.FormattingApplied = !(V.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn);
             }
             Appearance[] apps = { c.Row.Appearance, c.Appearance };
