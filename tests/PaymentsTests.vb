@@ -157,6 +157,10 @@ Public Class PaymentsTests
             Dim oRow As Infragistics.Win.UltraWinGrid.UltraGridRow = oGrid.Rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)().Single(Function(r) CInt(r.Cells("ApplicationKey").Value) = 1502)
             Assert.Equal("Baker, Bob", CStr(oRow.Cells("HOHName").Value))
             Assert.True(CBool(oRow.Cells("AgencyPulled").Value))
+            ' Its Statistics tab counts it among the agency's pulls.
+            CType(oFrm.Controls.Find("ultraTabControl1", True)(0), TabControl).SelectedIndex = 1
+            Dim oStats As UltraGrid = CType(oFrm.Controls.Find("grdStatistics", True)(0), UltraGrid)
+            Assert.True(CInt(oStats.Rows.Cast(Of UltraGridRow)().Single(Function(r) CStr(r.Cells("Descr").Value) = "Agency pulled").Cells("AppCount").Value) >= 1)
             oFrm.Close()
         End Using
         Assert.True(oShown.Count = 0, String.Join(vbLf, oShown))

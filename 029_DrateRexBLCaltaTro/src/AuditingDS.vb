@@ -239,9 +239,9 @@ Public Class AuditingDS
             Me.Columns.Add("Descr", GetType(String))
             Me.Columns.Add("LongDescr", GetType(String))
             Me.Columns.Add("AppCount", GetType(Integer))
-            Me.Columns.Add("PercentEAP", GetType(Decimal))
-            Me.Columns.Add("Show", GetType(Boolean))
-            Me.Columns.Add("IsState", GetType(Boolean))
+            Me.Columns.Add("PercentEAP", GetType(Double))
+            Me.Columns.Add("Show", GetType(Integer))
+            Me.Columns.Add("IsState", GetType(Integer))
         End Sub
 
         Protected Overrides Function CreateInstance() As DataTable
