@@ -23,6 +23,8 @@ Public Class MaintainUsersFrm
 
         'Add any initialization after the InitializeComponent() call.
         _oUsers = New UserSupport
+        ' Inactive users are listed too, so that one can be made active again.
+        _oUsers.ActiveOnly = False
         _oUsers.LoadExisting(True)
 
     End Sub
@@ -48,6 +50,10 @@ Public Class MaintainUsersFrm
 
     Private Sub BindTheFields()
         Me.BindField(Me.chkIsDirty, "Checked", _oUsers, "IsDirty")
+        ' The users file also holds the state users (for the login): only the acting agency's are listed.
+        For i As Integer = _oUsers.Users.Count To 1 Step -1
+            If CType(_oUsers.Users(i), RIAAUser.User).AgencyKey <> oUser.ActAsAgencyKey Then _oUsers.Users.Remove(i)
+        Next
 
         Me.lbUsers.DataSource = _oUsers.Users
         Me.lbUsers.DisplayMember = "FullName"
