@@ -103,12 +103,12 @@ Public Class PovertyGuidelinesFrm
         End Try
     End Sub
 
-    Private Sub cboFamily_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFamily.Click
+    Private Sub cboFamily_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFamily.Click, cboFamily.ValueChanged
         Try
             Me.Working()
-            ' The control is read-only and limited to 1 to 20, so the text always converts to a
-            ' whole number in that range.
-            oPoverty.FamilySize = CType(cboFamily.Text, Integer)
+            ' The control is read-only and limited to 1 to 20. Mono raises no Click for its arrows,
+            ' and ValueChanged comes before its text shows the new value, so the value is read.
+            oPoverty.FamilySize = CType(cboFamily.Value, Integer)
         Catch ex As Exception
             Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
