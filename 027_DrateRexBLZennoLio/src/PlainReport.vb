@@ -253,7 +253,8 @@ Public Class PlainReport
                 If _bIsLabels Then
                     Me.Detail.Controls.Add(NewTextBox("txt" & oTable.Columns(nCol).ColumnName, oTable.Columns(nCol).ColumnName, 0.0!, nCol * 0.2!, Me.PrintWidth))
                 Else
-                    DetailField(oTable.Columns(nCol).ColumnName, oTable.Columns(nCol).ColumnName, Me.PrintWidth / oTable.Columns.Count)
+                    ' An amount (money, read with four decimals) shows two.
+                    DetailField(oTable.Columns(nCol).ColumnName, oTable.Columns(nCol).ColumnName, Me.PrintWidth / oTable.Columns.Count, If(oTable.Columns(nCol).DataType Is GetType(Decimal), "#,##0.00", ""))
                 End If
             Next
             If _bIsLabels Then Me.Detail.Height = (oTable.Columns.Count + 1) * 0.2!
