@@ -217,6 +217,8 @@ Public Class ReportLogicTests
         End Using
 
         InOrder(oTexts.Single(), "Funding Program:  Regular EAP", "Missing Program:  Crisis", "Dunn, Dee")
+        ' Her claim's amount, the last column, with two decimals.
+        Assert.EndsWith("  300.00", oTexts.Single().TrimEnd())
     End Sub
 
     <Fact>

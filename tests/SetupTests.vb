@@ -77,6 +77,20 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub ThePovertyScreensFamilyArrowsRecomputeTheAmounts()
+        SignIn(1, "admin", "riaa")
+        Using oForm As New DrateRex.BL.MileRio.PovertyGuidelinesFrm
+            oForm.Show()
+            ' The 2024 guideline (15060, 5380 a member); the arrow's up button twice: a family of 3.
+            Dim oFamily As NumericUpDown = CType(oForm.Controls.Find("cboFamily", True)(0), NumericUpDown)
+            oFamily.UpButton()
+            oFamily.UpButton()
+            Assert.Equal("2151.67", oForm.Controls.Find("txtMonthly", True)(0).Text)
+            Assert.Equal("25820", oForm.Controls.Find("txtAnnual", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub APovertyGuidelineAddedOnItsScreenIsUsedByTheLookupFromItsDate()
         SignIn(1, "admin", "riaa")
         Dim oShown As New List(Of String)
@@ -97,6 +111,17 @@ Public Class SetupTests
         Assert.Equal(5680, oLookup.GetItem(#3/1/2027#).PerPerson)
         ' The guideline before it now ends the day before.
         Assert.Equal(15650, oLookup.GetItem(#12/31/2026#).Amount)
+    End Sub
+
+    <Fact>
+    Public Sub TheUsersScreenListsTheAgencysOwnUsersTheInactiveToo()
+        SignIn(2, "worker", "riaa")
+        Using oForm As New DrateRex.BL.MileRio.MaintainUsersFrm
+            oForm.Show()
+            Dim aNames As List(Of String) = CType(oForm.Controls.Find("lbUsers", True)(0), ListBox).Items.Cast(Of User)().Select(Function(u) u.FullName).ToList()
+            Assert.Contains("Ina Inactive", aNames)
+            Assert.DoesNotContain("Sam State", aNames)
+        End Using
     End Sub
 
     <Fact>
