@@ -491,18 +491,32 @@ namespace Infragistics.Win.UltraWinEditors
             loading = true;
             foreach (var b in buttons) { Controls.Remove(b); b.Dispose(); }
             buttons.Clear();
-            int x = origin.X, y = origin.Y;
-            bool horizontal = hspace > 0 && vspace == 0;
             foreach (var item in Items)
             {
-                var rb = new RadioButton { Text = item.DisplayText, AutoSize = true, Location = new Point(x, y), Tag = item };
+                var rb = new RadioButton { Text = item.DisplayText, AutoSize = true, Tag = item };
                 rb.CheckedChanged += (s, e) => { if (((RadioButton)s).Checked) CheckedIndex = buttons.IndexOf((RadioButton)s); };
                 buttons.Add(rb); Controls.Add(rb);
-                if (horizontal) x += rb.PreferredSize.Width + hspace; else y += rb.PreferredSize.Height + vspace;
             }
             if (checkedIndex >= 0 && checkedIndex < buttons.Count) buttons[checkedIndex].Checked = true;
             loading = false;
+            Place();
         }
+
+        // Items go down a column; one whose text would pass the bottom starts the next column.
+        void Place()
+        {
+            int x = origin.X, y = origin.Y, w = 0;
+            bool horizontal = hspace > 0 && vspace == 0;
+            foreach (var rb in buttons)
+            {
+                if (!horizontal && y > origin.Y && y + Font.Height > ClientSize.Height) { x += w + hspace; y = origin.Y; w = 0; }
+                rb.Bounds = new Rectangle(new Point(x, y), rb.PreferredSize);
+                w = Math.Max(w, rb.PreferredSize.Width);
+                if (horizontal) x += rb.PreferredSize.Width + hspace; else y += rb.PreferredSize.Height + vspace;
+            }
+        }
+        // the form sets the size (and the font) after it adds the items
+        protected override void OnLayout(LayoutEventArgs e) { base.OnLayout(e); Place(); }
 
         public int CheckedIndex
         {
