@@ -126,6 +126,10 @@ Public Class ReportLogicTests
         InOrder(sText, "Able, Ann", "Or Current Resident", "Evans, Eve")
         Assert.EndsWith("Or Current Resident", sText.TrimEnd())
         Assert.Equal(2, (sText.Length - sText.Replace("Or Current Resident", "").Length) \ "Or Current Resident".Length)
+        ' "All Selected" of Elderly and Disabled: Ann Able's household has both, Eve Evans' no disabled member.
+        Dim sBoth As String = ReportShown(Sub(oMain) oReports.PrintElderlyDisbledRiskReport(oMain, "EDRiskLabel", #10/1/2025#, #9/30/2026#, 2026, True, True, False, True, "", True, False))
+        Assert.Contains("Able, Ann", sBoth)
+        Assert.DoesNotContain("Evans", sBoth)
     End Sub
 
     <Fact>

@@ -1,6 +1,6 @@
 -- The agency's households with elderly (60 and over), disabled or at-risk (a child under 6)
--- members, of the kinds asked for (@AllRecords: every household), taken in a date range and
--- program year at the locations listed.
+-- members, of the kinds asked for (@AllRecords = 1: every kind ticked; 0: any of them), taken
+-- in a date range and program year at the locations listed.
 WITH ed AS (
   SELECT r.*,
     (SELECT COUNT(*) FROM ApplicationMembers m WHERE m.ApplicationKey = r.ApplicationKey AND (julianday('now') - julianday(m.DOB)) / 365.25 >= 60) AS ElderlyMembers,
@@ -12,6 +12,7 @@ SELECT HOHName, Address1, City, ZipCode, PhoneArea, PhoneNmbr, LocationDesc, App
 FROM ed
 WHERE (COALESCE(@ProgramYear, 0) <= 0 OR ProgramYear = @ProgramYear)
   AND (@StartDate IS NULL OR date(ApplicationDate) >= date(@StartDate)) AND (@EndDate IS NULL OR date(ApplicationDate) <= date(@EndDate))
-  AND (COALESCE(@AllRecords, 0) = 1 OR (@Elderly = 1 AND ElderlyMembers > 0) OR (@Disabled = 1 AND DisabledMembers > 0)
-       OR (@AtRisk = 1 AND ChildrenUnder6 > 0))
+  AND (CASE WHEN COALESCE(@AllRecords, 0) = 1
+         THEN (@Elderly = 0 OR ElderlyMembers > 0) AND (@Disabled = 0 OR DisabledMembers > 0) AND (@AtRisk = 0 OR ChildrenUnder6 > 0)
+         ELSE (@Elderly = 1 AND ElderlyMembers > 0) OR (@Disabled = 1 AND DisabledMembers > 0) OR (@AtRisk = 1 AND ChildrenUnder6 > 0) END)
 ORDER BY HOHName;
