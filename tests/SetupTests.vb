@@ -184,6 +184,13 @@ Public Class SetupTests
         SignIn(1, "admin", "riaa")
         Dim oClaimTypes As New ClaimTypeSupport
         oClaimTypes.LoadExisting(True)
+        ' As the screen on Regular EAP (1) ticks the state agency's claim types the fund pays.
+        oClaimTypes.LoadFunds(1)
+        For Each oPaid As AgencyClaimType In oClaimTypes.ClaimsSelected
+            For Each oType As AgencyClaimType In oClaimTypes.AgencyClaimTypes
+                If oType.ClaimTypeCK = oPaid.ClaimTypeCK Then oType.IsSelected = True
+            Next
+        Next
         oClaimTypes.AddNew("Furnace repair " & sRun)
 
         ' Saved for the Regular EAP fund program (1), the new claim type selected.
@@ -195,6 +202,20 @@ Public Class SetupTests
         Assert.True(oSaved.AgencyClaimTypeKey > 0)
         Assert.True(oReread.IsFundClaimTypeActive(oSaved.ClaimTypeCK, 1))
         Assert.False(oReread.IsFundClaimTypeActive(oSaved.ClaimTypeCK, 2))
+    End Sub
+
+    <Fact>
+    Public Sub ClaimTypeSetupOpensOnTheStateAgencysClaimTypes()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oForm As New DrateRex.BL.MileRio.ClaimTypeSetupFrm
+            oForm.Show()
+            Dim grdTypes As UltraGrid = CType(oForm.Controls.Find("ugdClaimTypes", True)(0), UltraGrid)
+            Dim aNames As List(Of String) = grdTypes.Rows.Cast(Of UltraGridRow)().Select(Function(r) r.Cells("CodeName").Text).ToList()
+            Assert.Contains("ELC", aNames)
+            Assert.Contains("HF", aNames)
+            Assert.Empty(oShown)
+        End Using
     End Sub
 
     <Fact>
@@ -337,6 +358,8 @@ Public Class SetupTests
             Dim oSaved As UltraGridRow = grdList.Rows.Cast(Of UltraGridRow)().Single(Function(r) CInt(r.Cells("ProgramYear").Value) = 2026)
             Assert.Equal(601, CInt(oSaved.Cells("ProgramLineItemKey").Value))
             Assert.Equal("Energy Assistance Benefits", oSaved.Cells("LineItemTypeDesc").Text)
+            ' The other years (2027 on a database made after September 2026) keep their own line item.
+            Assert.All(grdList.Rows.Cast(Of UltraGridRow)().Where(Function(r) CInt(r.Cells("ProgramYear").Value) <> 2026), Sub(r) Assert.Equal(602, CInt(r.Cells("ProgramLineItemKey").Value)))
         End Using
     End Sub
 

@@ -97,7 +97,8 @@ INSERT INTO EAPAFPFiscal (EAPAFPFiscalKey, EAPAFPKey, EAPFPKey, ProgramYear, EAP
 INSERT INTO EAPAFPFiscalCountyBudget (EAPAFPFCBKey, EAPAFPFiscalKey, CountyKey, TANFBudget, NonTANFBudget) VALUES
  (1, 1, 4, 50000, 150000), (2, 2, 4, 10000, 40000);
 INSERT INTO FundClaimTypes (EFPCTKey, EAPFPKey, ClaimTypeCK) VALUES (1, 1, 45), (2, 1, 46), (3, 2, 45), (4, 2, 46), (5, 5, 46);
-INSERT INTO AgencyClaimTypes (AgencyClaimTypeKey, AgencyKey, EFPCTKey) VALUES (1, 2, 1), (2, 2, 2), (3, 2, 3), (4, 2, 4), (5, 2, 5);
+INSERT INTO AgencyClaimTypes (AgencyClaimTypeKey, AgencyKey, EFPCTKey) VALUES (1, 2, 1), (2, 2, 2), (3, 2, 3), (4, 2, 4), (5, 2, 5),
+ (6, 1, 1), (7, 1, 2);
 INSERT INTO MasterFundingPrograms VALUES (1, 'LIHEAP 2026', 2026, 1001);
 INSERT INTO CalculationMethods VALUES ('MTRXR', 'Matrix'), ('Flat', 'Flat');
 
@@ -405,9 +406,9 @@ UPDATE ApplicationMembers SET PersonKey = (SELECT MIN(p.AppMemberKey) FROM Appli
 -- ===== The program year of the day the database is made (a program year runs from October 1 to
 -- September 30: the year of the day three months on), when it comes after 2026, with what a new
 -- application of that year reads as 2026 has it: the fund programs' budgets of the year (and
--- their county budgets, the agency fund programs running on to its end), the benefit and fuel
--- matrices and the master funding program with its award. The poverty guidelines of 2025 hold
--- on. So "Current Year" searches and intake work on any day.
+-- their county budgets) on agency fund programs of the year (each year keeps its own DMS line
+-- items), the benefit and fuel matrices and the master funding program with its award. The
+-- poverty guidelines of 2025 hold on. So "Current Year" searches and intake work on any day.
 CREATE TEMP TABLE NewProgramYear AS
     SELECT CAST(strftime('%Y', 'now', 'localtime', '+3 months') AS INT) AS ProgramYear;
 DELETE FROM NewProgramYear WHERE ProgramYear <= 2026;
@@ -423,8 +424,12 @@ INSERT INTO EAPAFPFiscalCountyBudget (EAPAFPFiscalKey, CountyKey, TANFBudget, No
     FROM EAPAFPFiscalCountyBudget b JOIN EAPAFPFiscal f ON f.EAPAFPFiscalKey = b.EAPAFPFiscalKey
     JOIN EAPAFPFiscal nf ON nf.EAPAFPKey = f.EAPAFPKey AND nf.EAPFPKey = f.EAPFPKey
     JOIN NewProgramYear n ON n.ProgramYear = nf.ProgramYear WHERE f.ProgramYear = 2026;
-UPDATE EAPAgencyFundPrograms SET dteEnd = (SELECT EndDate FROM ProgramYears JOIN NewProgramYear USING (ProgramYear))
-    WHERE dteEnd = '2026-09-30 00:00:00' AND EXISTS (SELECT 1 FROM NewProgramYear);
+INSERT INTO EAPAgencyFundPrograms (AgencyKey, EAPFPKey, dteStart, dteEnd, IsActive, ProgramLineItemKey, PI_ProgramLineItemKey)
+    SELECT a.AgencyKey, a.EAPFPKey, y.StartDate, y.EndDate, a.IsActive, a.ProgramLineItemKey, a.PI_ProgramLineItemKey
+    FROM EAPAgencyFundPrograms a, NewProgramYear n JOIN ProgramYears y ON y.ProgramYear = n.ProgramYear WHERE a.dteEnd = '2026-09-30 00:00:00';
+UPDATE EAPAFPFiscal SET EAPAFPKey = (SELECT n.EAPAFPKey FROM EAPAgencyFundPrograms a JOIN EAPAgencyFundPrograms n ON n.AgencyKey = a.AgencyKey
+    AND n.EAPFPKey = a.EAPFPKey AND n.dteStart = EAPAFPFiscal.dteStart WHERE a.EAPAFPKey = EAPAFPFiscal.EAPAFPKey)
+    WHERE ProgramYear IN (SELECT ProgramYear FROM NewProgramYear);
 INSERT INTO EAPMatrix (EAPProgramYear, MatrixInternalId, MatrixCategoryDesc, Factors, Sequence, PointValue, PointAward,
     AmountPer, BenefitAmount)
     SELECT n.ProgramYear, MatrixInternalId, MatrixCategoryDesc, Factors, Sequence, PointValue, PointAward, AmountPer,

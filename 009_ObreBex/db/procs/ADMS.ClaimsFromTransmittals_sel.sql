@@ -1,6 +1,6 @@
 -- What the client needs to submit the transmittals of @TransmittalKeyList ("1,2") to ADMS as draws:
 -- 0 one row a transmittal with the award it draws from (and the award returns of funds go to),
--- 1 its line items (claim amounts by the fund program's ADMS line items), 2 the vendors, 3 an empty
+-- 1 its line items (claim amounts by the fund program's ADMS line items of their year), 2 the vendors, 3 an empty
 -- table the client fills with the errors and warnings ADMS gives back.
 SELECT t.TransmittalKey, t.TransmittalNmbr, t.EAPVendorKey, t.BatchNmbr, m.ADMS_DevelopmentProgramKey,
     pi.ADMS_PI_DevelopmentProgramKey, t.ADMS_DrawKey
@@ -14,7 +14,8 @@ SELECT c.TransmittalKey, c.EAPFPKey, afp.ProgramLineItemKey AS ADMS_ProgramLineI
     afp.PI_ProgramLineItemKey AS ADMS_PI_ProgramLineItemKey, SUM(c.ClaimAmount) AS LineItemAmount
 FROM ApplicationClaims c
 JOIN Transmittals t ON t.TransmittalKey = c.TransmittalKey
-LEFT JOIN EAPAgencyFundPrograms afp ON afp.AgencyKey = t.AgencyKey AND afp.EAPFPKey = c.EAPFPKey
+LEFT JOIN EAPAgencyFundPrograms afp ON afp.AgencyKey = t.AgencyKey AND afp.EAPFPKey = c.EAPFPKey AND EXISTS (SELECT 1 FROM Application a
+    JOIN ProgramYears y ON y.ProgramYear = a.ProgramYear WHERE a.ApplicationKey = c.ApplicationKey AND afp.dteStart <= y.EndDate AND afp.dteEnd >= y.StartDate)
 WHERE instr(',' || replace(@TransmittalKeyList, ' ', '') || ',', ',' || c.TransmittalKey || ',') > 0
 GROUP BY c.TransmittalKey, c.EAPFPKey, afp.ProgramLineItemKey, afp.PI_ProgramLineItemKey, CASE WHEN c.ClaimAmount < 0 THEN 1 ELSE 0 END
 ORDER BY c.TransmittalKey;
