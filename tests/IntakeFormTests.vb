@@ -534,6 +534,28 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub AMembersMaskedSSNShowsItsLastFourDigitsAndIsSavedUnchangedOnceLeft()
+        Dim oShown As New List(Of String)
+        Dim sSSN As String
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcMembers", True)
+
+            ' Bob's box, given " *****6666", is entered and left without an edit.
+            Dim oSSN As MaskedTextBox = CType(oForm.Controls.Find("txtMembSSN", True)(0), MaskedTextBox)
+            sSSN = oSSN.MaskedTextProvider.ToDisplayString()
+            Raise(oSSN, "OnLeave")
+            GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oSSN, New Object() {New System.ComponentModel.CancelEventArgs()})
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Assert.Equal("***-**-6666", sSSN)
+        Assert.Equal("444556666", IntakeTests.Opened(1502).HOH.SSN)
+    End Sub
+
+    <Fact>
     Public Sub AFamilyDevelopmentAssessmentAddedInEditModeIsSavedWithTheApplication()
         Dim oShown As New List(Of String)
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),

@@ -107,6 +107,10 @@ namespace Infragistics.Win.UltraWinMaskedEdit
                 // a date box given the culture's short date ("7/7/1985") shows it in its mask
                 if ((editAs == EditAsType.Date || editAs == EditAsType.DateTime || editAs == EditAsType.DateWithDefaultMask)
                     && DateTime.TryParse(value, CultureInfo.CurrentCulture, DateTimeStyles.None, out var d)) { Value = d; return; }
+                // the prompt character in a value is an empty place of the mask and the spaces around
+                // it pad it (a masked SSN " *****6666" under PromptChar * shows ***-**-6666); a digit
+                // prompt character (a zip's 0 under PromptChar 0) is a digit
+                if (!string.IsNullOrEmpty(Mask) && value != null) { ResetOnPrompt = !char.IsDigit(PromptChar); value = value.Trim(' '); }
                 base.Text = value;
             }
         }
@@ -125,10 +129,29 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             }
             set
             {
-                if (value == null || value is DBNull) { base.Text = ""; return; }
-                if (value is DateTime d) { base.Text = d.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture); return; }
-                Text = Convert.ToString(value);
+                if (value == null || value is DBNull) base.Text = "";
+                else if (value is DateTime d) base.Text = d.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture);
+                else Text = Convert.ToString(value);
+                given = value; shown = base.Text;
             }
+        }
+        object given; string shown;  // the value last given and the text it showed
+
+        // .NET's binding writes a value back once the box changed it, Mono's each time the box is
+        // left (a member's masked SSN went back through SSNMasked and was stored as " 6666"): a box
+        // still showing the value its source holds writes nothing back.
+        protected override void OnValidating(CancelEventArgs e)
+        {
+            var held = new System.Collections.Generic.List<Binding>();
+            foreach (Binding b in DataBindings)
+            {
+                if (!string.Equals(b.PropertyName, "Value", StringComparison.OrdinalIgnoreCase) || b.DataSourceUpdateMode != DataSourceUpdateMode.OnValidation || base.Text != shown) continue;
+                object item = b.BindingManagerBase != null && b.BindingManagerBase.Position >= 0 ? b.BindingManagerBase.Current : null;
+                var pd = item == null ? null : TypeDescriptor.GetProperties(item).Find(b.BindingMemberInfo.BindingField, true);
+                if (pd != null && Equals(pd.GetValue(item), given)) { b.DataSourceUpdateMode = DataSourceUpdateMode.Never; held.Add(b); }
+            }
+            try { base.OnValidating(e); }
+            finally { foreach (var b in held) b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation; }
         }
 
         public event MaskChangedEventHandler MaskChanged;

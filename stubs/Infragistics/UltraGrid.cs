@@ -552,6 +552,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.CellValueChanged += OnCellValueChanged;
             v.CurrentCellDirtyStateChanged += OnDirtyStateChanged;
             v.CellContentClick += OnCellContentClick;
+            v.CellMouseDown += (s, a) => LockCheckBox(a.ColumnIndex, a.RowIndex);
             v.CurrentCellChanged += OnCurrentCellChanged;
             v.Enter += (s, a) => { if (eng.ActiveLevel != this) { eng.ActiveLevel = this; LastActive = null; OnCurrentCellChanged(s, a); } };
             v.CellDoubleClick += OnCellDoubleClick;
@@ -573,7 +574,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.MouseClick += (s, a) => grid.ForwardMouseClick(a);
             v.Click += (s, a) => grid.ForwardClick(a);
             v.DoubleClick += (s, a) => grid.ForwardDoubleClick(a);
-            v.KeyDown += (s, a) => grid.ForwardKeyDown(a);
+            v.KeyDown += (s, a) => { LockCheckBox(V.CurrentCellAddress.X, V.CurrentCellAddress.Y); grid.ForwardKeyDown(a); };
             v.KeyPress += (s, a) => grid.ForwardKeyPress(a);
             v.KeyUp += (s, a) => grid.ForwardKeyUp(a);
             v.GotFocus += (s, a) => grid.ForwardGotFocus(a);
@@ -800,6 +801,14 @@ namespace Infragistics.Win.UltraWinGrid
             var upd = c.Band.Override.AllowUpdate != DefaultableBoolean.Default ? c.Band.Override.AllowUpdate : Layout.Override.AllowUpdate;
             if (upd == DefaultableBoolean.False && a == Activation.AllowEdit) a = Activation.NoEdit;
             return a;
+        }
+
+        // Mono's check box cell changes on a click or the space key unless it is ReadOnly (a refused
+        // edit still showed the tick): a box pressed is ReadOnly when its cell is not to be edited.
+        void LockCheckBox(int col, int row)
+        {
+            var c = CellAt(row, col);
+            if (c != null && V[col, row] is DataGridViewCheckBoxCell vc) vc.ReadOnly = EffectiveActivation(c) != Activation.AllowEdit || vc.OwningColumn.ReadOnly;
         }
 
         // ---- view events
