@@ -252,7 +252,7 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub ClaimTypeSetupOpensOnTheStateAgencysClaimTypes()
+    Public Sub ClaimTypeSetupOpensOnTheStateAgencysClaimTypesAndAddsOne()
         SignIn(1, "admin", "riaa")
         Dim oShown As New List(Of String)
         Using oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oForm As New DrateRex.BL.MileRio.ClaimTypeSetupFrm
@@ -261,6 +261,9 @@ Public Class SetupTests
             Dim aNames As List(Of String) = grdTypes.Rows.Cast(Of UltraGridRow)().Select(Function(r) r.Cells("CodeName").Text).ToList()
             Assert.Contains("ELC", aNames)
             Assert.Contains("HF", aNames)
+            ' Add moves the form's manager of the claim types to the new one, then binds the grid.
+            CType(oForm.Controls.Find("cmdAdd", True)(0), Button).PerformClick()
+            Assert.Equal("New Claim Type", grdTypes.Rows(grdTypes.Rows.Count - 1).Cells("CodeName").Text)
             Assert.Empty(oShown)
         End Using
     End Sub

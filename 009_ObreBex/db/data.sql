@@ -85,7 +85,7 @@ INSERT INTO AgencyActions (ActionKey, AgencyKey, ActionDescription, IsActive) VA
 
 INSERT INTO EAPFundPrograms (EAPFPKey, FundName, InternalID, AgencyKey, CalcMethod, IsActive) VALUES
  (1, 'Regular EAP', 1, 0, 'MTRXR', 1), (2, 'Crisis', 2, 0, 'MTRXR', 1), (3, 'Summer Fill', 3, 0, 'Flat', 1),
- (4, 'Summer Cool', 4, 0, 'Flat', 1), (5, 'Monroe Local Fund', 10, 2, 'MTRXR', 1);
+ (4, 'Summer Cool', 4, 0, 'Flat', 1), (5, 'Monroe Local Fund', 10, 2, 'MTRXR', 1), (6, 'State Office Fund', 11, 1, 'Flat', 1);
 INSERT INTO EAPAgencyFundPrograms (EAPAFPKey, AgencyKey, EAPFPKey, dteStart, dteEnd) VALUES
  (1, 2, 1, '2025-10-01 00:00:00', '2026-09-30 00:00:00'), (2, 2, 2, '2025-10-01 00:00:00', '2026-09-30 00:00:00'),
  (3, 2, 5, '2025-10-01 00:00:00', '2026-09-30 00:00:00');

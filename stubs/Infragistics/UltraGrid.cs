@@ -603,6 +603,7 @@ namespace Infragistics.Win.UltraWinGrid
             return p == null || viewList == null || index < 0 || index >= viewList.Count ? null : new UltraGridRow(eng, Band, viewList[index], p);
         }
         ViewList viewList;
+        CurrencyManager positionWatched;
         internal System.Collections.IList ChildList()
         {
             var p = Parent?.CurrentRow();
@@ -626,6 +627,14 @@ namespace Infragistics.Win.UltraWinGrid
             if (list is System.Data.DataView) ListManager();
             viewList = list is System.Data.DataView ? new ViewList(list, V, o => Rows?.RowOf(o)?.Hidden == true) : null;
             if (rebuild) { V.Columns.Clear(); colMap.Clear(); }
+            // A list that tells no changes grows unseen by the view: the form's manager of it may
+            // move to an item the view has no row for yet (Claim Type Setup's Add). The view is
+            // bound anew first, as it then moves its current cell there.
+            if (viewList == null && !(list is IBindingList) && ListManager() is CurrencyManager cm && cm != positionWatched)
+            {
+                positionWatched = cm;
+                cm.PositionChanged += (s, a) => { if (V.DataSource == cm.List && cm.Position >= V.Rows.Count) SetSource(cm.List); };
+            }
             V.DataSource = (object)viewList ?? list;
             if (rebuild) BuildColumns();
             ApplyLayout();
