@@ -26,13 +26,13 @@ Public Class IntakeFormTests
         GetType(Control).GetMethod(sOn, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {EventArgs.Empty})
     End Sub
 
-    ' What a user's press of the mouse button on a row of a grid's view raises: down, then up, on
-    ' its first shown cell.
-    Private Shared Sub ClickRow(ByVal oView As DataGridView, ByVal nRow As Integer, ByVal eButton As MouseButtons)
-        Dim oCell As DataGridViewCell = oView.Rows(nRow).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+    ' What a user's click of the mouse button on a row of a grid's view raises: down, up, click, on
+    ' its first shown cell (or the cell of the column named).
+    Friend Shared Sub ClickRow(ByVal oView As DataGridView, ByVal nRow As Integer, ByVal eButton As MouseButtons, Optional ByVal sColumn As String = Nothing)
+        Dim oCell As DataGridViewCell = If(sColumn Is Nothing, oView.Rows(nRow).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible), oView.Rows(nRow).Cells(sColumn))
         Dim oRect As Drawing.Rectangle = oView.GetCellDisplayRectangle(oCell.ColumnIndex, nRow, False)
         Dim oArgs As New MouseEventArgs(eButton, 1, oRect.X + oRect.Width \ 2, oRect.Y + oRect.Height \ 2, 0)
-        For Each sOn As String In {"OnMouseDown", "OnMouseUp"}
+        For Each sOn As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(DataGridView).GetMethod(sOn, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oView, New Object() {oArgs})
         Next
     End Sub
@@ -397,9 +397,14 @@ Public Class IntakeFormTests
         Return oForm
     End Function
 
-    ' A value put in a field and the field left, as the user does (Leave, then Validating).
+    ' A value put in a field and the field left, as the user does.
     Private Shared Sub Enter(ByVal oControl As Control, ByVal sProperty As String, ByVal oValue As Object)
         CallByName(oControl, sProperty, CallType.Let, oValue)
+        Leave(oControl)
+    End Sub
+
+    ' A field left as the user leaves it (Leave, then Validating).
+    Private Shared Sub Leave(ByVal oControl As Control)
         Raise(oControl, "OnLeave")
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, New Object() {New System.ComponentModel.CancelEventArgs()})
     End Sub
@@ -544,8 +549,7 @@ Public Class IntakeFormTests
             ' Bob's box, given " *****6666", is entered and left without an edit.
             Dim oSSN As MaskedTextBox = CType(oForm.Controls.Find("txtMembSSN", True)(0), MaskedTextBox)
             sSSN = oSSN.MaskedTextProvider.ToDisplayString()
-            Raise(oSSN, "OnLeave")
-            GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oSSN, New Object() {New System.ComponentModel.CancelEventArgs()})
+            Leave(oSSN)
             AcknowledgeAndSave(oForm)
             oForm.Dispose()
         End Using

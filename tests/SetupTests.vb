@@ -215,11 +215,7 @@ Public Class SetupTests
             ' "Client called" is state-wide: its row is Disabled. A click of the left button on its Energy Kits box.
             Dim oView As DataGridView = oForm.Controls.Find("ugdActions", True)(0).Controls.OfType(Of DataGridView)().First()
             Dim oCell As DataGridViewCheckBoxCell = CType(oView.Rows(1).Cells("EnergyKits"), DataGridViewCheckBoxCell)
-            Dim oRect As Drawing.Rectangle = oView.GetCellDisplayRectangle(oCell.ColumnIndex, 1, False)
-            Dim oArgs As New MouseEventArgs(MouseButtons.Left, 1, oRect.X + oRect.Width \ 2, oRect.Y + oRect.Height \ 2, 0)
-            For Each sOn As String In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
-                GetType(DataGridView).GetMethod(sOn, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oView, New Object() {oArgs})
-            Next
+            IntakeFormTests.ClickRow(oView, 1, MouseButtons.Left, "EnergyKits")
 
             Assert.Equal("Client called", CStr(oView.Rows(1).Cells("ActionDescription").Value))
             Assert.Equal(False, oCell.EditingCellFormattedValue)
