@@ -108,6 +108,11 @@ Public Class IntakeTests
         Dim oApp As App.Application = NewApplication(oUser, "301550001", "Rita", "Rowe")
 
         AddElectricClaim(oApp, "E-3015")
+        ' A note and an action, as the Application Details tab adds them.
+        oApp.Notes.ValidAddNew = True
+        CType(oApp.Notes.AddNew(), App.Note).Topic = "Intake"
+        oApp.Actions.ValidAddNew = True
+        CType(oApp.Actions.AddNew(), App.Action).ActionKey = 2
         Dim exSaved = Save(oApp)
 
         Assert.False(exSaved.Halt, exSaved.Message)
@@ -119,6 +124,9 @@ Public Class IntakeTests
         Assert.Equal(1, oRead.Claims.Count)
         Assert.Equal(20.0, CType(oRead.Claims(0), App.Claim).ClaimAmount)
         Assert.Equal("Hoosier Power & Light", CType(oRead.Claims(0), App.Claim).VendorName)
+        ' The note and the action are stored with the signed-in worker (user 2).
+        Assert.Equal(2, CInt(CType(oRead.Notes(0), App.Note).MyRow("UserKey")))
+        Assert.Equal(2, CInt(CType(oRead.Actions(0), App.Action).MyRow("UserKey")))
     End Sub
 
     <Fact>
@@ -141,6 +149,11 @@ Public Class IntakeTests
         Assert.Equal(1, oRead.Members.Count)
         Assert.Equal("Rosa Ruiz", oRead.HOH.FullName)
         Assert.Equal(0, oRead.Claims.Count)
+        ' The audit trails of the application (its Print menu): the claim added and deleted by the
+        ' worker, the matrix score of its first save.
+        Dim dtClaims As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getEAPClaimsAuditTrailReport(2, "", "", oApp.ApplicationKey)).Tables(0)
+        Assert.Equal({"Added 20 Lee Local", "Deleted 20 Lee Local"}, dtClaims.Rows.Cast(Of DataRow).Select(Function(r) r("AuditAction") & " " & CInt(r("ClaimAmount")) & " " & r("UserName")))
+        Assert.Equal("Lee Local", Compression.DecompressDataSet(RIAAReportProxy.getEAPMatrixAuditTrailReport(2, oApp.ApplicationKey)).Tables(0).Rows.Cast(Of DataRow).Single()("UserName"))
     End Sub
 
     <Fact>

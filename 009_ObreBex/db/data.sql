@@ -447,3 +447,43 @@ INSERT INTO MasterFundingProgramPIAwards
         MasterFundingProgramPIAwards pi JOIN MasterFundingPrograms o ON o.MasterFundingProgramKey = pi.MasterFundingProgramKey
     WHERE o.ProgramYear = 2026;
 DROP TABLE NewProgramYear;
+
+-- ===== Issue 37: the audit trails of claims and matrix scores =====================================
+-- As SQL Server's triggers, after the sample rows (which carry their own audit rows): a claim added,
+-- changed (amount or status) or deleted, and a change of an application's matrix points, adder or
+-- regular benefit (a new application's first), each with the time and the user the server's
+-- connection names in APP_NAME() ('RIAA~<UserKey>', 009 Base). The procedures save a stored row with
+-- INSERT OR REPLACE, which fires no UPDATE or DELETE trigger: the INSERT triggers run BEFORE, still
+-- seeing the stored row, and a new row's key is the one SQLite gives (one past the largest).
+CREATE TRIGGER ApplicationClaims_AuditInsert BEFORE INSERT ON ApplicationClaims
+WHEN NOT EXISTS (SELECT 1 FROM ApplicationClaims WHERE ClaimKey = NEW.ClaimKey
+    AND ClaimAmount IS NEW.ClaimAmount AND ClaimStatusCK IS NEW.ClaimStatusCK)
+BEGIN
+    INSERT INTO ApplicationClaimsAudit (ClaimKey, ApplicationKey, UserKey, dteAudit, AuditAction, ClaimAmount, ClaimStatusCK)
+    SELECT CASE WHEN NEW.ClaimKey > 0 THEN NEW.ClaimKey ELSE (SELECT COALESCE(MAX(ClaimKey), 0) + 1 FROM ApplicationClaims) END,
+        NEW.ApplicationKey, NULLIF(CAST(substr(APP_NAME(), instr(APP_NAME(), '~') + 1) AS INT), 0), datetime('now', 'localtime'),
+        CASE WHEN EXISTS (SELECT 1 FROM ApplicationClaims WHERE ClaimKey = NEW.ClaimKey) THEN 'Changed' ELSE 'Added' END,
+        NEW.ClaimAmount, NEW.ClaimStatusCK;
+END;
+CREATE TRIGGER ApplicationClaims_AuditUpdate AFTER UPDATE OF ClaimAmount, ClaimStatusCK ON ApplicationClaims
+WHEN OLD.ClaimAmount IS NOT NEW.ClaimAmount OR OLD.ClaimStatusCK IS NOT NEW.ClaimStatusCK
+BEGIN
+    INSERT INTO ApplicationClaimsAudit (ClaimKey, ApplicationKey, UserKey, dteAudit, AuditAction, ClaimAmount, ClaimStatusCK)
+    VALUES (NEW.ClaimKey, NEW.ApplicationKey, NULLIF(CAST(substr(APP_NAME(), instr(APP_NAME(), '~') + 1) AS INT), 0),
+        datetime('now', 'localtime'), 'Changed', NEW.ClaimAmount, NEW.ClaimStatusCK);
+END;
+CREATE TRIGGER ApplicationClaims_AuditDelete AFTER DELETE ON ApplicationClaims
+BEGIN
+    INSERT INTO ApplicationClaimsAudit (ClaimKey, ApplicationKey, UserKey, dteAudit, AuditAction, ClaimAmount, ClaimStatusCK)
+    VALUES (OLD.ClaimKey, OLD.ApplicationKey, NULLIF(CAST(substr(APP_NAME(), instr(APP_NAME(), '~') + 1) AS INT), 0),
+        datetime('now', 'localtime'), 'Deleted', OLD.ClaimAmount, OLD.ClaimStatusCK);
+END;
+CREATE TRIGGER Application_AuditMatrix BEFORE INSERT ON Application
+WHEN NOT EXISTS (SELECT 1 FROM Application WHERE ApplicationKey = NEW.ApplicationKey
+    AND MatrixPoints IS NEW.MatrixPoints AND MatrixAdder IS NEW.MatrixAdder AND BenefitRegular IS NEW.BenefitRegular)
+BEGIN
+    INSERT INTO ApplicationMatrixAudit (ApplicationKey, UserKey, dteAudit, MatrixPoints, MatrixAdder, BenefitRegular)
+    SELECT CASE WHEN NEW.ApplicationKey > 0 THEN NEW.ApplicationKey ELSE (SELECT COALESCE(MAX(ApplicationKey), 0) + 1 FROM Application) END,
+        NULLIF(CAST(substr(APP_NAME(), instr(APP_NAME(), '~') + 1) AS INT), 0), datetime('now', 'localtime'),
+        NEW.MatrixPoints, NEW.MatrixAdder, NEW.BenefitRegular;
+END;

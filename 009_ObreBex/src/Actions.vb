@@ -88,11 +88,13 @@ Public Class Actions
 	End Sub
 
 	''' <summary>
-	''' Rows already saved and marked deleted in Save are skipped.
+	''' Rows already saved and marked deleted in Save are skipped; a row without a user (a new
+	''' action) gets the signed-in user.
 	''' </summary>
 	Private Sub SaveAction(ByVal oRow As DataRow, ByRef oTrans As SqlTransaction)
 		If oRow.RowState = DataRowState.Deleted OrElse oRow.RowState = DataRowState.Detached Then Exit Sub
 		oRow("ApplicationKey") = _nApplicationKey
+		If IsDBNull(oRow("UserKey")) AndAlso oUser IsNot Nothing Then oRow("UserKey") = oUser.UserKey
 		oRow("ApplicationActionKey") = RunSPForRow("ApplicationActions_cod", oRow, "ApplicationActionKey", oTrans)
 	End Sub
 End Class

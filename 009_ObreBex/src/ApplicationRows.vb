@@ -49,7 +49,8 @@ Public MustInherit Class ApplicationRows
 
 	''' <summary>
 	''' Stored rows the client no longer posts are removed, then added and changed rows are saved
-	''' under the application's key.
+	''' under the application's key; a row with a UserKey column and no user (a new note) gets the
+	''' signed-in user.
 	''' </summary>
 	Public Sub Save(Optional ByRef oTrans As SqlTransaction = Nothing)
 		If (oMyData Is Nothing) Then Throw New NoDataException
@@ -59,6 +60,7 @@ Public MustInherit Class ApplicationRows
 			Select Case row.RowState
 				Case DataRowState.Added, DataRowState.Modified
 					row("ApplicationKey") = _nApplicationKey
+					If oMyData.Columns.Contains("UserKey") AndAlso IsDBNull(row("UserKey")) AndAlso oUser IsNot Nothing Then row("UserKey") = oUser.UserKey
 					row(_sKeyColumn) = RunSPForRow("Application" & _sTable & "_cod", row, _sKeyColumn, oTrans)
 			End Select
 		Next

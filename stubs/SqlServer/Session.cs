@@ -200,7 +200,7 @@ namespace SqlServerStandin
             int reqPacket = BitConverter.ToInt32(d, 8);
             y72 = (version >> 24) >= 0x72 || (version >> 24) < 0x70;
             Func<int, string> str = o => Encoding.Unicode.GetString(d, BitConverter.ToUInt16(d, o), BitConverter.ToUInt16(d, o + 2) * 2);
-            string user = str(40), database = str(68);
+            string user = str(40), appName = str(48), database = str(68);
             var pw = new byte[BitConverter.ToUInt16(d, 46) * 2];
             for (int i = 0; i < pw.Length; i++)
             {
@@ -216,6 +216,7 @@ namespace SqlServerStandin
                 return false;
             }
             db = Program.Open();
+            db.CreateFunction("APP_NAME", () => appName);
             if (database.Length == 0) database = "master";
             EnvChange(1, database, "master");
             EnvChange(7, TypeInfo.Collation, new byte[0]);
