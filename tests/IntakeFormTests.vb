@@ -638,6 +638,44 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub TheAnnualIncomeBoxKeepsItsPlaceAndTakesTheAmountsOfItsCalculatorAndZeroButtons()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
+              oForm As New QualeFen.Applicationfrm("301550108", "Gil", "Gray", #5/6/1961#, oUser.ProgramCK, "", "", New AlleRix.ProgramYears().ProgramYearFromDate(Today))
+            ' The user's click on a button of an income box, then into another box.
+            Dim ClickButton = Sub(oBox As Control, sText As String) Raise(oBox.Parent.Controls.OfType(Of Label)().First(Function(l) l.Text = sText AndAlso l.Top = oBox.Top), "OnClick")
+            Dim ClickInto = Sub(sBox As String) oForm.Controls.Find(sBox, True)(0).Focus()
+            oForm.Show()
+            WaitForValidation(oForm)
+            Dim oIncome As Control = oForm.Controls.Find("txtAnnualIncome", True)(0)
+            Dim oPage As ScrollableControl = CType(oIncome.Parent, ScrollableControl)
+            Dim nLeft As Integer = oIncome.Left
+            ' The page scrolled down and up again: the box stands where it stood.
+            oPage.AutoScrollPosition = New Drawing.Point(0, 40)
+            oPage.AutoScrollPosition = New Drawing.Point(0, 0)
+            Assert.Equal(nLeft, oIncome.Left)
+
+            ' "v" opens the calculator: 7 + 8 = is the HOH's income.
+            Dim oKeys As Control = oForm.Controls.Find("oHOHCalculator", True)(0).Controls.OfType(Of TableLayoutPanel)().Single()
+            ClickButton(oIncome, "v")
+            For Each sKey As String In {"7", "+", "8", "="}
+                oKeys.Controls.OfType(Of Button)().First(Function(b) b.Text = sKey).PerformClick()
+            Next
+            ClickInto("txtTownship")
+            Raise(oForm.Controls.Find("uebNavigation", True)(0).Controls.OfType(Of CheckBox)().First(Function(b) b.Text = "Members"), "OnClick")
+            Dim sTotal As String = oForm.Controls.Find("txtMembTotalAnnualIncome", True)(0).Text
+            ' "Zero" on the member's income: the household has none.
+            ClickButton(oForm.Controls.Find("txtMembAnnualIncome", True)(0), "Zero")
+            ClickInto("txtMembFirstName")
+
+            Assert.Empty(oShown)
+            Assert.Equal("$15.00", sTotal)
+            Assert.Equal("$0.00", oForm.Controls.Find("txtMembTotalAnnualIncome", True)(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ANewHouseholdEnteredOnTheFormIsSavedWithItsMemberAndClaimAndFoundInTheCurrentYear()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim nYear As Integer = New AlleRix.ProgramYears().ProgramYearFromDate(Today)

@@ -1538,6 +1538,7 @@ Partial Class Applicationfrm
         Me.txtAnnualIncome.Appearance = Appearance166
         EditorButton1.Text = "Zero"
         Me.txtAnnualIncome.ButtonsLeft.Add(EditorButton1)
+        DropDownEditorButton1.Control = Me.oHOHCalculator
         Me.txtAnnualIncome.ButtonsRight.Add(DropDownEditorButton1)
         Me.txtAnnualIncome.Location = New System.Drawing.Point(479, 419)
         Me.txtAnnualIncome.Name = "txtAnnualIncome"
@@ -2459,6 +2460,7 @@ Partial Class Applicationfrm
         EditorButton1.Text = "Zero"
         Me.txtMembAnnualIncome.ButtonsLeft.Add(EditorButton1)
         DropDownEditorButton1.Key = "MembCalculator"
+        DropDownEditorButton1.Control = Me.oMembCalculator
         Me.txtMembAnnualIncome.ButtonsRight.Add(DropDownEditorButton1)
         Me.txtMembAnnualIncome.Location = New System.Drawing.Point(116, 228)
         Me.txtMembAnnualIncome.Name = "txtMembAnnualIncome"

@@ -6178,11 +6178,10 @@ Partial Public Class Applicationfrm
         End Try
     End Sub
     ''' <summary>
-    ''' This handler has no Handles clause, so it runs only when attached to a calculator at
-    ''' runtime. Only the "=" key commits the calculator's value to the HOH income editor and closes
+    ''' Only the "=" key commits the calculator's value to the HOH income editor and closes
     ''' the drop-down; other keys just edit the calculator.
     ''' </summary>
-    Private Sub oHOHCalculator_AfterButtonClicked(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.UltraWinCalc.CalculatorButtonEventArgs)
+    Private Sub oHOHCalculator_AfterButtonClicked(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.UltraWinCalc.CalculatorButtonEventArgs) Handles oHOHCalculator.AfterButtonClicked
         Try
             If e.Button.Key = "=" Then
                 ' FromControl returns Nothing when the calculator is not hosted in a drop-down
@@ -6241,10 +6240,9 @@ Partial Public Class Applicationfrm
         End Try
     End Sub
     ''' <summary>
-    ''' This is the member-income twin of the HOH handler and likewise runs only when attached at
-    ''' runtime.
+    ''' This is the member-income twin of the HOH handler.
     ''' </summary>
-    Private Sub oMembCalculator_AfterButtonClicked(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.UltraWinCalc.CalculatorButtonEventArgs)
+    Private Sub oMembCalculator_AfterButtonClicked(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.UltraWinCalc.CalculatorButtonEventArgs) Handles oMembCalculator.AfterButtonClicked
         Try
             If e.Button.Key = "=" Then
                 Dim button As DropDownEditorButton = DropDownEditorButton.FromControl(CType(sender, Control))

@@ -44,6 +44,8 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
         public CalculatorButton Button { get; }
     }
 
+    public delegate void CalculatorButtonEventHandler(object sender, CalculatorButtonEventArgs e);
+
     public class UltraCalculator : Control, ISupportInitialize
     {
         readonly TextBox display = new TextBox { ReadOnly = true, Dock = DockStyle.Top, TextAlign = HorizontalAlignment.Right };
@@ -68,6 +70,7 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
             get { return decimal.TryParse(display.Text, NumberStyles.Number, CultureInfo.CurrentCulture, out var d) ? d : 0m; }
         }
         public object Value { get { return DisplayValue; } set { Text = Convert.ToString(value); } }
+        public event CalculatorButtonEventHandler AfterButtonClicked;
 
         internal void LayoutButtons()
         {
@@ -106,6 +109,7 @@ namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
                 pendingOp = k == "=" ? null : k;
                 fresh = true;
             }
+            AfterButtonClicked?.Invoke(this, new CalculatorButtonEventArgs(b));
         }
 
         static decimal Apply(decimal a, string op, decimal b)

@@ -70,7 +70,7 @@ namespace Infragistics.Win.UltraWinEditors
         public Control Control
         {
             get { return control; }
-            set { if (control != null) hosts.Remove(control); control = value; if (value != null) hosts[value] = this; }
+            set { if (control != null) hosts.Remove(control); control = value; if (value != null) { hosts[value] = this; value.Visible = false; } }
         }
         public static DropDownEditorButton FromControl(Control c)
         {
@@ -82,6 +82,8 @@ namespace Infragistics.Win.UltraWinEditors
             var e = new BeforeEditorButtonDropDownEventArgs(this);
             Owner.OnBeforeEditorButtonDropDown(e);
             if (e.Cancel || control == null) return;
+            control.Visible = true;
+            control.Location = Point.Empty;  // Mono's host leaves it where it lay on the form
             dropDown = new ToolStripDropDown { Padding = Padding.Empty };
             dropDown.Items.Add(new ToolStripControlHost(control) { Margin = Padding.Empty, Padding = Padding.Empty, AutoSize = false, Size = control.Size });
             dropDown.Closed += (s, a) => Owner.OnAfterEditorButtonCloseUp(new EditorButtonEventArgs(this));
@@ -178,6 +180,7 @@ namespace Infragistics.Win.UltraWinEditors
             lbl.Click += (s, e) =>
             {
                 if (!Enabled) return;
+                Focus();  // the buttons are the editor's: a value they set is written back as it is left
                 if (b is DropDownEditorButton dd) dd.DropDown();
                 else EditorButtonClick?.Invoke(this, new EditorButtonEventArgs(b));
             };
@@ -223,7 +226,8 @@ namespace Infragistics.Win.UltraWinEditors
         }
 
         // Location/Size the form sets are the whole editor's; bounds from layout and scaling
-        // (None/All) are the text box's.
+        // (None/All) are the text box's. Once shown, a new X is a step from where the box stands
+        // (a scrolling parent moves each child so), taken by box and buttons together.
         protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
         {
             if (buttons.Count == 0 || placing) { base.SetBoundsCore(x, y, width, height, specified); return; }
@@ -234,7 +238,7 @@ namespace Infragistics.Win.UltraWinEditors
                 PlaceButtons();
                 return;
             }
-            if ((specified & BoundsSpecified.X) != 0) outer.X = x;
+            if ((specified & BoundsSpecified.X) != 0) outer.X = IsHandleCreated ? outer.X + x - Left : x;
             if ((specified & BoundsSpecified.Y) != 0) outer.Y = y;
             if ((specified & BoundsSpecified.Width) != 0) outer.Width = width;
             if ((specified & BoundsSpecified.Height) != 0) outer.Height = height;
@@ -319,6 +323,13 @@ namespace Infragistics.Win.UltraWinEditors
                 finally { Updating = false; }
                 RaiseValueChanged();
             }
+        }
+
+        // A Text set from outside (a binding on "text") is shown as a Value set is.
+        public override string Text
+        {
+            get { return base.Text; }
+            set { base.Text = !Updating && !Focused && TryParse(value, out decimal d) ? Format(d) : value; }
         }
 
         string Format(decimal d)
