@@ -621,6 +621,64 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub AnIncomeLineComputedOnTheIncomeCalculatorIsSavedAndPrinted()
+        Dim oShown As New List(Of String)
+        Dim oTexts As New List(Of String)
+        Dim aShown As String()
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oReader As Timer = ReadReports(oTexts)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcIncomeCalculator", True)
+            Dim Find = Function(sName As String) oForm.Controls.Find(sName, True)(0)
+            ' Bea Baker, $500.00 paid 1 time every 1 Month (frequency 3) over the page's period; the "thru"
+            ' date left.
+            Enter(Find("cboMemberForIncome"), "Value", 1504)
+            Enter(Find("ucePaymentAmount"), "Value", 500D)
+            Enter(Find("cboTimeType"), "Value", 3)
+            Enter(Find("cboIncomeType"), "Value", 20)
+            Enter(Find("txtIncomeDescription"), "Text", "Wages")
+            Leave(Find("dteEndIncomePeriod"))
+            aShown = {Find("lblIncomePeriod").Text, Find("lblNumPayments").Text, CStr(CType(Find("uceTotalThisLine"), Object).Value)}
+            Raise(Find("btnAddIncomeLine"), "OnClick")
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+            oForm = OpenBakersApplication(oMain, "tpcHoh", False)
+            ClickItem(oForm, "Print", "Income Calc")
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Assert.Equal({"Income Period 02/10/2025 to 02/09/2026", "12.00", "6000.00"}, aShown)
+        Assert.Contains("Bea Baker  EMP  Wages  $500.00  1  Month  2/10/2025  2/9/2026  12  $6,000.00", oTexts.Single())
+    End Sub
+
+    <Fact>
+    Public Sub TheEducationPagesAnswersAreSavedAndPrintedAndTheWaterProgramShowsTheWaterTab()
+        Dim oShown As New List(Of String)
+        Dim oTexts As New List(Of String)
+        Dim sWaterTab As String
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oReader As Timer = ReadReports(oTexts)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcEducation", True)
+            Enter(oForm.Controls.Find("txtChildConcerns", True)(0), "Text", "Speech is slow")
+            Enter(oForm.Controls.Find("chkHavePositiveInteractionWithChildren", True)(0), "Checked", True)
+            ' Spanish.
+            Enter(oForm.Controls.Find("cboPrimaryLanguage", True)(0), "Value", 1139)
+            AcknowledgeAndSave(oForm)
+            oForm.Dispose()
+            oForm = OpenBakersApplication(oMain, "tpcHoh", False)
+            ClickItem(oForm, "Central Intake", "Water Program")
+            sWaterTab = CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab.Text
+            ClickItem(oForm, "Central Intake", "Print Central Intake")
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Assert.Equal("Water", sWaterTab)
+        Assert.Contains("5.  List of Concerns:  Speech is slow", oTexts.Single())
+        Assert.Contains("6.  Interact in positive manner with child(ren)?  Yes  7.  Primary Language child speaks:  SPA", oTexts.Single())
+    End Sub
+
+    <Fact>
     Public Sub TheApplicationLetterPrintsTheHeadOfHouseholdAndTheIncome()
         Dim oUser As RIAAIdentity = SignIn()
         Dim oApp As New App.Application("301550103", "Rita", "Reed", #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)

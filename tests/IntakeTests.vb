@@ -116,6 +116,8 @@ Public Class IntakeTests
         Assert.Equal("Rita Rowe", oRead.HOH.FullName)
         Assert.Equal(2, oRead.Members.Count)
         Assert.Equal(6000D, oRead.HOH.AnnualIncome)
+        ' The income calculator's "Add" line is not stored: the wages are the only stored line.
+        Assert.Equal({"Wages"}, oRead.IncomeDetails.IncomeDtlList.ToTable().Select("ApplicationMemberIncomeDetailKey > 0").Select(Function(r) CStr(r("IncomeDesc"))))
         Assert.Equal(1, oRead.Claims.Count)
         Assert.Equal(20.0, CType(oRead.Claims(0), App.Claim).ClaimAmount)
         Assert.Equal("Hoosier Power & Light", CType(oRead.Claims(0), App.Claim).VendorName)

@@ -137,7 +137,7 @@ INSERT INTO Messages (MessageKey, AgencyKey, dteMessage, Subject, Message) VALUE
  (1, 0, '2025-10-01 00:00:00', 'Program year open', 'The 2026 program year is open for applications.'),
  (2, 2, '2025-10-15 00:00:00', 'Staff meeting', 'Monroe staff meeting Friday.');
 
-INSERT INTO IncomePeriods VALUES (1, 'Weekly', 52), (2, 'Bi-Weekly', 26), (3, 'Monthly', 12), (4, 'Annual', 1);
+INSERT INTO IncomePeriods VALUES (1, 'Day', 'Day'), (2, 'Week', 'Week'), (3, 'Month', 'Month'), (4, 'Year', 'Year');
 INSERT INTO MobileCarriers VALUES (1, 'Sample Wireless', 'sms.example.net');
 
 -- Setup and administration (issue 13).

@@ -139,7 +139,7 @@ CREATE TABLE ApplicationTrashStickers (TrashStickerKey INTEGER PRIMARY KEY, Appl
     StickerCount INT, BagCount INT, dteDisbursed DATETIME);
 CREATE TABLE Transmittals (TransmittalKey INTEGER PRIMARY KEY, TransmittalNmbr VARCHAR(20), AgencyKey INT,
     EAPVendorKey INT, dteTransmittal DATETIME, dtePaid DATETIME);
-CREATE TABLE IncomePeriods (IncomePeriodKey INTEGER PRIMARY KEY, PeriodDesc VARCHAR(50), Multiplier FLOAT);
+CREATE TABLE IncomePeriods (IncomeFrequencyTypeKey INTEGER PRIMARY KEY, FrequencyDesc VARCHAR(50), FrequencyName VARCHAR(10));
 CREATE TABLE MobileCarriers (SMSCarrierKey INTEGER PRIMARY KEY, CarrierName VARCHAR(50), EmailDomain VARCHAR(100));
 
 -- Setup and administration (issue 13): code categories, master vendors, notifications, settings,
@@ -194,7 +194,7 @@ CREATE TABLE Application (ApplicationKey INTEGER PRIMARY KEY, AgencyKey INT, Loc
     BeenAssistedThisYear BIT, BeenExposedToDomesticViolence BIT, BeenInvolvedInSubstanceAbuse BIT, BudgetBilling
     INT, CCDF BIT, CanAccessServices BIT, CanObtainPrescriptions BIT, CaseManagement BIT, CentralDwellingCK INT,
     CentralOwnershipCK INT, ChildAttendsDayCare BIT, ChildAttendsHeadStart BIT, ChildAttendsSchool BIT,
-    ChildDevelopmentConcerns BIT, ChildScholarshipprogram BIT, ChildrenAttendSchoolRegularly BIT,
+    ChildDevelopmentConcerns VARCHAR(255), ChildScholarshipprogram BIT, ChildrenAttendSchoolRegularly BIT,
     ChildrenHavePrimaryCareDoctor BIT, ChildrenImmunizationsCurrent BIT, ChildrenPrimaryLanguageCK INT,
     ChildrenSchoolPerformance VARCHAR(100), CoPaymentsPaid BIT, CurrentJobYears INT, DoesDrive BIT,
     DriversLicenseCurrent BIT, DwellingMonthlyCost FLOAT, DwellingPaymentPaidConsistantly BIT,

@@ -72,6 +72,12 @@ Public Class Members
 		oCmd.CommandText = "ApplicationMembers_sel"
 		oCmd.Parameters.Add("@ApplicationKey", SqlDbType.Int).Value = _nApplicationKey
 		Dim oStored As DataSet = runSPDS(oCmd, oTrans)
+		' The income calculator's "Add" line (IncomeTypeCK 0) is its grid's placeholder, not income.
+		If Not _oIncomeDetails Is Nothing Then
+			For Each row As DataRow In _oIncomeDetails.Select("IncomeTypeCK = 0")
+				row.Delete()
+			Next
+		End If
 		DeleteRowsNotPosted(oStored.Tables(1), _oIncomeTypes, "AppMembersIncomeTypeKey", "ApplicationMemberIncomeTypes_del", oTrans)
 		DeleteRowsNotPosted(oStored.Tables(2), _oIncomeDetails, "ApplicationMemberIncomeDetailKey", "ApplicationMemberIncomeDetails_del", oTrans)
 		DeleteRowsNotPosted(oStored.Tables(0), oMyData, "AppMemberKey", "ApplicationMembers_del", oTrans)

@@ -7489,9 +7489,9 @@ Partial Class Applicationfrm
         UltraTab14.TabPage = Me.tpcSubstance
         UltraTab14.Text = "Substance"
         UltraTab8.TabPage = Me.tpcTrash
-        UltraTab8.Text = "Water"
+        UltraTab8.Text = "Trash"
         UltraTab9.TabPage = Me.tpcWater
-        UltraTab9.Text = "Trash"
+        UltraTab9.Text = "Water"
         UltraTab10.TabPage = Me.tpcWheels
         UltraTab10.Text = "Wheels to Work"
         UltraTab11.TabPage = Me.tpcAppDet

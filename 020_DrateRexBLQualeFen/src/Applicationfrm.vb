@@ -2010,10 +2010,12 @@ Partial Public Class Applicationfrm
 
     ''' <summary>
     ''' Binds the page of the tab shown, chosen on the navigation bar or by its own header; the
-    ''' family development page gets its data while online.
+    ''' family development page gets its data while online; the income calculator page starts
+    ''' on the application's income period.
     ''' </summary>
     Private Sub ShowTab(ByVal oTab As Infragistics.Win.UltraWinTabControl.UltraTab)
         BindTab(oTab.TabPage)
+        If oTab.TabPage.Name.ToLower = "tpcincomecalculator" Then ActivateIncomeCalculatorPage()
         If oTab.TabPage.Name.ToLower = "tcpfamilydevelopment" AndAlso _oApplication.IsOnline Then
             LoadFamilyDevelopmentData(_oApplication.ApplicationKey)
         End If
