@@ -329,6 +329,9 @@ Public Class IntakeFormTests
             For Each sItem As String In {"Notes", "Actions", "Cooling Voucher", "EAP Application (Letter Size)", "Landlord Affidavit"}
                 ClickItem(oForm, "Print", sItem)
             Next
+            ' The family development page's Print Score.
+            CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab = CType(oForm.Controls.Find("tcpFamilyDevelopment", True)(0), UltraTabPageControl).Tab
+            Raise(oForm.Controls.Find("uBtnPrintScoreSheet", True)(0), "OnClick")
             oForm.Dispose()
 
             ' Ann Able's application 1501 pulled for audit (unless a run before pulled it on this
@@ -361,7 +364,7 @@ Public Class IntakeFormTests
 
         ' The property of a landlord (ownership 81) asks for the affidavit.
         Assert.Equal({"Warning: Landlord affidavit or lease required and received"}, oShown)
-        Assert.Equal(7, oTexts.Count)
+        Assert.Equal(8, oTexts.Count)
         Assert.Contains("Bob Baker", oTexts(0))
         Assert.Contains("Home visit  Furnace pilot out; landlord called", oTexts(0))
         ' Each recorded action with its own date.
@@ -378,7 +381,11 @@ Public Class IntakeFormTests
         Assert.Contains("Bob Baker  20 Oak Ave", oTexts(4))
         Assert.Contains("(812) 555-1502  2  1", oTexts(4))
         Assert.Contains("LP Gas  True", oTexts(4))
-        For Each sAudit As String In oTexts.Skip(5)
+        ' The score sheet of the first assessment: its heading, a life area's threshold and points, the total.
+        Assert.Contains("Assessment 1  02/10/2026 Initial", oTexts(5))
+        Assert.Contains("Income  Thriving  3", oTexts(5))
+        Assert.Contains("Total Assessment 1  3", oTexts(5))
+        For Each sAudit As String In oTexts.Skip(6)
             Assert.Contains("Client  Ann Able", sAudit)
             Assert.Contains("Was household income verified for all members?", sAudit)
         Next
@@ -565,15 +572,15 @@ Public Class IntakeFormTests
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
               oAssess As Timer = WhenShown("MatrixAssessmentFrm",
                 Sub(oFrm)
-                    ' The user gives each life area (a row of the grid) the type Follow-up and the
-                    ' score "6 - Stable", describes the assessment, saves and closes.
+                    ' The user gives the first two life areas (rows of the grid) the score "6 -
+                    ' Stable", leaving the type the new assessment shows and the other areas unscored,
+                    ' describes the assessment, saves and closes.
                     Dim oGrid As UltraGrid = CType(oFrm.Controls.Find("grdLifeAreas", True)(0), UltraGrid)
-                    For nArea As Integer = 1 To 12
+                    For nArea As Integer = 1 To 2
                         ClickRow(oGrid.Controls.OfType(Of DataGridView)().First(), nArea - 1, MouseButtons.Left)
-                        Enter(oFrm.Controls.Find("cboAssessmentType", True)(0), "SelectedValue", 422)
                         Enter(oFrm.Controls.Find("cboMatrixScore", True)(0), "SelectedValue", CStr(5 * nArea - 2))
                     Next
-                    Enter(oFrm.Controls.Find("uTxtDescription", True)(0), "Text", "Follow-up visit")
+                    Enter(oFrm.Controls.Find("uTxtDescription", True)(0), "Text", "First visit")
                     Raise(oFrm.Controls.Find("cmdSave", True)(0), "OnClick")
                     Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
                 End Sub)
@@ -586,17 +593,20 @@ Public Class IntakeFormTests
 
         Assert.Empty(oShown)
         ' The application's assessments as the form lists them when the application is opened again.
-        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetMatrixAssessmentList(1502)).Tables(0).Select("Description = 'Follow-up visit'").Single()
-        Assert.Equal({"Follow-up", "6"}, {CStr(oRead("AssessmentType")), CStr(oRead("Score"))})
+        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetMatrixAssessmentList(1502)).Tables(0).Select("Description = 'First visit'").Single()
+        Assert.Equal("Initial", CStr(oRead("AssessmentType")))
+        Assert.Equal({6, 6}, New App.FamilyDevelopmentMatrix().LoadMatrixData(CInt(oRead("FDMatrixAssessmentKey"))).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Points"))))
     End Sub
 
     <Fact>
-    Public Sub AnActionPlanAddedInEditModeIsSavedWithItsGoal()
+    Public Sub AnActionPlanAddedInEditModeIsListedSavedWithItsGoalAndNoteAndOpensAgain()
         Dim oShown As New List(Of String)
+        Dim aListed, aOpened As String()
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
               oPlan As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
-                    ' Housing, from Vulnerable to Stable, with goal A in 90 days; closed and saved.
+                    ' Housing, from Vulnerable to Stable, with goal A in 90 days (not completed) and a
+                    ' note; closed and saved.
                     Dim Pick = Sub(sCombo As String, nItem As Integer) CType(oFrm.Controls.Find(sCombo, True)(0), ComboBox).SelectedIndex = nItem
                     Pick("cboLifeArea", 4)
                     GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oFrm.Controls.Find("cboLifeArea", True)(0), New Object() {EventArgs.Empty})
@@ -606,18 +616,37 @@ Public Class IntakeFormTests
                     oFrm.Controls.Find("uTxtGoal", True)(0).Text = "Pay the rent on time"
                     oFrm.Controls.Find("uccTargetDate", True)(0).Text = "01/15/2027"
                     Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdAddNote", True)(0), "OnClick")
+                    oFrm.Controls.Find("uccNoteDate", True)(0).Text = "12/14/2026"
+                    oFrm.Controls.Find("uTxtNote", True)(0).Text = "Called the landlord"
+                    Raise(oFrm.Controls.Find("cmdAddNote", True)(0), "OnClick")
                     Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
                 End Sub)
             oMain.Show()
             Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
             Raise(oForm.Controls.Find("AddActionPlanbtn", True)(0), "OnClick")
+            ' The new plan as the list shows it.
+            Dim oPlans As UltraGrid = CType(oForm.Controls.Find("FDActionPlangrd", True)(0), UltraGrid)
+            aListed = {"GoalNumber", "RevisionNumber", "MatrixLifeAreaDescription"}.Select(Function(c) oPlans.Rows(oPlans.Rows.Count - 1).Cells(c).Value.ToString()).ToArray()
             AcknowledgeAndSave(oForm)
+
+            ' Edited again, its Edit button opens it with its goal and note.
+            Raise(oForm.Controls.Find("cmdEdit", True)(0), "OnClick")
+            WaitForValidation(oForm)
+            Using oOpened As Timer = WhenShown("ActionPlanFrm",
+                Sub(oFrm)
+                    aOpened = {CType(oFrm.Controls.Find("grdActions", True)(0), UltraGrid).Rows(0).Cells("GoalNarrative").Value.ToString(),
+                               CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("Narrative").Value.ToString()}
+                    oFrm.Close()
+                End Sub)
+                ClickRow(oPlans.Controls.OfType(Of DataGridView)().First(), oPlans.Rows.Count - 1, MouseButtons.Left, "Edit")
+            End Using
             oForm.Dispose()
         End Using
 
         Assert.Empty(oShown)
-        Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetActionPlanList(1502)).Tables(0).Select("FDMatrixLifeAreaKey = 4").Single()
-        Assert.Equal("Pay the rent on time", CStr(New App.FamilyDevelopmentMatrix().LoadActionPlanGoalsData(CInt(oRead("FDActionPlanKey"))).Rows(0)("GoalNarrative")))
+        Assert.Equal({"1", "1", "Housing"}, aListed)
+        Assert.Equal({"Pay the rent on time", "Called the landlord"}, aOpened)
     End Sub
 
     <Fact>

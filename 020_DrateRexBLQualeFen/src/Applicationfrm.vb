@@ -7643,9 +7643,9 @@ Partial Public Class Applicationfrm
 
     ''' <summary>
     ''' Loads the assessment and action plan tables for the grids. Only the first call after the
-    ''' application's tables are cleared goes to the web service. Once the tables are stored on the
-    ''' application at the end of this method, later calls reuse those same table instances. Rows
-    ''' added or removed locally therefore stay visible without a refetch.
+    ''' application's tables are cleared reads the assessments from the web service. Once the tables
+    ''' are stored on the application at the end of this method, later calls reuse the assessment
+    ''' table. Assessment rows added or removed locally therefore stay visible without a refetch.
     ''' </summary>
     Private Sub LoadFamilyDevelopmentData(ByVal nApplicationKey As Integer, Optional ByVal ActionPlanKey As Integer = -1, Optional ByVal RevisionNumber As Integer = 0)
         Dim myDataSet As DataSet
@@ -7675,9 +7675,9 @@ Partial Public Class Applicationfrm
         Me.FDAssessmentgrd.DataSource = AssessmentDataTable
         Me.FDActionPlangrd.Refresh()
 
-        ' This tests the assessment table, not the action plan table. Both tables are therefore
-        ' fetched from the service together, or both are taken from the application together.
-        If IsNothing(_oApplication.FamilyDevelopmentMatrix) Then
+        ' The action plans are read again while online: their dialog stores a plan as it closes, and
+        ' a new one gets its key, goal and revision there (the row added for it has none of them).
+        If IsNothing(_oApplication.FamilyDevelopmentMatrix) OrElse _oApplication.IsOnline Then
             compressedBytes = RIAAWServiceProxy.oSupp.GetActionPlanList(nApplicationKey)
 
             myDataSet = Normetra.Utils.Compression.DecompressDataSet(compressedBytes)

@@ -81,7 +81,9 @@ Public Class MatrixAssessmentFrm
         returnDT.Columns.Add().ColumnName = "Description"
         ' The type keeps the type of the codes' keys its list is matched by (Mono's combo box finds
         ' no key 422 for the text "422", and the type chosen was lost at the next change).
-        returnDT.Columns.Add("AssessmentTypeKey", GetType(Integer))
+        ' A new assessment is an initial one (code 421): every row starts with that type, which the
+        ' type box bound to it shows.
+        returnDT.Columns.Add("AssessmentTypeKey", GetType(Integer)).DefaultValue = 421
         returnDT.Columns.Add().ColumnName = "Points"
         returnDT.Columns.Add().ColumnName = "Note"
         returnDT.Columns.Add().ColumnName = "ApplicationKey"

@@ -88,6 +88,8 @@ Namespace App
       ' is used for every later row. For example, rows A, B and C with empty keys: A is sent with
       ' -1 and returns 57, then B and C are sent with 57.
       For Each oRow As DataRow In returnDT.Rows
+        ' A life area left without a score is not stored (its threshold and score are empty).
+        If String.IsNullOrEmpty(oRow("FDMatrixThresholdKey").ToString.Trim) Then Continue For
         If returnValue > 0 Then
           FDMatrixAssessmentKey = returnValue
         ElseIf String.IsNullOrEmpty(oRow("FDMatrixAssessmentKey").ToString.Trim) Then
