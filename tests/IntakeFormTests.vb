@@ -456,7 +456,8 @@ Public Class IntakeFormTests
     <Fact>
     Public Sub AClaimAddedOnTheClaimsTabOfAnOpenedApplicationIsSaved()
         Dim oShown As New List(Of String)
-        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+        Dim nRowsShown As Integer
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Do you really want to remove the claim")
             oMain.Show()
             Dim oForm As Form = OpenBakersApplication(oMain, "tpcEapClaims", True)
 
@@ -466,11 +467,18 @@ Public Class IntakeFormTests
             Enter(oForm.Controls.Find("ddClaimHHMember", True)(0), "Value", 1503)
             Enter(oForm.Controls.Find("uceClaimAmount", True)(0), "Text", "25")
             Enter(oForm.Controls.Find("txtClaimAccountNumber", True)(0), "Text", "E-2002")
+            ' A second claim added, clicked in the grid and removed leaves the grid with the others.
+            Raise(oForm.Controls.Find("cmdAddClaim", True)(0), "OnClick")
+            Dim oView As DataGridView = oForm.Controls.Find("grdClaims", True)(0).Controls.OfType(Of DataGridView)().First()
+            ClickRow(oView, oView.Rows.Count - 1, MouseButtons.Left)
+            Raise(oForm.Controls.Find("cmdRemoveClaim", True)(0), "OnClick")
+            nRowsShown = oView.Rows.Count
             AcknowledgeAndSave(oForm)
             oForm.Dispose()
         End Using
 
         Assert.Empty(oShown)
+        Assert.Equal(4, nRowsShown)
         Dim oClaim As App.Claim = IntakeTests.Opened(1502).Claims.Cast(Of App.Claim)().Single(Function(c) c.ClaimKey > 1601)
         Assert.Equal({45.0, 1.0, 25.0, 1503.0}, {oClaim.ClaimTypeCK, oClaim.EAPVendorKey, oClaim.ClaimAmount, oClaim.BillToAppMemberKey})
     End Sub
@@ -593,6 +601,7 @@ Public Class IntakeFormTests
     <Fact>
     Public Sub AnActionPlanAddedInEditModeIsSavedWithItsGoal()
         Dim oShown As New List(Of String)
+        Dim dNoteDate As Date
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
               oPlan As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
@@ -606,6 +615,13 @@ Public Class IntakeFormTests
                     oFrm.Controls.Find("uTxtGoal", True)(0).Text = "Pay the rent on time"
                     oFrm.Controls.Find("uccTargetDate", True)(0).Text = "01/15/2027"
                     Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    ' A note of the day the emptied Note Date box's calendar highlights, clicked there.
+                    Raise(oFrm.Controls.Find("cmdAddNote", True)(0), "OnClick")
+                    Dim oCalendar As MonthCalendar = CType(GetType(DateTimePicker).GetField("month_calendar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oFrm.Controls.Find("uccNoteDate", True)(0)), MonthCalendar)
+                    dNoteDate = oCalendar.SelectionStart.Date
+                    GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oCalendar, New Object() {New DateRangeEventArgs(dNoteDate, dNoteDate)})
+                    oFrm.Controls.Find("uTxtNote", True)(0).Text = "Rent paid"
+                    Raise(oFrm.Controls.Find("cmdAddNote", True)(0), "OnClick")
                     Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
                 End Sub)
             oMain.Show()
@@ -618,6 +634,8 @@ Public Class IntakeFormTests
         Assert.Empty(oShown)
         Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetActionPlanList(1502)).Tables(0).Select("FDMatrixLifeAreaKey = 4").Single()
         Assert.Equal("Pay the rent on time", CStr(New App.FamilyDevelopmentMatrix().LoadActionPlanGoalsData(CInt(oRead("FDActionPlanKey"))).Rows(0)("GoalNarrative")))
+        Dim oNote As DataRow = New App.FamilyDevelopmentMatrix().LoadNoteData(CInt(oRead("FDActionPlanKey"))).Rows(0)
+        Assert.Equal({"Rent paid", dNoteDate.ToString("d")}, {CStr(oNote("Narrative")), CDate(oNote("NoteDate")).ToString("d")})
     End Sub
 
     <Fact>

@@ -215,12 +215,22 @@ Public Class IntakeTests
             oUser.ForceOffLine = False
         End Try
 
+        ' The Edit button of its row in the main window's queue opens it.
+        Dim sOpened As String
+        Using oMain As New AlvaLia.MainForm
+            oMain.Show()
+            Dim oView As DataGridView = oMain.Controls.Find("grdApplicationQueue", True)(0).Controls.OfType(Of DataGridView)().First()
+            IntakeFormTests.ClickRow(oView, oView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("HOHName").Value) = "Offly, Olga").Index, MouseButtons.Left, "Edit")
+            sOpened = oMain.MdiChildren.Single().Controls.Find("lblHOHName", True)(0).Text
+        End Using
+
         ' The main window's queue, as it is read at its start, and its Upload.
         Dim oQueue As New App.QueuedApplications
         Dim aQueued As String() = oQueue.Cast(Of App.QueuedApplication)().Select(Function(q) q.HOHName).ToArray()
         oQueue.UploadQueuedApplications()
 
         Assert.Equal("Local Save Complete", exSaved.Header)
+        Assert.Equal("Olga Offly", sOpened)
         Assert.Contains("Offly, Olga", aQueued)
         Assert.Equal(aQueued.Length, oQueue.NumberSaved)
         Assert.Equal(0, New App.QueuedApplications().Count)

@@ -26,7 +26,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum Activation { AllowEdit, ActivateOnly, NoEdit, Disabled }
     public enum SortIndicator { Default, None, Ascending, Descending }
     public enum ColumnStyle { Default, EditButton, CheckBox, TriStateCheckBox, DropDownList, Button, Currency }
-    public enum ButtonDisplayStyle { Always, OnMouseEnter }
+    public enum ButtonDisplayStyle { OnMouseEnter, Always }
     public enum ViewStyle { SingleBand, MultiBand }
     public enum ViewStyleBand { Vertical, OutlookGroupBy }
     public enum Scrollbars { Default, Horizontal, Vertical, Automatic }

@@ -4,6 +4,7 @@ using System;
 using System.Collections;
 using System.Collections.Generic;
 using System.ComponentModel;
+using System.Reflection;
 using System.Windows.Forms;
 
 namespace Infragistics.Win.UltraWinSchedule.CalendarCombo
@@ -33,6 +34,14 @@ namespace Infragistics.Win.UltraWinSchedule
 {
     public class UltraCalendarCombo : Infragistics.Win.UltraWinEditors.DateEditorBase
     {
+        // A day clicked in the drop-down calendar is the box's value, also the day the picker holds
+        // already: Mono's picker tells no change for that day, and an empty box stayed empty (its
+        // format, changed without a change of date, is drawn once the box is painted anew).
+        public UltraCalendarCombo()
+        {
+            var calendar = typeof(DateTimePicker).GetField("month_calendar", BindingFlags.NonPublic | BindingFlags.Instance)?.GetValue(this) as MonthCalendar;
+            if (calendar != null) calendar.DateSelected += (s, e) => { if (Value == null) { Value = e.Start.Date; Invalidate(); } };
+        }
         public CalendarCombo.DateButtonsCollection DateButtons { get; } = new CalendarCombo.DateButtonsCollection();
         public event CancelEventHandler BeforeDropDown;
         protected override void OnDropDown(EventArgs e) { BeforeDropDown?.Invoke(this, new CancelEventArgs()); base.OnDropDown(e); }

@@ -615,8 +615,12 @@ namespace Infragistics.Win.UltraWinGrid
             bool rebuild = V.Columns.Count == 0 || colMap.Values.Any(c => c.Band != Band)
                 || colMap.Any(p => p.Key.DataPropertyName != (p.Value.Descriptor?.Name ?? ""));
             // A list that tells its changes and is shown already keeps its rows: the form binds it
-            // again while the view moves its current cell, which rows made anew would break.
-            if (!rebuild && list is IBindingList && !(list is System.Data.DataView) && V.DataSource == list) { ApplyLayout(); return; }
+            // again while the view moves its current cell, which rows made anew would break. A view
+            // whose rows are not the list's items missed a change and shows the list anew (Mono's
+            // manager threw as a removed claim's change reached the form's boxes, so the claims grid
+            // kept an empty row).
+            if (!rebuild && list is IBindingList && !(list is System.Data.DataView) && V.DataSource == list
+                && V.Rows.Count - (V.AllowUserToAddRows ? 1 : 0) == list.Count) { ApplyLayout(); return; }
             // A table bound again keeps the row its view is on (the assessment screen binds its grid
             // again as a row is activated, and reads the active row's index after).
             int keep = viewList != null && viewList.Shows(list) ? V.CurrentCellAddress.Y : -1;
@@ -669,10 +673,18 @@ namespace Infragistics.Win.UltraWinGrid
             return t == typeof(bool);
         }
 
+        // A column the data does not have, whose button the designer shows always, is a button in
+        // each row (the main window's queue opens an application from its Edit column's button).
+        static bool IsButton(UltraGridColumn col)
+        {
+            return col.Style == ColumnStyle.Button || col.Style == ColumnStyle.EditButton
+                || (col.Style == ColumnStyle.Default && !col.IsBound && col.ButtonDisplayStyle == ButtonDisplayStyle.Always && !IsBool(col) && col.ValueList == null);
+        }
+
         DataGridViewColumn MakeColumn(UltraGridColumn col)
         {
             DataGridViewColumn dc;
-            if (col.Style == ColumnStyle.Button || col.Style == ColumnStyle.EditButton)
+            if (IsButton(col))
                 dc = new DataGridViewButtonColumn();
             else if (col.Style == ColumnStyle.CheckBox || col.Style == ColumnStyle.TriStateCheckBox || (col.Style == ColumnStyle.Default && IsBool(col) && col.ValueList == null))
                 dc = new DataGridViewCheckBoxColumn { ThreeState = col.Style == ColumnStyle.TriStateCheckBox || !(col.Descriptor?.PropertyType == typeof(bool)) };
@@ -735,7 +747,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             var dc = colMap.FirstOrDefault(p => p.Value == col).Key;
             if (dc == null) return;
-            bool structural = (dc is DataGridViewButtonColumn) != (col.Style == ColumnStyle.Button || col.Style == ColumnStyle.EditButton)
+            bool structural = (dc is DataGridViewButtonColumn) != IsButton(col)
                 || (dc is DataGridViewComboBoxColumn) != (col.ValueList != null && !(dc is DataGridViewButtonColumn) && !(dc is DataGridViewCheckBoxColumn))
                 || (col.Style == ColumnStyle.CheckBox && !(dc is DataGridViewCheckBoxColumn));
             if (structural || dc.DisplayIndex != DisplayIndexFor(col)) eng.ColumnsChanged();
