@@ -221,7 +221,7 @@ Public Class IntakeTests
             oMain.Show()
             Dim oView As DataGridView = oMain.Controls.Find("grdApplicationQueue", True)(0).Controls.OfType(Of DataGridView)().First()
             IntakeFormTests.ClickRow(oView, oView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("HOHName").Value) = "Offly, Olga").Index, MouseButtons.Left, "Edit")
-            sOpened = oMain.MdiChildren.Single().Controls.Find("lblHOHName", True)(0).Text
+            sOpened = oMain.MdiChildren.Select(Function(f) f.Controls.Find("lblHOHName", True)(0).Text).SingleOrDefault()
         End Using
 
         ' The main window's queue, as it is read at its start, and its Upload.
