@@ -463,7 +463,8 @@ Public Class IntakeFormTests
     <Fact>
     Public Sub AClaimAddedOnTheClaimsTabOfAnOpenedApplicationIsSaved()
         Dim oShown As New List(Of String)
-        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+        Dim nRowsShown As Integer
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Do you really want to remove the claim")
             oMain.Show()
             Dim oForm As Form = OpenBakersApplication(oMain, "tpcEapClaims", True)
 
@@ -473,11 +474,18 @@ Public Class IntakeFormTests
             Enter(oForm.Controls.Find("ddClaimHHMember", True)(0), "Value", 1503)
             Enter(oForm.Controls.Find("uceClaimAmount", True)(0), "Text", "25")
             Enter(oForm.Controls.Find("txtClaimAccountNumber", True)(0), "Text", "E-2002")
+            ' A second claim added, clicked in the grid and removed leaves the grid with the others.
+            Raise(oForm.Controls.Find("cmdAddClaim", True)(0), "OnClick")
+            Dim oView As DataGridView = oForm.Controls.Find("grdClaims", True)(0).Controls.OfType(Of DataGridView)().First()
+            ClickRow(oView, oView.Rows.Count - 1, MouseButtons.Left)
+            Raise(oForm.Controls.Find("cmdRemoveClaim", True)(0), "OnClick")
+            nRowsShown = oView.Rows.Count
             AcknowledgeAndSave(oForm)
             oForm.Dispose()
         End Using
 
         Assert.Empty(oShown)
+        Assert.Equal(4, nRowsShown)
         Dim oClaim As App.Claim = IntakeTests.Opened(1502).Claims.Cast(Of App.Claim)().Single(Function(c) c.ClaimKey > 1601)
         Assert.Equal({45.0, 1.0, 25.0, 1503.0}, {oClaim.ClaimTypeCK, oClaim.EAPVendorKey, oClaim.ClaimAmount, oClaim.BillToAppMemberKey})
     End Sub
@@ -602,6 +610,7 @@ Public Class IntakeFormTests
     Public Sub AnActionPlanAddedInEditModeIsListedSavedWithItsGoalAndNoteAndOpensAgain()
         Dim oShown As New List(Of String)
         Dim aListed, aOpened As String()
+        Dim dNoteDate As Date
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
               oPlan As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
@@ -616,9 +625,12 @@ Public Class IntakeFormTests
                     oFrm.Controls.Find("uTxtGoal", True)(0).Text = "Pay the rent on time"
                     oFrm.Controls.Find("uccTargetDate", True)(0).Text = "01/15/2027"
                     Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    ' A note of the day the emptied Note Date box's calendar highlights, clicked there.
                     Raise(oFrm.Controls.Find("cmdAddNote", True)(0), "OnClick")
-                    oFrm.Controls.Find("uccNoteDate", True)(0).Text = "12/14/2026"
-                    oFrm.Controls.Find("uTxtNote", True)(0).Text = "Called the landlord"
+                    Dim oCalendar As MonthCalendar = CType(GetType(DateTimePicker).GetField("month_calendar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oFrm.Controls.Find("uccNoteDate", True)(0)), MonthCalendar)
+                    dNoteDate = oCalendar.SelectionStart.Date
+                    GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oCalendar, New Object() {New DateRangeEventArgs(dNoteDate, dNoteDate)})
+                    oFrm.Controls.Find("uTxtNote", True)(0).Text = "Rent paid"
                     Raise(oFrm.Controls.Find("cmdAddNote", True)(0), "OnClick")
                     Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
                 End Sub)
@@ -636,7 +648,8 @@ Public Class IntakeFormTests
             Using oOpened As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
                     aOpened = {CType(oFrm.Controls.Find("grdActions", True)(0), UltraGrid).Rows(0).Cells("GoalNarrative").Value.ToString(),
-                               CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("Narrative").Value.ToString()}
+                               CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("Narrative").Value.ToString(),
+                               CDate(CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("NoteDate").Value).ToString("d")}
                     oFrm.Close()
                 End Sub)
                 ClickRow(oPlans.Controls.OfType(Of DataGridView)().First(), oPlans.Rows.Count - 1, MouseButtons.Left, "Edit")
@@ -646,7 +659,7 @@ Public Class IntakeFormTests
 
         Assert.Empty(oShown)
         Assert.Equal({"1", "1", "Housing"}, aListed)
-        Assert.Equal({"Pay the rent on time", "Called the landlord"}, aOpened)
+        Assert.Equal({"Pay the rent on time", "Rent paid", dNoteDate.ToString("d")}, aOpened)
     End Sub
 
     <Fact>
