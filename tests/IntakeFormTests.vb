@@ -667,10 +667,12 @@ Public Class IntakeFormTests
         Dim oShown As New List(Of String)
         Dim oTexts As New List(Of String)
         Dim aShown As String()
+        Dim sFirstFrequency As String
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oReader As Timer = ReadReports(oTexts)
             oMain.Show()
             Dim oForm As Form = OpenBakersApplication(oMain, "tpcIncomeCalculator", True)
             Dim Find = Function(sName As String) oForm.Controls.Find(sName, True)(0)
+            sFirstFrequency = Find("cboTimeType").Text
             ' Bea Baker, $500.00 paid 1 time every 1 Month (frequency 3) over the page's period; the "thru"
             ' date left.
             Enter(Find("cboMemberForIncome"), "Value", 1504)
@@ -689,6 +691,7 @@ Public Class IntakeFormTests
         End Using
 
         Assert.Empty(oShown)
+        Assert.Equal("Day", sFirstFrequency)
         Assert.Equal({"Income Period 02/10/2025 to 02/09/2026", "12.00", "6000.00"}, aShown)
         Assert.Contains("Bea Baker  EMP  Wages  $500.00  1  Month  2/10/2025  2/9/2026  12  $6,000.00", oTexts.Single())
     End Sub

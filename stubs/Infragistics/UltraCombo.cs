@@ -17,7 +17,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         public UltraCombo()
         {
-            engine = new GridEngine(this);
+            engine = new ComboEngine(this);
             base.DropDownStyle = ComboBoxStyle.DropDown;
             Layouts = new UltraGridLayoutsCollection();
         }
@@ -58,6 +58,15 @@ namespace Infragistics.Win.UltraWinGrid
             finally { binding = false; }
             if (keep != null && !(keep is DBNull)) Value = keep;
             lastValue = Value;
+        }
+
+        // A row of the list selected in code (Rows(i).Selected = True) is the combo's selected row.
+        sealed class ComboEngine : GridEngine
+        {
+            readonly UltraCombo combo;
+            internal ComboEngine(UltraCombo owner) : base(owner) { combo = owner; }
+            internal override bool IsRowSelected(UltraGridRow row) { return combo.SelectedIndex >= 0 && combo.SelectedIndex == Rows.IndexOf(row); }
+            internal override void SelectRow(UltraGridRow row, bool value) { if (value) combo.SelectedRow = row; else if (IsRowSelected(row)) combo.SelectedIndex = -1; }
         }
 
         public UltraGridLayout DisplayLayout { get { return engine.Layout; } }
