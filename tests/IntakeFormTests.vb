@@ -602,6 +602,7 @@ Public Class IntakeFormTests
     Public Sub AnActionPlanAddedInEditModeIsListedSavedWithItsGoalAndNoteAndOpensAgain()
         Dim oShown As New List(Of String)
         Dim aListed, aOpened As String()
+        Dim aStored As Integer()
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
               oPlan As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
@@ -641,12 +642,17 @@ Public Class IntakeFormTests
                 End Sub)
                 ClickRow(oPlans.Controls.OfType(Of DataGridView)().First(), oPlans.Rows.Count - 1, MouseButtons.Left, "Edit")
             End Using
+            ' Saved a second time: the goal and the note are stored once.
+            AcknowledgeAndSave(oForm)
+            Dim nPlan As Integer = CInt(oPlans.Rows(oPlans.Rows.Count - 1).Cells("FDActionPlanKey").Value)
+            aStored = {New App.FamilyDevelopmentMatrix().LoadActionPlanGoalsData(nPlan).Rows.Count, New App.FamilyDevelopmentMatrix().LoadNoteData(nPlan).Rows.Count}
             oForm.Dispose()
         End Using
 
         Assert.Empty(oShown)
         Assert.Equal({"1", "1", "Housing"}, aListed)
         Assert.Equal({"Pay the rent on time", "Called the landlord"}, aOpened)
+        Assert.Equal({1, 1}, aStored)
     End Sub
 
     <Fact>

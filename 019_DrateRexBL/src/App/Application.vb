@@ -5083,6 +5083,12 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                             FDservice.UpdateActionPlanNotes(vTable)
                         Next
 
+                        ' Stored: the next save sends none of them again, and they are read back from
+                        ' the service with the keys it gave them, as the claims are.
+                        _FDMatrixAssessmentDataset.Tables.Clear()
+                        _FDActionPlanGoalsDataSet.Tables.Clear()
+                        _FDActionPlanNotesDataSet.Tables.Clear()
+
 
                     Catch ex As IsNotOnlineException
 
