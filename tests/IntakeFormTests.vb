@@ -329,7 +329,10 @@ Public Class IntakeFormTests
             For Each sItem As String In {"Notes", "Actions", "Cooling Voucher", "EAP Application (Letter Size)", "Landlord Affidavit"}
                 ClickItem(oForm, "Print", sItem)
             Next
-            ' The family development page's Print Score.
+            oForm.Dispose()
+            ' Ann Able's application 1501: its family development page's Print Score with no row picked.
+            QualeFen.LoadAppForm.ShowApplicationFrm(oMain, oUser.ProgramCK, 1501)
+            oForm = oMain.MdiChildren.Single(Function(f) f.Name = "Applicationfrm")
             CType(oForm.Controls.Find("utcApp", True)(0), UltraTabControl).SelectedTab = CType(oForm.Controls.Find("tcpFamilyDevelopment", True)(0), UltraTabPageControl).Tab
             Raise(oForm.Controls.Find("uBtnPrintScoreSheet", True)(0), "OnClick")
             oForm.Dispose()
@@ -381,10 +384,10 @@ Public Class IntakeFormTests
         Assert.Contains("Bob Baker  20 Oak Ave", oTexts(4))
         Assert.Contains("(812) 555-1502  2  1", oTexts(4))
         Assert.Contains("LP Gas  True", oTexts(4))
-        ' The score sheet of the first assessment: its heading, a life area's threshold and points, the total.
-        Assert.Contains("Assessment 1  02/10/2026 Initial", oTexts(5))
-        Assert.Contains("Income  Thriving  3", oTexts(5))
-        Assert.Contains("Total Assessment 1  3", oTexts(5))
+        ' The score sheet of both assessments: the second's heading, a life area's thresholds and points, its total.
+        Assert.Contains("Assessment 2  02/01/2026 Follow-up", oTexts(5))
+        Assert.Contains("Income  Self-Sufficient  1  Thriving  3", oTexts(5))
+        Assert.Contains("Total Assessment 2  3", oTexts(5))
         For Each sAudit As String In oTexts.Skip(6)
             Assert.Contains("Client  Ann Able", sAudit)
             Assert.Contains("Was household income verified for all members?", sAudit)

@@ -293,13 +293,13 @@ namespace Infragistics.Win.UltraWinGrid
         {
             var l = LevelOf(row?.Band);
             int i = l == null ? -1 : l.RowIndexOf(row);
-            return i >= 0 ? l.V.Rows[i].Selected : base.IsRowSelected(row);
+            return i >= 0 ? l.Picked && l.V.Rows[i].Selected : base.IsRowSelected(row);
         }
         internal override void SelectRow(UltraGridRow row, bool value)
         {
             var l = LevelOf(row?.Band);
             int i = l == null ? -1 : l.RowIndexOf(row);
-            if (i >= 0) l.V.Rows[i].Selected = value; else base.SelectRow(row, value);
+            if (i >= 0) { if (!l.Picked) l.V.ClearSelection(); l.Picked = true; l.V.Rows[i].Selected = value; } else base.SelectRow(row, value);
         }
         internal override List<UltraGridRow> SelectedRowList()
         {
@@ -537,6 +537,9 @@ namespace Infragistics.Win.UltraWinGrid
         internal readonly int Index;
         internal UltraGridBand Band;
         internal UltraGridRow LastActive;
+        // Rows shown anew are not selected until picked by the user or the code: the view selects
+        // the row it is on, which is only the active row.
+        internal bool Picked;
         readonly Dictionary<DataGridViewColumn, UltraGridColumn> colMap = new Dictionary<DataGridViewColumn, UltraGridColumn>();
         Control editingControl;
         UltraGridLayout Layout { get { return eng.Layout; } }
@@ -552,7 +555,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.CellValueChanged += OnCellValueChanged;
             v.CurrentCellDirtyStateChanged += OnDirtyStateChanged;
             v.CellContentClick += OnCellContentClick;
-            v.CellMouseDown += (s, a) => LockCheckBox(a.ColumnIndex, a.RowIndex);
+            v.CellMouseDown += (s, a) => { Picked = true; LockCheckBox(a.ColumnIndex, a.RowIndex); };
             v.CurrentCellChanged += OnCurrentCellChanged;
             v.Enter += (s, a) => { if (eng.ActiveLevel != this) { eng.ActiveLevel = this; LastActive = null; OnCurrentCellChanged(s, a); } };
             v.CellDoubleClick += OnCellDoubleClick;
@@ -561,6 +564,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.Leave += (s, a) => { V.EndEdit(DataGridViewDataErrorContexts.LeaveControl); ((GridView)V).Manager?.EndCurrentEdit(); };
             v.DataBindingComplete += (s, a) =>
             {
+                Picked = false;
                 var r = eng.PendingActive;
                 if (r != null && r.Band == Band && RowIndexOf(r) >= 0) { eng.PendingActive = null; Activate(r); }
             };
@@ -574,7 +578,7 @@ namespace Infragistics.Win.UltraWinGrid
             v.MouseClick += (s, a) => grid.ForwardMouseClick(a);
             v.Click += (s, a) => grid.ForwardClick(a);
             v.DoubleClick += (s, a) => grid.ForwardDoubleClick(a);
-            v.KeyDown += (s, a) => { LockCheckBox(V.CurrentCellAddress.X, V.CurrentCellAddress.Y); grid.ForwardKeyDown(a); };
+            v.KeyDown += (s, a) => { Picked = true; LockCheckBox(V.CurrentCellAddress.X, V.CurrentCellAddress.Y); grid.ForwardKeyDown(a); };
             v.KeyPress += (s, a) => grid.ForwardKeyPress(a);
             v.KeyUp += (s, a) => grid.ForwardKeyUp(a);
             v.GotFocus += (s, a) => grid.ForwardGotFocus(a);
@@ -811,6 +815,7 @@ namespace Infragistics.Win.UltraWinGrid
         internal UltraGridCell CurrentCell() { var cur = V.CurrentCell; return cur == null ? null : CellAt(cur.RowIndex, cur.ColumnIndex); }
         internal IEnumerable<UltraGridRow> SelectedRows()
         {
+            if (!Picked) return new List<UltraGridRow>();
             return V.SelectedRows.Cast<DataGridViewRow>().Select(r => RowAt(r.Index)).Where(r => r != null).OrderBy(r => r.Index).ToList();
         }
         internal IEnumerable<UltraGridCell> SelectedCells()
