@@ -557,6 +557,22 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub ACrisisAmountOfAThousandOrMoreTypedOnTheMatrixReachesTheTotal()
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tpcMatrix", True)
+            Dim oCrisis As Control = oForm.Controls.Find("txtCrisisEAP", True)(0), oTotal As Control = oForm.Controls.Find("txtTotalEAP", True)(0)
+            Dim nOthers As Decimal = CDec(oTotal.Text) - CDec(oCrisis.Text)
+
+            Enter(oCrisis, "Text", "1500")
+            Assert.Equal({"1,500.00", nOthers + 1500D}, {oCrisis.Text, CDec(oTotal.Text)})
+            oForm.Dispose()
+        End Using
+        Assert.Empty(oShown)
+    End Sub
+
+    <Fact>
     Public Sub AMembersMaskedSSNShowsItsLastFourDigitsAndIsSavedUnchangedOnceLeft()
         Dim oShown As New List(Of String)
         Dim sSSN As String

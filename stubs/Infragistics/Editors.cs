@@ -289,6 +289,21 @@ namespace Infragistics.Win.UltraWinEditors
         internal virtual object FromDecimal(decimal d) { return d; }
         internal virtual string DefaultFormat { get { return null; } }
 
+        // A binding on "text" writes the number of the text shown ("1,500.00", "$25.00") to its
+        // property: Mono's decimal and double converters take no group separator or currency symbol.
+        public NumberEditorBase()
+        {
+            DataBindings.CollectionChanged += (s, e) =>
+            {
+                if (e.Action == CollectionChangeAction.Add && e.Element is Binding b && string.Equals(b.PropertyName, "Text", StringComparison.OrdinalIgnoreCase)) b.Parse += ParseText;
+            };
+        }
+        static void ParseText(object sender, ConvertEventArgs e)
+        {
+            Type t = System.Nullable.GetUnderlyingType(e.DesiredType) ?? e.DesiredType;
+            if (e.Value is string s && t != typeof(string) && t != typeof(object) && TryParse(s, out decimal d)) e.Value = Convert.ChangeType(d, t, CultureInfo.CurrentCulture);
+        }
+
         internal static bool TryParse(string text, out decimal d)
         {
             // the number of the text shown: no currency symbol, prompt or format literal ("$")
