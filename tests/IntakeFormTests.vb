@@ -386,8 +386,8 @@ Public Class IntakeFormTests
         Assert.Contains("LP Gas  True", oTexts(4))
         ' The score sheet of both assessments: the second's heading, a life area's thresholds and points, its total.
         Assert.Contains("Assessment 2  02/01/2026 Follow-up", oTexts(5))
-        Assert.Contains("Income  Self-Sufficient  1  Thriving  3", oTexts(5))
-        Assert.Contains("Total Assessment 2  3", oTexts(5))
+        Assert.Contains("Income  Self-Sufficient  8  Thriving  10", oTexts(5))
+        Assert.Contains("Total Assessment 2  10", oTexts(5))
         For Each sAudit As String In oTexts.Skip(6)
             Assert.Contains("Client  Ann Able", sAudit)
             Assert.Contains("Was household income verified for all members?", sAudit)
@@ -606,7 +606,8 @@ Public Class IntakeFormTests
         ' The application's assessments as the form lists them when the application is opened again.
         Dim oRead As DataRow = Normetra.Utils.Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.oSupp.GetMatrixAssessmentList(1502)).Tables(0).Select("Description = 'First visit'").Single()
         Assert.Equal("Initial", CStr(oRead("AssessmentType")))
-        Assert.Equal({6, 6}, New App.FamilyDevelopmentMatrix().LoadMatrixData(CInt(oRead("FDMatrixAssessmentKey"))).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Points"))))
+        ' Each scored area as the assessment opens again: its life area, criteria, threshold and points.
+        Assert.Equal({"Income, Income: Stable, Stable, 6", "Adult Education, Adult Education: Stable, Stable, 6"}, New App.FamilyDevelopmentMatrix().LoadMatrixData(CInt(oRead("FDMatrixAssessmentKey"))).Rows.Cast(Of DataRow)().Select(Function(r) String.Join(", ", {"MatrixLifeAreaDescription", "CriteriaDescription", "ThresholdDescription", "Points"}.Select(Function(c) r(c)))))
     End Sub
 
     <Fact>

@@ -247,8 +247,8 @@ INSERT INTO ApplicationMatrixAudit (MatrixAuditKey, ApplicationKey, UserKey, dte
 INSERT INTO NotificationLetters (NotificationLetterKey, ApplicationKey, AgencyKey, BatchNmbr, PrintNmbr, dtePrinted) VALUES
  (1501, 1501, 2, 1, 1, '2025-11-21 00:00:00');
 INSERT INTO FDMatrixAssessment (FDMatrixAssessmentKey, ApplicationKey, AssessmentDate, Score, Description, AssessmentTypeKey) VALUES
- (1501, 1501, '2025-11-05 00:00:00', 1, 'Intake', 421), (1502, 1501, '2026-02-01 00:00:00', 3, 'Follow-up', 422),
- (1503, 1502, '2026-02-10 00:00:00', 3, 'Intake', 421);
+ (1501, 1501, '2025-11-05 00:00:00', 1, 'Intake', 421), (1502, 1501, '2026-02-01 00:00:00', 1, 'Follow-up', 422),
+ (1503, 1502, '2026-02-10 00:00:00', 1, 'Intake', 421);
 -- The assessment types (category 56) the assessment screen lists; a new assessment is an initial one.
 INSERT INTO CodeCategories VALUES (56, 'Assessment Types');
 INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
@@ -258,7 +258,7 @@ INSERT INTO CodeCategories VALUES (55, 'Goal Durations');
 INSERT INTO Codes (CodeKey, CategoryKey, CodeName, CodeDescription, InternalID, ListOrder) VALUES
  (423, 55, '30 Days', '30 Days', 423, 1), (424, 55, '60 Days', '60 Days', 424, 2), (425, 55, '90 Days', '90 Days', 425, 3);
 INSERT INTO FDMatrixAssessmentDetails (FDMatrixAssessmentKey, FDMatrixLifeAreaKey, FDMatrixThresholdKey, Points, Note) VALUES
- (1501, 1, 2, 1, 'Behind on rent'), (1502, 1, 1, 3, 'Lease renewed'), (1503, 1, 1, 3, NULL);
+ (1501, 1, 2, 8, 'Behind on rent'), (1502, 1, 1, 10, 'Lease renewed'), (1503, 1, 1, 10, '');
 INSERT INTO FDActionPlan (FDActionPlanKey, ApplicationKey, ActionPlanDate, GoalNumber, RevisionNumber, FDMatrixLifeAreaKey,
     GoalThresholdNumber, InitialThresholdNumber) VALUES
  (1501, 1501, '2025-11-06 00:00:00', 1, 0, 1, 1, 2), (1502, 1502, '2026-02-11 00:00:00', 1, 0, 1, 1, 1);
