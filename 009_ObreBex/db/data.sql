@@ -217,7 +217,7 @@ INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorK
  (1501, 1501, 2, 1, 1, 45, 31, 2, 'Ann Able', 'E-1001', '2025-11-10 00:00:00', 250, NULL, NULL, NULL),
  (1502, 1501, 2, 2, 1, 46, 31, 2, 'Ann Able', 'G-1001', '2025-11-10 00:00:00', 150, 1501, '2025-12-15 00:00:00', NULL),
  (1503, 1502, 3, 3, 2, 46, 31, 2, 'Bob Baker', 'P-2002', '2026-02-15 00:00:00', 600, 1502, NULL, NULL),
- (1504, 1502, 3, 1, 5, 48, 31, 2, 'Bob Baker', 'E-2002', '2026-06-01 00:00:00', 200, NULL, NULL, NULL),
+ (1504, 1502, 3, 1, 5, 46, 31, 2, 'Bob Baker', 'E-2002', '2026-06-01 00:00:00', 200, NULL, NULL, NULL),
  (1505, 1504, 1, 1, 1, 45, 31, 1, 'Dee Dunn', 'E-4004', '2025-12-05 00:00:00', 300, NULL, NULL, NULL),
  (1506, 1501, 2, 1, 1, 45, 31, 2, 'Ann Able', 'E-1001', '2026-01-05 00:00:00', 120, NULL, NULL, NULL),
  (1507, 1505, 2, 1, 1, 45, 31, 2, 'Carl Cole', 'E-5005', '2026-01-20 00:00:00', 100, NULL, NULL, 161);
@@ -320,10 +320,9 @@ INSERT INTO ApplicationClaims (ClaimKey, ApplicationKey, LocationKey, EAPVendorK
     UserKey, BillToName, AccountNmbr, dteClaim, ClaimAmount, TransmittalKey) VALUES
  (1601, 1502, 3, 1601, 1, 46, 31, 2, 'Bob Baker', 'P-2002', '2026-03-01 00:00:00', 40, 1601);
 -- Bob Baker's application 1502 as the application form saves it: a dwelling type, its claims billed
--- to Bob, the air conditioner claim for one unit.
+-- to Bob.
 UPDATE Application SET DwellingCK = 77 WHERE ApplicationKey = 1502;
 UPDATE ApplicationClaims SET BillToAppMemberKey = 1503 WHERE ApplicationKey = 1502;
-UPDATE ApplicationClaims SET UnitCount = 1 WHERE ClaimKey = 1504;
 -- A claim saved by the client has a tax amount of 0 (the claims total adds it).
 UPDATE ApplicationClaims SET TaxAmount = 0;
 -- Each sample application has the version a save of it checks (a save gives it a new one).
