@@ -595,7 +595,7 @@ Public Class IntakeFormTests
 
     <Fact>
     Public Sub AFamilyDevelopmentAssessmentAddedInEditModeIsSavedWithTheApplication()
-        Dim oShown As New List(Of String)
+        Dim oShown As New List(Of String), sOpened As String = Nothing
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
               oAssess As Timer = WhenShown("MatrixAssessmentFrm",
                 Sub(oFrm)
@@ -605,7 +605,7 @@ Public Class IntakeFormTests
                     Dim oGrid As UltraGrid = CType(oFrm.Controls.Find("grdLifeAreas", True)(0), UltraGrid)
                     For nArea As Integer = 1 To 2
                         ClickRow(oGrid.Controls.OfType(Of DataGridView)().First(), nArea - 1, MouseButtons.Left)
-                        Enter(oFrm.Controls.Find("cboMatrixScore", True)(0), "SelectedValue", CStr(5 * nArea - 2))
+                        Enter(oFrm.Controls.Find("cboMatrixScore", True)(0), "SelectedIndex", 3)
                     Next
                     Enter(oFrm.Controls.Find("uTxtDescription", True)(0), "Text", "First visit")
                     Raise(oFrm.Controls.Find("cmdSave", True)(0), "OnClick")
@@ -615,8 +615,21 @@ Public Class IntakeFormTests
             Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
             Raise(oForm.Controls.Find("AddAssessmentbtn", True)(0), "OnClick")
             AcknowledgeAndSave(oForm)
+            ' Edited again, the Edit button of 1502's stored assessment opens it with its area's threshold.
+            Raise(oForm.Controls.Find("cmdEdit", True)(0), "OnClick")
+            WaitForValidation(oForm)
+            Using oOpened As Timer = WhenShown("MatrixAssessmentFrm",
+                Sub(oFrm)
+                    ClickRow(oFrm.Controls.Find("grdLifeAreas", True)(0).Controls.OfType(Of DataGridView)().First(), 0, MouseButtons.Left)
+                    sOpened = oFrm.Controls.Find("cboMatrixScore", True)(0).Text
+                    oFrm.Close()
+                End Sub)
+                Dim oList As DataGridView = oForm.Controls.Find("FDAssessmentgrd", True)(0).Controls.OfType(Of DataGridView)().First()
+                ClickRow(oList, 0, MouseButtons.Left, "Edit")
+            End Using
             oForm.Dispose()
         End Using
+        Assert.Equal("10 - Thriving", sOpened)
 
         Assert.Empty(oShown)
         ' The application's assessments as the form lists them when the application is opened again.

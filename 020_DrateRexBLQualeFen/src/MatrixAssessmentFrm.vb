@@ -70,7 +70,9 @@ Public Class MatrixAssessmentFrm
         ' here.
         returnDT.Columns.Add().ColumnName = "FDMatrixAssessmentKey"
         returnDT.Columns.Add().ColumnName = "FDMatrixLifeAreaKey"
-        returnDT.Columns.Add().ColumnName = "FDMatrixThresholdKey"
+        ' The threshold is a number, as a stored assessment's is and as its list's keys are (Mono's combo
+        ' box finds no key "1" for the number 1).
+        returnDT.Columns.Add("FDMatrixThresholdKey", GetType(Integer))
         returnDT.Columns.Add().ColumnName = "MatrixLifeAreaDescription"
         returnDT.Columns.Add().ColumnName = "ThresholdDescription"
         returnDT.Columns.Add().ColumnName = "CriteriaDescription"
@@ -236,7 +238,7 @@ Public Class MatrixAssessmentFrm
         Dim scoreDT As New DataTable
         Dim lifeareakey As Integer = CInt(grdLifeAreas.Rows(rowindex).Cells("FDMatrixLifeAreaKey").Value)
         scoreDT.TableName = "Score"
-        scoreDT.Columns.Add().ColumnName = "FDMatrixThresholdKey"
+        scoreDT.Columns.Add("FDMatrixThresholdKey", GetType(Integer))
         scoreDT.Columns.Add().ColumnName = "ThresholdDescription"
         scoreDT.Columns.Add().ColumnName = "Points"
 
