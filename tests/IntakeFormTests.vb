@@ -646,14 +646,15 @@ Public Class IntakeFormTests
             aListed = {"GoalNumber", "RevisionNumber", "MatrixLifeAreaDescription"}.Select(Function(c) oPlans.Rows(oPlans.Rows.Count - 1).Cells(c).Value.ToString()).ToArray()
             AcknowledgeAndSave(oForm)
 
-            ' Edited again, its Edit button opens it with its goal and note.
+            ' Edited again, its Edit button opens it with its goal, note and life area.
             Raise(oForm.Controls.Find("cmdEdit", True)(0), "OnClick")
             WaitForValidation(oForm)
             Using oOpened As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
                     aOpened = {CType(oFrm.Controls.Find("grdActions", True)(0), UltraGrid).Rows(0).Cells("GoalNarrative").Value.ToString(),
                                CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("Narrative").Value.ToString(),
-                               CDate(CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("NoteDate").Value).ToString("d")}
+                               CDate(CType(oFrm.Controls.Find("grdNotes", True)(0), UltraGrid).Rows(0).Cells("NoteDate").Value).ToString("d"),
+                               oFrm.Controls.Find("cboLifeArea", True)(0).Text}
                     oFrm.Close()
                 End Sub)
                 ClickRow(oPlans.Controls.OfType(Of DataGridView)().First(), oPlans.Rows.Count - 1, MouseButtons.Left, "Edit")
@@ -667,7 +668,7 @@ Public Class IntakeFormTests
 
         Assert.Empty(oShown)
         Assert.Equal({"1", "1", "Housing"}, aListed)
-        Assert.Equal({"Pay the rent on time", "Rent paid", dNoteDate.ToString("d")}, aOpened)
+        Assert.Equal({"Pay the rent on time", "Rent paid", dNoteDate.ToString("d"), "Housing"}, aOpened)
         Assert.Equal({1, 1}, aStored)
     End Sub
 

@@ -264,9 +264,9 @@ INSERT INTO FDActionPlan (FDActionPlanKey, ApplicationKey, ActionPlanDate, GoalN
  (1501, 1501, '2025-11-06 00:00:00', 1, 0, 1, 1, 2), (1502, 1502, '2026-02-11 00:00:00', 1, 0, 1, 1, 1);
 INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDurationNumber, GoalLetter, Narrative, TargetDate,
     CompletedDate) VALUES
- (1501, 1501, 3, 'A', 'Catch up on rent', '2026-01-31 00:00:00', '2026-01-20 00:00:00'),
- (1502, 1501, 6, 'B', 'Attend a budgeting class', '2026-04-30 00:00:00', NULL),
- (1503, 1502, 3, 'A', 'Keep the lease', '2026-05-31 00:00:00', NULL);
+ (1501, 1501, 425, 'A', 'Catch up on rent', '2026-01-31 00:00:00', '2026-01-20 00:00:00'),
+ (1502, 1501, 425, 'B', 'Attend a budgeting class', '2026-04-30 00:00:00', NULL),
+ (1503, 1502, 425, 'A', 'Keep the lease', '2026-05-31 00:00:00', NULL);
 
 -- ===== Issue 14: transmittals, payments, batch claims, monitoring ==================================
 -- The ADMS award and line items the sample fund programs draw from (stubs/ADMS/seed.xml), one

@@ -735,8 +735,9 @@ Public Class ActionPlanFrm
         cboLifeArea.DataSource = tblFDMatrixLifeAreas
         cboLifeArea.ValueMember = "FDMatrixLifeAreaKey"
         cboLifeArea.DisplayMember = "MatrixLifeAreaDescription"
-        ' Setting SelectedValue raises SelectedValueChanged, which loads the threshold combos.
-        cboLifeArea.SelectedValue = _FDMatrixLifeArea
+        ' Setting SelectedValue raises SelectedValueChanged, which loads the threshold combos. The
+        ' list's keys are text, and Mono's combo finds an item only by an equal value: a text key.
+        cboLifeArea.SelectedValue = _FDMatrixLifeArea.ToString
 
     End Sub
 
@@ -858,7 +859,7 @@ Public Class ActionPlanFrm
 
             ' Restores the plan-level choices, since goals have no life area or thresholds of
             ' their own.
-            cboLifeArea.SelectedValue = _FDMatrixLifeArea
+            cboLifeArea.SelectedValue = _FDMatrixLifeArea.ToString
             cboGoalThreshold.SelectedValue = _GoalThreshold
             cboInitialThreshold.SelectedValue = _InitialThreshold
 
