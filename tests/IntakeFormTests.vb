@@ -430,8 +430,9 @@ Public Class IntakeFormTests
         oView.EndEdit()
     End Sub
 
-    ' Every warning's box ticked and Save clicked; the user returns to the saved application.
-    Private Shared Sub AcknowledgeAndSave(ByVal oForm As Form)
+    ' Every warning's box ticked and Save clicked; the user returns to the saved application (or
+    ' clicks the success dialog's other button).
+    Private Shared Sub AcknowledgeAndSave(ByVal oForm As Form, Optional ByVal sAnswer As String = "cmdReturn")
         Dim oView As DataGridView = oForm.Controls.Find("grdProblems", True)(0).Controls.OfType(Of DataGridView)().First()
         For Each oRow As DataGridViewRow In oView.Rows
             oView.CurrentCell = oRow.Cells("Acknowledged")
@@ -441,8 +442,52 @@ Public Class IntakeFormTests
             oView.EndEdit()
         Next
         oView.CurrentCell = oView.Rows(0).Cells("Acknowledged")
-        Using oReturn As Timer = WhenShown("SuccessfulSaveFrm", Sub(f) CType(f.Controls.Find("cmdReturn", True)(0), Button).PerformClick())
+        Using oReturn As Timer = WhenShown("SuccessfulSaveFrm", Sub(f) CType(f.Controls.Find(sAnswer, True)(0), Button).PerformClick())
             Raise(oForm.Controls.Find("cmdSave", True)(0), "OnClick")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AQueuedApplicationSavedFromItsEditButtonAndClosedFromTheSuccessDialogLeavesTheQueue()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        oUser.ForceOffLine = True
+        Try
+            Dim oApp As App.Application = IntakeTests.NewApplication(oUser, "301660021", "Quinta", "Quill")
+            oApp.HeatEAPVendorKey = 2 : oApp.ElectricEAPVendorKey = 1401
+            IntakeTests.Save(oApp)
+        Finally
+            oUser.ForceOffLine = False
+        End Try
+        Dim sOpened As String = Nothing
+        Dim exThrown As Exception = Nothing
+        ' On the screen the queue's Edit button opens: Edit, the warnings ticked, Save, the success
+        ' dialog's Close and No to saving the changes.
+        Using oMain As New AlvaLia.MainForm,
+              oScreen As Timer = WhenShown("Applicationfrm",
+                Sub(oForm)
+                    sOpened = oForm.Controls.Find("lblHOHName", True)(0).Text
+                    Raise(oForm.Controls.Find("cmdEdit", True)(0), "OnClick")
+                    WaitForValidation(oForm)
+                    Using oNo As Timer = WhenShown("MessageBoxForm", Sub(oBox) oBox.Controls.OfType(Of Button)().First(Function(b) b.Text = "No").PerformClick())
+                        Try
+                            AcknowledgeAndSave(oForm, "cmdClose")
+                        Catch ex As Exception
+                            exThrown = ex
+                        End Try
+                    End Using
+                End Sub)
+            oMain.Show()
+            Dim oView As DataGridView = oMain.Controls.Find("grdApplicationQueue", True)(0).Controls.OfType(Of DataGridView)().First()
+            Dim Queued = Function() oView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("HOHName").Value)).ToList()
+            ClickRow(oView, Queued().IndexOf("Quill, Quinta"), MouseButtons.Left, "Edit")
+            Dim dUntil As Date = Now.AddSeconds(60)
+            Do While sOpened Is Nothing AndAlso Now < dUntil
+                System.Windows.Forms.Application.DoEvents()
+            Loop
+
+            Assert.Null(exThrown)
+            Assert.Equal("Quinta Quill", sOpened)
+            Assert.DoesNotContain("Quill, Quinta", Queued())
         End Using
     End Sub
 

@@ -17,7 +17,7 @@ Public Class IntakeTests
 
     ' A new EAP application for a head of household as the intake form starts it, with the address,
     ' a second member and the HOH's income filled in.
-    Private Shared Function NewApplication(ByVal oUser As RIAAIdentity, ByVal sSSN As String, ByVal sFirstName As String, ByVal sLastName As String) As App.Application
+    Friend Shared Function NewApplication(ByVal oUser As RIAAIdentity, ByVal sSSN As String, ByVal sFirstName As String, ByVal sLastName As String) As App.Application
         Dim oApp As New App.Application(sSSN, sFirstName, sLastName, #3/4/1961#, oUser.ProgramCK, "", "", True, 2026)
         WaitForValidation(oApp)
         oApp.HouseNumber = "12"
@@ -77,7 +77,7 @@ Public Class IntakeTests
     ' Save; warnings the server adds are acknowledged too and the application saved again. SaveEAPApp
     ' tells its outcome with a RIAAInformationException (Halt = False: saved); the problems left go
     ' into the message.
-    Private Shared Function Save(ByVal oApp As App.Application) As RIAAInformationException
+    Friend Shared Function Save(ByVal oApp As App.Application) As RIAAInformationException
         WaitForValidation(oApp)
         oApp.AcknowledgeAllBrokenRules = True
         oApp.ReValidate()
@@ -230,22 +230,12 @@ Public Class IntakeTests
             oUser.ForceOffLine = False
         End Try
 
-        ' The Edit button of its row in the main window's queue opens it.
-        Dim sOpened As String
-        Using oMain As New AlvaLia.MainForm
-            oMain.Show()
-            Dim oView As DataGridView = oMain.Controls.Find("grdApplicationQueue", True)(0).Controls.OfType(Of DataGridView)().First()
-            IntakeFormTests.ClickRow(oView, oView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("HOHName").Value) = "Offly, Olga").Index, MouseButtons.Left, "Edit")
-            sOpened = oMain.MdiChildren.Select(Function(f) f.Controls.Find("lblHOHName", True)(0).Text).SingleOrDefault()
-        End Using
-
         ' The main window's queue, as it is read at its start, and its Upload.
         Dim oQueue As New App.QueuedApplications
         Dim aQueued As String() = oQueue.Cast(Of App.QueuedApplication)().Select(Function(q) q.HOHName).ToArray()
         oQueue.UploadQueuedApplications()
 
         Assert.Equal("Local Save Complete", exSaved.Header)
-        Assert.Equal("Olga Offly", sOpened)
         Assert.Contains("Offly, Olga", aQueued)
         Assert.Equal(aQueued.Length, oQueue.NumberSaved)
         Assert.Equal(0, New App.QueuedApplications().Count)

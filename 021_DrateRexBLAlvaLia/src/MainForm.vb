@@ -2512,13 +2512,19 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The Edit column opens the queued application from its file.
+    ''' The Edit column opens the queued application from its file, as Find opens one: closed by
+    ''' its own save, it is disposed only once that click is done. A saved application's file is
+    ''' gone, so without a folder watcher the queue is read again, as after an upload.
     ''' </summary>
     Private Sub grdApplicationQueue_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles grdApplicationQueue.ClickCellButton
         If e.Cell.Column.Key = "Edit" Then
-            Dim oFrm As New Applicationfrm(CStr(e.Cell.Row.Cells("FileName").Value))
-            oFrm.MdiParent = Me
-            oFrm.Show()
+            Using oFrm As New Applicationfrm(CStr(e.Cell.Row.Cells("FileName").Value))
+                oFrm.ShowDialog()
+            End Using
+            If Not _oQueuedApplications.IsFileSystemWatcherAvailable Then
+                _oQueuedApplications.Clear()
+                _oQueuedApplications.LoadExsingQueue()
+            End If
         End If
     End Sub
 #End Region
