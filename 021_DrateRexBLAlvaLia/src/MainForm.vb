@@ -2503,10 +2503,7 @@ Public Class MainForm
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
-            If Not _oQueuedApplications.IsFileSystemWatcherAvailable Then
-                _oQueuedApplications.Clear()
-                _oQueuedApplications.LoadExsingQueue()
-            End If
+            If Not _oQueuedApplications.IsFileSystemWatcherAvailable Then cmdRefreshQueue_Click(sender, EventArgs.Empty)
             NotWorking()
         End Try
     End Sub
@@ -2521,10 +2518,7 @@ Public Class MainForm
             Using oFrm As New Applicationfrm(CStr(e.Cell.Row.Cells("FileName").Value))
                 oFrm.ShowDialog()
             End Using
-            If Not _oQueuedApplications.IsFileSystemWatcherAvailable Then
-                _oQueuedApplications.Clear()
-                _oQueuedApplications.LoadExsingQueue()
-            End If
+            If Not _oQueuedApplications.IsFileSystemWatcherAvailable Then cmdRefreshQueue_Click(sender, EventArgs.Empty)
         End If
     End Sub
 #End Region
