@@ -25,11 +25,19 @@ done
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48"
 cp "$runner"/xunit.console.exe "$runner"/xunit.runner.*.dll tests/bin/Debug/
 cp tests/bin/Debug/RIAA.Tests.dll.config tests/bin/Debug/xunit.console.exe.config
+# The run is judged by the runner's results file, which it writes once every test has run: while
+# the runner process shuts down after that, Mono may abort its timer thread mid-sort, print the
+# trace and exit 1. A failed test gives 1 too (and shows in the file); a runner stopped early
+# leaves no file (or, cancelled, a partial one with another status).
 status=0
 (cd tests/bin/Debug && xvfb-run -a mono xunit.console.exe RIAA.Tests.dll -noshadow -noappdomain -parallel none -xml ../../../testresults/results.xml) || status=$?
-python3 - <<'PY'
-import xml.etree.ElementTree as ET
-a = ET.parse('testresults/results.xml').getroot().find('assembly')
-print(f"{a.get('passed')} passed, {a.get('failed')} failed, {a.get('skipped')} skipped")
+python3 - $status <<'PY'
+import sys, xml.etree.ElementTree as ET
+try:
+    a = ET.parse('testresults/results.xml').getroot().find('assembly')
+    total, failed, errors = (int(a.get(k)) for k in ('total', 'failed', 'errors'))
+except (OSError, ET.ParseError, AttributeError, TypeError) as e:
+    sys.exit(f"no complete results (runner exit status {sys.argv[1]}): {e}")
+print(f"{a.get('passed')} passed, {failed} failed, {a.get('skipped')} skipped")
+sys.exit(0 if sys.argv[1] in ('0', '1') and total > 0 and failed == errors == 0 else 1)
 PY
-exit $status
