@@ -2,6 +2,7 @@ using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace RIAAUser
 {
@@ -55,9 +56,9 @@ namespace RIAAUser
 			{
 				string functionReturnValue = null;
 
-				functionReturnValue = Convert.ToString(oUser.EAPMessagesViewedDate.ToShortDateString());
-				// The date text comes from the current culture, so the filter depends on that
-				// culture's short date format.
+				functionReturnValue = Convert.ToString(oUser.EAPMessagesViewedDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture));
+				// The date text uses the invariant month/day/year form that row filter date
+				// literals expect, whatever the current culture.
 				return Fields.dteSent + " >= #" + functionReturnValue + "# OR " + Fields.dteExpire + " >= #" + functionReturnValue + "#";
 			}
 		}
