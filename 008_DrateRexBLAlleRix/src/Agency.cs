@@ -266,9 +266,9 @@ namespace DrateRex.BL.AlleRix
 		{
 			get
 			{
-				// Returns ZipCode and Zip4 joined with no separator, e.g. "12345" and "6789" give
-				// "123456789", so the getter's output is not the dash form the setter takes.
-				return Conversions.ToString(Operators.ConcatenateObject(oDR["ZipCode"], Zip4));
+				// Returns ZipCode and Zip4 joined with a dash, e.g. "12345" and "6789" give
+				// "12345-6789", the same form the setter takes.
+				return Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(oDR["ZipCode"], "-"), Zip4));
 			}
 			set
 			{
