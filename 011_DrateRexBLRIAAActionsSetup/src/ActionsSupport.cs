@@ -125,8 +125,9 @@ namespace DrateRex.BL.RIAAActionsSetup
         public DataView GetActiveAgencyActions()
         {
 
-            // Reloads from disk each call, replacing oMyData and discarding unsaved edits.
-            this.LoadData();
+            // Loads from disk only when no table is held yet, so unsaved edits are kept.
+            if (this.oMyData == null)
+                this.LoadData();
             System.Data.DataView oView = new System.Data.DataView(oMyData);
             oView.RowFilter = "IsActive = true";
             return oView;
