@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -27,7 +28,7 @@ namespace DrateRex.BL.AlleRix
 				oDV.Table = oMyData;
 				// Finds the year whose StartDate to EndDate range includes the date, both ends
 				// inclusive; when ranges overlap, the first matching row wins.
-				oDV.RowFilter = "#" + TheDate.ToShortDateString() + "# >= StartDate AND #" + TheDate.ToShortDateString() + "# <=EndDate";
+				oDV.RowFilter = "#" + TheDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# >= StartDate AND #" + TheDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# <=EndDate";
 				
 				if (oDV.Count == 0)
 				{

@@ -769,11 +769,11 @@ Public Class Application
                 ' Picks the program year whose StartDate to EndDate range includes the
                 ' application date. If none matches, today's date is tried, and after that the
                 ' current calendar year is used.
-                dvProgramYear.RowFilter = "#" & dteStartDate.ToShortDateString() & "#" & " >= StartDate AND #" & dteStartDate.ToShortDateString() & "# <=EndDate"
+                dvProgramYear.RowFilter = "#" & dteStartDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#" & " >= StartDate AND #" & dteStartDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# <=EndDate"
 
                 'if Program Year is not found for the application start date, try it for current date
                 If dvProgramYear.Count = 0 Then
-                    dvProgramYear.RowFilter = "#" & Now().ToShortDateString() & "#" & " >= StartDate AND #" & Now().ToShortDateString() & "# <=EndDate"
+                    dvProgramYear.RowFilter = "#" & Now().ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#" & " >= StartDate AND #" & Now().ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# <=EndDate"
 
                     'if Program Year is not found for current date, then use current year
                     If dvProgramYear.Count = 0 Then

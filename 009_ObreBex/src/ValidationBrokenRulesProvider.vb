@@ -107,7 +107,7 @@ Partial Public Class ValidationBrokenRulesProvider
             Dim oPY As New SupportingData.ProgramYears
             oPY.LoadExisting()
             Dim App_PY_View As New DataView(oPY.ObjectData)
-            App_PY_View.RowFilter = "#" & _dApplicationDate.ToShortDateString & "# >= StartDate AND #" & _dApplicationDate.ToShortDateString & "# <=EndDate"
+            App_PY_View.RowFilter = "#" & _dApplicationDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# >= StartDate AND #" & _dApplicationDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# <=EndDate"
             If App_PY_View.Count = 0 Then
                 _ProgramYear = 0 'Program year was not found so it is invalid
             Else

@@ -7,6 +7,7 @@ using DrateRex.BL.Security;
 using DrateRex.BL.SecurityBase;
 using System;
 using System.Runtime.CompilerServices;
+using System.Globalization;
 
 namespace SyraBex
 {
@@ -265,7 +266,7 @@ namespace SyraBex
             }
 
             // Both bounds are inclusive, so a date equal to the start or end date matches.
-            strfilter = "dteEffective <= #" + dteDate.ToShortDateString() + "# AND dteEffectiveEndDate >= #" + dteDate.ToShortDateString() + "#";
+            strfilter = "dteEffective <= #" + dteDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# AND dteEffectiveEndDate >= #" + dteDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "#";
             dv.RowFilter = strfilter;
 
             // Returns null when no period covers the date; when several do, the first row in view

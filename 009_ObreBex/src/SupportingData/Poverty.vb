@@ -98,7 +98,7 @@ Namespace SupportingData
                 Return New PovDetail(oRow)
             Else
                 ' Both ends are inclusive; a date equal to the start or end date matches.
-                sFilter = "dteEffective <= #" & dteDate.ToShortDateString & "# AND dteEffectiveEndDate >= #" & dteDate.ToShortDateString & "#"
+                sFilter = "dteEffective <= #" & dteDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# AND dteEffectiveEndDate >= #" & dteDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
                 oView.RowFilter = sFilter
 
                 If oView.Count <= 0 Then
