@@ -111,6 +111,14 @@ Public Class SetupTests
         Assert.Equal(5680, oLookup.GetItem(#3/1/2027#).PerPerson)
         ' The guideline before it now ends the day before.
         Assert.Equal(15650, oLookup.GetItem(#12/31/2026#).Amount)
+        ' A day-first culture does not change which date the lookup reads.
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Assert.Equal(15650, oLookup.GetItem(#12/31/2026#).Amount)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
+        End Try
     End Sub
 
     <Fact>
