@@ -140,7 +140,7 @@ INSERT INTO Messages (MessageKey, AgencyKey, dteMessage, Subject, Message) VALUE
 INSERT INTO IncomePeriods VALUES (1, 'Day', 'Day'), (2, 'Week', 'Week'), (3, 'Month', 'Month'), (4, 'Year', 'Year');
 INSERT INTO MobileCarriers VALUES (1, 'Sample Wireless', 'sms.example.net');
 
--- Setup and administration (issue 13).
+-- Setup and administration.
 INSERT INTO CodeCategories VALUES (1, 'Claim Types'), (4, 'Family Types'), (5, 'Heating Fuels'), (7, 'Income Types'),
  (8, 'Races'), (9, 'Referrals'), (10, 'Claim Status'), (16, 'Dwelling Types'), (17, 'Ownership'), (18, 'Relationships'),
  (20, 'Programs'), (29, 'EAP Application Status'), (30, 'Vendor Types'), (35, 'Summer Fill Status'),
@@ -151,7 +151,7 @@ INSERT INTO EntityTypes VALUES (1, 'Application'), (2, 'Vendor'), (3, 'Agency');
 INSERT INTO DocumentTypes VALUES (1, 'Proof of income', 1), (2, 'Utility bill', 1);
 INSERT INTO DocumentTypeEntityTypes VALUES (1, 1, 1, 1), (2, 2, 1, 0), (3, 2, 2, 0);
 
--- ===== Issue 12: the application (intake) data =====================================================
+-- ===== The application (intake) data =====================================================
 -- Every code has its internal ID (= CodeKey): the client's code lookup (018 Codes) keys a table on
 -- it and finds nothing when two codes share a NULL one.
 UPDATE Codes SET InternalID = CodeKey WHERE InternalID IS NULL;
@@ -169,7 +169,7 @@ INSERT INTO AuditQuestions VALUES (1, 1, 'Was household income verified for all 
 INSERT INTO AuditQuestionAnswers VALUES (1, 1, 'Yes', 1, 1), (2, 1, 'No', 0, 2), (3, 2, 'Yes', 1, 1), (4, 2, 'No', 0, 2),
  (5, 3, 'Yes', 1, 1), (6, 3, 'No', 0, 2);
 
--- ===== Issue 15: report sample data ================================================================
+-- ===== Report sample data ================================================================
 -- Five applications (keys 1501-1505) the reports filter between: two of Monroe Community Action in
 -- program year 2026 at different locations, dates, vendors and ownership, one of its previous year,
 -- one of the state agency, and one that shares an SSN and address with the first; their members,
@@ -268,7 +268,7 @@ INSERT INTO FDActionPlanGoals (FDActionPlanGoalKey, FDActionPlanKey, GoalDuratio
  (1502, 1501, 425, 'B', 'Attend a budgeting class', '2026-04-30 00:00:00', NULL),
  (1503, 1502, 425, 'A', 'Keep the lease', '2026-05-31 00:00:00', NULL);
 
--- ===== Issue 14: transmittals, payments, batch claims, monitoring ==================================
+-- ===== Transmittals, payments, batch claims, monitoring ==================================
 -- The ADMS award and line items the sample fund programs draw from (stubs/ADMS/seed.xml), one
 -- electric vendor with two approved claims not yet on a transmittal (application 1401, Eve Evans of
 -- Monroe Community Action) and a gas vendor with one claim and one of no amount (a moratorium) for
@@ -307,7 +307,7 @@ INSERT INTO MonitorCategories VALUES (1, 'Eligibility'), (2, 'Documentation'), (
 INSERT INTO MonitorInterviewQuestions VALUES (1, 'How are applicants told about the program?', 1),
  (2, 'How are income documents checked?', 1);
 
--- ===== Issue 9: a self-pay vendor (vendor type Self Pay, internal ID 173) with a transmittal of Bob
+-- ===== A self-pay vendor (vendor type Self Pay, internal ID 173) with a transmittal of Bob
 -- Baker's 40-dollar claim not yet sent to fiscal (the self-pay summary of the transmittals sent to
 -- fiscal), and a letter printed for Dee Dunn (1504) whose application was never flagged (the notify
 -- letter flag utility).
@@ -331,7 +331,7 @@ UPDATE Application SET VersionGUID = hex(randomblob(4)) || '-' || hex(randomblob
 INSERT INTO NotificationLetters (NotificationLetterKey, ApplicationKey, AgencyKey, BatchNmbr, PrintNmbr, dtePrinted) VALUES
  (1502, 1504, 1, 1, 1, '2025-12-10 00:00:00');
 
--- ===== Main window (issue 10): the sample vendors have empty text where none was given, as the vendor
+-- ===== Main window: the sample vendors have empty text where none was given, as the vendor
 -- class (006 Vendor) reads its fields without a null check (Vendors screen).
 UPDATE EAPVendor SET Address2 = COALESCE(Address2, ''), Zip4 = COALESCE(Zip4, ''), County = COALESCE(County, 0),
     CountyState = COALESCE(CountyState, ''), CountyName = COALESCE(CountyName, ''), ContactName = COALESCE(ContactName, ''),
@@ -447,7 +447,7 @@ INSERT INTO MasterFundingProgramPIAwards
     WHERE o.ProgramYear = 2026;
 DROP TABLE NewProgramYear;
 
--- ===== Issue 37: the audit trails of claims and matrix scores =====================================
+-- ===== The audit trails of claims and matrix scores =====================================
 -- As SQL Server's triggers, after the sample rows (which carry their own audit rows): a claim added,
 -- changed (amount or status) or deleted, and a change of an application's matrix points, adder or
 -- regular benefit (a new application's first), each with the time and the user the server's

@@ -142,7 +142,7 @@ CREATE TABLE Transmittals (TransmittalKey INTEGER PRIMARY KEY, TransmittalNmbr V
 CREATE TABLE IncomePeriods (IncomeFrequencyTypeKey INTEGER PRIMARY KEY, FrequencyDesc VARCHAR(50), FrequencyName VARCHAR(10));
 CREATE TABLE MobileCarriers (SMSCarrierKey INTEGER PRIMARY KEY, CarrierName VARCHAR(50), EmailDomain VARCHAR(100));
 
--- Setup and administration (issue 13): code categories, master vendors, notifications, settings,
+-- Setup and administration: code categories, master vendors, notifications, settings,
 -- user system versions, application exceptions and document management.
 CREATE TABLE CodeCategories (CategoryKey INTEGER PRIMARY KEY, CategoryDesc VARCHAR(100));
 CREATE TABLE EAPVendorMaster (EAPVendorMasterKey INTEGER PRIMARY KEY, MasterVendorName VARCHAR(100));
@@ -167,7 +167,7 @@ ALTER TABLE AgencyActions ADD COLUMN EnergyEducation BIT DEFAULT 0;
 ALTER TABLE AgencyActions ADD COLUMN EnergyKits BIT DEFAULT 0;
 ALTER TABLE AgencyActions ADD COLUMN FamilyDevelopment BIT DEFAULT 0;
 
--- ===== Issue 12: the application (intake) data =====================================================
+-- ===== The application (intake) data =====================================================
 -- The application tables again, with the columns the client's application classes (019 App) and the
 -- server's validation read and write (they replace the first outline of these tables above), and the
 -- tables of the intake jobs: saved warnings, SSN views, notifications, family development (matrix
@@ -276,7 +276,7 @@ CREATE TABLE ApplicationAudits (ApplicationKey INTEGER PRIMARY KEY, AgencyKey IN
 -- The matrix adder of each county's region (the client's application takes it as its MatrixAdder).
 ALTER TABLE Counties ADD COLUMN RegionalDifferenceAdder MONEY DEFAULT 0;
 
--- ===== Issue 15: report data ======================================================================
+-- ===== Report data ======================================================================
 -- Audit trails of claims and matrix scores, the notification letters printed (one row a print, in
 -- batches), and one view of the application with the head of household, location, county and status
 -- that the report procedures (procs/rpt*_sel.sql) share.
@@ -303,7 +303,7 @@ LEFT JOIN AgencyLocations l ON l.AgencyLocationKey = a.LocationKey
 LEFT JOIN Codes s ON s.CodeKey = a.EAPApplicationStatus
 LEFT JOIN Counties c ON c.CountyKey = a.CountyKey;
 
--- ===== Issue 14: transmittals, payments, batch claims, monitoring ==================================
+-- ===== Transmittals, payments, batch claims, monitoring ==================================
 -- A transmittal's batch (one run of an agency), whether it is a moratorium run, who ran it, when it
 -- went to fiscal and came back from the vendor, and the ADMS draw its claims became.
 ALTER TABLE Transmittals ADD COLUMN BatchNmbr INT;
@@ -345,7 +345,7 @@ CREATE TABLE MonitorSessionComments (SessionCommentKey INTEGER PRIMARY KEY, Sess
 CREATE TABLE MonitorInterviewResponses (InterviewResponseKey INTEGER PRIMARY KEY, SessionKey INT, InterviewQuestionKey INT,
     RespondentFirstName VARCHAR(50), RespondentLastName VARCHAR(50), ResponseText TEXT);
 
--- ===== Main window (issue 10): messages carry their sender and expiry (001 Messages, 029 View Messages) =====
+-- ===== Main window: messages carry their sender and expiry (001 Messages, 029 View Messages) =====
 ALTER TABLE Messages ADD COLUMN FromUserKey INT;
 ALTER TABLE Messages ADD COLUMN dteExpire DATETIME;
 -- Vendors carry the account number and premise code masks the claim entry uses (006 Vendor, 020 claims).
