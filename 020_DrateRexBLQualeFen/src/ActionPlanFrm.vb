@@ -486,7 +486,6 @@ Public Class ActionPlanFrm
         Dim rptFDApPlanSubReportNew As New rptFDActionPlanSubReport
         Dim dvNotesView As New DataView
 
-        'ADDED 7/9 follow the workaround BF 899521
         dtNotesTable = New DataTable
         dtActionTable = New DataTable
 

@@ -393,7 +393,7 @@ Partial Public Class Applicationfrm
     '  Audit tabs.
 
     ''' <summary>
-    ''' This is Nothing until assigned, and the income views at 658 onward work alongside it.
+    ''' This is Nothing until assigned, and the income views below work alongside it.
     ''' </summary>
     Private oIncomeDetails As DrateRex.BL.App.IncomeDetails
     ''' <summary>
@@ -2658,7 +2658,7 @@ Partial Public Class Applicationfrm
                         ' holds the changed counts.
                         _AuditInfo.drInfo(iFindingsCol) += AuditAnswerFindingChange(e.Row.Item(e.Column), e.ProposedValue)
 
-                        ' 31136 Updating Audit answers were getting out of ane when answers were deleted
+                        ' Updating Audit answers were getting out of ane when answers were deleted
                         _AuditDirty = True
                         ' This flag carries the answer change from ColumnChanging to
                         ' ColumnChanged. PopulateAnswers then runs after the new value is
