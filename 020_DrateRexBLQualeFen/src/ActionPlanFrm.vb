@@ -605,7 +605,7 @@ Public Class ActionPlanFrm
             cboGoalDuration.SelectedValue = -1
         Else
             'Set up the dropdown for the first row of the code table
-            cboGoalDuration.SelectedValue = CType(grdActions.ActiveRow.Cells("GoalDurationNumber").Value, Object).ToString
+            cboGoalDuration.SelectedValue = grdActions.ActiveRow.Cells("GoalDurationNumber").Value.ToString
         End If
     End Sub
 
@@ -634,19 +634,19 @@ Public Class ActionPlanFrm
     ''' Goal and revision numbers belong to the plan, so every goal row shows the same values.
     ''' </summary>
     Private Sub grdActions_ActiveRowActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdActions.AfterRowActivate
-        uTxtGoalLetter.Text = CType(grdActions.ActiveRow.Cells("GoalLetter").Value, Object).ToString
-        uTxtGoal.Text = CType(grdActions.ActiveRow.Cells("GoalNarrative").Value, Object).ToString
+        uTxtGoalLetter.Text = grdActions.ActiveRow.Cells("GoalLetter").Value.ToString
+        uTxtGoal.Text = grdActions.ActiveRow.Cells("GoalNarrative").Value.ToString
         uTxtGoalNumber.Text = _GoalNumber.ToString
-        uccTargetDate.Text = CType(grdActions.ActiveRow.Cells("TargetDate").Value, Object).ToString
-        uccCompleteDate.Text = CType(grdActions.ActiveRow.Cells("CompletedDate").Value, Object).ToString
+        uccTargetDate.Text = grdActions.ActiveRow.Cells("TargetDate").Value.ToString
+        uccCompleteDate.Text = grdActions.ActiveRow.Cells("CompletedDate").Value.ToString
         uTxtRevisionNumber.Text = _RevisionNumber.ToString
-        cboGoalDuration.SelectedValue = CType(grdActions.ActiveRow.Cells("GoalDurationNumber").Value, Object)
+        cboGoalDuration.SelectedValue = grdActions.ActiveRow.Cells("GoalDurationNumber").Value
 
     End Sub
 
     Private Sub grdNotes_ActiveRowActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdNotes.AfterRowActivate
-        uTxtNote.Text = CType(grdNotes.ActiveRow.Cells("Narrative").Value, Object).ToString
-        uccNoteDate.Text = CType(grdNotes.ActiveRow.Cells("NoteDate").Value, Object).ToString
+        uTxtNote.Text = grdNotes.ActiveRow.Cells("Narrative").Value.ToString
+        uccNoteDate.Text = grdNotes.ActiveRow.Cells("NoteDate").Value.ToString
 
     End Sub
 

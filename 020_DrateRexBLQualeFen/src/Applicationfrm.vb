@@ -5406,7 +5406,7 @@ Partial Public Class Applicationfrm
             If dtCalc.DefaultView.Count > 0 Then
                 rpt = New rptIncCalc(dtCalc.DefaultView)
 
-                rpt.HOH = CType(_oApplication.HOH, DrateRex.BL.App.Member).FullName
+                rpt.HOH = _oApplication.HOH.FullName
                 ' Address2 and its comma are left out when empty, giving for example "12 Main
                 ' St, Apt 4, Springfield, IL 62701".
                 rpt.Address = _oApplication.Address & ", " & IIf(Me._oApplication.Address2 <> "", _oApplication.Address2 & ", ", "") & _oApplication.City & ", " & _oApplication.State & " " & _oApplication.ZipCode
@@ -5504,7 +5504,7 @@ Partial Public Class Applicationfrm
             strPhone = _oApplication.PhoneNumber
         End Try
 
-        ids.ApplicationInformation.AddApplicationInformationRow(CType(_oApplication.HOH, DrateRex.BL.App.Member).FullName, strAddress, strPhone, curAdult, curChild, "", "", "")
+        ids.ApplicationInformation.AddApplicationInformationRow(_oApplication.HOH.FullName, strAddress, strPhone, curAdult, curChild, "", "", "")
 
         For Each drvCode As DataRowView In _oApplication.PossibleHeatFuelTypes
             ' Every possible fuel type becomes a row, and only the application's own type is
@@ -5659,7 +5659,7 @@ Partial Public Class Applicationfrm
         ddClaimHHMember.DataBindings.Clear()
 
         'i don't really like how this works but if it were not done this way it would look a bit awkward either way
-        If CType(_oApplication.HOH, Member).IsHOH = False Then
+        If _oApplication.HOH.IsHOH = False Then
             MessageBox.Show("The HoH checkbox must be checked on the Members tab for applications HoH.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
@@ -6196,7 +6196,7 @@ Partial Public Class Applicationfrm
                     ' current DisplayValue property and then close the 
                     ' dropdown tool window of the editor button.
                     If calculator IsNot Nothing Then
-                        CType(button, EditorButtonBase).Editor.Value = calculator.DisplayValue
+                        button.Editor.Value = calculator.DisplayValue
                     End If
 
                     button.CloseUp()
@@ -6218,7 +6218,7 @@ Partial Public Class Applicationfrm
         End If
 
         If calculator IsNot Nothing Then
-            Dim editorobj As Object = CType(button, EditorButtonBase).Editor.Value
+            Dim editorobj As Object = button.Editor.Value
 
             If editorobj Is Nothing OrElse editorobj Is DBNull.Value Then
                 calculator.Text = "0"
@@ -6255,7 +6255,7 @@ Partial Public Class Applicationfrm
                     ' current DisplayValue property and then close the 
                     ' dropdown tool window of the editor button.
                     If calculator IsNot Nothing Then
-                        CType(button, EditorButtonBase).Editor.Value = calculator.DisplayValue
+                        button.Editor.Value = calculator.DisplayValue
                     End If
 
                     button.CloseUp()
@@ -6272,7 +6272,7 @@ Partial Public Class Applicationfrm
         End If
 
         If calculator IsNot Nothing Then
-            Dim editorobj As Object = CType(button, EditorButtonBase).Editor.Value
+            Dim editorobj As Object = button.Editor.Value
 
             If editorobj Is Nothing OrElse editorobj Is DBNull.Value Then
                 calculator.Text = "0"
@@ -6353,7 +6353,7 @@ Partial Public Class Applicationfrm
             ' The signer is filled in only while the signature box is empty, so a name the
             ' caseworker typed is never overwritten.
             If cboRelationshipToHOH.Value = 98 And txtApplicationSignedBy.Text = "" Then
-                _oApplication.SignedBy = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).FullName
+                _oApplication.SignedBy = _oApplication.HOH.FullName
             End If
         End If
 
@@ -6475,7 +6475,7 @@ Partial Public Class Applicationfrm
             BindField(txtMembSSN, "Value", _oApplication.Members, "SSN")
             ' CDate throws if ApplicationDate cannot be converted, and then no viewing record is
             ' saved even though the raw SSN bindings are already in place.
-            _oApplication.SaveSSNViewingInfo(oUser.UserKey, _oApplication.ApplicationKey, CDate(_oApplication.ApplicationDate), DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).SSNFormatted, _oApplication.Members.MemberSSNs(True))
+            _oApplication.SaveSSNViewingInfo(oUser.UserKey, _oApplication.ApplicationKey, CDate(_oApplication.ApplicationDate), _oApplication.HOH.SSNFormatted, _oApplication.Members.MemberSSNs(True))
         Else
             BindField(lblHohSsn, "text", _oApplication.HOH, "SSNMaskedFormatted")
             BindField(txtSSN, "value", _oApplication.HOH, "SSNMasked")
@@ -6489,7 +6489,7 @@ Partial Public Class Applicationfrm
     Private Sub cbHoH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbHoH.Click
         Try
             If cbHoH.Checked Then
-                If CType(_oApplication.HOH, Member).IsHOH Then
+                If _oApplication.HOH.IsHOH Then
                     cbHoH.Checked = False
                     MessageBox.Show("Must uncheck the current HoH flag first.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Else
@@ -6497,20 +6497,20 @@ Partial Public Class Applicationfrm
                     ' first income type, filtered to that member. The member therefore needs an
                     ' active grid row and at least one income type entry. Otherwise the exception
                     ' is caught and its message shown.
-                    Dim dv As DataView = New DataView(CType(_oApplication.Members.Item(ugdMembers.ActiveRow.Index).IncomeTypes.Item(0), DrateRex.BL.WelleFen.Base).ObjectData)
+                    Dim dv As DataView = New DataView(_oApplication.Members.Item(ugdMembers.ActiveRow.Index).IncomeTypes.Item(0).ObjectData)
                     dv.RowFilter = "AppMemberKey = " & CStr(_oApplication.Members.Item(ugdMembers.ActiveRow.Index).AppMemberKey)
                     ' The member is flagged before the new HOH object is built from its row, and
                     ' the form is rebound to that object afterwards.
-                    CType(_oApplication.Members.Item(ugdMembers.ActiveRow.Index), Member).IsHOH = True
-                    _oApplication.HOH = New HOH(CType(_oApplication.Members.Item(ugdMembers.ActiveRow.Index), Member).MyRow, dv, _oApplication)
+                    _oApplication.Members.Item(ugdMembers.ActiveRow.Index).IsHOH = True
+                    _oApplication.HOH = New HOH(_oApplication.Members.Item(ugdMembers.ActiveRow.Index).MyRow, dv, _oApplication)
                     BindHOH()
                     BindTab(utcApp.Tabs(0).TabPage, True)
                 End If
             Else
                 ' Unchecking only clears the flag on the current HOH object; it is not replaced
                 ' until another member is checked.
-                If CType(_oApplication.HOH, Member).IsHOH Then
-                    CType(_oApplication.HOH, Member).IsHOH = False
+                If _oApplication.HOH.IsHOH Then
+                    _oApplication.HOH.IsHOH = False
                 End If
             End If
         Catch ex As Exception

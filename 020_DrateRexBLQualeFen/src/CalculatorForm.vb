@@ -34,7 +34,7 @@ Public Class CalculatorForm
     End Property
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' Text that is not a number throws here, and the form stays open.
-        _nAmount = CType(CType(oCalc, Infragistics.Win.UltraWinEditors.UltraWinCalc.UltraCalculator).Text, Double)
+        _nAmount = CType(oCalc.Text, Double)
         _bCanceled = False
         Me.Close()
     End Sub

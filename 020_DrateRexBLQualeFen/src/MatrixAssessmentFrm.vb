@@ -433,7 +433,7 @@ Public Class MatrixAssessmentFrm
 
         If (Not newDT Is Nothing) AndAlso (newDT.Rows.Count > 0) Then
             rpt.txtAssessmentDate.Text = CDate(newDT.Rows(0)("AssessmentDate").ToString()).ToShortDateString()
-            rpt.txtHOH.Text = CType(application.HOH, BL.App.Member).FullNameReversed.ToString()
+            rpt.txtHOH.Text = application.HOH.FullNameReversed.ToString()
             rpt.txtAgencyName.Text = agency.AgencyName
             rpt.txtReportDate.Text = Date.Now.ToShortDateString()
             rpt.LifeAreaTable = newDT

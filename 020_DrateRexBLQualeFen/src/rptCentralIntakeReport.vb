@@ -2162,7 +2162,7 @@ Partial Public Class rptCentralIntakeReport
 
         ' The header line shows the head of household's name reversed. The member row below shows
         ' it in normal order.
-        txtHOH.Value = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).FullNameReversed
+        txtHOH.Value = _oApplication.HOH.FullNameReversed
 
         ' Prints as "Address City, ST  Zip-Zip4", with two spaces before the ZIP. The hyphen is
         ' always added, whatever Zip4 holds.
@@ -2175,21 +2175,21 @@ Partial Public Class rptCentralIntakeReport
         ' description.
         txtPhoneofHOH.Value = "(" & _oApplication.PhoneArea & ")" & Mid$(_oApplication.PhoneNumber, 4, 3) & "-" & Mid$(_oApplication.PhoneNumber, 7, 11) & " - " & Trim$(_oApplication.PhoneDesc)
 
-        txtHHMemberH.Value = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).FullName
+        txtHHMemberH.Value = _oApplication.HOH.FullName
         ' This lookup is by internal ID and returns a description, while Ethnicity and Race2 are
         ' looked up by key. Each field has to keep the lookup that matches the kind of value it
         ' stores.
-        txtHealthIns.Value = oCodes.CodeDescByInternalID(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).InsuranceType)
+        txtHealthIns.Value = oCodes.CodeDescByInternalID(_oApplication.HOH.InsuranceType)
         ' Only "M" and "F" are mapped. Any other gender value prints blank.
-        txtSexMembers.Value = IIf(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).Gender = "M", "Male", _
-            IIf(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).Gender = "F", "Female", ""))
-        txtDOBMember.Value = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).BirthdateString
-        txtEducationMember.Value = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).SchoolYears
-        txtDisMember.Value = IIf(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).Disabled = True, "X", "")
-        txtSSNMember.Value = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).SSNFormatted
-        txtVetMember.Value = IIf(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).Veteran = True, "X", "")
-        txtEthnicity.Value = oCodes.CodeNameByKey(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).Ethnicity)
-        txtRaceMember.Value = oCodes.CodeNameByKey(DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).Race2)
+        txtSexMembers.Value = IIf(_oApplication.HOH.Gender = "M", "Male", _
+            IIf(_oApplication.HOH.Gender = "F", "Female", ""))
+        txtDOBMember.Value = _oApplication.HOH.BirthdateString
+        txtEducationMember.Value = _oApplication.HOH.SchoolYears
+        txtDisMember.Value = IIf(_oApplication.HOH.Disabled = True, "X", "")
+        txtSSNMember.Value = _oApplication.HOH.SSNFormatted
+        txtVetMember.Value = IIf(_oApplication.HOH.Veteran = True, "X", "")
+        txtEthnicity.Value = oCodes.CodeNameByKey(_oApplication.HOH.Ethnicity)
+        txtRaceMember.Value = oCodes.CodeNameByKey(_oApplication.HOH.Race2)
 
         ' iPos is the next free member row, from 0 to 6. It only advances when a non-HOH member is
         ' written.
@@ -2251,7 +2251,7 @@ Partial Public Class rptCentralIntakeReport
         ' The monthly cost goes to the control as is, with no currency formatting here.
         txtAmount.Value = _oApplication.DwellingMonthlyCost
         ' Income types come from the head of household only, not from the other members.
-        txtIncome.Value = DirectCast(_oApplication.HOH, DrateRex.BL.App.Member).IncomeTypesString
+        txtIncome.Value = _oApplication.HOH.IncomeTypesString
         txtWorking.Value = oCodes.CodeNameByKey(_oApplication.EmploymentType)
         txtBenefits.Value = IIf(_oApplication.HaveBenefits = True, "Yes", "No")
         ' Job length is also assigned raw, with no formatting or unit added.

@@ -1974,7 +1974,7 @@ Partial Public Class rptEAPApplicationLetterReport
                 Me.lblAdditionalMembers.Visible = True
                 ' Clone copies only the column layout of the first member's data, not its rows, so
                 ' the table starts empty.
-                tblMembers = CType(_oApplication.Members.Item(0), DrateRex.BL.WelleFen.Base).ObjectData.Clone()
+                tblMembers = _oApplication.Members.Item(0).ObjectData.Clone()
                 ' A DataColumn can belong to only one DataTable, so these columns are created
                 ' fresh within this call before being added.
                 tblMembers.Columns.Add(dcEthnicity)
