@@ -167,7 +167,6 @@ Public Class ActionPlanFrm
         Me.grdNotes.DataBind()
         ControlActivation("Notes")
         returnNotesDT = actionPlanNoteDT
-        returnNotesDT = actionPlanNoteDT
 
     End Sub
 
@@ -203,8 +202,7 @@ Public Class ActionPlanFrm
             formclose()
 
         Else
-            Dim response As DialogResult
-            response = MessageBox.Show("All changes will not be saved! you do not have permission granted by system administrator", "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("All changes will not be saved! you do not have permission granted by system administrator", "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End If
         ' Close runs after either branch.
@@ -213,7 +211,6 @@ Public Class ActionPlanFrm
     End Sub
     Private Sub formclose()
         Dim response As DialogResult
-        response = New DialogResult
         response = MessageBox.Show("Save Changes?", "EVDELIN", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
         If response = DialogResult.Yes Then
             ' A key below 1 means the plan does not exist yet. SaveNewActionPlan returns the new
@@ -486,16 +483,11 @@ Public Class ActionPlanFrm
         Dim rptFDApPlanSubReportNew As New rptFDActionPlanSubReport
         Dim dvNotesView As New DataView
 
-        dtNotesTable = New DataTable
-        dtActionTable = New DataTable
-
         dtNotesTable = CType(grdNotes.DataSource, DataTable)
         dtActionTable = CType(grdActions.DataSource, DataTable)
 
         iCountGoals = 0
 
-        dtBeginningTable = New DataTable
-        dvBeg = New DataView
         beginString = String.Empty
         goalString = String.Empty
         dvBeg = CType(Me.cboInitialThreshold.DataSource, DataView)
@@ -592,7 +584,6 @@ Public Class ActionPlanFrm
     Private Sub LoadGoalDurations()
         'Loading for Goal Duration varies based on Grid vs individual row, so handled separately
 
-        Dim goalInt As Integer = 0
         DurationInfo.Table = FDservice.LoadMatrixCodeData()
         DurationInfo.RowFilter = "CategoryKey = 55"
 

@@ -91,23 +91,17 @@ Public Class AddNewAppFrm
                 Clear()
                 'Set the focus to the SSN text box.
                 txtSSN.Focus()
-            Catch rx As App.ZalvaRioException
-                Dim x As App.ZalvaRioException = rx
-
+            Catch ex As App.ZalvaRioException
                 MessageBox.Show("The SSN for this HOH is on the restricted list." & vbCrLf & _
                                 "You do not have the proper security privileges to view/edit applications " & _
                                 "when the HOH's SSN is on the restricted list.", _
                                 "Restricted SSN", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Show()
-            Catch hemx As App.RIAAHOHAlreadyExistsException
-                Dim x As App.RIAAHOHAlreadyExistsException = hemx
-
-                MessageBox.Show(x.Message, "HOH already exists", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As App.RIAAHOHAlreadyExistsException
+                MessageBox.Show(ex.Message, "HOH already exists", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Show()
-            Catch hmxx As App.RIAAHOHMatchesMemberException
-                Dim x As App.RIAAHOHMatchesMemberException = hmxx
-
-                MessageBox.Show(x.Message, "HOH matches a member", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As App.RIAAHOHMatchesMemberException
+                MessageBox.Show(ex.Message, "HOH matches a member", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Show()
 
             Catch ex As Exception

@@ -1849,11 +1849,10 @@ Partial Public Class Applicationfrm
             ' _ProgramYears is set here only on the path with no import exception.
             _ProgramYears = New ProgramYears(_Agency.CurrentProgramYear)
         Catch ex As DrateRex.BL.App.RIAAPossibleImportException
-            Dim dtAppImport As RIAAPossibleImportException = DirectCast(ex, DrateRex.BL.App.RIAAPossibleImportException)
             'We are right in the middle of startup. If we let the form show itself, we run into problems
             Dim dtSelectedApp As Integer
             Dim bIsNotesImport As Boolean
-            Dim fiiImportSelect As ImportApplicationFrm = New ImportApplicationFrm(dtAppImport.ObjectData)
+            Dim fiiImportSelect As ImportApplicationFrm = New ImportApplicationFrm(ex.ObjectData)
             If fiiImportSelect.ShowDialog() = DialogResult.OK Then
                 dtSelectedApp = fiiImportSelect.SelectedApplication
                 bIsNotesImport = fiiImportSelect.ImportNotes
@@ -5159,69 +5158,36 @@ Partial Public Class Applicationfrm
         'The first word of the name of the report will also identify it as an ACT or EAP
         'report respectively. i.e. 'EAP Client Group Data', 'ACT HOH')
         If (_oApplication.ApplicationDate <= CDate("5/31/2005")) Then
-            Dim EapTypeApp As App.Application
-            EapTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix(EapTypeApp)
-            _oApplication = EapTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix(_oApplication)
         ElseIf (_oApplication.ApplicationDate > CDate("5/31/2005") And _oApplication.ApplicationDate <= CDate("09/30/2005")) Then
-            Dim EapTypeApp As App.Application
-            EapTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2005(EapTypeApp)
-            _oApplication = EapTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2005(_oApplication)
         ElseIf (_oApplication.ApplicationDate >= CDate("10/01/2005") And _oApplication.ApplicationDate <= CDate("5/31/2006")) Then
-            Dim EapTypeApp As App.Application
-            EapTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2006(EapTypeApp)
-            _oApplication = EapTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2006(_oApplication)
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2006") And _oApplication.ApplicationDate <= CDate("5/31/2007")) Then
-            Dim EapTypeApp As App.Application
-            EapTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2007(EapTypeApp)
-            _oApplication = EapTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2007(_oApplication)
             'NEW ADDITION 
             '2008
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2007") And _oApplication.ProgramYear = 2008) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2008(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2008(_oApplication)
             'NEW ADDITION 
             '2009
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2008") And _oApplication.ProgramYear = 2009) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2009(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2009(_oApplication)
             'NEW ADDITION 
             '2010
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2009") And _oApplication.ProgramYear = 2010) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2010(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2010(_oApplication)
             'NEW ADDITION 
             '2011
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2010") And _oApplication.ProgramYear = 2011) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2011(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2011(_oApplication)
             '2012
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2011") And _oApplication.ProgramYear = 2012) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2012(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2012(_oApplication)
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2012") And _oApplication.ProgramYear = 2013) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2013(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2013(_oApplication)
         ElseIf (_oApplication.ApplicationDate >= CDate("06/01/2013") And _oApplication.ProgramYear = 2014) Then
-            Dim EAPTypeApp As App.Application
-            EAPTypeApp = _oApplication
-            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2014(EAPTypeApp)
-            _oApplication = EAPTypeApp
+            rptEAPBenefitMatrix = New rptEAPBenefitMatrix2014(_oApplication)
         End If
 
         'Run Report
@@ -5395,7 +5361,6 @@ Partial Public Class Applicationfrm
                 BindIncomeCalculator()
             End If
 
-            dtCalc = New DataTable
             ' Filtering a copy leaves the row filter of the on-screen view unchanged.
             dtCalc = dvIncomeDetails.Table.Copy
 
@@ -5665,7 +5630,6 @@ Partial Public Class Applicationfrm
         End If
 
         Try
-            Dim iHCAp As Integer = -1
             Dim strVendorKeys As String = ""
 
             For Each clm As Claim In _oApplication.Claims

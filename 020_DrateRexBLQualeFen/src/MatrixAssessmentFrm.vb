@@ -424,9 +424,7 @@ Public Class MatrixAssessmentFrm
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Dim rpt As rptFamDevMatrix = New rptFamDevMatrix()
-        Dim ds As DataSet = New DataSet()
-        Dim dView As DataView = New DataView()
-        Dim newDT As DataTable = New DataTable()
+        Dim newDT As DataTable
         ' The report prints the table the grid currently shows, including edits that have not been
         ' saved.
         newDT = CType(Me.grdLifeAreas.DataSource, DataTable)
