@@ -5662,7 +5662,7 @@ Partial Public Class Applicationfrm
                     ' IIf returns 1 or 0 here, which becomes True or False when assigned to
                     ' the Boolean.
                     bHeat = IIf(_oApplication.ElectricEAPVendorKey > 0 AndAlso
-                                (_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(17) OrElse _oApplication.HeatEAPVendorKey > 0), 1, 0)
+                                (_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeElectric) OrElse _oApplication.HeatEAPVendorKey > 0), 1, 0)
                 Case Else
                     bHeat = True
             End Select

@@ -1749,12 +1749,12 @@ Partial Public Class rptEAPApplicationLetterReport
             Me.lblTANFX.Value = IIf(_oApplication.TANF, "X", "")
             ' TANF and Non-TANF are opposites, so exactly one of the two is marked.
             Me.lblNonTANFX.Value = IIf(_oApplication.TANF = False, "X", "")
-            Me.lblMobileHomeX.Value = IIf(_oApplication.DwellingType = _oApplication.Codes.KeyByInternalID(76), "X", "")
-            Me.lblSiteSingleX.Value = IIf(_oApplication.DwellingType = _oApplication.Codes.KeyByInternalID(77), "X", "")
-            Me.lblSiteMutliX.Value = IIf(_oApplication.DwellingType = _oApplication.Codes.KeyByInternalID(78), "X", "")
-            Me.lblOwnX.Value = IIf(_oApplication.OwnershipType = _oApplication.Codes.KeyByInternalID(80), "X", "")
-            Me.lblRentX.Value = IIf(_oApplication.OwnershipType = _oApplication.Codes.KeyByInternalID(81), "X", "")
-            Me.lblShelterX.Value = IIf(_oApplication.OwnershipType = _oApplication.Codes.KeyByInternalID(82), "X", "")
+            Me.lblMobileHomeX.Value = IIf(_oApplication.DwellingType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.DwellingTypeMobileHome), "X", "")
+            Me.lblSiteSingleX.Value = IIf(_oApplication.DwellingType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.DwellingTypeSiteBuiltSingle), "X", "")
+            Me.lblSiteMutliX.Value = IIf(_oApplication.DwellingType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.DwellingTypeSiteBuiltMultiUnit), "X", "")
+            Me.lblOwnX.Value = IIf(_oApplication.OwnershipType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.OwnershipOwn), "X", "")
+            Me.lblRentX.Value = IIf(_oApplication.OwnershipType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.OwnershipRent), "X", "")
+            Me.lblShelterX.Value = IIf(_oApplication.OwnershipType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.OwnershipShelter), "X", "")
             Me.lblNonSubX.Value = IIf(_oApplication.Subsidized = False, "X", "")
 
             ' With Subsidized False and HeatIncludedInRent False, none of these three is marked.
@@ -1763,21 +1763,21 @@ Partial Public Class rptEAPApplicationLetterReport
             Me.lblSubNoHeatX.Value = IIf(_oApplication.Subsidized = True And _oApplication.HeatIncludedInRent = False, "X", "")
             Me.lblSubHeatX.Value = IIf(_oApplication.Subsidized = True And _oApplication.HeatIncludedInRent = True, "X", "")
 
-            Me.lblKeroseneX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(12), "X", "")
-            Me.lblLPGasX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(13), "X", "")
-            Me.lblOilX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(14), "X", "")
-            Me.lblWoodX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(15), "X", "")
-            Me.lblCoalX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(16), "X", "")
-            Me.lblElectricX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(17), "X", "")
-            Me.lblNaturalGasX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(2), "X", "")
+            Me.lblKeroseneX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeKerosene), "X", "")
+            Me.lblLPGasX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeLPGas), "X", "")
+            Me.lblOilX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeOil), "X", "")
+            Me.lblWoodX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeWood), "X", "")
+            Me.lblCoalX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeCoal), "X", "")
+            Me.lblElectricX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeElectric), "X", "")
+            Me.lblNaturalGasX.Value = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.HeatFuelTypeNaturalGas), "X", "")
             Me.txtSecondaryFuel.Value = _oApplication.Codes.CodeDescByInternalID(_oApplication.SecondaryHeatFuelType)
 
-            Me.lblSingleFX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(35), "X", "")
-            Me.lblSingleMX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(36), "X", "")
-            Me.lbl2AdultsX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(38), "X", "")
-            Me.lblSinglePersonX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(39), "X", "")
-            Me.lbl2ParentX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(37), "X", "")
-            Me.lblOtherX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(40), "X", "")
+            Me.lblSingleFX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.FamilyTypeSingleFemale), "X", "")
+            Me.lblSingleMX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.FamilyTypeSingleMale), "X", "")
+            Me.lbl2AdultsX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.FamilyTypeTwoAdults), "X", "")
+            Me.lblSinglePersonX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.FamilyTypeSinglePerson), "X", "")
+            Me.lbl2ParentX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.FamilyTypeTwoParent), "X", "")
+            Me.lblOtherX.Value = IIf(_oApplication.FamilyType = _oApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.FamilyTypeOther), "X", "")
 
             ' If several referrals share a code, the last one in the collection sets the date.
             For Each oReferral In _oApplication.Referrals
