@@ -134,7 +134,7 @@ Public Class ApplicantSearchFrm
         Dim iApplicationKey As Integer
         Dim bShouldLoadClient As Boolean = True
 
-        Dim va As Applicationfrm = Nothing
+        Dim oApplicationFrm As Applicationfrm = Nothing
         Try
             Working()
             oUser.ChangeAppStatus(Me, "Loading application ...")
@@ -159,7 +159,7 @@ Public Class ApplicantSearchFrm
             End If
             ' A key of 0 means nothing was chosen, so no form is created.
             If Not iApplicationKey = 0 Then
-                va = New Applicationfrm(iApplicationKey, bShouldLoadClient)
+                oApplicationFrm = New Applicationfrm(iApplicationKey, bShouldLoadClient)
                 ' The box is cleared only after the form was created, so a key that fails stays
                 ' visible for correction.
                 uteApplicationKey.Text = ""
@@ -185,14 +185,14 @@ Public Class ApplicantSearchFrm
         ' disposed whether or not ShowDialog throws.
         Try
 
-            If Not va Is Nothing Then
+            If Not oApplicationFrm Is Nothing Then
                 If bShouldLoadClient Then
-                    va.ShowDialog()
+                    oApplicationFrm.ShowDialog()
                 End If
             End If
         Finally
-            If Not va Is Nothing Then
-                va.Dispose()
+            If Not oApplicationFrm Is Nothing Then
+                oApplicationFrm.Dispose()
             End If
         End Try
 

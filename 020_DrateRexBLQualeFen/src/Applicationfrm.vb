@@ -468,7 +468,7 @@ Partial Public Class Applicationfrm
     ''' </summary>
     Public ActiveMaskValidate As Boolean = False
     Private _Load As Boolean = True
-    Private g As Boolean
+    Private _bMembersBound As Boolean
 
     ''' <summary>
     ''' These tables start empty and belong to this form instance alone, so other forms never see
@@ -1850,19 +1850,19 @@ Partial Public Class Applicationfrm
             _ProgramYears = New ProgramYears(_Agency.CurrentProgramYear)
         Catch ex As DrateRex.BL.App.RIAAPossibleImportException
             'We are right in the middle of startup. If we let the form show itself, we run into problems
-            Dim dtSelectedApp As Integer
+            Dim nSelectedApp As Integer
             Dim bIsNotesImport As Boolean
-            Dim fiiImportSelect As ImportApplicationFrm = New ImportApplicationFrm(ex.ObjectData)
-            If fiiImportSelect.ShowDialog() = DialogResult.OK Then
-                dtSelectedApp = fiiImportSelect.SelectedApplication
-                bIsNotesImport = fiiImportSelect.ImportNotes
+            Dim oImportFrm As ImportApplicationFrm = New ImportApplicationFrm(ex.ObjectData)
+            If oImportFrm.ShowDialog() = DialogResult.OK Then
+                nSelectedApp = oImportFrm.SelectedApplication
+                bIsNotesImport = oImportFrm.ImportNotes
             End If
             ' The import dialog is shown and disposed here, before this form has finished
             ' construction.
-            fiiImportSelect.Dispose()
-            fiiImportSelect = Nothing
-            If dtSelectedApp <> 0 Then 'This isn't a user import
-                _oApplication = New App.Application(dtSelectedApp, bIsNotesImport, nProgramType, ProgramYear)
+            oImportFrm.Dispose()
+            oImportFrm = Nothing
+            If nSelectedApp <> 0 Then 'This isn't a user import
+                _oApplication = New App.Application(nSelectedApp, bIsNotesImport, nProgramType, ProgramYear)
 
                 ' The label reflects the vendor sponsorship of the imported source record.
                 If _oApplication.VendorSponsoredProgramKey > 0 Then
@@ -2703,7 +2703,7 @@ Partial Public Class Applicationfrm
     ''' </summary>
     Private Sub BindHOH()
         Dim bHohHasInfo As Boolean = False
-        Dim bAppIsNew As Boolean = False
+        Dim bAppHasKey As Boolean = False
         For Each o As Object In _oApplication.Members
             'Loop through members to see if hoh has info
             If (o.AppMemberKey > 0) Then
@@ -2758,7 +2758,7 @@ Partial Public Class Applicationfrm
         bHohHasInfo = IIf(_oApplication.HOH.PersonKey > 0, True, False)
         ' True when the application already has a key above zero; with bHohHasInfo this picks the
         ' HoHIsEditable branch below.
-        bAppIsNew = IIf(_oApplication.ApplicationKey > 0, True, False)
+        bAppHasKey = IIf(_oApplication.ApplicationKey > 0, True, False)
 
         BindField(txtLastName, "text", _oApplication.HOH, "LastName")
         BindField(txtFirstName, "text", _oApplication.HOH, "FirstName")
@@ -2877,7 +2877,7 @@ Partial Public Class Applicationfrm
         BindField(cboMobileCarrier, "enabled", _oApplication, "IsSharedEnabled")
         BindField(AppNotificationEmailTxt, "enabled", _oApplication, "IsSharedEnabled")
         'HoH is always editable on a old or new application
-        If bAppIsNew Or bHohHasInfo Then
+        If bAppHasKey Or bHohHasInfo Then
             ' The application has a key or the HOH has a person key, so the HOH fields follow
             ' HoHIsEditable.
             BindField(txtAnnualIncome, "enabled", _oApplication, "HoHIsEditable")
@@ -3017,7 +3017,7 @@ Partial Public Class Applicationfrm
         BindField(btnRemoveMember, "enabled", _oApplication, "CanClickSharedButtons")
 
         ' Set only after all member bindings are in place.
-        g = True
+        _bMembersBound = True
     End Sub
 
 #Region "Data Members"
@@ -4153,25 +4153,25 @@ Partial Public Class Applicationfrm
     End Sub
 
     Private Sub btnRemoveMember_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveMember.Click
-        Dim oMembers As Member
+        Dim oMember As Member
         Try
             If ugdMembers.ActiveRow Is Nothing Then
                 MessageBox.Show("Please select a member to remove.", "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return
             End If
 
-            oMembers = _oApplication.Members(ugdMembers.ActiveRow.Index)
+            oMember = _oApplication.Members(ugdMembers.ActiveRow.Index)
 
             ' The head of household cannot be removed. The check comes before the confirmation
             ' prompt.
-            If oMembers.IsHOH Then
-                MessageBox.Show("This person " & vbCrLf & "Name: " & oMembers.FullName & vbCrLf & "SSN: " & oMembers.SSNFormatted & vbCrLf & "is the current head of household member and cannot be removed.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            If oMember.IsHOH Then
+                MessageBox.Show("This person " & vbCrLf & "Name: " & oMember.FullName & vbCrLf & "SSN: " & oMember.SSNFormatted & vbCrLf & "is the current head of household member and cannot be removed.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Return
             End If
 
-            If MessageBox.Show("Do you really want to remove the member: " & vbCrLf & "Name: " & oMembers.FullName & vbCrLf & "SSN: " & oMembers.SSNFormatted, "RIAA", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Do you really want to remove the member: " & vbCrLf & "Name: " & oMember.FullName & vbCrLf & "SSN: " & oMember.SSNFormatted, "RIAA", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 Working()
-                _oApplication.Members.Remove(oMembers)
+                _oApplication.Members.Remove(oMember)
 
                 ' Runs after the member is gone, so claims stop referencing the removed member.
                 ClearInvalidClaimMembers()
@@ -4191,7 +4191,7 @@ Partial Public Class Applicationfrm
 
         Finally
             NotWorking()
-            oMembers = Nothing
+            oMember = Nothing
 
         End Try
     End Sub
@@ -5040,14 +5040,14 @@ Partial Public Class Applicationfrm
         Dim row As Integer = 0
         Dim dtTemp As DataTable = _oApplication.Actions.ActionsData
 
-        Dim dvPX As DataView = _oApplication.PossibleActions
+        Dim dvPossibleActions As DataView = _oApplication.PossibleActions
         Dim CountRemaining As Integer = dtTemp.Rows.Count
         Dim Filter As String = " "
 
         ' Both tables are sorted by ActionKey so that the n-th filtered PossibleActions row lines
         ' up with the n-th recorded action when the dates are copied across below. The copy loop
         ' depends on this pairing holding row for row.
-        dvPX.Sort = "ActionKey ASC"
+        dvPossibleActions.Sort = "ActionKey ASC"
         For Each rowtemp As DataRow In dtTemp.Rows
             eventCode = CInt(rowtemp.Item("ActionKey").ToString())
             ' The last key gets no trailing OR. For keys 3 and 7 the filter becomes " ActionKey =
@@ -5060,10 +5060,10 @@ Partial Public Class Applicationfrm
             CountRemaining = CountRemaining - 1
         Next
 
-        dvPX.RowFilter = Filter
-        Dim dtPx As DataTable = dvPX.ToTable()
+        dvPossibleActions.RowFilter = Filter
+        Dim dtPossibleActions As DataTable = dvPossibleActions.ToTable()
 
-        dtPx.Columns.Add("dteAction")
+        dtPossibleActions.Columns.Add("dteAction")
         Dim dv1 As New DataView(dtTemp)
         dv1.Sort = "ActionKey ASC"
         dtTemp = dv1.ToTable()
@@ -5072,14 +5072,14 @@ Partial Public Class Applicationfrm
             ' Dates are reduced to the short date form of the current culture before being placed
             ' in the report table.
             dateTemp = DateTime.Parse(dateTemp).ToShortDateString()
-            dtPx.Rows(row).Item("dteAction") = dateTemp
+            dtPossibleActions.Rows(row).Item("dteAction") = dateTemp
 
             row = row + 1
         Next
         Dim rptAppActions As New rptAppActionsReport(_oApplication)
         Try
             oUser.ChangeAppStatus(Me, "Printing Application Actions Report")
-            rptAppActions.DataSource = dtPx
+            rptAppActions.DataSource = dtPossibleActions
             rptAppActions.Run()
             ZennoLio.ReportViewer.ViewReport(rptAppActions.Document)
         Catch ex As Exception
@@ -5400,9 +5400,9 @@ Partial Public Class Applicationfrm
     End Sub
 
     Private Sub PrintLandlordAffidavit()
-        Dim ids As New DrateRex.BL.App.LandlordAffidavitData
-        Dim curAdult As Integer = 0
-        Dim curChild As Integer = 0
+        Dim dsAffidavit As New DrateRex.BL.App.LandlordAffidavitData
+        Dim nAdults As Integer = 0
+        Dim nChildren As Integer = 0
 
         Dim bIsLL As Boolean = False
 
@@ -5426,9 +5426,9 @@ Partial Public Class Applicationfrm
         For Each member As Member In _oApplication.Members
             ' Members under 18 count as children, and those 18 and over as adults.
             If member.Age < 18 Then
-                curChild += 1
+                nChildren += 1
             Else
-                curAdult += 1
+                nAdults += 1
             End If
         Next
 
@@ -5469,35 +5469,35 @@ Partial Public Class Applicationfrm
             strPhone = _oApplication.PhoneNumber
         End Try
 
-        ids.ApplicationInformation.AddApplicationInformationRow(_oApplication.HOH.FullName, strAddress, strPhone, curAdult, curChild, "", "", "")
+        dsAffidavit.ApplicationInformation.AddApplicationInformationRow(_oApplication.HOH.FullName, strAddress, strPhone, nAdults, nChildren, "", "", "")
 
         For Each drvCode As DataRowView In _oApplication.PossibleHeatFuelTypes
             ' Every possible fuel type becomes a row, and only the application's own type is
             ' flagged True.
-            ids.HeatingSources.AddHeatingSourcesRow(drvCode("CodeDescription").ToString, IIf(drvCode("CodeKey") = _oApplication.HeatFuelType, True, False))
+            dsAffidavit.HeatingSources.AddHeatingSourcesRow(drvCode("CodeDescription").ToString, IIf(drvCode("CodeKey") = _oApplication.HeatFuelType, True, False))
         Next
 
         For Each drvCode As DataRowView In _oApplication.PossibleDwellingTypes
-            ids.DwellingTypes.AddDwellingTypesRow(drvCode("CodeDescription").ToString, IIf(drvCode("CodeKey") = _oApplication.DwellingType, True, False))
+            dsAffidavit.DwellingTypes.AddDwellingTypesRow(drvCode("CodeDescription").ToString, IIf(drvCode("CodeKey") = _oApplication.DwellingType, True, False))
         Next
 
-        Dim _assembly As System.Reflection.Assembly
-        _assembly = System.Reflection.Assembly.GetExecutingAssembly()
-        Dim _textStreamReader As StreamReader
+        Dim oAssembly As System.Reflection.Assembly
+        oAssembly = System.Reflection.Assembly.GetExecutingAssembly()
+        Dim oReader As StreamReader
         ' This name must match the embedded resource's namespace and file name. If it does
         ' not, GetManifestResourceStream returns Nothing and the StreamReader constructor
         ' throws.
-        _textStreamReader = New StreamReader(_assembly.GetManifestResourceStream("DrateRex.BL.QualeFen.LandlordAffidavit.rdlc"))
+        oReader = New StreamReader(oAssembly.GetManifestResourceStream("DrateRex.BL.QualeFen.LandlordAffidavit.rdlc"))
         Dim str As String
-        str = _textStreamReader.ReadToEnd()
+        str = oReader.ReadToEnd()
 
 
-        DrateRex.BL.GardeRex.SSRS.ReportViewer.ShowReport("Landlord Affidavit", str, ids, Nothing, True)
+        DrateRex.BL.GardeRex.SSRS.ReportViewer.ShowReport("Landlord Affidavit", str, dsAffidavit, Nothing, True)
     End Sub
 
     Private Sub PrintAll()
         ' A new PrinterSettings carries the default printer's name.
-        Dim p As New PrinterSettings()
+        Dim oPrinterSettings As New PrinterSettings()
         Dim rpt As rptEAPApplicationLetterReport
         Dim rptIndApp As rptIndividualApplicantNotificationReport
 
@@ -5506,7 +5506,7 @@ Partial Public Class Applicationfrm
         Try
             rptIndApp = New rptIndividualApplicantNotificationReport(_oApplication)
             'make sure the report prints to the printer if it's not default
-            rptIndApp.Document.Printer.PrinterName = p.PrinterName
+            rptIndApp.Document.Printer.PrinterName = oPrinterSettings.PrinterName
             oUser.ChangeAppStatus(Me, "Printing EAP Application Notification")
             rptIndApp.Run()
             ' The first argument False prints without showing a print dialog.
@@ -5514,7 +5514,7 @@ Partial Public Class Applicationfrm
 
             rpt = New rptEAPApplicationLetterReport(_oApplication, False)
             'make sure the report prints to the printer if it's not default
-            rpt.Document.Printer.PrinterName = p.PrinterName
+            rpt.Document.Printer.PrinterName = oPrinterSettings.PrinterName
             oUser.ChangeAppStatus(Me, "Printing EAP Application Letter Size")
             rpt.Run()
             rpt.Document.Print(False, True)
@@ -5524,7 +5524,7 @@ Partial Public Class Applicationfrm
             ' letter is disposed before the variable is reused.
             rpt = New rptEAPApplicationLetterReport(_oApplication, True)
             'make sure the report prints to the printer if it's not default
-            rpt.Document.Printer.PrinterName = p.PrinterName
+            rpt.Document.Printer.PrinterName = oPrinterSettings.PrinterName
             oUser.ChangeAppStatus(Me, "Printing Copy of EAP Application Letter Size")
             rpt.Run()
             rpt.Document.Print(False, True)
@@ -5561,7 +5561,7 @@ Partial Public Class Applicationfrm
 
             oUser.ChangeAppStatus(Me, "Printing EAP Benefit Matrix")
             'make sure the report prints to the printer if it's not default
-            rptEAPBenefitMatrix.Document.Printer.PrinterName = p.PrinterName
+            rptEAPBenefitMatrix.Document.Printer.PrinterName = oPrinterSettings.PrinterName
             rptEAPBenefitMatrix.Run()
             rptEAPBenefitMatrix.Document.Print(False, True)
 
@@ -5613,7 +5613,7 @@ Partial Public Class Applicationfrm
     End Sub
 
     Private Sub SaveApplication()
-        Dim sFund As Boolean = True
+        Dim bSummerFill As Boolean = True
         Dim bElectric As Boolean = True
         Dim bHeat As Boolean = True
 
@@ -5644,9 +5644,9 @@ Partial Public Class Applicationfrm
             ' other status passes.
             Select Case _oApplication.SummerFillStatus
                 Case 191, 192
-                    sFund = IIf(_oApplication.HeatEAPVendorKey > 0, True, False)
+                    bSummerFill = IIf(_oApplication.HeatEAPVendorKey > 0, True, False)
                 Case Else
-                    sFund = True
+                    bSummerFill = True
             End Select
 
             Select Case _oApplication.SummerCoolStatus
@@ -5668,7 +5668,7 @@ Partial Public Class Applicationfrm
             End Select
 
 
-            If bHeat = False Or sFund = False Or bElectric = False Then
+            If bHeat = False Or bSummerFill = False Or bElectric = False Then
                 MessageBox.Show("There must be a Utility Provider selected for this application.", "Error", MessageBoxButtons.OK,
                                 MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 ' Exit Try skips the save but still reaches the rebinding after End Try.
@@ -6137,8 +6137,8 @@ Partial Public Class Applicationfrm
     ''' </summary>
     Private Sub txtAnnualIncome_AfterEditorButtonCloseUp(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txtAnnualIncome.AfterEditorButtonCloseUp
         Try
-            Dim oCalc As Infragistics.Win.EditorWithMask = CType(e.Button.Editor, Infragistics.Win.EditorWithMask)
-            If oCalc IsNot Nothing Then oCalc.SelectAll()
+            Dim oEditor As Infragistics.Win.EditorWithMask = CType(e.Button.Editor, Infragistics.Win.EditorWithMask)
+            If oEditor IsNot Nothing Then oEditor.SelectAll()
         Catch ex As InvalidOperationException
 
         End Try
@@ -6199,8 +6199,8 @@ Partial Public Class Applicationfrm
     End Sub
     Private Sub txtMembAnnualIncome_AfterEditorButtonCloseUp(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txtMembAnnualIncome.AfterEditorButtonCloseUp
         Try
-            Dim oCalc As Infragistics.Win.EditorWithMask = CType(e.Button.Editor, Infragistics.Win.EditorWithMask)
-            If oCalc IsNot Nothing Then oCalc.SelectAll()
+            Dim oEditor As Infragistics.Win.EditorWithMask = CType(e.Button.Editor, Infragistics.Win.EditorWithMask)
+            If oEditor IsNot Nothing Then oEditor.SelectAll()
         Catch ex As InvalidOperationException
 
         End Try
@@ -6626,7 +6626,7 @@ Partial Public Class Applicationfrm
 		Dim nPaymentAmount As Decimal
 		Dim nHowOften As Decimal
 		Dim nTimeFrame As Decimal
-		Dim nTimeType As String = ""
+		Dim sTimeType As String = ""
 		Dim nTypeDivision As Decimal = 1D
 		Dim nRoundedTotalPayment As Decimal = 0
 
@@ -6650,13 +6650,13 @@ Partial Public Class Applicationfrm
 
 				With Me.cboTimeType
 					If .SelectedRow Is Nothing Then
-						nTimeType = "Blank"
+						sTimeType = "Blank"
 					Else
-						nTimeType = CStr(.SelectedRow.Cells("FrequencyName").Value)
+						sTimeType = CStr(.SelectedRow.Cells("FrequencyName").Value)
 					End If
 				End With
 
-				Select Case nTimeType
+				Select Case sTimeType
 
 					Case "Day"
 						'divide out total days by 1
@@ -7687,8 +7687,8 @@ Partial Public Class Applicationfrm
 
     Private Sub uBtnPrintScoreSheet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uBtnPrintScoreSheet.Click
 
-        Dim t3, t4, t5 As DataTable
-        Dim sdv As New DataView
+        Dim t3, dtHeadings, dtScores As DataTable
+        Dim dvScores As New DataView
         Dim oFD As New FamilyDevelopmentMatrix
         Dim ds As DataSet
         Dim rep As New rptFDScoreSheet
@@ -7744,33 +7744,33 @@ Partial Public Class Applicationfrm
 
         'load the tables up
         t3 = ds.Tables(0)
-        t4 = ds.Tables(1)
-        t5 = ds.Tables(2)
+        dtHeadings = ds.Tables(1)
+        dtScores = ds.Tables(2)
 
         'create columns to capture the essence
-        t5.Columns.Add("Points2")
-        t5.Columns.Add("Points3")
-        t5.Columns.Add("Points4")
-        t5.Columns.Add("ThresholdDescription3")
-        t5.Columns.Add("ThresholdDescription4")
-        t5.Columns.Add("ThresholdDescription5")
-        t5.Columns.Add("Totals2")
-        t5.Columns.Add("Totals3")
-        t5.Columns.Add("Totals4")
-        t5.Columns.Add("Totals5")
+        dtScores.Columns.Add("Points2")
+        dtScores.Columns.Add("Points3")
+        dtScores.Columns.Add("Points4")
+        dtScores.Columns.Add("ThresholdDescription3")
+        dtScores.Columns.Add("ThresholdDescription4")
+        dtScores.Columns.Add("ThresholdDescription5")
+        dtScores.Columns.Add("Totals2")
+        dtScores.Columns.Add("Totals3")
+        dtScores.Columns.Add("Totals4")
+        dtScores.Columns.Add("Totals5")
 
         k = 2
         l = 4
 
         'get the Points info into the populated columns
         While k <= 4
-            sdv.Table = t5
-            sdv.RowFilter = "ColumnDetailNumber = " & k.ToString
-            For i = 0 To sdv.Count - 1
+            dvScores.Table = dtScores
+            dvScores.RowFilter = "ColumnDetailNumber = " & k.ToString
+            For i = 0 To dvScores.Count - 1
 
                 'This just works! '
-                t5.Rows(i)(l + 3) = sdv(i)("ThresholdDescription")
-                t5.Rows(i)(l) = sdv(i)("Points")
+                dtScores.Rows(i)(l + 3) = dvScores(i)("ThresholdDescription")
+                dtScores.Rows(i)(l) = dvScores(i)("Points")
 
 
             Next
@@ -7778,22 +7778,22 @@ Partial Public Class Applicationfrm
             l = l + 1
         End While
 
-        ' Only ColumnDetailNumber 1 rows are kept, so they must be the first rows of t5 for the
+        ' Only ColumnDetailNumber 1 rows are kept, so they must be the first rows of dtScores for the
         ' copied values to line up.
-        sdv.RowFilter = "ColumnDetailNumber = " & 1
-        t5 = sdv.ToTable
+        dvScores.RowFilter = "ColumnDetailNumber = " & 1
+        dtScores = dvScores.ToTable
 
         ' Sums columns 3 to 6 and puts each total in the first row, 7 columns to the right.
         c = 3
         Do
-            For Each dr In t5.Rows
+            For Each dr In dtScores.Rows
                 accumulator = accumulator + IIf(IsDBNull(dr(c)), 0, dr(c))
 
             Next
             ' Needs at least three rows. When row 2 of a column is empty, nothing is written and
             ' that sum carries into the next column.
-            If Not IsDBNull(t5.Rows(2)(c)) Then
-                t5.Rows(0)(c + 7) = accumulator
+            If Not IsDBNull(dtScores.Rows(2)(c)) Then
+                dtScores.Rows(0)(c + 7) = accumulator
                 accumulator = 0
             End If
 
@@ -7804,14 +7804,14 @@ Partial Public Class Applicationfrm
         rep.txtAgencyName.Text = _Agency.AgencyName
         rep.txtName.Text = _oApplication.HOH.FullNameReversed
         rep.txtReportDate.Text = Date.Today.ToShortDateString
-        ' t4 must have at least one row holding the column headings.
-        rep.txtColumn2.Text = t4.Rows(0)("Column2").ToString
-        rep.txtColumn3.Text = t4.Rows(0)("Column3").ToString
-        rep.txtColumn4.Text = t4.Rows(0)("Column4").ToString
-        rep.txtColumn5.Text = t4.Rows(0)("Column5").ToString
+        ' dtHeadings must have at least one row holding the column headings.
+        rep.txtColumn2.Text = dtHeadings.Rows(0)("Column2").ToString
+        rep.txtColumn3.Text = dtHeadings.Rows(0)("Column3").ToString
+        rep.txtColumn4.Text = dtHeadings.Rows(0)("Column4").ToString
+        rep.txtColumn5.Text = dtHeadings.Rows(0)("Column5").ToString
 
 
-        rep.DataSource = t5
+        rep.DataSource = dtScores
 
         rep.Run()
 

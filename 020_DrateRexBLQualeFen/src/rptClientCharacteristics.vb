@@ -1918,7 +1918,7 @@ Public Class rptClientCharacteristics
         Dim intAge45to54 As Integer = 0
         Dim intAge55to69 As Integer = 0
         Dim dblIncome As Decimal = 0
-        Dim Members As BL.App.Member
+        Dim oMember As BL.App.Member
         Dim arrIncomeKeys() As String
         Dim iKey As Integer
         Dim i As Integer
@@ -2177,22 +2177,22 @@ Public Class rptClientCharacteristics
         End If
 
         i = 0
-        For Each Members In _oApplication.Members
+        For Each oMember In _oApplication.Members
             ' The head of household was already counted above, so members flagged IsHOH are
             ' skipped here; without this check that person would be counted twice in every total.
-            If Not (Members.IsHOH) Then
-                Select Case Members.Gender
+            If Not (oMember.IsHOH) Then
+                Select Case oMember.Gender
                     Case "M"
                         iMale = iMale + 1
                     Case "F"
                         iFemale = iFemale + 1
                 End Select
 
-                intDisabled = intDisabled + IIf(Members.Disabled = True, 1, 0)
-                intHealthInsurance = intHealthInsurance + IIf(oCodes.CodeDescByInternalID(Members.InsuranceType) = "None", 0, 1)
+                intDisabled = intDisabled + IIf(oMember.Disabled = True, 1, 0)
+                intHealthInsurance = intHealthInsurance + IIf(oCodes.CodeDescByInternalID(oMember.InsuranceType) = "None", 0, 1)
 
 
-                Select Case Members.Age
+                Select Case oMember.Age
                     Case 0 To 5
                         intAge0to5 = intAge0to5 + 1
                     Case 6 To 11
@@ -2210,8 +2210,8 @@ Public Class rptClientCharacteristics
                 End Select
 
                 ''populates income sources on form with X
-                If Not Members.IncomeTypeKeysString.Equals("") Then
-                    arrIncomeKeys = Members.IncomeTypeKeysString.Split(",")
+                If Not oMember.IncomeTypeKeysString.Equals("") Then
+                    arrIncomeKeys = oMember.IncomeTypeKeysString.Split(",")
 
                     For iKey = 0 To arrIncomeKeys.Length - 1
                         ' Entries are read the same way as for the head of household: an empty
@@ -2233,7 +2233,7 @@ Public Class rptClientCharacteristics
 
                     ' Member income is added only for members whose income key string is not
                     ' empty.
-                    dblIncome = dblIncome + Members.AnnualIncome
+                    dblIncome = dblIncome + oMember.AnnualIncome
 
                 End If
 
@@ -2241,11 +2241,11 @@ Public Class rptClientCharacteristics
 
                 ' Members use the same one-box-per-person rule as the head of household: a non-"B"
                 ' Ethnicity goes to Hispanic, and an unlisted Race2 goes to Other.
-                ethnRace = oCodes.CodeNameByKey(Members.Race2)
+                ethnRace = oCodes.CodeNameByKey(oMember.Race2)
                 Select Case ethnRace
                     Case "A"
                         'White
-                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(oMember.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intWhiteNotHispanic = intWhiteNotHispanic + 1
                         Else
@@ -2254,7 +2254,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case "B"
                         'Black
-                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(oMember.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intBlackNotHispanic = intBlackNotHispanic + 1
                         Else
@@ -2263,7 +2263,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case "C"
                         'asian
-                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(oMember.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intAsianPacificIslander = intAsianPacificIslander + 1
                         Else
@@ -2272,7 +2272,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case "E"
                         'native american
-                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(oMember.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intNativeAmericanAlaskan = intNativeAmericanAlaskan + 1
                         Else
@@ -2281,7 +2281,7 @@ Public Class rptClientCharacteristics
                         End If
                     Case Else
                         'other
-                        If oCodes.CodeNameByKey(Members.Ethnicity).Equals("B") Then
+                        If oCodes.CodeNameByKey(oMember.Ethnicity).Equals("B") Then
                             'Not Hispanic
                             intOtherEthnRace = intOtherEthnRace + 1
                         Else
@@ -2291,9 +2291,9 @@ Public Class rptClientCharacteristics
                 End Select
 
 
-                If Members.Age > 24 Then
+                If oMember.Age > 24 Then
                     'Education Level
-                    Select Case Members.SchoolYears
+                    Select Case oMember.SchoolYears
                         Case 0 To 8
                             'Check 1st box
                             i0to8 = i0to8 + 1
