@@ -17,7 +17,7 @@ Public Class HOH
             ' Race2 is set only for this one license, while Ethnicity below is set for every
             ' user.
             If oUser.UserLicense.Equals("EvvaRex") Then Race2 = _oMyApplication.Codes.KeyByInternalID(308)
-            Ethnicity = _oMyApplication.Codes.KeyByInternalID(295)
+            Ethnicity = _oMyApplication.Codes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.EthinicityNotHispanic)
         End If
     End Sub
 

@@ -176,9 +176,9 @@ Public Class Payments
                     oDV.RowFilter = "VendorCode = '" & oRw("VendorCode") & "'"
                     If oDV.Count > 0 Then
                         If Not IsDBNull(oDV(0).Row("VendorTypeCK")) Then
-                            ' Only vendors whose VendorTypeCK equals the code key for internal
-                            ' ID 173 are collected for the second report.
-                            If oDV(0).Row("VendorTypeCK") = oCodes.KeyByInternalID(173) Then
+                            ' Only vendors whose VendorTypeCK is the self-pay vendor type are
+                            ' collected for the second report.
+                            If oDV(0).Row("VendorTypeCK") = oCodes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.VendorTypeSelfPay) Then
                                 If sVendorCodes Is Nothing Then
                                     ReDim Preserve sVendorCodes(0)
                                     sVendorCodes(sVendorCodes.Length - 1) = oRw("VendorCode")

@@ -975,11 +975,11 @@ Namespace App
                 ' "Ineligible" is compared as the text "True" or "False". Any other value,
                 ' including DBNull (whose ToString is empty), asserts nothing.
                 If IneligibleClientInfo.FirstOrDefault()("Ineligible").ToString() = "True" Then
-                    ' The rule is broken only while EAPStatus differs from the code for internal
-                    ' ID 161. The two branches differ only in the fourth argument.
-                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(161), True, False, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
+                    ' The rule is broken only while EAPStatus is not the denied status. The two
+                    ' branches differ only in the fourth argument.
+                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied), True, False, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
                 ElseIf IneligibleClientInfo.FirstOrDefault()("Ineligible").ToString() = "False" Then
-                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(161), True, True, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
+                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied), True, True, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
                 End If
             End If
         End Sub
@@ -1116,10 +1116,10 @@ Namespace App
             Dim bSummerFillApproved As Boolean
             Dim bLocalFundApproved As Boolean
 
-            bEAPapproved = _oApplication.EAPStatus = _oApplication.Codes.KeyByInternalID(160)
-            bSummerCoolApproved = _oApplication.SummerCoolStatus = _oApplication.Codes.KeyByInternalID(195)
-            bSummerFillApproved = _oApplication.SummerFillStatus = _oApplication.Codes.KeyByInternalID(191)
-            bLocalFundApproved = _oApplication.LocalFundingProgram = _oApplication.Codes.KeyByInternalID(231)
+            bEAPapproved = _oApplication.EAPStatus = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)
+            bSummerCoolApproved = _oApplication.SummerCoolStatus = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusApproved)
+            bSummerFillApproved = _oApplication.SummerFillStatus = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusApproved)
+            bLocalFundApproved = _oApplication.LocalFundingProgram = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.LocalFundingApproved)
 
             _oApplication.AssertRule(RULE_EAPAPPROVEDSTATUSREQUIREDCOOL, bSummerCoolApproved And Not bEAPapproved, True, False, "Set the Summer Cool Status to something other than 'APPROVED' or set the EAP Status to 'APPROVED' to resolve this error.", "")
             _oApplication.AssertRule(RULE_EAPAPPROVEDSTATUSREQUIREDFILL, bSummerFillApproved And Not bEAPapproved, True, False, "Set the Summer Fill Status to something other than 'APPROVED' or set the EAP Status to 'APPROVED' to resolve this error.", "")
@@ -1187,15 +1187,15 @@ Namespace App
         Public Sub ValidateInoperableHeatSource()
             Dim bHasHeating As Boolean
             Dim bHasElectric As Boolean
-            Dim totalHeat As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(46)).Select(Function(clm) clm.ClaimAmount).Sum())
-            Dim totalElectric As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(45)).Select(Function(clm) clm.ClaimAmount).Sum())
+            Dim totalHeat As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)).Select(Function(clm) clm.ClaimAmount).Sum())
+            Dim totalElectric As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)).Select(Function(clm) clm.ClaimAmount).Sum())
 
-            ' With heat fuel set to the code for internal ID 17, only electric claims are counted,
+            ' With heat fuel set to electric, only electric claims are counted,
             ' and only their total above ProgramElectricAdder matters. With an adder of 100, an
             ' electric total of 80 does not break the rule and 120 does. For any other fuel, any
             ' positive heating-claim total counts.
-            bHasHeating = IIf(_oApplication.HeatFuelType <> _oApplication.Codes.KeyByInternalID(17) AndAlso totalHeat > 0, True, False)
-            bHasElectric = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(17) AndAlso Convert.ToDouble(totalElectric) > oUser.ProgramElectricAdder, True, False)
+            bHasHeating = IIf(_oApplication.HeatFuelType <> _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) AndAlso totalHeat > 0, True, False)
+            bHasElectric = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) AndAlso Convert.ToDouble(totalElectric) > oUser.ProgramElectricAdder, True, False)
             _oApplication.AssertRule(RULE_HEAT_SOURCE_INOPERABLE_WITH_NON_ZERO_CLAIMS, Not _oApplication.IsHeatSourceOperable AndAlso (bHasHeating OrElse bHasElectric),
                                             True, False,
                                             RULE_HEAT_SOURCE_INOPERABLE_WITH_NON_ZERO_CLAIMS, "")
@@ -1221,15 +1221,15 @@ Namespace App
             Select Case _oApplication.ProgramYear
                 Case 2013, 2014
                     nMaxBenefit = _
-                    oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(2), _oApplication.ProgramYear)
+                    oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis), _oApplication.ProgramYear)
 
                 Case Else
                     'assumes 2012 FY / program year is user based selection on info page and is
                     '   totla of current Crisis FP and Special Crisis  FP for determing the max 
                     '   benefit crisis amount allowed
                     nMaxBenefit = _
-                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(2), _oApplication.ProgramYear) + _
-                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(269), _oApplication.ProgramYear)
+                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis), _oApplication.ProgramYear) + _
+                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis), _oApplication.ProgramYear)
             End Select
 
             bMaxAmtExceed = Convert.ToDouble(_oApplication.BenefitCrisis) > nMaxBenefit

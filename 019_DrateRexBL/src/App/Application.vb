@@ -2552,7 +2552,7 @@ Public Property UtilityProviders() As String
                 ' Each internal ID is mapped to a code key through _oCodes before comparing. Or
                 ' does not short-circuit, so all four status getters run, and each one writes 0
                 ' into a null status column.
-                Return EAPStatus = _oCodes.KeyByInternalID(160) Or SummerCoolStatus = _oCodes.KeyByInternalID(195) Or SummerFillStatus = _oCodes.KeyByInternalID(191) Or LocalFundingProgram = _oCodes.KeyByInternalID(231)
+                Return EAPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved) Or SummerCoolStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusApproved) Or SummerFillStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusApproved) Or LocalFundingProgram = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.LocalFundingApproved)
             End Get
         End Property
 

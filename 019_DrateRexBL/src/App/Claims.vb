@@ -243,7 +243,7 @@ Namespace App
                 ' A count of one right after an add means this was the first claim. With status
                 ' 366, a note is forced onto the application using the same arm-then-AddNew
                 ' pattern as this collection.
-                If Me.List.Count = 1 AndAlso Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(366) Then
+                If Me.List.Count = 1 AndAlso Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold) Then
                     'means this is the first entry to Claims Page
                     'force in note that this is the moratorium claim
                     Me._oMyApplication.Notes.ValidAddNew = True
@@ -351,18 +351,18 @@ Namespace App
 
                     Select Case Me._oMyApplication.ProgramYear
                         Case 2013, 2014
-                            If (((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) Or (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46))) And _
-                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)) Or (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)))) Then
+                            If (((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) Or (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel))) And _
+                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)))) Then
 
                                 nHeatingElectricAmt += [oClaim].ClaimAmount
                             End If
                         Case Else
 
-                            If (((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) Or (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46))) And _
-                                        ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)) Or _
-                                         (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)) Or _
-                                         (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(267)) Or _
-                                         (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(269)))) Then
+                            If (((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) Or (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel))) And _
+                                        ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or _
+                                         (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)) Or _
+                                         (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular)) Or _
+                                         (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis)))) Then
 
                                 nHeatingElectricAmt += [oClaim].ClaimAmount
                             End If
@@ -384,7 +384,7 @@ Namespace App
 
                 For Each oClaim As Claim In Me.List
 
-                    If oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2) Then
+                    If oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis) Then
                         nCurrentCrisisAmt += [oClaim].ClaimAmount
                     End If
 
@@ -403,7 +403,7 @@ Namespace App
 
                 For Each oClaim As Claim In Me.List
 
-                    If oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1) Then
+                    If oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular) Then
                         nRegularAmt += [oClaim].ClaimAmount
                     End If
 
@@ -558,7 +558,7 @@ Namespace App
         End Sub
 
         Public Sub ValidateTotalClaimAmount()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
+            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             ' This check and ValidateTotalDollarsUsed bracket the same sum from both sides. With
             ' BenefitCrisis 100 and BenefitRegular 400, heating and electric claims totaling 520
             ' trip this rule, 480 trip the other, and exactly 500 trips neither. Both apply only
@@ -570,7 +570,7 @@ Namespace App
         End Sub
 
         Public Sub ValidateTotalCrisisClaimAmount()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
+            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             Dim bIsCrisisAmountMoreThanCrisisBenefit As Boolean = (Me.CurrentCrisisAmountOnClaims > Me._oMyApplication.BenefitCrisis)
             Me._oMyApplication.AssertRule("Invalid total Crisis claim amount.", (bIsOnHold And bIsCrisisAmountMoreThanCrisisBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
                                           Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
@@ -578,7 +578,7 @@ Namespace App
         End Sub
 
         Public Sub ValidateTotalRegularClaimAmount()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
+            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             Dim bIsRegularAmountMoreThanRegularBenefit As Boolean = (Me.CurrentRegularAmountOnClaims > Me._oMyApplication.BenefitRegular)
             Me._oMyApplication.AssertRule("Invalid total Regular claim amount.", (bIsOnHold And bIsRegularAmountMoreThanRegularBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
                                           Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
@@ -596,13 +596,13 @@ Namespace App
                 Return
             End If
 
-            nEmergencyProgramKey = Me._oFundPrograms.KeyByInternalID(269)
+            nEmergencyProgramKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis)
 
             ' Sums claims in funds 269 and 2. The rule fires only when that sum is positive and
             ' either the EV or HV denial key is 411.
             dClaimAmountTotal = CDec(Aggregate claimrow As Claim In Me _
-                                     Where (claimrow.EAPFPKey = Me._oFundPrograms.KeyByInternalID(269)) Or _
-                                           (claimrow.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)) _
+                                     Where (claimrow.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis)) Or _
+                                           (claimrow.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)) _
                                      Into Sum(claimrow.ClaimAmount))
 
             If dClaimAmountTotal > 0 Then
@@ -637,11 +637,11 @@ Namespace App
             ' The warning applies only under status 160 and when the heat fuel type is not id 17.
             ' It also needs a type 46 claim, no qualifying type 45 claim, and electricity not
             ' included in rent.
-            bIsWarningAboutElectric = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160)) And _
-                                        (Me._oMyApplication.HeatFuelType <> Me._oMyApplication.Codes.KeyByInternalID(17))
+            bIsWarningAboutElectric = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)) And _
+                                        (Me._oMyApplication.HeatFuelType <> Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric))
 
             For Each oClaim As Claim In Me.List
-                If oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46) Then
+                If oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel) Then
                     bHasHeatingClaim = True
                 End If
             Next
@@ -651,7 +651,7 @@ Namespace App
                     ' Only a type 45 claim of at least 75 counts as the companion claim. For
                     ' example, a type 46 claim plus a type 45 claim of 60 still warns, while 75
                     ' does not.
-                    If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) And (oClaim.ClaimAmount >= 75) Then
+                    If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And (oClaim.ClaimAmount >= 75) Then
                         bHasElectricClaim = True
                     End If
                 Next
@@ -668,7 +668,7 @@ Namespace App
         End Sub
 
         Public Sub ValidateTotalDollarsUsed()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(160))
+            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             Dim bIsCombinedClaimAmountMoreThanCombinedBenefits As Boolean = (Me.CurrentHeatingElectricAmountOnClaims < (Me._oMyApplication.BenefitRegular + Me._oMyApplication.BenefitCrisis))
             Me._oMyApplication.AssertRule("Total EAP Benefit not distributed", (bIsOnHold And bIsCombinedClaimAmountMoreThanCombinedBenefits), True, True, _
                  "The total EAP Benefit amount has not been distributed among the entered claim amounts for Heating Fuel & Electricity.", "")
@@ -696,7 +696,7 @@ Namespace App
 
             Try
                 For Each oClaim As Claim In Me.List
-                    If oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(48) Then
+                    If oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeAirCon) Then
                         bHasAirConditionerClaim = True
                     End If
                 Next
@@ -816,7 +816,7 @@ Namespace App
         Public Sub ValidateOnHoldClaims()
             ' Applies only under status 366, where every claim must carry a zero amount and must
             ' not be marked Landlord.
-            If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(366) Then
+            If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold) Then
                 Return
             End If
 
@@ -861,9 +861,9 @@ Namespace App
                             ' Other years also take fund 269, and the regular lines likewise add
                             ' fund 267 to funds 1 and 5.
                             Case 2013, 2014
-                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) And _
-                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)) Or _
-                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(6))) Then
+                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And _
+                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)) Or _
+                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevCrisis))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -871,10 +871,10 @@ Namespace App
                                     End If
                                 End If
                             Case Else
-                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) And _
-                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)) Or _
-                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(6)) Or _
-                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(269))) Then
+                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And _
+                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)) Or _
+                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevCrisis)) Or _
+                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -887,9 +887,9 @@ Namespace App
                         Select Case Me._oMyApplication.ProgramYear
                             Case 2013, 2014
 
-                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) And _
-                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)) Or _
-                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(5))) Then
+                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And _
+                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or _
+                                (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevRegular))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -898,10 +898,10 @@ Namespace App
                                 End If
                             Case Else
 
-                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(45)) And _
-                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)) Or _
-                                 (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(267)) Or _
-                                 (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(5))) Then
+                                If (oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And _
+                                ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or _
+                                 (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular)) Or _
+                                 (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevRegular))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -913,9 +913,9 @@ Namespace App
                     Case PrintClaimType.HeatingCrisis
                         Select Case Me._oMyApplication.ProgramYear
                             Case 2013, 2014
-                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46)) And _
-                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)) Or _
-                                    (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(6)))) Then
+                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And _
+                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)) Or _
+                                    (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevCrisis)))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -923,10 +923,10 @@ Namespace App
                                     End If
                                 End If
                             Case Else
-                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46)) And _
-                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(2)) Or _
-                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(6)) Or _
-                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(269)))) Then
+                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And _
+                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis)) Or _
+                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevCrisis)) Or _
+                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis)))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -939,9 +939,9 @@ Namespace App
                     Case PrintClaimType.HeatingRegular
                         Select Case Me._oMyApplication.ProgramYear
                             Case 2013, 2014
-                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46)) And _
-                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)) Or _
-                                    (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(5)))) Then
+                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And _
+                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or _
+                                    (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevRegular)))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -949,10 +949,10 @@ Namespace App
                                     End If
                                 End If
                             Case Else
-                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(46)) And _
-                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)) Or _
-                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(267)) Or _
-                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(5)))) Then
+                                If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And _
+                                    ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)) Or _
+                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular)) Or _
+                                     (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevRegular)))) Then
                                     dClaimAmount += oClaim.ClaimAmount
                                     dTaxAmount += oClaim.TaxAmount
                                     If Not bPrintClaimFound Then
@@ -965,30 +965,30 @@ Namespace App
                     Case PrintClaimType.SummerCool
                         ' Only type 56 claims add money to the summer line. Types 48 and 47 in
                         ' funds 4 or 8 add unit counts and a date only.
-                        If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(56)) And _
-                           ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(4)) Or _
-                           (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(8)))) Then
+                        If ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeCoolElectric)) And _
+                           ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.SummerCool)) Or _
+                           (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevSummerCool)))) Then
                             dClaimAmount += oClaim.ClaimAmount
                             dTaxAmount += oClaim.TaxAmount
                             If Not bPrintClaimFound Then
                                 oPrintClaim = FillClaimData(oClaim, oPrintClaimType)
                             End If
-                        ElseIf ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(48)) And _
-                              ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(4)) Or _
-                               (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(8)))) Then
+                        ElseIf ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeAirCon)) And _
+                              ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.SummerCool)) Or _
+                               (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevSummerCool)))) Then
                             nNumAirConCk += oClaim.UnitCount
                             ' The date is taken from whichever unit claim comes last in list
                             ' order.
                             dteSummerChk = oClaim.dteClaim
-                        ElseIf ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(47)) And _
-                               ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(4)) Or _
-                               (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(8)))) Then
+                        ElseIf ((oClaim.ClaimTypeCK = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeFans)) And _
+                               ((oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.SummerCool)) Or _
+                               (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevSummerCool)))) Then
                             nNumFansCk += oClaim.UnitCount
                             dteSummerChk = oClaim.dteClaim
                         End If
                     Case PrintClaimType.SummerFill
                         ' Summer fill takes every claim in fund 3, whatever its claim type.
-                        If (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(3)) Then
+                        If (oClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.SummerFill)) Then
                             dClaimAmount += oClaim.ClaimAmount
                             dTaxAmount += oClaim.TaxAmount
                             If Not bPrintClaimFound Then
@@ -1122,19 +1122,19 @@ Namespace App
                 Select Case _oMyApplication.ProgramYear
                     Case 2013, 2014
                         For Each existingClaim As Claim In Me.List
-                            If existingClaim.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(45) Then
-                                If existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1) Or _
-                                    existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(5) Then
+                            If existingClaim.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Then
+                                If existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular) Or _
+                                    existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevRegular) Then
                                     nRegularAmtClaimed += existingClaim.ClaimAmount
                                 End If
                             End If
                         Next
                     Case Else
                         For Each existingClaim As Claim In Me.List
-                            If existingClaim.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(45) Then
-                                If existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(1) Or _
-                               existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(267) Or _
-                               existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(5) Then
+                            If existingClaim.ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Then
+                                If existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular) Or _
+                               existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyRegular) Or _
+                               existingClaim.EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.LevRegular) Then
                                     nRegularAmtClaimed += existingClaim.ClaimAmount
                                 End If
                             End If
@@ -1146,8 +1146,8 @@ Namespace App
                     .ApplicationKey = _oMyApplication.ApplicationKey()
                     .dteClaim = Now()
                     .IsLandLord = False
-                    .ClaimStatusCK = _oMyApplication.Codes.KeyByInternalID(31)
-                    .EAPFPKey = Me._oFundPrograms.KeyByInternalID(1)
+                    .ClaimStatusCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimStatusActive)
+                    .EAPFPKey = Me._oFundPrograms.KeyByInternalID(FundingSource.CommonInternalIDs.Regular)
                     .LocationKey = oUser.CurrentLocationKey
                     .UserKey = oUser.UserKey
                     .EAPVendorKey = -1
@@ -1161,23 +1161,23 @@ Namespace App
                     ' of BenefitRegular when the heat fuel type is id 17, or ElectricAdder
                     ' otherwise. Status 366 forces a zero amount in either case.
                     If Me.ClaimCount = 0 AndAlso Not Me._oMyApplication.ElectricIncludedInRent Then
-                        .ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(45)
-                        If _oMyApplication.HeatFuelType = _oMyApplication.Codes.KeyByInternalID(17) Then
-                            If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(366) Then
+                        .ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)
+                        If _oMyApplication.HeatFuelType = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) Then
+                            If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold) Then
                                 .ClaimAmount = _oMyApplication.BenefitRegular
                             Else
                                 .ClaimAmount = 0
                             End If
                         Else
-                            If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(366) Then
+                            If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold) Then
                                 .ClaimAmount = _oMyApplication.ElectricAdder
                             Else
                                 .ClaimAmount = 0
                             End If
                         End If
                     ElseIf Me.ClaimCount = 1 OrElse Me._oMyApplication.ElectricIncludedInRent Then
-                        .ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(46)
-                        If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(366) Then
+                        .ClaimTypeCK = _oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)
+                        If Me._oMyApplication.EAPStatus <> Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold) Then
                             .ClaimAmount = _oMyApplication.BenefitRegular - nRegularAmtClaimed
                         Else
                             .ClaimAmount = 0

@@ -112,9 +112,9 @@ Public Class Matrix
                 ' reset. Between 126 and 150 on applications dated before 10/1/2005, no status is
                 ' changed.
                 If decIncome > 150 Then
-                    _oMyApp.EAPStatus = _oMyApp.Codes.KeyByInternalID(161)  'Not Eligible
-                    _oMyApp.SummerCoolStatus = _oMyApp.Codes.KeyByInternalID(196)
-                    _oMyApp.SummerFillStatus = _oMyApp.Codes.KeyByInternalID(192)
+                    _oMyApp.EAPStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied)  'Not Eligible
+                    _oMyApp.SummerCoolStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusDenied)
+                    _oMyApp.SummerFillStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusDenied)
                 Else
                     If _oMyApp.ApplicationDate >= #10/1/2005# Then
                         If decIncome <= 150 Then bShouldgetEAP = True
@@ -122,11 +122,11 @@ Public Class Matrix
                         If decIncome <= 125 Then bShouldgetEAP = True
                     End If
                     If bShouldgetEAP Then
-                        _oMyApp.EAPStatus = _oMyApp.Codes.KeyByInternalID(160)  'Qualified
-                        ' Summer statuses move only from their ineligible code to the eligible
-                        ' one. Any other status a user has set is kept.
-                        If _oMyApp.SummerCoolStatus = _oMyApp.Codes.KeyByInternalID(196) Then _oMyApp.SummerCoolStatus = _oMyApp.Codes.KeyByInternalID(201)
-                        If _oMyApp.SummerFillStatus = _oMyApp.Codes.KeyByInternalID(192) Then _oMyApp.SummerFillStatus = _oMyApp.Codes.KeyByInternalID(200)
+                        _oMyApp.EAPStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)  'Qualified
+                        ' Summer statuses move only from Denied to Not Applying For. Any other
+                        ' status a user has set is kept.
+                        If _oMyApp.SummerCoolStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusDenied) Then _oMyApp.SummerCoolStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusNotApplyingFor)
+                        If _oMyApp.SummerFillStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusDenied) Then _oMyApp.SummerFillStatus = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusNotApplyingFor)
                     End If
                 End If
             End If
@@ -158,7 +158,7 @@ Public Class Matrix
                 oRow("PointAward") = 0
 
                 'only do points if is eligible for EAP and is not 
-                If decIncome <= 150 And _oMyApp.EAPStatus <> _oMyApp.Codes.KeyByInternalID(161) And _oMyApp.OwnershipType <> _oMyApp.Codes.KeyByInternalID(82) And _
+                If decIncome <= 150 And _oMyApp.EAPStatus <> _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) And _oMyApp.OwnershipType <> _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.OwnershipShelter) And _
                 (Not (_oMyApp.HeatIncludedInRent And _oMyApp.ElectricIncludedInRent) Or _oMyApp.ProgramYear < 2011) Then
 
                     ' The income blocks below run in order, and each later one overwrites the
@@ -276,12 +276,12 @@ Public Class Matrix
 
                         Case 11  'Contract
                             If _oMyApp.HeatIncludedInRent = False And _
-                                (_oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(12) Or _
-                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(13) Or _
-                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(14) Or _
-                                 _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(15) Or _
-                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(16) Or _
-                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(10200)) Then
+                                (_oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) Or _
+                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) Or _
+                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) Or _
+                                 _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeWood) Or _
+                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) Or _
+                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCornPellets)) Then
                                 oRow("PointAward") = oRow.Item("PointValue")
                             End If
 
@@ -293,7 +293,7 @@ Public Class Matrix
 
                         Case 13  'Gas
                             If _oMyApp.HeatIncludedInRent = False And _
-                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(2) Then
+                                _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) Then
                                 oRow("PointAward") = oRow.Item("PointValue")
                             End If
 
@@ -312,7 +312,7 @@ Public Class Matrix
 
             ' This must stay identical to the gate inside the row loop. Otherwise points could be
             ' totalled for an application that is then zeroed, or the reverse.
-            If decIncome <= 150 And _oMyApp.EAPStatus <> _oMyApp.Codes.KeyByInternalID(161) And _oMyApp.OwnershipType <> _oMyApp.Codes.KeyByInternalID(82) And _
+            If decIncome <= 150 And _oMyApp.EAPStatus <> _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) And _oMyApp.OwnershipType <> _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.OwnershipShelter) And _
             (Not (_oMyApp.HeatIncludedInRent And _oMyApp.ElectricIncludedInRent) Or _oMyApp.ProgramYear < 2011) Then
 
                 ' From 2011, heat included in rent drops both the adder and the points portion,
@@ -391,14 +391,14 @@ Public Class Matrix
                 End If
                 If _oMyApp.ApplicationDate >= #10/1/2001# And _oMyApp.ApplicationDate < #6/1/2001# Then
 
-                    If _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(12) Or _
-                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(13) Or _
-                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(14) Or _
-                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(16) Then
+                    If _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) Or _
+                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) Or _
+                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) Or _
+                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) Then
                         decEAPAward += 200
                     ElseIf Not (_oMyApp.Subsidized = True And _oMyApp.HeatIncludedInRent = True) And _
-                    (_oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(2) Or _
-                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(17)) Then
+                    (_oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) Or _
+                    _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric)) Then
                         Select Case _oMyApp.MatrixPoints
                             Case 13, 14
                                 decEAPAward += 150
@@ -415,13 +415,13 @@ Public Class Matrix
                 ' Households with more than 14 points and no subsidized heat-in-rent get a
                 ' fuel-based supplement for applications dated in this window.
                 If _oMyApp.ApplicationDate >= #10/1/2002# And _oMyApp.ApplicationDate < #6/1/2003# And (_oMyApp.MatrixPoints > 14 And Not (_oMyApp.Subsidized = True And _oMyApp.HeatIncludedInRent = True)) Then
-                    If _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(12) _
-                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(13) _
-                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(14) _
-                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(16) Then
+                    If _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) _
+                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) _
+                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) _
+                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) Then
                         decEAPAward += 200
-                    ElseIf _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(2) _
-                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(17) Then
+                    ElseIf _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) _
+                    Or _oMyApp.HeatFuelType = _oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) Then
                         decEAPAward += 165
                     End If
 

@@ -160,7 +160,7 @@ Namespace App
                     End If
                     ' Ethnicity is set for every new application, while Race2 is set only under
                     ' that license.
-                    _oMyApplication.HOH.Ethnicity = oCodes.KeyByInternalID(295)
+                    _oMyApplication.HOH.Ethnicity = oCodes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.EthinicityNotHispanic)
 
                 End If
 
