@@ -610,7 +610,7 @@ Namespace App
                 _oApplication.AssertRule(RULE_HOHDOBAFTERTODAY, dDOB > Date.Today, True, False, "The DOB for HOH, " & sFullName & ", is after today.", sMemberKey)
                 _oApplication.AssertRule(RULE_HOHDOBTOEARLY, dDOB < #1/1/1900#, True, False, "The DOB for HOH, " & sFullName & ", is before 1/1/1900.", sMemberKey)
             Else
-                'IMB-42: Need to allow for infant members who's DOBs are >9 months in the future.
+                'Need to allow for infant members who's DOBs are >9 months in the future.
                 _oApplication.AssertRule(RULE_MEMBERDOBAFTERTODAY, dDOB > _oApplication.ApplicationDate.AddMonths(9), True, False, "The DOB for member, " & sFullName & ", is greater than 9 months from the app date.", sMemberKey)
                 _oApplication.AssertRule(RULE_MEMBERDOBTOEARLY, dDOB < #1/1/1900#, True, False, "The DOB for member, " & sFullName & ", is before 1/1/1900.", sMemberKey)
             End If

@@ -230,7 +230,7 @@ Namespace App
             '       rule *can not* be applied. Therefore a rule for this property is being defined here.
             Dim bValid As Boolean = False
 
-            'XiT100360844 - Many rules to cover Note Date between 1/1/1900 and 6/6/2079
+            'Many rules to cover Note Date between 1/1/1900 and 6/6/2079
 
             'Note date more than 1 year in the Future
             bValid = (dteNote > Date.Now.AddYears(1) And dteNote <= #6/6/2079#)
