@@ -320,8 +320,6 @@ Public Class IncomeDetails
     ''' removed outright. Member totals are not recomputed here, only validated.
     ''' </summary>
     Public Sub RemoveDetailRow(ByVal DetailRowID As Integer)
-        Dim oOldRow As DataRow = Nothing
-
         If Not oMyData Is Nothing Then
             '-- Apply Key Value to Row Filter of the inner View 
             MyIncomeDetailsDV.RowFilter = "ApplicationMemberIncomeDetailKey = " & DetailRowID.ToString

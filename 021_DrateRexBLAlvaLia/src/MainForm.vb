@@ -2101,8 +2101,6 @@ Public Class MainForm
     End Sub
 
     Private Sub cboAgency_BeforeDropDown(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboAgency.BeforeDropDown
-        Dim oPing As New CymeNia.Ping
-
         ' Both checks run, so an offline user with open windows sees two messages. Either one
         ' cancels the drop-down.
         If Me.MdiChildren.Length > 0 Then
@@ -2169,8 +2167,7 @@ Public Class MainForm
 
 #Region "ReportMenuEvents"
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptClaimsByDateRange")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptClaimsByDateRange")
     End Sub
 
 #End Region
@@ -2228,23 +2225,19 @@ Public Class MainForm
 
 #Region "Program Reports"
     Private Sub mnuWaterReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWaterReport.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptWaterProgramReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptWaterProgramReport")
     End Sub
 
     Private Sub MnuWaterSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuWaterSummary.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptWaterProgramSummaryReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptWaterProgramSummaryReport")
     End Sub
 
     Private Sub MnuWaterTotals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuWaterTotals.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptWaterProgramTotalsReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptWaterProgramTotalsReport")
     End Sub
 
     Private Sub mnuClientProgramsReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClientProgramsReport.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptClientProgramsReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptClientProgramsReport")
     End Sub
 
     Private Sub SetUserActAsAgencyDteFiscalStart(ByVal oObj As Object)

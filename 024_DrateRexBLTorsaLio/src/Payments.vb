@@ -32,7 +32,7 @@ Public Class Payments
     End Sub
 
     Public Sub BindTransPaymentsGrid(ByRef oGrid As Infragistics.Win.UltraWinGrid.UltraGrid, Optional ByVal bSentToFiscal As Boolean = False)
-        Dim oDT As New DataTable
+        Dim oDT As DataTable
         oDT = DeCompressDataTable(getSendToFiscalList(bSentToFiscal))
 
         ' An expression column gives every row the same constant button caption.
@@ -96,7 +96,7 @@ Public Class Payments
     End Sub
 
     Public Sub BindMarkPaidGrid(ByRef oGrid As Infragistics.Win.UltraWinGrid.UltraGrid)
-        Dim oDT As New DataTable
+        Dim oDT As DataTable
         oDT = DeCompressDataTable(getSendToFiscalList(True))
 
         oDT.Columns.Add("MyButton", Type.GetType("System.String"), "'Mark Paid'")
@@ -111,7 +111,7 @@ Public Class Payments
     End Sub
 
     Public Sub BindDatePaidCombo(ByRef oCbo As Infragistics.Win.UltraWinGrid.UltraCombo)
-        Dim oDT As New DataTable
+        Dim oDT As DataTable
         oDT = DeCompressDataTable(getMarkedPaidDateList())
 
         oCbo.DataSource = oDT

@@ -261,7 +261,6 @@ Public Class SendToFiscal
     End Sub
 
     Private Sub cmdDteRetClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDteRetClear.Click
-        Dim IsError As Boolean = False
         Try
             Working()
             If oDisplayGrid.ActiveRow IsNot Nothing Then

@@ -4227,8 +4227,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
             LoadExisting(byData)
         Finally
             If byData Is Nothing Then
-                Dim e As New Exception("POSSIBLEBADKEY: GetApplicationData returned nothing for the application key " & CType(nApplicationKey, String))
-                Throw e
+                Throw New Exception("POSSIBLEBADKEY: GetApplicationData returned nothing for the application key " & CType(nApplicationKey, String))
             End If
         End Try
     End Sub

@@ -244,10 +244,6 @@ Namespace App
     Private Sub Oncreated(ByVal source As Object, _
                             ByVal e As System.IO.FileSystemEventArgs)
 
-      Dim CurrentCount As Integer = 0
-      Dim bFilePresent As Boolean = False
-      Dim MaxCount As Integer = 0
-      Dim nSleepTime As Integer = 2
       _bNewFile = True
       ' The watcher thread pauses one second here so the writing process can finish before the
       ' file is opened.
@@ -334,7 +330,6 @@ Namespace App
     End Sub
 
     Protected Overrides Sub OnInsertComplete(ByVal index As Integer, ByVal value As Object)
-      Dim oQueuedApplication As QueuedApplication = CType(value, QueuedApplication)
       OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
     End Sub
 
@@ -343,14 +338,11 @@ Namespace App
     End Sub
 
     Protected Overrides Sub OnRemoveComplete(ByVal index As Integer, ByVal value As Object)
-      Dim oQueuedApplication As QueuedApplication = CType(value, QueuedApplication)
       OnListChanged(New ListChangedEventArgs(ListChangedType.ItemDeleted, index))
     End Sub
 
     Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
       If oldValue IsNot newValue Then
-        Dim oOldQueuedApplication As QueuedApplication = CType(oldValue, QueuedApplication)
-        Dim oNewQueuedApplication As QueuedApplication = CType(newValue, QueuedApplication)
         OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
       End If
     End Sub
