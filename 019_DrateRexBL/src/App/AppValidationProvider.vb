@@ -31,7 +31,7 @@ Namespace App
         Private _oDTAgencyCounties As DataTable
         Private _oZipCodes As ZipCodes
         Private _oRestrictedSSN As RestrictedSSN
-        Private _oDTRestricedSSN As DataTable
+        Private _oDTRestrictedSSN As DataTable
 
 #End Region
 
@@ -44,7 +44,7 @@ Namespace App
         Private Const RULE_HOHNAMEMATCH As String = "There is at least 1 application with a HOH with this name."
 
         Private Const RULE_MEMBERSSNMATCHESANOTHERMEMBER As String = "Member's SSN was used for a ***Member*** on at least 1 prior application."
-        Private Const RULE_MEMBESSSNMATCHESANOTHERHOH As String = "Member's SSN was used for the ***Head of Household*** on at least 1 prior application."
+        Private Const RULE_MEMBERSSNMATCHESANOTHERHOH As String = "Member's SSN was used for the ***Head of Household*** on at least 1 prior application."
         Private Const RULE_HOHDEMOGRAPHICSMATCH As String = "HOH: There is at least 1 application with a HOH or Member with this name/DOB."
         Private Const RULE_MEMBERDEMOGRAPHICSMATCH As String = "MEMBER: There is at least 1 application with a HOH or Member with this name/DOB."
         Private Const RULE_MEMBERSSNMATCHESHOHSSNONTHISAPP As String = "Member's SSN matches this application's HOH's SSN."
@@ -145,7 +145,7 @@ Namespace App
             ' DataRowCollection.Find, used on this table in HOHSSNChanged and
             ' CheckMemberAgainstRestrictedSSN, needs a primary key holding the SSN. It throws
             ' MissingPrimaryKeyException when the table has none.
-            _oDTRestricedSSN = _oRestrictedSSN.ObjectData
+            _oDTRestrictedSSN = _oRestrictedSSN.ObjectData
             _oRestrictedSSN = Nothing
         End Sub
 
@@ -416,7 +416,7 @@ Namespace App
                     keys(0) = SSN
 
                     sMsgText = "You do not have the proper security privileges to view/edit applications when the HOH's SSN is on the restricted list."
-                    _oApplication.AssertRule(RULE_HOHSSNISONRESTRICTEDLIST, _oDTRestricedSSN IsNot Nothing AndAlso _oDTRestricedSSN.Rows.Count > 0 AndAlso _oDTRestricedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, sMemberKey)
+                    _oApplication.AssertRule(RULE_HOHSSNISONRESTRICTEDLIST, _oDTRestrictedSSN IsNot Nothing AndAlso _oDTRestrictedSSN.Rows.Count > 0 AndAlso _oDTRestrictedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, sMemberKey)
                 End If
             Finally
                 oRow = Nothing
@@ -679,11 +679,11 @@ Namespace App
 
                 Dim sMsgText As String = "You do not have the proper security privileges to view/edit applications when a member's SSN is on the restricted list."
                 Dim keys(0) As Object
-                Dim nMemberKey As String
+                Dim sMemberKey As String
 
-                nMemberKey = _oCurrentMember.UniqueKey.ToString
+                sMemberKey = _oCurrentMember.UniqueKey.ToString
                 keys(0) = _oCurrentMember.SSN
-                _oApplication.AssertRule(RULE_MEMBERSSNISONRESTRICTEDLIST, _oDTRestricedSSN IsNot Nothing AndAlso _oDTRestricedSSN.Rows.Count > 0 AndAlso _oDTRestricedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, nMemberKey)
+                _oApplication.AssertRule(RULE_MEMBERSSNISONRESTRICTEDLIST, _oDTRestrictedSSN IsNot Nothing AndAlso _oDTRestrictedSSN.Rows.Count > 0 AndAlso _oDTRestrictedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, sMemberKey)
             End If
         End Sub
 
@@ -720,7 +720,7 @@ Namespace App
 
             Try
 
-                sRuleDescription = RULE_MEMBESSSNMATCHESANOTHERHOH
+                sRuleDescription = RULE_MEMBERSSNMATCHESANOTHERHOH
 
                 If Not oDT Is Nothing AndAlso oDT.Rows.Count <> 0 Then
                     nTotalMatches = oDT.Rows.Count
@@ -1212,7 +1212,7 @@ Namespace App
             Dim nMaxBenefit As Double
             Dim aDV As New DataView
             Dim aDT As DataTable
-            Dim dd As DateTime
+            Dim dClaimDate As DateTime
             Dim bSubsidized As Boolean
 
             ' Program years 2013 and 2014 are capped at the first program's maximum alone. Every
@@ -1245,11 +1245,11 @@ Namespace App
             aDT = aDV.ToTable
 
             For Each row As DataRow In aDT.Rows
-                dd = row("dteClaim")
+                dClaimDate = row("dteClaim")
 
                 ' Each such claim dated on or after the cutoff breaks the rule when the household
                 ' is subsidized, except in program year 2014.
-                bSubsidized = ((_oApplication.Subsidized) And (dd >= "04/01/2014")) And (Not (_oApplication.ProgramYear = 2014))
+                bSubsidized = ((_oApplication.Subsidized) And (dClaimDate >= "04/01/2014")) And (Not (_oApplication.ProgramYear = 2014))
 
                 _oApplication.AssertRule(RULE_CRISIS_CLAIM_ON_SUBSIDIZED_HOUSEHOLD, bSubsidized, True, False, RULE_CRISIS_CLAIM_ON_SUBSIDIZED_HOUSEHOLD, "")
             Next
@@ -1258,11 +1258,11 @@ Namespace App
         Public Sub ValidateProgramYear()
             If Not _oApplication.OkToValidate Then Exit Sub
 
-            Dim bProgramY As Boolean
+            Dim bProgramYearNotSet As Boolean
             ' A ProgramYear of 0 means the year was never set.
-            bProgramY = (_oApplication.ProgramYear = 0)
+            bProgramYearNotSet = (_oApplication.ProgramYear = 0)
 
-            _oApplication.AssertRule(RULE_PROGRAMYEARNOTSET, bProgramY, True, False, "", "")
+            _oApplication.AssertRule(RULE_PROGRAMYEARNOTSET, bProgramYearNotSet, True, False, "", "")
         End Sub
 
         Public Sub ValidateSubsidized()
@@ -1360,17 +1360,17 @@ Namespace App
         Public Sub ValidateMemberIncomeAndIncomeCalculatorIncome()
             If Not _oApplication.OkToValidate Then Exit Sub
             For Each oMember As Member In _oApplication.Members
-                Dim iTotalOfCalculatedIncome As IEnumerable(Of Decimal) = (From calculatedRow As DataRowView In _oApplication.IncomeDetails.IncomeDtlList Where calculatedRow("AppMemberKey") = oMember.AppMemberKey Select CDec(calculatedRow("IncomeLineTotal")))
+                Dim oCalculatedIncomes As IEnumerable(Of Decimal) = (From calculatedRow As DataRowView In _oApplication.IncomeDetails.IncomeDtlList Where calculatedRow("AppMemberKey") = oMember.AppMemberKey Select CDec(calculatedRow("IncomeLineTotal")))
 
-                Dim iCalculatedSum As Decimal = iTotalOfCalculatedIncome.Sum()
+                Dim decCalculatedSum As Decimal = oCalculatedIncomes.Sum()
 
                 ' A calculator sum of 0 means the calculator was not used, and the rule stays
                 ' unbroken. Lines of 1,200 and 300 total 1,500; against an annual income of 1,400
                 ' that breaks the rule. The comparison is exact; rounding applies only to the
                 ' message.
-                Dim bIncomeCalcAndMemberAnnualIncome As Boolean = iCalculatedSum > 0 AndAlso iCalculatedSum <> oMember.AnnualIncome
+                Dim bIncomeCalcDiffersFromAnnualIncome As Boolean = decCalculatedSum > 0 AndAlso decCalculatedSum <> oMember.AnnualIncome
 
-                _oApplication.AssertRule(RULE_MEMBER_INCOME_CALCULATOR_NOT_EQUAL, bIncomeCalcAndMemberAnnualIncome, True, True, String.Format("The total income for {0} calculated by the income calculator is {1} while the total assigned to the member is {2}", oMember.FullName, Decimal.Round(iCalculatedSum, 2), Decimal.Round(oMember.AnnualIncome, 2)), oMember.UniqueKey.ToString())
+                _oApplication.AssertRule(RULE_MEMBER_INCOME_CALCULATOR_NOT_EQUAL, bIncomeCalcDiffersFromAnnualIncome, True, True, String.Format("The total income for {0} calculated by the income calculator is {1} while the total assigned to the member is {2}", oMember.FullName, Decimal.Round(decCalculatedSum, 2), Decimal.Round(oMember.AnnualIncome, 2)), oMember.UniqueKey.ToString())
             Next
         End Sub
 
@@ -1484,31 +1484,31 @@ Namespace App
 
         ''' <summary>
         ''' AgencyKey must be in the loaded agency table. Otherwise Find returns Nothing, and
-        ''' reading drOARC throws.
+        ''' reading drAgency throws.
         ''' </summary>
         Private Function FormatAgencyInformation(ByVal AgencyKey As Integer, ByVal ApplicationDate As Date, ByVal AppStatus As String) As String
             Dim sMsgText As String = ""
             Dim aRow(0) As Object
-            Dim drOARC As DataRow
+            Dim drAgency As DataRow
 
             Try
                 aRow(0) = AgencyKey
-                drOARC = _oDTAgencies.Rows.Find(aRow)
+                drAgency = _oDTAgencies.Rows.Find(aRow)
 
                 'Put together the information where the HOH was used
                 sMsgText &= "This application was created by another agency." & ControlChars.NewLine & "Application Date: " & ApplicationDate.ToShortDateString()
                 sMsgText &= ControlChars.NewLine & "For information please contact: "
 
-                sMsgText &= ControlChars.NewLine & drOARC("EAPContact")
-                sMsgText &= ControlChars.NewLine & drOARC("AgencyName")
+                sMsgText &= ControlChars.NewLine & drAgency("EAPContact")
+                sMsgText &= ControlChars.NewLine & drAgency("AgencyName")
                 sMsgText &= ControlChars.NewLine & "Application Status: " & IIf(IsDBNull(AppStatus) Or AppStatus = "", String.Empty, AppStatus)
 
-                sMsgText &= ControlChars.NewLine & FormatAddress(drOARC("HouseNmbr"), drOARC("Address1"), drOARC("Address2"), drOARC("City"), drOARC("State"), drOARC("ZipCode"), drOARC("Zip4"))
-                sMsgText &= ControlChars.NewLine & FormatPhone(drOARC("PhoneArea"), drOARC("PhoneNmbr"), drOARC("PhoneExt"))
+                sMsgText &= ControlChars.NewLine & FormatAddress(drAgency("HouseNmbr"), drAgency("Address1"), drAgency("Address2"), drAgency("City"), drAgency("State"), drAgency("ZipCode"), drAgency("Zip4"))
+                sMsgText &= ControlChars.NewLine & FormatPhone(drAgency("PhoneArea"), drAgency("PhoneNmbr"), drAgency("PhoneExt"))
 
                 Return sMsgText
             Finally
-                drOARC = Nothing
+                drAgency = Nothing
             End Try
         End Function
 
@@ -1649,9 +1649,9 @@ Namespace App
                 _oRestrictedSSN = Nothing
             End If
 
-            If Not _oDTRestricedSSN Is Nothing Then
-                _oDTRestricedSSN.Dispose()
-                _oDTRestricedSSN = Nothing
+            If Not _oDTRestrictedSSN Is Nothing Then
+                _oDTRestrictedSSN.Dispose()
+                _oDTRestrictedSSN = Nothing
             End If
 
             MyBase.Dispose()

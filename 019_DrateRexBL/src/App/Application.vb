@@ -128,7 +128,7 @@ Namespace App
         Private _nCount0_18 As Integer = 0
         Private oUsers As UserSupport
 
-        Private _oRestricedSSN As RestrictedSSN
+        Private _oRestrictedSSN As RestrictedSSN
 
         Private _oValidator As AppValidationProvider
 
@@ -204,7 +204,7 @@ Namespace App
             _bIsOnline = (Not oUser.ForceOffLine AndAlso Ping.IsOnline())
             _sOfflineAppsFolder = Normetra.Utils.FileSystem.ApplicationPath() & oUser.ApplicationSettings("offlineappsfolder")
             Me._oZipCodes = New ZipCodes
-            _oRestricedSSN = New RestrictedSSN(False)
+            _oRestrictedSSN = New RestrictedSSN(False)
         End Sub
 
         ''' <summary>
@@ -279,7 +279,7 @@ Namespace App
 
                 ' The restricted check runs before any lookup, so a user without the
                 ' restricted-SSN right gets no information about other applications.
-                If _oRestricedSSN.IsRestricted(sSSN) Then
+                If _oRestrictedSSN.IsRestricted(sSSN) Then
                     If Not oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditAppsWithRestrictedSSN) Then
                         Throw New ZalvaRioException
                     End If
@@ -4970,12 +4970,12 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
     End Sub
     Public Sub SaveEAPApp()
         Dim bOnline As Boolean
-        Dim bDupApp As Boolean
+        Dim bSaveFailed As Boolean
         Dim bNotOnline As Boolean
         Dim baAppFile As Byte()
         Dim baResult As Byte() = Nothing
         Dim dtBrokenRules As DataTable = Nothing
-        Dim BRICON As MessageBoxIcon
+        Dim oBRIcon As MessageBoxIcon
 
         Dim ds As DataSet = Nothing
 
@@ -4984,7 +4984,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
         Dim sBRTitle As String = ""
         Dim sBRDescriptions As String = ""
 
-        BRICON = MessageBoxIcon.Information
+        oBRIcon = MessageBoxIcon.Information
 
         If _bIsOnline AndAlso Not (oUser.ForceOffLine) Then
             bOnline = True
@@ -4993,7 +4993,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
         End If
 
         Dim bMatrixPointsBenRegTakenOfflineError As Boolean = False
-        Dim bValStr As String = ""
+        Dim sMismatchDetails As String = ""
 
         ' Any open stream is released, as Delete does, before local files are written or deleted
         ' below.
@@ -5144,8 +5144,8 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
 
                             sBRDescriptions = "This application was successfully saved to the central server."
                             sBRTitle = "Save Complete"
-                            BRICON = MessageBoxIcon.Asterisk
-                            bDupApp = False
+                            oBRIcon = MessageBoxIcon.Asterisk
+                            bSaveFailed = False
 
                             If _bIsSavedLocal Then
 
@@ -5184,19 +5184,19 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                                         & "The errors are described in detail at the bottom of the application screen." _
                                         & vbCrLf
                                     sBRTitle = "Unable to Save"
-                                    BRICON = MessageBoxIcon.Error
-                                    bDupApp = True
+                                    oBRIcon = MessageBoxIcon.Error
+                                    bSaveFailed = True
 
                                     Throw New RIAAInformationException(sBRDescriptions, _
-                                        sBRTitle, BRICON, True)
+                                        sBRTitle, oBRIcon, True)
 
                                 End If
 
                             Next
 
                             sBRTitle = "Unable to Save"
-                            BRICON = MessageBoxIcon.Error
-                            bDupApp = True
+                            oBRIcon = MessageBoxIcon.Error
+                            bSaveFailed = True
 
                             For Each dRow As DataRow In oBrokenRules.Rows
 
@@ -5205,7 +5205,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                                 If dRow.Item("RuleDesc") = "Matrix Points/EAP Regular Benefit don't match." Then
 
                                     bMatrixPointsBenRegTakenOfflineError = True
-                                    bValStr = CType(dRow.Item("LongDesc"), String)
+                                    sMismatchDetails = CType(dRow.Item("LongDesc"), String)
 
                                 End If
 
@@ -5214,7 +5214,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
 
                                 Try
 
-                                    bValStr &= vbCrLf & vbCrLf & "The client calculated the following: " & vbCrLf _
+                                    sMismatchDetails &= vbCrLf & vbCrLf & "The client calculated the following: " & vbCrLf _
                                         & "Matrix Points: " & MatrixPoints.ToString() & vbCrLf _
                                         & "EAP Regular Benefit: $" & BenefitRegular.ToString() & vbCrLf _
                                         & vbCrLf _
@@ -5229,7 +5229,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                                     ' Thrown and caught at once, so the save goes on to its error
                                     ' message; constructing the exception is all this block does.
                                     Throw New RIAALogInfoException("Matrix Points/EAP Regular Benefit don't match.", _
-                                                                   bValStr)
+                                                                   sMismatchDetails)
 
                                 Catch ex As RIAALogInfoException
 
@@ -5244,8 +5244,8 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                 Else
 
                     sBRTitle = "Unable to Save"
-                    BRICON = MessageBoxIcon.Error
-                    bDupApp = True
+                    oBRIcon = MessageBoxIcon.Error
+                    bSaveFailed = True
 
                 End If
 
@@ -5266,8 +5266,8 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                         & vbCrLf
 
                     sBRTitle = "Unable to Save"
-                    BRICON = MessageBoxIcon.Error
-                    bDupApp = True
+                    oBRIcon = MessageBoxIcon.Error
+                    bSaveFailed = True
 
                 Else
 
@@ -5295,8 +5295,8 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
                     sBRDescriptions = "You are currently in an offline state. The application was saved locally on your computer. The next time you open the application with a valid internet connection you will be able to save this application to the central server."
 
                     sBRTitle = "Local Save Complete"
-                    BRICON = MessageBoxIcon.Information
-                    bDupApp = False
+                    oBRIcon = MessageBoxIcon.Information
+                    bSaveFailed = False
 
                     _bNeedsToSave = False
 
@@ -5306,7 +5306,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
 
             ' Edit mode ends only after a successful save; on failure it is kept so the
             ' application can be corrected.
-            If bDupApp = False Then
+            If bSaveFailed = False Then
 
                 _bEditMode = False
 
@@ -5315,10 +5315,10 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
             MarkDirty()
 
             ' Every path that gets this far ends by throwing, even after a successful save. The
-            ' exception carries the message, title and icon to show. bDupApp is True on each
+            ' exception carries the message, title and icon to show. bSaveFailed is True on each
             ' failure path and False only after a server or local save.
             Throw New RIAAInformationException(sBRDescriptions, _
-                sBRTitle, BRICON, bDupApp)
+                sBRTitle, oBRIcon, bSaveFailed)
 
         Finally
 
@@ -5531,7 +5531,7 @@ Public Property FamilyDevelopmentActionPlanNotes(ByVal TableName As String) As D
         If Not _oFundSrc Is Nothing Then _oFundSrc.Dispose() : _oFundSrc = Nothing
         If Not _oPovGuide Is Nothing Then _oPovGuide.Dispose() : _oPovGuide = Nothing
         If Not oUsers Is Nothing Then oUsers.Dispose() : oUsers = Nothing
-        If Not _oRestricedSSN Is Nothing Then _oRestricedSSN.Dispose() : _oRestricedSSN = Nothing
+        If Not _oRestrictedSSN Is Nothing Then _oRestrictedSSN.Dispose() : _oRestrictedSSN = Nothing
         If Not _oCodes Is Nothing Then _oCodes.Dispose() : _oCodes = Nothing
 
         ' A background validation still running after this point hits the NullReferenceException

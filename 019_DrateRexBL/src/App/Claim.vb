@@ -762,19 +762,19 @@ Public Class Claim
     ''' the cutoff, always return False.
     ''' </summary>
     Public Function IsClaimMemberInValid() As Boolean
-        Dim valid As Boolean = True
+        Dim bInvalid As Boolean = True
         If (IsLandLord OrElse IsPOA OrElse IsThirdParty OrElse dteClaim <= #10/27/2011#) Then
-            valid = False
+            bInvalid = False
         ElseIf (BillToAppMemberKey <> Nothing) Then
             For Each mbr As App.Members.MemberOver18 In _oMyApplication.Members.MembersOver18
                 If (BillToAppMemberKey = mbr.AppMemberKey) Then
-                    valid = False
+                    bInvalid = False
                     Exit For
                 End If
             Next
         End If
 
-        Return valid
+        Return bInvalid
     End Function
 
     Private Sub ValidateElectricVendorAndClaimAmount()

@@ -149,10 +149,10 @@ Namespace App
         Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
             ' A set with the same instance raises no event and leaves the application link alone.
             If oldValue <> newValue Then
-                Dim old As Claim = CType(oldValue, Claim)
-                Dim [new] As Claim = CType(newValue, Claim)
-                old.Application = Nothing
-                [new].Application = _oMyApplication
+                Dim oOldClaim As Claim = CType(oldValue, Claim)
+                Dim oNewClaim As Claim = CType(newValue, Claim)
+                oOldClaim.Application = Nothing
+                oNewClaim.Application = _oMyApplication
                 OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
             End If
         End Sub 'OnSetComplete
@@ -443,14 +443,14 @@ Namespace App
         ''' </summary>
         Public ReadOnly Property HasStateFundProgramOnClaims() As Boolean
             Get
-                Dim nNumfound As Integer = 0
+                Dim nStateFundTotal As Integer = 0
                 For Each oClaim As Claim In Me.List
                     If oClaim.FundAgencyKey = 0 Then
-                        nNumfound += oClaim.ClaimAmount
+                        nStateFundTotal += oClaim.ClaimAmount
                     End If
                 Next
 
-                If nNumfound <> 0 Then
+                If nStateFundTotal <> 0 Then
                     Return True
                 End If
             End Get
@@ -472,16 +472,16 @@ Namespace App
 
         Public ReadOnly Property HasClaimsOnTransmittal() As Boolean
             Get
-                Dim bHasTranmittalClaim As Boolean = False
+                Dim bHasTransmittalClaim As Boolean = False
 
                 For Each oClaim As Claim In Me.List
                     ' New claims start with TransmittalKey -1, so only a positive key counts as
                     ' being on a transmittal.
                     If oClaim.TransmittalKey > 0 Then
-                        bHasTranmittalClaim = True
+                        bHasTransmittalClaim = True
                     End If
                 Next
-                Return bHasTranmittalClaim
+                Return bHasTransmittalClaim
 
             End Get
         End Property
@@ -558,29 +558,29 @@ Namespace App
         End Sub
 
         Public Sub ValidateTotalClaimAmount()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
+            Dim bIsApproved As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             ' This check and ValidateTotalDollarsUsed bracket the same sum from both sides. With
             ' BenefitCrisis 100 and BenefitRegular 400, heating and electric claims totaling 520
             ' trip this rule, 480 trip the other, and exactly 500 trips neither. Both apply only
             ' under status 160.
             Dim bIsCombinedAmountMoreThanBenefits As Boolean = (Me.CurrentHeatingElectricAmountOnClaims > (Me._oMyApplication.BenefitCrisis + Me._oMyApplication.BenefitRegular))
-            Me._oMyApplication.AssertRule("Invalid total claim amount.", (bIsOnHold And bIsCombinedAmountMoreThanBenefits), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
+            Me._oMyApplication.AssertRule("Invalid total claim amount.", (bIsApproved And bIsCombinedAmountMoreThanBenefits), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
                                           Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "The total claim amounts for Heating Fuel & Electricity exceed the combined EAP/Crisis Benefit amount (from the Matrix page).", "")
         End Sub
 
         Public Sub ValidateTotalCrisisClaimAmount()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
+            Dim bIsApproved As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             Dim bIsCrisisAmountMoreThanCrisisBenefit As Boolean = (Me.CurrentCrisisAmountOnClaims > Me._oMyApplication.BenefitCrisis)
-            Me._oMyApplication.AssertRule("Invalid total Crisis claim amount.", (bIsOnHold And bIsCrisisAmountMoreThanCrisisBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
+            Me._oMyApplication.AssertRule("Invalid total Crisis claim amount.", (bIsApproved And bIsCrisisAmountMoreThanCrisisBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
                                           Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "The total claim amounts funded from CRISIS claims do not exceed the entered amount of Crisis dollars (from the Matrix page).", "")
         End Sub
 
         Public Sub ValidateTotalRegularClaimAmount()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
+            Dim bIsApproved As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
             Dim bIsRegularAmountMoreThanRegularBenefit As Boolean = (Me.CurrentRegularAmountOnClaims > Me._oMyApplication.BenefitRegular)
-            Me._oMyApplication.AssertRule("Invalid total Regular claim amount.", (bIsOnHold And bIsRegularAmountMoreThanRegularBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
+            Me._oMyApplication.AssertRule("Invalid total Regular claim amount.", (bIsApproved And bIsRegularAmountMoreThanRegularBenefit), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
                                           Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "The total claim amounts funded from REGULAR EAP exceed the standard benefit amount (from the Matrix page).", "")
         End Sub
@@ -631,7 +631,7 @@ Namespace App
         Public Sub ValidateHeatingWithElectricClaims()
             Dim bHasHeatingClaim As Boolean = False
             Dim bHasElectricClaim As Boolean = False
-            Dim bIsFuelTypeElectric As Boolean = False
+            Dim bLacksElectricClaim As Boolean = False
             Dim bIsWarningAboutElectric As Boolean = False
 
             ' The warning applies only under status 160 and when the heat fuel type is not id 17.
@@ -658,19 +658,19 @@ Namespace App
 
                 If Not bHasElectricClaim Then
                     If Not Me._oMyApplication.ElectricIncludedInRent Then
-                        bIsFuelTypeElectric = True
+                        bLacksElectricClaim = True
                     End If
                 End If
             End If
 
-            Me._oMyApplication.AssertRule("Heating Fuel claim without Electric Claim", (bIsWarningAboutElectric And bIsFuelTypeElectric), True, True, _
+            Me._oMyApplication.AssertRule("Heating Fuel claim without Electric Claim", (bIsWarningAboutElectric And bLacksElectricClaim), True, True, _
                         "If a claim is made for Heating Fuel there should also be an Electric claim for at least $" & Me.oUser.ProgramElectricAdder.ToString() & ".", "")
         End Sub
 
         Public Sub ValidateTotalDollarsUsed()
-            Dim bIsOnHold As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
-            Dim bIsCombinedClaimAmountMoreThanCombinedBenefits As Boolean = (Me.CurrentHeatingElectricAmountOnClaims < (Me._oMyApplication.BenefitRegular + Me._oMyApplication.BenefitCrisis))
-            Me._oMyApplication.AssertRule("Total EAP Benefit not distributed", (bIsOnHold And bIsCombinedClaimAmountMoreThanCombinedBenefits), True, True, _
+            Dim bIsApproved As Boolean = (Me._oMyApplication.EAPStatus = Me._oMyApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved))
+            Dim bIsCombinedClaimAmountLessThanCombinedBenefits As Boolean = (Me.CurrentHeatingElectricAmountOnClaims < (Me._oMyApplication.BenefitRegular + Me._oMyApplication.BenefitCrisis))
+            Me._oMyApplication.AssertRule("Total EAP Benefit not distributed", (bIsApproved And bIsCombinedClaimAmountLessThanCombinedBenefits), True, True, _
                  "The total EAP Benefit amount has not been distributed among the entered claim amounts for Heating Fuel & Electricity.", "")
         End Sub
 
@@ -770,7 +770,7 @@ Namespace App
         ''' Checks to see if any individual claim amount or total amount is negative
         ''' </summary>
         Public Sub ValidateNegativeClaims()
-            Dim bNegativeCaimFound As Boolean = False
+            Dim bNegativeClaimFound As Boolean = False
             Dim NegativeSumByFundProgram As Hashtable = New Hashtable
             Dim NegativeSumByFundProgramVendor As Hashtable = New Hashtable
 
@@ -796,18 +796,18 @@ Namespace App
 
             For Each entry As DictionaryEntry In NegativeSumByFundProgram
                 If entry.Value < 0 Then
-                    bNegativeCaimFound = True
+                    bNegativeClaimFound = True
                 End If
             Next
 
             For Each entry As DictionaryEntry In NegativeSumByFundProgramVendor
                 If entry.Value < 0 Then
-                    bNegativeCaimFound = True
+                    bNegativeClaimFound = True
                 End If
             Next
 
             'validate
-            Me._oMyApplication.AssertRule("Negative claim introduces a negative net amount.", (bNegativeCaimFound), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
+            Me._oMyApplication.AssertRule("Negative claim introduces a negative net amount.", (bNegativeClaimFound), True, Me.oUser.IsSupervisor Or Me.oUser.IsSuperUser Or _
                                           Me.oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), _
                                           "Negative claim introduces a negative net amount.", "")
 

@@ -406,12 +406,12 @@ Namespace App
         Protected Overrides Sub OnSetComplete(ByVal index As Integer, _
             ByVal oldValue As Object, ByVal newValue As Object)
             If oldValue <> newValue Then
-                Dim Mem1 As Member
-                Dim Mem2 As Member
-                Mem1 = CType(oldValue, Member)
-                Mem2 = CType(newValue, Member)
-                Mem1.Application = Nothing
-                Mem2.Application = _oMyApplication
+                Dim oOldMember As Member
+                Dim oNewMember As Member
+                oOldMember = CType(oldValue, Member)
+                oNewMember = CType(newValue, Member)
+                oOldMember.Application = Nothing
+                oNewMember.Application = _oMyApplication
                 OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
             End If
         End Sub
