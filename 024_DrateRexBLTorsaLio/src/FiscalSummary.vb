@@ -44,9 +44,9 @@ Public Class FiscalSummary
             oUser.ChangeAppStatus(Me, "Generating Fiscal Summary report")
 
             'Generate the report
-            Dim ds As DataTable = getData()
-            Dim totalsDS As FiscalSummaryDataSet.FiscalSummaryDataTable = ComputeTotals(ds)
-            Dim report As New rptFiscalSummary(totalsDS, oUser.ActAsAgencyName, cboDate.Text)
+            Dim dt As DataTable = getData()
+            Dim dtTotals As FiscalSummaryDataSet.FiscalSummaryDataTable = ComputeTotals(dt)
+            Dim report As New rptFiscalSummary(dtTotals, oUser.ActAsAgencyName, cboDate.Text)
             report.Run()
             ReportViewer.ViewReport(Me.ParentForm, report.Document)
 
@@ -64,13 +64,13 @@ Public Class FiscalSummary
         Dim buffer() As Byte = RIAAReportProxy.getFiscalSummary(oUser.ActAsAgencyKey, cboDate.Value)
         ' Only the first table of the decompressed data set is used. If no table comes back, this
         ' line throws.
-        Dim ds As DataTable = Compression.DecompressDataSet(buffer).Tables(0)
-        ds.TableName = "EAPTransmittalFiscalSummary"
+        Dim dt As DataTable = Compression.DecompressDataSet(buffer).Tables(0)
+        dt.TableName = "EAPTransmittalFiscalSummary"
 
         'Ensure the data contains the columns necessary for building the report
-        If Not Me.RequiredColsExist(ds) Then Throw New RIAAException(ERR_REQCOLS)
+        If Not Me.RequiredColsExist(dt) Then Throw New RIAAException(ERR_REQCOLS)
 
-        Return ds
+        Return dt
 
     End Function
 
@@ -110,92 +110,92 @@ Public Class FiscalSummary
     Private Function ComputeTotals(ByVal dt As DataTable) As FiscalSummaryDataSet.FiscalSummaryDataTable
         Try
             Dim currentRow As Integer = 0
-            Dim newDS As New FiscalSummaryDataSet.FiscalSummaryDataTable
+            Dim dtSummary As New FiscalSummaryDataSet.FiscalSummaryDataTable
             Dim newRow As FiscalSummaryDataSet.FiscalSummaryDataRow
-            Dim grants As Decimal = CType(0.0, Decimal)
+            Dim decGrandTotal As Decimal = CType(0.0, Decimal)
             Dim lineNbr As Integer = 0
 
             'sum funds
-            Dim hs As New Hashtable
+            Dim htFundTotals As New Hashtable
 
             'We need to create the totals report with a line number column
             'In order to set the footer text properly on the mdi screen
             'loop through the main table and get into a second table with a line number column
             For currentRow = 0 To dt.Rows.Count - 1
-                newRow = newDS.NewFiscalSummaryDataRow
+                newRow = dtSummary.NewFiscalSummaryDataRow
                 newRow.LineNumber = currentRow + 1
                 newRow.TransmittalNmbr = CStr(dt.Rows(currentRow)("TransmittalNmbr"))
                 newRow.VendorName = CStr(dt.Rows(currentRow)("VendorName"))
                 newRow.TransmittalAmount = CDec(dt.Rows(currentRow)("TransmittalAmount"))
                 newRow.FundName = CStr(dt.Rows(currentRow)("FundName"))
-                newDS.AddFiscalSummaryDataRow(newRow)
+                dtSummary.AddFiscalSummaryDataRow(newRow)
 
                 'sum funds
-                If hs.Contains(newRow.FundName) Then
+                If htFundTotals.Contains(newRow.FundName) Then
                     ' Fund names are matched case-sensitively, so names differing only in case get
                     ' separate totals.
-                    hs.Item(newRow.FundName) += newRow.TransmittalAmount
+                    htFundTotals.Item(newRow.FundName) += newRow.TransmittalAmount
                 Else
-                    hs.Add(newRow.FundName, newRow.TransmittalAmount)
+                    htFundTotals.Add(newRow.FundName, newRow.TransmittalAmount)
                 End If
 
                 'sum grand total
-                grants += newRow.TransmittalAmount
+                decGrandTotal += newRow.TransmittalAmount
             Next
             ' After the loop, currentRow equals dt.Rows.Count, so summary numbering continues from
             ' n + 1. With no rows it stays 0, which gives "Count: 0".
             lineNbr = currentRow + 1
 
             'add blank line in the line number column 
-            newRow = newDS.NewFiscalSummaryDataRow
+            newRow = dtSummary.NewFiscalSummaryDataRow
             newRow.LineNumber = lineNbr
             lineNbr += 1
-            newDS.AddFiscalSummaryDataRow(newRow)
+            dtSummary.AddFiscalSummaryDataRow(newRow)
 
             'add total count
-            newRow = newDS.NewFiscalSummaryDataRow
+            newRow = dtSummary.NewFiscalSummaryDataRow
             newRow.LineNumber = lineNbr
             lineNbr += 1
             newRow.VendorName = "Count: " & currentRow
-            newDS.AddFiscalSummaryDataRow(newRow)
+            dtSummary.AddFiscalSummaryDataRow(newRow)
 
             'add blank line in the line number column 
-            newRow = newDS.NewFiscalSummaryDataRow
+            newRow = dtSummary.NewFiscalSummaryDataRow
             newRow.LineNumber = lineNbr
             lineNbr += 1
-            newDS.AddFiscalSummaryDataRow(newRow)
+            dtSummary.AddFiscalSummaryDataRow(newRow)
 
             'add total by funding programs
-            newRow = newDS.NewFiscalSummaryDataRow
+            newRow = dtSummary.NewFiscalSummaryDataRow
             newRow.LineNumber = lineNbr
             lineNbr += 1
             newRow.VendorName = "Totals by Funding Program "
-            newDS.AddFiscalSummaryDataRow(newRow)
+            dtSummary.AddFiscalSummaryDataRow(newRow)
             ' Hashtable order is not defined, so fund totals come out in no fixed order, neither
             ' by name nor by first appearance.
-            For Each kvp As DictionaryEntry In hs
-                newRow = newDS.NewFiscalSummaryDataRow
+            For Each kvp As DictionaryEntry In htFundTotals
+                newRow = dtSummary.NewFiscalSummaryDataRow
                 newRow.LineNumber = lineNbr
                 lineNbr += 1
                 newRow.VendorName = kvp.Key & ": "
                 newRow.TransmittalAmount = kvp.Value
-                newDS.AddFiscalSummaryDataRow(newRow)
+                dtSummary.AddFiscalSummaryDataRow(newRow)
             Next
-            newRow = newDS.NewFiscalSummaryDataRow
+            newRow = dtSummary.NewFiscalSummaryDataRow
             newRow.LineNumber = lineNbr
             lineNbr += 1
-            newDS.AddFiscalSummaryDataRow(newRow)
+            dtSummary.AddFiscalSummaryDataRow(newRow)
 
             'add grand total
-            newRow = newDS.NewFiscalSummaryDataRow
+            newRow = dtSummary.NewFiscalSummaryDataRow
             newRow.LineNumber = lineNbr
             lineNbr += 1
             newRow.VendorName = "Grand Total: "
             ' Equals the sum of the fund totals above.
-            newRow.TransmittalAmount = grants
-            newDS.AddFiscalSummaryDataRow(newRow)
+            newRow.TransmittalAmount = decGrandTotal
+            dtSummary.AddFiscalSummaryDataRow(newRow)
 
-            Return newDS
+            Return dtSummary
 
         Catch oError As Exception
             Throw New RIAAException(ERR_COMPTOTALS)

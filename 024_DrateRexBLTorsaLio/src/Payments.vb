@@ -21,7 +21,7 @@ Public Class Payments
 
     'for ADMS
     Private _sBatch As String = ""
-    Private _iClaimAmount As Double = 0
+    Private _dblClaimAmount As Double = 0
 
     Public Sub New(ByVal oParent As System.Windows.Forms.Form)
         ' Construction fails when offline or when the user lacks the TransmittalPayments function.
@@ -64,7 +64,7 @@ Public Class Payments
         ' With nothing marked, no request is made, the result is an empty string, and DrawKey
         ' keeps its previous value.
         If _sList <> "" Then
-            sMsg = setTransSentToFiscal(_sList, nDrawKey, _sBatch, _iClaimAmount)
+            sMsg = setTransSentToFiscal(_sList, nDrawKey, _sBatch, _dblClaimAmount)
             ' The draw key comes back through the ByRef argument of setTransSentToFiscal.
             _DrawKey = nDrawKey
         End If
@@ -79,7 +79,7 @@ Public Class Payments
 
         _sList = TransmittalKey
         _sBatch = Batch
-        _iClaimAmount = ClaimAmount
+        _dblClaimAmount = ClaimAmount
         sMsg = SendToFiscal()
 
         _sList = sKeep
@@ -211,7 +211,7 @@ Public Class Payments
                 sKeep = sKeep.Remove(sKeep.Length - 1, 1)
 
                 Dim oDT As DataTable
-                Dim pt As rptSelfPayPaymentSummary
+                Dim oSummaryReport As rptSelfPayPaymentSummary
 
                 oDT = oDS.Tables(0).Copy
                 ' The copy keeps the source row states, so they are accepted first. Delete
@@ -227,10 +227,10 @@ Public Class Payments
                 ' codes.
                 oDT.AcceptChanges()
 
-                pt = New rptSelfPayPaymentSummary
-                pt.DataSource = oDT
-                pt.Run()
-                ReportViewer.ViewReport(_oParent, pt.Document)
+                oSummaryReport = New rptSelfPayPaymentSummary
+                oSummaryReport.DataSource = oDT
+                oSummaryReport.Run()
+                ReportViewer.ViewReport(_oParent, oSummaryReport.Document)
             End If
         Else
             ' Reached only when the first table has no rows, so neither report is shown.

@@ -250,8 +250,8 @@ Public Class SendToFiscal
                 ' without a rebind, and the Send to Fiscal check on this row sees a non-null
                 ' value.
                 _oPay.SetDateReturnedFromVendor(CInt(oDisplayGrid.ActiveRow.Cells("TransmittalKey").Value), DteReturned)
-                Dim iActiveRowView As DataRowView = CType(oDisplayGrid.ActiveRow.ListObject, DataRowView)
-                iActiveRowView.Row("DateReturnedFromVendor") = txtDteRet.Value
+                Dim oActiveRowView As DataRowView = CType(oDisplayGrid.ActiveRow.ListObject, DataRowView)
+                oActiveRowView.Row("DateReturnedFromVendor") = txtDteRet.Value
             End If
         Catch ex As Exception
             MsgBox("An error occurred setting the date returned.", MsgBoxStyle.Exclamation, "RIAA")
@@ -266,10 +266,10 @@ Public Class SendToFiscal
             If oDisplayGrid.ActiveRow IsNot Nothing Then
                 If MsgBox("Clear the returned date on selected transmittal?", MsgBoxStyle.YesNo, "RIAA") = MsgBoxResult.Yes Then
                     _oPay.SetDateReturnedFromVendor(CInt(oDisplayGrid.ActiveRow.Cells("TransmittalKey").Value), Nothing)
-                    Dim iActiveRowView As DataRowView = CType(oDisplayGrid.ActiveRow.ListObject, DataRowView)
+                    Dim oActiveRowView As DataRowView = CType(oDisplayGrid.ActiveRow.ListObject, DataRowView)
                     ' Setting DBNull locally makes the Send to Fiscal button refuse this row again
                     ' until a new date is set.
-                    iActiveRowView.Row("DateReturnedFromVendor") = DBNull.Value
+                    oActiveRowView.Row("DateReturnedFromVendor") = DBNull.Value
                 End If
             Else
                 MsgBox("Please select a transmittal.", MsgBoxStyle.Exclamation, "RIAA")

@@ -33,7 +33,7 @@ Public Class TransSummary
     ''' Rebinds the vendor list whenever the paid date changes, so the list always matches the date
     ''' the buttons use.
     ''' </summary>
-    Private Sub cboPaidDate_ValueChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPaidDate.ValueChanged
+    Private Sub cboPaidDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPaidDate.ValueChanged
         Try
             Working()
             _oPay.BindVendorListView(lvDisplay, CDate(cboPaidDate.Value))
