@@ -1402,11 +1402,7 @@ Public Class MainForm
 
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause names mnuWeekPerform, not mnuWeekPerformRpt as the method name
-    ''' suggests.
-    ''' </summary>
-    Private Sub mnuWeekPerformRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeekPerform.Click
+    Private Sub mnuWeekPerform_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeekPerform.Click
 
         ShowBegEndDtSelFrm(Me, "rptWeeklyPerformance")
 
@@ -1961,11 +1957,7 @@ Public Class MainForm
 
     End Sub
 
-    ''' <summary>
-    ''' The method name ends in _Client, not _Click. It is wired only by the Handles clause on
-    ''' mnuMailInLbls.
-    ''' </summary>
-    Private Sub mnuMailInLbls_Client(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMailInLbls.Click
+    Private Sub mnuMailInLbls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMailInLbls.Click
 
         Try
 
@@ -2296,7 +2288,7 @@ Public Class MainForm
 
 
 #Region "Claims"
-    Private Sub MenuItem14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramStatisticsMI.Click
+    Private Sub ProgramStatisticsMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramStatisticsMI.Click
 
     End Sub
 
