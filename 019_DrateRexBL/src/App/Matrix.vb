@@ -60,9 +60,9 @@ Public Class Matrix
 
         ' This column is added after loading and defaults to 0. It holds each row's award for the
         ' current calculation only.
-        Dim bCol As New DataColumn("PointAward", Type.GetType("System.Int32"))
-        bCol.DefaultValue = 0
-        oMyData.Columns.Add(bCol)
+        Dim oCol As New DataColumn("PointAward", Type.GetType("System.Int32"))
+        oCol.DefaultValue = 0
+        oMyData.Columns.Add(oCol)
 
     End Sub
 #End Region
@@ -142,17 +142,17 @@ Public Class Matrix
             _oMyApp.HOH.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(29).ToString) >= 0 Then
                 bInSSI = True
             End If
-            Dim bRows() As DataRow
+            Dim oRows() As DataRow
 
             ' From 2009 on, the rows are matched by program year. Earlier years use the rows that
             ' carry no year.
             If _oMyApp.ProgramYear >= 2009 Then
-                bRows = Me.oMyData.Select("EAPProgramYear=" & _oMyApp.ProgramYear.ToString)
+                oRows = Me.oMyData.Select("EAPProgramYear=" & _oMyApp.ProgramYear.ToString)
             Else
-                bRows = Me.oMyData.Select("EAPProgramYear Is Null")
+                oRows = Me.oMyData.Select("EAPProgramYear Is Null")
             End If
 
-            For Each oRow In bRows
+            For Each oRow In oRows
                 ' Reset first so an award from an earlier run never carries over. Rows that fail
                 ' the gate below stay 0 and are not totalled.
                 oRow("PointAward") = 0

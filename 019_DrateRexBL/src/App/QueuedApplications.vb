@@ -534,14 +534,14 @@ Namespace App
         Next
         Dim oRequestDS As DataSet
         Dim oResponseDS As DataSet
-        Dim sFileData As Byte()
+        Dim baFileData As Byte()
         For Each de In oHashTable
           If DirectCast(de.Value, QueuedApplication).Upload Then
             DirectCast(de.Value, QueuedApplication).UploadStatus = "Uploading"
 
 
-            sFileData = FileSystem.GetFileData(de.Key)
-            oResponseDS = Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.SaveApplication(sFileData))
+            baFileData = FileSystem.GetFileData(de.Key)
+            oResponseDS = Compression.DecompressDataSet(CymeNia.RIAAWServiceProxy.SaveApplication(baFileData))
             ' This waits five seconds after every upload attempt, so a batch of 10 selected
             ' applications spends at least 50 seconds here.
             Threading.Thread.Sleep(5000)
@@ -557,7 +557,7 @@ Namespace App
             Else
               'There was an error in the DS so get the error responses, add to the original
               'oDataSet and resave
-              oRequestDS = Compression.DecompressDataSet(sFileData)
+              oRequestDS = Compression.DecompressDataSet(baFileData)
               ' The server's broken rules replace the local ones entirely. The schema is written
               ' with the data so the reload sees the same column types.
               oRequestDS.Tables.Remove("BrokenRules")
