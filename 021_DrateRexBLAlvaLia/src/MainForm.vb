@@ -1402,11 +1402,7 @@ Public Class MainForm
 
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause names mnuWeekPerform, not mnuWeekPerformRpt as the method name
-    ''' suggests.
-    ''' </summary>
-    Private Sub mnuWeekPerformRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeekPerform.Click
+    Private Sub mnuWeekPerform_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeekPerform.Click
 
         ShowBegEndDtSelFrm(Me, "rptWeeklyPerformance")
 
@@ -1961,11 +1957,7 @@ Public Class MainForm
 
     End Sub
 
-    ''' <summary>
-    ''' The method name ends in _Client, not _Click. It is wired only by the Handles clause on
-    ''' mnuMailInLbls.
-    ''' </summary>
-    Private Sub mnuMailInLbls_Client(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMailInLbls.Click
+    Private Sub mnuMailInLbls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMailInLbls.Click
 
         Try
 
@@ -2101,8 +2093,6 @@ Public Class MainForm
     End Sub
 
     Private Sub cboAgency_BeforeDropDown(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboAgency.BeforeDropDown
-        Dim oPing As New CymeNia.Ping
-
         ' Both checks run, so an offline user with open windows sees two messages. Either one
         ' cancels the drop-down.
         If Me.MdiChildren.Length > 0 Then
@@ -2169,8 +2159,7 @@ Public Class MainForm
 
 #Region "ReportMenuEvents"
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptClaimsByDateRange")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptClaimsByDateRange")
     End Sub
 
 #End Region
@@ -2228,23 +2217,19 @@ Public Class MainForm
 
 #Region "Program Reports"
     Private Sub mnuWaterReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWaterReport.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptWaterProgramReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptWaterProgramReport")
     End Sub
 
     Private Sub MnuWaterSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuWaterSummary.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptWaterProgramSummaryReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptWaterProgramSummaryReport")
     End Sub
 
     Private Sub MnuWaterTotals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuWaterTotals.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptWaterProgramTotalsReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptWaterProgramTotalsReport")
     End Sub
 
     Private Sub mnuClientProgramsReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClientProgramsReport.Click
-        Dim oParent As System.Windows.Forms.Form = Me
-        ReportFrms.ShowBegEndDtSelFrm(oParent, "rptClientProgramsReport")
+        ReportFrms.ShowBegEndDtSelFrm(Me, "rptClientProgramsReport")
     End Sub
 
     Private Sub SetUserActAsAgencyDteFiscalStart(ByVal oObj As Object)
@@ -2303,7 +2288,7 @@ Public Class MainForm
 
 
 #Region "Claims"
-    Private Sub MenuItem14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramStatisticsMI.Click
+    Private Sub ProgramStatisticsMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramStatisticsMI.Click
 
     End Sub
 

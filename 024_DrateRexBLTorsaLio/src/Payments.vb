@@ -21,7 +21,7 @@ Public Class Payments
 
     'for ADMS
     Private _sBatch As String = ""
-    Private _iClaimAmount As Double = 0
+    Private _dblClaimAmount As Double = 0
 
     Public Sub New(ByVal oParent As System.Windows.Forms.Form)
         ' Construction fails when offline or when the user lacks the TransmittalPayments function.
@@ -32,7 +32,7 @@ Public Class Payments
     End Sub
 
     Public Sub BindTransPaymentsGrid(ByRef oGrid As Infragistics.Win.UltraWinGrid.UltraGrid, Optional ByVal bSentToFiscal As Boolean = False)
-        Dim oDT As New DataTable
+        Dim oDT As DataTable
         oDT = DeCompressDataTable(getSendToFiscalList(bSentToFiscal))
 
         ' An expression column gives every row the same constant button caption.
@@ -64,7 +64,7 @@ Public Class Payments
         ' With nothing marked, no request is made, the result is an empty string, and DrawKey
         ' keeps its previous value.
         If _sList <> "" Then
-            sMsg = setTransSentToFiscal(_sList, nDrawKey, _sBatch, _iClaimAmount)
+            sMsg = setTransSentToFiscal(_sList, nDrawKey, _sBatch, _dblClaimAmount)
             ' The draw key comes back through the ByRef argument of setTransSentToFiscal.
             _DrawKey = nDrawKey
         End If
@@ -79,7 +79,7 @@ Public Class Payments
 
         _sList = TransmittalKey
         _sBatch = Batch
-        _iClaimAmount = ClaimAmount
+        _dblClaimAmount = ClaimAmount
         sMsg = SendToFiscal()
 
         _sList = sKeep
@@ -96,7 +96,7 @@ Public Class Payments
     End Sub
 
     Public Sub BindMarkPaidGrid(ByRef oGrid As Infragistics.Win.UltraWinGrid.UltraGrid)
-        Dim oDT As New DataTable
+        Dim oDT As DataTable
         oDT = DeCompressDataTable(getSendToFiscalList(True))
 
         oDT.Columns.Add("MyButton", Type.GetType("System.String"), "'Mark Paid'")
@@ -111,7 +111,7 @@ Public Class Payments
     End Sub
 
     Public Sub BindDatePaidCombo(ByRef oCbo As Infragistics.Win.UltraWinGrid.UltraCombo)
-        Dim oDT As New DataTable
+        Dim oDT As DataTable
         oDT = DeCompressDataTable(getMarkedPaidDateList())
 
         oCbo.DataSource = oDT
@@ -176,9 +176,9 @@ Public Class Payments
                     oDV.RowFilter = "VendorCode = '" & oRw("VendorCode") & "'"
                     If oDV.Count > 0 Then
                         If Not IsDBNull(oDV(0).Row("VendorTypeCK")) Then
-                            ' Only vendors whose VendorTypeCK equals the code key for internal
-                            ' ID 173 are collected for the second report.
-                            If oDV(0).Row("VendorTypeCK") = oCodes.KeyByInternalID(173) Then
+                            ' Only vendors whose VendorTypeCK is the self-pay vendor type are
+                            ' collected for the second report.
+                            If oDV(0).Row("VendorTypeCK") = oCodes.KeyByInternalID(QualeDor.Codes.CommonInternalIDs.VendorTypeSelfPay) Then
                                 If sVendorCodes Is Nothing Then
                                     ReDim Preserve sVendorCodes(0)
                                     sVendorCodes(sVendorCodes.Length - 1) = oRw("VendorCode")
@@ -211,7 +211,7 @@ Public Class Payments
                 sKeep = sKeep.Remove(sKeep.Length - 1, 1)
 
                 Dim oDT As DataTable
-                Dim pt As rptSelfPayPaymentSummary
+                Dim oSummaryReport As rptSelfPayPaymentSummary
 
                 oDT = oDS.Tables(0).Copy
                 ' The copy keeps the source row states, so they are accepted first. Delete
@@ -227,10 +227,10 @@ Public Class Payments
                 ' codes.
                 oDT.AcceptChanges()
 
-                pt = New rptSelfPayPaymentSummary
-                pt.DataSource = oDT
-                pt.Run()
-                ReportViewer.ViewReport(_oParent, pt.Document)
+                oSummaryReport = New rptSelfPayPaymentSummary
+                oSummaryReport.DataSource = oDT
+                oSummaryReport.Run()
+                ReportViewer.ViewReport(_oParent, oSummaryReport.Document)
             End If
         Else
             ' Reached only when the first table has no rows, so neither report is shown.
