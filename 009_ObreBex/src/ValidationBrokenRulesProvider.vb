@@ -1,4 +1,5 @@
 Imports DrateRex.BL.Security
+Imports ObreBex.SupportingData
 
 
 Partial Public Class ValidationBrokenRulesProvider
@@ -678,9 +679,9 @@ Partial Public Class ValidationBrokenRulesProvider
         ' asserts with True for both. The two kinds of listing are therefore recorded with
         ' different flags under the same rule name.
         If lstRows.Count > 0 AndAlso lstRows.FirstOrDefault()("Ineligible").ToString() = "True" Then
-            AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, lstRows.Count > 0 AndAlso nStatus <> _oCodes.KeyByInternalID(161), False, False, reason, CStr(oRow("UniqueKey")))
+            AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, lstRows.Count > 0 AndAlso nStatus <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied), False, False, reason, CStr(oRow("UniqueKey")))
         ElseIf lstRows.Count > 0 AndAlso lstRows.FirstOrDefault()("Ineligible").ToString() = "False" Then
-            AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, lstRows.Count > 0 AndAlso nStatus <> _oCodes.KeyByInternalID(161), True, True, reason, CStr(oRow("UniqueKey")))
+            AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, lstRows.Count > 0 AndAlso nStatus <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied), True, True, reason, CStr(oRow("UniqueKey")))
         End If
     End Sub
 
@@ -804,11 +805,11 @@ Partial Public Class ValidationBrokenRulesProvider
                 nDict1.Add(nFundProgramKey & nVendorKey, nClaimAmount)
             End If
 
-            bInvalidElectricVendor = Not _oVendor.IsElectricVendorByKey(nVendorKey) And (nClaimTypeCK = _oCodes.KeyByInternalID(45))
+            bInvalidElectricVendor = Not _oVendor.IsElectricVendorByKey(nVendorKey) And (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric))
 
             ' An electric claim (internal ID 45) on fund ID 1 below ProgramElectricAdder is under
             ' the minimum. Negative amounts are left out of this minimum.
-            bBelowMinElectric = (CDbl(nClaimAmount) < oUser.ProgramElectricAdder) AndAlso (nClaimAmount >= 0) AndAlso (nClaimTypeCK = _oCodes.KeyByInternalID(45)) AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(1))
+            bBelowMinElectric = (CDbl(nClaimAmount) < oUser.ProgramElectricAdder) AndAlso (nClaimAmount >= 0) AndAlso (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular))
 
             ' In program years 2013 and 2014 the electric maximum applies only when the heat fuel
             ' is not code 17, the fuel that matrix row 12 treats as electric heat. With
@@ -816,15 +817,15 @@ Partial Public Class ValidationBrokenRulesProvider
             ' home with any other heat fuel.
             Select Case nProgramYear
                 Case 2013, 2014
-                    bAboveMaxElectric = (CDbl(nClaimAmount) > oUser.ProgramElectricAdder) And (nClaimTypeCK = _oCodes.KeyByInternalID(45)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(1)) And Not nHeatCK = _oCodes.KeyByInternalID(17)
+                    bAboveMaxElectric = (CDbl(nClaimAmount) > oUser.ProgramElectricAdder) And (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular)) And Not nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric)
                 Case Else
-                    bAboveMaxElectric = (CDbl(nClaimAmount) > oUser.ProgramElectricAdder) And (nClaimTypeCK = _oCodes.KeyByInternalID(45)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(1)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(267)) And Not nHeatCK = _oCodes.KeyByInternalID(17)
+                    bAboveMaxElectric = (CDbl(nClaimAmount) > oUser.ProgramElectricAdder) And (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyRegular)) And Not nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric)
             End Select
 
             AssertRule("Invalid electric vendor on claim.", bInvalidElectricVendor, False, False, "The vendor selected for the electric claim is not eligible to receive Electricity payments. Please select a vendor that has been marked as able to receive electric payments or mark the current vendor accordingly in the Vendor Maintenance Screen." & ClaimInformation, sClaimKey)
 
             'no minimum for an electric claim on an application approved by exception
-            AssertRule("Invalid Minimum electric claim amount.Claim below $" & oUser.ProgramElectricAdder.ToString & ".", bBelowMinElectric And Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(366)), True, True, "The minimum amount for an Electric claim is $" & oUser.ProgramElectricAdder.ToString & "." & ClaimInformation, sClaimKey)
+            AssertRule("Invalid Minimum electric claim amount.Claim below $" & oUser.ProgramElectricAdder.ToString & ".", bBelowMinElectric And Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold)), True, True, "The minimum amount for an Electric claim is $" & oUser.ProgramElectricAdder.ToString & "." & ClaimInformation, sClaimKey)
             AssertRule("Invalid Maximum electric claim amount. Claim exceeds $" & oUser.ProgramElectricAdder.ToString & ".", bAboveMaxElectric, True, True, "The maximum amount for an Electric claim for a household that is not all electric is $" & oUser.ProgramElectricAdder.ToString & "." & ClaimInformation, sClaimKey)
 
             ' The fund program maximum is checked per claim, not per application. Two claims of
@@ -834,8 +835,8 @@ Partial Public Class ValidationBrokenRulesProvider
             AssertRule("Fund program maximum benefit exceeded on claim.", (nClaimAmount > nOverage), True, oUser.CanDoThis(RIAAIdentity.RIAAFunctions.ApplicationsClaimsMaxBenefitOverride), "This Claim has exceeded the Maximum Benefit allowable for this Fund Program. The current Maximum Benefit for this funding source is $" & nOverage.ToString & ClaimInformation, sClaimKey)
 
             'An air conditioner or fan claim needs a unit count of at least 1
-            bACUnitCountInvalid = (nClaimTypeCK = _oCodes.KeyByInternalID(48) And nUnitCount <= 0)
-            bFanUnitCountInvalid = (nClaimTypeCK = _oCodes.KeyByInternalID(47) And nUnitCount <= 0)
+            bACUnitCountInvalid = (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeAirCon) And nUnitCount <= 0)
+            bFanUnitCountInvalid = (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeFans) And nUnitCount <= 0)
             AssertRule("Invalid unit count of number of Air Conditioners for Claim.", bACUnitCountInvalid, True, False, "Claim Type of Summer Cool - Air Conditioners was selected but the unit count of the number of Air Conditioners installed is less than 1.  Please enter the number of Air Conditioners installed or change the Claim Type." & ClaimInformation, sClaimKey)
             AssertRule("Invalid unit count of number of Fans for Claim.", bFanUnitCountInvalid, True, False, "Claim Type of Summer Cool - Fans was selected but the unit count of the number of Fans installed is less than 1.  Please enter the number of Fans installed or change the Claim Type." & ClaimInformation, sClaimKey)
 
@@ -851,19 +852,19 @@ Partial Public Class ValidationBrokenRulesProvider
 
 
             'a regular heating claim on an app that has a summer fill claim in the previous year (based on SSN)
-            bSummerFillConflict = nClaimTypeCK = _oCodes.KeyByInternalID(46) And nFundProgramKey = _oFundPrograms.KeyByInternalID(1) And nPreviousSummerFillAmount > 0 And nClaimAmount > 200
+            bSummerFillConflict = nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel) And nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) And nPreviousSummerFillAmount > 0 And nClaimAmount > 200
             ' A heating claim (internal ID 46) over 200 on fund ID 1 conflicts when
             ' GetPreviousSummerFill returned a positive amount for the HOH or member SSNs. A claim
             ' of 200 passes and 201 does not. Status 366 skips both this check and the fund 267
             ' check below.
-            If Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(366)) Then
+            If Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold)) Then
                 AssertRule("Invalid claim amount on Claim.", bSummerFillConflict, True, False, "You have entered a regular heating claim, and this client has a summer fill claim (based on SSN) for last year.  This client is not eligible for regular heating this year." & ClaimInformation, sClaimKey)
             End If
             'an emergency regular heating claim on an app that has a summer fill claim in the previous year (based on SSN)
-            bSummerFillConflict = nClaimTypeCK = _oCodes.KeyByInternalID(46) And nFundProgramKey = _oFundPrograms.KeyByInternalID(267) And nPreviousSummerFillAmount > 0 And nClaimAmount > 200
+            bSummerFillConflict = nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel) And nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyRegular) And nPreviousSummerFillAmount > 0 And nClaimAmount > 200
 
             ' The same check applies to fund ID 267, with its own message.
-            If Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(366)) Then
+            If Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold)) Then
                 AssertRule("Invalid claim amount on Claim.", bSummerFillConflict, True, False, "You have entered an emergency regular heating claim, and this client has a summer fill claim (based on SSN) for last year.  This client is not eligible for regular heating this year." & ClaimInformation, sClaimKey)
             End If
 
@@ -876,7 +877,7 @@ Partial Public Class ValidationBrokenRulesProvider
 
             ' From program year 2014 on, a crisis claim on a budget-billing account must carry the
             ' claim status with internal ID 32.
-            AssertRule("Invalid Crisis claim while not marked in 'Disconnect' status", (bCrisisFund AndAlso BudgetBilling AndAlso nProgramYear > 2013) AndAlso oClaimRow("ClaimStatusCK") <> _oCodes.KeyByInternalID(32), True, False, "A Crisis claim cannot be made on a budget billing account unless it is in disconnect status", "")
+            AssertRule("Invalid Crisis claim while not marked in 'Disconnect' status", (bCrisisFund AndAlso BudgetBilling AndAlso nProgramYear > 2013) AndAlso oClaimRow("ClaimStatusCK") <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimDisconnect), True, False, "A Crisis claim cannot be made on a budget billing account unless it is in disconnect status", "")
 
 
             'Summer claims may be made by Administrators only
@@ -887,11 +888,11 @@ Partial Public Class ValidationBrokenRulesProvider
                 ' claim date reads as January and never counts. After 2014, funds 267 and 269 join
                 ' funds 1 and 2.
                 Case 2014
-                    bSummerOnlyClaim = Month(ClaimDate) >= 7 AndAlso Month(ClaimDate) <= 9 AndAlso Not nProgramYear = Year(ClaimDate) + 1 AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(1) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(2))
+                    bSummerOnlyClaim = Month(ClaimDate) >= 7 AndAlso Month(ClaimDate) <= 9 AndAlso Not nProgramYear = Year(ClaimDate) + 1 AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis))
                 Case 2013
-                    bSummerOnlyClaim = Month(ClaimDate) >= 6 AndAlso Month(ClaimDate) <= 9 AndAlso Not nProgramYear = Year(ClaimDate) + 1 AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(1) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(2))
+                    bSummerOnlyClaim = Month(ClaimDate) >= 6 AndAlso Month(ClaimDate) <= 9 AndAlso Not nProgramYear = Year(ClaimDate) + 1 AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis))
                 Case Else
-                    bSummerOnlyClaim = Month(ClaimDate) >= 6 AndAlso Month(ClaimDate) <= 9 AndAlso Not nProgramYear = Year(ClaimDate) + 1 AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(1) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(2) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(267) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(269))
+                    bSummerOnlyClaim = Month(ClaimDate) >= 6 AndAlso Month(ClaimDate) <= 9 AndAlso Not nProgramYear = Year(ClaimDate) + 1 AndAlso (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyRegular) OrElse nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyCrisis))
             End Select
 
             ' Super users, supervisors and the REOC role never get the summer-only rule.
@@ -909,12 +910,12 @@ Partial Public Class ValidationBrokenRulesProvider
                 ' 2, plus 267 and 269 outside 2013 and 2014. It is compared with both budgets
                 ' combined after the loop.
                 Case 2013, 2014
-                    If (nClaimTypeCK = _oCodes.KeyByInternalID(45) Or nClaimTypeCK = _oCodes.KeyByInternalID(46)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(1) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(2)) Then
+                    If (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Or nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis)) Then
                         nClaimTotalRegularNet += nClaimAmount
                     End If
 
                 Case Else
-                    If (nClaimTypeCK = _oCodes.KeyByInternalID(45) Or nClaimTypeCK = _oCodes.KeyByInternalID(46)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(1) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(267) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(2) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(269)) Then
+                    If (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Or nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) And (nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyRegular) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis) Or nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyCrisis)) Then
                         nClaimTotalRegularNet += nClaimAmount
                     End If
 
@@ -922,29 +923,29 @@ Partial Public Class ValidationBrokenRulesProvider
             ' The crisis and regular totals go by fund alone, whatever the claim type. An air
             ' conditioner claim on fund 2 counts toward the crisis limit but not toward the
             ' combined limit.
-            If nFundProgramKey = _oFundPrograms.KeyByInternalID(2) Then
+            If nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis) Then
                 nClaimTotalCrisis += nClaimAmount
             End If
 
 
-            If nFundProgramKey = _oFundPrograms.KeyByInternalID(1) Then
+            If nFundProgramKey = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Regular) Then
                 nClaimTotalRegular += nClaimAmount
             End If
 
-            If (nClaimTypeCK = _oCodes.KeyByInternalID(46)) Then
+            If (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)) Then
                 bHeatClaim = True
             End If
 
 
             'an electric claim of at least $50
-            If nClaimTypeCK = _oCodes.KeyByInternalID(45) And nClaimAmount >= 50 Then
+            If nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) And nClaimAmount >= 50 Then
                 ' bElectricClaim needs an electric claim of at least 50. A smaller electric claim
                 ' still leaves the heating-without-electric rule broken.
                 bElectricClaim = True
             End If
 
 
-            If (nClaimTypeCK = _oCodes.KeyByInternalID(48)) Then
+            If (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeAirCon)) Then
                 bACClaim = True
             End If
 
@@ -957,7 +958,7 @@ Partial Public Class ValidationBrokenRulesProvider
             End If
 
             Dim bZeroClaim As Boolean = False
-            If nExistingEAPAPPStatus = _oCodes.KeyByInternalID(160) And nClaimAmount = 0 Then
+            If nExistingEAPAPPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved) And nClaimAmount = 0 Then
                 bZeroClaim = True
             End If
             AssertRule("Zero dollar claim on Approved application.", bZeroClaim, False, True, "This approved application contains a claim of zero dollars, this claim will appear on the Moratorium and no benefit will be granted.", sClaimKey)
@@ -1002,14 +1003,14 @@ Partial Public Class ValidationBrokenRulesProvider
         AssertRule("Invalid total Regular claim amount.", bRegularExceeded, True, False, "The total claim amounts funded from REGULAR EAP exceed the standard benefit amount (from the Matrix page).", "")
 
         'a heating fuel claim should come with an electric claim
-        bHeatWithoutElectric = bHeatClaim And Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(366)) And Not bElectricClaim AndAlso Not oApp("ElectricIncluded")
+        bHeatWithoutElectric = bHeatClaim And Not (nExistingEAPAPPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPStatusOnHold)) And Not bElectricClaim AndAlso Not oApp("ElectricIncluded")
         ' This is skipped for status 366 and when electric is included, where no electric claim is
         ' expected. ElectricIncluded must be non-null.
         AssertRule("Heating Fuel claim without Electric Claim", bHeatWithoutElectric, True, True, "If a claim is made for Heating Fuel there should also be an Electric claim for at least $" & oUser.ProgramElectricAdder.ToString & ".", "")
 
         bNotDistributed = (nClaimTotalRegularNet < (nRegularBudget + nCrisisBudget))
 
-        bEAPApproved = nExistingEAPAPPStatus = _oCodes.KeyByInternalID(160)
+        bEAPApproved = nExistingEAPAPPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)
         AssertRule("Total EAP Benefit not distributed", bEAPApproved And bNotDistributed, True, True, "The total EAP Benefit amount has not been distributed among the entered claim amounts for Heating Fuel & Electricity.", "")
 
         'Check for Previous Air Conditioner claim
@@ -1041,7 +1042,7 @@ Partial Public Class ValidationBrokenRulesProvider
         ' Sums every claim on fund 269 or fund 2, whatever its type. ClaimAmount must be non-null
         ' here, since CDec of DBNull throws.
         nClaimTotalElectricNet = (From claimrow As DataRow In _oApplicationData.Tables("Claims").Rows _
-                                  Where claimrow("EAPFPKey") = _oFundPrograms.KeyByInternalID(269) Or claimrow("EAPFPKey") = _oFundPrograms.KeyByInternalID(2) _
+                                  Where claimrow("EAPFPKey") = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyCrisis) Or claimrow("EAPFPKey") = _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis) _
                                   Select CDec(claimrow("ClaimAmount"))).Sum()
 
         ' Breaks when that sum is positive and either the electric or the heat vendor denial key
@@ -1107,7 +1108,7 @@ Partial Public Class ValidationBrokenRulesProvider
 
             ' Statuses with internal IDs 199 and 161 leave before any comparison, so their stored
             ' points and benefit are never checked.
-            If oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(199) Or oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(161) Then
+            If oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusNotApplyingFor) Or oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) Then
                 Exit Sub
             End If
 
@@ -1124,7 +1125,7 @@ Partial Public Class ValidationBrokenRulesProvider
                     For i = 0 To drv.Count - 1
                         ' bPW is set when any member has income type 20 or 29 selected. It decides
                         ' between matrix rows 2 and 3 below.
-                        If (drv.Item(i).Row("CodeKey") = _oCodes.KeyByInternalID(20) And drv.Item(i).Row("IsSelected") = True) Or (drv.Item(i).Row("CodeKey") = _oCodes.KeyByInternalID(29) And drv.Item(i).Row("IsSelected") = True) Then
+                        If (drv.Item(i).Row("CodeKey") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.IncomeEmploymentEarnings) And drv.Item(i).Row("IsSelected") = True) Or (drv.Item(i).Row("CodeKey") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.IncomeSelfEmployment) And drv.Item(i).Row("IsSelected") = True) Then
                             bPW = True : Exit For
                         End If
                     Next
@@ -1151,7 +1152,7 @@ Partial Public Class ValidationBrokenRulesProvider
                 ' and electric must not both be included unless the program year is before 2011.
                 ' Failing the gate leaves 0 points and a 0 benefit, and the stored values must
                 ' then match those zeros.
-                If nGuideline <= 150 And oAppRow("EAPApplicationStatus") <> _oCodes.KeyByInternalID(161) And oAppRow("OwnershipCK") <> _oCodes.KeyByInternalID(82) And (Not (oAppRow("HeatIncluded") = True And oAppRow("ElectricIncluded") = True) Or oAppRow("ProgramYear") < 2011) Then
+                If nGuideline <= 150 And oAppRow("EAPApplicationStatus") <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) And oAppRow("OwnershipCK") <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.OwnershipShelter) And (Not (oAppRow("HeatIncluded") = True And oAppRow("ElectricIncluded") = True) Or oAppRow("ProgramYear") < 2011) Then
                     Select Case CInt(amrow("MatrixInternalId"))
                         ' Income points depend on the program year. From 2012: up to 50% of
                         ' poverty gives 6, up to 100% gives 4, up to 150% gives 2. In 2010 and
@@ -1223,11 +1224,11 @@ Partial Public Class ValidationBrokenRulesProvider
                             nPoint1 = amrow("PointValue")
 
                         Case 4
-                            If oAppRow("DwellingCK") = _oCodes.KeyByInternalID(76) OrElse oAppRow("DwellingCK") = _oCodes.KeyByInternalID(400) Then nPoint1 = amrow("PointValue")
+                            If oAppRow("DwellingCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeMobileHome) OrElse oAppRow("DwellingCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeCamperRV) Then nPoint1 = amrow("PointValue")
                         Case 5
-                            If oAppRow("DwellingCK") = _oCodes.KeyByInternalID(77) Then nPoint1 = amrow("PointValue")
+                            If oAppRow("DwellingCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeSiteBuiltSingle) Then nPoint1 = amrow("PointValue")
                         Case 6
-                            If oAppRow("DwellingCK") = _oCodes.KeyByInternalID(78) Then nPoint1 = amrow("PointValue")
+                            If oAppRow("DwellingCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeSiteBuiltMultiUnit) Then nPoint1 = amrow("PointValue")
 
                         Case 7
                             If Not oAppRow("Subsidized") Then nPoint1 = amrow("PointValue")
@@ -1242,12 +1243,12 @@ Partial Public Class ValidationBrokenRulesProvider
                             'disabled, elderly or young children in the household
                             If _nCountDisabled > 0 Or _nCountElderly > 0 Or _nCount0_5 > 0 Then nPoint1 = amrow("PointValue")
                         Case 11
-                            If Not oAppRow("HeatIncluded") And (oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(12) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(13) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(14) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(15) Or _
-                           oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(16) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(10200)) Then nPoint1 = amrow("PointValue")
+                            If Not oAppRow("HeatIncluded") And (oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeWood) Or _
+                           oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCornPellets)) Then nPoint1 = amrow("PointValue")
                         Case 12 'heat not included and electric is the heat fuel
-                            If Not oAppRow("HeatIncluded") And oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(17) Then nPoint1 = amrow("PointValue")
+                            If Not oAppRow("HeatIncluded") And oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) Then nPoint1 = amrow("PointValue")
                         Case 13
-                            If Not oAppRow("HeatIncluded") And oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(2) Then nPoint1 = amrow("PointValue")
+                            If Not oAppRow("HeatIncluded") And oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) Then nPoint1 = amrow("PointValue")
                         Case 14
                             If oAppRow("HeatIncluded") Then nPoint1 = amrow("PointValue")
                     End Select
@@ -1257,7 +1258,7 @@ Partial Public Class ValidationBrokenRulesProvider
             Next
 
             'This skips the benefit amount section of the calculator for Full Cash Assistance
-            If nGuideline <= 150 And oAppRow("EAPApplicationStatus") <> _oCodes.KeyByInternalID(161) And oAppRow("OwnershipCK") <> _oCodes.KeyByInternalID(82) And (Not (oAppRow("HeatIncluded") = True And oAppRow("ElectricIncluded") = True) Or oAppRow("ProgramYear") < 2011) Then
+            If nGuideline <= 150 And oAppRow("EAPApplicationStatus") <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) And oAppRow("OwnershipCK") <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.OwnershipShelter) And (Not (oAppRow("HeatIncluded") = True And oAppRow("ElectricIncluded") = True) Or oAppRow("ProgramYear") < 2011) Then
                 ' Points on the matrix are stored in MatrixAmountPer.
                 nNewBenefit = IIf(oAppRow("ProgramYear") >= 2009 AndAlso oAppRow("HeatIncluded"), 0, nPoints * oAppRow("MatrixAmountPer")) + oAppRow("MatrixAdder") + oAppRow("ElectricAdder")
 
@@ -1311,9 +1312,9 @@ Partial Public Class ValidationBrokenRulesProvider
 
                 If nApplicationDate >= #10/1/2001# And nApplicationDate < #6/1/2001# Then
 
-                    If oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(12) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(13) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(14) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(16) Then
+                    If oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) Then
                         nNewBenefit = nNewBenefit + 200.0
-                    ElseIf Not (oAppRow("Subsidized") And oAppRow("HeatIncluded")) And (oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(2) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(17)) Then
+                    ElseIf Not (oAppRow("Subsidized") And oAppRow("HeatIncluded")) And (oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric)) Then
                         Select Case nPoints
                             Case 13, 14
                                 nNewBenefit = nNewBenefit + 150.0
@@ -1330,9 +1331,9 @@ Partial Public Class ValidationBrokenRulesProvider
                 ' 13, 14 and 16, or 165 for fuels 2 and 17. This does not apply to a subsidized
                 ' home with heat included.
                 If nApplicationDate >= #10/1/2002# And nApplicationDate < #6/1/2003# And (nPoints > 14 And Not (oAppRow("Subsidized") And oAppRow("HeatIncluded"))) Then
-                    If oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(12) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(13) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(14) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(16) Then
+                    If oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) Then
                         nNewBenefit = nNewBenefit + 200.0
-                    ElseIf oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(2) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(17) Then
+                    ElseIf oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) Or oAppRow("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) Then
                         nNewBenefit = nNewBenefit + 165.0
                     End If
                 End If
@@ -1421,7 +1422,7 @@ Partial Public Class ValidationBrokenRulesProvider
             nAnnualIncome = AnnualIncome() 'gets a total of all annual income
             nHouseholdMemberCount = GetMemberCount()
 
-            If oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(199) Or oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(161) Then
+            If oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusNotApplyingFor) Or oAppRow("EAPApplicationStatus") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied) Then
                 Exit Sub
             End If
 
@@ -1597,10 +1598,10 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim SummerFill As Integer = CInt(IIf(IsDBNull(oRow("SummerFillStatus")), 0, oRow("SummerFillStatus")))
         Dim SummerCool As Integer = CInt(IIf(IsDBNull(oRow("SummerCoolStatus")), 0, oRow("SummerCoolStatus")))
         Dim LocalStatus As Integer = CInt(IIf(IsDBNull(oRow("LocalFundStatus")), 0, oRow("LocalFundStatus")))
-        Dim isEAPApproved As Boolean = EAPStatus = _oCodes.KeyByInternalID(160)
-        Dim isSummerCoolApproved As Boolean = SummerCool = _oCodes.KeyByInternalID(195)
-        Dim isSummerFillApproved As Boolean = SummerFill = _oCodes.KeyByInternalID(191)
-        Dim isLocalApproved As Boolean = LocalStatus = _oCodes.KeyByInternalID(231)
+        Dim isEAPApproved As Boolean = EAPStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)
+        Dim isSummerCoolApproved As Boolean = SummerCool = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusApproved)
+        Dim isSummerFillApproved As Boolean = SummerFill = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusApproved)
+        Dim isLocalApproved As Boolean = LocalStatus = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.LocalFundingApproved)
         Dim claim As DataRow
         Dim ClaimTotal As Integer = 0
 
@@ -1637,13 +1638,13 @@ Partial Public Class ValidationBrokenRulesProvider
     Public Sub ValidateDwellingType(ByVal oRow As DataRow)
         Dim nDwelling As Integer = CInt(IIf(IsDBNull(oRow("DwellingCK")), 0, oRow("DwellingCK")))
         Dim status As Integer = CInt(IIf(IsDBNull(oRow("EAPApplicationStatus")), 0, oRow("EAPApplicationStatus")))
-        Dim isEAPApproved As Boolean = status = _oCodes.KeyByInternalID(160)
+        Dim isEAPApproved As Boolean = status = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)
         Dim valid As Boolean
 
         ' Under the Indiana license only the four listed dwelling codes are valid. Other licenses
         ' accept any positive key. Both rules here apply only while the EAP status is approved.
         If oUser.UserLicense.Equals("Indiana") Then
-            valid = nDwelling = _oCodes.KeyByInternalID(76) OrElse nDwelling = _oCodes.KeyByInternalID(78) OrElse nDwelling = _oCodes.KeyByInternalID(77) OrElse nDwelling = _oCodes.KeyByInternalID(400)
+            valid = nDwelling = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeMobileHome) OrElse nDwelling = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeSiteBuiltMultiUnit) OrElse nDwelling = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeSiteBuiltSingle) OrElse nDwelling = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.DwellingTypeCamperRV)
         Else
             valid = nDwelling > 0
         End If
@@ -1657,13 +1658,13 @@ Partial Public Class ValidationBrokenRulesProvider
     Public Sub ValidatePrimaryHeatSource(ByVal oRow As DataRow)
         Dim nHeatCK As Integer = CInt(IIf(IsDBNull(oRow("HeatFuelCK")), 0, oRow("HeatFuelCK")))
         Dim status As Integer = CInt(IIf(IsDBNull(oRow("EAPApplicationStatus")), 0, oRow("EAPApplicationStatus")))
-        Dim isEAPApproved As Boolean = status = _oCodes.KeyByInternalID(160)
+        Dim isEAPApproved As Boolean = status = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)
         Dim valid As Boolean
 
         ' Under the Indiana license only the eight listed heat fuel codes are valid. Other
         ' licenses accept any positive key.
         If oUser.UserLicense.Equals("Indiana") Then
-            valid = nHeatCK = _oCodes.KeyByInternalID(16) OrElse nHeatCK = _oCodes.KeyByInternalID(17) OrElse nHeatCK = _oCodes.KeyByInternalID(12) OrElse nHeatCK = _oCodes.KeyByInternalID(13) OrElse nHeatCK = _oCodes.KeyByInternalID(2) OrElse nHeatCK = _oCodes.KeyByInternalID(14) OrElse nHeatCK = _oCodes.KeyByInternalID(15) OrElse nHeatCK = _oCodes.KeyByInternalID(10200)
+            valid = nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCoal) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeKerosene) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeLPGas) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeNaturalGas) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeOil) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeWood) OrElse nHeatCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeCornPellets)
         Else
             valid = nHeatCK > 0
         End If
@@ -1683,9 +1684,9 @@ Partial Public Class ValidationBrokenRulesProvider
         ' maximum, so 400 + 200 allows a crisis amount of 600.
         Select Case _ProgramYear
             Case 2013, 2014
-                maxBenefit = _oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, _oFundPrograms.KeyByInternalID(2), oRow("ProgramYear"))
+                maxBenefit = _oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis), oRow("ProgramYear"))
             Case Else
-                maxBenefit = _oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, _oFundPrograms.KeyByInternalID(2), oRow("ProgramYear")) + _oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, _oFundPrograms.KeyByInternalID(269), oRow("ProgramYear"))
+                maxBenefit = _oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.Crisis), oRow("ProgramYear")) + _oFundPrograms.FundProgramMaxBenefit(_nAgencyKey, _oFundPrograms.KeyByInternalID(fiscal.FundPrograms.CommonInternalIDs.EmergencyCrisis), oRow("ProgramYear"))
         End Select
 
         Dim bOverLimit As Boolean = benefit > maxBenefit
@@ -1720,18 +1721,18 @@ Partial Public Class ValidationBrokenRulesProvider
         ' ClaimAmount must be non-null in every claim row of the matched type, since CDec of
         ' DBNull throws.
         nHeatClaimTotal = (From clm In _oApplicationData.Tables("Claims") _
-                           Where clm("ClaimTypeCK") = _oCodes.KeyByInternalID(46) _
+                           Where clm("ClaimTypeCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel) _
                            Select CDec(clm("ClaimAmount"))).Sum()
 
         nElecClaimTotal = (From clm In _oApplicationData.Tables("Claims") _
-                           Where clm("ClaimTypeCK") = _oCodes.KeyByInternalID(45) _
+                           Where clm("ClaimTypeCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) _
                            Select CDec(clm("ClaimAmount"))).Sum()
 
         ' Heat claims count only when the heat fuel is not code 17. For a code 17 home, electric
         ' claims up to ProgramElectricAdder are allowed. With an adder of 100, electric claims of
         ' 100 pass and 150 break the rule once the source is marked inoperable.
-        bHeatClaimCheck = IIf(_oApplicationData.Tables("Application").Rows(0).Item("HeatFuelCK") <> _oCodes.KeyByInternalID(17) AndAlso nHeatClaimTotal > 0, True, False)
-        bElecClaimCheck = IIf(_oApplicationData.Tables("Application").Rows(0).Item("HeatFuelCK") = _oCodes.KeyByInternalID(17) AndAlso nElecClaimTotal > oUser.ProgramElectricAdder, True, False)
+        bHeatClaimCheck = IIf(_oApplicationData.Tables("Application").Rows(0).Item("HeatFuelCK") <> _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) AndAlso nHeatClaimTotal > 0, True, False)
+        bElecClaimCheck = IIf(_oApplicationData.Tables("Application").Rows(0).Item("HeatFuelCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) AndAlso nElecClaimTotal > oUser.ProgramElectricAdder, True, False)
 
         ' A null HeatSourceIsOperable skips the rule. Only an explicit False checks the claims.
         If Not IsDBNull(_oApplicationData.Tables("Application").Rows(0).Item("HeatSourceIsOperable")) Then
@@ -1880,7 +1881,7 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim claim As DataRow
         Dim ret As Boolean = False
         For Each claim In _oApplicationData.Tables("Claims").Rows
-            If claim("ClaimTypeCK") = _oCodes.KeyByInternalID(45) Then
+            If claim("ClaimTypeCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric) Then
                 ret = True
             End If
         Next
@@ -1891,7 +1892,7 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim claim As DataRow
         Dim ret As Boolean = False
         For Each claim In _oApplicationData.Tables("Claims").Rows
-            If claim("ClaimTypeCK") = _oCodes.KeyByInternalID(46) Then
+            If claim("ClaimTypeCK") = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel) Then
 
                 ret = True
             End If
