@@ -705,8 +705,8 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim AccountRuleBroken As Boolean = False
         Dim NegativeClaimEncountered As Boolean
         Dim ClaimDate, PreviousACDate As Date
-        Dim nDict As Hashtable
-        Dim nDict1 As Hashtable
+        Dim dictFundTotals As Hashtable
+        Dim dictFundVendorTotals As Hashtable
         Dim nCrisisBudget, nRegularBudget, nClaimAmount, nOverage, nPreviousSummerFillAmount As Decimal
         Dim nClaimTotalCrisis, nClaimTotalRegularNet, nClaimTotalRegular, nClaimTotalElectricNet As Decimal
         Dim nClaimTypeCK, nFundProgramKey, nVendorKey, nHeatCK, nExistingEAPAPPStatus, nUnitCount, nProgramYear As Integer
@@ -719,8 +719,8 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim sMemberSSNs As String
         Dim PreviousClaimAccntNmbr As String
         Dim PreviousAirConditionDate As String
-        Dim oNegativeClaim As DictionaryEntry
-        Dim oNegNClaim As DictionaryEntry
+        Dim oFundTotal As DictionaryEntry
+        Dim oFundVendorTotal As DictionaryEntry
 
         ClaimInformation = ""
         bHeatClaim = False
@@ -730,8 +730,8 @@ Partial Public Class ValidationBrokenRulesProvider
         PreviousClaimAccntNmbr = ""
         SummerFillAccount = ""
         oApp = _oApplicationData.Tables("Application").Rows(0)
-        nDict = New Hashtable
-        nDict1 = New Hashtable
+        dictFundTotals = New Hashtable
+        dictFundVendorTotals = New Hashtable
 
         sHOHSSN = GetHOHSSN()
         sMemberSSNs = GetMemberSSNs()
@@ -791,18 +791,18 @@ Partial Public Class ValidationBrokenRulesProvider
             sClaimKey = CStr(IIf(IsDBNull(oClaimRow("UniqueKey")), "", oClaimRow("UniqueKey")))
             ClaimInformation = GetClaimInformation(oClaimRow)
             'Keep track of funding sources used and amount for each source
-            If nDict.ContainsKey(nFundProgramKey) Then
-                nDict(nFundProgramKey) += nClaimAmount
+            If dictFundTotals.ContainsKey(nFundProgramKey) Then
+                dictFundTotals(nFundProgramKey) += nClaimAmount
             Else
-                nDict.Add(nFundProgramKey, nClaimAmount)
+                dictFundTotals.Add(nFundProgramKey, nClaimAmount)
             End If
             ' Totals are kept per fund program and vendor pair, keyed by the two integer keys
             ' joined as text. Like the per-fund totals, any negative sum here breaks the negative
             ' net amount rule after the loop.
-            If nDict1.ContainsKey(nFundProgramKey & nVendorKey) Then
-                nDict1(nFundProgramKey & nVendorKey) += nClaimAmount
+            If dictFundVendorTotals.ContainsKey(nFundProgramKey & nVendorKey) Then
+                dictFundVendorTotals(nFundProgramKey & nVendorKey) += nClaimAmount
             Else
-                nDict1.Add(nFundProgramKey & nVendorKey, nClaimAmount)
+                dictFundVendorTotals.Add(nFundProgramKey & nVendorKey, nClaimAmount)
             End If
 
             bInvalidElectricVendor = Not _oVendor.IsElectricVendorByKey(nVendorKey) And (nClaimTypeCK = _oCodes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric))
@@ -966,17 +966,17 @@ Partial Public Class ValidationBrokenRulesProvider
         Next
         NegativeClaimEncountered = False
         'for each funding source, summarize the amounts used for that source. If the total is below 0, then deny the may_save_flag
-        For Each oNegativeClaim In nDict
+        For Each oFundTotal In dictFundTotals
             ' A negative claim passes as long as it only offsets other amounts. Claims of +120 and
             ' -120 on one fund net 0 and pass, while a lone -50 makes that fund negative.
-            If oNegativeClaim.Value < 0 Then
+            If oFundTotal.Value < 0 Then
                 NegativeClaimEncountered = True
             End If
 
         Next
         'for each funding source and vendor, summarize the amounts used. If the total is below 0, then deny the may_save_flag
-        For Each oNegNClaim In nDict1
-            If oNegNClaim.Value < 0 Then
+        For Each oFundVendorTotal In dictFundVendorTotals
+            If oFundVendorTotal.Value < 0 Then
                 NegativeClaimEncountered = True
 
             End If
@@ -1085,7 +1085,7 @@ Partial Public Class ValidationBrokenRulesProvider
 
         Dim oAppMatrix As New SupportingData.Matrix
         Dim oAgency As New SupportingData.Agencies
-        Dim nHeatCheck As Decimal
+        Dim nAnnualIncome As Decimal
         Dim oReferral As New Referrals
 
         Dim bUseEarnedIncome As Boolean
@@ -1104,7 +1104,7 @@ Partial Public Class ValidationBrokenRulesProvider
             oAppMatrix.LoadExisting()
             dt = oAppMatrix.ObjectData
             nGuideline = GetIncomeLevel()
-            nHeatCheck = AnnualIncome() 'gets a total of all annual income
+            nAnnualIncome = AnnualIncome() 'gets a total of all annual income
 
             ' Statuses with internal IDs 199 and 161 leave before any comparison, so their stored
             ' points and benefit are never checked.
@@ -1210,13 +1210,13 @@ Partial Public Class ValidationBrokenRulesProvider
                         ' when bPW is set and UseEarnedIncome is off; row 3 scores in every other
                         ' case. With zero income neither row scores.
                         Case 2 ' Annual Employed Income
-                            If nHeatCheck > 0 And bPW And Not bUseEarnedIncome Then
+                            If nAnnualIncome > 0 And bPW And Not bUseEarnedIncome Then
                                 nPoint1 = amrow("PointValue")
                             End If
                         Case 3 'social assistance 
-                            If nHeatCheck > 0 And Not bPW Then
+                            If nAnnualIncome > 0 And Not bPW Then
                                 nPoint1 = amrow("PointValue")
-                            ElseIf nHeatCheck > 0 And bPW And bUseEarnedIncome Then
+                            ElseIf nAnnualIncome > 0 And bPW And bUseEarnedIncome Then
                                 nPoint1 = amrow("PointValue")
                             End If
 
@@ -1965,7 +1965,7 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim oAgenciesServer As SupportingData.Agencies
         Dim bBroken As Boolean
         Dim bWAP As Boolean = False 'Boolean for WAP rule
-        Dim bInvalidReferral As Boolean
+        Dim bValidReferral As Boolean
         Dim sAppNmbr As String
         Dim RefCK As Integer
         Dim dtrefdate As Date
@@ -1990,12 +1990,12 @@ Partial Public Class ValidationBrokenRulesProvider
                 CodeDV.RowFilter = "CodeKey=" & RefCK.ToString
 
                 'Invalid Referral Check
-                bInvalidReferral = IIf(CodeDV.Count > 0, True, False)
+                bValidReferral = IIf(CodeDV.Count > 0, True, False)
             End If
 
-            ' bInvalidReferral is True when ReferralCK is found among the category 9 codes, so
+            ' bValidReferral is True when ReferralCK is found among the category 9 codes, so
             ' this rule breaks when it is not found. A null ReferralCK is read as 0 and fails.
-            AssertRule("Invalid referral type selected.", Not bInvalidReferral, False, False, _
+            AssertRule("Invalid referral type selected.", Not bValidReferral, False, False, _
                     "A valid referral type must be selected from the referral dropdown list on the application details section." & _
                     vbCrLf & vbCrLf & "Referral Date: " & dtrefdate.ToShortDateString(), Refkey)
 
@@ -2045,13 +2045,13 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim oRow As DataRow
         Dim oAgencyActionsServer As New SupportingData.AgencyActions
         Dim bBroken As Boolean
-        Dim bInvalidAction As Boolean
+        Dim bValidAction As Boolean
         Dim nActionKey As Integer
         Dim dtActionDate As Date
         Dim nKey As String
         Dim ActionDV As DataView
 
-        bInvalidAction = False
+        bValidAction = False
         bBroken = False
 
         ' The agency's action list is loaded once for all rows. An action key missing from it,
@@ -2067,12 +2067,12 @@ Partial Public Class ValidationBrokenRulesProvider
             ActionDV.RowFilter = "ActionKey = " & nActionKey.ToString
 
             If ActionDV.Count > 0 Then
-                bInvalidAction = True
+                bValidAction = True
             Else
-                bInvalidAction = False
+                bValidAction = False
             End If
 
-            AssertRule("Invalid action selected.", Not bInvalidAction, False, False, _
+            AssertRule("Invalid action selected.", Not bValidAction, False, False, _
                     "A valid action must be selected from the action dropdown list on the application details section." & _
                     vbCrLf & vbCrLf & "ActionDate Date: " & dtActionDate.ToShortDateString(), nKey)
 
