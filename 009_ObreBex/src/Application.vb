@@ -131,7 +131,7 @@ Public Class Application
         Dim oValidate As ValidationBrokenRulesProvider
 
         Dim strValidationBeforeSave As String = ""
-        Dim strValidationAfterSave As String = ""
+        Dim strSaveSteps As String = ""
 
         dValidateSeconds = 0.0
         lapsedTransactionTime = 0.0
@@ -177,27 +177,27 @@ Public Class Application
                 Throw New ApplicationException("Concurrency_d")
             End If
 
-            strValidationAfterSave = "Instantiating BrokenRulesProvider"
+            strSaveSteps = "Instantiating BrokenRulesProvider"
             oValidate = New ValidationBrokenRulesProvider(_nApplicationKey, _oApplicationData)
-            strValidationAfterSave += vbCrLf + "BrokenRulesProvider instantiated"
+            strSaveSteps += vbCrLf + "BrokenRulesProvider instantiated"
 
-            strValidationAfterSave += vbCrLf + "Calling ValidateApplication"
+            strSaveSteps += vbCrLf + "Calling ValidateApplication"
             oValidate.ValidateApplication()
 
-            strValidationAfterSave += vbCrLf + "Validated application"
+            strSaveSteps += vbCrLf + "Validated application"
 
             ' A non-uploadable or non-acknowledged broken rule blocks the save. For a new
             ' application (negative key), any rule with IsUploadable false also blocks it.
             If oValidate.HasNonUploadableBrokenRules Then
-                strValidationAfterSave += vbCrLf + "oValidate.HasNonUploadableBrokenRules = true"
+                strSaveSteps += vbCrLf + "oValidate.HasNonUploadableBrokenRules = true"
                 bValid = False
             Else
                 If oValidate.HasNonAcknowledgedBrokenRules Then
-                    strValidationAfterSave += vbCrLf + "oValidate.HasNonAcknowledgedBrokenRules = true"
+                    strSaveSteps += vbCrLf + "oValidate.HasNonAcknowledgedBrokenRules = true"
                     bValid = False
                 Else
 
-                    strValidationAfterSave += vbCrLf + "Validation succeeded"
+                    strSaveSteps += vbCrLf + "Validation succeeded"
 
                     bValid = True
                     If _nApplicationKey < 0 Then
@@ -219,7 +219,7 @@ Public Class Application
 
             If bValid Then    ' If bValid
                 QueryPerformanceCounter(lBefore)
-                strValidationAfterSave += vbCrLf + "Getting transaction"
+                strSaveSteps += vbCrLf + "Getting transaction"
                 oTransaction = MyBase.GetTransaction(IsolationLevel.ReadUncommitted)
                 ' The transaction clock starts only once the transaction is obtained. Every
                 ' check below measures from this point, so the limit covers all steps
@@ -227,10 +227,10 @@ Public Class Application
                 ' second gives 300 ms, which is compared with ProxyTimeOut as milliseconds.
                 QueryPerformanceCounter(lBeforeSaveTransaction)
 
-                strValidationAfterSave += vbCrLf + "Got transaction"
+                strSaveSteps += vbCrLf + "Got transaction"
 
-                strValidationAfterSave += vbCrLf + "Saving application data"
-                SaveApplicationData(oTransaction, strValidationAfterSave)
+                strSaveSteps += vbCrLf + "Saving application data"
+                SaveApplicationData(oTransaction, strSaveSteps)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
                 lapsedTransactionTime = (lAfterSaveTransaction - lBeforeSaveTransaction) / lPerfFreq * 1000.0
@@ -242,13 +242,13 @@ Public Class Application
                 End If
 
 
-                strValidationAfterSave += vbCrLf + "Saved application data"
+                strSaveSteps += vbCrLf + "Saved application data"
 
                 ' The key is read again after SaveApplicationData so that warnings and every
                 ' child save use the key as it stands once the application row is saved. This
                 ' matters for a new application, whose key was negative.
                 _nApplicationKey = CInt(oMyData.Rows(0)("ApplicationKey"))
-                strValidationAfterSave += vbCrLf + "Saving warnings"
+                strSaveSteps += vbCrLf + "Saving warnings"
                 ' Runs only when validation passed, so each row stored here is a rule that did
                 ' not block the save.
                 For Each oBrokenRuleRow As DataRow In oValidate.BrokenRules.Rows
@@ -258,9 +258,9 @@ Public Class Application
                 ' Members.Save fills this map and Claims.Save reads it, so members must always
                 ' be saved before claims.
                 Dim dictTempMembers As New Dictionary(Of Integer, Integer)
-                strValidationAfterSave += vbCrLf + "Instantiating members"
+                strSaveSteps += vbCrLf + "Instantiating members"
                 oMembers = New Members(_nApplicationKey, _oApplicationData.Tables("Members"), _oApplicationData.Tables("IncomeTypes"), _oApplicationData.Tables("IncomeDetails"), _oApplicationData.Tables("MembertoAgencyRelationships"))
-                strValidationAfterSave += vbCrLf + "Saving members"
+                strSaveSteps += vbCrLf + "Saving members"
                 oMembers.Save(dictTempMembers, oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -270,11 +270,11 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to Members.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Members saved"
+                strSaveSteps += vbCrLf + "Members saved"
 
-                strValidationAfterSave += vbCrLf + "Instantiating notes"
+                strSaveSteps += vbCrLf + "Instantiating notes"
                 oNotes = New Notes(_nApplicationKey, _oApplicationData.Tables("Notes"))
-                strValidationAfterSave += vbCrLf + "Saving notes"
+                strSaveSteps += vbCrLf + "Saving notes"
                 oNotes.Save(oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -284,11 +284,11 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to Notes.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Notes saved"
+                strSaveSteps += vbCrLf + "Notes saved"
 
-                strValidationAfterSave += vbCrLf + "Instantiating referrals"
+                strSaveSteps += vbCrLf + "Instantiating referrals"
                 oReferrals = New Referrals(_nApplicationKey, _oApplicationData.Tables("Referrals"))
-                strValidationAfterSave += vbCrLf + "Saving referrals"
+                strSaveSteps += vbCrLf + "Saving referrals"
                 oReferrals.Save(oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -298,11 +298,11 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to Referrals.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Referrals saved"
+                strSaveSteps += vbCrLf + "Referrals saved"
 
-                strValidationAfterSave += vbCrLf + "Instantiating actions"
+                strSaveSteps += vbCrLf + "Instantiating actions"
                 oActions = New Actions(_nApplicationKey, _oApplicationData.Tables("Actions"))
-                strValidationAfterSave += vbCrLf + "Saving actions"
+                strSaveSteps += vbCrLf + "Saving actions"
                 oActions.Save(oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -312,11 +312,11 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to Action.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Actions saved"
+                strSaveSteps += vbCrLf + "Actions saved"
 
-                strValidationAfterSave += vbCrLf + "Instantiating claims"
+                strSaveSteps += vbCrLf + "Instantiating claims"
                 oClaims = New Claims(_nApplicationKey, _oApplicationData.Tables("Claims"))
-                strValidationAfterSave += vbCrLf + "Saving claims"
+                strSaveSteps += vbCrLf + "Saving claims"
                 oClaims.Save(dictTempMembers, oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -326,11 +326,11 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to Claims.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Claims saved"
+                strSaveSteps += vbCrLf + "Claims saved"
 
-                strValidationAfterSave += vbCrLf + "Instantiating trash stickers"
+                strSaveSteps += vbCrLf + "Instantiating trash stickers"
                 oTrashSticker = New TrashSticker(_nApplicationKey, _oApplicationData.Tables("TrashStickers"))
-                strValidationAfterSave += vbCrLf + "Saving trash stickers"
+                strSaveSteps += vbCrLf + "Saving trash stickers"
                 oTrashSticker.Save(oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -340,12 +340,12 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to TrashSticker.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Trash stickers saved"
+                strSaveSteps += vbCrLf + "Trash stickers saved"
 
-                strValidationAfterSave += vbCrLf + "Instantiating Matrix Server"
+                strSaveSteps += vbCrLf + "Instantiating Matrix Server"
                 oMatrixServer = New Matrix(_nApplicationKey, _oApplicationData.Tables("CurrentMatrix"))
 
-                strValidationAfterSave += vbCrLf + "Saving Matrix"
+                strSaveSteps += vbCrLf + "Saving Matrix"
                 oMatrixServer.Save(oTransaction)
 
                 QueryPerformanceCounter(lAfterSaveTransaction)
@@ -355,16 +355,16 @@ Public Class Application
                     Throw New ApplicationException("Transaction is taking too long, got to call to Matrix.Save()")
                 End If
 
-                strValidationAfterSave += vbCrLf + "Matrix saved"
+                strSaveSteps += vbCrLf + "Matrix saved"
 
-                strValidationAfterSave += vbCrLf + "Committing transaction"
+                strSaveSteps += vbCrLf + "Committing transaction"
                 ' The transaction is disposed and cleared right after Commit. The reload and
                 ' log steps below run outside it, so if they throw, the Catch and Finally
                 ' blocks find Nothing and never try to roll back committed work.
                 oTransaction.Commit()
                 oTransaction.Dispose()
                 oTransaction = Nothing
-                strValidationAfterSave += vbCrLf + "Transaction committed"
+                strSaveSteps += vbCrLf + "Transaction committed"
 
                 QueryPerformanceCounter(lAfter)
                 QueryPerformanceFrequency(lPerfFreq)
@@ -373,13 +373,13 @@ Public Class Application
                 dSaveSeconds = (lAfter - lBefore) / lPerfFreq
 
                 QueryPerformanceCounter(lBefore)
-                strValidationAfterSave += vbCrLf + "Loading application"
+                strSaveSteps += vbCrLf + "Loading application"
                 ' LoadExisting replaces _oApplicationData with data read back from the
                 ' database. The returned bytes therefore show what was stored, including keys
                 ' assigned on insert, rather than the dataset that was posted.
                 LoadExisting(_nApplicationKey)
 
-                strValidationAfterSave += vbCrLf + "Returning application data"
+                strSaveSteps += vbCrLf + "Returning application data"
                 bData = Normetra.Utils.Compression.CompressDataSet(_oApplicationData, XmlWriteMode.WriteSchema)
 
                 QueryPerformanceCounter(lAfter)
@@ -411,7 +411,7 @@ Public Class Application
                 '   Need to generate a Broken Rules file.
                 Dim ds As New DataSet
 
-                strValidationAfterSave += vbCrLf + "Application not valid, creating broken rules"
+                strSaveSteps += vbCrLf + "Application not valid, creating broken rules"
 
                 '   Add the broken rules to the dataset
                 ds.Tables.Add(oValidate.BrokenRules.Copy())
@@ -427,7 +427,7 @@ Public Class Application
                 End If
             Catch exRollback As Exception
             End Try
-            Throw New ApplicationException(ex.Message + vbCrLf + strValidationAfterSave)
+            Throw New ApplicationException(ex.Message + vbCrLf + strSaveSteps)
         Finally
             If Not oTransaction Is Nothing Then
                 oTransaction.Dispose()
