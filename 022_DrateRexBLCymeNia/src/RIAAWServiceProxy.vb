@@ -1680,28 +1680,27 @@ Public Class RIAAWServiceProxy
         Dim iStart As Long
         Dim iStop As Long
         Dim iFreq As Long
-        Dim myString As String = ""
+        Dim sTrace As String = ""
 
         Try
-            ' iStop takes the count before the call, and iStart takes it after.
-            QueryPerformanceCounter(iStop)
-
-            myString = oSupp.SampleDataCall()
-
             QueryPerformanceCounter(iStart)
+
+            sTrace = oSupp.SampleDataCall()
+
+            QueryPerformanceCounter(iStop)
             QueryPerformanceFrequency(iFreq)
 
             ' For example, counts 5,000,000 apart at a rate of 10,000,000 per second give 0.5
             ' seconds.
-            myString = myString & vbCrLf & "RIAAWServiceProxy.TransactionTrace::Time to call web service from WServiceProxy: " & _
-                ((iStart - iStop) / iFreq).ToString & " seconds."
+            sTrace = sTrace & vbCrLf & "RIAAWServiceProxy.TransactionTrace::Time to call web service from WServiceProxy: " & _
+                ((iStop - iStart) / iFreq).ToString & " seconds."
         Catch exi As Exception
-            ' If SampleDataCall throws, myString is still empty, so the result is a line break
+            ' If SampleDataCall throws, sTrace is still empty, so the result is a line break
             ' followed by the error line.
-            myString = myString & vbCrLf & "Error """ & exi.Message & """ has occurred"
+            sTrace = sTrace & vbCrLf & "Error """ & exi.Message & """ has occurred"
         End Try
 
-        Return myString
+        Return sTrace
     End Function
 
     Shared Function GetMonitorCriteria(ByVal AgencyKeyFor As Integer) As Byte()
