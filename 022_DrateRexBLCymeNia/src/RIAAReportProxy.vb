@@ -163,7 +163,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -232,7 +232,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -245,7 +245,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLveERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -258,7 +258,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -271,7 +271,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -299,7 +299,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -316,7 +316,7 @@ Public Class RIAAReportProxy
             End If
             ' For this Boolean function, returning from ResolveError without throwing gives
             ' the caller False.
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -368,7 +368,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -381,7 +381,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -407,7 +407,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -464,7 +464,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -573,7 +573,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -588,7 +588,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -674,7 +674,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -700,7 +700,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -713,7 +713,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -739,7 +739,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -758,7 +758,7 @@ Public Class RIAAReportProxy
             ElseIf ex.Message.ToLower.Contains("feature not yet implemented") Then
                 Throw New NotImplementedException("Feature not yet implemented.")
             End If
-            RIAAConstants.RESOLveERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -1168,7 +1168,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -1182,7 +1182,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
         End Try
     End Function
 
@@ -1196,7 +1196,7 @@ Public Class RIAAReportProxy
             If ex.Message.IndexOf("SQL Server does not exist or access denied.") > 0 Then
                 Throw New IsNotOnlineException
             End If
-            RIAAConstants.RESOLVEERROR(ex)
+            RIAAConstants.ResolveError(ex)
             ' This returns Nothing explicitly when ResolveError does not throw; the other
             ' methods reach the same result implicitly.
             Return Nothing
