@@ -224,7 +224,7 @@ Public Class AwardBalancesFrm
 
 
     Private Sub ViewBalanceBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewBalanceBtn.Click
-        Dim DevelopmentProgramKey As Integer
+        Dim LineItemKey As Integer
         Dim ObligatedRows() As DataRow
 
         If AwardsData Is Nothing Then
@@ -249,11 +249,11 @@ Public Class AwardBalancesFrm
         ' data source is set.
         For Each row As UltraGridRow In Me.LineItemsGrd.Rows
 
-            DevelopmentProgramKey = CInt(row.Cells.Item("ProgramLineItemKey").Value)
+            LineItemKey = CInt(row.Cells.Item("ProgramLineItemKey").Value)
             ' The obligated amounts are keyed by funding program, so the line item's funding
             ' program is found first. Only the first matching obligated row is used, and a line
             ' item with no match keeps whatever its ObligatedFunds cell already held.
-            Dim oProgram As EAPFundingProgram = EAPFundingPrograms.Find(Function(p) p.LineItemKey = DevelopmentProgramKey)
+            Dim oProgram As EAPFundingProgram = EAPFundingPrograms.Find(Function(p) p.LineItemKey = LineItemKey)
             If oProgram Is Nothing Then Continue For
             ObligatedRows = Me.ObligatedFunds.Select("EAPFPKey = " + oProgram.EAPFPKey.ToString)
 

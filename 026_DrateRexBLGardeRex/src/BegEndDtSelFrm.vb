@@ -752,7 +752,7 @@ Public Class BegEndDtSelFrm
     End Sub
 
 
-    Private Sub tbWaterProgramSummaryRpt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbWaterProgramSummaryRpt.CheckedChanged
+    Private Sub rbWaterProgramSummaryRpt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbWaterProgramSummaryRpt.CheckedChanged
         If rbWaterProgramSummaryRpt.Checked Then
             oReportName = "rptWaterProgramSummaryReport"
         End If

@@ -93,24 +93,24 @@ Public Class MultiOptRptFrm
 
     Private Sub cmdRunRpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRunRpt.Click
         Try
-            Dim vResidentAFlag As Boolean = False
-            Dim sArgs As String = ""
+            Dim bOrderByZip As Boolean = False
+            Dim sLocations As String = ""
             If oReportName = "EDRiskLabel" Then
                 If Me.optZip.Checked = True Then
                     ' The flag is true only for a label run sorted by zip code; the client report
                     ' always passes False.
-                    vResidentAFlag = True
+                    bOrderByZip = True
                 End If
             End If
             MyBase.Working()
             If oReportName = "Budget" Then
                 oStateReports.PrintEAPBudgetReport(Me.oParentForm, Me.cboProgramYear.SelectedValue)
             Else
-                sArgs = Me.GetChkdStatus(Me.cbo2)
+                sLocations = Me.GetChkdStatus(Me.cbo2)
                 oEDReports.PrintElderlyDisbledRiskReport(Me.oParentForm, Me.oReportName, Me.cboStartDt.Value, Me.cboEndDt.Value, Me.cboProgramYear.SelectedValue, _
                                     Me.chkElderly.Checked, Me.chkDisabled.Checked, _
-                                    Me.chkRisk.Checked, Me.opgAllRecords.Value, sArgs, _
-                                    vResidentAFlag, Me.chkCurResident.Checked)
+                                    Me.chkRisk.Checked, Me.opgAllRecords.Value, sLocations, _
+                                    bOrderByZip, Me.chkCurResident.Checked)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)

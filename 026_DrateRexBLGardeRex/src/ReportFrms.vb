@@ -15,12 +15,12 @@ Public Class ReportFrms
     ''' </summary>
     Public Shared Sub ShowBegEndDtSelFrm(ByRef oParent As Form, ByRef oRptName As String)
         Try
-            Dim oCapabilitiesFrm As New BegEndDtSelFrm(oParent, oRptName)
+            Dim oBegEndDtSelFrm As New BegEndDtSelFrm(oParent, oRptName)
 
             ' Setting MdiParent throws when oParent is not an MDI container; that error reaches
             ' the Catch below just as a constructor failure would.
-            oCapabilitiesFrm.MdiParent = oParent
-            oCapabilitiesFrm.Show()
+            oBegEndDtSelFrm.MdiParent = oParent
+            oBegEndDtSelFrm.Show()
         Catch ex As Exception
             ' Errors are shown, not rethrown, so the caller cannot tell whether the screen opened.
             ' DefaultDesktopOnly puts the box on the default desktop with no owner window.
@@ -32,10 +32,10 @@ Public Class ReportFrms
 
     Public Shared Sub ShowBenefitsFrm(ByRef oParent As Form, ByRef oRptName As String)
         Try
-            Dim oCapabilitiesFrm As New BenefitsFrm(oParent, oRptName)
+            Dim oBenefitsFrm As New BenefitsFrm(oParent, oRptName)
 
-            oCapabilitiesFrm.MdiParent = oParent
-            oCapabilitiesFrm.Show()
+            oBenefitsFrm.MdiParent = oParent
+            oBenefitsFrm.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
@@ -45,10 +45,10 @@ Public Class ReportFrms
 
     Public Shared Sub ShowMultiOptRptFrm(ByRef oParent As Form, ByRef oRptName As String)
         Try
-            Dim oCapabilitiesFrm As New MultiOptRptFrm(oParent, oRptName)
+            Dim oMultiOptRptFrm As New MultiOptRptFrm(oParent, oRptName)
 
-            oCapabilitiesFrm.MdiParent = oParent
-            oCapabilitiesFrm.Show()
+            oMultiOptRptFrm.MdiParent = oParent
+            oMultiOptRptFrm.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
@@ -58,10 +58,10 @@ Public Class ReportFrms
 
     Public Shared Sub ShowApplicantByVendorRptFrm(ByRef oParent As Form, ByRef oRptName As String)
         Try
-            Dim oCapabilitiesFrm As New ApplicantListByVendor(oParent, oRptName)
+            Dim oApplicantListByVendor As New ApplicantListByVendor(oParent, oRptName)
 
-            oCapabilitiesFrm.MdiParent = oParent
-            oCapabilitiesFrm.Show()
+            oApplicantListByVendor.MdiParent = oParent
+            oApplicantListByVendor.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
@@ -71,10 +71,10 @@ Public Class ReportFrms
 
     Public Shared Sub ShowApplicantByReferralRptFrm(ByRef oParent As Form, ByRef oRptName As String)
         Try
-            Dim oCapabilitiesFrm As New ApplicantListByReferral(oParent, oRptName)
+            Dim oApplicantListByReferral As New ApplicantListByReferral(oParent, oRptName)
 
-            oCapabilitiesFrm.MdiParent = oParent
-            oCapabilitiesFrm.Show()
+            oApplicantListByReferral.MdiParent = oParent
+            oApplicantListByReferral.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
@@ -118,10 +118,10 @@ Public Class ReportFrms
     ''' </summary>
     Public Shared Sub ShowVendorLstAndLbl(ByRef oParent As Form, ByVal nVendorFrmType As VendorFrmType)
         Try
-            Dim oCapabilitiesFrm As New VendorLstAndLbl(nVendorFrmType)
+            Dim oVendorLstAndLbl As New VendorLstAndLbl(nVendorFrmType)
 
-            oCapabilitiesFrm.MdiParent = oParent
-            oCapabilitiesFrm.Show()
+            oVendorLstAndLbl.MdiParent = oParent
+            oVendorLstAndLbl.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
@@ -131,10 +131,10 @@ Public Class ReportFrms
 
     Public Shared Sub ShowAgencyCountyDateFrm(ByRef oParent As Form, ByRef oRptName As String)
         Try
-            Dim oAgencyList As New AgencyCountyDateFrm
+            Dim oAgencyCountyDateFrm As New AgencyCountyDateFrm
 
-            oAgencyList.MdiParent = oParent
-            oAgencyList.Show()
+            oAgencyCountyDateFrm.MdiParent = oParent
+            oAgencyCountyDateFrm.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
