@@ -61,7 +61,7 @@ Public Class ClaimTypeSetupFrm
         Dim i As Integer
         Dim dseClaimTypes As DataSet
         Dim drActive As DataRow = Nothing
-        Dim b As Boolean
+        Dim bClaimTypeEditable As Boolean
         Dim bEditable As Boolean
         Dim bActive As Boolean
         Dim iFundProgramKey As Integer
@@ -88,12 +88,12 @@ Public Class ClaimTypeSetupFrm
                 Me.ugdClaimTypes.ActiveRow = ugdClaimTypes.Rows(i - 1)
                 'we can change it only if the funding source is active 
                 'and the user agency is the same as the selected agency
-                b = Me._oClaimTypes.AgencyClaimTypes.Item(i).UserCanEdit
+                bClaimTypeEditable = Me._oClaimTypes.AgencyClaimTypes.Item(i).UserCanEdit
                 ' A claim type owned by another agency is editable only when the funding source,
                 ' the claim type and its active flag for this funding source all allow it. The
                 ' user's own agency rows need only the funding source to be editable.
                 If Me._oClaimTypes.AgencyClaimTypes.Item(i).AgencyKey <> oUser.ActAsAgencyKey Then
-                    If bEditable And b And bActive Then
+                    If bEditable And bClaimTypeEditable And bActive Then
                         Me.ugdClaimTypes.ActiveRow.Appearance.BackColor = Color.Empty
                         Me.ugdClaimTypes.ActiveRow.Activation = Infragistics.Win.UltraWinGrid.Activation.AllowEdit
                     Else

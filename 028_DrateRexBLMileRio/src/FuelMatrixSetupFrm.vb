@@ -67,7 +67,7 @@ Partial Public Class FuelMatrixSetupFrm
             End While
 
         Catch ex As Exception
-            Dim cJAppExc As New RIAAException(ex)
+            Dim oEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs in Finally so the busy state always ends, even after an error.

@@ -287,9 +287,9 @@ Public Class FundingSourcesFrm
             Dim sAgencyKeys As String = "" 'the users agency key
             Dim oAgencySelect As AgencySelectFrm
 
-            Dim oNewBudget As DrateRex.BL.DalvoNex.FundProgram = oFundPrograms.FundPrograms(grdFundPrograms.ActiveRow.Index)
+            Dim oFundProgram As DrateRex.BL.DalvoNex.FundProgram = oFundPrograms.FundPrograms(grdFundPrograms.ActiveRow.Index)
             'check to see if the oAnnualBudgets collection count is equal to ProgramYears collection count
-            If oNewBudget.AnnualBudgets.Count = _oProgramYears.Count Then
+            If oFundProgram.AnnualBudgets.Count = _oProgramYears.Count Then
                 MessageBox.Show("There is already an annual budget for each program year. No more can be added until the next program year or until an annual budget is removed.", "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -320,9 +320,9 @@ Public Class FundingSourcesFrm
                 Me.Working()
 
                 'Create a new Annual Budget and add it 
-                oNewBudget.AnnualBudgets.ValidAddNew = True
-                oNewBudget.AnnualBudgets.InsertAgencyKeys = sAgencyKeys
-                oNewBudget.AnnualBudgets.AddNew()
+                oFundProgram.AnnualBudgets.ValidAddNew = True
+                oFundProgram.AnnualBudgets.InsertAgencyKeys = sAgencyKeys
+                oFundProgram.AnnualBudgets.AddNew()
 
             Catch ex As Exception
                 Dim exRIAA As New RIAAException(ex)
@@ -330,7 +330,7 @@ Public Class FundingSourcesFrm
             Finally
                 ' The early Exit Sub calls above still pass through this Finally, so NotWorking
                 ' runs even though Working was never called.
-                oNewBudget = Nothing
+                oFundProgram = Nothing
                 Me.NotWorking()
             End Try
         End If

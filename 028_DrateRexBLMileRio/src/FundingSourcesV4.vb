@@ -78,7 +78,7 @@ Public Class FundingSourcesV4
 
 #End Region
 
-    Private Sub FundingSourcesFrm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub FundingSourcesV4_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         e.Cancel = Not OkToClose()
     End Sub
 
@@ -271,7 +271,7 @@ Public Class FundingSourcesV4
     Private Sub cmdAddNewBudget_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddNewBudget.Click
         If SelectedFundProgram Is Nothing Then Exit Sub
 
-        Dim msg As String = ""
+        Dim sAgencyKeys As String = ""
         ' This caps budgets at one per program year; it assumes no year has two budgets. With 3
         ' program years and 3 budgets, the add is refused.
         If SelectedFundProgram.AnnualBudgets.Count = ProgramYearCount Then
@@ -293,10 +293,10 @@ Public Class FundingSourcesV4
                 End If
 
                 ' The selected agency keys are joined with the acting agency key, which is always
-                ' 0 in this branch. If AgencyKeys is "12,15", msg becomes "12,15,0".
-                msg = String.Format("{0},{1}", agSelect.AgencyKeys, CurrentUser.ActAsAgencyKey)
+                ' 0 in this branch. If AgencyKeys is "12,15", sAgencyKeys becomes "12,15,0".
+                sAgencyKeys = String.Format("{0},{1}", agSelect.AgencyKeys, CurrentUser.ActAsAgencyKey)
             Else
-                msg = CurrentUser.ActAsAgencyKey.ToString
+                sAgencyKeys = CurrentUser.ActAsAgencyKey.ToString
             End If
 
             Working()
@@ -304,7 +304,7 @@ Public Class FundingSourcesV4
             ' Both properties are set before AddNew so they are in place when the new budget is
             ' created.
             SelectedFundProgram.AnnualBudgets.ValidAddNew = True
-            SelectedFundProgram.AnnualBudgets.InsertAgencyKeys = msg
+            SelectedFundProgram.AnnualBudgets.InsertAgencyKeys = sAgencyKeys
             SelectedFundProgram.AnnualBudgets.AddNew()
 
             BindAnnualBudgets()

@@ -45,8 +45,8 @@ Partial Public Class LineItemMgmtFrm
         Else
             ' lblSearch.Text holds the line item type copied from the clicked row in
             ' grdLineItems_MouseClick.
-            Dim LmodItmFrm As New LineItemSearchFrm(CInt(Me.cboEVDELINFundingProgram.SelectedValue), Me.grdLineItems.ActiveRow.Cells("ProgramYear").Text, Me.lblSearch.Text, CInt(Me.grdLineItems.ActiveRow.Cells("ADMSProgramKey").Text), Me.grdLineItems.ActiveRow.Cells("LineItemGroupDescription").Text)
-            LmodItmFrm.Show()
+            Dim oLineItemSearchFrm As New LineItemSearchFrm(CInt(Me.cboEVDELINFundingProgram.SelectedValue), Me.grdLineItems.ActiveRow.Cells("ProgramYear").Text, Me.lblSearch.Text, CInt(Me.grdLineItems.ActiveRow.Cells("ADMSProgramKey").Text), Me.grdLineItems.ActiveRow.Cells("LineItemGroupDescription").Text)
+            oLineItemSearchFrm.Show()
         End If
 
 
@@ -112,10 +112,10 @@ Partial Public Class LineItemMgmtFrm
                 If IsDBNull(maintenanceRow("ProgramLineItemKey")) Then
                 Else
                     ' This makes one service call for each row that has a line item key.
-                    Dim dtAgencyPrograms As DataTable = RIAAWServiceProxy.ADMS_GetLineItems(CInt(maintenanceRow("ADMSProgramKey")))
+                    Dim dtLineItems As DataTable = RIAAWServiceProxy.ADMS_GetLineItems(CInt(maintenanceRow("ADMSProgramKey")))
 
                     Dim adminDataRows = _
-                        From dRow As DataRow In dtAgencyPrograms.Rows _
+                        From dRow As DataRow In dtLineItems.Rows _
                             Where dRow.Item("ProgramLineItemKey") = maintenanceRow.Item("ProgramLineItemKey")
 
                     ' Only the first matching line item is used. With no match, the

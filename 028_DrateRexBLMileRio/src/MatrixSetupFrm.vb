@@ -21,7 +21,7 @@ Public Class MatrixSetupFrm
             grdMatrix.DisplayLayout.Bands(0).Columns(1).Header.Caption = "Category"
             LoadPage()
         Catch ex As Exception
-            Dim ra As New RIAAException(ex)
+            Dim oEx As New RIAAException(ex)
             System.Windows.Forms.MessageBox.Show(ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             ' This runs even when loading fails, so the busy state set by Working never sticks.

@@ -333,23 +333,23 @@ Public Class SuppData
     ''' </summary>
     Public Shared Sub ShowIneligibleClientsFrm(ByRef oParent As Form)
         Try
-            Dim oApplicationExceptionsFrm As IneligibleClientsFrm
+            Dim oIneligibleClientsFrm As IneligibleClientsFrm
 
-            oApplicationExceptionsFrm = Nothing
+            oIneligibleClientsFrm = Nothing
             For nCount As Integer = 0 To oParent.MdiChildren.Length - 1
                 If oParent.MdiChildren(nCount).Name = "IneligibleClientsFrm" Then
-                    oApplicationExceptionsFrm = DirectCast(oParent.MdiChildren(nCount), IneligibleClientsFrm)
+                    oIneligibleClientsFrm = DirectCast(oParent.MdiChildren(nCount), IneligibleClientsFrm)
                     Exit For
                 End If
             Next
 
-            If oApplicationExceptionsFrm Is Nothing Then
-                oApplicationExceptionsFrm = New IneligibleClientsFrm()
+            If oIneligibleClientsFrm Is Nothing Then
+                oIneligibleClientsFrm = New IneligibleClientsFrm()
             End If
 
-            oApplicationExceptionsFrm.MdiParent = oParent
-            oApplicationExceptionsFrm.Show()
-            oApplicationExceptionsFrm.Focus()
+            oIneligibleClientsFrm.MdiParent = oParent
+            oIneligibleClientsFrm.Show()
+            oIneligibleClientsFrm.Focus()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         End Try

@@ -150,13 +150,13 @@ ByVal e As System.EventArgs) Handles lbCategoryCodes.SelectedIndexChanged
 			End If
 		Next i
 	End Sub
-	Private Sub VendorFrm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+	Private Sub VariousCodesFrm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
 		UnBindTheField(Me.chkIsDirty, "Checked")
 
 	End Sub
 
-	Private Sub oAgency_IsDirtyChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _oCodes.IsDirtyChanged
+	Private Sub _oCodes_IsDirtyChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _oCodes.IsDirtyChanged
 		' While there are unsaved edits, OK saves and Cancel is shown so they can be undone.
 		If _oCodes.IsDirty Then
 			cmdOK.Text = "Save"
