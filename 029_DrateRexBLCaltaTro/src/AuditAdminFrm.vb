@@ -53,13 +53,13 @@ Public Class AuditAdminFrm
         ' DeactivateOnly.
         colDeactivate.DefaultValue = "False"
         dtQuestions.Columns.Add(colDeactivate)
-        Dim foo() As DataRow
+        Dim drDeactivateOnlyAnswers() As DataRow
         For Each dr As DataRow In dtQuestions.Rows
             ' A question is flagged DeactivateOnly if any of its answers carries that flag.
-            foo = dtQuestionAnswers.Select(AuditDS1.QuestionAnswers.QuestionKeyColumn.ColumnName & " = " & _
+            drDeactivateOnlyAnswers = dtQuestionAnswers.Select(AuditDS1.QuestionAnswers.QuestionKeyColumn.ColumnName & " = " & _
                                            dr(AuditDS1.QuestionAnswers.QuestionKeyColumn.ColumnName) & _
                                            " AND DeactivateOnly = " & True)
-            If Not foo Is Nothing AndAlso foo.Length > 0 Then
+            If Not drDeactivateOnlyAnswers Is Nothing AndAlso drDeactivateOnlyAnswers.Length > 0 Then
                 dr("DeactivateOnly") = True
             End If
         Next

@@ -118,24 +118,24 @@ Partial Public Class AuditMultiPullFrm
     ''' <summary>
     ''' Shows only the display column, with no headers, in the drop-down.
     ''' </summary>
-    Private Sub BindCombo(ByRef c As UltraCombo, ByRef ds As DataSet, ByVal dt As String, ByVal ValMemb As String, ByVal DispMemb As String)
+    Private Sub BindCombo(ByRef c As UltraCombo, ByRef ds As DataSet, ByVal sTableName As String, ByVal ValMemb As String, ByVal DispMemb As String)
 
-        BindField(c, "DataSource", ds, dt)
+        BindField(c, "DataSource", ds, sTableName)
         With c
             .ValueMember = ValMemb
             .DisplayMember = DispMemb
 
             .DisplayLayout.Bands(0).ColHeadersVisible = False
             Dim enumerator As ColumnEnumerator
-            Dim aCell As UltraGridColumn
+            Dim oColumn As UltraGridColumn
 
             enumerator = CType(.DisplayLayout.Bands(0).Columns.GetEnumerator(), ColumnEnumerator)
             While enumerator.MoveNext
-                aCell = enumerator.Current
-                Select Case aCell.Key
+                oColumn = enumerator.Current
+                Select Case oColumn.Key
                     Case DispMemb
                     Case Else
-                        aCell.Hidden = True
+                        oColumn.Hidden = True
                 End Select
             End While
 

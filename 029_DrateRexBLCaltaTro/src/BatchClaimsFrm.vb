@@ -510,12 +510,12 @@ Public Class BatchClaimsFrm
         Next
 
         'send off the notifications
-        Dim phNotificationKey, NotificationUserKey, NotificationReceipt, Key As Int32
-        Dim hNotification As String = Nothing
-        Key = 373
-        phNotificationKey = 0
-        NotificationUserKey = 0
-        NotificationReceipt = 0
-        CymeNia.RIAAWServiceProxy.InsertNotifications(phNotificationKey, hNotification, strAppKeys, Key, NotificationUserKey, NotificationReceipt)
+        Dim nDrawKey, nAgencyKey, nProgramYear, nMessageTypeCK As Int32
+        Dim sTransmittalKeys As String = Nothing
+        nMessageTypeCK = 373
+        nDrawKey = 0
+        nAgencyKey = 0
+        nProgramYear = 0
+        CymeNia.RIAAWServiceProxy.InsertNotifications(nDrawKey, sTransmittalKeys, strAppKeys, nMessageTypeCK, nAgencyKey, nProgramYear)
     End Sub
 End Class

@@ -104,24 +104,24 @@ Public Class SendMessageFrm
             End If
             '**********************************************************************
 
-            Dim LTTN As Integer
-            Dim AllAgencies As Boolean
+            Dim nAgencyKey As Integer
+            Dim bSent As Boolean
 
             If Me.chkAllAgencies.Checked = True Then
                 ' When All is checked, -1 is passed in place of an agency key.
-                LTTN = -1
+                nAgencyKey = -1
             Else
                 ' Value holds the AgencyKey column set as ValueMember in BindData, so it must
                 ' convert to Integer.
-                LTTN = CInt(Me.cboAgencyKey.Value)
+                nAgencyKey = CInt(Me.cboAgencyKey.Value)
             End If
 
             ' The returned flag reports whether the send succeeded; when it is False, nothing is
             ' shown and the form keeps its contents.
-            AllAgencies = DrateRex.BL.CymeNia.RIAAWServiceProxy.SendAMessage( _
-                      LTTN, oUser.UserKey, Now().Date, CDate(Me.txtExpires.Value), Me.txtSubject.Text, Me.txtMessage.Text)
+            bSent = DrateRex.BL.CymeNia.RIAAWServiceProxy.SendAMessage( _
+                      nAgencyKey, oUser.UserKey, Now().Date, CDate(Me.txtExpires.Value), Me.txtSubject.Text, Me.txtMessage.Text)
 
-            If AllAgencies = True Then
+            If bSent = True Then
                 If MessageBox.Show("Message sent successfully would you like to sent another?", "Send a Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' Clears the recipient so the next message needs a fresh choice.
                     Me.cboAgencyKey.Value = Nothing
