@@ -97,8 +97,8 @@ Public Class TransmittalActivator
     End Sub
     Public Shared Sub ShowTransmittalResponseReport(ByRef oParent As Form)
         Try
-            Dim oRptLogic As New VendorResponse()
-            oRptLogic.ProcessVendorResponse(oParent)
+            Dim oVendorResponse As New VendorResponse()
+            oVendorResponse.ProcessVendorResponse(oParent)
         Catch ex As Exception
             Dim oEvdelinEx As New RIAAException(ex)
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)

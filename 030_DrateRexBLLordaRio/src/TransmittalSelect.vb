@@ -226,10 +226,10 @@ Friend Class TransmittalSelect
             MessageBox.Show("Please enter a valid Batch Number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Dim batch As Integer = CInt(txtSelect.Text)
-            Dim nvendors As Integer
-            ' The return value is the vendor count. Zero skips the labels prompt.
-            nvendors = _oTrans.RunTransmittals(False, "", CInt(uosOrder.Value), True, batch, 0, #1/1/1900#)
-            If nvendors = 0 Then
+            Dim nBatchNumber As Integer
+            ' The return value is the batch number; 0 (none found) skips the labels prompt.
+            nBatchNumber = _oTrans.RunTransmittals(False, "", CInt(uosOrder.Value), True, batch, 0, #1/1/1900#)
+            If nBatchNumber = 0 Then
                 MessageBox.Show("No records were found for the batch number entered.", "Reprint Transmittals", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Else
                 If MessageBox.Show("Do you wish to print labels for these vendors?", "Print Labels", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.Yes Then
@@ -237,8 +237,8 @@ Friend Class TransmittalSelect
                     ' report starts.
                     Application.DoEvents()
                     Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
-                    ' The labels receive the vendor count returned by the transmittal run.
-                    oData.PrintReport(Me.ParentForm, nvendors)
+                    ' The labels receive the batch number returned by the transmittal run.
+                    oData.PrintReport(Me.ParentForm, nBatchNumber)
                 End If
             End If
         End If
@@ -251,9 +251,9 @@ Friend Class TransmittalSelect
             MessageBox.Show("Please enter a valid Batch Number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Dim batch As Integer = CInt(txtSelect.Text)
-            Dim nvendors As Integer
-            nvendors = _oTrans.RunMoratorium(False, "", CInt(uosOrder.Value), True, batch, 0, #1/1/1900#)
-            If nvendors = 0 Then
+            Dim nBatchNumber As Integer
+            nBatchNumber = _oTrans.RunMoratorium(False, "", CInt(uosOrder.Value), True, batch, 0, #1/1/1900#)
+            If nBatchNumber = 0 Then
                 MessageBox.Show("No records were found for the batch number entered.", "Reprint Transmittals", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Else
                 If MessageBox.Show("Do you wish to print labels for these vendors?", "Print Labels", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.Yes Then
@@ -261,7 +261,7 @@ Friend Class TransmittalSelect
                     Dim oData As RIAAReportLogic.VendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
                     ' This differs from TransmittalBatch only in calling RunMoratorium and passing
                     ' True as the third PrintReport argument.
-                    oData.PrintReport(Me.ParentForm, nvendors, True)
+                    oData.PrintReport(Me.ParentForm, nBatchNumber, True)
                 End If
             End If
         End If

@@ -27,14 +27,14 @@ Friend Class VendFundMoratoriumFrm
     
     ''' <summary>
     ''' Generates moratoriums, then offers label and summary printing. Both print steps reuse the
-    ''' count returned by RunMoratorium.
+    ''' batch number returned by RunMoratorium.
     ''' </summary>
     Protected Overrides Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim ctl As Object
         Dim sFundSrcIds As String = ""
-        Dim lngTCnt As Integer
+        Dim nBatchNumber As Integer
         Dim bResubmit As Boolean = True
-        Dim oVndRplLgc As RIAAReportLogic.VendorReports
+        Dim oVendorReports As RIAAReportLogic.VendorReports
 
         Try
             'build funding source id string from selects funding sources
@@ -59,8 +59,8 @@ Friend Class VendFundMoratoriumFrm
             oUser.ChangeAppStatus(Me, "Generating Moratoriums")
 
             '5/12/2011 - reset the Moratorium table and update start dates for each pub and product
-            lngTCnt = _oTrans.RunMoratorium(chkSelectAll.Checked, sFundSrcIds, uosOrder.Value, False, bResubmit, cboVendor.Value, txtEndClaimDate.Value)
-            If lngTCnt = 0 Then
+            nBatchNumber = _oTrans.RunMoratorium(chkSelectAll.Checked, sFundSrcIds, uosOrder.Value, False, bResubmit, cboVendor.Value, txtEndClaimDate.Value)
+            If nBatchNumber = 0 Then
                 System.Windows.Forms.MessageBox.Show("No records were found that were marked as ready for Moratorium.", _
                     "No Moratorium Generated", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information, Windows.Forms.MessageBoxDefaultButton.Button1)
 
@@ -78,8 +78,8 @@ Friend Class VendFundMoratoriumFrm
                     System.Windows.Forms.MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                 Application.DoEvents()
                 Working()
-                oVndRplLgc = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
-                oVndRplLgc.PrintReport(_oTrans.ParentForm, lngTCnt, True)
+                oVendorReports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
+                oVendorReports.PrintReport(_oTrans.ParentForm, nBatchNumber, True)
 
             End If
             NotWorking()
@@ -88,7 +88,7 @@ Friend Class VendFundMoratoriumFrm
                     System.Windows.Forms.MessageBoxButtons.YesNo, _
                     System.Windows.Forms.MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 Working()
-                _oTrans.TransmittalSummary(lngTCnt)
+                _oTrans.TransmittalSummary(nBatchNumber)
             End If
 
         Catch ex As Exception

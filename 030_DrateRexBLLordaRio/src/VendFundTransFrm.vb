@@ -79,7 +79,7 @@ Friend Class VendFundTransFrm
 
         Dim sFundSources As String = ""
         Dim oItem As Object
-        Dim rowID As Integer
+        Dim nBatchNumber As Integer
         Dim ReportFilterHorizontal As Boolean = True
         Dim reports As RIAAReportLogic.VendorReports
 
@@ -107,12 +107,12 @@ Friend Class VendFundTransFrm
 
                 Me.Working()
                 oUser.ChangeAppStatus(Me, "Generating Transmittals")
-                rowID = _oTrans.RunTransmittals(chkSelectAll.Checked, sFundSources, uosOrder.Value, False, ReportFilterHorizontal, cboVendor.Value, txtEndClaimDate.Value)
+                nBatchNumber = _oTrans.RunTransmittals(chkSelectAll.Checked, sFundSources, uosOrder.Value, False, ReportFilterHorizontal, cboVendor.Value, txtEndClaimDate.Value)
 
 
-                ' A row id of 0 means nothing was generated. Exiting here skips both report
+                ' A batch number of 0 means nothing was generated. Exiting here skips both report
                 ' prompts, but Finally still clears the status and the busy state.
-                If rowID = 0 Then
+                If nBatchNumber = 0 Then
                     MessageBox.Show("No records were found that were marked as ready for transmittal.", "No Transmittal Generated", MessageBoxButtons.OK, _
                                     MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Exit Sub
@@ -129,18 +129,18 @@ Friend Class VendFundTransFrm
 
                         Me.Working()
                         reports = New RIAAReportLogic.VendorReports(RIAAReportLogic.VendorReports.VendorFrmType.VendorLabel)
-                        reports.PrintReport(_oTrans.ParentForm, rowID)
+                        reports.PrintReport(_oTrans.ParentForm, nBatchNumber)
                     End If
 
                 End If
                 Me.NotWorking()
 
                 ' This prompt is reached whether or not labels were printed, and both reports use
-                ' the same row id.
+                ' the same batch number.
                 If MessageBox.Show("Do you wish to print the Transmital Batch Summary report?", "Print Summary", MessageBoxButtons.YesNo, _
                                            MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     Me.Working()
-                    _oTrans.TransmittalSummary(rowID)
+                    _oTrans.TransmittalSummary(nBatchNumber)
                 End If
 
 
