@@ -83,7 +83,7 @@ Partial Friend Class ReportViewerFrm : Inherits DrateRex.BL.WelleFen.RIAAFormBas
     Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles UltraToolbarsManager1.ToolClick
         ' Keys must match the tool keys set in the designer; the Save popup and any other key do
         ' nothing.
-        Select Case CType(e, Infragistics.Win.UltraWinToolbars.ToolEventArgs).Tool.Key
+        Select Case e.Tool.Key
             Case "mnuPDF"
                 Export(ReportExportType.PDF)
             Case "mnuRTF"

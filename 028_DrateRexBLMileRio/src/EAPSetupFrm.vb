@@ -229,7 +229,7 @@ Partial Public Class EAPSetupFrm
             cols = e.Layout.Bands(0).Columns.GetEnumerator()
 
             Do While cols.MoveNext()
-                col = CType(cols.Current, UltraGridColumn)
+                col = cols.Current
                 ' Only the ProgramYear column stays visible, sized to the combo width, so the
                 ' dropdown looks like a single-column list.
                 col.Hidden = Not (col.Key = "ProgramYear")

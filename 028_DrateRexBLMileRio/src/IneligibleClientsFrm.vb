@@ -101,7 +101,7 @@ Public Class IneligibleClientsFrm
             Dim RowEnumer As RowEnumerator = ClientGrd.Rows.GetEnumerator
             Dim AdjustRow As UltraGridRow
             Do While RowEnumer.MoveNext
-                AdjustRow = CType(RowEnumer.Current, UltraGridRow)
+                AdjustRow = RowEnumer.Current
                 If AdjustRow.Cells("AgencyKey").Value = oUser.ActAsAgencyKey Then
                     AdjustRow.Hidden = False
                 Else
@@ -112,7 +112,7 @@ Public Class IneligibleClientsFrm
             Dim RowEnumer As RowEnumerator = ClientGrd.Rows.GetEnumerator
             Dim AdjustRow As UltraGridRow
             Do While RowEnumer.MoveNext
-                AdjustRow = CType(RowEnumer.Current, UltraGridRow)
+                AdjustRow = RowEnumer.Current
                 AdjustRow.Hidden = False
             Loop
         End If

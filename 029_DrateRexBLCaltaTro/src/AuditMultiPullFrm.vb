@@ -129,7 +129,7 @@ Partial Public Class AuditMultiPullFrm
             Dim enumerator As ColumnEnumerator
             Dim oColumn As UltraGridColumn
 
-            enumerator = CType(.DisplayLayout.Bands(0).Columns.GetEnumerator(), ColumnEnumerator)
+            enumerator = .DisplayLayout.Bands(0).Columns.GetEnumerator()
             While enumerator.MoveNext
                 oColumn = enumerator.Current
                 Select Case oColumn.Key
