@@ -105,8 +105,7 @@ Partial Public Class Monitor
             Dim kv(0) As Object
             kv(0) = SessionKey
             ' Returns Nothing when no header has this key.
-            Dim dr As DataRow = _SessionsHeader.Rows.Find(kv)
-            Return dr
+            Return _SessionsHeader.Rows.Find(kv)
         End Function
         Public Function PullCurrentSession() As Integer
             Dim CriteriaValues As String = ""

@@ -40,7 +40,6 @@ Friend Class VendFundTransFrm
     Protected oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
 
     Private Sub VendFundTransFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim oException As Exception
         Dim oEx As RIAAException
 
         Try
@@ -62,9 +61,8 @@ Friend Class VendFundTransFrm
             ' The claim end date defaults to today with the time removed.
             txtEndClaimDate.Value = Now.Date
         Catch ex As Exception
-            oException = ex
-            oEx = New RIAAException(oException)
-            MessageBox.Show(oException.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
+            oEx = New RIAAException(ex)
+            MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                 MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             Me.NotWorking()
@@ -147,9 +145,8 @@ Friend Class VendFundTransFrm
             End If
 
         Catch ex As Exception
-            Dim oException As Exception = ex
-            Dim oEx As RIAAException = New RIAAException(oException)
-            MessageBox.Show(oException.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
+            Dim oEx As RIAAException = New RIAAException(ex)
+            MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                             MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Finally
             oUser.ChangeAppStatus(Me, "")
