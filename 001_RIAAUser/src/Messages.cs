@@ -80,7 +80,6 @@ namespace RIAAUser
 				catch (DrateRex.BL.IsNotOnlineException e)
 				{
 					ProjectData.SetProjectError(e);
-					DrateRex.BL.IsNotOnlineException ex = e;
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -96,7 +95,6 @@ namespace RIAAUser
 			catch (Exception e)
 			{
 				ProjectData.SetProjectError(e);
-				Exception ex = e;
 				throw new DrateRex.BL.BadLocalDataException();
 			}
 

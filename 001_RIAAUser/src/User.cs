@@ -126,11 +126,9 @@ namespace RIAAUser
 						// the only place the row is written.
 						return;
 					}
-					catch (Exception ep)
+					catch (Exception e)
 					{
-						ProjectData.SetProjectError(ep);
-
-						Exception e = ep;
+						ProjectData.SetProjectError(e);
 
 						MessageBox.Show(e.Message);
 						ProjectData.ClearProjectError();

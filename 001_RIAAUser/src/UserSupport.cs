@@ -142,8 +142,7 @@ namespace RIAAUser
 			{
 				ProjectData.SetProjectError(e);
 
-				Exception ex = e;
-				throw ex;
+				throw e;
 			}
 		}
 
@@ -281,7 +280,6 @@ namespace RIAAUser
 				catch (DrateRex.BL.IsNotOnlineException e)
 				{
 					ProjectData.SetProjectError(e);
-					DrateRex.BL.IsNotOnlineException ex = e;
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -296,7 +294,6 @@ namespace RIAAUser
 			catch (Exception e)
 			{
 				ProjectData.SetProjectError(e);
-				Exception ex = e;
 				throw new DrateRex.BL.BadLocalDataException();
 			}
 		}
@@ -316,7 +313,6 @@ namespace RIAAUser
 				catch (DrateRex.BL.IsNotOnlineException e)
 				{
 					ProjectData.SetProjectError(e);
-					DrateRex.BL.IsNotOnlineException ex = e;
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -331,7 +327,6 @@ namespace RIAAUser
 			catch (Exception e)
 			{
 				ProjectData.SetProjectError(e);
-				Exception ex = e;
 				throw new DrateRex.BL.BadLocalDataException();
 			}
 		}

@@ -402,11 +402,9 @@ namespace DrateRex.BL.AlleRix
 				// default(DateTime) is returned in place of the stored date.
 				if (Operators.ConditionalCompareObjectNotEqual(oDR["dteFiscalStart"], "#1/1/1900#", false))
 				{
-					System.DateTime argvalue = Conversions.ToDate(oDR["dteFiscalStart"]);
-					return argvalue;
+					return Conversions.ToDate(oDR["dteFiscalStart"]);
 				}
-				System.DateTime argvalue1 = default(System.DateTime);
-				return argvalue1;
+				return default(System.DateTime);
 			}
 			set
 			{

@@ -553,9 +553,7 @@ Public Class DataDownload
     ''' Returned straight from the service; nothing is written to disk.
     ''' </summary>
     Public Shared Function MasterFundingProgram() As DataTable
-        Dim bData As DataTable
-        bData = RIAAWServiceProxy.GetMasterFundingPrograms()
-        Return bData
+        Return RIAAWServiceProxy.GetMasterFundingPrograms()
     End Function
 
     Public Shared Sub Messages(Optional ByVal ForceDownload As Boolean = False)

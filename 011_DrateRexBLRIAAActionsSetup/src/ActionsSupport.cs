@@ -76,9 +76,8 @@ namespace DrateRex.BL.RIAAActionsSetup
                 // The wrapper collection is rebuilt on each load, so Action objects from the old
                 // table are dropped.
                 oMyDataCollection = new Microsoft.VisualBasic.Collection();
-                foreach (System.Data.DataRow oRow_loopVariable in this.oMyData.Rows)
+                foreach (System.Data.DataRow oRow in this.oMyData.Rows)
                 {
-                    DataRow oRow = oRow_loopVariable;
                     object oParent = this;
                     this.oMyDataCollection.Add(new DrateRex.BL.RIAAActionsSetup.Action(oRow, ref oParent));
                 }

@@ -349,21 +349,19 @@ Public Class FundingSource
     Public Sub LoadExisting(Optional ByVal bAttemptDownload As Boolean = False)
 
         Dim sPathToData As String
-        Dim ioe As IsNotOnlineException
         'Get the fundprogram lookup data
         sPathToData = AppPath & oUser.ApplicationSettings("FundProgramData")
 
         'Actually download the data
         If bAttemptDownload = True Then
-            ' Being offline is not an error here. IsNotOnlineException is kept and the disk
-            ' load below still runs. Other download failures propagate.
+            ' Being offline is not an error here: the disk load below still runs. Other download
+            ' failures propagate.
             Try
                 If IO.File.Exists(sPathToData) = True Then
                     IO.File.Delete(sPathToData)
                 End If
                 DataDownload.FundProgramsData(False)
             Catch ex As IsNotOnlineException
-                ioe = ex
 
             End Try
         End If

@@ -214,8 +214,7 @@ namespace DrateRex.BL.QualeDor
                 }
                 catch (Exception ex)
                 {
-                    int nRtn = -1;
-                    return nRtn;
+                    return -1;
                 }
             }
         }
@@ -380,14 +379,12 @@ namespace DrateRex.BL.QualeDor
         {
             int nIdx = 0;
             int nCnt = 0;
-            DataRow oRow = null;
             DataView Codes = null;
 
             LoadExisting();
             _HashKeys = new Hashtable();
-            foreach (DataRow oRow_loopVariable in oMyData.Rows)
+            foreach (DataRow oRow in oMyData.Rows)
             {
-                oRow = oRow_loopVariable;
                 // Hashtable.Add throws on a repeated InternalID, so every InternalID in the file
                 // must be unique.
                 _HashKeys.Add(oRow["InternalID"], oRow["CodeKey"]);

@@ -98,11 +98,9 @@ namespace DrateRex.BL.QualeDor
         public void LoadExisting(bool bLoadAllUsers = true, int nUserKey = -1, int nRowIdx = -1)
 		{
 			if ((bLoadAllUsers)) {
-                DataRow oRow;
                 LoadData();
 				oMyDataCollection = new Collection();
-				foreach (DataRow oRow_loopVariable in oMyData.Rows) {
-					oRow = oRow_loopVariable;
+				foreach (DataRow oRow in oMyData.Rows) {
 					object oMe = this;
 					oMyDataCollection.Add(new ACode(oRow, ref oMe));
 				}
@@ -118,7 +116,6 @@ namespace DrateRex.BL.QualeDor
 			DataTable oTable = oMyData.Copy();
 			DataView oView = new DataView(oTable);
 			DataRow oRow;
-			DataRowView oRowView;
 			DataRow[] Rows;
 			int CategoryKey;
 			int nIdx;
@@ -160,8 +157,7 @@ namespace DrateRex.BL.QualeDor
                 // The collection is replaced with this category's rows only, sorted by InternalID,
                 // so later Save indexes refer to this list.
                 oMyDataCollection = new Collection();
-                foreach (DataRowView oRowView_loopVariable in oView) {
-                    oRowView = oRowView_loopVariable;
+                foreach (DataRowView oRowView in oView) {
                     object oMe = this;
                     oMyDataCollection.Add(new ACode(oRowView.Row, ref oMe));
                 }

@@ -54,10 +54,9 @@ namespace SyraBex
         public void MarkDirty()
         {
             base.MarkDirty();
-            DrateRex.BL.Security.RIAAIdentity withEventsField_oUser = oUser;
-            object argoMsg = new msgIsDirty();
-            object argoSender = this;
-            withEventsField_oUser.SendMessage(ref argoMsg, ref argoSender);
+            object oMsg = new msgIsDirty();
+            object oSender = this;
+            oUser.SendMessage(ref oMsg, ref oSender);
         }
     }
 }
