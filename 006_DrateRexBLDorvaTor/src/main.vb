@@ -363,9 +363,8 @@ Public Class VendorSource
     End Sub
 
     Private Sub VendorDataChanged(ByRef oSender As Object, ByRef oMsg As Object) Handles oUser.MsgReceived
-        Dim bDontCare As Boolean = True
-        ' Equals TypeOf oSender Is MSGVendorDataChanged. Any other sender is ignored.
-        If bDontCare = TypeOf oSender Is MSGVendorDataChanged Then
+        ' Any other sender is ignored.
+        If TypeOf oSender Is MSGVendorDataChanged Then
             MarkDirty()
         End If
     End Sub

@@ -96,10 +96,8 @@ namespace DrateRex.BL.RIAAActionsSetup
 
         void ActionsDataChanged(ref object oSender, ref object oMsg)
         {
-            bool bExpected = true;
-
             // Marks dirty only when the sender argument is an MSGActionsDataChanged instance.
-            if (bExpected == (oSender is MSGActionsDataChanged))
+            if (oSender is MSGActionsDataChanged)
                 MarkDirty();
         }
 

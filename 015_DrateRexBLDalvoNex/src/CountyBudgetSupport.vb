@@ -225,11 +225,8 @@ Public Class CountyBudgetSupport
     End Sub
 #Region "    EventHandlers   "
     Private Sub CoBudgetDataChanged(ByRef oSender As Object, ByRef oMsg As Object) Handles oUser.MsgReceived
-        Dim ok As Boolean = True
-
-        ' ok is always True here, so any sender of type MSGCoBudgetsDataChanged marks the
-        ' object dirty.
-        If ok = (TypeOf oSender Is MSGCoBudgetsDataChanged) Then
+        ' Any sender of type MSGCoBudgetsDataChanged marks the object dirty.
+        If TypeOf oSender Is MSGCoBudgetsDataChanged Then
             MarkDirty()
         End If
     End Sub

@@ -326,7 +326,7 @@ namespace DrateRex.BL.ObtaTro
         private void ClaimTypeDataChanged(ref object oSender, ref object oMsg)
         {
             // Tests the sender, not the message, for the message type.
-            if (oSender is MSGClaimTypeDataChanged == true)
+            if (oSender is MSGClaimTypeDataChanged)
             {
                 MarkDirty();
             }

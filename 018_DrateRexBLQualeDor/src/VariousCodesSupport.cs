@@ -166,7 +166,7 @@ namespace DrateRex.BL.QualeDor
 
         private void CodeDataChanged(ref object oSender, ref object oMsg)
         {
-            if (true == oSender is MSGCodesDataChanged) {
+            if (oSender is MSGCodesDataChanged) {
                 MarkDirty();
             }
         }
