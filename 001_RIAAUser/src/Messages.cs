@@ -56,7 +56,7 @@ namespace RIAAUser
 			{
 				string functionReturnValue = null;
 
-				functionReturnValue = Convert.ToString(oUser.EAPMessagesViewedDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture));
+				functionReturnValue = oUser.EAPMessagesViewedDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture);
 				// The date text uses the invariant month/day/year form that row filter date
 				// literals expect, whatever the current culture.
 				return Fields.dteSent + " >= #" + functionReturnValue + "# OR " + Fields.dteExpire + " >= #" + functionReturnValue + "#";

@@ -46,7 +46,7 @@ namespace DrateRex.BL.RIAAActionsSetup
         /// Editing needs both the modify permission and a row whose AgencyKey matches the user's
         /// agency, so other agencies' actions stay read-only.
         /// </summary>
-        public Boolean UserCanEdit { get { return System.Convert.ToBoolean(bCanEdit && Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(_oMyRow["AgencyKey"], oUser.AgencyKey, false)); } }
+        public Boolean UserCanEdit { get { return bCanEdit && Microsoft.VisualBasic.CompilerServices.Operators.ConditionalCompareObjectEqual(_oMyRow["AgencyKey"], oUser.AgencyKey, false); } }
 
         /// <summary>
         /// Sends MSGActionsDataChanged as the message with this action as the sender.

@@ -245,7 +245,7 @@ namespace DrateRex.BL.ObtaTro
                 {
                     if (Conversions.ToBoolean(oRow["IsSelected"]))
                     {
-                        sClaimTypeCKs = Conversions.ToString(sClaimTypeCKs + Conversions.ToString(oRow["ClaimTypeCK"]) + ",");
+                        sClaimTypeCKs = sClaimTypeCKs + Conversions.ToString(oRow["ClaimTypeCK"]) + ",";
                     }
                 }
                 

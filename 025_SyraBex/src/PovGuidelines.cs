@@ -49,7 +49,7 @@ namespace SyraBex
 
         public Microsoft.VisualBasic.Collection PovertyDetails
         {
-            get { return (Microsoft.VisualBasic.Collection)oMyDataCollection; }
+            get { return oMyDataCollection; }
         }
 
         public int SelectedIndex
@@ -74,7 +74,7 @@ namespace SyraBex
         }
         public int FamilySize
         {
-            get { return System.Convert.ToInt32(_nFamilySize); }
+            get { return _nFamilySize; }
             set
             {
                 // Family size is a view setting, so the earlier dirty state is restored the same
