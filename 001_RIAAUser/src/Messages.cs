@@ -20,20 +20,20 @@ namespace RIAAUser
 		{
 			get
 			{
-				bool functionReturnValue = false;
+				bool bHasActive = false;
 				if (!_bIsLoaded)
 				{
 					this.LoadExisting(false);
 				}
 				// A fresh view is built on every call, so the filter always applies to the current
 				// oMyData.
-				DataView argdefaultView = new DataView(base.oMyData);
-				argdefaultView.RowFilter = FilterString;
-				if (argdefaultView.Count > 0)
+				DataView oView = new DataView(base.oMyData);
+				oView.RowFilter = FilterString;
+				if (oView.Count > 0)
 				{
-					functionReturnValue = true;
+					bHasActive = true;
 				}
-				return functionReturnValue;
+				return bHasActive;
 			}
 		}
 
@@ -54,12 +54,12 @@ namespace RIAAUser
 		{
 			get
 			{
-				string functionReturnValue = null;
+				string sViewedDate = null;
 
-				functionReturnValue = oUser.EAPMessagesViewedDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture);
+				sViewedDate = oUser.EAPMessagesViewedDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture);
 				// The date text uses the invariant month/day/year form that row filter date
 				// literals expect, whatever the current culture.
-				return Fields.dteSent + " >= #" + functionReturnValue + "# OR " + Fields.dteExpire + " >= #" + functionReturnValue + "#";
+				return Fields.dteSent + " >= #" + sViewedDate + "# OR " + Fields.dteExpire + " >= #" + sViewedDate + "#";
 			}
 		}
 

@@ -36,9 +36,9 @@ namespace DrateRex.BL.SolteTo
 				// The collection is rebuilt on each load, so detail objects from an earlier load
 				// no longer belong to this set.
 				oMyDataCollection = new global::Microsoft.VisualBasic.Collection();
-				foreach (DataRow tmp1 in oMyData.Rows)
+				foreach (DataRow oRow in oMyData.Rows)
 				{
-					oMyNewRow = tmp1;
+					oMyNewRow = oRow;
 					FuelMatrixSetup oSelf = this;
 					oMyDataCollection.Add(new FuelMatrixDetail(ref oMyNewRow, ref oSelf), null, null, null);
 				}

@@ -40,9 +40,9 @@ namespace DrateRex.BL.SolteTo
                 }
 				
 				oMyDataCollection = new global::Microsoft.VisualBasic.Collection();
-				foreach (DataRow tmp1 in oMyData.Rows)
+				foreach (DataRow oRow in oMyData.Rows)
 				{
-					oMyNewRow = tmp1;
+					oMyNewRow = oRow;
 					MatrixSetup oSelf = this;
 					oMyDataCollection.Add(new MatrixDetail(ref oMyNewRow, ref oSelf), null, null, null);
 				}

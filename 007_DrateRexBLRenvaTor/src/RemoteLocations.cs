@@ -125,9 +125,9 @@ namespace DrateRex.BL.RenvaTor
             // loaded table.
             this.oMyDataCollection = new Microsoft.VisualBasic.Collection();
 
-            foreach (System.Data.DataRow tempLoopVar_DR in oMyData.Rows)
+            foreach (System.Data.DataRow oRow in oMyData.Rows)
             {
-                DR = tempLoopVar_DR;
+                DR = oRow;
                 RemoteLocations oParent = this;
                 this.oMyDataCollection.Add(new Locations(ref DR, ref oParent));
             }

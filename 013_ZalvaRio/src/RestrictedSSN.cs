@@ -75,9 +75,9 @@ namespace ZalvaRio
                     oMyData = GetDT(strFile, "");
                     _KeyColumns[0] = oMyData.Columns["SSN"];
                     oMyDataCollection = new Collection();
-                    foreach (System.Data.DataRow oMyRow_loopVariable in oMyData.Rows)
+                    foreach (System.Data.DataRow oRow in oMyData.Rows)
                     {
-                        oMyRow = oMyRow_loopVariable;
+                        oMyRow = oRow;
                         var oParent = this;
                         oMyDataCollection.Add(new RestrictedSSNList(ref oMyRow, ref oParent));
                     }

@@ -221,7 +221,7 @@ namespace DrateRex.BL.QualeDor
 
         public string CodeNameByInternalID(int InternalID)
         {
-            string functionReturnValue = "";
+            string sName = "";
             // Each lookup reloads and decompresses the whole file, so calling it in a loop repeats
             // that work every time.
             LoadExisting();
@@ -232,36 +232,36 @@ namespace DrateRex.BL.QualeDor
                 // If more than one row matches, the first row in table order wins; an unmatched ID
                 // gives "".
                 if (oView.Count > 0)
-                    functionReturnValue = Convert.ToString(oView[0].Row["CodeName"]);
-                return functionReturnValue;
+                    sName = Convert.ToString(oView[0].Row["CodeName"]);
+                return sName;
             }
             catch (Exception exc)
             {
-                return functionReturnValue;
+                return sName;
             }
         }
 
         public string CodeNameByKey(int CodeKey)
         {
-            string functionReturnValue = "";
+            string sName = "";
             LoadExisting();
             DataView oView = new DataView(oMyData);
             try
             {
                 oView.RowFilter = "CodeKey = " + CodeKey;
                 if (oView.Count > 0)
-                    functionReturnValue = Convert.ToString(oView[0].Row["CodeName"]);
-                return functionReturnValue;
+                    sName = Convert.ToString(oView[0].Row["CodeName"]);
+                return sName;
             }
             catch (Exception exc)
             {
-                return functionReturnValue;
+                return sName;
             }
         }
 
         public string CodeDescByInternalID(int InternalID)
         {
-            string functionReturnValue = "";
+            string sDesc = "";
             LoadExisting();
             DataView oView = new DataView(oMyData);
             try
@@ -269,12 +269,12 @@ namespace DrateRex.BL.QualeDor
 
                 oView.RowFilter = "InternalID = " + InternalID;
                 if (oView.Count > 0)
-                    functionReturnValue = Convert.ToString(oView[0].Row["CodeDescription"]);
-                return functionReturnValue;
+                    sDesc = Convert.ToString(oView[0].Row["CodeDescription"]);
+                return sDesc;
             }
             catch (Exception exc)
             {
-                return functionReturnValue;
+                return sDesc;
             }
         }
 

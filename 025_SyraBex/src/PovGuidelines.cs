@@ -159,9 +159,9 @@ namespace SyraBex
             // belong to it.
             oMyDataCollection = new Microsoft.VisualBasic.Collection();
 
-            foreach (System.Data.DataRow oRow_loopVariable in oMyData.Rows)
+            foreach (System.Data.DataRow oTableRow in oMyData.Rows)
             {
-                oRow = oRow_loopVariable;
+                oRow = oTableRow;
                 PovGuidelines oThis = this;
                 oMyDataCollection.Add(new PovDetail(ref oRow, ref oThis));
             }
@@ -260,8 +260,8 @@ namespace SyraBex
                 oRow["EffectiveDateString"] = "1/1/1901";
                 oRow["dteEffectiveEndDate"] = new DateTime(646602048000000000L);
                 {
-                    var withBlock = this;
-                    return new PovDetail(ref oRow, ref withBlock);
+                    var oThis = this;
+                    return new PovDetail(ref oRow, ref oThis);
                 }
             }
 
@@ -277,8 +277,8 @@ namespace SyraBex
             }
             oRow = dv[0].Row;
             {
-                var withBlock = this;
-                return new PovDetail(ref oRow, ref withBlock);
+                var oThis = this;
+                return new PovDetail(ref oRow, ref oThis);
             }
         }
     }
