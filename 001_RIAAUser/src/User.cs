@@ -507,11 +507,11 @@ namespace RIAAUser
 		{
 			get
 			{
-				return _sTotalActiveUserCount;
+				return _nTotalActiveUserCount;
 			}
 			set
 			{
-				_sTotalActiveUserCount = value;
+				_nTotalActiveUserCount = value;
 			}
 		}
 
@@ -519,11 +519,11 @@ namespace RIAAUser
 		{
 			get
 			{
-				return _sActiveUsersAllowed;
+				return _nActiveUsersAllowed;
 			}
 			set
 			{
-				_sActiveUsersAllowed = value;
+				_nActiveUsersAllowed = value;
 			}
 		}
 
@@ -541,8 +541,8 @@ namespace RIAAUser
 			_sConfirmPassword = "";
 			_sLicense = "";
 			_sCountyLabel = "";
-			_sTotalActiveUserCount = 0;
-			_sActiveUsersAllowed = 0;
+			_nTotalActiveUserCount = 0;
+			_nActiveUsersAllowed = 0;
 			_oParent = (UserSupport)oParent;
 			_oMyRow = oRow;
 
@@ -571,8 +571,8 @@ namespace RIAAUser
 		private bool _bPasswordChanged;
 		private string _sLicense;
 		private string _sCountyLabel;
-		private int _sTotalActiveUserCount;
-		private int _sActiveUsersAllowed;
+		private int _nTotalActiveUserCount;
+		private int _nActiveUsersAllowed;
 
 
 		#endregion

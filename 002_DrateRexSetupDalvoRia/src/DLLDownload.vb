@@ -20,7 +20,7 @@ Public Class DLLDownload
 
     Public Shared Function StartDLLDownload() As Boolean
         Dim bContinue As Boolean = True
-        Dim sMessage As DialogResult = DialogResult.Yes
+        Dim oAnswer As DialogResult = DialogResult.Yes
 
         Try
 
@@ -29,7 +29,7 @@ Public Class DLLDownload
 
             If Ping.IsOnline() Then
 
-                Do Until (sMessage = DialogResult.No)
+                Do Until (oAnswer = DialogResult.No)
 
                     bContinue = TryDLLDownload()
 
@@ -37,7 +37,7 @@ Public Class DLLDownload
                         Exit Do
                     End If
 
-                    sMessage = MessageBox.Show("Problems occured while attempting to update the application.  Would you like to try again?", "RIAA", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                    oAnswer = MessageBox.Show("Problems occured while attempting to update the application.  Would you like to try again?", "RIAA", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                 Loop
 
@@ -69,8 +69,8 @@ Public Class DLLDownload
         Dim oDLLFile As RIAADLLFile
         Dim oRow As DataRow
 
-        Dim oDPP As System.IO.DirectoryInfo
-        Dim oDNF As System.IO.DirectoryInfo
+        Dim oOldAppFilesDir As System.IO.DirectoryInfo
+        Dim oNewAppFilesDir As System.IO.DirectoryInfo
         Dim bData As Byte()
 
         Dim oDLLs As RIAADLLFile()
@@ -113,8 +113,8 @@ Public Class DLLDownload
 
                 sPermDLLs = CStr(oAppSettings.GetValue("permanentedlls"))
 
-                oDNF = New System.IO.DirectoryInfo(sNewAppFilesPath)
-                oDPP = New System.IO.DirectoryInfo(sOldAppFilesPath)
+                oNewAppFilesDir = New System.IO.DirectoryInfo(sNewAppFilesPath)
+                oOldAppFilesDir = New System.IO.DirectoryInfo(sOldAppFilesPath)
 
                 LogAction(sLogFilePath, "Get Directories")
 
@@ -230,12 +230,12 @@ Public Class DLLDownload
             End Try
 
             Try
-                If oDNF.Exists Then
-                    oDNF.Delete(True)
+                If oNewAppFilesDir.Exists Then
+                    oNewAppFilesDir.Delete(True)
                 End If
 
-                If oDPP.Exists Then
-                    oDPP.Delete(True)
+                If oOldAppFilesDir.Exists Then
+                    oOldAppFilesDir.Delete(True)
                 End If
 
                 oAppSettings.SetValue("agencykey", CStr(iAgencyKey))
@@ -253,8 +253,8 @@ Public Class DLLDownload
             oFrm.Hide()
 
         Finally
-            oDPP = Nothing
-            oDNF = Nothing
+            oOldAppFilesDir = Nothing
+            oNewAppFilesDir = Nothing
             oRow = Nothing
             oDLLFile = Nothing
             oDLLs = Nothing

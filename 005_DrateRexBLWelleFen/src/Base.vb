@@ -257,7 +257,7 @@ Public MustInherit Class Base
         Dim iMarkDirtyCallerLine As Integer
         Dim iStart As Integer
         Dim I As Integer
-        Dim zstop As Integer
+        Dim iStop As Integer
         Dim sVariable As String
         iStart = -1
         iMarkDirtyCallerLine = -1
@@ -305,13 +305,13 @@ Public MustInherit Class Base
                         '' Start is set to the index of the calling function.
                         I = sArray(iStart).IndexOf("set_")
                         If I <> -1 Then
-                            zstop = sArray(iStart).IndexOf("(", I)
-                            If zstop <> -1 Then
+                            iStop = sArray(iStart).IndexOf("(", I)
+                            If iStop <> -1 Then
                                 ' Takes the text between "set_" and "(". For a frame
                                 ' "Customer.set_Name(String value)" with "set_" at index 9 and
                                 ' "(" at index 17, this is Substring(13, 4), which gives
                                 ' "Name".
-                                sVariable = sArray(iStart).Substring(I + 4, zstop - (I + 4))
+                                sVariable = sArray(iStart).Substring(I + 4, iStop - (I + 4))
 
                                 RaiseEvent ObjectPropertyChanged(sVariable)
 

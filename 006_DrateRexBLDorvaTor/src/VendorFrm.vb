@@ -38,7 +38,7 @@ Public Class VendorFrm
     Private PremiseMask As String
 #End Region
 
-    Private Sub VendorFrm1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub VendorFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Working()
             _oVendors.LoadExisting(True, 0, -1, True, True)
@@ -125,12 +125,12 @@ Public Class VendorFrm
         Try
             Working()
             If ValidateTheForm() Then
-                _oVendors.Save(_oVendorVendorsCM.Position, bIsNewRecord, bIsSuccessful)
+                _oVendors.Save(_oVendorVendorsCM.Position, bIsSuccessful, bIsNewRecord)
                 ' Saved edits to an existing vendor keep the current position without a reload.
                 If bIsNewRecord = True And bIsSuccessful = True Then
                     ' Reloads the list so the new vendor appears. The name was captured before the
                     ' save because the reload rebinds every field.
-                    VendorFrm1_Load(sender, e)
+                    VendorFrm_Load(sender, e)
                     ' FindStringExact returns -1 when the name is not found, which leaves no
                     ' vendor selected.
                     Me.lbVendors.SelectedIndex = Me.lbVendors.FindStringExact(sVendorName)

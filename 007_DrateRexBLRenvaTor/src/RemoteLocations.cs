@@ -43,11 +43,11 @@ namespace DrateRex.BL.RenvaTor
         public void Save()
         {
             int I = 1;
-            int iResult = this.oMyDataCollection.Count;
+            int iCount = this.oMyDataCollection.Count;
             bool bHasMain = false;
 
             // Microsoft.VisualBasic.Collection is one-based, so the loop runs from 1 to Count.
-            for (I = 1; I <= iResult; I++)
+            for (I = 1; I <= iCount; I++)
             {
                 if (((Locations)this.oMyDataCollection[I]).MainLocationKey)
                 {
@@ -140,7 +140,7 @@ namespace DrateRex.BL.RenvaTor
         internal void IsMainLocationKeyChanged(ref Locations Location, bool IsDefault)
         {
             int I = 1;
-            int iResult = this.oMyDataCollection.Count;
+            int iCount = this.oMyDataCollection.Count;
 
             if (IsDefault)
             {
@@ -148,7 +148,7 @@ namespace DrateRex.BL.RenvaTor
                 //there can only be one default, so we need to ensure that any other
                 //location save was set as NON default
 
-                for (I = 1; I <= iResult; I++)
+                for (I = 1; I <= iCount; I++)
                 {
                     // Clearing the other flag re-enters this method with false, which does
                     // nothing, so no recursion loop occurs.

@@ -495,7 +495,7 @@ namespace DrateRex.BL.AlleRix
 		public void Save()
 		{
 			DataSet oDS;
-			string oLocalDataFileName = AppPath + _oUser["agenciesdata"];
+			string sLocalDataFileName = AppPath + _oUser["agenciesdata"];
 			
 			// Only worry about the row, nothing else
 			oDS = base.CloneRow(oDR);
@@ -515,14 +515,14 @@ namespace DrateRex.BL.AlleRix
 
             // The local file is written even when the refresh above was skipped because the client
             // is offline.
-            base.Save(ref oMyData, ref oLocalDataFileName);
+            base.Save(ref oMyData, ref sLocalDataFileName);
 			MarkClean();
 		}
 		
 		public void LoadExisting(bool bAttemptDownload = false)
 		{
 			var oPrimaryKey = new DataColumn[1];
-			string oFileName;
+			string sFileName;
 			
 			if (bAttemptDownload)
 			{
@@ -536,11 +536,11 @@ namespace DrateRex.BL.AlleRix
                 }
             }
 			
-			oFileName = AppPath + _oUser["agenciesdata"];
+			sFileName = AppPath + _oUser["agenciesdata"];
 			
 			try
 			{
-				oMyData = base.GetDT(oFileName);
+				oMyData = base.GetDT(sFileName);
 			}
 			catch (Exception ex)
 			{

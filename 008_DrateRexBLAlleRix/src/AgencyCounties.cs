@@ -64,16 +64,16 @@ namespace DrateRex.BL.AlleRix
 		public void LoadExisting(bool bAttemptDownload = false)
 		{
 			var oPrimaryKey = new DataColumn[1];
-			string oFileName;
+			string sFileName;
 			
 			// Only downloads when asked; the local file is read either way.
 			RefreshData(bAttemptDownload);
 			
-			oFileName = AppPath + _oUser["agencycountiesdata"];
+			sFileName = AppPath + _oUser["agencycountiesdata"];
 			
 			try
 			{
-				oMyData = base.GetDT(oFileName);
+				oMyData = base.GetDT(sFileName);
 			}
 			catch (Exception ex)
 			{

@@ -81,7 +81,7 @@ namespace DrateRex.BL.AlleRix
 			// The first four columns together form the primary key, so the file must have at least
 			// four columns.
 			var oPrimaryKey = new DataColumn[4];
-			string oFileName;
+			string sFileName;
 			
 			if (bAttemptDownload)
 			{
@@ -96,11 +96,11 @@ namespace DrateRex.BL.AlleRix
                 }
             }
 			
-			oFileName = AppPath + _oUser["agencyvendorsponsoredprogramsdata"];
+			sFileName = AppPath + _oUser["agencyvendorsponsoredprogramsdata"];
 			
 			try
 			{
-				oMyData = base.GetDT(oFileName);
+				oMyData = base.GetDT(sFileName);
 			}
 			catch (Exception ex)
 			{

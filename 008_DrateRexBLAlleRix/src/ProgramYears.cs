@@ -99,9 +99,9 @@ namespace DrateRex.BL.AlleRix
 		
 		public void LoadExisting(bool bAttemptDownload = false)
 		{
-			string oFileName;
+			string sFileName;
 			
-			oFileName = AppPath + oUser["ProgramYears"];
+			sFileName = AppPath + oUser["ProgramYears"];
 			
 			if (bAttemptDownload)
 			{
@@ -109,8 +109,8 @@ namespace DrateRex.BL.AlleRix
 				try
 				{
 					// Only attempt if online, so always delete the local data now.
-					if (System.IO.File.Exists(oFileName))
-						System.IO.File.Delete(oFileName);
+					if (System.IO.File.Exists(sFileName))
+						System.IO.File.Delete(sFileName);
 					
 					DrateRexData.DataDownload.ProgramYears(false);
 				}
@@ -121,7 +121,7 @@ namespace DrateRex.BL.AlleRix
 			
 			try
 			{
-				oMyData = base.GetDT(oFileName);
+				oMyData = base.GetDT(sFileName);
 			}
 			catch (Exception ex)
 			{

@@ -408,24 +408,23 @@ Public Class DataDownload
         ' with three Fiscal rows yields three rows in dtFP. The relation is built without
         ' constraints, so unmatched keys do not throw.
         dsFundProgram.Relations.Add("AFPKey", dsFundProgram.Tables("AFP").Columns("EAPAFPKey"), dsFundProgram.Tables("Fiscal").Columns("EAPAFPKey"), False)
-        Dim drNewFP, drChildAFP, drChildFiscal As DataRow
-        For Each drNewFP In dsFundProgram.Tables("AFP").Rows
-            Dim drChildren() As DataRow = drNewFP.GetChildRows("AFPKey")
+        Dim drAFP, drFiscal, drCombined As DataRow
+        For Each drAFP In dsFundProgram.Tables("AFP").Rows
+            Dim drChildren() As DataRow = drAFP.GetChildRows("AFPKey")
             For nCurrRow As Integer = 0 To drChildren.Length - 1
-                drChildAFP = drChildren(nCurrRow)
-                drChildFiscal = dtFP.NewRow
+                drFiscal = drChildren(nCurrRow)
+                drCombined = dtFP.NewRow
                 ' AFP values are copied first, then Fiscal values, so a column present in both
-                ' ends up with the Fiscal value. Here drChildAFP holds the Fiscal child row and
-                ' drChildFiscal holds the new combined row.
+                ' ends up with the Fiscal value.
                 For Each dc As DataColumn In dsFundProgram.Tables("AFP").Columns
-                    drChildFiscal(dc.ColumnName) = drNewFP(dc.ColumnName)
+                    drCombined(dc.ColumnName) = drAFP(dc.ColumnName)
                 Next
 
                 For Each dc As DataColumn In dsFundProgram.Tables("Fiscal").Columns
-                    drChildFiscal(dc.ColumnName) = drChildAFP(dc.ColumnName)
+                    drCombined(dc.ColumnName) = drFiscal(dc.ColumnName)
                 Next
 
-                dtFP.Rows.Add(drChildFiscal)
+                dtFP.Rows.Add(drCombined)
             Next
         Next
 

@@ -358,8 +358,8 @@ Public Class AnnualBudgetCollection
     ''' in and still owns.
     ''' </summary>
     Public Sub Dispose() Implements System.IDisposable.Dispose
-        For Each oFundCounty As AnnualBudget In Me
-            If Not oFundCounty Is Nothing Then oFundCounty.Dispose()
+        For Each oBudget As AnnualBudget In Me
+            If Not oBudget Is Nothing Then oBudget.Dispose()
         Next
         oUser = Nothing
         _oFundProgram = Nothing
@@ -392,13 +392,13 @@ Public Class AnnualBudgetCollection
     ''' Builds a new wrapper list on each call and leaves out budgets whose rows are marked Deleted.
     ''' </summary>
     Public Function GetFundingSourcesBindingCollection() As List(Of AnnualBudgetBinding)
-        Dim sources As New List(Of AnnualBudgetBinding)
-        For Each source As AnnualBudget In Me
-            If source.MyRow.RowState <> DataRowState.Deleted Then
-                sources.Add(New AnnualBudgetBinding(source))
+        Dim oBindings As New List(Of AnnualBudgetBinding)
+        For Each oBudget As AnnualBudget In Me
+            If oBudget.MyRow.RowState <> DataRowState.Deleted Then
+                oBindings.Add(New AnnualBudgetBinding(oBudget))
             End If
         Next
-        Return sources
+        Return oBindings
     End Function
 
     ''' <summary>

@@ -190,11 +190,11 @@ Public Class CountyBudgetSupport
         Dim fcNonTANFBudget As Decimal
         Dim CoTotalTANFBudget As Decimal
         Dim CoTotalNonTANFBudget As Decimal
-        Dim sCritera As String = ""
+        Dim sCriteria As String = ""
         Try
-            sCritera = "EAPFPKey = " & nFundProgramKey & " AND EndYear = " & nEndYear
+            sCriteria = "EAPFPKey = " & nFundProgramKey & " AND EndYear = " & nEndYear
             _oDTBudgets = _oCountiesBudgetsTbl.Clone
-            foundRows = _oCountiesBudgetsTbl.Select(sCritera)
+            foundRows = _oCountiesBudgetsTbl.Select(sCriteria)
             For Each foundRow In foundRows
                 _oDTBudgets.ImportRow(foundRow)
                 fcTANFBudget = Convert.ToDecimal(foundRow("TANFBudget"))

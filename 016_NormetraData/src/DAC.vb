@@ -433,7 +433,7 @@ Public MustInherit Class DAC
     Protected Overridable Function runSPDSTrace(ByRef oCmd As SqlCommand, ByRef sTrace As String, _
         Optional ByRef oTrans As SqlTransaction = Nothing, Optional ByVal bDoNotUseTransaction As Boolean = False) As DataSet
         ' This variables are only used with calls to the QueryPerformanceCounter function below
-        Dim l, lNow, lStart, lEnd, lTotalLen As Long
+        Dim l, lNow, lStart, lEnd, lTotalStart As Long
         Dim oAdapter As New SqlDataAdapter
         Dim oDS As New DataSet
         Dim bStartedTrans As Boolean
@@ -448,7 +448,7 @@ Public MustInherit Class DAC
         sTrace = ""
 
         Try
-            QueryPerformanceCounter(lTotalLen)
+            QueryPerformanceCounter(lTotalStart)
 
             If oTrans IsNot Nothing Then
                 oCmd.Transaction = oTrans
@@ -534,7 +534,7 @@ Public MustInherit Class DAC
             oCmd.Connection = Nothing
             QueryPerformanceCounter(lNow)
             QueryPerformanceFrequency(l)
-            sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Total time to run: " & ((lNow - lTotalLen) / l).ToString
+            sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Total time to run: " & ((lNow - lTotalStart) / l).ToString
         End Try
     End Function
 
