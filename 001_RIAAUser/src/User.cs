@@ -108,7 +108,6 @@ namespace RIAAUser
 						arrUserPrograms = NewLateBinding.LateGet(_oMyRow["ProgramsUserHasRolesFor"], null, "Split", new object[] { ',' }, 
                             null, null, null) as string[];
 						intLocation = System.Array.IndexOf(arrUserPrograms, oUser.ProgramCK.ToString());
-						//defect 2868
 						//let us reset if the roles are there
 						if (!value & (bCurval) & (!(_oMyRow["ProgramsUserHasRolesFor"].Equals("")) & (!(intLocation == 0) | !(arrUserPrograms.Length 
                             == 1))))
