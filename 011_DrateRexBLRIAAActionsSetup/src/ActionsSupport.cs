@@ -76,9 +76,8 @@ namespace DrateRex.BL.RIAAActionsSetup
                 // The wrapper collection is rebuilt on each load, so Action objects from the old
                 // table are dropped.
                 oMyDataCollection = new Microsoft.VisualBasic.Collection();
-                foreach (System.Data.DataRow oRow_loopVariable in this.oMyData.Rows)
+                foreach (System.Data.DataRow oRow in this.oMyData.Rows)
                 {
-                    DataRow oRow = oRow_loopVariable;
                     object oParent = this;
                     this.oMyDataCollection.Add(new DrateRex.BL.RIAAActionsSetup.Action(oRow, ref oParent));
                 }
@@ -97,10 +96,8 @@ namespace DrateRex.BL.RIAAActionsSetup
 
         void ActionsDataChanged(ref object oSender, ref object oMsg)
         {
-            bool bExpected = true;
-
             // Marks dirty only when the sender argument is an MSGActionsDataChanged instance.
-            if (bExpected == (oSender is MSGActionsDataChanged))
+            if (oSender is MSGActionsDataChanged)
                 MarkDirty();
         }
 
