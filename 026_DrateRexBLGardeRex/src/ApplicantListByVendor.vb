@@ -189,7 +189,7 @@ Public Class ApplicantListByVendor
                     ' empty list.
                     If cbo1.SelectedValue = -1 Then
                         For Each oItem In cbo1.Items
-                            sLstBoxEAP = CStr(IIf(oItem("CodeKey") <> -1, sLstBoxEAP & oItem("CodeKey") & ",", sLstBoxEAP)) 'UPD-001
+                            sLstBoxEAP = CStr(IIf(oItem("CodeKey") <> -1, sLstBoxEAP & oItem("CodeKey") & ",", sLstBoxEAP))
                         Next
 
                     Else

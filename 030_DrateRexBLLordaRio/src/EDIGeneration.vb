@@ -23,14 +23,14 @@ Public Class EDIGeneration
     End Sub
 
     Public Sub GenerateTransmittalEDIFiles()
-        Dim dvTransmittals As New DataView(oMyData) '' 12-17-2013.#9832
+        Dim dvTransmittals As New DataView(oMyData)
         Dim dvRecord As DataRowView
-        Dim dv As New DataView(oMyData) '' 12-17-2015, #17297
+        Dim dv As New DataView(oMyData)
         Dim nkey As Integer = 0
 
-        dvTransmittals.RowFilter = "DoesElectronicTransmittals = True" '' 12-17-2013.#9832
+        dvTransmittals.RowFilter = "DoesElectronicTransmittals = True"
 
-        For Each dvRecord In dvTransmittals '' 12-17-2015 #17297
+        For Each dvRecord In dvTransmittals
             ' Rows of one TransmittalKey must be adjacent in the view, because a transmittal is
             ' processed only when the key changes. If a key came back after another, its three
             ' files would be written again under "(Set n)" names.
@@ -38,10 +38,10 @@ Public Class EDIGeneration
                 nkey = dvRecord.Row.Item("TransmittalKey")
                 ' dv carries only the key filter, so each transmittal's files include all of its
                 ' rows, not just those that passed the electronic filter.
-                dv.RowFilter = "TransmittalKey = " & nkey.ToString '' 12-17-2015 #17297
-                TransmittalsReportFile(dv) '' 12-17-2015 #17297
-                TransmittalsSignatureFile(dv) '' 12-17-2015 #17297
-                TransmittalsEDIFile(dv) '' 12-17-2015 #17297
+                dv.RowFilter = "TransmittalKey = " & nkey.ToString
+                TransmittalsReportFile(dv)
+                TransmittalsSignatureFile(dv)
+                TransmittalsEDIFile(dv)
             End If
         Next
     End Sub
@@ -60,7 +60,7 @@ Public Class EDIGeneration
 
         Dim nKey As Integer = 0
 
-        dvMorattorium.RowFilter = "DoesElectronicTransmittals = True" '' 12-17-2013.#9832
+        dvMorattorium.RowFilter = "DoesElectronicTransmittals = True"
 
         For Each dvRecord In dvMorattorium
             If nKey <> dvRecord.Row.Item("TransmittalKey") Then
@@ -280,7 +280,7 @@ Public Class EDIGeneration
             End If
 
             If oDRV.Row.Item("HasTaxAmount") Then
-                dBatchTaxTotal += oDRV.Row.Item("TaxAmount") '' 01-20-2014 #10000
+                dBatchTaxTotal += oDRV.Row.Item("TaxAmount")
             End If
             dBatchPaymentTotal = dBatchPaymentTotal + oDRV.Row.Item("ClaimAmount")
             nPaymentCount += 1
@@ -572,7 +572,7 @@ Public Class EDIGeneration
 
         oSB.Append("8")
 
-        If oDR.Item("HasTaxAmount") AndAlso Not IsDBNull(oDR.Item("TaxAmount")) Then '' 01-20-2014 #10000
+        If oDR.Item("HasTaxAmount") AndAlso Not IsDBNull(oDR.Item("TaxAmount")) Then
             nTaxAmount = oDR.Item("TaxAmount")
         End If
 
