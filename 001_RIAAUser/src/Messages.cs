@@ -2,6 +2,7 @@ using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace RIAAUser
 {
@@ -19,20 +20,20 @@ namespace RIAAUser
 		{
 			get
 			{
-				bool functionReturnValue = false;
+				bool bHasActive = false;
 				if (!_bIsLoaded)
 				{
 					this.LoadExisting(false);
 				}
 				// A fresh view is built on every call, so the filter always applies to the current
 				// oMyData.
-				DataView argdefaultView = new DataView(base.oMyData);
-				argdefaultView.RowFilter = FilterString;
-				if (argdefaultView.Count > 0)
+				DataView oView = new DataView(base.oMyData);
+				oView.RowFilter = FilterString;
+				if (oView.Count > 0)
 				{
-					functionReturnValue = true;
+					bHasActive = true;
 				}
-				return functionReturnValue;
+				return bHasActive;
 			}
 		}
 
@@ -53,12 +54,12 @@ namespace RIAAUser
 		{
 			get
 			{
-				string functionReturnValue = null;
+				string sViewedDate = null;
 
-				functionReturnValue = Convert.ToString(oUser.EAPMessagesViewedDate.ToShortDateString());
-				// The date text comes from the current culture, so the filter depends on that
-				// culture's short date format.
-				return Fields.dteSent + " >= #" + functionReturnValue + "# OR " + Fields.dteExpire + " >= #" + functionReturnValue + "#";
+				sViewedDate = oUser.EAPMessagesViewedDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture);
+				// The date text uses the invariant month/day/year form that row filter date
+				// literals expect, whatever the current culture.
+				return Fields.dteSent + " >= #" + sViewedDate + "# OR " + Fields.dteExpire + " >= #" + sViewedDate + "#";
 			}
 		}
 
@@ -79,7 +80,6 @@ namespace RIAAUser
 				catch (DrateRex.BL.IsNotOnlineException e)
 				{
 					ProjectData.SetProjectError(e);
-					DrateRex.BL.IsNotOnlineException ex = e;
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -95,7 +95,6 @@ namespace RIAAUser
 			catch (Exception e)
 			{
 				ProjectData.SetProjectError(e);
-				Exception ex = e;
 				throw new DrateRex.BL.BadLocalDataException();
 			}
 

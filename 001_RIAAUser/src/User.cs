@@ -108,7 +108,6 @@ namespace RIAAUser
 						arrUserPrograms = NewLateBinding.LateGet(_oMyRow["ProgramsUserHasRolesFor"], null, "Split", new object[] { ',' }, 
                             null, null, null) as string[];
 						intLocation = System.Array.IndexOf(arrUserPrograms, oUser.ProgramCK.ToString());
-						//defect 2868
 						//let us reset if the roles are there
 						if (!value & (bCurval) & (!(_oMyRow["ProgramsUserHasRolesFor"].Equals("")) & (!(intLocation == 0) | !(arrUserPrograms.Length 
                             == 1))))
@@ -126,11 +125,9 @@ namespace RIAAUser
 						// the only place the row is written.
 						return;
 					}
-					catch (Exception ep)
+					catch (Exception e)
 					{
-						ProjectData.SetProjectError(ep);
-
-						Exception e = ep;
+						ProjectData.SetProjectError(e);
 
 						MessageBox.Show(e.Message);
 						ProjectData.ClearProjectError();
@@ -509,11 +506,11 @@ namespace RIAAUser
 		{
 			get
 			{
-				return _sTotalActiveUserCount;
+				return _nTotalActiveUserCount;
 			}
 			set
 			{
-				_sTotalActiveUserCount = value;
+				_nTotalActiveUserCount = value;
 			}
 		}
 
@@ -521,11 +518,11 @@ namespace RIAAUser
 		{
 			get
 			{
-				return _sActiveUsersAllowed;
+				return _nActiveUsersAllowed;
 			}
 			set
 			{
-				_sActiveUsersAllowed = value;
+				_nActiveUsersAllowed = value;
 			}
 		}
 
@@ -543,8 +540,8 @@ namespace RIAAUser
 			_sConfirmPassword = "";
 			_sLicense = "";
 			_sCountyLabel = "";
-			_sTotalActiveUserCount = 0;
-			_sActiveUsersAllowed = 0;
+			_nTotalActiveUserCount = 0;
+			_nActiveUsersAllowed = 0;
 			_oParent = (UserSupport)oParent;
 			_oMyRow = oRow;
 
@@ -573,8 +570,8 @@ namespace RIAAUser
 		private bool _bPasswordChanged;
 		private string _sLicense;
 		private string _sCountyLabel;
-		private int _sTotalActiveUserCount;
-		private int _sActiveUsersAllowed;
+		private int _nTotalActiveUserCount;
+		private int _nActiveUsersAllowed;
 
 
 		#endregion

@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -27,7 +28,7 @@ namespace DrateRex.BL.AlleRix
 				oDV.Table = oMyData;
 				// Finds the year whose StartDate to EndDate range includes the date, both ends
 				// inclusive; when ranges overlap, the first matching row wins.
-				oDV.RowFilter = "#" + TheDate.ToShortDateString() + "# >= StartDate AND #" + TheDate.ToShortDateString() + "# <=EndDate";
+				oDV.RowFilter = "#" + TheDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# >= StartDate AND #" + TheDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# <=EndDate";
 				
 				if (oDV.Count == 0)
 				{
@@ -98,9 +99,9 @@ namespace DrateRex.BL.AlleRix
 		
 		public void LoadExisting(bool bAttemptDownload = false)
 		{
-			string oFileName;
+			string sFileName;
 			
-			oFileName = AppPath + oUser["ProgramYears"];
+			sFileName = AppPath + oUser["ProgramYears"];
 			
 			if (bAttemptDownload)
 			{
@@ -108,8 +109,8 @@ namespace DrateRex.BL.AlleRix
 				try
 				{
 					// Only attempt if online, so always delete the local data now.
-					if (System.IO.File.Exists(oFileName))
-						System.IO.File.Delete(oFileName);
+					if (System.IO.File.Exists(sFileName))
+						System.IO.File.Delete(sFileName);
 					
 					DrateRexData.DataDownload.ProgramYears(false);
 				}
@@ -120,7 +121,7 @@ namespace DrateRex.BL.AlleRix
 			
 			try
 			{
-				oMyData = base.GetDT(oFileName);
+				oMyData = base.GetDT(sFileName);
 			}
 			catch (Exception ex)
 			{

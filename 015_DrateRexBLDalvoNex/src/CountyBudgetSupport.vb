@@ -190,11 +190,11 @@ Public Class CountyBudgetSupport
         Dim fcNonTANFBudget As Decimal
         Dim CoTotalTANFBudget As Decimal
         Dim CoTotalNonTANFBudget As Decimal
-        Dim sCritera As String = ""
+        Dim sCriteria As String = ""
         Try
-            sCritera = "EAPFPKey = " & nFundProgramKey & " AND EndYear = " & nEndYear
+            sCriteria = "EAPFPKey = " & nFundProgramKey & " AND EndYear = " & nEndYear
             _oDTBudgets = _oCountiesBudgetsTbl.Clone
-            foundRows = _oCountiesBudgetsTbl.Select(sCritera)
+            foundRows = _oCountiesBudgetsTbl.Select(sCriteria)
             For Each foundRow In foundRows
                 _oDTBudgets.ImportRow(foundRow)
                 fcTANFBudget = Convert.ToDecimal(foundRow("TANFBudget"))
@@ -225,11 +225,8 @@ Public Class CountyBudgetSupport
     End Sub
 #Region "    EventHandlers   "
     Private Sub CoBudgetDataChanged(ByRef oSender As Object, ByRef oMsg As Object) Handles oUser.MsgReceived
-        Dim ok As Boolean = True
-
-        ' ok is always True here, so any sender of type MSGCoBudgetsDataChanged marks the
-        ' object dirty.
-        If ok = (TypeOf oSender Is MSGCoBudgetsDataChanged) Then
+        ' Any sender of type MSGCoBudgetsDataChanged marks the object dirty.
+        If TypeOf oSender Is MSGCoBudgetsDataChanged Then
             MarkDirty()
         End If
     End Sub

@@ -214,15 +214,14 @@ namespace DrateRex.BL.QualeDor
                 }
                 catch (Exception ex)
                 {
-                    int nRtn = -1;
-                    return nRtn;
+                    return -1;
                 }
             }
         }
 
         public string CodeNameByInternalID(int InternalID)
         {
-            string functionReturnValue = "";
+            string sName = "";
             // Each lookup reloads and decompresses the whole file, so calling it in a loop repeats
             // that work every time.
             LoadExisting();
@@ -233,36 +232,36 @@ namespace DrateRex.BL.QualeDor
                 // If more than one row matches, the first row in table order wins; an unmatched ID
                 // gives "".
                 if (oView.Count > 0)
-                    functionReturnValue = Convert.ToString(oView[0].Row["CodeName"]);
-                return functionReturnValue;
+                    sName = Convert.ToString(oView[0].Row["CodeName"]);
+                return sName;
             }
             catch (Exception exc)
             {
-                return functionReturnValue;
+                return sName;
             }
         }
 
         public string CodeNameByKey(int CodeKey)
         {
-            string functionReturnValue = "";
+            string sName = "";
             LoadExisting();
             DataView oView = new DataView(oMyData);
             try
             {
                 oView.RowFilter = "CodeKey = " + CodeKey;
                 if (oView.Count > 0)
-                    functionReturnValue = Convert.ToString(oView[0].Row["CodeName"]);
-                return functionReturnValue;
+                    sName = Convert.ToString(oView[0].Row["CodeName"]);
+                return sName;
             }
             catch (Exception exc)
             {
-                return functionReturnValue;
+                return sName;
             }
         }
 
         public string CodeDescByInternalID(int InternalID)
         {
-            string functionReturnValue = "";
+            string sDesc = "";
             LoadExisting();
             DataView oView = new DataView(oMyData);
             try
@@ -270,12 +269,12 @@ namespace DrateRex.BL.QualeDor
 
                 oView.RowFilter = "InternalID = " + InternalID;
                 if (oView.Count > 0)
-                    functionReturnValue = Convert.ToString(oView[0].Row["CodeDescription"]);
-                return functionReturnValue;
+                    sDesc = Convert.ToString(oView[0].Row["CodeDescription"]);
+                return sDesc;
             }
             catch (Exception exc)
             {
-                return functionReturnValue;
+                return sDesc;
             }
         }
 
@@ -380,14 +379,12 @@ namespace DrateRex.BL.QualeDor
         {
             int nIdx = 0;
             int nCnt = 0;
-            DataRow oRow = null;
             DataView Codes = null;
 
             LoadExisting();
             _HashKeys = new Hashtable();
-            foreach (DataRow oRow_loopVariable in oMyData.Rows)
+            foreach (DataRow oRow in oMyData.Rows)
             {
-                oRow = oRow_loopVariable;
                 // Hashtable.Add throws on a repeated InternalID, so every InternalID in the file
                 // must be unique.
                 _HashKeys.Add(oRow["InternalID"], oRow["CodeKey"]);

@@ -167,7 +167,6 @@ Public Class ActionPlanFrm
         Me.grdNotes.DataBind()
         ControlActivation("Notes")
         returnNotesDT = actionPlanNoteDT
-        returnNotesDT = actionPlanNoteDT
 
     End Sub
 
@@ -203,8 +202,7 @@ Public Class ActionPlanFrm
             formclose()
 
         Else
-            Dim response As DialogResult
-            response = MessageBox.Show("All changes will not be saved! you do not have permission granted by system administrator", "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("All changes will not be saved! you do not have permission granted by system administrator", "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End If
         ' Close runs after either branch.
@@ -213,7 +211,6 @@ Public Class ActionPlanFrm
     End Sub
     Private Sub formclose()
         Dim response As DialogResult
-        response = New DialogResult
         response = MessageBox.Show("Save Changes?", "EVDELIN", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
         If response = DialogResult.Yes Then
             ' A key below 1 means the plan does not exist yet. SaveNewActionPlan returns the new
@@ -486,17 +483,11 @@ Public Class ActionPlanFrm
         Dim rptFDApPlanSubReportNew As New rptFDActionPlanSubReport
         Dim dvNotesView As New DataView
 
-        'ADDED 7/9 follow the workaround BF 899521
-        dtNotesTable = New DataTable
-        dtActionTable = New DataTable
-
         dtNotesTable = CType(grdNotes.DataSource, DataTable)
         dtActionTable = CType(grdActions.DataSource, DataTable)
 
         iCountGoals = 0
 
-        dtBeginningTable = New DataTable
-        dvBeg = New DataView
         beginString = String.Empty
         goalString = String.Empty
         dvBeg = CType(Me.cboInitialThreshold.DataSource, DataView)
@@ -593,7 +584,6 @@ Public Class ActionPlanFrm
     Private Sub LoadGoalDurations()
         'Loading for Goal Duration varies based on Grid vs individual row, so handled separately
 
-        Dim goalInt As Integer = 0
         DurationInfo.Table = FDservice.LoadMatrixCodeData()
         DurationInfo.RowFilter = "CategoryKey = 55"
 
@@ -606,7 +596,7 @@ Public Class ActionPlanFrm
             cboGoalDuration.SelectedValue = -1
         Else
             'Set up the dropdown for the first row of the code table
-            cboGoalDuration.SelectedValue = CType(grdActions.ActiveRow.Cells("GoalDurationNumber").Value, Object).ToString
+            cboGoalDuration.SelectedValue = grdActions.ActiveRow.Cells("GoalDurationNumber").Value.ToString
         End If
     End Sub
 
@@ -635,19 +625,19 @@ Public Class ActionPlanFrm
     ''' Goal and revision numbers belong to the plan, so every goal row shows the same values.
     ''' </summary>
     Private Sub grdActions_ActiveRowActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdActions.AfterRowActivate
-        uTxtGoalLetter.Text = CType(grdActions.ActiveRow.Cells("GoalLetter").Value, Object).ToString
-        uTxtGoal.Text = CType(grdActions.ActiveRow.Cells("GoalNarrative").Value, Object).ToString
+        uTxtGoalLetter.Text = grdActions.ActiveRow.Cells("GoalLetter").Value.ToString
+        uTxtGoal.Text = grdActions.ActiveRow.Cells("GoalNarrative").Value.ToString
         uTxtGoalNumber.Text = _GoalNumber.ToString
-        uccTargetDate.Text = CType(grdActions.ActiveRow.Cells("TargetDate").Value, Object).ToString
-        uccCompleteDate.Text = CType(grdActions.ActiveRow.Cells("CompletedDate").Value, Object).ToString
+        uccTargetDate.Text = grdActions.ActiveRow.Cells("TargetDate").Value.ToString
+        uccCompleteDate.Text = grdActions.ActiveRow.Cells("CompletedDate").Value.ToString
         uTxtRevisionNumber.Text = _RevisionNumber.ToString
-        cboGoalDuration.SelectedValue = CType(grdActions.ActiveRow.Cells("GoalDurationNumber").Value, Object)
+        cboGoalDuration.SelectedValue = grdActions.ActiveRow.Cells("GoalDurationNumber").Value
 
     End Sub
 
     Private Sub grdNotes_ActiveRowActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdNotes.AfterRowActivate
-        uTxtNote.Text = CType(grdNotes.ActiveRow.Cells("Narrative").Value, Object).ToString
-        uccNoteDate.Text = CType(grdNotes.ActiveRow.Cells("NoteDate").Value, Object).ToString
+        uTxtNote.Text = grdNotes.ActiveRow.Cells("Narrative").Value.ToString
+        uccNoteDate.Text = grdNotes.ActiveRow.Cells("NoteDate").Value.ToString
 
     End Sub
 

@@ -424,16 +424,14 @@ Public Class MatrixAssessmentFrm
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Dim rpt As rptFamDevMatrix = New rptFamDevMatrix()
-        Dim ds As DataSet = New DataSet()
-        Dim dView As DataView = New DataView()
-        Dim newDT As DataTable = New DataTable()
+        Dim newDT As DataTable
         ' The report prints the table the grid currently shows, including edits that have not been
         ' saved.
         newDT = CType(Me.grdLifeAreas.DataSource, DataTable)
 
         If (Not newDT Is Nothing) AndAlso (newDT.Rows.Count > 0) Then
             rpt.txtAssessmentDate.Text = CDate(newDT.Rows(0)("AssessmentDate").ToString()).ToShortDateString()
-            rpt.txtHOH.Text = CType(application.HOH, BL.App.Member).FullNameReversed.ToString()
+            rpt.txtHOH.Text = application.HOH.FullNameReversed.ToString()
             rpt.txtAgencyName.Text = agency.AgencyName
             rpt.txtReportDate.Text = Date.Now.ToShortDateString()
             rpt.LifeAreaTable = newDT

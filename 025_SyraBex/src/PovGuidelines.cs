@@ -7,6 +7,7 @@ using DrateRex.BL.Security;
 using DrateRex.BL.SecurityBase;
 using System;
 using System.Runtime.CompilerServices;
+using System.Globalization;
 
 namespace SyraBex
 {
@@ -48,7 +49,7 @@ namespace SyraBex
 
         public Microsoft.VisualBasic.Collection PovertyDetails
         {
-            get { return (Microsoft.VisualBasic.Collection)oMyDataCollection; }
+            get { return oMyDataCollection; }
         }
 
         public int SelectedIndex
@@ -73,7 +74,7 @@ namespace SyraBex
         }
         public int FamilySize
         {
-            get { return System.Convert.ToInt32(_nFamilySize); }
+            get { return _nFamilySize; }
             set
             {
                 // Family size is a view setting, so the earlier dirty state is restored the same
@@ -158,9 +159,9 @@ namespace SyraBex
             // belong to it.
             oMyDataCollection = new Microsoft.VisualBasic.Collection();
 
-            foreach (System.Data.DataRow oRow_loopVariable in oMyData.Rows)
+            foreach (System.Data.DataRow oTableRow in oMyData.Rows)
             {
-                oRow = oRow_loopVariable;
+                oRow = oTableRow;
                 PovGuidelines oThis = this;
                 oMyDataCollection.Add(new PovDetail(ref oRow, ref oThis));
             }
@@ -259,13 +260,13 @@ namespace SyraBex
                 oRow["EffectiveDateString"] = "1/1/1901";
                 oRow["dteEffectiveEndDate"] = new DateTime(646602048000000000L);
                 {
-                    var withBlock = this;
-                    return new PovDetail(ref oRow, ref withBlock);
+                    var oThis = this;
+                    return new PovDetail(ref oRow, ref oThis);
                 }
             }
 
             // Both bounds are inclusive, so a date equal to the start or end date matches.
-            strfilter = "dteEffective <= #" + dteDate.ToShortDateString() + "# AND dteEffectiveEndDate >= #" + dteDate.ToShortDateString() + "#";
+            strfilter = "dteEffective <= #" + dteDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "# AND dteEffectiveEndDate >= #" + dteDate.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "#";
             dv.RowFilter = strfilter;
 
             // Returns null when no period covers the date; when several do, the first row in view
@@ -276,8 +277,8 @@ namespace SyraBex
             }
             oRow = dv[0].Row;
             {
-                var withBlock = this;
-                return new PovDetail(ref oRow, ref withBlock);
+                var oThis = this;
+                return new PovDetail(ref oRow, ref oThis);
             }
         }
     }

@@ -31,7 +31,7 @@ Namespace App
         Private _oDTAgencyCounties As DataTable
         Private _oZipCodes As ZipCodes
         Private _oRestrictedSSN As RestrictedSSN
-        Private _oDTRestricedSSN As DataTable
+        Private _oDTRestrictedSSN As DataTable
 
 #End Region
 
@@ -44,7 +44,7 @@ Namespace App
         Private Const RULE_HOHNAMEMATCH As String = "There is at least 1 application with a HOH with this name."
 
         Private Const RULE_MEMBERSSNMATCHESANOTHERMEMBER As String = "Member's SSN was used for a ***Member*** on at least 1 prior application."
-        Private Const RULE_MEMBESSSNMATCHESANOTHERHOH As String = "Member's SSN was used for the ***Head of Household*** on at least 1 prior application."
+        Private Const RULE_MEMBERSSNMATCHESANOTHERHOH As String = "Member's SSN was used for the ***Head of Household*** on at least 1 prior application."
         Private Const RULE_HOHDEMOGRAPHICSMATCH As String = "HOH: There is at least 1 application with a HOH or Member with this name/DOB."
         Private Const RULE_MEMBERDEMOGRAPHICSMATCH As String = "MEMBER: There is at least 1 application with a HOH or Member with this name/DOB."
         Private Const RULE_MEMBERSSNMATCHESHOHSSNONTHISAPP As String = "Member's SSN matches this application's HOH's SSN."
@@ -145,7 +145,7 @@ Namespace App
             ' DataRowCollection.Find, used on this table in HOHSSNChanged and
             ' CheckMemberAgainstRestrictedSSN, needs a primary key holding the SSN. It throws
             ' MissingPrimaryKeyException when the table has none.
-            _oDTRestricedSSN = _oRestrictedSSN.ObjectData
+            _oDTRestrictedSSN = _oRestrictedSSN.ObjectData
             _oRestrictedSSN = Nothing
         End Sub
 
@@ -416,7 +416,7 @@ Namespace App
                     keys(0) = SSN
 
                     sMsgText = "You do not have the proper security privileges to view/edit applications when the HOH's SSN is on the restricted list."
-                    _oApplication.AssertRule(RULE_HOHSSNISONRESTRICTEDLIST, _oDTRestricedSSN IsNot Nothing AndAlso _oDTRestricedSSN.Rows.Count > 0 AndAlso _oDTRestricedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, sMemberKey)
+                    _oApplication.AssertRule(RULE_HOHSSNISONRESTRICTEDLIST, _oDTRestrictedSSN IsNot Nothing AndAlso _oDTRestrictedSSN.Rows.Count > 0 AndAlso _oDTRestrictedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, sMemberKey)
                 End If
             Finally
                 oRow = Nothing
@@ -610,7 +610,7 @@ Namespace App
                 _oApplication.AssertRule(RULE_HOHDOBAFTERTODAY, dDOB > Date.Today, True, False, "The DOB for HOH, " & sFullName & ", is after today.", sMemberKey)
                 _oApplication.AssertRule(RULE_HOHDOBTOEARLY, dDOB < #1/1/1900#, True, False, "The DOB for HOH, " & sFullName & ", is before 1/1/1900.", sMemberKey)
             Else
-                'IMB-42: Need to allow for infant members who's DOBs are >9 months in the future.
+                'Need to allow for infant members who's DOBs are >9 months in the future.
                 _oApplication.AssertRule(RULE_MEMBERDOBAFTERTODAY, dDOB > _oApplication.ApplicationDate.AddMonths(9), True, False, "The DOB for member, " & sFullName & ", is greater than 9 months from the app date.", sMemberKey)
                 _oApplication.AssertRule(RULE_MEMBERDOBTOEARLY, dDOB < #1/1/1900#, True, False, "The DOB for member, " & sFullName & ", is before 1/1/1900.", sMemberKey)
             End If
@@ -679,11 +679,11 @@ Namespace App
 
                 Dim sMsgText As String = "You do not have the proper security privileges to view/edit applications when a member's SSN is on the restricted list."
                 Dim keys(0) As Object
-                Dim nMemberKey As String
+                Dim sMemberKey As String
 
-                nMemberKey = _oCurrentMember.UniqueKey.ToString
+                sMemberKey = _oCurrentMember.UniqueKey.ToString
                 keys(0) = _oCurrentMember.SSN
-                _oApplication.AssertRule(RULE_MEMBERSSNISONRESTRICTEDLIST, _oDTRestricedSSN IsNot Nothing AndAlso _oDTRestricedSSN.Rows.Count > 0 AndAlso _oDTRestricedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, nMemberKey)
+                _oApplication.AssertRule(RULE_MEMBERSSNISONRESTRICTEDLIST, _oDTRestrictedSSN IsNot Nothing AndAlso _oDTRestrictedSSN.Rows.Count > 0 AndAlso _oDTRestrictedSSN.Rows.Find(keys) IsNot Nothing, True, False, sMsgText, sMemberKey)
             End If
         End Sub
 
@@ -720,7 +720,7 @@ Namespace App
 
             Try
 
-                sRuleDescription = RULE_MEMBESSSNMATCHESANOTHERHOH
+                sRuleDescription = RULE_MEMBERSSNMATCHESANOTHERHOH
 
                 If Not oDT Is Nothing AndAlso oDT.Rows.Count <> 0 Then
                     nTotalMatches = oDT.Rows.Count
@@ -975,11 +975,11 @@ Namespace App
                 ' "Ineligible" is compared as the text "True" or "False". Any other value,
                 ' including DBNull (whose ToString is empty), asserts nothing.
                 If IneligibleClientInfo.FirstOrDefault()("Ineligible").ToString() = "True" Then
-                    ' The rule is broken only while EAPStatus differs from the code for internal
-                    ' ID 161. The two branches differ only in the fourth argument.
-                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(161), True, False, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
+                    ' The rule is broken only while EAPStatus is not the denied status. The two
+                    ' branches differ only in the fourth argument.
+                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied), True, False, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
                 ElseIf IneligibleClientInfo.FirstOrDefault()("Ineligible").ToString() = "False" Then
-                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(161), True, True, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
+                    _oApplication.AssertRule(RULE_MEMBERISONINELIGIBLECLIENTSLIST, IneligibleClientInfo.Count > 0 AndAlso _oApplication.EAPStatus <> _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusDenied), True, True, reasonString, CStr(_oCurrentMember.MyRow("UniqueKey")))
                 End If
             End If
         End Sub
@@ -1116,10 +1116,10 @@ Namespace App
             Dim bSummerFillApproved As Boolean
             Dim bLocalFundApproved As Boolean
 
-            bEAPapproved = _oApplication.EAPStatus = _oApplication.Codes.KeyByInternalID(160)
-            bSummerCoolApproved = _oApplication.SummerCoolStatus = _oApplication.Codes.KeyByInternalID(195)
-            bSummerFillApproved = _oApplication.SummerFillStatus = _oApplication.Codes.KeyByInternalID(191)
-            bLocalFundApproved = _oApplication.LocalFundingProgram = _oApplication.Codes.KeyByInternalID(231)
+            bEAPapproved = _oApplication.EAPStatus = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.EAPAppStatusApproved)
+            bSummerCoolApproved = _oApplication.SummerCoolStatus = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerCoolAppStatusApproved)
+            bSummerFillApproved = _oApplication.SummerFillStatus = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.SummerFillAppStatusApproved)
+            bLocalFundApproved = _oApplication.LocalFundingProgram = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.LocalFundingApproved)
 
             _oApplication.AssertRule(RULE_EAPAPPROVEDSTATUSREQUIREDCOOL, bSummerCoolApproved And Not bEAPapproved, True, False, "Set the Summer Cool Status to something other than 'APPROVED' or set the EAP Status to 'APPROVED' to resolve this error.", "")
             _oApplication.AssertRule(RULE_EAPAPPROVEDSTATUSREQUIREDFILL, bSummerFillApproved And Not bEAPapproved, True, False, "Set the Summer Fill Status to something other than 'APPROVED' or set the EAP Status to 'APPROVED' to resolve this error.", "")
@@ -1187,15 +1187,15 @@ Namespace App
         Public Sub ValidateInoperableHeatSource()
             Dim bHasHeating As Boolean
             Dim bHasElectric As Boolean
-            Dim totalHeat As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(46)).Select(Function(clm) clm.ClaimAmount).Sum())
-            Dim totalElectric As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(45)).Select(Function(clm) clm.ClaimAmount).Sum())
+            Dim totalHeat As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeHeatingFuel)).Select(Function(clm) clm.ClaimAmount).Sum())
+            Dim totalElectric As Decimal = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(clm) clm.ClaimTypeCK = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.ClaimTypeElectric)).Select(Function(clm) clm.ClaimAmount).Sum())
 
-            ' With heat fuel set to the code for internal ID 17, only electric claims are counted,
+            ' With heat fuel set to electric, only electric claims are counted,
             ' and only their total above ProgramElectricAdder matters. With an adder of 100, an
             ' electric total of 80 does not break the rule and 120 does. For any other fuel, any
             ' positive heating-claim total counts.
-            bHasHeating = IIf(_oApplication.HeatFuelType <> _oApplication.Codes.KeyByInternalID(17) AndAlso totalHeat > 0, True, False)
-            bHasElectric = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(17) AndAlso Convert.ToDouble(totalElectric) > oUser.ProgramElectricAdder, True, False)
+            bHasHeating = IIf(_oApplication.HeatFuelType <> _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) AndAlso totalHeat > 0, True, False)
+            bHasElectric = IIf(_oApplication.HeatFuelType = _oApplication.Codes.KeyByInternalID(Codes.CommonInternalIDs.HeatFuelTypeElectric) AndAlso Convert.ToDouble(totalElectric) > oUser.ProgramElectricAdder, True, False)
             _oApplication.AssertRule(RULE_HEAT_SOURCE_INOPERABLE_WITH_NON_ZERO_CLAIMS, Not _oApplication.IsHeatSourceOperable AndAlso (bHasHeating OrElse bHasElectric),
                                             True, False,
                                             RULE_HEAT_SOURCE_INOPERABLE_WITH_NON_ZERO_CLAIMS, "")
@@ -1212,7 +1212,7 @@ Namespace App
             Dim nMaxBenefit As Double
             Dim aDV As New DataView
             Dim aDT As DataTable
-            Dim dd As DateTime
+            Dim dClaimDate As DateTime
             Dim bSubsidized As Boolean
 
             ' Program years 2013 and 2014 are capped at the first program's maximum alone. Every
@@ -1221,15 +1221,15 @@ Namespace App
             Select Case _oApplication.ProgramYear
                 Case 2013, 2014
                     nMaxBenefit = _
-                    oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(2), _oApplication.ProgramYear)
+                    oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis), _oApplication.ProgramYear)
 
                 Case Else
                     'assumes 2012 FY / program year is user based selection on info page and is
                     '   totla of current Crisis FP and Special Crisis  FP for determing the max 
                     '   benefit crisis amount allowed
                     nMaxBenefit = _
-                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(2), _oApplication.ProgramYear) + _
-                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(269), _oApplication.ProgramYear)
+                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(FundingSource.CommonInternalIDs.Crisis), _oApplication.ProgramYear) + _
+                        oFundSrc.FundProgramMaxBenefit(oFundSrc.KeyByInternalID(FundingSource.CommonInternalIDs.EmergencyCrisis), _oApplication.ProgramYear)
             End Select
 
             bMaxAmtExceed = Convert.ToDouble(_oApplication.BenefitCrisis) > nMaxBenefit
@@ -1245,11 +1245,11 @@ Namespace App
             aDT = aDV.ToTable
 
             For Each row As DataRow In aDT.Rows
-                dd = row("dteClaim")
+                dClaimDate = row("dteClaim")
 
                 ' Each such claim dated on or after the cutoff breaks the rule when the household
                 ' is subsidized, except in program year 2014.
-                bSubsidized = ((_oApplication.Subsidized) And (dd >= "04/01/2014")) And (Not (_oApplication.ProgramYear = 2014))
+                bSubsidized = ((_oApplication.Subsidized) And (dClaimDate >= "04/01/2014")) And (Not (_oApplication.ProgramYear = 2014))
 
                 _oApplication.AssertRule(RULE_CRISIS_CLAIM_ON_SUBSIDIZED_HOUSEHOLD, bSubsidized, True, False, RULE_CRISIS_CLAIM_ON_SUBSIDIZED_HOUSEHOLD, "")
             Next
@@ -1258,11 +1258,11 @@ Namespace App
         Public Sub ValidateProgramYear()
             If Not _oApplication.OkToValidate Then Exit Sub
 
-            Dim bProgramY As Boolean
+            Dim bProgramYearNotSet As Boolean
             ' A ProgramYear of 0 means the year was never set.
-            bProgramY = (_oApplication.ProgramYear = 0)
+            bProgramYearNotSet = (_oApplication.ProgramYear = 0)
 
-            _oApplication.AssertRule(RULE_PROGRAMYEARNOTSET, bProgramY, True, False, "", "")
+            _oApplication.AssertRule(RULE_PROGRAMYEARNOTSET, bProgramYearNotSet, True, False, "", "")
         End Sub
 
         Public Sub ValidateSubsidized()
@@ -1360,17 +1360,17 @@ Namespace App
         Public Sub ValidateMemberIncomeAndIncomeCalculatorIncome()
             If Not _oApplication.OkToValidate Then Exit Sub
             For Each oMember As Member In _oApplication.Members
-                Dim iTotalOfCalculatedIncome As IEnumerable(Of Decimal) = (From calculatedRow As DataRowView In _oApplication.IncomeDetails.IncomeDtlList Where calculatedRow("AppMemberKey") = oMember.AppMemberKey Select CDec(calculatedRow("IncomeLineTotal")))
+                Dim oCalculatedIncomes As IEnumerable(Of Decimal) = (From calculatedRow As DataRowView In _oApplication.IncomeDetails.IncomeDtlList Where calculatedRow("AppMemberKey") = oMember.AppMemberKey Select CDec(calculatedRow("IncomeLineTotal")))
 
-                Dim iCalculatedSum As Decimal = iTotalOfCalculatedIncome.Sum()
+                Dim decCalculatedSum As Decimal = oCalculatedIncomes.Sum()
 
                 ' A calculator sum of 0 means the calculator was not used, and the rule stays
                 ' unbroken. Lines of 1,200 and 300 total 1,500; against an annual income of 1,400
                 ' that breaks the rule. The comparison is exact; rounding applies only to the
                 ' message.
-                Dim bIncomeCalcAndMemberAnnualIncome As Boolean = iCalculatedSum > 0 AndAlso iCalculatedSum <> oMember.AnnualIncome
+                Dim bIncomeCalcDiffersFromAnnualIncome As Boolean = decCalculatedSum > 0 AndAlso decCalculatedSum <> oMember.AnnualIncome
 
-                _oApplication.AssertRule(RULE_MEMBER_INCOME_CALCULATOR_NOT_EQUAL, bIncomeCalcAndMemberAnnualIncome, True, True, String.Format("The total income for {0} calculated by the income calculator is {1} while the total assigned to the member is {2}", oMember.FullName, Decimal.Round(iCalculatedSum, 2), Decimal.Round(oMember.AnnualIncome, 2)), oMember.UniqueKey.ToString())
+                _oApplication.AssertRule(RULE_MEMBER_INCOME_CALCULATOR_NOT_EQUAL, bIncomeCalcDiffersFromAnnualIncome, True, True, String.Format("The total income for {0} calculated by the income calculator is {1} while the total assigned to the member is {2}", oMember.FullName, Decimal.Round(decCalculatedSum, 2), Decimal.Round(oMember.AnnualIncome, 2)), oMember.UniqueKey.ToString())
             Next
         End Sub
 
@@ -1484,31 +1484,31 @@ Namespace App
 
         ''' <summary>
         ''' AgencyKey must be in the loaded agency table. Otherwise Find returns Nothing, and
-        ''' reading drOARC throws.
+        ''' reading drAgency throws.
         ''' </summary>
         Private Function FormatAgencyInformation(ByVal AgencyKey As Integer, ByVal ApplicationDate As Date, ByVal AppStatus As String) As String
             Dim sMsgText As String = ""
             Dim aRow(0) As Object
-            Dim drOARC As DataRow
+            Dim drAgency As DataRow
 
             Try
                 aRow(0) = AgencyKey
-                drOARC = _oDTAgencies.Rows.Find(aRow)
+                drAgency = _oDTAgencies.Rows.Find(aRow)
 
                 'Put together the information where the HOH was used
                 sMsgText &= "This application was created by another agency." & ControlChars.NewLine & "Application Date: " & ApplicationDate.ToShortDateString()
                 sMsgText &= ControlChars.NewLine & "For information please contact: "
 
-                sMsgText &= ControlChars.NewLine & drOARC("EAPContact")
-                sMsgText &= ControlChars.NewLine & drOARC("AgencyName")
+                sMsgText &= ControlChars.NewLine & drAgency("EAPContact")
+                sMsgText &= ControlChars.NewLine & drAgency("AgencyName")
                 sMsgText &= ControlChars.NewLine & "Application Status: " & IIf(IsDBNull(AppStatus) Or AppStatus = "", String.Empty, AppStatus)
 
-                sMsgText &= ControlChars.NewLine & FormatAddress(drOARC("HouseNmbr"), drOARC("Address1"), drOARC("Address2"), drOARC("City"), drOARC("State"), drOARC("ZipCode"), drOARC("Zip4"))
-                sMsgText &= ControlChars.NewLine & FormatPhone(drOARC("PhoneArea"), drOARC("PhoneNmbr"), drOARC("PhoneExt"))
+                sMsgText &= ControlChars.NewLine & FormatAddress(drAgency("HouseNmbr"), drAgency("Address1"), drAgency("Address2"), drAgency("City"), drAgency("State"), drAgency("ZipCode"), drAgency("Zip4"))
+                sMsgText &= ControlChars.NewLine & FormatPhone(drAgency("PhoneArea"), drAgency("PhoneNmbr"), drAgency("PhoneExt"))
 
                 Return sMsgText
             Finally
-                drOARC = Nothing
+                drAgency = Nothing
             End Try
         End Function
 
@@ -1649,9 +1649,9 @@ Namespace App
                 _oRestrictedSSN = Nothing
             End If
 
-            If Not _oDTRestricedSSN Is Nothing Then
-                _oDTRestricedSSN.Dispose()
-                _oDTRestricedSSN = Nothing
+            If Not _oDTRestrictedSSN Is Nothing Then
+                _oDTRestrictedSSN.Dispose()
+                _oDTRestrictedSSN = Nothing
             End If
 
             MyBase.Dispose()
