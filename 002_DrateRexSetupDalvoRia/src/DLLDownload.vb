@@ -309,7 +309,7 @@ Public Class DLLDownload
 
         Try
 
-            If oDLLDestFile.Exists Then
+            If oDLLDestFile.Exists AndAlso oDLLCurFile.Exists Then
                 oDLLDestFile.Attributes = oDLLDestFile.Attributes And Not FileAttributes.ReadOnly
                 oDLLDestFile.Delete()
             End If
