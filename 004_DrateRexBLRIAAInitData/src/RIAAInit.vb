@@ -77,6 +77,7 @@ Public Class RIAAInit
             oAgency.ShowDialog()
 
             nAgencyKey = oAgency.SelectedAgencyKey
+            oAgency.Dispose()
 
             ' Cancel returns -1 and stops start-up. Any other key is stored in AgencyKey, which
             ' skips this dialog whenever that setting reads back non-negative.
