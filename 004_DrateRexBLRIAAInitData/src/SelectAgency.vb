@@ -78,7 +78,7 @@ Public Class SelectAgency
 
         lvAgency.Items.Clear()
 
-        For Each dr As DataRow In _oAgencyData.Tables(0).Rows
+        For Each dr As DataRowView In dv
             lvi = New ListViewItem(CStr(dr.Item("AgencyKey")))
 
             ' Rows with a null name are left out, so they cannot be chosen.
