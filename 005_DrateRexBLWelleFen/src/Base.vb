@@ -243,7 +243,9 @@ Public MustInherit Class Base
         Catch ex As Exception
             Throw ex
         Finally
-            oDS.Dispose()
+            If oDS IsNot Nothing Then
+                oDS.Dispose()
+            End If
             oDS = Nothing
         End Try
 
@@ -520,23 +522,29 @@ Public MustInherit Class Base
         Else
             ' Matching rows are gathered first because removing rows while enumerating Rows
             ' would break the enumeration.
-            For Each rRow As DataRow In BrokenRules.Rows
-                If rRow.Item("UniqueKey") = sUniqueKey Then
-                    colRemoveRows.Add(rRow)
-                End If
-            Next
+            SyncLock ErrorTableLock
+                For Each rRow As DataRow In BrokenRules.Rows
+                    If rRow.Item("UniqueKey") = sUniqueKey Then
+                        colRemoveRows.Add(rRow)
+                    End If
+                Next
 
-            For Each rRow As DataRow In colRemoveRows
-                BrokenRules.Rows.Remove(rRow)
-            Next
+                For Each rRow As DataRow In colRemoveRows
+                    BrokenRules.Rows.Remove(rRow)
+                Next
 
-            BrokenRules.AcceptChanges()
+                BrokenRules.AcceptChanges()
+                _bBadData = (BrokenRules.Rows.Count > 0)
+            End SyncLock
 
         End If
     End Sub
 
     Public Sub ClearAllBrokenRules()
-        BrokenRules.Rows.Clear()
+        SyncLock ErrorTableLock
+            BrokenRules.Rows.Clear()
+            _bBadData = False
+        End SyncLock
     End Sub
 
     ''' <summary>
