@@ -198,16 +198,22 @@ Public Class Vendor
     Public Property ZipCode() As String
         Get
             ' The five-digit zip and Zip4 are joined with no hyphen, so "02903" and "1234"
-            ' read back as "029031234". That value can't be assigned back as it is, because
-            ' the setter needs a hyphen.
+            ' read back as "029031234". The setter accepts that value as it is.
             Return _oMyRow("ZipCode") & Zip4
         End Get
         Set(ByVal Value As String)
-            ' Value must contain a hyphen. "02903-1234" stores "02903" and Zip4 "1234".
-            ' Without a hyphen, asZip(1) raises IndexOutOfRangeException.
+            ' "02903-1234" stores "02903" and Zip4 "1234". Without a hyphen, the first five
+            ' characters are the zip and any remaining characters are Zip4.
             Dim asZip As String() = Value.Split(New Char() {"-"c})
+            If asZip.Length = 1 AndAlso Value.Length > 5 Then
+                asZip = New String() {Value.Substring(0, 5), Value.Substring(5)}
+            End If
             ' Zip4 is written before ZipCode, so one assignment sends two change messages.
-            Zip4 = asZip(1)
+            If asZip.Length > 1 Then
+                Zip4 = asZip(1)
+            Else
+                Zip4 = ""
+            End If
             _oMyRow("ZipCode") = asZip(0)
             MarkDirty()
         End Set
