@@ -624,10 +624,11 @@ Partial Class VendorFrm
         'Label6
         '
         Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.Location = New System.Drawing.Point(288, 235)
+        Me.Label6.Location = New System.Drawing.Point(270, 307)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(88, 16)
         Me.Label6.TabIndex = 99
+        Me.Label6.Text = "County:"
         '
         'Label5
         '
