@@ -86,6 +86,7 @@ Public Class VendorFrm
             ' Cleared only when every load step succeeds. After an exception the Other fields stop
             ' following the vendor type.
             bIsLoading = False
+            cboVendorType_SelectedValueChanged(Me, EventArgs.Empty)
 
         Catch ex As Exception
             Dim objEVDELINEx As New RIAAException(ex)
@@ -295,15 +296,17 @@ Public Class VendorFrm
     End Sub
 
     Private Sub txtVendorAccountMask_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtVendorAccountMask.Validating
-        Dim um As New Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
+        Using um As New Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
 
-        um.InputMask = CStr(txtVendorAccountMask.Value)
+            um.InputMask = CStr(txtVendorAccountMask.Value)
+        End Using
     End Sub
 
     Private Sub txtPremiseMask_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPremiseMask.Validating
-        Dim um As New Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
+        Using um As New Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
 
-        um.InputMask = CStr(txtVendorAccountMask.Value)
+            um.InputMask = CStr(txtPremiseMask.Value)
+        End Using
     End Sub
 
 End Class
