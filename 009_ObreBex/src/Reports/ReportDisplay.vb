@@ -42,7 +42,7 @@ Friend Class ReportDisplay
     'to pring to pdf/crystal format/excel/html/doc/rtf
     Sub ExportReportWSub(ByRef objReport As ReportDocument, ByRef objDataSet As Object, ByVal strSubReportName As String, ByVal objSubDataset As Object, ByVal objExportType As ExportReportType, ByVal objExportFile As String)
 
-        Dim objSubReport As New ReportDocument
+        Dim objSubReport As ReportDocument = Nothing
         Dim objDiskFileDestination As DiskFileDestinationOptions
 
         Try
@@ -65,9 +65,10 @@ Friend Class ReportDisplay
             objReport.ExportOptions.DestinationOptions = objDiskFileDestination
             objReport.Export()
 
-            objSubReport.Close()
         Catch exReporting As Exception
             Throw exReporting
+        Finally
+            If objSubReport IsNot Nothing Then objSubReport.Close()
         End Try
 
     End Sub
