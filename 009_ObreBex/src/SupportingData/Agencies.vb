@@ -157,6 +157,8 @@ Namespace SupportingData
 					.Parameters("@AgencyKey").Value = row("AgencyKey")
 					If Not (IsDBNull(row("LocationDesc"))) Then
 						.Parameters("@LocationDesc").Value = row("LocationDesc")
+					Else
+						.Parameters("@LocationDesc").Value = DBNull.Value
 					End If
 					.Parameters("@IsActive").Value = row("IsActive")
 					.Parameters("@IsMain").Value = row("MainLocationKey")
