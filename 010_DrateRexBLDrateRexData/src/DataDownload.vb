@@ -768,6 +768,11 @@ Public Class DataDownload
         _oDownloadList.Add(oItem)
         oItem = Nothing
 
+        oItem = New DownloadListItem
+        oItem.Description = DownloadDescriptions.CalculationMethods
+        _oDownloadList.Add(oItem)
+        oItem = Nothing
+
     End Sub
 
     ''' <summary>
