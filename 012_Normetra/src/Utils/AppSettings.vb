@@ -126,7 +126,7 @@ Namespace Utils
             If _oNode Is Nothing Then Throw New InvalidOperationException("appSettings section not found")
             ' Updates the value of an existing add element or appends a new one under appSettings.
             ' Throws when the file has no appSettings section.
-            Dim element As System.Xml.XmlElement = CType(_oNode.SelectSingleNode("//add[@key='" & key & "']"), System.Xml.XmlElement)
+            Dim element As System.Xml.XmlElement = CType(_oNode.SelectSingleNode("//add[@key=" & xpathLiteral(key) & "]"), System.Xml.XmlElement)
             If element Is Nothing Then
                 element = _oCfgDoc.CreateElement("add")
                 element.SetAttribute("key", key)
@@ -136,6 +136,12 @@ Namespace Utils
                 Call element.SetAttribute("value", value)
             End If
         End Sub
+
+        Private Shared Function xpathLiteral(ByVal s As String) As String
+            If Not s.Contains("'") Then Return "'" & s & "'"
+            If Not s.Contains("""") Then Return """" & s & """"
+            Return "concat('" & s.Replace("'", "',""'"",'") & "')"
+        End Function
 
         ''' <summary>
         ''' When no add element has this key, SelectSingleNode returns Nothing and RemoveChild
@@ -239,7 +245,7 @@ Namespace Utils
                 Do While (srTemp.Peek >= 0)
                     sBuffer = srTemp.ReadLine()
                     sTrimmedLine = sBuffer.Trim()
-                    If sTrimmedLine.StartsWith("<add key=") Then
+                    If sTrimmedLine.StartsWith("<add key=""") AndAlso sTrimmedLine.IndexOf(""""c) <> sTrimmedLine.LastIndexOf(""""c) Then
                         sValue = sBuffer.Substring(sBuffer.IndexOf(""""c) + 1)
                         sConfigFileContents = sConfigFileContents & _
                             Left(sBuffer, sBuffer.IndexOf(""""c) + 1) & _
