@@ -93,6 +93,7 @@ Namespace Utils
             Catch ex As Exception
                 Throw ex
             Finally
+                If fsWriteFile IsNot Nothing Then fsWriteFile.Close()
                 fsWriteFile = Nothing
                 bwWriteFile = Nothing
             End Try
