@@ -881,6 +881,7 @@ Public Class RIAAIdentity
                     oSelectLocation.DefaultLocationKey = _nDefaultLocationKey
                     oSelectLocation.ShowDialog()
                     _nCurrentLocationKey = oSelectLocation.SelectedAgencyLocationKey
+                    oSelectLocation.Dispose()
                 Else
                     _nCurrentLocationKey = dsLocData.Tables(0).Rows(0).Item("AgencyLocationKey")
                 End If
@@ -896,9 +897,13 @@ Public Class RIAAIdentity
         Catch ex As Exception
             If ex.Message = "" Then
                 Throw ex
-            Else
+            ElseIf ex.Message = "Bad Password" Then
                 Throw New Exception("Invalid User Name or Password.  RIAA will now close.")
+            Else
+                Throw
             End If
+        Finally
+            oLoginForm.Dispose()
         End Try
     End Sub
 
