@@ -75,7 +75,9 @@ Friend Class RIAALoginForm
             ' See if password matches
             oUserDRs = oUserDS.Tables(0).Select("Login = '" & Replace(sUserName, "'", "''") & "'")
             For Each oUserDR In oUserDRs
-                If Not CBool(oUserDR("Active")) _
+                If IsDBNull(oUserDR("Active")) OrElse IsDBNull(oUserDR("IsEAPUser")) _
+                            OrElse IsDBNull(oUserDR("PWD")) _
+                            OrElse Not CBool(oUserDR("Active")) _
                             OrElse Not CBool(oUserDR("IsEAPUser")) _
                             OrElse Not oUserDR("PWD") = sPWDEncrypt Then
                 Else
@@ -103,7 +105,8 @@ Friend Class RIAALoginForm
                 txtUserName.Focus()
                 lblInvalid.Visible = True
             End If
-        Catch
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
