@@ -13,6 +13,7 @@ Public Class AnnualBudget
 
     Private _oMyRow As DataRow
     Private _oBackupMyRow As DataRow
+    Private _oBackupValues As Object()
 
     Private _oMyAnnualBudgetCollection As AnnualBudgetCollection
     Private _bTrans As Boolean = False
@@ -218,6 +219,7 @@ Public Class AnnualBudget
     Public Sub BeginEdit() Implements System.ComponentModel.IEditableObject.BeginEdit
         If Not (_bTrans) Then
             _oBackupMyRow = _oMyRow
+            _oBackupValues = _oMyRow.ItemArray
             _bTrans = True
         End If
     End Sub
@@ -225,6 +227,12 @@ Public Class AnnualBudget
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
         If (_bTrans) Then
             _oMyRow = _oBackupMyRow
+            For i As Integer = 0 To _oBackupValues.Length - 1
+                If Not Object.Equals(_oMyRow(i), _oBackupValues(i)) Then
+                    _oMyRow(i) = _oBackupValues(i)
+                End If
+            Next
+            _oBackupValues = Nothing
             _bTrans = False
         End If
     End Sub
@@ -232,6 +240,7 @@ Public Class AnnualBudget
     Public Sub EndEdit() Implements System.ComponentModel.IEditableObject.EndEdit
         If (_bTrans) Then
             _oBackupMyRow = Nothing
+            _oBackupValues = Nothing
             _bTrans = False
         End If
     End Sub
