@@ -57,7 +57,8 @@ Public Class CountyBudgetSupport
         Try
             ' Only rows in the Modified state are sent; added and deleted rows are not.
             oDTChanges = _oDTBudgets.GetChanges(DataRowState.Modified)
-            oDTChanges.Rows.RemoveAt(oDTChanges.Rows.Count - 1)
+            If oDTChanges Is Nothing Then Exit Sub
+            If _oDTBudgets.Rows(_oDTBudgets.Rows.Count - 1).RowState = DataRowState.Modified Then oDTChanges.Rows.RemoveAt(oDTChanges.Rows.Count - 1)
             ' When nothing remains to send, the service is not called and the dirty flag stays
             ' set.
             If oDTChanges.Rows.Count <> 0 Then
@@ -248,9 +249,11 @@ Public Class CountyBudgetSupport
     Public Sub Dispose()
         Dim o As FiscalCountyBudget
         Try
-            For Each o In _oBudgets
-                If Not o Is Nothing Then o.Dispose()
-            Next
+            If Not _oBudgets Is Nothing Then
+                For Each o In _oBudgets
+                    If Not o Is Nothing Then o.Dispose()
+                Next
+            End If
             _oBudgets = Nothing
             If Not _oCountiesBudgetsTbl Is Nothing Then
                 _oCountiesBudgetsTbl.Dispose()
