@@ -16,16 +16,25 @@ Public Class FundProgram : Inherits Base : Implements IEditableObject
     ''' </summary>
     Public Sub BeginEdit() Implements IEditableObject.BeginEdit
         If _bTrans = False Then
-            _oBackupMyRow = _oMyRow
+            _oBackupMyRow = _oMyRow.Table.Clone().NewRow()
+            _oBackupMyRow.ItemArray = _oMyRow.ItemArray
             _bTrans = True
         End If
     End Sub
 
     Public Sub CancelEdit() Implements IEditableObject.CancelEdit
         If _bTrans = True Then
-            _oMyRow = _oBackupMyRow
+            RestoreFromBackup()
             _bTrans = False
         End If
+    End Sub
+
+    Private Sub RestoreFromBackup()
+        For Each oCol As DataColumn In _oMyRow.Table.Columns
+            If Not oCol.ReadOnly AndAlso Not _oMyRow(oCol).Equals(_oBackupMyRow(oCol.Ordinal)) Then
+                _oMyRow(oCol) = _oBackupMyRow(oCol.Ordinal)
+            End If
+        Next
     End Sub
 
     Public Sub EndEdit() Implements IEditableObject.EndEdit
