@@ -121,17 +121,17 @@ Public Class FundPrograms
 
     Protected Overrides Sub OnRemoveComplete(ByVal index As Integer, ByVal value As Object)
         Dim removed As FundProgram = CType(value, FundProgram)
-        removed.FundSource = _oMyFundSource
+        removed.FundSource = Nothing
         OnListChanged(New ListChangedEventArgs(ListChangedType.ItemDeleted, index))
     End Sub
 
     Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
-        If oldValue <> newValue Then
+        If Not oldValue Is newValue Then
             Dim old As FundProgram = CType(oldValue, FundProgram)
             Dim newer As FundProgram = CType(newValue, FundProgram)
             old.FundSource = Nothing
             newer.FundSource = _oMyFundSource
-            OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+            OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
         End If
     End Sub
 
