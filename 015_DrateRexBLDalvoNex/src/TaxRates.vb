@@ -40,12 +40,21 @@ Public Class TaxRates
                     fTaxRate = CType(SortedRows(0).Item("TaxRate") / 100, Single)
                     dLastStart = CType(SortedRows(0).Item("dteEffective"), Date)
                     dLastEnd = CType(SortedRows(0).Item("dteEffectiveEndDate"), Date)
+                    If oMyData.Select("dteEffective > '" & dLastStart & "' AND dteEffective <= '" & dLastEnd & "'").Length <> 0 Then
+                        dLastStart = TheDate
+                        dLastEnd = TheDate
+                    End If
 
                 Else
                     fTaxRate = 0
+                    dLastStart = Date.MaxValue
+                    dLastEnd = Date.MinValue
                 End If
             Catch ex As Exception
-                ' On error the message is shown and the last computed rate is returned.
+                ' On error the message is shown, nothing is kept for the next lookup and no rate is
+                ' returned.
+                LastTestDate = New Date(1900, 1, 1)
+                fTaxRate = 0
                 MessageBox.Show(ex.Message)
             End Try
             Return (fTaxRate)
@@ -55,12 +64,17 @@ Public Class TaxRates
     Public Sub LoadExisting(Optional ByVal bAttemptDownload As Boolean = False)
         Dim FileName As String = AppPath & oUser.ApplicationSettings("TaxRates")
         If bAttemptDownload Then
+            Dim OldBytes() As Byte = Nothing
             Try
                 If File.Exists(FileName) Then
+                    OldBytes = File.ReadAllBytes(FileName)
                     File.Delete(FileName)
                 End If
                 DataDownload.TaxRates(False)
             Catch ex As IsNotOnlineException
+                If OldBytes IsNot Nothing AndAlso Not File.Exists(FileName) Then
+                    File.WriteAllBytes(FileName, OldBytes)
+                End If
                 'do nothing... we always at least try to load local data
             End Try
         End If
