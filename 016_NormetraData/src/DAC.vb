@@ -182,11 +182,11 @@ Public MustInherit Class DAC
         ' Get server and database
 
         If _sServer = String.Empty Then
-            _sServer = ConfigReader.Item(_sConfigSettingServerName)
+            _sServer = If(ConfigReader.Item(_sConfigSettingServerName), "")
         End If
 
         If _sDB = String.Empty Then
-            _sDB = ConfigReader.Item(_sConfigSettingDBName)
+            _sDB = If(ConfigReader.Item(_sConfigSettingDBName), "")
         End If
 
         ' If we are doing SQL authentication (user ID and password not encrypted) then get those
@@ -294,6 +294,7 @@ Public MustInherit Class DAC
         Try
             openConn()
             _oTrans = _oConn.BeginTransaction(IsolationLevel)
+            _bStartedTrans = True
             Return _oTrans
         Catch ex As Exception
             Throw ex
@@ -474,6 +475,7 @@ Public MustInherit Class DAC
                     bStartedTrans = True
                 Else
                     ' Don't use a transaction at all. 
+                    QueryPerformanceCounter(lStart)
                     oCmd.Connection = _oConn
                 End If
 
@@ -520,7 +522,7 @@ Public MustInherit Class DAC
 
             Return oDS
         Catch ex As Exception
-            If bStartedTrans Then
+            If bStartedTrans AndAlso oTrans IsNot Nothing Then
                 QueryPerformanceCounter(lStart)
                 oTrans.Rollback()
                 QueryPerformanceCounter(lEnd)
@@ -532,6 +534,9 @@ Public MustInherit Class DAC
             Throw ex
         Finally
             oCmd.Connection = Nothing
+            If oTrans Is Nothing Then
+                closeConn()
+            End If
             QueryPerformanceCounter(lNow)
             QueryPerformanceFrequency(l)
             sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Total time to run: " & ((lNow - lTotalStart) / l).ToString
@@ -674,11 +679,6 @@ Public MustInherit Class DAC
 
             '--- Execute the command.
             oCommand.ExecuteNonQuery()
-            If bStartedTrans Then
-                oTrans.Commit()
-                oTrans.Dispose()
-                oTrans = Nothing
-            End If
             '--- Cleanup
             oCommand = Nothing
 
@@ -688,6 +688,11 @@ Public MustInherit Class DAC
                 ' resolve the return code to a specific nReturnCode
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                oTrans.Commit()
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
         Catch e As Exception
