@@ -91,13 +91,14 @@ Public Class Action
         ' Repeated BeginEdit calls from data binding are ignored, so the first backup is kept
         ' until EndEdit or CancelEdit.
         If Not _bTrans Then
-            _oBackupMyRow = _oMyRow
+            _oBackupMyRow = _oMyRow.Table.NewRow
+            _oBackupMyRow.ItemArray = _oMyRow.ItemArray
             _bTrans = True
         End If
     End Sub
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
         If _bTrans Then
-            _oMyRow = _oBackupMyRow
+            _oMyRow.ItemArray = _oBackupMyRow.ItemArray
             _bTrans = False
         End If
     End Sub
@@ -335,7 +336,7 @@ Public Class Actions
         oldAction.Application = Nothing
         newAction.Application = _oMyApplication
 
-        Me.OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+        Me.OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
     End Sub
 #Region "Set IBINDINGLIST DEFAULTS AND SUCCH"
     'returns whether items can be edited
@@ -415,6 +416,7 @@ Public Class Actions
             ' the new action.
             Return oAppAction
         Catch ex As Exception
+            Throw
         Finally
             oAppAction = Nothing
         End Try
