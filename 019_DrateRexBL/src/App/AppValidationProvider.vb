@@ -701,7 +701,7 @@ Namespace App
 
             'Return if the social security number is blank
             If SSN = "" Then
-                _oApplication.AssertRule(sMsgText, False, True, True, "", sMemberKey)
+                _oApplication.AssertRule(RULE_MEMBERSSNMATCHESANOTHERHOH, False, True, True, "", sMemberKey)
                 Exit Sub
             End If
 
@@ -790,7 +790,7 @@ Namespace App
             sMsgText = "There is a member with this SSN on "
             ' Blank and placeholder SSNs exit before any server lookup.
             If SSN = "" Or SSN = "000000000" Or SSN = "999999999" Then
-                _oApplication.AssertRule(sRuleDescription, False, True, True, "", sMemberKey)
+                _oApplication.AssertRule(RULE_MEMBERSSNMATCHESANOTHERMEMBER, False, True, True, "", _oCurrentMember.UniqueKey.ToString)
                 Exit Sub
             End If
 
@@ -876,8 +876,8 @@ Namespace App
         End Sub
 
         ''' <summary>
-        ''' Compares every pair of members on this application by SSN and skips the two placeholder
-        ''' SSNs. All duplicate groups are reported in a single rule with an empty member key.
+        ''' Compares every pair of members on this application by SSN and skips blank SSNs and the
+        ''' two placeholder SSNs. All duplicate groups are reported in a single rule with an empty member key.
         ''' Example: if A, B and C share an SSN, A's pass lists B and C and marks all three, so
         ''' neither B nor C is reported again as a new group.
         ''' </summary>
@@ -908,7 +908,7 @@ Namespace App
                                 'Skip if the SSNs differ
                             ElseIf oCurrentMember.SSN <> oMember.SSN Then
                                 'Skip placeholder SSNs
-                            ElseIf oCurrentMember.SSN = "000000000" Or oCurrentMember.SSN = "999999999" Then
+                            ElseIf oCurrentMember.SSN = "" Or oCurrentMember.SSN = "000000000" Or oCurrentMember.SSN = "999999999" Then
 
                             Else
                                 sError &= ControlChars.NewLine & oMember.FullName
@@ -1125,6 +1125,7 @@ Namespace App
             _oApplication.AssertRule(RULE_EAPAPPROVEDSTATUSREQUIREDFILL, bSummerFillApproved And Not bEAPapproved, True, False, "Set the Summer Fill Status to something other than 'APPROVED' or set the EAP Status to 'APPROVED' to resolve this error.", "")
 
             Dim sum As Decimal
+            Dim bAnyNonZero As Boolean = False
 
             For Each aClaim As Claim In _oApplication.Claims
 
@@ -1132,8 +1133,9 @@ Namespace App
                 ' -150 on the same program net to 0 and leave this rule unbroken. With no claims
                 ' at all, this rule is never asserted here.
                 sum = CDec(_oApplication.Claims.Cast(Of Claim).Where(Function(c) c.EAPFPKey = aClaim.EAPFPKey).Select(Function(c) c.ClaimAmount).Sum())
+                If sum <> 0 Then bAnyNonZero = True
 
-                _oApplication.AssertRule(RULE_STATEWIDEFUNDONCLAIMSWITHOUTEAPAPPROVEDSTATUS, bEAPapproved = False And _oApplication.Claims.HasStateFundProgramOnClaims = True And sum <> 0, True, False, "This application has claims with a State-wide funding source assigned to them. The net total of these claim amounts must be zero in order to set the EAP application status to denied.", "")
+                _oApplication.AssertRule(RULE_STATEWIDEFUNDONCLAIMSWITHOUTEAPAPPROVEDSTATUS, bEAPapproved = False And _oApplication.Claims.HasStateFundProgramOnClaims = True And bAnyNonZero, True, False, "This application has claims with a State-wide funding source assigned to them. The net total of these claim amounts must be zero in order to set the EAP application status to denied.", "")
             Next
 
             ' Broken only when neither the EAP status nor the local-funding status matches its
@@ -1353,7 +1355,7 @@ Namespace App
 
         Public Sub ValidateCFLChk()
             If Not _oApplication.OkToValidate Then Exit Sub
-            _oApplication.AssertRule(RULE_CFL_REQUIRED_PARAMETERS, _oApplication.VendorSponsoredProgramKey > 0 AndAlso _oApplication.YearDwellingBuilt < 1700 AndAlso _oApplication.ElectricAccountNumber = "", False, False, RULE_CFL_REQUIRED_PARAMETERS, "")
+            _oApplication.AssertRule(RULE_CFL_REQUIRED_PARAMETERS, _oApplication.VendorSponsoredProgramKey > 0 AndAlso (_oApplication.YearDwellingBuilt < 1700 OrElse _oApplication.ElectricAccountNumber = ""), False, False, RULE_CFL_REQUIRED_PARAMETERS, "")
             _oApplication.AssertRule(RULE_CFL_IS_AVAILABLE, _oApplication.VendorSponsoredProgramKey = 0 AndAlso _oApplication.HasVendorSponsoredProgram, False, True, RULE_CFL_IS_AVAILABLE, "")
         End Sub
 
@@ -1385,6 +1387,12 @@ Namespace App
                         nAppMemberKey = CInt(row("AppMemberKey"))
                         nHOHIncome = CDec(row("Income"))
                         Exit For
+                    End If
+                Next
+
+                For Each row As DataRow In _oCurrentMember.ObjectData.Rows
+                    If Not row.RowState = DataRowState.Deleted Then
+                        _oApplication.AssertRule(RULE_HOHMUSTHAVEHIGHESTINCOME, False, False, True, RULE_HOHMUSTHAVEHIGHESTINCOME, CInt(row("AppMemberKey")).ToString())
                     End If
                 Next
 
@@ -1614,7 +1622,7 @@ Namespace App
             ' A nine-digit SSN fits in Integer, since 999999999 is below 2147483647; "123456789"
             ' becomes "123-45-6789". Non-numeric text is returned unchanged.
             If IsNumeric(SSN) Then
-                sSSN = Format(CInt(SSN), "###-##-####")
+                sSSN = Format(CInt(SSN), "000-00-0000")
                 Return sSSN
             Else
                 Return SSN
