@@ -604,14 +604,20 @@ Public Class Claim
         ' The flag stops a nested BeginEdit from replacing the saved row, and CancelEdit and
         ' EndEdit do nothing outside an edit.
         If Not _bTrans Then
-            _oBackupMyRow = _oMyRow
+            _oBackupMyRow = _oMyRow.Table.NewRow()
+            For Each oCol As DataColumn In _oMyRow.Table.Columns
+                If Not oCol.ReadOnly Then _oBackupMyRow(oCol) = _oMyRow(oCol)
+            Next
             _bTrans = True
         End If
     End Sub
 
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
         If _bTrans Then
-            _oMyRow = _oBackupMyRow
+            For Each oCol As DataColumn In _oMyRow.Table.Columns
+                If Not oCol.ReadOnly Then _oMyRow(oCol) = _oBackupMyRow(oCol)
+            Next
+            _oBackupMyRow = Nothing
             _bTrans = False
         End If
     End Sub
@@ -672,7 +678,7 @@ Public Class Claim
         Dim strFundFilter As String = ""
         If bShowNormal Then
             ' the filter should only include funds for the agency that acts for the current user
-            strFundFilter = "AgencyKey = " & oUser.ActAsAgencyKey.ToString
+            strFundFilter = "AgencyKey = " & oUser.ActAsAgencyKey.ToString & " AND IsActive = True"
             ' Guarded by the claim count so the IN list below is never empty.
             If _oMyClaimsObject.ClaimCount > 0 Then
                 strFundFilter += String.Format(" OR EAPFPKey IN ({0})", Me.ExistingClaimsFundProgs)
@@ -680,8 +686,6 @@ Public Class Claim
         End If
         If strFundFilter.Length = 0 Then
             strFundFilter = "IsActive = True"
-        Else
-            strFundFilter += " AND IsActive = True"
         End If
 
         _oPossibleFundingPrograms.RowFilter = strFundFilter
@@ -700,7 +704,7 @@ Public Class Claim
                 End If
             Next
 
-            If Not (bHasClaimType) Then
+            If Not (bHasClaimType) AndAlso Me.ClaimTypeCK <> -1 Then
                 ' reset claim type, because the ct does not exist for the selected fp
                 Me.ClaimTypeCK = -1
                 If oTempRow IsNot Nothing Then oTempRow.EndEdit()
