@@ -118,7 +118,7 @@ Namespace App
 
       Next
       'If we have just updated data then we need to return 0 and not the AssessmentKey
-      If FDMatrixAssessmentKey > 0 Then
+      If returnValue = 0 AndAlso FDMatrixAssessmentKey > 0 Then
         Return 0
       Else
         Return returnValue
@@ -162,7 +162,7 @@ Namespace App
 
         GoalLetter = IIf(IsDBNull(oRow("GoalLetter").ToString), "", oRow("GoalLetter").ToString)
         GoalNarrative = IIf(IsDBNull(oRow("GoalNarrative").ToString), "", oRow("GoalNarrative").ToString)
-        TargetDate = IIf(IsDBNull(oRow("TargetDate").ToString), "", oRow("TargetDate").ToString)
+        TargetDate = IIf(oRow("TargetDate").ToString = "", Nothing, oRow("TargetDate").ToString)
         ' An empty completed date is sent as Nothing, which for a DateTime is DateTime.MinValue,
         ' not a null.
         If oRow("CompletedDate").ToString = "" Then
