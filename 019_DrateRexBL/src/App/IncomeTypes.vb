@@ -227,7 +227,7 @@ Namespace App
         ' members are left out, and the result is ordered by CodeName.
         _ActiveIncomeTypes = New List(Of IncomeType)(From r In oData.Table
                       Where If(r.RowState = DataRowState.Deleted OrElse r("CodeDescription").ToString.Length <= 0, 0, 1) <> 0 _
-                      AndAlso (r("IsActive") = True OrElse r("IsSelected") = True) _
+                      AndAlso (IsDBNull(r("IsActive")) OrElse r("IsActive") = True OrElse r("IsSelected") = True) _
                       AndAlso r("AppMemberKey") = nMemberKey _
                       Order By r("CodeName")
                              Select New IncomeType(r, _oMyApplication, _oMyAppMember))
