@@ -20,6 +20,7 @@ Public Class Member
 
     Private _oMyRow As DataRow
     Private _oBackupMyRow As DataRow
+    Private _oBackupValues As Object()
     Private _oIncomeTypes As IncomeTypes
     Private _oMyApplication As Application
     Private _bTrans As Boolean = False
@@ -467,7 +468,7 @@ Public Class Member
         ' are ignored.
         If Not _bTrans Then
             'this is the first change to the record - take a snapshot of the row
-            _oBackupMyRow = _oMyRow
+            _oBackupValues = _oMyRow.ItemArray
             _bTrans = True
         End If
 
@@ -475,7 +476,11 @@ Public Class Member
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
         If _bTrans Then
             'restore the original field valued
-            _oMyRow = _oBackupMyRow
+            For i As Integer = 0 To _oBackupValues.Length - 1
+                If Not _oMyRow.Table.Columns(i).ReadOnly AndAlso Not Object.Equals(_oMyRow(i), _oBackupValues(i)) Then
+                    _oMyRow(i) = _oBackupValues(i)
+                End If
+            Next
             _bTrans = False
         End If
 
