@@ -405,7 +405,7 @@ Namespace App
 
         Protected Overrides Sub OnSetComplete(ByVal index As Integer, _
             ByVal oldValue As Object, ByVal newValue As Object)
-            If oldValue <> newValue Then
+            If Not oldValue Is newValue Then
                 Dim oOldMember As Member
                 Dim oNewMember As Member
                 oOldMember = CType(oldValue, Member)
