@@ -179,7 +179,8 @@ Namespace App
             If Not _bTrans Then
                 'keep a copy of the original state object so
                 'that we can undo if necessary.
-                _oBackupMyRow = _oMyRow
+                _oBackupMyRow = _oMyRow.Table.NewRow()
+                _oBackupMyRow.ItemArray = _oMyRow.ItemArray
                 _bTrans = True
             End If
         End Sub
@@ -193,7 +194,7 @@ Namespace App
                 'replace the original state data with the
                 'backed up copy we created when the edit
                 'began.
-                _oMyRow = _oBackupMyRow
+                _oMyRow.ItemArray = _oBackupMyRow.ItemArray
                 _bTrans = False
             End If
         End Sub
