@@ -106,6 +106,7 @@ Namespace App
                 ' This keeps a second reference to the same DataRow object, not a copy of its
                 ' values.
                 _oBackupMyRow = _oMyRow
+                _oMyRow.BeginEdit()
                 _bTrans = True
             End If
         End Sub
@@ -113,12 +114,14 @@ Namespace App
         Public Overloads Sub CancelEdit() Implements ComponentModel.IEditableObject.CancelEdit
             If _bTrans Then
                 _oMyRow = _oBackupMyRow
+                _oMyRow.CancelEdit()
                 _bTrans = False
             End If
         End Sub
 
         Public Overloads Sub EndEdit() Implements ComponentModel.IEditableObject.EndEdit
             If _bTrans Then
+                _oMyRow.EndEdit()
                 _oBackupMyRow = Nothing
                 _bTrans = False
             End If
