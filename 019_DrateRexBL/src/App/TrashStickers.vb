@@ -125,7 +125,7 @@ Namespace App
         Protected Overloads Overrides Sub OnRemoveComplete(ByVal index As Integer, ByVal value As Object)
             ' Remove succeeded, so cast value to TrashSticker.
             Dim oTrashSticker As TrashSticker = CType(value, TrashSticker)
-            oTrashSticker.Application = _oMyApplication
+            oTrashSticker.Application = Nothing
             ' Invoke ListChanged event.
             OnListChanged(New ComponentModel.ListChangedEventArgs(ComponentModel.ListChangedType.ItemDeleted, index))
         End Sub
@@ -140,7 +140,7 @@ Namespace App
                 Dim oNewTrashSticker As TrashSticker = CType(newValue, TrashSticker)
                 oOldTrashSticker.Application = Nothing
                 oNewTrashSticker.Application = _oMyApplication
-                OnListChanged(New ComponentModel.ListChangedEventArgs(ComponentModel.ListChangedType.ItemAdded, index))
+                OnListChanged(New ComponentModel.ListChangedEventArgs(ComponentModel.ListChangedType.ItemChanged, index))
             End If
         End Sub
 
