@@ -107,6 +107,7 @@ Public Class AddNewAppFrm
             Catch ex As Exception
                 Dim x As New RIAAException(ex)
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Me.Show()
             Finally
                 ' The application form is disposed whether the dialog closed normally or its
                 ' constructor threw.
