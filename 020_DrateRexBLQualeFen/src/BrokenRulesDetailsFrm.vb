@@ -14,13 +14,13 @@ Public Class BrokenRulesDetailsFrm
     Private Sub BrokenRulesDetailsFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The row must hold LongDesc, Status, RuleDesc and Acknowledged; if one read fails,
-            ' the later fields keep their designer defaults.
+            ' the error is shown and the later fields keep their designer defaults.
             Me.txtLongDescription.Text = _oRow.Item("LongDesc")
             Me.lblStatus.Text = _oRow.Item("Status")
             Me.lblRuleDesc.Text = _oRow.Item("RuleDesc")
             Me.chkAcknowledged.Checked = _oRow.Item("Acknowledged")
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
