@@ -516,7 +516,6 @@ Public Class MatrixAssessmentFrm
         Next
 
         tempDT.AcceptChanges()
-        returnDT.Clear()
         returnDT = tempDT.Copy()
         returnDT.AcceptChanges()
 
