@@ -25,7 +25,9 @@ Module RIAAConstants
         _first = _System_Message.IndexOf(Chr(ERRDELIMITER))
         If _first <> -1 Then
             'si es un error lógico llevamos de la mano la info
-            _Logical_Message = _System_Message.Substring(_first + 1, _System_Message.LastIndexOf(_chr) - (_first + 1))
+            Dim _last As Integer = _System_Message.LastIndexOf(_chr)
+            If _last = _first Then _last = _System_Message.Length
+            _Logical_Message = _System_Message.Substring(_first + 1, _last - (_first + 1))
             Throw New ApplicationException(_Logical_Message)
         Else 'Se trata de un error del Sistema
             Throw ex
