@@ -151,11 +151,13 @@ Public Class RIAAWServiceProxy
 
     ''' <summary>
     ''' Returns the checksum of the locally cached file for sFileCode. It returns -1 when the
-    ''' setting or file is missing, decompression fails, table 0 has no CheckSum extended property,
-    ''' or that value is not numeric. Every exception is swallowed.
+    ''' setting or file is missing, decompression fails, the table (table 0, or the one named
+    ''' sTableName) is missing or has no CheckSum extended property, or that value is not numeric.
+    ''' Every exception is swallowed.
     ''' </summary>
     Private Shared Function GetFileCheckSum( _
-            ByVal sFileCode As String _
+            ByVal sFileCode As String, _
+            Optional ByVal sTableName As String = Nothing _
             ) As Integer
         Dim nCheckSum As Integer = -1
 
@@ -163,7 +165,8 @@ Public Class RIAAWServiceProxy
             ' The application path and the setting value are joined with no separator, so one of
             ' them must supply it.
             Dim p As String = Normetra.Utils.FileSystem.ApplicationPath & oUser.ApplicationSettings(sFileCode)
-            Dim dt As DataTable = Normetra.Utils.Compression.DecompressDataSet(p).Tables(0)
+            Dim ds As DataSet = Normetra.Utils.Compression.DecompressDataSet(p)
+            Dim dt As DataTable = If(sTableName Is Nothing, ds.Tables(0), ds.Tables(sTableName))
             If dt.ExtendedProperties.ContainsKey("CheckSum") Then
                 ' A late-bound conversion from Object to Integer under Option Strict Off.
                 nCheckSum = dt.ExtendedProperties("CheckSum")
@@ -859,7 +862,7 @@ Public Class RIAAWServiceProxy
             If ForceDownload Then
                 oSupp.RIAACredentialsValue.CheckSum = 0
             Else
-                oSupp.RIAACredentialsValue.CheckSum = GetFileCheckSum("matrixdata")
+                oSupp.RIAACredentialsValue.CheckSum = GetFileCheckSum("matrixdata", "FamilyDevelopmentSupportMatrix")
             End If
             Return oSupp.FamilyDevelopmentSupportingData
         Catch ex As System.Net.WebException
