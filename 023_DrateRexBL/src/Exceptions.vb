@@ -139,7 +139,7 @@ Public Class RIAAException
     Private oDS As New DataSet
     Private oDT As New DataTable
     Private oDR As DataRow
-    Private oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
+    Private oUser As RIAAIdentity = TryCast(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
     Public Sub New()
         MyBase.New()
     End Sub
