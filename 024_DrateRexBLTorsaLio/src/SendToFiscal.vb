@@ -139,6 +139,7 @@ Public Class SendToFiscal
     Private Sub oDisplayGrid_ClickCellButton(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.CellEventArgs) Handles oDisplayGrid.ClickCellButton
         ' A transmittal can only be sent once its return date is set.
         If Not IsDBNull(e.Cell.Row.Cells("DateReturnedFromVendor").Value) Then
+            Try
             Working()
             Dim strErrorMessage As String = _oPay.SendToFiscal(e.Cell.Row.Cells("TransmittalKey").Value, e.Cell.Row.Cells("BatchNmbr").Value, e.Cell.Row.Cells("TotalClaimAmount").Value)
             ' An empty message means success, so the row leaves the not-sent list. With a warning
@@ -158,7 +159,12 @@ Public Class SendToFiscal
                 End If
             End If
 
-            NotWorking()
+            Catch exp As Exception
+                Dim rexp As New RIAAException(exp)
+                MessageBox.Show(exp.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                NotWorking()
+            End Try
         Else
             MessageBox.Show("Must set ""Date Returned From Vendor"" before clicking ""Send to Fiscal"".", "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -285,13 +291,19 @@ Public Class SendToFiscal
         ' The button's enabled state only changes when a row is activated, so whether the claim
         ' can be retracted is checked again here.
         If Not oDisplayGrid.ActiveRow Is Nothing AndAlso CBool(oDisplayGrid.ActiveRow.Cells("ADMS_ClaimIsRetractable").Value) Then
+            Try
             Working()
             _oPay.Retract(CInt(oDisplayGrid.ActiveRow.Cells("TransmittalKey").Value), CInt(oDisplayGrid.ActiveRow.Cells("ADMS_DrawKey").Value))
             ' The grid is rebound so the retracted claim's step and retractable flag are
             ' refreshed.
             _oPay.BindTransPaymentsGrid(oDisplayGrid, oDisplayType.Value)
             btnRetract.Visible = CBool(oDisplayType.Value)
-            NotWorking()
+            Catch exp As Exception
+                Dim rexp As New RIAAException(exp)
+                MessageBox.Show(exp.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                NotWorking()
+            End Try
         End If
     End Sub
 End Class
