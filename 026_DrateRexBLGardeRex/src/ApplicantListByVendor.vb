@@ -208,7 +208,7 @@ Public Class ApplicantListByVendor
             End Select
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            MessageBox.Show(Me, ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
         Finally
             Me.NotWorking()
