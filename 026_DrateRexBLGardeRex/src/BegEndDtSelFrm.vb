@@ -305,8 +305,11 @@ Public Class BegEndDtSelFrm
                     oApplicantReports.ProgramYear = cboProgramYear.SelectedValue
                     Dim oct As Integer
                     ' Only the first checked action is used, and the ItemCheck handler keeps at
-                    ' most one checked. With none checked, ActionKey keeps whatever value it held
-                    ' before.
+                    ' most one checked. With none checked, nothing prints.
+                    If cbo1.CheckedItems.Count = 0 Then
+                        MessageBox.Show("You must select an action to report on.")
+                        Exit Select
+                    End If
                     For oct = 0 To cbo1.CheckedItems.Count - 1
                         oApplicantReports.ActionKey = CType(cbo1.CheckedItems(oct), DataRowView).Row.Item("ActionKey")
                         Exit For
@@ -746,7 +749,6 @@ Public Class BegEndDtSelFrm
             grp1.Text = ""
             chkOrderByLocation.Enabled = False
             chkOrderByLocation.Visible = False
-            chkOrderByLocation.Visible = True
         End If
 
     End Sub
