@@ -61,6 +61,9 @@ Public Class BenefitsFrm
         ElseIf txtVariable.Text = "" Then
             MsgBox(String.Format("Please input the {0}", Me.lblVariable.Text), MsgBoxStyle.OkOnly, String.Format("Missing {0}", Me.lblVariable.Text))
             Exit Sub
+        ElseIf Not Integer.TryParse(txtVariable.Text, New Integer) Then
+            MsgBox(String.Format("Please input a whole number for the {0}", Me.lblVariable.Text), MsgBoxStyle.OkOnly, String.Format("Invalid {0}", Me.lblVariable.Text))
+            Exit Sub
         Else
             LoBAgyKey = oUser.ActAsAgencyKey
             ' ValueMember is EAPFPKey, so Value is that key; the empty-Text check above keeps it
@@ -74,8 +77,8 @@ Public Class BenefitsFrm
                     Working()
 
                     oUser.ChangeAppStatus(Me, "Generating Secondary Benefit Report . . . ")
-                    ' CType throws on non-integer text such as "30 days"; CDate parses the combo
-                    ' text with the current culture.
+                    ' The number was checked above; CDate parses the combo text with the current
+                    ' culture.
                     ReportDT = RIAAReportProxy.getSecondaryBenefit(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
 
                     Dim Rpt As New rptSecondaryBenefitReport
@@ -97,7 +100,8 @@ Public Class BenefitsFrm
 
                     ReportViewer.ViewReport(Rpt.Document)
                 Catch ex As Exception
-                    Throw ex
+                    NotWorking()
+                    Throw
                 Finally
                     oUser.ChangeAppStatus(Me, "")
 
@@ -128,7 +132,8 @@ Public Class BenefitsFrm
 
                     ReportViewer.ViewReport(Rpt.Document)
                 Catch ex As Exception
-                    Throw ex
+                    NotWorking()
+                    Throw
                 Finally
                     oUser.ChangeAppStatus(Me, "")
 
