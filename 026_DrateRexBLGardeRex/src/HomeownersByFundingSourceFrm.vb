@@ -67,7 +67,7 @@ MyBase.New()
 				Exit Sub
 			End If
        cboProgramYear = CType(Me.Controls("cboProgramYear"), ComboBox)
-       sProgramYear = cboProgramYear.SelectedValue.ToString
+       sProgramYear = Convert.ToString(cboProgramYear.SelectedValue)
        If sProgramYear.Trim = "" Then
          MessageBox.Show("You must select the Program Year to generate report.", "Homeowners By Funding Source", MessageBoxButtons.OK, MessageBoxIcon.Error)
          Exit Sub
