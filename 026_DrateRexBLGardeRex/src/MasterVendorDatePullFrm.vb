@@ -65,6 +65,7 @@ Public Class MasterVendorDatePullFrm
             ' SelectedValue becomes DatePulled, which ExportFile converts with CDate for a prior
             ' pull.
             MasterVendorDatePullCBO.ValueMember = "DatePulled"
+            RePullRB_CheckedChanged(RePullRB, EventArgs.Empty)
         End If
     End Sub
 
@@ -87,6 +88,7 @@ Public Class MasterVendorDatePullFrm
                 Me.Close()
             Catch ex As Exception
                 Me.Cursor = Cursors.Default
+                MessageBox.Show("The report could not be saved: " & ex.Message, "CFL Report", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
         End If
     End Sub
@@ -140,14 +142,14 @@ Public Class MasterVendorDatePullFrm
                 Dim containsQuote As Boolean = False
 
 
-                If row.Item(i).ToString.Contains(",") Then
+                If row.Item(i).ToString.Contains(",") OrElse row.Item(i).ToString.Contains(vbCr) OrElse row.Item(i).ToString.Contains(vbLf) Then
                     containsComma = True
                 End If
                 If row.Item(i).ToString.Contains("""") Then
                     containsQuote = True
                 End If
 
-                ' Quotes are doubled and the field is wrapped. Commas alone just wrap it. Example:
+                ' Quotes are doubled and the field is wrapped. Commas or line breaks alone just wrap it. Example:
                 ' a"b,c is written as "a""b,c".
                 If containsQuote And containsComma Then
                     csvRecord &= """" & row.Item(i).ToString.Replace("""", """""") & """"
@@ -195,11 +197,11 @@ Public Class MasterVendorDatePullFrm
     Private Sub RePullRB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RePullRB.CheckedChanged
         If oUser.ActAsAgencyKey <> 0 Then
             If RePullRB.Checked Then
-                Label3.Visible = False
-                MasterVendorCutoffDatePullCBO.Visible = False
-            Else
                 Label3.Visible = True
                 MasterVendorCutoffDatePullCBO.Visible = True
+            Else
+                Label3.Visible = False
+                MasterVendorCutoffDatePullCBO.Visible = False
             End If
         End If
     End Sub
