@@ -6,7 +6,7 @@ Imports DrateRex.BL.WelleFen
 Public Class AgencySelectFrm
 
     Private _sAgencyKeys As String
-    Private _bCanceled As Boolean = False
+    Private _bCanceled As Boolean = True
 
     Public Sub New()
         MyBase.New()
