@@ -54,8 +54,10 @@ Public Class ApplicationExceptionsFrm
         ' Throws if the current identity is not a RIAAIdentity.
         oIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, BL.Security.RIAAIdentity)
 
-        ' The application text must convert to Integer, or CInt throws.
-        appID = CInt(Me.ApplicationNumberTxt.Text)
+        ' The application text must convert to Integer, or nothing is added.
+        If Not Integer.TryParse(Me.ApplicationNumberTxt.Text, appID) Then
+            Return
+        End If
         userKey = oIdentity.UserKey
         ' The agency comes from the user's acting agency, not from the combo.
         agencyKey = oIdentity.ActAsAgencyKey
@@ -83,7 +85,7 @@ Public Class ApplicationExceptionsFrm
         Do
             row = 0
             Do
-                exceptionCode += key.Substring(rand.Next(0, 35), 1)
+                exceptionCode += key.Substring(rand.Next(0, key.Length), 1)
                 row += 1
             Loop While row <= 7
 
