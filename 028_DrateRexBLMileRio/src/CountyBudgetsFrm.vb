@@ -279,12 +279,12 @@ Public Class CountyBudgetsFrm
                 nYearIndex = lbEffectiveYear.SelectedIndex
                 ' The formatted editor text loses its "$" before parsing, e.g. "$1,250,000.00"
                 ' becomes 1250000. Double parsing accepts the thousands separators.
-                If Convert.ToDouble(umeTANFBudget.Text.TrimStart("$"c)) <> _oCountyBudgets.oBudgets(_oCountyBudgets.oBudgets.Count).TANFBudget Then
+                If Math.Round(Convert.ToDouble(umeTANFBudget.Text.TrimStart("$"c)), 2) <> Math.Round(_oCountyBudgets.oBudgets(_oCountyBudgets.oBudgets.Count).TANFBudget, 2) Then
                     MessageBox.Show("The 'TANF Budget' column does not match this year's TANF budget total.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
 
-                If Convert.ToDouble(umeNonTANFBudget.Text.TrimStart("$"c)) <> _oCountyBudgets.oBudgets(_oCountyBudgets.oBudgets.Count).NonTANFBudget Then
+                If Math.Round(Convert.ToDouble(umeNonTANFBudget.Text.TrimStart("$"c)), 2) <> Math.Round(_oCountyBudgets.oBudgets(_oCountyBudgets.oBudgets.Count).NonTANFBudget, 2) Then
                     MessageBox.Show("The 'Non-TANF Budget' column does not match this year's Non-TANF budget total.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
