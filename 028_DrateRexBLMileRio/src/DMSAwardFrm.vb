@@ -83,16 +83,17 @@ Public Class DMSAwardFrm
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' The button caption doubles as the edit state: "Close" means the selection matches what
         ' was loaded or saved, and "Cancel" means the user changed it. On Close, the returned key
-        ' comes from the active row. If the grid is empty or no row is active, the key passed in
+        ' comes from the ticked row, else from the active row. If neither exists, the key passed in
         ' is kept.
         If Me.cmdCancel.Text = "Close" Then
             If Me.grdLineItems.Rows.Count > 0 AndAlso Me.grdLineItems.ActiveRow IsNot Nothing Then
                 _SelectedDevelopmentProgramKey = Me.grdLineItems.ActiveRow.Cells("DevelopmentProgramKey").Value
             End If
+            _SelectedDevelopmentProgramKey = GetTickedDevelopmentProgramKey(_SelectedDevelopmentProgramKey)
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            ' Cancel restores the key given to the constructor and re-ticks only the matching
+            ' Cancel restores the key loaded or last saved and re-ticks only the matching
             ' rows, then returns to the Close state.
             _SelectedDevelopmentProgramKey = _OriginalDevelopmentProgramKey
             Dim oRow As UltraGridRow
@@ -113,9 +114,20 @@ Public Class DMSAwardFrm
         'Save the change
         UpdEAPAgencyFundPrograms(_SelectedBudget.ProgramYear, _SelectedBudget.EAPFPKey, _SelectedBudget.ADMS_ProgramLineItemKey)
         MessageBox.Show("Save Complete")
-        ' After saving, the next click on the button closes the form and returns the active row's
+        _OriginalDevelopmentProgramKey = GetTickedDevelopmentProgramKey(_OriginalDevelopmentProgramKey)
+        ' After saving, the next click on the button closes the form and returns the ticked row's
         ' key.
         Me.cmdCancel.Text = "Close"
     End Sub
+
+    Private Function GetTickedDevelopmentProgramKey(ByVal DefaultKey As Integer) As Integer
+        Dim oRow As UltraGridRow
+        For Each oRow In Me.grdLineItems.Rows
+            If TypeOf oRow.Cells("Selected").Value Is Boolean AndAlso CBool(oRow.Cells("Selected").Value) Then
+                Return oRow.Cells("DevelopmentProgramKey").Value
+            End If
+        Next
+        Return DefaultKey
+    End Function
 
 End Class
