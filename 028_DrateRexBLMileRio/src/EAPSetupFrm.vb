@@ -133,6 +133,7 @@ Partial Public Class EAPSetupFrm
                             End If
                         End If
                     End If
+                    _OrgNotification = oAgency.EnableNotifications
 
                 Catch ex2 As IsNotOnlineException
 
@@ -164,8 +165,10 @@ Partial Public Class EAPSetupFrm
             If oAgency.IsDirty Then
                 ' Rebinds the page first and then reverts the agency. When there are no pending
                 ' edits, Cancel closes the form instead.
+                Dim bOrgNotification As Boolean = _OrgNotification
                 LoadPage()
                 oAgency.Undo_Changes()
+                _OrgNotification = bOrgNotification
             Else
 
                 Me.Close()
@@ -254,9 +257,9 @@ Partial Public Class EAPSetupFrm
         ' Validate the New  Value:
         ' Value must be between 0 and 18
         If txtMatrixValue.Text <> "" Then
-            ' The range 0 to 18 is inclusive. CInt rounds first, so "18.4" passes and "18.6" (19)
+            ' The range 0 to 18 is inclusive. The value is rounded first, so "18.4" passes and "18.6" (19)
             ' fails. Empty text shows the message but does not return focus.
-            If Not IsNumeric(txtMatrixValue.Text) OrElse CInt(txtMatrixValue.Text) < 0 OrElse CInt(txtMatrixValue.Text) > 18 Then
+            If Not IsNumeric(txtMatrixValue.Text) OrElse Math.Round(CDbl(txtMatrixValue.Text)) < 0 OrElse Math.Round(CDbl(txtMatrixValue.Text)) > 18 Then
                 MsgBox("Matrix Point Value must be between 0 and 18.")
                 txtMatrixValue.Focus()
             End If
