@@ -209,6 +209,7 @@ Public Class FundingSourcesV4
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
+        If Not Me.IsDisposed Then Exit Sub
         oFundPrograms.Dispose()
         oFundPrograms = Nothing
         Me.Dispose()
@@ -522,7 +523,7 @@ Public Class FundingSourcesV4
         Dim devprogramkey As Integer = SelectedFundProgram.AnnualBudgets(rowNdx).DevelopmentProgramKey
         Dim ourForm As DMSAwardFrm = New DMSAwardFrm(SelectedFundProgram.ADMSProgramKey, SelectedFundProgram.AnnualBudgets(rowNdx).ADMS_ProgramLineItemKey, SelectedFundProgram.AnnualBudgets(rowNdx), CurrentUser)
         ourForm.ShowDialog()
-        SelectedFundProgram.AnnualBudgets(rowNdx).ADMS_ProgramLineItemKey = ourForm.DevelopmentProgramKey
+        SelectedFundProgram.AnnualBudgets(rowNdx).DevelopmentProgramKey = ourForm.DevelopmentProgramKey
         ourForm.Dispose()
     End Sub
 
