@@ -99,7 +99,7 @@ Public Class LineItemSearchFrm
         Try
             ' A missing active row throws here and is ignored. A selection only counts as a change
             ' when an item was preselected.
-            If _SelectedItem <> grdLineItems.ActiveRow.Cells("LineItemTypeDesc").Text And _SelectedItem <> "" And bFormLoading = False Then
+            If (_SelectedItem <> grdLineItems.ActiveRow.Cells("LineItemTypeDesc").Text OrElse _SelectedGroupDesc <> grdLineItems.ActiveRow.Cells("LineItemGroupDescription").Text) And _SelectedItem <> "" And bFormLoading = False Then
                 bNeedsSaved = True
             End If
         Catch
