@@ -18,7 +18,7 @@ Public Class MatrixSetupFrm
             ' Grouping by category, not only sorting, gives the outlook-style category headers
             ' that the designer layout expects.
             grdMatrix.DisplayLayout.Bands(0).SortedColumns.Add("MatrixCategoryDesc", False, True)
-            grdMatrix.DisplayLayout.Bands(0).Columns(1).Header.Caption = "Category"
+            grdMatrix.DisplayLayout.Bands(0).Columns("MatrixCategoryDesc").Header.Caption = "Category"
             LoadPage()
         Catch ex As Exception
             Dim oEx As New RIAAException(ex)
