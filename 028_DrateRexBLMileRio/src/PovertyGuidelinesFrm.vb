@@ -170,6 +170,8 @@ Public Class PovertyGuidelinesFrm
                 ' Once clean again, after a save or undo, the date list replaces the new date box.
                 cboEffectiveDate.Visible = True
                 txtNewEffDate.Visible = False
+                txtAmount.ReadOnly = True
+                txtPerPerson.ReadOnly = True
             End If
         Catch ex As Exception
             Dim oEx As New RIAAException(ex)
