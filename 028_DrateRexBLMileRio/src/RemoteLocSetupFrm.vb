@@ -118,6 +118,8 @@ Public Class RemoteLocSetupFrm
             If oRemoteLoc.IsDirty Then
                 oRemoteLoc.Undo_Changes()
                 RemoteLocSetupFrm_Load(sender, e)
+                cmdOK.Text = "OK"
+                cmdCancel.Visible = False
             Else
                 Me.Close()
             End If
@@ -215,9 +217,11 @@ Public Class RemoteLocSetupFrm
             MessageBox.Show(ex3.Message)
         End Try
 
-        ' This runs after success and after a caught failure, so the buttons reset either way.
-        cmdOK.Text = "OK"
-        cmdCancel.Visible = False
+        ' The buttons reset only after a successful save.
+        If Save Then
+            cmdOK.Text = "OK"
+            cmdCancel.Visible = False
+        End If
     End Function
 End Class
 
