@@ -235,6 +235,7 @@ Public Class User
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            Throw
         End Try
     End Sub
 
