@@ -48,7 +48,9 @@ ByVal e As System.EventArgs) Handles Me.Load
 			lbCategoryCodes.SelectedIndex = 0
 			lbCategoryCodes_SelectedIndexChanged(sender, e)
 
-			lbCodes.SelectedIndex = 0
+			If lbCodes.Items.Count > 0 Then
+				lbCodes.SelectedIndex = 0
+			End If
 			If _bViewOnly = True Then
 				txtCodeDescription.Enabled = False
 				txtCodeSequence.Enabled = False
