@@ -131,17 +131,21 @@ Public Class AuditAdminFrm
     End Sub
 
     Private Sub grdQuestions_BeforeRowsDeleted(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles grdQuestions.BeforeRowsDeleted
-        If e.Rows(0).Band.Index = 1 Then
+        For Each delRow As Infragistics.Win.UltraWinGrid.UltraGridRow In e.Rows
+        ' A row not saved yet, such as an answer left without text, can always be removed.
+        If CType(delRow.ListObject, DataRowView).Row.RowState = DataRowState.Added Then Continue For
+        If delRow.Band.Index = 1 Then
             ' Questions flagged DeactivateOnly, and answers under them, cannot be deleted. They
             ' can only be deactivated.
-            If e.Rows(0).Cells("DeactivateOnly").Value Then
+            If delRow.Cells("DeactivateOnly").Value Then
                 e.Cancel = True
             End If
-        ElseIf e.Rows(0).Band.Index = 2 Then
-            If e.Rows(0).ParentRow.Cells("DeactivateOnly").Value Then
+        ElseIf delRow.Band.Index = 2 Then
+            If delRow.ParentRow.Cells("DeactivateOnly").Value Then
                 e.Cancel = True
             End If
         End If
+        Next
     End Sub
 
     Private Sub grdQuestions_AfterRowInsert(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.RowEventArgs) Handles grdQuestions.AfterRowInsert
@@ -217,6 +221,8 @@ Public Class AuditAdminFrm
             CheckAnswers()
 
             UpdDs = AuditDS1.GetChanges
+            ' Nothing is left to send when the blank answers were the only changes.
+            If UpdDs Is Nothing Then Return
             If UpdDs.QuestionAnswers.Rows.Count > 0 Then
                 ' Delete the Question Answers First
                 For Each dr As AuditDS.QuestionAnswersRow In UpdDs.QuestionAnswers.Rows
@@ -306,7 +312,8 @@ Public Class AuditAdminFrm
     Private Sub CheckAnswers()
         For Each rowCat As Infragistics.Win.UltraWinGrid.UltraGridRow In Me.grdQuestions.Rows
             For Each rowQuestion As Infragistics.Win.UltraWinGrid.UltraGridRow In rowCat.ChildBands(0).Rows
-                For Each rowAnswers As Infragistics.Win.UltraWinGrid.UltraGridRow In rowQuestion.ChildBands(0).Rows
+                For i As Integer = rowQuestion.ChildBands(0).Rows.Count - 1 To 0 Step -1
+                    Dim rowAnswers As Infragistics.Win.UltraWinGrid.UltraGridRow = rowQuestion.ChildBands(0).Rows(i)
                     ' Answers with no text are removed without a confirmation prompt rather than
                     ' being saved.
                     If rowAnswers.Cells("answer").Value Is DBNull.Value Then
@@ -332,6 +339,7 @@ Public Class AuditAdminFrm
 
         Me.grdQuestions.BeginUpdate()
         Me.grdQuestions.DataBind()
+        SetRowEditStatus()
 
         SetTopRowInView(Me.grdQuestions, GetRow(Me.grdQuestions, rowIdx))
         ScrollIntoAddNewRow(Me.grdQuestions, rowIdx)
@@ -389,6 +397,9 @@ Public Class AuditAdminFrm
     End Function
 
     Private Function GetLastRow(ByRef row As Infragistics.Win.UltraWinGrid.UltraGridRow) As Infragistics.Win.UltraWinGrid.UltraGridRow
+        If row.Band.Index < 2 AndAlso row.ChildBands(0).Rows.Count = 0 Then
+            Return row
+        End If
 
         Select Case row.Band.Index
             Case 0
