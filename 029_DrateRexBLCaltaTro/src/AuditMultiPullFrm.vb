@@ -59,6 +59,7 @@ Partial Public Class AuditMultiPullFrm
     Private Sub cmdPull_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPull.Click
 
         Dim bFailed As Boolean = False
+        Dim bCalling As Boolean = False
         ' These defaults stand in when a date box is left blank, leaving that end of the range
         ' open.
         Dim startdate As Date = #1/1/1900#
@@ -82,6 +83,7 @@ Partial Public Class AuditMultiPullFrm
                 Dim sIncomeCodeLFilter As String = (CType(IIf(chkIncomeCode.Checked = True, "L", String.Empty), String))
                 Dim aBytes As Byte()
 
+                bCalling = True
                 aBytes = RIAAWServiceProxy.PullMultiApplications(oUser.ActAsAgencyKey, _iProgYr, oUser.IsState, iCount, 0, _
                                                                  iCounty, iSite, iStatus, startdate, enddate, iIntakeWorker, sIncomeCodeLFilter)
                 dtReturn = Compression.DecompressDataSet(aBytes).Tables(0)
@@ -90,8 +92,12 @@ Partial Public Class AuditMultiPullFrm
             End If
 
         Catch ex As Exception
-            ' Any exception in the Try, including one from the service call or decompression, ends
-            ' in the count-range message below.
+            ' An exception from the service call or decompression is shown as is; any other
+            ' exception in the Try ends in the count-range message below.
+            If bCalling Then
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "RIAA")
+                Exit Sub
+            End If
             bFailed = True
         Finally
             NotWorking()
