@@ -245,6 +245,7 @@ Partial Public Class AuditingFrm
 
     Private Sub cmdPull_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPull.Click
         Working()
+        Try
         txtApplicationKey.Text = Trim(txtApplicationKey.Text)
         ' An empty key box sends 0.
         Dim appKey As Integer = IIf(txtApplicationKey.Text = "", 0, txtApplicationKey.Text)
@@ -282,7 +283,12 @@ Partial Public Class AuditingFrm
         Else
             MessageBox.Show("There are no applications to pull.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-        NotWorking()
+        Catch ex As Exception
+            Dim evdelinEx As New RIAAException(ex)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            NotWorking()
+        End Try
 
     End Sub
 
