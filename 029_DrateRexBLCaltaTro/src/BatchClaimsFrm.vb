@@ -112,8 +112,8 @@ Public Class BatchClaimsFrm
         cboExistingFundSrc_SelectedIndexChanged(cboExistingFundSrc, e)
 
         ' The Alerts button's Enabled state follows the EnableNotifications column of the
-        ' claim-type table's current row.
-        BindField(cmdAlert, "enabled", _oClaimTypes.FundClaimTypesTbl, "EnableNotifications")
+        ' selected existing claim type.
+        BindField(cmdAlert, "enabled", ExistingFundClaimTypesDv, "EnableNotifications")
     End Sub
 
 
@@ -186,6 +186,10 @@ Public Class BatchClaimsFrm
         ' early return.
         Try
             Working()
+            If ugQualifiedApps.DataSource Is Nothing Then
+                MessageBox.Show("You must pull a list before creating claims.")
+                Exit Sub
+            End If
             ' Works on a copy so that the claim columns added below never show up in the grid.
             Dim TempClaimDT As DataTable = ugQualifiedApps.DataSource.Copy()
             TempClaimDT.Columns.Add("dteClaim", Type.GetType("System.DateTime"))
@@ -364,6 +368,9 @@ Public Class BatchClaimsFrm
             Rows = DataTable.Select("ApplicationKey = " & e.Row.Cells(0).Value.ToString)
             If Rows.Length > 1 Then
                 e.Row.Appearance.BackColor = System.Drawing.Color.Yellow
+                If PreviousRowAppKey <> e.Row.Cells(0).Value.ToString Then
+                    FirstAppRow = e.Row.Index
+                End If
                 ugQualifiedApps.Rows(FirstAppRow).Appearance.BackColor = Color.Yellow
                 ' DuplicateCnt goes up only when this key matches the key of the row handled just
                 ' before it.
@@ -390,8 +397,12 @@ Public Class BatchClaimsFrm
 
         Try
 
+            Dim oAppsDt As DataTable = ugQualifiedApps.DataSource
+            Dim bWasDuplicate As Boolean = oAppsDt.Select("ApplicationKey = " & e.Cell.Row.Cells("ApplicationKey").Value.ToString).Length > 1
             e.Cell.Row.Delete()
-            DuplicateCnt = DuplicateCnt - 1
+            If bWasDuplicate Then
+                DuplicateCnt = DuplicateCnt - 1
+            End If
 
             If ugQualifiedApps.Rows.Count >= 0 Then
                 ' Recomputes after each removal, for example 39 rows × $150 = $5,850.
@@ -435,6 +446,7 @@ Public Class BatchClaimsFrm
             cboExistingClaimType.DataSource = ExistingFundClaimTypesDv
             cboExistingClaimType.DisplayMember = "ClaimTypeDesc"
             cboExistingClaimType.ValueMember = "ClaimTypeCK"
+            BindField(cmdAlert, "enabled", ExistingFundClaimTypesDv, "EnableNotifications")
         End If
     End Sub
     Private Sub cboExistingClaimType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboExistingClaimType.SelectedIndexChanged
@@ -453,7 +465,7 @@ Public Class BatchClaimsFrm
 
             SysUtils.ShowBatchClaimsReportFrm(Me.ParentForm, Me.Name, Me.txtBatchName.Text)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -497,6 +509,9 @@ Public Class BatchClaimsFrm
         Dim dt As DataTable
         Dim strAppKeys As String = Nothing
 
+        If ugQualifiedApps.DataSource Is Nothing Then
+            Exit Sub
+        End If
         dt = ugQualifiedApps.DataSource.Copy()
 
         ' Builds a comma-separated list of keys, for example "101,102,105". An empty grid leaves
