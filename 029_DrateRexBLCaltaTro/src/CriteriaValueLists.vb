@@ -182,8 +182,9 @@ Public Class CriteriaValueLists
             _CriteriaList.Columns.Add("SelectedValuesDisplay", GetType(System.String))
         End If
         If Not _PossibleValues.Columns.Contains("IsSelected") Then
-            _PossibleValues.Columns.Add("IsSelected", GetType(System.Boolean))
-            _PossibleValues.Columns("IsSelected").DefaultValue = False
+            Dim oIsSelectedCol As DataColumn = New DataColumn("IsSelected", GetType(System.Boolean))
+            oIsSelectedCol.DefaultValue = False
+            _PossibleValues.Columns.Add(oIsSelectedCol)
         End If
         ' Converting to Integer - if you do this, use  the SUM function for the child parent relation in the SelectedCount computed below
         If Not _PossibleValues.Columns.Contains("IsSelected_Int") Then
@@ -227,9 +228,9 @@ Public Class CriteriaValueLists
                         Next
                     End If
                 End If
-                ' Choosing any real value clears the ignore row. This dereferences oIgnoreRow, so
-                ' every criteria reaching here needs a Value -1 row.
-                If e.Row IsNot oIgnoreRow Then oIgnoreRow("IsSelected") = False
+                ' Choosing any real value clears the ignore row, when the criteria has a Value -1
+                ' row.
+                If oIgnoreRow IsNot Nothing AndAlso e.Row IsNot oIgnoreRow Then oIgnoreRow("IsSelected") = False
 
                 ' A criteria never ends a change with nothing selected. Its default value is
                 ' selected again.
