@@ -188,6 +188,7 @@ Partial Public Class InterviewQuestionsFrm
                 CloseIt = MessageBox.Show("Changes were not successfully saved, do you still want to close and lose your changes?", "EVDELIN Monitoring", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes
             End If
         End If
+        _ClosingFromCode = CloseIt
         If CloseIt Then Me.Close()
     End Sub
 
@@ -204,9 +205,13 @@ Partial Public Class InterviewQuestionsFrm
                 Case Windows.Forms.DialogResult.Yes
                     If DoSave(False) Then
                         Me.Close()
+                    Else
+                        _ClosingFromCode = False
                     End If
                 Case Windows.Forms.DialogResult.No
                     Me.Close()
+                Case Else
+                    _ClosingFromCode = False
             End Select
         Else
             Me.Close()
