@@ -1223,7 +1223,7 @@ Public Class MonitorFrm
     ''' <summary>
     ''' A new session must have its applications pulled before it can be saved, so the user is
     ''' offered a pull first. Returns True only if the pull, when needed, and the save both succeed.
-    ''' A save exception is caught here and shows up only as False.
+    ''' A save exception is caught here, shown to the user, and returned as False.
     ''' </summary>
     Private Function DoSave() As Boolean
         Dim ok As Boolean = True
@@ -1251,7 +1251,8 @@ Public Class MonitorFrm
                 _Monitor.CurrentSession.Save()
 
             Catch ex As Exception
-                ' The exception is not shown here. The caller only learns that the save failed.
+                ' The exception is shown here. The caller also learns that the save failed.
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 savedOK = False
 
             End Try
@@ -1320,6 +1321,7 @@ Public Class MonitorFrm
             'no changes, just close
             Me.Close()
         End If
+        _ClosingFromCode = False
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -1349,6 +1351,7 @@ Public Class MonitorFrm
             'no changes, just close
             Me.Close()
         End If
+        _ClosingFromCode = False
     End Sub
 
     ''' <summary>
@@ -1411,10 +1414,14 @@ Public Class MonitorFrm
 
 
     ''' <summary>
-    ''' This reads the current criteria row without checking the count, so at least one criteria row
-    ''' must exist when it is called.
+    ''' This reads the current criteria row. When the criteria list has no rows, the values grid is
+    ''' cleared instead.
     ''' </summary>
     Private Sub MoveCriteria()
+        If _CriteriaCurrencyMgr.Count = 0 Then
+            grdCriteriaValues.DataSource = Nothing
+            Return
+        End If
         ' CriteriaCodeKey selects which criterium, with its selectable values, fills the values
         ' grid.
         Dim CriteriaID As Integer = CType(CType(_CriteriaCurrencyMgr.Current, DataRowView).Item("CriteriaCodeKey"), Integer)
