@@ -116,7 +116,7 @@ Public Class SendMessageFrm
                 nAgencyKey = CInt(Me.cboAgencyKey.Value)
             End If
 
-            ' The returned flag reports whether the send succeeded; when it is False, nothing is
+            ' The returned flag reports whether the send succeeded; when it is False, an error is
             ' shown and the form keeps its contents.
             bSent = DrateRex.BL.CymeNia.RIAAWServiceProxy.SendAMessage( _
                       nAgencyKey, oUser.UserKey, Now().Date, CDate(Me.txtExpires.Value), Me.txtSubject.Text, Me.txtMessage.Text)
@@ -132,6 +132,8 @@ Public Class SendMessageFrm
                 Else
                     Me.Close()
                 End If
+            Else
+                MessageBox.Show("The message was not sent. Please try again.", "Send a Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
         Catch ex As Exception
