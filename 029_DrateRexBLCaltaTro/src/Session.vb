@@ -111,9 +111,9 @@ Partial Public Class Monitor
         End Property
         Public ReadOnly Property IsNew() As Boolean
             Get
-                ' A key of zero is not new by this test, yet LoadSessionData builds it from the
+                ' A key of zero is new by this test, as LoadSessionData builds it from the
                 ' template like a negative key.
-                Return (_SessionKey < 0)
+                Return (_SessionKey <= 0)
             End Get
         End Property
         Public ReadOnly Property IsExisting() As Boolean
