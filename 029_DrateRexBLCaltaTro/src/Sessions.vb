@@ -55,7 +55,7 @@ Partial Public Class Monitor
                 Return _NeedsSaved
             End Get
             Set(ByVal Value As Boolean)
-                _NeedsSaved = False
+                _NeedsSaved = Value
             End Set
         End Property
 #End Region
