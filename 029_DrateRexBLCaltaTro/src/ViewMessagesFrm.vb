@@ -122,8 +122,8 @@ Public Class ViewMessagesFrm
                             Case Else
                                 col.Hidden = True
                         End Select
-                        ' Cells cannot be edited or entered, so a click only activates its row.
-                        col.CellActivation = Infragistics.Win.UltraWinGrid.Activation.Disabled
+                        ' Cells cannot be edited, so a click only activates its row.
+                        col.CellActivation = Infragistics.Win.UltraWinGrid.Activation.NoEdit
                     End While
                 End With
             End With
