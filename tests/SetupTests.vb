@@ -41,6 +41,8 @@ Public Class SetupTests
         oNew.IsHeatingFuel = True
         oNew.IsActive = True
         oNew.AccountNumberMask = "####-####"
+        ' A five-digit zip without Zip4 is taken as it is.
+        oNew.ZipCode = "47429"
         Dim bCompleted, bNewVendor As Boolean
 
         oVendors.Save(0, bCompleted, bNewVendor)
@@ -53,6 +55,7 @@ Public Class SetupTests
         Assert.True(oSaved.IsHeatingFuel)
         Assert.Equal(1, oSaved.EAPVendorMasterKey)
         Assert.Equal("####-####", oSaved.AccountNumberMask)
+        Assert.Equal("47429", oSaved.ZipCode)
     End Sub
 
     <Fact>
