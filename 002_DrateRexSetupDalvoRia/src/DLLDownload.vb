@@ -111,7 +111,7 @@ Public Class DLLDownload
 
                 iAgencyKey = CInt(oAppSettings.GetValue("agencykey"))
 
-                sPermDLLs = CStr(oAppSettings.GetValue("permanentedlls"))
+                sPermDLLs = oAppSettings.GetValue("permanentedlls")
 
                 oNewAppFilesDir = New System.IO.DirectoryInfo(sNewAppFilesPath)
                 oOldAppFilesDir = New System.IO.DirectoryInfo(sOldAppFilesPath)
@@ -476,7 +476,7 @@ Friend Class DLLProxy
                     oDLLs.SetValue(New RIAADLLFile, iCtr)
 
                     With oDLLs(iCtr)
-                        .FilePath = CStr(oDLLFile.FilePath)
+                        .FilePath = oDLLFile.FilePath
                         .FileBytes = oDLLFile.FileBytes
                         .CheckSum = oDLLFile.CheckSum
                         iCtr = iCtr + 1
