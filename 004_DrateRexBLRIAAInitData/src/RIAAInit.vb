@@ -11,7 +11,6 @@ Public Class RIAAInit
         ' this cast throw.
         Dim ri As RIAAIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
         Dim bOfflineMode As Boolean = False
-        Dim dd As New DataDownload
 
 
         '---------------------------------------------------------------------
