@@ -210,21 +210,19 @@ Public Class VendorSource
     ''' </summary>
     Public ReadOnly Property AllVendors(AgencyKey As Integer) As List(Of Vendor)
         Get
-            Dim oAllVendors As New List(Of Vendor)(From v In Vendors.OfType(Of Vendor)()
+            Return New List(Of Vendor)(From v In Vendors.OfType(Of Vendor)()
                                          Where v.AgencyKey = AgencyKey AndAlso v.IsActive
                                          Order By v.VendorName
                                      )
-            Return oAllVendors
         End Get
     End Property
 
     Public ReadOnly Property ElectricVendors(AgencyKey As Integer) As List(Of Vendor)
         Get
-            Dim oElectricVendors As List(Of Vendor) = New List(Of Vendor)(From v In Vendors.OfType(Of Vendor)()
+            Return New List(Of Vendor)(From v In Vendors.OfType(Of Vendor)()
                                          Where v.AgencyKey = AgencyKey AndAlso v.IsActive AndAlso v.IsElectric
                                          Order By v.VendorName
                                      )
-            Return oElectricVendors
         End Get
     End Property
 
@@ -393,7 +391,6 @@ Public Class VendorSource
 
     Private Sub AddBlankRow()
         Dim oColumns(0) As DataColumn
-        Dim oColumn As DataColumn
         Dim oDR As DataRow
         Dim oDRFind As DataRow
         Try
@@ -417,7 +414,6 @@ Public Class VendorSource
                 oDR = oDRFind
             End If
         Finally
-            oColumn = Nothing
             oDR = Nothing
         End Try
 
