@@ -121,7 +121,6 @@ Public Class VendorFrm
         Dim bIsSuccessful As Boolean = False
         ' Read before saving so it still holds the typed name after the reload.
         Dim sVendorName As String = txtVenName.Text
-        Dim cancelEvent As New System.ComponentModel.CancelEventArgs
 
         Try
             Working()
