@@ -143,13 +143,13 @@ Public Class AnnualBudgetCollection
 
 
     Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
-        If oldValue <> newValue Then
+        If Not oldValue Is newValue Then
             Dim oldObject As AnnualBudget = CType(oldValue, AnnualBudget)
             Dim newObject As AnnualBudget = CType(newValue, AnnualBudget)
             ' Moves the back-reference from the replaced budget to the new one.
             oldObject.AnnualBudgetCollection = Nothing
             newObject.AnnualBudgetCollection = Me
-            OnListChanged(New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemAdded, index))
+            OnListChanged(New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemChanged, index))
         End If
     End Sub
 

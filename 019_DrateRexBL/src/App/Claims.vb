@@ -148,12 +148,12 @@ Namespace App
 
         Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
             ' A set with the same instance raises no event and leaves the application link alone.
-            If oldValue <> newValue Then
+            If Not oldValue Is newValue Then
                 Dim oOldClaim As Claim = CType(oldValue, Claim)
                 Dim oNewClaim As Claim = CType(newValue, Claim)
                 oOldClaim.Application = Nothing
                 oNewClaim.Application = _oMyApplication
-                OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+                OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
             End If
         End Sub 'OnSetComplete
 
