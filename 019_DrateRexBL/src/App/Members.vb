@@ -412,7 +412,7 @@ Namespace App
                 oNewMember = CType(newValue, Member)
                 oOldMember.Application = Nothing
                 oNewMember.Application = _oMyApplication
-                OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+                OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
             End If
         End Sub
 

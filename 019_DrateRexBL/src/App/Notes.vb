@@ -115,7 +115,7 @@ Public Class Notes
         oldNote.Application = Nothing
         newNote.Application = _oMyApplication
 
-        Me.OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+        Me.OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
     End Sub
 #Region "Set IBINDINGLIST DEFAULTS AND SUCCH"
     Public ReadOnly Property AllowEdit() As Boolean Implements System.ComponentModel.IBindingList.AllowEdit

@@ -343,7 +343,7 @@ Namespace App
 
     Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
       If oldValue IsNot newValue Then
-        OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+        OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
       End If
     End Sub
 

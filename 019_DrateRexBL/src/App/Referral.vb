@@ -260,7 +260,7 @@ Public Class Referrals
         newReferral = CType(newValue, Referral)
         oldReferral.Application = Nothing
         newReferral.Application = _oMyApplication
-        Me.OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+        Me.OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
     End Sub
 #Region "Set IBINDINGLIST DEFAULTS AND SUCCH"
     Public ReadOnly Property AllowEdit() As Boolean Implements System.ComponentModel.IBindingList.AllowEdit
