@@ -133,4 +133,22 @@ Public Class ApplicationRulesTests
         Assert.Equal({"The HOH's gender is not specified."}, Rules(oMissing).Except(Rules(oGood)))
     End Sub
 
+    <Fact>
+    Public Sub ACFLProgramNeedsBothTheYearBuiltAndTheElectricAccountNumber()
+        Dim oUser As RIAAIdentity = SignIn()
+        Dim oApp As App.Application = NewApplication(oUser, "301660006")
+        Const sRule As String = "If CFL Program is checked, year built and an electric account number are required."
+
+        ' The program checked with the year built given but no electric account number.
+        oApp.VendorSponsoredProgramKey = 1
+        oApp.YearDwellingBuilt = 1990
+        oApp.ElectricAccountNumber = ""
+        oApp.ReValidate()
+        Assert.Contains(sRule, Rules(oApp))
+
+        oApp.ElectricAccountNumber = "E-1990"
+        oApp.ReValidate()
+        Assert.DoesNotContain(sRule, Rules(oApp))
+    End Sub
+
 End Class
