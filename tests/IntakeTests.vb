@@ -272,8 +272,15 @@ Public Class IntakeTests
             .Item("Description") = "Intake" : .Item("AssessmentTypeKey") = 1 : .Item("FDMatrixLifeAreaKey") = 1
             .Item("FDMatrixThresholdKey") = 2 : .Item("Points") = 1 : .Item("Note") = "Behind on rent"
         End With
+        ' A second life area of the same new assessment: the key of the assessment comes back.
+        dtAssessment.Rows.Add(dtAssessment.NewRow())
+        dtAssessment.Rows(1).ItemArray = dtAssessment.Rows(0).ItemArray
+        With dtAssessment.Rows(1)
+            .Item("FDMatrixLifeAreaKey") = 2 : .Item("Note") = "Heat shut off"
+        End With
 
         Dim nAssessmentKey As Integer = oFD.SaveFDMatrixAssessment(dtAssessment)
+        Assert.True(nAssessmentKey > 0)
         Dim nPlanKey As Integer = oFD.SaveNewActionPlan(-1, 1501, #11/21/2025#, 1, 0, 1, 3, 1)
         Dim dtGoals As DataTable = oFD.LoadActionPlanGoalsData(nPlanKey)
         dtGoals.Rows.Add(dtGoals.NewRow())
