@@ -132,14 +132,14 @@ Public Class Matrix
             End If
 
             For Each oMember In _oMyApp.Members
-                If oMember.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(20).ToString) >= 0 Or _
-                oMember.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(29).ToString) >= 0 Then
+                If oMember.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeEmploymentEarnings).ToString) >= 0 Or _
+                oMember.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeSelfEmployment).ToString) >= 0 Then
                     bInSSI = True
                 End If
             Next
             ' The head of household is tested as well as the members.
-            If _oMyApp.HOH.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(20).ToString) >= 0 Or _
-            _oMyApp.HOH.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(29).ToString) >= 0 Then
+            If _oMyApp.HOH.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeEmploymentEarnings).ToString) >= 0 Or _
+            _oMyApp.HOH.IncomeTypeKeysString.IndexOf(_oMyApp.Codes.KeyByInternalID(Codes.CommonInternalIDs.IncomeSelfEmployment).ToString) >= 0 Then
                 bInSSI = True
             End If
             Dim oRows() As DataRow
