@@ -264,7 +264,7 @@ Public Class DataDownload
     End Sub
     ''' <summary>
     ''' Two service results are merged into one DataSet and saved as a single file with its schema.
-    ''' The file therefore always holds both tables from the same run.
+    ''' A table the server reports unchanged is taken from the old file.
     ''' </summary>
     Public Shared Sub MatrixData(Optional ByVal ForceDownload As Boolean = False)
         Dim bData, bData1, bData2 As Byte()
@@ -273,12 +273,15 @@ Public Class DataDownload
         bData1 = RIAAWServiceProxy.getMatrix(ForceDownload)
 
         bData2 = RIAAWServiceProxy.getFamilyDevelopmentMatrix(ForceDownload)
-        ' Nothing = unchanged on the server: the old file stays, as in the other downloads.
-        If bData1 Is Nothing OrElse bData2 Is Nothing Then Exit Sub
+        ' Nothing = unchanged on the server: the old file stays, as in the other downloads. When
+        ' only one of the two changed, the other table is taken from the old file.
+        If bData1 Is Nothing AndAlso bData2 Is Nothing Then Exit Sub
 
         Dim ds As DataSet = New DataSet()
-        ds.Merge(Utils.Compression.DecompressDataTable(bData1, ""))
-        ds.Merge(Utils.Compression.DecompressDataTable(bData2, ""))
+        Dim oOld As DataSet = Nothing
+        If bData1 Is Nothing OrElse bData2 Is Nothing Then oOld = Utils.Compression.DecompressDataSet(fName)
+        If bData1 Is Nothing Then ds.Merge(oOld.Tables(0)) Else ds.Merge(Utils.Compression.DecompressDataTable(bData1, ""))
+        If bData2 Is Nothing Then ds.Merge(oOld.Tables("FamilyDevelopmentSupportMatrix")) Else ds.Merge(Utils.Compression.DecompressDataTable(bData2, ""))
         bData = Utils.Compression.CompressDataSet(ds, XmlWriteMode.WriteSchema)
 
         LogAction(sLogfilePath, "matrix end wx")
