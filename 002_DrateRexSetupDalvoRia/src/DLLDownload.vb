@@ -512,8 +512,10 @@ Friend Class DLLProxy
         c = Chr(ERRDELIMITER)
 
         If sMess.IndexOf(Chr(ERRDELIMITER)) <> -1 Then
-            sMess = sMess.Substring(sMess.IndexOf(c) + 1, _
-                        (sMess.LastIndexOf(c) - (sMess.IndexOf(c) + 1)))
+            iFirstLoc = sMess.IndexOf(c)
+            iLastLoc = sMess.LastIndexOf(c)
+            If iLastLoc = iFirstLoc Then iLastLoc = sMess.Length
+            sMess = sMess.Substring(iFirstLoc + 1, iLastLoc - (iFirstLoc + 1))
             Throw New ApplicationException(sMess)
         Else
             Throw ex
