@@ -73,9 +73,9 @@ Public Class RIAALogInfoException
     Private oDR As DataRow
     ''' <summary>
     ''' Field initializers run before each constructor body. If the current principal's identity
-    ''' is not an RIAAIdentity, this cast throws and the exception object is never created.
+    ''' is not an RIAAIdentity, this is Nothing and nothing is sent to the log service.
     ''' </summary>
-    Private oUser As RIAAIdentity = CType(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
+    Private oUser As RIAAIdentity = TryCast(System.Threading.Thread.CurrentPrincipal.Identity, Security.RIAAIdentity)
     Public Sub New(ByVal Message As String, ByVal Details As String)
         MyBase.New(Message)
         ' This stays outside the Try: the columns must exist before the row is filled. NewRow
