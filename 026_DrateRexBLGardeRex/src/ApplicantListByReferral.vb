@@ -88,7 +88,7 @@ Public Class ApplicantListByReferral
             oApplicantReports.PrintApplicantListByReferralReport(Me.ParentForm)
             Exit Try
         Catch oEx As Exception
-            MessageBox.Show(oEx.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            MessageBox.Show(Me, oEx.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         Finally
             Me.NotWorking()
         End Try

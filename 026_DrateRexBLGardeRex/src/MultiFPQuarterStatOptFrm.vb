@@ -115,7 +115,7 @@ Public Class MultiFPQuarterStatOptFrm
             Working()
             oClientReports.PrintMultiFPStatisticsReport(oParentForm, oReportName, dStartdt, dEnddt, cboProgramYear.SelectedValue, txtDistributeAC.Text, txtDistributeFan.Text, txtDonateAC.Text, txtDonateFan.Text, txtInvRemainAC.Text, txtInvRemainFan.Text, txtPurchAC.Text, txtPurchFan.Text, spnQuarter.Text)
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
+            MessageBox.Show(Me, ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         End Try
         ' Runs after success and after a shown error alike, since every Exception is caught above.
         NotWorking()

@@ -194,9 +194,8 @@ Public Class QuarterStatOptFrm
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "EVDELIN", MessageBoxButtons.OK, _
-                 MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
-                 MessageBoxOptions.DefaultDesktopOnly)
+            MessageBox.Show(Me, ex.Message, "EVDELIN", MessageBoxButtons.OK, _
+                 MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         End Try
         ' This runs after both success and a caught error, because it sits outside the Try.
         Me.NotWorking()
