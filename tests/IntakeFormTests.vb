@@ -640,7 +640,7 @@ Public Class IntakeFormTests
 
     <Fact>
     Public Sub AFamilyDevelopmentAssessmentAddedInEditModeIsSavedWithTheApplication()
-        Dim oShown As New List(Of String), sOpened As String = Nothing
+        Dim oShown As New List(Of String), sOpened As String = Nothing, aAreas As New List(Of Integer)
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown),
               oAssess As Timer = WhenShown("MatrixAssessmentFrm",
                 Sub(oFrm)
@@ -663,18 +663,35 @@ Public Class IntakeFormTests
             ' Edited again, the Edit button of 1502's stored assessment opens it with its area's threshold.
             Raise(oForm.Controls.Find("cmdEdit", True)(0), "OnClick")
             WaitForValidation(oForm)
+            Dim oList As DataGridView = oForm.Controls.Find("FDAssessmentgrd", True)(0).Controls.OfType(Of DataGridView)().First()
             Using oOpened As Timer = WhenShown("MatrixAssessmentFrm",
                 Sub(oFrm)
                     ClickRow(oFrm.Controls.Find("grdLifeAreas", True)(0).Controls.OfType(Of DataGridView)().First(), 0, MouseButtons.Left)
                     sOpened = oFrm.Controls.Find("cboMatrixScore", True)(0).Text
+                    aAreas.Add(CType(oFrm.Controls.Find("grdLifeAreas", True)(0), UltraGrid).Rows.Count)
+                    Raise(oFrm.Controls.Find("cmdSave", True)(0), "OnClick")
                     oFrm.Close()
                 End Sub)
-                Dim oList As DataGridView = oForm.Controls.Find("FDAssessmentgrd", True)(0).Controls.OfType(Of DataGridView)().First()
                 ClickRow(oList, 0, MouseButtons.Left, "Edit")
             End Using
+            ' Opened again, the saved assessment gets another score for its first area and is closed
+            ' with the window's X; the assessment opens once more with all its areas.
+            For Each nScore As Integer In {4, -1}
+                Dim nPick As Integer = nScore
+                Using oAgain As Timer = WhenShown("MatrixAssessmentFrm",
+                    Sub(oFrm)
+                        ClickRow(oFrm.Controls.Find("grdLifeAreas", True)(0).Controls.OfType(Of DataGridView)().First(), 0, MouseButtons.Left)
+                        aAreas.Add(CType(oFrm.Controls.Find("grdLifeAreas", True)(0), UltraGrid).Rows.Count)
+                        If nPick >= 0 Then Enter(oFrm.Controls.Find("cboMatrixScore", True)(0), "SelectedIndex", nPick)
+                        oFrm.Close()
+                    End Sub)
+                    ClickRow(oList, 0, MouseButtons.Left, "Edit")
+                End Using
+            Next
             oForm.Dispose()
         End Using
         Assert.Equal("10 - Thriving", sOpened)
+        Assert.Equal({aAreas(0), aAreas(0), aAreas(0)}, aAreas)
 
         Assert.Empty(oShown)
         ' The application's assessments as the form lists them when the application is opened again.
