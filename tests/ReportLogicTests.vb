@@ -283,4 +283,22 @@ Public Class ReportLogicTests
         Assert.True(oFailed.Count = 0, String.Join(vbLf, oFailed))
     End Sub
 
+    <Fact>
+    Public Sub TheBenefitsByPovertyReportAsksForAWholePovertyPercentage()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String), oTexts As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = CloseMessageBoxes(oShown), oReader As Timer = IntakeFormTests.ReadReports(oTexts)
+            oMain.Show()
+            ReportFrms.ShowBenefitsFrm(oMain, "rptBenefitsbyPovertyReport")
+            Dim oForm As Form = oMain.MdiChildren.Single()
+            CType(oForm.Controls.Find("ddlFundingProgram", True)(0), ComboBox).SelectedIndex = 0
+            For Each sPercent As String In {"abc", "150.5"}
+                oForm.Controls.Find("txtVariable", True)(0).Text = sPercent
+                CType(oForm.Controls.Find("cmdRunRpt", True)(0), Button).PerformClick()
+            Next
+        End Using
+        Assert.Equal(Enumerable.Repeat("Invalid Poverty Percentage: Please input a whole number for the Poverty Percentage", 2), oShown)
+        Assert.Empty(oTexts)
+    End Sub
+
 End Class
