@@ -142,11 +142,11 @@ Public Class RIAAWServiceProxy
     ''' serializable, or Serialize throws.
     ''' </summary>
     Private Shared Function GetUserData() As Byte()
-        Dim b1 As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        Dim st1 As New System.IO.MemoryStream
+        Dim oFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim oStream As New System.IO.MemoryStream
 
-        b1.Serialize(st1, oUser)
-        Return st1.ToArray()
+        oFormatter.Serialize(oStream, oUser)
+        Return oStream.ToArray()
     End Function
 
     ''' <summary>
