@@ -51,7 +51,7 @@ Public Class BenefitsFrm
         Dim ReportDT As DataTable
         Dim ProductionDate As String
 
-        'Step 1: Perform data validations.
+        'Perform data validations.
         If ddlFundingProgram.Text = "" Then
             MsgBox("Please select a funding program.", MsgBoxStyle.OkOnly, "Missing Funding Program")
             Exit Sub
@@ -87,7 +87,7 @@ Public Class BenefitsFrm
                     Rpt.Fields.Clear()
 
                     Rpt.Agency.Text = oUser.ActAsAgencyName.ToString().Trim()
-                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.ToString().Trim()
+                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.Trim()
                     Rpt.ReportDate.Text = ProductionDate
                     Rpt.StartDate.Text = Me.cboStartDt.Text
                     Rpt.EndDate.Text = Me.cboEndDt.Text
@@ -122,7 +122,7 @@ Public Class BenefitsFrm
                     Rpt.Fields.Clear()
 
                     Rpt.Agency.Text = oUser.ActAsAgencyName.ToString().Trim()
-                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.ToString().Trim()
+                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.Trim()
                     Rpt.ReportDate.Text = ProductionDate
                     Rpt.StartDate.Text = Me.cboStartDt.Text
                     Rpt.EndDate.Text = Me.cboEndDt.Text

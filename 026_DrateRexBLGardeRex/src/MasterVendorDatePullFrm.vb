@@ -70,7 +70,7 @@ Public Class MasterVendorDatePullFrm
     End Sub
 
     Private Sub OKBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBtn.Click
-        If MasterVendorCBO.Text.Trim.ToString = "" Then
+        If MasterVendorCBO.Text.Trim = "" Then
             MessageBox.Show("Please select a Vendor", "CFL Report", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Me.Cursor = Cursors.Default
             Exit Sub
