@@ -105,7 +105,7 @@ Public Class AddNewAppFrm
                 Me.Show()
 
             Catch ex As Exception
-                Dim x As New RIAAException(ex)
+                Dim rex As New RIAAException(ex)
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Show()
             Finally
@@ -165,7 +165,7 @@ Public Class AddNewAppFrm
             Next
             bInitialized = True
         Catch ex As Exception
-            Dim x As New RIAAException(ex)
+            Dim rex As New RIAAException(ex)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' Set even after a failure, so a broken layout is reported once and not retried.
