@@ -80,7 +80,9 @@ ByVal e As System.EventArgs) Handles lbCategoryCodes.SelectedIndexChanged
 				Call BindField(lbCodes, "DataSource", _oCodes, "Codes")
 				lbCodes.DisplayMember = "CodeName"
 				lbCodes.ValueMember = "CodeKey"
-				lbCodes.SelectedIndex = 0
+				If lbCodes.Items.Count > 0 Then
+					lbCodes.SelectedIndex = 0
+				End If
 			End If
 		Catch ex As Exception
 			Dim DbEx As New RIAAException(ex)
