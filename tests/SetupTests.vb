@@ -334,6 +334,26 @@ Public Class SetupTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CancelAnsweredToTheSavePromptOfFundingSourcesKeepsItOpenWithTheEdit()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            DrateRex.BL.MileRio.FundingSourcesV4.ShowFundingSources(oMain)
+            Dim oForm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "FundingSourcesV4")
+            CType(oForm.Controls.Find("lbFundPrograms", True)(0), ListBox).SelectedIndex = CType(oForm.Controls.Find("lbFundPrograms", True)(0), ListBox).FindStringExact("Monroe Local Fund")
+            oForm.Controls.Find("txtProgramDescription", True)(0).Text = "Edited " & sRun
+
+            ' Close asks to save; the user answers Cancel (the message box is closed).
+            CType(oForm.Controls.Find("cmdCancel", True)(0), Button).PerformClick()
+
+            Assert.Equal({"RIAA: Save Changes?"}, oShown)
+            Assert.False(oForm.IsDisposed)
+            Assert.Equal("Edited " & sRun, oForm.Controls.Find("txtProgramDescription", True)(0).Text)
+        End Using
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function
