@@ -120,10 +120,10 @@ Partial Public Class LineItemMgmtFrm
 
                     ' Only the first matching line item is used. With no match, the
                     ' descriptions stay empty.
-                    Dim linedItemdataRow As DataRow = Enumerable.FirstOrDefault(adminDataRows)
-                    If Not linedItemdataRow Is Nothing Then
-                        maintenanceRow("LineItemGroupDescription") = linedItemdataRow("LineItemGroupDescription")
-                        maintenanceRow("LineItemTypeDesc") = linedItemdataRow("LineItemTypeDesc")
+                    Dim lineItemDataRow As DataRow = Enumerable.FirstOrDefault(adminDataRows)
+                    If Not lineItemDataRow Is Nothing Then
+                        maintenanceRow("LineItemGroupDescription") = lineItemDataRow("LineItemGroupDescription")
+                        maintenanceRow("LineItemTypeDesc") = lineItemDataRow("LineItemTypeDesc")
                     End If
 
                 End If
