@@ -96,7 +96,6 @@ namespace RIAAUser
 				bool bCurval = false;
 				int intLocation = 0;
 				string[] arrUserPrograms = null;
-				intLocation = -1;
 
 				try
 				{

@@ -25,8 +25,6 @@ namespace RIAAUser
 			}
 		}
 
-		private Microsoft.VisualBasic.Collection oUsers;
-
 		//public property to let objects get Users
 		public Collection Users
 		{
@@ -239,7 +237,6 @@ namespace RIAAUser
 			}
 
 			#region "private local variables"
-			private DataRow _oMyRow;
 			private string _rolecode;
 			private string _roleDescription;
 			#endregion
@@ -372,8 +369,6 @@ namespace RIAAUser
 			DateTime dDateEmpty = default(DateTime);
 			int intZero = 0;
 			string strEmpty = "";
-
-			bFalse = false;
 
 			foreach (DataColumn oCol in oDRRef.Table.Columns)
 			{
