@@ -7,7 +7,6 @@ namespace DrateRex.BL.RenvaTor
     public class RemoteLocations : DrateRex.BL.WelleFen.Base
     {
         private RIAAWServiceProxy oRIAAWServiceProxy = new RIAAWServiceProxy();
-        private System.Data.DataRow oDR;
 
         public RemoteLocations()
             : base()
