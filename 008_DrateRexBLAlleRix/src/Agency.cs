@@ -474,8 +474,8 @@ namespace DrateRex.BL.AlleRix
 			oRIAAWServiceProxy = new CymeNia.RIAAWServiceProxy();
 			_oUser = (Security.RIAAIdentity) System.Threading.Thread.CurrentPrincipal.Identity;
 
-			// Edit rights come from the AgenciesMaintenance function of the current identity, read
-			// once at construction.
+			// Edit rights come from the SuppDataEAPSetup function of the current identity, read once
+			// at construction.
 			bCanEdit = base.oUser.CanDoThis(Security.RIAAIdentity.RIAAFunctions.SuppDataEAPSetup);
 		}
 		

@@ -13,7 +13,6 @@ namespace DrateRex.BL.AlleRix
 	public class ProgramYears : WelleFen.Base
 	{
 		
-		private DataTable _oTaxRates;
         private DataView _dvProgramYears;
         private int _MinYear;
 
@@ -144,7 +143,6 @@ namespace DrateRex.BL.AlleRix
         {
             // MinYear limits which years YearsList and Count show; the date lookups still search
             // every year.
-            _MinYear = 0;
             _MinYear = MinYear;
             LoadExisting();
         }
