@@ -14,8 +14,6 @@ namespace DrateRex.BL.RIAAActionsSetup
         DataRow _oMyRow;
         ActionsSupport _oParent;
 
-        string _sPassword = "";
-
         public int ActionKey { get { return Convert.ToInt32(_oMyRow["ActionKey"]); } set { _oMyRow["ActionKey"] = value; this.MarkDirty(); } }
         public int AgencyKey { get { return Convert.ToInt32(_oMyRow["AgencyKey"]); } set { _oMyRow["AgencyKey"] = value; this.MarkDirty(); } }
         /// <summary>

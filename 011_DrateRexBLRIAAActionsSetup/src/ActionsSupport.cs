@@ -13,7 +13,6 @@ namespace DrateRex.BL.RIAAActionsSetup
     public class ActionsSupport : Base
     {
 
-        Microsoft.VisualBasic.Collection _oActions;
         protected override Security.RIAAIdentity oUser
         {
             get
