@@ -53,7 +53,6 @@ namespace ZalvaRio
 
         public void LoadExisting(bool bShouldDownload = false)
         {
-            var _KeyColumns = new System.Data.DataColumn[1];
             System.Data.DataRow oMyRow;
             string strFile;
             try
@@ -73,7 +72,6 @@ namespace ZalvaRio
                 if (System.IO.File.Exists(strFile))
                 {
                     oMyData = GetDT(strFile, "");
-                    _KeyColumns[0] = oMyData.Columns["SSN"];
                     oMyDataCollection = new Collection();
                     foreach (System.Data.DataRow oRow in oMyData.Rows)
                     {
@@ -146,7 +144,6 @@ namespace ZalvaRio
         public bool RemoveRestrictedSSNFromList(int RestrictedSSNKey)
         {
             bool bOnLine = default;
-            var _KeyColumns = new System.Data.DataColumn[1];
             string FileName = AppPath + oUser["RestrictedSSN"];
             try
             {
