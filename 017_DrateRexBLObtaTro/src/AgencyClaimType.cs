@@ -98,7 +98,6 @@ namespace DrateRex.BL.ObtaTro
 #endregion
 
         System.Data.DataRow _oMyRow;
-        ClaimTypeSupport _oParent;
 
 #region "Constructors"
         public AgencyClaimType(System.Data.DataRow oRow)

@@ -123,7 +123,6 @@ namespace DrateRex.BL.ObtaTro
         public class FundClaimType : DrateRex.BL.WelleFen.Base
         {
             DataRow _oMyRow;
-            ClaimTypeSupport _oParent;
 
             public int EFPCTKey
             {
@@ -200,8 +199,6 @@ namespace DrateRex.BL.ObtaTro
             string sMasterFile = "";
             string sClaimTypeCKs = "";
             DataTable dtParam = new DataTable();
-            nClaimTypeCKAgencyClaimTypeKeyArray = new int[]{ 0, 0 };
-            nCount = 0;
 
             DataTable dtChanges = oMyData.GetChanges();
             // Clone copies only the schema; dtNew holds one row at a time for each service call.
