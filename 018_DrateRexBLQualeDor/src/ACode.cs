@@ -16,7 +16,6 @@ namespace DrateRex.BL.QualeDor
 
         private DataRow _oMyRow;
         private VariousCodesSupport _oParent;
-        private string _sPassword;
 
         #endregion
 
@@ -138,7 +137,6 @@ namespace DrateRex.BL.QualeDor
         /// </summary>
         public ACode(DataRow oRow, ref object oParent)
         {
-            _sPassword = "";
             _oParent = (VariousCodesSupport)oParent;
             _oMyRow = oRow;
         }

@@ -19,7 +19,6 @@ namespace DrateRex.BL.QualeDor
         private string _sSelectAllRowDesc;
         private bool _bHasIsSelectedField;
         private string _sIsSelectedFieldName;
-        private int[] _aKeys;
         private Hashtable _HashKeys;
         private bool _bFastArrayLoaded;
 
@@ -377,10 +376,6 @@ namespace DrateRex.BL.QualeDor
 
         private void LoadFastSearchArray()
         {
-            int nIdx = 0;
-            int nCnt = 0;
-            DataView Codes = null;
-
             LoadExisting();
             _HashKeys = new Hashtable();
             foreach (DataRow oRow in oMyData.Rows)

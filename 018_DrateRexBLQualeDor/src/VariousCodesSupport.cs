@@ -16,12 +16,6 @@ namespace DrateRex.BL.QualeDor
 	public class VariousCodesSupport : Base
 	{
 
-		#region " Class Variable Definition"
-
-		private Collection _oCodes;
-
-		#endregion 
-
 		#region " Interface/Connecting Functions"
 
 		protected override RIAAIdentity oUser {
@@ -71,10 +65,10 @@ namespace DrateRex.BL.QualeDor
                 oKeys[1] = oRow[2];
                 oOrigRow = oMyData.Rows.Find(oKeys);
 
-                oMyData.Rows.Find(oKeys).ItemArray = oRow.ItemArray;
+                oOrigRow.ItemArray = oRow.ItemArray;
                 // AcceptChanges makes the edited values the row's original values before the table
                 // is cloned and written out.
-                oMyData.Rows.Find(oKeys).AcceptChanges();
+                oOrigRow.AcceptChanges();
                 oClonedRow = CloneRow(oRow);
 
                 //Send the data to the WebService
@@ -115,7 +109,6 @@ namespace DrateRex.BL.QualeDor
 		{
 			DataTable oTable = oMyData.Copy();
 			DataView oView = new DataView(oTable);
-			DataRow oRow;
 			DataRow[] Rows;
 			int CategoryKey;
 			int nIdx;
