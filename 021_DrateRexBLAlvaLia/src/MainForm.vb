@@ -2066,7 +2066,7 @@ Public Class MainForm
                 oUser.ActAsAgencyName = CStr(IIf(IsDBNull(oView(0).Row("AgencyName")), "", oView(0).Row("AgencyName")))
                 oUser.AAANumber = CStr(IIf(IsDBNull(oView(0).Row("AAANmbr")), "", oView(0).Row("AAANmbr")))
                 oUser.MatrixAdder = CDbl(IIf(IsDBNull(oView(0).Row("MatrixAdder")), 0, oView(0).Row("MatrixAdder")))
-                Me.SetUserActAsAgencyDteFiscalStart(oUser)
+                Me.SetUserActAsAgencyDteFiscalStart()
             End If
 
             Try
@@ -2124,7 +2124,6 @@ Public Class MainForm
         Dim sSourceFontFolder As String
         sSourceFontFolder = Normetra.Utils.FileSystem.ApplicationPath
         Dim sFontFilename As String
-        sFontFilename = ""
 
 
         Dim sWinFolder As String = System.Environment.GetFolderPath(Environment.SpecialFolder.System)
@@ -2232,7 +2231,7 @@ Public Class MainForm
         ReportFrms.ShowBegEndDtSelFrm(Me, "rptClientProgramsReport")
     End Sub
 
-    Private Sub SetUserActAsAgencyDteFiscalStart(ByVal oObj As Object)
+    Private Sub SetUserActAsAgencyDteFiscalStart()
         Dim oProgYears As New AlleRix.ProgramYears
         oUser.ActAsAgencyDteFiscalStart = CDate(IIf(IsDBNull(oProgYears.StartDateofProgramYear(_oAgency.CurrentProgramYear)), 0, oProgYears.StartDateofProgramYear(_oAgency.CurrentProgramYear)))
     End Sub
