@@ -13,8 +13,6 @@ namespace SyraBex
         private System.Data.DataRow _oMyRow;
         private PovGuidelines _oParent;
 
-        private System.Data.DataTable _oPovertyEntries;
-
         public PovDetail(ref System.Data.DataRow oRow, ref PovGuidelines oParent)
         {
             _oMyRow = oRow;

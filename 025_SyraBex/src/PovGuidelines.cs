@@ -194,7 +194,7 @@ namespace SyraBex
             oRow["Amount"] = 0.0d;
             oRow["PerPerson"] = 0.0d;
             oRow["EffectiveDateString"] = "1/1/1900";
-            oRow["dteEffective"] = new DateTime(599266080000000000L);
+            oRow["dteEffective"] = new DateTime(1900, 1, 1);
             oMyData.Rows.Add(oRow);
             PovGuidelines oThis = this;
             oMyDataCollection.Add(new PovDetail(ref oRow, ref oThis));
@@ -256,9 +256,9 @@ namespace SyraBex
                 oRow["PovertyKey"] = -1;
                 oRow["Amount"] = 9570;
                 oRow["PerPerson"] = 3260;
-                oRow["dteEffective"] = new DateTime(599581440000000000L);
+                oRow["dteEffective"] = new DateTime(1901, 1, 1);
                 oRow["EffectiveDateString"] = "1/1/1901";
-                oRow["dteEffectiveEndDate"] = new DateTime(646602048000000000L);
+                oRow["dteEffectiveEndDate"] = new DateTime(2050, 1, 1);
                 {
                     var oThis = this;
                     return new PovDetail(ref oRow, ref oThis);
