@@ -242,14 +242,12 @@ Friend Class VendFundTrans
 	''' </summary>
 	Public Sub TransmittalResponse(ByVal sFileName As String)
 		Dim [oF] As New StreamReader(sFileName)
-		Dim sLine As String = "", sTrans As String = "", sBatch As String = "", sError As String, sLoan As String = ""
+		Dim sLine As String = "", sTrans As String = "", sBatch As String = "", sAccountNmbr As String = ""
 		Dim dDateOfDownload As Date
-		Dim dDateProcessed As Date
-		Dim sAccountNmbr As String, sVendorCode As String = "", sFirstName As String = "", sLastName As String = "", sHouseNmbr As String = "", sAddress As String = "", sCity As String = "", sPremiseCode As String = ""
+		Dim sVendorCode As String = "", sFirstName As String = "", sLastName As String = "", sHouseNmbr As String = "", sAddress As String = "", sCity As String = "", sPremiseCode As String = ""
 		Dim sResponseCode As String = "", sResponseDetail As String = ""
 		Dim sSSN As String = ""
-		Dim nClaimNumber As String
-		Dim nEAPKey As Integer = 0
+		Dim nRecordType As Integer = 0
 		Dim oVendorResponseRejectedDS As New VendorResponseDS
 		Dim oVendorResponseCorrectedDS As New VendorResponseDS
 		Dim oVendorResponseRow As DataRow
@@ -259,20 +257,19 @@ Friend Class VendFundTrans
 		Dim bHasError As Boolean = False
 		Dim objectsBuilder As New StringBuilder
 		Dim nClaimAmount As Double
-		Dim oReportVwr As ReportViewer
 
 		Try
 			Do
 				sLine = [oF].ReadLine
 
-				' Each line's first character is its record type, and nEAPKey holds the type last
+				' Each line's first character is its record type, and nRecordType holds the type last
 				' accepted. Allowed order: 1 first; 2 after 1 or 4; 6 after 2 or 3; 3 after 2, 6
 				' or 3; 4 after 3; 5 after 4. Types 7 and 8 are accepted anywhere. Any other line
 				' throws and the whole file is rejected.
-				If nEAPKey = 0 And Left(sLine, 1) = "1" Then
-					nEAPKey = 1
-				ElseIf (nEAPKey = 1 Or nEAPKey = 4) And Left(sLine, 1) = "2" Then
-					nEAPKey = 2
+				If nRecordType = 0 And Left(sLine, 1) = "1" Then
+					nRecordType = 1
+				ElseIf (nRecordType = 1 Or nRecordType = 4) And Left(sLine, 1) = "2" Then
+					nRecordType = 2
 					sTrans = Mid(sLine, 18, 15).Trim
 					sBatch = Mid(sLine, 7, 5)
 					' Characters 14-15, 12-13 and 16-17 are joined with slashes in that order.
@@ -280,17 +277,17 @@ Friend Class VendFundTrans
 					dDateOfDownload = CType(Mid(sLine, 14, 2) & "/" & Mid(sLine, 12, 2) & "/" & Mid(sLine, 16, 2), Date)
 					sVendorCode = (Mid(sLine, 26, 4))
 
-				ElseIf (nEAPKey = 2 Or nEAPKey = 3) And Left(sLine, 1) = "6" Then
-					nEAPKey = 6
+				ElseIf (nRecordType = 2 Or nRecordType = 3) And Left(sLine, 1) = "6" Then
+					nRecordType = 6
 					sFirstName = Mid(sLine, 2, 15).Trim
 					sLastName = Mid(sLine, 17, 15).Trim
 					sHouseNmbr = Mid(sLine, 32, 10).Trim
 					sAddress = Mid(sLine, 42, 25).Trim
 					sCity = Mid(sLine, 67, 9).Trim
 
-				ElseIf (nEAPKey = 2 Or nEAPKey = 6 Or nEAPKey = 3) And Left(sLine, 1) = "3" Then
-					nEAPKey = 3
-					sLoan = Mid(sLine, 18, 9).Trim
+				ElseIf (nRecordType = 2 Or nRecordType = 6 Or nRecordType = 3) And Left(sLine, 1) = "3" Then
+					nRecordType = 3
+					sAccountNmbr = Mid(sLine, 18, 9).Trim
 					sPremiseCode = Mid(sLine, 27, 7).Trim
 					sSSN = Mid(sLine, 45, 9).Trim
 					sResponseCode = Mid(sLine, 65, 1)
@@ -311,14 +308,14 @@ Friend Class VendFundTrans
 							.Item("HouseNmbr") = sHouseNmbr
 							.Item("Address") = sAddress
 							.Item("City") = sCity
-							.Item("AccountNmbr") = sLoan
+							.Item("AccountNmbr") = sAccountNmbr
 							.Item("PremiseCode") = sPremiseCode
 							.Item("SSN") = sSSN
 							.Item("ResponseCode") = sResponseCode
 							.Item("ResponseDetail") = sResponseDetail
 							.Item("ClaimAmount") = nClaimAmount
 							.Item("AgencyName") = oUser.ActAsAgencyName
-							.Item("AccountPremise") = sLoan & sPremiseCode
+							.Item("AccountPremise") = sAccountNmbr & sPremiseCode
 						End With
 						oVendorResponseCorrectedDS.Tables("VendorResponse").Rows.Add(oVendorResponseRow)
 					ElseIf (sResponseCode = "2") Then
@@ -328,7 +325,7 @@ Friend Class VendFundTrans
 						If sSSN = "" Then
 							'no SSN - look it up afterwards
 							bHasError = True
-							objectsBuilder.Append(sLoan & sPremiseCode & ",")
+							objectsBuilder.Append(sAccountNmbr & sPremiseCode & ",")
 						End If
 
 						' Codes not listed keep the raw ten-character detail text.
@@ -357,23 +354,23 @@ Friend Class VendFundTrans
 							.Item("HouseNmbr") = sHouseNmbr
 							.Item("Address") = sAddress
 							.Item("City") = sCity
-							.Item("AccountNmbr") = sLoan
+							.Item("AccountNmbr") = sAccountNmbr
 							.Item("PremiseCode") = sPremiseCode
 							.Item("SSN") = sSSN
 							.Item("ResponseCode") = sResponseCode
 							.Item("ResponseDetail") = sResponseDetail
 							.Item("ClaimAmount") = nClaimAmount
 							.Item("AgencyName") = oUser.ActAsAgencyName
-							.Item("AccountPremise") = sLoan & sPremiseCode
+							.Item("AccountPremise") = sAccountNmbr & sPremiseCode
 						End With
 						oVendorResponseRejectedDS.Tables("VendorResponse").Rows.Add(oVendorResponseRow)
 					End If
 
-				ElseIf nEAPKey = 3 And Left(sLine, 1) = "4" Then
-					nEAPKey = 4
+				ElseIf nRecordType = 3 And Left(sLine, 1) = "4" Then
+					nRecordType = 4
 
-				ElseIf nEAPKey = 4 And Left(sLine, 1) = "5" Then
-					nEAPKey = 5
+				ElseIf nRecordType = 4 And Left(sLine, 1) = "5" Then
+					nRecordType = 5
 
 				ElseIf sLine Is Nothing Or Left(sLine, 1) = "8" Or Left(sLine, 1) = "7" Then
 					'Ignore this line - It's the summary line of all claims.
@@ -447,7 +444,6 @@ Friend Class VendFundTrans
 
 
 		[oF] = Nothing
-		oReportVwr = Nothing
 		oVendorResponseRejectedDS.Dispose()
 		oVendorResponseCorrectedDS.Dispose()
 
@@ -470,7 +466,6 @@ Friend Class VendFundTrans
 								Optional ByVal nEAPVendorKey As Integer = 0, _
 								Optional ByVal dEndClaimDate As DateTime = #1/1/1900#) As Integer
 
-		Dim oReportVwr As New ReportViewer
 		Dim oReport As New rpMoratoriumReport
 		Dim dDate As String = ""
 		'Call the server to see if CreateTransmittal is okay.
@@ -537,7 +532,6 @@ Friend Class VendFundTrans
 								Optional ByVal nEAPVendorKey As Integer = 0, _
 								Optional ByVal dEndClaimDate As DateTime = #1/1/1900#) As Integer
 
-		Dim oReportVwr As New ReportViewer
 		Dim oReport As New rptTransmittalsReport
 		Dim dDate As String = ""
 		'Call the server to see if CreateTransmittal is okay.
