@@ -23,7 +23,7 @@ Public Class TransmittalActivator
             For lngLoop = 0 To intUpperMost
                 'For each child in parent form
                 If oParent.MdiChildren(lngLoop).Name = "VendFundTransFrm" Then
-                    'If child loops through find a Search Form
+                    'If a transmittals form is already
                     'loaded, save it as the form to display
                     oTransFrm = oParent.MdiChildren(lngLoop)
                     'Exit the for statement, we do not need to 
@@ -116,7 +116,7 @@ Public Class TransmittalActivator
             For lngLoop = 0 To intUpperMost
                 'For each child in parent form
                 If TypeOf oParent.MdiChildren(lngLoop) Is VendFundMoratoriumFrm Then
-                    'If child loops through find a Search Form
+                    'If a moratorium form is already
                     'loaded, save it as the form to display
                     oTransFrm = oParent.MdiChildren(lngLoop)
                     'Exit the for statement, we do not need to 

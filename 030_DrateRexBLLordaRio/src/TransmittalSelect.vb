@@ -221,7 +221,6 @@ Friend Class TransmittalSelect
     End Sub
 
     Private Sub TransmittalBatch()
-        Dim LabelsSuccessful As Boolean = True
         If Not IsNumeric(txtSelect.Text) Then
             MessageBox.Show("Please enter a valid Batch Number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
@@ -246,7 +245,6 @@ Friend Class TransmittalSelect
     End Sub
 
     Private Sub MoratoriumBatch()
-        Dim LabelsSuccessful As Boolean = True
         If Not IsNumeric(txtSelect.Text) Then
             MessageBox.Show("Please enter a valid Batch Number", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
