@@ -446,8 +446,6 @@ Public Class EDIGeneration
             oAgency.LoadExisting(False)
         Catch ex As Exception
 
-        Finally
-
         End Try
 
         oSB.Append("3")

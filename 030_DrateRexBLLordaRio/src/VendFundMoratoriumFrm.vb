@@ -8,14 +8,10 @@ Imports DrateRex.BL.Security
 ''' </summary>
 Friend Class VendFundMoratoriumFrm
     Inherits DrateRex.BL.LordaRio.VendFundTransFrm
-#Region "Declarations"
-    Dim oParent As System.Windows.Forms.Form
-#End Region
 #Region "Methods"
     Public Sub New(ByRef Parent As System.Windows.Forms.Form)
         MyBase.New(Parent)
         InitializeComponent()
-        Me.oParent = Parent
         Me.Text = "Funding Sources"
 
         ' Assumes the base form's option set already has at least two items. Only the labels
