@@ -301,7 +301,6 @@ Public Class MainForm
 #End Region
 
 
-    Private _oMsgStack As New SortedList
     Private _oBase As New VendorSource
     Private oClientReports As New ClientReports
     Private oApplicantReports As New ApplicantReports
