@@ -105,16 +105,22 @@ namespace DrateRex.BL.AlleRix
 			if (bAttemptDownload)
 			{
 				// Do NOT allow gateway errors to interrupt the refresh.
+				byte[] aOldData = null;
 				try
 				{
 					// Only attempt if online, so always delete the local data now.
 					if (System.IO.File.Exists(sFileName))
+					{
+						aOldData = System.IO.File.ReadAllBytes(sFileName);
 						System.IO.File.Delete(sFileName);
+					}
 					
 					DrateRexData.DataDownload.ProgramYears(false);
 				}
 				catch (DrateRex.BL.IsNotOnlineException ex)
 				{
+					if (aOldData != null && !System.IO.File.Exists(sFileName))
+						System.IO.File.WriteAllBytes(sFileName, aOldData);
 				}
 			}
 			

@@ -356,13 +356,17 @@ Public Class FundingSource
         If bAttemptDownload = True Then
             ' Being offline is not an error here: the disk load below still runs. Other download
             ' failures propagate.
+            Dim OldBytes() As Byte = Nothing
             Try
                 If IO.File.Exists(sPathToData) = True Then
+                    OldBytes = IO.File.ReadAllBytes(sPathToData)
                     IO.File.Delete(sPathToData)
                 End If
                 DataDownload.FundProgramsData(False)
             Catch ex As IsNotOnlineException
-
+                If OldBytes IsNot Nothing AndAlso Not IO.File.Exists(sPathToData) Then
+                    IO.File.WriteAllBytes(sPathToData, OldBytes)
+                End If
             End Try
         End If
         'Load the data from disk
