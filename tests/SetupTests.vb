@@ -376,6 +376,27 @@ Public Class SetupTests
         Assert.Equal(2, oReread.oBudgets.Count)
         Assert.Equal(12500.0, oReread.oBudgets(1).TANFBudget)
         Assert.Equal(40000.0, oReread.oBudgets(1).NonTANFBudget)
+
+        ' The county's row edited alone, its totals row left as it was, is saved too; then put back.
+        For Each nNonTANF As Double In {39000, 40000}
+            oReread.oBudgets(1).NonTANFBudget = nNonTANF
+            oReread.Save(2)
+            Dim oAgain As New DrateRex.BL.DalvoNex.CountyBudgetSupport
+            oAgain.LoadExisting(True)
+            oAgain.dsdataview(2, 2026)
+            Assert.Equal(nNonTANF, oAgain.oBudgets(1).NonTANFBudget)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ATaxRateIsFoundAgainAfterADateWithoutOne()
+        SignIn(2, "worker", "riaa")
+        Dim oRates As New DrateRex.BL.DalvoNex.TaxRates
+        ' The sample rate is in effect from 2008 on; 2000 has none.
+        Dim fRate As Single = oRates(New Date(2026, 1, 15))
+        Assert.Equal(0.0F, oRates(New Date(2000, 1, 15)))
+        Assert.NotEqual(0.0F, fRate)
+        Assert.Equal(fRate, oRates(New Date(2026, 6, 15)))
     End Sub
 
     <Fact>
