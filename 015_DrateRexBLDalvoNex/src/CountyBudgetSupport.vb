@@ -51,8 +51,7 @@ Public Class CountyBudgetSupport
 #Region "    Public Methods  "
 
     Public Sub Save(ByVal nEAPAFPFiscalKey As Integer)
-        Dim oChanges As DataTable, ods As DataSet = Nothing
-        oChanges = Nothing
+        Dim ods As DataSet = Nothing
         Dim oDTChanges As DataTable = Nothing
         Try
             ' Only rows in the Modified state are sent; added and deleted rows are not.
@@ -73,10 +72,6 @@ Public Class CountyBudgetSupport
             If Not (oDTChanges Is Nothing) Then
                 oDTChanges.Dispose()
                 oDTChanges = Nothing
-            End If
-            If Not oChanges Is Nothing Then
-                oChanges.Dispose()
-                oChanges = Nothing
             End If
             If Not ods Is Nothing Then
                 ods.Dispose()
@@ -125,7 +120,6 @@ Public Class CountyBudgetSupport
         _oCountiesBudgetsTbl = _oCountyBudgetsTbl.Copy
         Dim CountyNameCol As DataColumn = New DataColumn("CountyName", Type.GetType("System.String"))
         Dim EndYearCol As DataColumn = New DataColumn("EndYear", Type.GetType("System.Int32"))
-        Dim columns(0) As DataColumn
         CountyNameCol.DefaultValue = ""
         If _oCountiesBudgetsTbl.Columns.IndexOf("CountyName") <= -1 Then _oCountiesBudgetsTbl.Columns.Add(CountyNameCol)
         If _oCountiesBudgetsTbl.Columns.IndexOf("EndYear") <= -1 Then _oCountiesBudgetsTbl.Columns.Add(EndYearCol)
