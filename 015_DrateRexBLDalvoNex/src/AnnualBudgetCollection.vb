@@ -220,16 +220,16 @@ Public Class AnnualBudgetCollection
     ''' cleared. By the time the list add happens, the new row is already in the DataTable.
     ''' </summary>
     Public Function AddNew() As Object Implements System.ComponentModel.IBindingList.AddNew
-        Dim i As AnnualBudget = Nothing
+        Dim oAnnualBudget As AnnualBudget = Nothing
         Try 'set first to prevent a null object binding on ui
             If _bValidAddNew Then
-                i = NewAnnualBudget()
-                If Not i Is Nothing Then List.Add(i)
+                oAnnualBudget = NewAnnualBudget()
+                If Not oAnnualBudget Is Nothing Then List.Add(oAnnualBudget)
             End If
             _bValidAddNew = False
-            Return i
+            Return oAnnualBudget
         Finally
-            i = Nothing
+            oAnnualBudget = Nothing
         End Try
     End Function
 
