@@ -13,6 +13,7 @@ Public Class Referral
     Implements System.ComponentModel.IEditableObject
     Private _oMyRow As DataRow
     Private _oBackupMyRow As DataRow
+    Private _oBackupValues As Object()
     Private _oMyApplication As Application
     Private _bTrans As Boolean = False
     Private _UniqueKey As Guid = Guid.NewGuid
@@ -79,18 +80,26 @@ Public Class Referral
     Public Sub BeginEdit() Implements System.ComponentModel.IEditableObject.BeginEdit
         If Not _bTrans Then
             _oBackupMyRow = _oMyRow
+            _oBackupValues = _oMyRow.ItemArray
             _bTrans = True
         End If
     End Sub
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
         If _bTrans Then
             _oMyRow = _oBackupMyRow
+            For i As Integer = 0 To _oBackupValues.Length - 1
+                If Not Object.Equals(_oMyRow(i), _oBackupValues(i)) Then
+                    _oMyRow(i) = _oBackupValues(i)
+                End If
+            Next
+            _oBackupValues = Nothing
             _bTrans = False
         End If
     End Sub
     Public Sub EndEdit() Implements System.ComponentModel.IEditableObject.EndEdit
         If _bTrans Then
             _oBackupMyRow = Nothing
+            _oBackupValues = Nothing
             _bTrans = False
         End If
     End Sub
