@@ -226,10 +226,21 @@ Public Class TransmittalsTests
             oAnswers.EndEdit()
             oAnswers.CurrentCell = oAnswers.Rows(0).Cells("Answer")
             CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+            ' Then only the Positive box of the add row is ticked, and Save clicked: the answer
+            ' without text is dropped, and the screen stays open without an error.
+            oAnswers.CurrentCell = oAnswers.Rows(oAnswers.NewRowIndex).Cells("IsPositive")
+            oAnswers.BeginEdit(True)
+            CType(oAnswers.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = True
+            oAnswers.NotifyCurrentCellDirty(True)
+            oAnswers.EndEdit()
+            oAnswers.CurrentCell = oAnswers.Rows(0).Cells("Answer")
+            CType(oForm.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+            Assert.True(oForm.Visible)
             oForm.Close()
         End Using
 
         Assert.Empty(oShown)
+        Assert.Empty(Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, False)).Tables(0).Select("QuestionKey = 1 AND Answer IS NULL"))
         Dim oAnswer As DataRow = Compression.DecompressDataSet(RIAAWServiceProxy.oSupp.GetAuditQuestionAnswers(2, False, False)).Tables(0).Select("QuestionKey = 1 AND Answer = 'Maybe'").Single()
         Assert.Equal(3, CInt(oAnswer("ListOrder")))
         RIAAWServiceProxy.DelAuditQuestionAnswers(CInt(oAnswer("QuestionAnswerKey")))
