@@ -458,8 +458,6 @@ Public Class BatchClaimsFrm
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
-        Dim ClaimRpt As New Reports()
-
         Try
 
 
