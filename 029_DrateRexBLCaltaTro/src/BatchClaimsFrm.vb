@@ -361,11 +361,11 @@ Public Class BatchClaimsFrm
         ' Any exception ends the check for that row without a message.
         Try
             Dim Rows() As DataRow
-            Dim DataTable As DataTable = ugQualifiedApps.DataSource
+            Dim QualifiedAppsDT As DataTable = ugQualifiedApps.DataSource
 
             ' Counts how many rows in the whole table share this ApplicationKey. More than one
             ' marks the row yellow.
-            Rows = DataTable.Select("ApplicationKey = " & e.Row.Cells(0).Value.ToString)
+            Rows = QualifiedAppsDT.Select("ApplicationKey = " & e.Row.Cells(0).Value.ToString)
             If Rows.Length > 1 Then
                 e.Row.Appearance.BackColor = System.Drawing.Color.Yellow
                 If PreviousRowAppKey <> e.Row.Cells(0).Value.ToString Then
