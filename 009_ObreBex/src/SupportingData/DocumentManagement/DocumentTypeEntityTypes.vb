@@ -50,10 +50,14 @@ Partial Public Class DocumentTypeEntityTypes
             oTr.Commit()
 
         Catch ex As Exception
-            oTr.Rollback()
+            If oTr IsNot Nothing Then
+                oTr.Rollback()
+            End If
             Throw ex
         Finally
-            oTr.Dispose()
+            If oTr IsNot Nothing Then
+                oTr.Dispose()
+            End If
         End Try
     End Sub
 End Class
