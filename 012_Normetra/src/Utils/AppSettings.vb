@@ -150,7 +150,7 @@ Namespace Utils
         Private Sub removeElement(ByVal elementKey As String)
             _oNode = _oCfgDoc.SelectSingleNode("//appSettings")
             If _oNode Is Nothing Then Throw New InvalidOperationException("appSettings section not found")
-            Call _oNode.RemoveChild(_oNode.SelectSingleNode("//add[@key='" & elementKey & "']"))
+            Call _oNode.RemoveChild(_oNode.SelectSingleNode("//add[@key=" & xpathLiteral(elementKey) & "]"))
         End Sub
 
         ''' <summary>
