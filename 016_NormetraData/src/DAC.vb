@@ -394,13 +394,6 @@ Public MustInherit Class DAC
                 ' this code sets the columns to ColumnMapping = Attribute
                 SetColumnMappingToAttributeBased(oDS)
 
-                If bStartedTrans Then
-                    oTrans.Commit()
-                    oTrans.Dispose()
-                    oTrans = Nothing
-                End If
-
-
                 .Dispose()
             End With
 
@@ -410,6 +403,11 @@ Public MustInherit Class DAC
             If nReturnCode <> 0 Then
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                oTrans.Commit()
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
             Return oDS
@@ -498,15 +496,6 @@ Public MustInherit Class DAC
                 QueryPerformanceFrequency(l)
                 sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Time to call proc and fill dataset: " & ((lEnd - lStart) / l).ToString
 
-                If bStartedTrans Then
-                    QueryPerformanceCounter(lStart)
-                    oTrans.Commit()
-                    QueryPerformanceCounter(lEnd)
-                    QueryPerformanceFrequency(l)
-                    sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Time to commit transaction: " & ((lEnd - lStart) / l).ToString
-                    oTrans.Dispose()
-                    oTrans = Nothing
-                End If
                 If oTrans Is Nothing Then
                     closeConn()
                 End If
@@ -518,6 +507,15 @@ Public MustInherit Class DAC
             If nReturnCode <> 0 Then
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                QueryPerformanceCounter(lStart)
+                oTrans.Commit()
+                QueryPerformanceCounter(lEnd)
+                QueryPerformanceFrequency(l)
+                sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Time to commit transaction: " & ((lEnd - lStart) / l).ToString
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
             Return oDS
@@ -605,11 +603,6 @@ Public MustInherit Class DAC
                 .SelectCommand = oCmd
                 .Fill(CType(oDS, DataSet), sSchema)
 
-                If bStartedTrans Then
-                    oTrans.Commit()
-                    oTrans.Dispose()
-                    oTrans = Nothing
-                End If
                 .Dispose()
             End With
 
@@ -618,6 +611,11 @@ Public MustInherit Class DAC
             If nReturnCode <> 0 Then
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                oTrans.Commit()
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
             Return CType(oDS, DataSet)
