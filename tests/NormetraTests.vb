@@ -44,4 +44,15 @@ Public Class NormetraTests
         Assert.Equal("2", New AppSettings(sFile).GetValue("AgencyKey"))
     End Sub
 
+    ' Reading the settings lower-cases the keys in the file; a key written in single quotes keeps
+    ' its value as it is.
+    <Fact>
+    Public Sub ASettingWithItsKeyInSingleQuotesKeepsTheCaseOfItsValue()
+        Dim sFile As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(sFile, "<?xml version=""1.0""?>" & vbCrLf & "<configuration><appSettings>" & vbCrLf & "<add key='Vendors' value=""suppdata\Vendors.riaa"" />" & vbCrLf & "</appSettings></configuration>")
+
+        Assert.Equal("suppdata\Vendors.riaa", New AppSettings(sFile).GetValue("vendors"))
+        Assert.Contains("value=""suppdata\Vendors.riaa""", IO.File.ReadAllText(sFile))
+    End Sub
+
 End Class

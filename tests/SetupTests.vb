@@ -509,6 +509,31 @@ Public Class SetupTests
         Assert.True(CBool(oSaved("MainLocationKey")))
     End Sub
 
+    <Fact>
+    Public Sub ALocationSavedWithoutADescriptionKeepsNone()
+        SignIn(1, "admin", "riaa")
+        Dim oLocations As New RemoteLocations
+        oLocations.LoadExisting(True)
+        oLocations.AddNew()
+        ' Saved after the locations that have a description.
+        Dim oGrid As DataTable = oLocations.ObjectData
+        oGrid.Select("AgencyLocationKey = 0")(0)("LocationDesc") = DBNull.Value
+        oLocations.Update(oGrid)
+
+        oLocations.Save()
+
+        Dim oReread As New RemoteLocations
+        oReread.LoadExisting(True)
+        Dim oSaved As DataRow = oReread.ObjectData.Select("", "AgencyLocationKey DESC")(0)
+        Assert.True(IsDBNull(oSaved("LocationDesc")))
+
+        ' Named again for the tests that read every location's description.
+        Dim oGridBack As DataTable = oReread.ObjectData
+        oGridBack.Select("AgencyLocationKey = " & CStr(oSaved("AgencyLocationKey")))(0)("LocationDesc") = "Outreach " & sRun
+        oReread.Update(oGridBack)
+        oReread.Save()
+    End Sub
+
     ' A nine-digit SSN no earlier run has used.
     Private Shared ReadOnly sSSN As String = (300000000 + New Random().Next(99999999)).ToString()
 
