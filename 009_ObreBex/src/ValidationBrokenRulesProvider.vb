@@ -70,7 +70,7 @@ Partial Public Class ValidationBrokenRulesProvider
     Private _oCodes As New SupportingData.Codes
     Private _oAgencies As New SupportingData.Agencies
     Private _oFundPrograms As New SupportingData.fiscal.FundPrograms
-    Private _oRestrectedSSNs As New RestrictedSSN
+    Private _oRestrictedSSNs As New RestrictedSSN
     Private _oAgencyCounties As New SupportingData.AgencyCounties
     Private _oPovServer As New SupportingData.Poverty
     Private _dApplicationDate As DateTime
@@ -120,7 +120,7 @@ Partial Public Class ValidationBrokenRulesProvider
         _oCodes.LoadExisting()
         _oAgencies.LoadExisting(_nAgencyKey)
         _oFundPrograms.LoadExisting(_nAgencyKey, 0, True, False)
-        _oRestrectedSSNs.LoadExisting(_nAgencyKey)
+        _oRestrictedSSNs.LoadExisting(_nAgencyKey)
         ' The county list is loaded under one of two region codes chosen by license, and
         ' CountyChanged tests the application's county against it.
         _oAgencyCounties.LoadExisting(IIf(oUser.UserLicense.Equals("EvvaRex"), "SD", "IN"), _nAgencyKey)
@@ -309,7 +309,7 @@ Partial Public Class ValidationBrokenRulesProvider
             oRestSSNParam(0) = sSSN
             BrokenRuleString = "You do not have the proper security privileges to view/edit applications when the HOH's SSN is on the restricted list."
             ' Rows.Find needs the restricted table to have a one-column primary key, or it throws.
-            AssertRule(RULE_HOHSSNISONRESTRICTEDLIST, _oRestrectedSSNs.ObjectData.Rows.Find(oRestSSNParam) IsNot Nothing, True, False, BrokenRuleString, key)
+            AssertRule(RULE_HOHSSNISONRESTRICTEDLIST, _oRestrictedSSNs.ObjectData.Rows.Find(oRestSSNParam) IsNot Nothing, True, False, BrokenRuleString, key)
         End If
 
     End Sub
@@ -628,7 +628,7 @@ Partial Public Class ValidationBrokenRulesProvider
 
         Dim BrokenRuleString As String = "You do not have the proper security privileges to view/edit applications when a member's SSN is on the restricted list."
 
-        AssertRule(RULE_MEMBERSSNISONRESTRICTEDLIST, _oRestrectedSSNs.ObjectData.Rows.Find(oRestSSNParam) IsNot Nothing, True, False, BrokenRuleString, nKey)
+        AssertRule(RULE_MEMBERSSNISONRESTRICTEDLIST, _oRestrictedSSNs.ObjectData.Rows.Find(oRestSSNParam) IsNot Nothing, True, False, BrokenRuleString, nKey)
 
     End Sub
 
