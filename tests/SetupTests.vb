@@ -41,6 +41,8 @@ Public Class SetupTests
         oNew.IsHeatingFuel = True
         oNew.IsActive = True
         oNew.AccountNumberMask = "####-####"
+        ' A five-digit zip without Zip4 is taken as it is.
+        oNew.ZipCode = "47429"
         Dim bCompleted, bNewVendor As Boolean
 
         oVendors.Save(0, bCompleted, bNewVendor)
@@ -53,6 +55,7 @@ Public Class SetupTests
         Assert.True(oSaved.IsHeatingFuel)
         Assert.Equal(1, oSaved.EAPVendorMasterKey)
         Assert.Equal("####-####", oSaved.AccountNumberMask)
+        Assert.Equal("47429", oSaved.ZipCode)
     End Sub
 
     <Fact>
@@ -331,6 +334,26 @@ Public Class SetupTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CancelAnsweredToTheSavePromptOfFundingSourcesKeepsItOpenWithTheEdit()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            DrateRex.BL.MileRio.FundingSourcesV4.ShowFundingSources(oMain)
+            Dim oForm As Form = oMain.MdiChildren.Single(Function(f) f.Name = "FundingSourcesV4")
+            CType(oForm.Controls.Find("lbFundPrograms", True)(0), ListBox).SelectedIndex = CType(oForm.Controls.Find("lbFundPrograms", True)(0), ListBox).FindStringExact("Monroe Local Fund")
+            oForm.Controls.Find("txtProgramDescription", True)(0).Text = "Edited " & sRun
+
+            ' Close asks to save; the user answers Cancel (the message box is closed).
+            CType(oForm.Controls.Find("cmdCancel", True)(0), Button).PerformClick()
+
+            Assert.Equal({"RIAA: Save Changes?"}, oShown)
+            Assert.False(oForm.IsDisposed)
+            Assert.Equal("Edited " & sRun, oForm.Controls.Find("txtProgramDescription", True)(0).Text)
+        End Using
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function
@@ -353,6 +376,27 @@ Public Class SetupTests
         Assert.Equal(2, oReread.oBudgets.Count)
         Assert.Equal(12500.0, oReread.oBudgets(1).TANFBudget)
         Assert.Equal(40000.0, oReread.oBudgets(1).NonTANFBudget)
+
+        ' The county's row edited alone, its totals row left as it was, is saved too; then put back.
+        For Each nNonTANF As Double In {39000, 40000}
+            oReread.oBudgets(1).NonTANFBudget = nNonTANF
+            oReread.Save(2)
+            Dim oAgain As New DrateRex.BL.DalvoNex.CountyBudgetSupport
+            oAgain.LoadExisting(True)
+            oAgain.dsdataview(2, 2026)
+            Assert.Equal(nNonTANF, oAgain.oBudgets(1).NonTANFBudget)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ATaxRateIsFoundAgainAfterADateWithoutOne()
+        SignIn(2, "worker", "riaa")
+        Dim oRates As New DrateRex.BL.DalvoNex.TaxRates
+        ' The sample rate is in effect from 2008 on; 2000 has none.
+        Dim fRate As Single = oRates(New Date(2026, 1, 15))
+        Assert.Equal(0.0F, oRates(New Date(2000, 1, 15)))
+        Assert.NotEqual(0.0F, fRate)
+        Assert.Equal(fRate, oRates(New Date(2026, 6, 15)))
     End Sub
 
     <Fact>
@@ -463,6 +507,31 @@ Public Class SetupTests
         Assert.True(CInt(oSaved("AgencyLocationKey")) > 0)
         Assert.Equal(1, oRows.Select("MainLocationKey = True").Length)
         Assert.True(CBool(oSaved("MainLocationKey")))
+    End Sub
+
+    <Fact>
+    Public Sub ALocationSavedWithoutADescriptionKeepsNone()
+        SignIn(1, "admin", "riaa")
+        Dim oLocations As New RemoteLocations
+        oLocations.LoadExisting(True)
+        oLocations.AddNew()
+        ' Saved after the locations that have a description.
+        Dim oGrid As DataTable = oLocations.ObjectData
+        oGrid.Select("AgencyLocationKey = 0")(0)("LocationDesc") = DBNull.Value
+        oLocations.Update(oGrid)
+
+        oLocations.Save()
+
+        Dim oReread As New RemoteLocations
+        oReread.LoadExisting(True)
+        Dim oSaved As DataRow = oReread.ObjectData.Select("", "AgencyLocationKey DESC")(0)
+        Assert.True(IsDBNull(oSaved("LocationDesc")))
+
+        ' Named again for the tests that read every location's description.
+        Dim oGridBack As DataTable = oReread.ObjectData
+        oGridBack.Select("AgencyLocationKey = " & CStr(oSaved("AgencyLocationKey")))(0)("LocationDesc") = "Outreach " & sRun
+        oReread.Update(oGridBack)
+        oReread.Save()
     End Sub
 
     ' A nine-digit SSN no earlier run has used.

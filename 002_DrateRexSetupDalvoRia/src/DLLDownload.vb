@@ -111,7 +111,7 @@ Public Class DLLDownload
 
                 iAgencyKey = CInt(oAppSettings.GetValue("agencykey"))
 
-                sPermDLLs = CStr(oAppSettings.GetValue("permanentedlls"))
+                sPermDLLs = oAppSettings.GetValue("permanentedlls")
 
                 oNewAppFilesDir = New System.IO.DirectoryInfo(sNewAppFilesPath)
                 oOldAppFilesDir = New System.IO.DirectoryInfo(sOldAppFilesPath)
@@ -309,7 +309,7 @@ Public Class DLLDownload
 
         Try
 
-            If oDLLDestFile.Exists Then
+            If oDLLDestFile.Exists AndAlso oDLLCurFile.Exists Then
                 oDLLDestFile.Attributes = oDLLDestFile.Attributes And Not FileAttributes.ReadOnly
                 oDLLDestFile.Delete()
             End If
@@ -476,7 +476,7 @@ Friend Class DLLProxy
                     oDLLs.SetValue(New RIAADLLFile, iCtr)
 
                     With oDLLs(iCtr)
-                        .FilePath = CStr(oDLLFile.FilePath)
+                        .FilePath = oDLLFile.FilePath
                         .FileBytes = oDLLFile.FileBytes
                         .CheckSum = oDLLFile.CheckSum
                         iCtr = iCtr + 1
@@ -512,8 +512,10 @@ Friend Class DLLProxy
         c = Chr(ERRDELIMITER)
 
         If sMess.IndexOf(Chr(ERRDELIMITER)) <> -1 Then
-            sMess = sMess.Substring(sMess.IndexOf(c) + 1, _
-                        (sMess.LastIndexOf(c) - (sMess.IndexOf(c) + 1)))
+            iFirstLoc = sMess.IndexOf(c)
+            iLastLoc = sMess.LastIndexOf(c)
+            If iLastLoc = iFirstLoc Then iLastLoc = sMess.Length
+            sMess = sMess.Substring(iFirstLoc + 1, iLastLoc - (iFirstLoc + 1))
             Throw New ApplicationException(sMess)
         Else
             Throw ex

@@ -11,7 +11,6 @@ Public Class RIAAInit
         ' this cast throw.
         Dim ri As RIAAIdentity = CType(Threading.Thread.CurrentPrincipal.Identity, RIAAIdentity)
         Dim bOfflineMode As Boolean = False
-        Dim dd As New DataDownload
 
 
         '---------------------------------------------------------------------
@@ -77,6 +76,7 @@ Public Class RIAAInit
             oAgency.ShowDialog()
 
             nAgencyKey = oAgency.SelectedAgencyKey
+            oAgency.Dispose()
 
             ' Cancel returns -1 and stops start-up. Any other key is stored in AgencyKey, which
             ' skips this dialog whenever that setting reads back non-negative.

@@ -13,7 +13,6 @@ namespace DrateRex.BL.AlleRix
 	public class ProgramYears : WelleFen.Base
 	{
 		
-		private DataTable _oTaxRates;
         private DataView _dvProgramYears;
         private int _MinYear;
 
@@ -106,16 +105,22 @@ namespace DrateRex.BL.AlleRix
 			if (bAttemptDownload)
 			{
 				// Do NOT allow gateway errors to interrupt the refresh.
+				byte[] aOldData = null;
 				try
 				{
 					// Only attempt if online, so always delete the local data now.
 					if (System.IO.File.Exists(sFileName))
+					{
+						aOldData = System.IO.File.ReadAllBytes(sFileName);
 						System.IO.File.Delete(sFileName);
+					}
 					
 					DrateRexData.DataDownload.ProgramYears(false);
 				}
 				catch (DrateRex.BL.IsNotOnlineException ex)
 				{
+					if (aOldData != null && !System.IO.File.Exists(sFileName))
+						System.IO.File.WriteAllBytes(sFileName, aOldData);
 				}
 			}
 			
@@ -144,7 +149,6 @@ namespace DrateRex.BL.AlleRix
         {
             // MinYear limits which years YearsList and Count show; the date lookups still search
             // every year.
-            _MinYear = 0;
             _MinYear = MinYear;
             LoadExisting();
         }

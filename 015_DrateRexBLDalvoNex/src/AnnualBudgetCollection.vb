@@ -143,13 +143,13 @@ Public Class AnnualBudgetCollection
 
 
     Protected Overrides Sub OnSetComplete(ByVal index As Integer, ByVal oldValue As Object, ByVal newValue As Object)
-        If oldValue <> newValue Then
+        If Not oldValue Is newValue Then
             Dim oldObject As AnnualBudget = CType(oldValue, AnnualBudget)
             Dim newObject As AnnualBudget = CType(newValue, AnnualBudget)
             ' Moves the back-reference from the replaced budget to the new one.
             oldObject.AnnualBudgetCollection = Nothing
             newObject.AnnualBudgetCollection = Me
-            OnListChanged(New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemAdded, index))
+            OnListChanged(New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemChanged, index))
         End If
     End Sub
 
@@ -220,16 +220,16 @@ Public Class AnnualBudgetCollection
     ''' cleared. By the time the list add happens, the new row is already in the DataTable.
     ''' </summary>
     Public Function AddNew() As Object Implements System.ComponentModel.IBindingList.AddNew
-        Dim i As AnnualBudget = Nothing
+        Dim oAnnualBudget As AnnualBudget = Nothing
         Try 'set first to prevent a null object binding on ui
             If _bValidAddNew Then
-                i = NewAnnualBudget()
-                If Not i Is Nothing Then List.Add(i)
+                oAnnualBudget = NewAnnualBudget()
+                If Not oAnnualBudget Is Nothing Then List.Add(oAnnualBudget)
             End If
             _bValidAddNew = False
-            Return i
+            Return oAnnualBudget
         Finally
-            i = Nothing
+            oAnnualBudget = Nothing
         End Try
     End Function
 

@@ -51,13 +51,13 @@ Public Class CountyBudgetSupport
 #Region "    Public Methods  "
 
     Public Sub Save(ByVal nEAPAFPFiscalKey As Integer)
-        Dim oChanges As DataTable, ods As DataSet = Nothing
-        oChanges = Nothing
+        Dim ods As DataSet = Nothing
         Dim oDTChanges As DataTable = Nothing
         Try
             ' Only rows in the Modified state are sent; added and deleted rows are not.
             oDTChanges = _oDTBudgets.GetChanges(DataRowState.Modified)
-            oDTChanges.Rows.RemoveAt(oDTChanges.Rows.Count - 1)
+            If oDTChanges Is Nothing Then Exit Sub
+            If _oDTBudgets.Rows(_oDTBudgets.Rows.Count - 1).RowState = DataRowState.Modified Then oDTChanges.Rows.RemoveAt(oDTChanges.Rows.Count - 1)
             ' When nothing remains to send, the service is not called and the dirty flag stays
             ' set.
             If oDTChanges.Rows.Count <> 0 Then
@@ -72,10 +72,6 @@ Public Class CountyBudgetSupport
             If Not (oDTChanges Is Nothing) Then
                 oDTChanges.Dispose()
                 oDTChanges = Nothing
-            End If
-            If Not oChanges Is Nothing Then
-                oChanges.Dispose()
-                oChanges = Nothing
             End If
             If Not ods Is Nothing Then
                 ods.Dispose()
@@ -124,7 +120,6 @@ Public Class CountyBudgetSupport
         _oCountiesBudgetsTbl = _oCountyBudgetsTbl.Copy
         Dim CountyNameCol As DataColumn = New DataColumn("CountyName", Type.GetType("System.String"))
         Dim EndYearCol As DataColumn = New DataColumn("EndYear", Type.GetType("System.Int32"))
-        Dim columns(0) As DataColumn
         CountyNameCol.DefaultValue = ""
         If _oCountiesBudgetsTbl.Columns.IndexOf("CountyName") <= -1 Then _oCountiesBudgetsTbl.Columns.Add(CountyNameCol)
         If _oCountiesBudgetsTbl.Columns.IndexOf("EndYear") <= -1 Then _oCountiesBudgetsTbl.Columns.Add(EndYearCol)
@@ -248,9 +243,11 @@ Public Class CountyBudgetSupport
     Public Sub Dispose()
         Dim o As FiscalCountyBudget
         Try
-            For Each o In _oBudgets
-                If Not o Is Nothing Then o.Dispose()
-            Next
+            If Not _oBudgets Is Nothing Then
+                For Each o In _oBudgets
+                    If Not o Is Nothing Then o.Dispose()
+                Next
+            End If
             _oBudgets = Nothing
             If Not _oCountiesBudgetsTbl Is Nothing Then
                 _oCountiesBudgetsTbl.Dispose()

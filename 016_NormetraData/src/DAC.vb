@@ -182,11 +182,11 @@ Public MustInherit Class DAC
         ' Get server and database
 
         If _sServer = String.Empty Then
-            _sServer = ConfigReader.Item(_sConfigSettingServerName)
+            _sServer = If(ConfigReader.Item(_sConfigSettingServerName), "")
         End If
 
         If _sDB = String.Empty Then
-            _sDB = ConfigReader.Item(_sConfigSettingDBName)
+            _sDB = If(ConfigReader.Item(_sConfigSettingDBName), "")
         End If
 
         ' If we are doing SQL authentication (user ID and password not encrypted) then get those
@@ -294,6 +294,7 @@ Public MustInherit Class DAC
         Try
             openConn()
             _oTrans = _oConn.BeginTransaction(IsolationLevel)
+            _bStartedTrans = True
             Return _oTrans
         Catch ex As Exception
             Throw ex
@@ -393,13 +394,6 @@ Public MustInherit Class DAC
                 ' this code sets the columns to ColumnMapping = Attribute
                 SetColumnMappingToAttributeBased(oDS)
 
-                If bStartedTrans Then
-                    oTrans.Commit()
-                    oTrans.Dispose()
-                    oTrans = Nothing
-                End If
-
-
                 .Dispose()
             End With
 
@@ -409,6 +403,11 @@ Public MustInherit Class DAC
             If nReturnCode <> 0 Then
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                oTrans.Commit()
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
             Return oDS
@@ -474,6 +473,7 @@ Public MustInherit Class DAC
                     bStartedTrans = True
                 Else
                     ' Don't use a transaction at all. 
+                    QueryPerformanceCounter(lStart)
                     oCmd.Connection = _oConn
                 End If
 
@@ -496,15 +496,6 @@ Public MustInherit Class DAC
                 QueryPerformanceFrequency(l)
                 sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Time to call proc and fill dataset: " & ((lEnd - lStart) / l).ToString
 
-                If bStartedTrans Then
-                    QueryPerformanceCounter(lStart)
-                    oTrans.Commit()
-                    QueryPerformanceCounter(lEnd)
-                    QueryPerformanceFrequency(l)
-                    sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Time to commit transaction: " & ((lEnd - lStart) / l).ToString
-                    oTrans.Dispose()
-                    oTrans = Nothing
-                End If
                 If oTrans Is Nothing Then
                     closeConn()
                 End If
@@ -517,10 +508,19 @@ Public MustInherit Class DAC
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
             End If
+            If bStartedTrans Then
+                QueryPerformanceCounter(lStart)
+                oTrans.Commit()
+                QueryPerformanceCounter(lEnd)
+                QueryPerformanceFrequency(l)
+                sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Time to commit transaction: " & ((lEnd - lStart) / l).ToString
+                oTrans.Dispose()
+                oTrans = Nothing
+            End If
 
             Return oDS
         Catch ex As Exception
-            If bStartedTrans Then
+            If bStartedTrans AndAlso oTrans IsNot Nothing Then
                 QueryPerformanceCounter(lStart)
                 oTrans.Rollback()
                 QueryPerformanceCounter(lEnd)
@@ -532,6 +532,9 @@ Public MustInherit Class DAC
             Throw ex
         Finally
             oCmd.Connection = Nothing
+            If oTrans Is Nothing Then
+                closeConn()
+            End If
             QueryPerformanceCounter(lNow)
             QueryPerformanceFrequency(l)
             sTrace &= ControlChars.CrLf & "DAC.RunSPDSTrace::Total time to run: " & ((lNow - lTotalStart) / l).ToString
@@ -600,11 +603,6 @@ Public MustInherit Class DAC
                 .SelectCommand = oCmd
                 .Fill(CType(oDS, DataSet), sSchema)
 
-                If bStartedTrans Then
-                    oTrans.Commit()
-                    oTrans.Dispose()
-                    oTrans = Nothing
-                End If
                 .Dispose()
             End With
 
@@ -613,6 +611,11 @@ Public MustInherit Class DAC
             If nReturnCode <> 0 Then
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                oTrans.Commit()
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
             Return CType(oDS, DataSet)
@@ -674,11 +677,6 @@ Public MustInherit Class DAC
 
             '--- Execute the command.
             oCommand.ExecuteNonQuery()
-            If bStartedTrans Then
-                oTrans.Commit()
-                oTrans.Dispose()
-                oTrans = Nothing
-            End If
             '--- Cleanup
             oCommand = Nothing
 
@@ -688,6 +686,11 @@ Public MustInherit Class DAC
                 ' resolve the return code to a specific nReturnCode
                 sError = resolveErrorCode(nReturnCode, oTrans)
                 Throw New ApplicationException(sError)
+            End If
+            If bStartedTrans Then
+                oTrans.Commit()
+                oTrans.Dispose()
+                oTrans = Nothing
             End If
 
         Catch e As Exception

@@ -51,7 +51,7 @@ Public Class BenefitsFrm
         Dim ReportDT As DataTable
         Dim ProductionDate As String
 
-        'Step 1: Perform data validations.
+        'Perform data validations.
         If ddlFundingProgram.Text = "" Then
             MsgBox("Please select a funding program.", MsgBoxStyle.OkOnly, "Missing Funding Program")
             Exit Sub
@@ -60,6 +60,9 @@ Public Class BenefitsFrm
             Exit Sub
         ElseIf txtVariable.Text = "" Then
             MsgBox(String.Format("Please input the {0}", Me.lblVariable.Text), MsgBoxStyle.OkOnly, String.Format("Missing {0}", Me.lblVariable.Text))
+            Exit Sub
+        ElseIf Not Integer.TryParse(txtVariable.Text, New Integer) Then
+            MsgBox(String.Format("Please input a whole number for the {0}", Me.lblVariable.Text), MsgBoxStyle.OkOnly, String.Format("Invalid {0}", Me.lblVariable.Text))
             Exit Sub
         Else
             LoBAgyKey = oUser.ActAsAgencyKey
@@ -74,8 +77,8 @@ Public Class BenefitsFrm
                     Working()
 
                     oUser.ChangeAppStatus(Me, "Generating Secondary Benefit Report . . . ")
-                    ' CType throws on non-integer text such as "30 days"; CDate parses the combo
-                    ' text with the current culture.
+                    ' The number was checked above; CDate parses the combo text with the current
+                    ' culture.
                     ReportDT = RIAAReportProxy.getSecondaryBenefit(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
 
                     Dim Rpt As New rptSecondaryBenefitReport
@@ -84,7 +87,7 @@ Public Class BenefitsFrm
                     Rpt.Fields.Clear()
 
                     Rpt.Agency.Text = oUser.ActAsAgencyName.ToString().Trim()
-                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.ToString().Trim()
+                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.Trim()
                     Rpt.ReportDate.Text = ProductionDate
                     Rpt.StartDate.Text = Me.cboStartDt.Text
                     Rpt.EndDate.Text = Me.cboEndDt.Text
@@ -97,7 +100,8 @@ Public Class BenefitsFrm
 
                     ReportViewer.ViewReport(Rpt.Document)
                 Catch ex As Exception
-                    Throw ex
+                    NotWorking()
+                    Throw
                 Finally
                     oUser.ChangeAppStatus(Me, "")
 
@@ -118,7 +122,7 @@ Public Class BenefitsFrm
                     Rpt.Fields.Clear()
 
                     Rpt.Agency.Text = oUser.ActAsAgencyName.ToString().Trim()
-                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.ToString().Trim()
+                    Rpt.FundingProgram.Text = Me.ddlFundingProgram.Text.Trim()
                     Rpt.ReportDate.Text = ProductionDate
                     Rpt.StartDate.Text = Me.cboStartDt.Text
                     Rpt.EndDate.Text = Me.cboEndDt.Text
@@ -128,7 +132,8 @@ Public Class BenefitsFrm
 
                     ReportViewer.ViewReport(Rpt.Document)
                 Catch ex As Exception
-                    Throw ex
+                    NotWorking()
+                    Throw
                 Finally
                     oUser.ChangeAppStatus(Me, "")
 

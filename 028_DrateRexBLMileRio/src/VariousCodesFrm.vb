@@ -48,7 +48,9 @@ ByVal e As System.EventArgs) Handles Me.Load
 			lbCategoryCodes.SelectedIndex = 0
 			lbCategoryCodes_SelectedIndexChanged(sender, e)
 
-			lbCodes.SelectedIndex = 0
+			If lbCodes.Items.Count > 0 Then
+				lbCodes.SelectedIndex = 0
+			End If
 			If _bViewOnly = True Then
 				txtCodeDescription.Enabled = False
 				txtCodeSequence.Enabled = False
@@ -78,7 +80,9 @@ ByVal e As System.EventArgs) Handles lbCategoryCodes.SelectedIndexChanged
 				Call BindField(lbCodes, "DataSource", _oCodes, "Codes")
 				lbCodes.DisplayMember = "CodeName"
 				lbCodes.ValueMember = "CodeKey"
-				lbCodes.SelectedIndex = 0
+				If lbCodes.Items.Count > 0 Then
+					lbCodes.SelectedIndex = 0
+				End If
 			End If
 		Catch ex As Exception
 			Dim DbEx As New RIAAException(ex)

@@ -405,14 +405,14 @@ Namespace App
 
         Protected Overrides Sub OnSetComplete(ByVal index As Integer, _
             ByVal oldValue As Object, ByVal newValue As Object)
-            If oldValue <> newValue Then
+            If Not oldValue Is newValue Then
                 Dim oOldMember As Member
                 Dim oNewMember As Member
                 oOldMember = CType(oldValue, Member)
                 oNewMember = CType(newValue, Member)
                 oOldMember.Application = Nothing
                 oNewMember.Application = _oMyApplication
-                OnListChanged(New ListChangedEventArgs(ListChangedType.ItemAdded, index))
+                OnListChanged(New ListChangedEventArgs(ListChangedType.ItemChanged, index))
             End If
         End Sub
 
