@@ -110,10 +110,6 @@ Public Class BatchClaimsFrm
         bFormLoading = False
         cboExistingFundSrc.SelectedIndex = 0
         cboExistingFundSrc_SelectedIndexChanged(cboExistingFundSrc, e)
-
-        ' The Alerts button's Enabled state follows the EnableNotifications column of the
-        ' selected existing claim type.
-        BindField(cmdAlert, "enabled", ExistingFundClaimTypesDv, "EnableNotifications")
     End Sub
 
 
@@ -446,6 +442,8 @@ Public Class BatchClaimsFrm
             cboExistingClaimType.DataSource = ExistingFundClaimTypesDv
             cboExistingClaimType.DisplayMember = "ClaimTypeDesc"
             cboExistingClaimType.ValueMember = "ClaimTypeCK"
+            ' The Alerts button's Enabled state follows the EnableNotifications column of the
+            ' selected existing claim type.
             BindField(cmdAlert, "enabled", ExistingFundClaimTypesDv, "EnableNotifications")
         End If
     End Sub
