@@ -47,6 +47,7 @@ Public Class BenefitsFrm
     Private Sub cmdRunReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRunRpt.Click
         Dim LoBAgyKey As Integer
         Dim EAPFPKey As Integer
+        Dim nVariable As Integer
         ' This local shadows the ReportDT field, so the field is never filled here.
         Dim ReportDT As DataTable
         Dim ProductionDate As String
@@ -61,7 +62,7 @@ Public Class BenefitsFrm
         ElseIf txtVariable.Text = "" Then
             MsgBox(String.Format("Please input the {0}", Me.lblVariable.Text), MsgBoxStyle.OkOnly, String.Format("Missing {0}", Me.lblVariable.Text))
             Exit Sub
-        ElseIf Not Integer.TryParse(txtVariable.Text, New Integer) Then
+        ElseIf Not Integer.TryParse(txtVariable.Text, nVariable) Then
             MsgBox(String.Format("Please input a whole number for the {0}", Me.lblVariable.Text), MsgBoxStyle.OkOnly, String.Format("Invalid {0}", Me.lblVariable.Text))
             Exit Sub
         Else
@@ -77,9 +78,9 @@ Public Class BenefitsFrm
                     Working()
 
                     oUser.ChangeAppStatus(Me, "Generating Secondary Benefit Report . . . ")
-                    ' The number was checked above; CDate parses the combo text with the current
+                    ' The number was parsed above; CDate parses the combo text with the current
                     ' culture.
-                    ReportDT = RIAAReportProxy.getSecondaryBenefit(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
+                    ReportDT = RIAAReportProxy.getSecondaryBenefit(LoBAgyKey, EAPFPKey, nVariable, CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
 
                     Dim Rpt As New rptSecondaryBenefitReport
 
@@ -114,7 +115,7 @@ Public Class BenefitsFrm
 
                     oUser.ChangeAppStatus(Me, "Generating Benefits by Poverty Report . . . ")
 
-                    ReportDT = RIAAReportProxy.getBenefitsByPoverty(LoBAgyKey, EAPFPKey, CType(Me.txtVariable.Text, Integer), CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
+                    ReportDT = RIAAReportProxy.getBenefitsByPoverty(LoBAgyKey, EAPFPKey, nVariable, CDate(Me.cboStartDt.Text), CDate(Me.cboEndDt.Text))
 
                     Dim Rpt As New rptBenefitsbyPovertyReport
 
