@@ -243,6 +243,23 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AMembersSSNUsedForTheHOHOfAnotherApplicationIsAmongTheSavedWarnings()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        Assert.False(Save(NewApplication(oUser, "301770001", "Hal", "Hart")).Halt)
+        ' A second household whose member has the first household's HOH's SSN.
+        Dim oApp As App.Application = NewApplication(oUser, "301770002", "Ivy", "Ives")
+        For Each oMember As App.Member In oApp.Members
+            If Not oMember.IsHOH Then oMember.SSN = "301770001"
+        Next
+        Dim exSaved = Save(oApp)
+
+        Assert.False(exSaved.Halt, exSaved.Message)
+        ' The application's Print > Validation History.
+        Dim dtHistory As DataTable = Compression.DecompressDataSet(RIAAReportProxy.getApplicationValidationHistoryReport(oApp.ApplicationKey)).Tables(0)
+        Assert.Contains("Member's SSN was used for the ***Head of Household*** on at least 1 prior application.", dtHistory.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("RuleDesc"))))
+    End Sub
+
+    <Fact>
     Public Sub AnApplicationSavedMeanwhileByAnotherUserIsNotOverwritten()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oApp As App.Application = NewApplication(oUser, "301550005", "Rhea", "Ross")

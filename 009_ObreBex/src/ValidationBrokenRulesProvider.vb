@@ -478,7 +478,7 @@ Partial Public Class ValidationBrokenRulesProvider
                 End If
             Next
             AssertRule(RuleString, True, True, True, BrokenRuleString, sKey)
-
+        Else
             AssertRule(RuleString, False, True, True, "", sKey)
         End If
 
