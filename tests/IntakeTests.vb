@@ -260,6 +260,26 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AnUploadedApplicationWhoseHOHHasAnApplicationAtAnotherAgencyGivesThatAgencysContact()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        ' Saved off line with the SSN of Dee Dunn, HOH of the state agency's application 1504, then uploaded.
+        oUser.ForceOffLine = True
+        Try
+            Save(NewApplication(oUser, "777889999", "Dora", "Dale"))
+        Finally
+            oUser.ForceOffLine = False
+        End Try
+        Dim oQueue As New App.QueuedApplications
+        oQueue.UploadQueuedApplications()
+        Dim oRefused As App.QueuedApplication = oQueue.Cast(Of App.QueuedApplication)().Single(Function(q) q.SSN = "777889999")
+        Dim dtRules As DataTable = Compression.DecompressDataSet(oRefused.FileName).Tables("BrokenRules")
+        oRefused.DeleteFile()
+
+        Dim sDetail As String = CStr(dtRules.Select("RuleDesc = 'HOH''s SSN was used for the ***Head of Household*** on at least 1 prior application.'")(0)("LongDesc"))
+        Assert.Contains("State Contact" & vbCrLf & "State Energy Office", sDetail)
+    End Sub
+
+    <Fact>
     Public Sub AnApplicationSavedMeanwhileByAnotherUserIsNotOverwritten()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Dim oApp As App.Application = NewApplication(oUser, "301550005", "Rhea", "Ross")

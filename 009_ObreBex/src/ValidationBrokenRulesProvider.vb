@@ -118,7 +118,7 @@ Partial Public Class ValidationBrokenRulesProvider
 
         _oVendor.LoadExisting(_nAgencyKey, -1, "")
         _oCodes.LoadExisting()
-        _oAgencies.LoadExisting(_nAgencyKey)
+        _oAgencies.LoadExisting(-1)
         _oFundPrograms.LoadExisting(_nAgencyKey, 0, True, False)
         _oRestrictedSSNs.LoadExisting(_nAgencyKey)
         ' The county list is loaded under one of two region codes chosen by license, and
@@ -2399,9 +2399,9 @@ Partial Public Class ValidationBrokenRulesProvider
     Private Function FormatAgencyInformation(ByVal AgencyKey As Integer, ByVal ApplicationDate As Date, ByVal AppStatus As String) As String
         Dim Result As String = ""
 
-        ' Contact details come from the first row of _oAgencies, which was loaded in the
-        ' constructor for the acting agency.
-        Dim oRow As DataRow = _oAgencies.ObjectData.Rows(0)
+        ' Contact details come from the row of _oAgencies, loaded in the constructor with every
+        ' agency, for the agency that created the application.
+        Dim oRow As DataRow = _oAgencies.ObjectData.Select("AgencyKey = " & AgencyKey)(0)
 
         Result &= "This application was created by another agency." & vbCrLf
         Result &= "Application Date: " & ApplicationDate.ToShortDateString
