@@ -765,6 +765,36 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub ANewActionPlanSavedOnCloseWithoutALifeAreaStaysOpenWithItsGoal()
+        Dim oShown As New List(Of String)
+        Dim bOpen As Boolean, nGoals As Integer
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
+              oPlan As Timer = WhenShown("ActionPlanFrm",
+                Sub(oFrm)
+                    ' Goal A in 90 days, no life area chosen; closed and saved, then closed with the X.
+                    Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    oFrm.Controls.Find("uTxtGoalLetter", True)(0).Text = "A"
+                    CType(oFrm.Controls.Find("cboGoalDuration", True)(0), ComboBox).SelectedIndex = 2
+                    oFrm.Controls.Find("uTxtGoal", True)(0).Text = "Pay the rent on time"
+                    oFrm.Controls.Find("uccTargetDate", True)(0).Text = "01/15/2027"
+                    Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdClose", True)(0), "OnClick")
+                    bOpen = oFrm.Visible
+                    nGoals = CType(oFrm.Controls.Find("grdActions", True)(0), UltraGrid).Rows.Count
+                    oFrm.Close()
+                End Sub)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
+            Raise(oForm.Controls.Find("AddActionPlanbtn", True)(0), "OnClick")
+            oForm.Dispose()
+        End Using
+
+        Assert.Equal({"EVDELIN: A goal must be present and all information must be filled in!"}, oShown)
+        Assert.True(bOpen)
+        Assert.Equal(1, nGoals)
+    End Sub
+
+    <Fact>
     Public Sub AnIncomeLineComputedOnTheIncomeCalculatorIsSavedAndPrinted()
         Dim oShown As New List(Of String)
         Dim oTexts As New List(Of String)

@@ -199,17 +199,17 @@ Public Class ActionPlanFrm
         ' Users without edit rights get a warning and the form closes without any save.
         If oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditCIApplications) Then
 
-            formclose()
+            If Not formclose() Then Exit Sub
 
         Else
             MessageBox.Show("All changes will not be saved! you do not have permission granted by system administrator", "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End If
-        ' Close runs after either branch.
+        ' Close runs after either branch, unless the save check above kept the form open.
         Me.Close()
 
     End Sub
-    Private Sub formclose()
+    Private Function formclose() As Boolean
         Dim response As DialogResult
         response = MessageBox.Show("Save Changes?", "EVDELIN", MessageBoxButtons.YesNo, MessageBoxIcon.Error)
         If response = DialogResult.Yes Then
@@ -236,7 +236,7 @@ Public Class ActionPlanFrm
                     Me.DialogResult = DialogResult.OK
                 Else
                     MessageBox.Show("A goal must be present and all information must be filled in!", "EVDELIN", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Exit Sub
+                    Return False
                 End If
             Else
                 ' Existing plans always return Cancel. The caller sees OK only when a new plan was
@@ -253,8 +253,8 @@ Public Class ActionPlanFrm
         End If
 
         'User selected no to save - exit with no action
-
-    End Sub
+        Return True
+    End Function
     ''' <summary>
     ''' Offline loading in LoadActionPlanGrid and LoadNoteGrid looks tables up by these same names.
     ''' This must run after formclose has stored any new plan key, otherwise the tables are filed
