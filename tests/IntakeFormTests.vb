@@ -795,6 +795,31 @@ Public Class IntakeFormTests
     End Sub
 
     <Fact>
+    Public Sub AnActionPlanPrintedStillOffersEveryGoalDuration()
+        Dim oShown As New List(Of String), oTexts As New List(Of String)
+        Dim aDurations As String() = Nothing
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown), oReader As Timer = ReadReports(oTexts)
+            oMain.Show()
+            Dim oForm As Form = OpenBakersApplication(oMain, "tcpFamilyDevelopment", True)
+            Dim oPlans As UltraGrid = CType(oForm.Controls.Find("FDActionPlangrd", True)(0), UltraGrid)
+            Using oOpened As Timer = WhenShown("ActionPlanFrm",
+                Sub(oFrm)
+                    ' The sample plan printed, then its goal edited: the durations to choose from.
+                    Raise(oFrm.Controls.Find("cmdPrintRpt", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdEditGoal", True)(0), "OnClick")
+                    aDurations = CType(oFrm.Controls.Find("cboGoalDuration", True)(0), ComboBox).Items.Cast(Of DataRowView)().Select(Function(r) r("CodeName").ToString()).ToArray()
+                    oFrm.Close()
+                End Sub)
+                ClickRow(oPlans.Controls.OfType(Of DataGridView)().First(), 0, MouseButtons.Left, "Edit")
+            End Using
+            oForm.Dispose()
+        End Using
+
+        Assert.Empty(oShown)
+        Assert.Equal({"30 Days", "60 Days", "90 Days"}, aDurations)
+    End Sub
+
+    <Fact>
     Public Sub AnIncomeLineComputedOnTheIncomeCalculatorIsSavedAndPrinted()
         Dim oShown As New List(Of String)
         Dim oTexts As New List(Of String)

@@ -523,6 +523,8 @@ Public Class ActionPlanFrm
                     row("GoalDuration") = (DurationInfo.ToTable.Rows(0).Item("CodeDescription").ToString)
                 End If
             Next
+            ' The combo gets back the filter LoadGoalDurations gave it, with every goal duration.
+            DurationInfo.RowFilter = "CategoryKey = 55"
         End If
 
         dvNotesView.Table = dtNotesTable
