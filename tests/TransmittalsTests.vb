@@ -188,6 +188,22 @@ Public Class TransmittalsTests
     End Sub
 
     <Fact>
+    Public Sub ABatchClaimsPrintThatFailsTellsTheUserWhy()
+        SignIn(2, "worker", "riaa")
+        Dim oShown As New List(Of String)
+        Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown)
+            oMain.Show()
+            ' Claims management opens on no batch; Print with labels ticked finds no claims to label.
+            SysUtils.ShowClaimsManagementFrm(oMain)
+            Dim oForm As Form = oMain.MdiChildren.Single()
+            CType(oForm.Controls.Find("cbPrintLabels", True)(0), CheckBox).Checked = True
+            CType(oForm.Controls.Find("cmdPrint", True)(0), Button).PerformClick()
+        End Using
+
+        Assert.Equal(New String() {"RIAA: There are no labels for selected criteria"}, oShown)
+    End Sub
+
+    <Fact>
     Public Sub AnAuditQuestionSetUpWithItsAnswerIsAskedUntilItIsDeletedWithIt()
         SignIn(2, "worker", "riaa")
         ' As the audit setup screen saves a new question of the agency and then its answer.

@@ -48,7 +48,7 @@ Public Class BatchClaimsReportFrm
                 Me.Close()
             End If
         Catch ex As Exception
-            'do nothing
+            MessageBox.Show(ex.Message, "RIAA", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
