@@ -284,6 +284,20 @@ Public Class ReportLogicTests
     End Sub
 
     <Fact>
+    Public Sub TheAwardBalancesScreenShowsTheAwardChosenAndBearsAClearedChoice()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Using oMain As New Form With {.IsMdiContainer = True}
+            oMain.Show()
+            ReportFrms.ShowAwardBalancesFrm(oMain)
+            Dim oForm As Form = oMain.MdiChildren.Single()
+            Dim cbo As ComboBox = CType(oForm.Controls.Find("AwardCbo", True)(0), ComboBox)
+            cbo.SelectedIndex = 0
+            Assert.Equal(cbo.Text, CType(CType(oForm.Controls.Find("AwardPG", True)(0), PropertyGrid).SelectedObject, AwardBalancesFrm.AwardInfo).DMSAwardNumber)
+            cbo.SelectedIndex = -1
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheBenefitsByPovertyReportAsksForAWholePovertyPercentage()
         ClientStart.SignIn(2, "worker", "riaa")
         Dim oShown As New List(Of String), oTexts As New List(Of String)

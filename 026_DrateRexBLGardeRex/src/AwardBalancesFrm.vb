@@ -218,7 +218,8 @@ Public Class AwardBalancesFrm
 
     Private Sub AwardCbo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AwardCbo.ValueChanged
         ' Awards is filled from AwardList in the same order the combo lists it, so the combo index
-        ' also indexes Awards.
+        ' also indexes Awards once it is filled; a change before that, or a cleared selection, is left.
+        If AwardCbo.SelectedIndex < 0 OrElse AwardCbo.SelectedIndex >= Awards.Count Then Exit Sub
         AwardPG.SelectedObject = Awards.Item(AwardCbo.SelectedIndex)
     End Sub
 
