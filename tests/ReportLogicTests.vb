@@ -298,6 +298,19 @@ Public Class ReportLogicTests
     End Sub
 
     <Fact>
+    Public Sub TheCFLReportOfAPriorPullOffersThePullDatesAsCutoffDates()
+        ClientStart.SignIn(2, "worker", "riaa")
+        Using oForm As New MasterVendorDatePullFrm
+            oForm.Show()
+            CType(oForm.Controls.Find("RePullRB", True)(0), RadioButton).Checked = True
+            ' Ann Able's application of 11/05/2025 is in a vendor-sponsored program.
+            Dim cbo As ComboBox = CType(oForm.Controls.Find("MasterVendorCutoffDatePullCBO", True)(0), ComboBox)
+            cbo.SelectedIndex = cbo.FindStringExact("2025-11-05")
+            Assert.Equal(#11/5/2025#, CDate(cbo.SelectedValue))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheBenefitsByPovertyReportAsksForAWholePovertyPercentage()
         ClientStart.SignIn(2, "worker", "riaa")
         Dim oShown As New List(Of String), oTexts As New List(Of String)

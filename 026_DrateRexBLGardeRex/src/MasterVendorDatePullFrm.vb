@@ -55,6 +55,7 @@ Public Class MasterVendorDatePullFrm
             Try
                 MasterVendorCBO.DataSource = RIAAWServiceProxy.GetMasterVendors()
                 MasterVendorDatePullCBO.DataSource = RIAAWServiceProxy.GetMasterVendorsDatePull(oUser.ActAsAgencyKey)
+                MasterVendorCutoffDatePullCBO.DataSource = RIAAWServiceProxy.GetMasterVendorsDatePull(oUser.ActAsAgencyKey)
             Catch ex As IsNotOnlineException
                 'Let user know connection has been lost and form won't open and close the form.
                 Me.Close()
@@ -63,8 +64,9 @@ Public Class MasterVendorDatePullFrm
                 Throw
             End Try
             ' SelectedValue becomes DatePulled, which ExportFile converts with CDate for a prior
-            ' pull.
+            ' pull, for the pull date and the cutoff date alike.
             MasterVendorDatePullCBO.ValueMember = "DatePulled"
+            MasterVendorCutoffDatePullCBO.ValueMember = "DatePulled"
             RePullRB_CheckedChanged(RePullRB, EventArgs.Empty)
         End If
     End Sub
