@@ -134,6 +134,32 @@ Public Class TransmittalsTests
     End Sub
 
     <Fact>
+    Public Sub TheMoratoriumFilesOfATransmittalHoldOnlyItsOwnClaims()
+        SignIn(2, "worker", "riaa")
+        ' A moratorium run of two electronic transmittals, one claim of no amount each: the run's
+        ' two claims, the second on a transmittal of its own.
+        Dim oRun As DataTable = RunBatch().Copy()
+        For Each oRow As DataRow In oRun.Rows
+            oRow("ClaimAmount") = 0
+            oRow("DoesElectronicTransmittals") = True
+        Next
+        oRun.Rows(1)("TransmittalKey") = CInt(oRun.Rows(0)("TransmittalKey")) + 1
+        oRun.Rows(1)("TransmittalNmbr") = CStr(oRun.Rows(0)("TransmittalNmbr")).Trim & "B"
+        Dim aNmbrs As String() = oRun.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("TransmittalNmbr")).Trim).ToArray()
+        Dim sFolder As String = FileSystem.ApplicationPath() & "vendoredi" & IO.Path.DirectorySeparatorChar
+        If IO.Directory.Exists(sFolder) Then IO.Directory.Delete(sFolder, True)
+
+        Dim oEDI As New EDIGeneration(oRun)
+        oEDI.GenerateMorattoriumEDIFiles()
+
+        ' One text file and one signature sheet a transmittal, the batch header of each under its number.
+        Assert.Equal(aNmbrs.Select(Function(s) s & ".txt"), IO.Directory.GetFiles(sFolder, "*.txt").Select(Function(s) IO.Path.GetFileName(s)).OrderBy(Function(s) s, StringComparer.Ordinal))
+        Dim sVendor As String = CStr(oRun.Rows(0)("VendorName")).Trim
+        Assert.All(aNmbrs, Sub(s) Assert.True(IO.File.Exists(sFolder & s & " for " & sVendor & "  Signature Sheet.pdf"), s))
+        Assert.All(aNmbrs, Sub(s) Assert.Equal(s, IO.File.ReadAllLines(sFolder & s & ".txt")(1).Substring(17, s.Length)))
+    End Sub
+
+    <Fact>
     Public Sub ABatchOfClaimsCreatedForTheQualifiedApplicationsIsPrintedByItsName()
         SignIn(2, "worker", "riaa")
         Dim sBatch As String = "Crisis top-up " & Guid.NewGuid().ToString("N").Substring(0, 6)

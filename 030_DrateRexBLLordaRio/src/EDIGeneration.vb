@@ -141,7 +141,7 @@ Public Class EDIGeneration
             nCounter += 1
         Loop
 
-        oDV.RowFilter = "ClaimAmount = 0"
+        oDV.RowFilter &= " AND ClaimAmount = 0"
         rptMorReport.DataSource = oDV
         rptMorReport.DataMember = "table"
         rptMorReport.Run()
