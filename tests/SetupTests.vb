@@ -462,6 +462,29 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub SearchOnDMSLineItemsAfterAnotherProgramIsPickedPreselectsThatProgramsLineItem()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown), oList As New DrateRex.BL.MileRio.LineItemMgmtFrm
+            oList.Show()
+            Dim cboProgram As ComboBox = CType(oList.Controls.Find("cboEVDELINFundingProgram", True)(0), ComboBox)
+            Dim grdList As UltraGrid = CType(oList.Controls.Find("grdLineItems", True)(0), UltraGrid)
+            ' The user clicks a Crisis row of crisis benefits, then picks Regular EAP, whose first row is then active, and clicks Search.
+            cboProgram.SelectedValue = 1
+            cboProgram.SelectedValue = 2
+            grdList.ActiveRow = grdList.Rows.Cast(Of UltraGridRow)().First(Function(r) r.Cells("LineItemTypeDesc").Text = "Crisis Benefits")
+            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grdList, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+            cboProgram.SelectedValue = 1
+            CType(oList.Controls.Find("btnSearch", True)(0), Button).PerformClick()
+
+            Dim oPicker As Form = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "LineItemSearchFrm")
+            Dim grdPicker As UltraGrid = CType(oPicker.Controls.Find("grdLineItems", True)(0), UltraGrid)
+            Assert.Equal({"Energy Assistance Benefits"}, grdPicker.Selected.Rows.Cast(Of UltraGridRow)().Select(Function(r) r.Cells("LineItemTypeDesc").Text))
+            oPicker.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ADocumentTypeAddedOnDocumentTypesIsReadBackAndACopyKeepsItsEntityTypes()
         SignIn(1, "admin", "riaa")
         Dim oShown As New List(Of String)

@@ -43,9 +43,8 @@ Partial Public Class LineItemMgmtFrm
             MsgBox("You must select a line item to change.")
             Exit Sub
         Else
-            ' lblSearch.Text holds the line item type copied from the clicked row in
-            ' grdLineItems_MouseClick.
-            Dim oLineItemSearchFrm As New LineItemSearchFrm(CInt(Me.cboEVDELINFundingProgram.SelectedValue), Me.grdLineItems.ActiveRow.Cells("ProgramYear").Text, Me.lblSearch.Text, CInt(Me.grdLineItems.ActiveRow.Cells("ADMSProgramKey").Text), Me.grdLineItems.ActiveRow.Cells("LineItemGroupDescription").Text)
+            ' The line item type is read from the active row, like its year, ADMS program and group.
+            Dim oLineItemSearchFrm As New LineItemSearchFrm(CInt(Me.cboEVDELINFundingProgram.SelectedValue), Me.grdLineItems.ActiveRow.Cells("ProgramYear").Text, Me.grdLineItems.ActiveRow.Cells("LineItemTypeDesc").Text, CInt(Me.grdLineItems.ActiveRow.Cells("ADMSProgramKey").Text), Me.grdLineItems.ActiveRow.Cells("LineItemGroupDescription").Text)
             oLineItemSearchFrm.Show()
         End If
 
