@@ -284,6 +284,7 @@ Public Class FundingSourcesFrm
         If Me.InvokeRequired Then
             Me.Invoke(New EventHandler(AddressOf cmdAddNewBudget_Click), New Object() {sender, e})
         Else
+            If grdFundPrograms.ActiveRow Is Nothing Then Exit Sub
             Dim sAgencyKeys As String = "" 'the users agency key
             Dim oAgencySelect As AgencySelectFrm
 
