@@ -29,6 +29,18 @@ Public Class NormetraTests
         Assert.Equal("4711", oBackDT.ExtendedProperties("CheckSum"))
     End Sub
 
+    ' A name with an accent keeps its letters through the compressed XML both ways.
+    <Fact>
+    Public Sub CompressedDataSetRoundTripKeepsAccentedLetters()
+        Dim oDS As New DataSet("ApplicationData")
+        oDS.Tables.Add("Members").Columns.Add("LastName", GetType(String))
+        oDS.Tables(0).Rows.Add("Nuñez-Gérard")
+
+        Dim oBack As DataSet = Compression.DecompressDataSet(Compression.CompressDataSet(oDS))
+
+        Assert.Equal("Nuñez-Gérard", oBack.Tables("Members").Rows(0)("LastName"))
+    End Sub
+
     ' The agency picked at the first start is set in the settings and never disposed (the identity
     ' keeps them to the program's end): it is in the file once the settings are finalized.
     <Fact>

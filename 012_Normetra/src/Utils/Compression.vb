@@ -58,7 +58,7 @@ Namespace Utils
                 ReDim btBuffer(ms.Length - 1)
                 iReadBytes = ms.Read(btBuffer, 0, btBuffer.Length)
 
-                sNewFile = (System.Text.Encoding.ASCII.GetString(btBuffer))
+                sNewFile = (System.Text.Encoding.UTF8.GetString(btBuffer))
                 ms.Close()
                 ' Strips "-hh:mm" offsets from date values so the stored text carries no offset.
                 DateHandler.RemoveTimeZone(sNewFile)
@@ -159,6 +159,9 @@ Namespace Utils
             Dim bResult As System.Text.StringBuilder = New System.Text.StringBuilder
             Dim iTotalSize As Integer = 0
             Dim s As InflaterInputStream
+            ' The decoder keeps a character whose bytes are split between two reads.
+            Dim oDecoder As System.Text.Decoder = System.Text.Encoding.UTF8.GetDecoder()
+            Dim cChars(System.Text.Encoding.UTF8.GetMaxCharCount(bData.Length)) As Char
             Try
                 s = New InflaterInputStream(New MemoryStream(bValue))
                 Do
@@ -168,7 +171,7 @@ Namespace Utils
                         Exit Do
                     End If
                     iTotalSize += iSize
-                    bResult.Append(System.Text.Encoding.ASCII.GetString(bData, 0, iSize))
+                    bResult.Append(cChars, 0, oDecoder.GetChars(bData, 0, iSize, cChars, 0))
                 Loop
                 s.Close()
                 DeCompress = bResult.ToString()
