@@ -613,6 +613,25 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub AnSSNAddedToTheRestrictedListBeforeItsFileIsDownloadedIsSaved()
+        Dim oIdentity = SignIn(1, "admin", "riaa")
+        Dim sAdded As String = (CInt(sSSN) + 2).ToString()
+        ' The client has no list file: none has been downloaded to it.
+        IO.File.Delete(FileSystem.ApplicationPath() & oIdentity.ApplicationSettings("RestrictedSSN"))
+        Dim oList As New ZalvaRio.RestrictedSSN(False)
+        oList.LoadExisting(False)
+        Assert.False(oList.NeedsToSave)
+        oList.AddNew()
+        ' As the screen's SSN box, bound to the list's SSN, sets it.
+        oList.a(1).SSN = CInt(sAdded)
+
+        oList.Save()
+
+        Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted(sAdded))
+        Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted("123456789"))
+    End Sub
+
+    <Fact>
     Public Sub AMessageSentToAnAgencyIsReadByItsUser()
         SignIn(1, "admin", "riaa")
         Dim oShown As New List(Of String)

@@ -93,9 +93,13 @@ namespace ZalvaRio
             }
             else
             {
-                // An empty table stands in when no file exists, so later calls that touch oMyData
-                // do not hit null.
-                oMyData = new System.Data.DataTable();
+                // An empty list with the file's columns, in a DataSet, stands in when no file
+                // exists, so NeedsToSave, AddNew and Save work on it as on a loaded list.
+                oMyData = new System.Data.DataSet().Tables.Add("RestrictedSSN");
+                oMyData.Columns.Add("RestrictedSSNKey", typeof(int));
+                oMyData.Columns.Add("AgencyKey", typeof(int));
+                oMyData.Columns.Add("SSN", typeof(int));
+                oMyDataCollection = new Collection();
             }
 
             MarkClean();
@@ -198,8 +202,7 @@ namespace ZalvaRio
         {
             get
             {
-                // Throws when oMyData has no DataSet, as with the empty table created in
-                // LoadExisting.
+                // Throws when oMyData has no DataSet.
                 return oMyData.DataSet.HasChanges();
             }
         }
