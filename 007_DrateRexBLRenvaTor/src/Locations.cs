@@ -69,18 +69,17 @@ namespace DrateRex.BL.RenvaTor
         }
 
         /// <summary>
-        /// The row's Isactive column holds the inverse of this property, so both getter and setter
-        /// negate it.
+        /// The row's Isactive column holds this property as it is (true for an active location).
         /// </summary>
         public bool IsActive
         {
             get
             {
-                return System.Convert.ToBoolean(Microsoft.VisualBasic.CompilerServices.Operators.NotObject(_oMyRow["Isactive"]));
+                return System.Convert.ToBoolean(_oMyRow["Isactive"]);
             }
             set
             {
-                _oMyRow["Isactive"] = !value;
+                _oMyRow["Isactive"] = value;
                 MarkDirty();
             }
         }
