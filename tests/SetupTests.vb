@@ -354,6 +354,22 @@ Public Class SetupTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AFundProgramEditedBeforeAKeyIsLookedUpIsSaved()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        Program(oFunding, "Summer Fill").Description = "Summer Fill " & sRun
+        ' The claims look fund programs up by their internal IDs in the fund source they hold.
+        Assert.Equal(1, oFunding(DrateRex.BL.DalvoNex.FundingSource.CommonInternalIDs.Regular))
+
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Equal("Summer Fill " & sRun, Program(oReread, "Summer Fill").Description)
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function

@@ -310,7 +310,8 @@ Public Class FundingSource
     End Property
 
     ''' <summary>
-    ''' Reloads both tables from disk, then builds the InternalID to EAPFPKey map.
+    ''' Loads both tables from disk when they are not loaded yet, then builds the InternalID to
+    ''' EAPFPKey map.
     ''' </summary>
     Private Sub LoadFastSearchArray()
         Dim nIndex As Integer
@@ -318,7 +319,7 @@ Public Class FundingSource
         Dim nCount As Integer
         Dim oDV As DataView = Nothing
         Try
-            LoadExisting(False)
+            If oMyData Is Nothing Then LoadExisting(False)
             oDV = New DataView(oMyData)
             oDV.Sort = "InternalID DESC"
             ' Item(0) throws on an empty table. The flag then stays False and the caller
