@@ -370,6 +370,24 @@ Public Class SetupTests
         Assert.Equal("Summer Fill " & sRun, Program(oReread, "Summer Fill").Description)
     End Sub
 
+    <Fact>
+    Public Sub AnAnnualBudgetSavedTwiceIsAddedOnce()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        Dim oBudgets As DrateRex.BL.DalvoNex.AnnualBudgetCollection = Program(oFunding, "State Office Fund").AnnualBudgets
+        oBudgets.ValidAddNew = True
+        oBudgets.InsertAgencyKeys = "1"
+        Dim oNew As DrateRex.BL.DalvoNex.AnnualBudget = CType(oBudgets.AddNew(), DrateRex.BL.DalvoNex.AnnualBudget)
+
+        oFunding.Save()
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Single(Program(oReread, "State Office Fund").AnnualBudgets.OfType(Of DrateRex.BL.DalvoNex.AnnualBudget)().Where(Function(b) b.ProgramYear = oNew.ProgramYear))
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function

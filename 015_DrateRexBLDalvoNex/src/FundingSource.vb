@@ -416,8 +416,8 @@ Public Class FundingSource
         Try
             'See what has changed in our working set of data
             oCompleteFundPrograms = oMyData.Copy
-            ' These are copies, so the accepting and rejecting below never touch the row
-            ' states of the live tables.
+            ' These are copies, so the accepting and rejecting of the sets below never touch
+            ' the row states of the live tables.
             oCompleteAnnualBudgets = _oDTAnnualBudgets.Copy
             oChanges = oCompleteFundPrograms.GetChanges
             oChangesAnnual = oCompleteAnnualBudgets.GetChanges
@@ -464,6 +464,10 @@ Public Class FundingSource
             oDSDeleted.RejectChanges()
 
             SaveFiscalData(CompressDataSet(oDS, XmlWriteMode.WriteSchema), CompressDataSet(oDSDeleted, XmlWriteMode.WriteSchema))
+            ' The live tables are accepted once the service has the changes, so a second Save
+            ' does not send them again.
+            oMyData.AcceptChanges()
+            _oDTAnnualBudgets.AcceptChanges()
 
             ' This runs only when SaveFiscalData returns. If it throws, the object stays
             ' dirty.
