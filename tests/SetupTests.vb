@@ -388,6 +388,21 @@ Public Class SetupTests
         Assert.Single(Program(oReread, "State Office Fund").AnnualBudgets.OfType(Of DrateRex.BL.DalvoNex.AnnualBudget)().Where(Function(b) b.ProgramYear = oNew.ProgramYear))
     End Sub
 
+    <Fact>
+    Public Sub TheProgramsAreFoundByTheirInternalIDsAfterAFundProgramIsAdded()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        ' As Add does; the new program has no internal ID.
+        oFunding.FundPrograms.ValidAddNew = True
+        CType(oFunding.FundPrograms.AddNew(), DrateRex.BL.DalvoNex.FundProgram).Name = "Other Fund " & sRun
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Equal(2, oReread(DrateRex.BL.DalvoNex.FundingSource.CommonInternalIDs.Crisis))
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function

@@ -311,7 +311,7 @@ Public Class FundingSource
 
     ''' <summary>
     ''' Loads both tables from disk when they are not loaded yet, then builds the InternalID to
-    ''' EAPFPKey map.
+    ''' EAPFPKey map from the programs that have an InternalID.
     ''' </summary>
     Private Sub LoadFastSearchArray()
         Dim nIndex As Integer
@@ -321,6 +321,7 @@ Public Class FundingSource
         Try
             If oMyData Is Nothing Then LoadExisting(False)
             oDV = New DataView(oMyData)
+            oDV.RowFilter = "InternalID IS NOT NULL"
             oDV.Sort = "InternalID DESC"
             ' Item(0) throws on an empty table. The flag then stays False and the caller
             ' returns -1.
