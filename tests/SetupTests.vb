@@ -354,6 +354,55 @@ Public Class SetupTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AFundProgramEditedBeforeAKeyIsLookedUpIsSaved()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        Program(oFunding, "Summer Fill").Description = "Summer Fill " & sRun
+        ' The claims look fund programs up by their internal IDs in the fund source they hold.
+        Assert.Equal(1, oFunding(DrateRex.BL.DalvoNex.FundingSource.CommonInternalIDs.Regular))
+
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Equal("Summer Fill " & sRun, Program(oReread, "Summer Fill").Description)
+    End Sub
+
+    <Fact>
+    Public Sub AnAnnualBudgetSavedTwiceIsAddedOnce()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        Dim oBudgets As DrateRex.BL.DalvoNex.AnnualBudgetCollection = Program(oFunding, "State Office Fund").AnnualBudgets
+        oBudgets.ValidAddNew = True
+        oBudgets.InsertAgencyKeys = "1"
+        Dim oNew As DrateRex.BL.DalvoNex.AnnualBudget = CType(oBudgets.AddNew(), DrateRex.BL.DalvoNex.AnnualBudget)
+
+        oFunding.Save()
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Single(Program(oReread, "State Office Fund").AnnualBudgets.OfType(Of DrateRex.BL.DalvoNex.AnnualBudget)().Where(Function(b) b.ProgramYear = oNew.ProgramYear))
+    End Sub
+
+    <Fact>
+    Public Sub TheProgramsAreFoundByTheirInternalIDsAfterAFundProgramIsAdded()
+        SignIn(1, "admin", "riaa")
+        Dim oFunding As New DrateRex.BL.DalvoNex.FundingSource
+        oFunding.LoadExisting(True)
+        ' As Add does; the new program has no internal ID.
+        oFunding.FundPrograms.ValidAddNew = True
+        CType(oFunding.FundPrograms.AddNew(), DrateRex.BL.DalvoNex.FundProgram).Name = "Other Fund " & sRun
+        oFunding.Save()
+
+        Dim oReread As New DrateRex.BL.DalvoNex.FundingSource
+        oReread.LoadExisting(True)
+        Assert.Equal(2, oReread(DrateRex.BL.DalvoNex.FundingSource.CommonInternalIDs.Crisis))
+    End Sub
+
     Private Shared Function Program(ByVal oFunding As DrateRex.BL.DalvoNex.FundingSource, ByVal sName As String) As DrateRex.BL.DalvoNex.FundProgram
         Return oFunding.FundPrograms.OfType(Of DrateRex.BL.DalvoNex.FundProgram)().Single(Function(p) p.Name = sName)
     End Function
@@ -458,6 +507,29 @@ Public Class SetupTests
             Assert.Equal("Energy Assistance Benefits", oSaved.Cells("LineItemTypeDesc").Text)
             ' The other years (2027 on a database made after September 2026) keep their own line item.
             Assert.All(grdList.Rows.Cast(Of UltraGridRow)().Where(Function(r) CInt(r.Cells("ProgramYear").Value) <> 2026), Sub(r) Assert.Equal(602, CInt(r.Cells("ProgramLineItemKey").Value)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchOnDMSLineItemsAfterAnotherProgramIsPickedPreselectsThatProgramsLineItem()
+        SignIn(1, "admin", "riaa")
+        Dim oShown As New List(Of String)
+        Using oGuard As System.Windows.Forms.Timer = ReportLogicTests.CloseMessageBoxes(oShown), oList As New DrateRex.BL.MileRio.LineItemMgmtFrm
+            oList.Show()
+            Dim cboProgram As ComboBox = CType(oList.Controls.Find("cboEVDELINFundingProgram", True)(0), ComboBox)
+            Dim grdList As UltraGrid = CType(oList.Controls.Find("grdLineItems", True)(0), UltraGrid)
+            ' The user clicks a Crisis row of crisis benefits, then picks Regular EAP, whose first row is then active, and clicks Search.
+            cboProgram.SelectedValue = 1
+            cboProgram.SelectedValue = 2
+            grdList.ActiveRow = grdList.Rows.Cast(Of UltraGridRow)().First(Function(r) r.Cells("LineItemTypeDesc").Text = "Crisis Benefits")
+            GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grdList, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+            cboProgram.SelectedValue = 1
+            CType(oList.Controls.Find("btnSearch", True)(0), Button).PerformClick()
+
+            Dim oPicker As Form = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "LineItemSearchFrm")
+            Dim grdPicker As UltraGrid = CType(oPicker.Controls.Find("grdLineItems", True)(0), UltraGrid)
+            Assert.Equal({"Energy Assistance Benefits"}, grdPicker.Selected.Rows.Cast(Of UltraGridRow)().Select(Function(r) r.Cells("LineItemTypeDesc").Text))
+            oPicker.Close()
         End Using
     End Sub
 
@@ -586,6 +658,25 @@ Public Class SetupTests
         Assert.True(bAdded)
         Assert.True(bEdited)
         Assert.True(bRemoved)
+        Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted("123456789"))
+    End Sub
+
+    <Fact>
+    Public Sub AnSSNAddedToTheRestrictedListBeforeItsFileIsDownloadedIsSaved()
+        Dim oIdentity = SignIn(1, "admin", "riaa")
+        Dim sAdded As String = (CInt(sSSN) + 2).ToString()
+        ' The client has no list file: none has been downloaded to it.
+        IO.File.Delete(FileSystem.ApplicationPath() & oIdentity.ApplicationSettings("RestrictedSSN"))
+        Dim oList As New ZalvaRio.RestrictedSSN(False)
+        oList.LoadExisting(False)
+        Assert.False(oList.NeedsToSave)
+        oList.AddNew()
+        ' As the screen's SSN box, bound to the list's SSN, sets it.
+        oList.a(1).SSN = CInt(sAdded)
+
+        oList.Save()
+
+        Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted(sAdded))
         Assert.True(New ZalvaRio.RestrictedSSN(False).IsRestricted("123456789"))
     End Sub
 

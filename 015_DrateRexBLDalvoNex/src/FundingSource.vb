@@ -310,7 +310,8 @@ Public Class FundingSource
     End Property
 
     ''' <summary>
-    ''' Reloads both tables from disk, then builds the InternalID to EAPFPKey map.
+    ''' Loads both tables from disk when they are not loaded yet, then builds the InternalID to
+    ''' EAPFPKey map from the programs that have an InternalID.
     ''' </summary>
     Private Sub LoadFastSearchArray()
         Dim nIndex As Integer
@@ -318,8 +319,9 @@ Public Class FundingSource
         Dim nCount As Integer
         Dim oDV As DataView = Nothing
         Try
-            LoadExisting(False)
+            If oMyData Is Nothing Then LoadExisting(False)
             oDV = New DataView(oMyData)
+            oDV.RowFilter = "InternalID IS NOT NULL"
             oDV.Sort = "InternalID DESC"
             ' Item(0) throws on an empty table. The flag then stays False and the caller
             ' returns -1.
@@ -415,8 +417,8 @@ Public Class FundingSource
         Try
             'See what has changed in our working set of data
             oCompleteFundPrograms = oMyData.Copy
-            ' These are copies, so the accepting and rejecting below never touch the row
-            ' states of the live tables.
+            ' These are copies, so the accepting and rejecting of the sets below never touch
+            ' the row states of the live tables.
             oCompleteAnnualBudgets = _oDTAnnualBudgets.Copy
             oChanges = oCompleteFundPrograms.GetChanges
             oChangesAnnual = oCompleteAnnualBudgets.GetChanges
@@ -463,6 +465,10 @@ Public Class FundingSource
             oDSDeleted.RejectChanges()
 
             SaveFiscalData(CompressDataSet(oDS, XmlWriteMode.WriteSchema), CompressDataSet(oDSDeleted, XmlWriteMode.WriteSchema))
+            ' The live tables are accepted once the service has the changes, so a second Save
+            ' does not send them again.
+            oMyData.AcceptChanges()
+            _oDTAnnualBudgets.AcceptChanges()
 
             ' This runs only when SaveFiscalData returns. If it throws, the object stays
             ' dirty.
