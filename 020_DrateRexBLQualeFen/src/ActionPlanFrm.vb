@@ -252,7 +252,7 @@ Public Class ActionPlanFrm
 
         End If
 
-        'User selected no to save - exit with no action
+        'Saved, or the user selected no to save - exit with no action
         Return True
     End Function
     ''' <summary>
@@ -516,15 +516,12 @@ Public Class ActionPlanFrm
             dtActionTable.Columns.Add("GoalDuration")
             For Each row As DataRow In dtActionTable.Rows
                 If Not String.IsNullOrEmpty(row("GoalDurationNumber").ToString) Then
-                    ' cboGoalDuration is bound to this same DurationInfo view, so setting
-                    ' RowFilter here also changes the items in that combo. Rows(0) requires a code
+                    ' The code is looked up in the table behind DurationInfo, so the view that
+                    ' cboGoalDuration is bound to keeps its filter. Select(...)(0) requires a code
                     ' whose CodeKey matches the goal's duration number.
-                    DurationInfo.RowFilter = ("CodeKey = " & row("GoalDurationNumber").ToString)
-                    row("GoalDuration") = (DurationInfo.ToTable.Rows(0).Item("CodeDescription").ToString)
+                    row("GoalDuration") = (DurationInfo.Table.Select("CodeKey = " & row("GoalDurationNumber").ToString)(0).Item("CodeDescription").ToString)
                 End If
             Next
-            ' The combo gets back the filter LoadGoalDurations gave it, with every goal duration.
-            DurationInfo.RowFilter = "CategoryKey = 55"
         End If
 
         dvNotesView.Table = dtNotesTable

@@ -55,7 +55,7 @@ Public Class MasterVendorDatePullFrm
             Try
                 MasterVendorCBO.DataSource = RIAAWServiceProxy.GetMasterVendors()
                 MasterVendorDatePullCBO.DataSource = RIAAWServiceProxy.GetMasterVendorsDatePull(oUser.ActAsAgencyKey)
-                MasterVendorCutoffDatePullCBO.DataSource = RIAAWServiceProxy.GetMasterVendorsDatePull(oUser.ActAsAgencyKey)
+                MasterVendorCutoffDatePullCBO.DataSource = CType(MasterVendorDatePullCBO.DataSource, DataTable).Copy()
             Catch ex As IsNotOnlineException
                 'Let user know connection has been lost and form won't open and close the form.
                 Me.Close()
