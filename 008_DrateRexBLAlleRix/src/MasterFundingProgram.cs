@@ -76,11 +76,12 @@ namespace DrateRex.BL.AlleRix
 				oMyData = DrateRexData.DataDownload.MasterFundingProgram();
 				
 				// A placeholder row with key -1 and a blank description is put first, e.g. as a
-				// "none" pick in a list.
+				// "none" pick in a list, and is the row the key and description properties read.
 				var oDR1 = oMyData.NewRow();
 				oDR1[0] = "-1";
 				oDR1[1] = " ";
 				oMyData.Rows.InsertAt(oDR1, 0);
+				oDR = oMyData.Rows[0];
 			}
 			catch (DrateRex.BL.IsNotOnlineException ex)
 			{
