@@ -503,8 +503,9 @@ Public Class Matrix
             strFilter &= " AND MaximumMembers>=" & _oMyApp.Members.Count.ToString
             strFilter &= " AND MinimumIncome<=" & _oMyApp.AnnualIncome.ToString
             strFilter &= " AND MaximumIncome>=" & _oMyApp.AnnualIncome.ToString
-            ' Only the first match is used. With no match, MatrixPoints and MatrixAmountPer keep
-            ' their previous values.
+            ' Only the first match is used. With no match, MatrixPoints stays 0, so the basic
+            ' benefit (amount per point times points) is 0.
+            _oMyApp.MatrixPoints = 0
             For Each oFuelRow As DataRow In _oMyApp.FuelMatrix.ObjectData.Select(strFilter)
 
                 _oMyApp.MatrixPoints = 1
