@@ -110,6 +110,10 @@ Public Class ApplicationRulesTests
         Assert.DoesNotContain("Invalid total claim amount.", Rules(oApp))
         oClaim.ClaimAmount = oApp.BenefitEAP + 1D
         Assert.Contains("Invalid total claim amount.", Rules(oApp))
+        ' The account number of a claim on application 1502: its rule is there once validated again.
+        oClaim.AccountNmbr = "E-2002"
+        oApp.ReValidate()
+        Assert.Contains("Duplication Claim Account Numbers found on different Applications.", Rules(oApp))
     End Sub
 
     <Fact>

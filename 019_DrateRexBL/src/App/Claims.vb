@@ -682,10 +682,11 @@ Namespace App
             If Not Me._oMyApplication.ShouldCheckPrevAirCon Then
                 Return
             End If
-            ' The web-service lookup runs on its own thread so the caller does not wait on the
-            ' network.
+            ' The web-service lookup runs on its own thread, and the validation run waits for it, so
+            ' it reads the claims and writes its rule while the application is still Validating.
             Dim newThread As Threading.Thread = New Threading.Thread(AddressOf FinishValidatePreviousAirConditioner)
             newThread.Start()
+            newThread.Join()
         End Sub
 
         Public Sub FinishValidatePreviousAirConditioner()
@@ -735,6 +736,7 @@ Namespace App
             End If
             Dim newThread As Threading.Thread = New Threading.Thread(AddressOf FinishValidatePreviousClaimAccountNmbr)
             newThread.Start()
+            newThread.Join()
         End Sub
 
         Public Sub FinishValidatePreviousClaimAccountNmbr()
