@@ -140,6 +140,8 @@ Public Class IntakeTests
 
         ' Opened again, as from the search: the second member and the claim are removed.
         Dim oOpened As App.Application = Opened(oApp.ApplicationKey)
+        ' A binder's AddNew, not armed by the Claims tab's Add button, adds no claim.
+        Assert.Null(oOpened.Claims.AddNew())
         For Each oMember As App.Member In oOpened.Members
             If oMember.FirstName = "Sam" Then oOpened.Members.Remove(oMember) : Exit For
         Next

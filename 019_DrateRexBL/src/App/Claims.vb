@@ -1099,8 +1099,8 @@ Namespace App
             Me._oClaimTypeSetup.LoadExisting(False)
 
             For Each oRow As DataRow In Me.oMyData.Rows
-                ' Set per row so that the claims built from stored rows pass the same ValidAddNew
-                ' gate that AddNew uses.
+                ' Set per row as AddNew arms it; it is cleared after the last row, so a later AddNew
+                ' still needs its own arming.
                 Me._bValidAddNew = True
                 Dim oNewClaim As Claim = New Claim(oRow, Me._oMyApplication, Me, Me._oVendors, Me._oFundPrograms, Me._oTaxRates)
                 ' Each claim's tax change is forwarded through TaxChanged, so listeners only need
@@ -1110,6 +1110,7 @@ Namespace App
                 Me.Add(oNewClaim)
 
             Next
+            Me._bValidAddNew = False
         End Sub
 
 
