@@ -771,7 +771,9 @@ Public Class IntakeFormTests
         Using oMain As New Form With {.IsMdiContainer = True}, oGuard As Timer = ReportLogicTests.CloseMessageBoxes(oShown, "Save Changes?"),
               oPlan As Timer = WhenShown("ActionPlanFrm",
                 Sub(oFrm)
-                    ' Goal A in 90 days, no life area chosen; closed and saved, then closed with the X.
+                    ' Delete on the empty grids first; then goal A in 90 days, no life area chosen; closed and saved, then closed with the X.
+                    Raise(oFrm.Controls.Find("cmdDeleteGoal", True)(0), "OnClick")
+                    Raise(oFrm.Controls.Find("cmdDeleteNote", True)(0), "OnClick")
                     Raise(oFrm.Controls.Find("cmdAddGoal", True)(0), "OnClick")
                     oFrm.Controls.Find("uTxtGoalLetter", True)(0).Text = "A"
                     CType(oFrm.Controls.Find("cboGoalDuration", True)(0), ComboBox).SelectedIndex = 2

@@ -354,6 +354,7 @@ Public Class ActionPlanFrm
 
     Private Sub cmdDeleteGoal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteGoal.Click
         'Delete the current row displayed
+        If grdActions.ActiveRow Is Nothing Then Exit Sub
 
         Dim currentKey As Integer = CInt(grdActions.ActiveRow.Cells("FDActionPlanGoalKey").Value)
 
@@ -451,6 +452,7 @@ Public Class ActionPlanFrm
     End Sub
 
     Private Sub cmdDeleteNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteNote.Click
+        If grdNotes.ActiveRow Is Nothing Then Exit Sub
 
         Dim currentKey As Integer = CInt(grdNotes.ActiveRow.Cells("FDActionPlanNoteKey").Value)
 
