@@ -245,6 +245,33 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
+    Public Sub AnUploadedApplicationWithAMemberWhoseSSNIsLeftBlankIsRefusedForTheMissingSSN()
+        Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
+        ' A third member added with a name and birth date but no SSN, saved off line (its "SSN is
+        ' required" error does not stop a local save), then ticked for upload in the queue.
+        oUser.ForceOffLine = True
+        Try
+            Dim oApp As App.Application = NewApplication(oUser, "301660012", "Nina", "Noble")
+            oApp.Members.ValidAddNew = True
+            Dim oMember As App.Member = CType(oApp.Members.AddNew(), App.Member)
+            oMember.FirstName = "Ned"
+            oMember.BirthDate = #3/3/2015#
+            Save(oApp)
+        Finally
+            oUser.ForceOffLine = False
+        End Try
+        Dim oQueue As New App.QueuedApplications
+        Dim oRefused As App.QueuedApplication = oQueue.Cast(Of App.QueuedApplication)().Single(Function(q) q.SSN = "301660012")
+        oRefused.Upload = True
+        oQueue.UploadQueuedApplications()
+        Dim dtRules As DataTable = Compression.DecompressDataSet(oRefused.FileName).Tables("BrokenRules")
+        oRefused.DeleteFile()
+
+        Assert.Equal(1, oQueue.NumberIncorrect)
+        Assert.Contains("The member's SSN is required.", dtRules.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("RuleDesc"))))
+    End Sub
+
+    <Fact>
     Public Sub AMembersSSNUsedForTheHOHOfAnotherApplicationIsAmongTheSavedWarnings()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
         Assert.False(Save(NewApplication(oUser, "301770001", "Hal", "Hart")).Halt)

@@ -567,7 +567,7 @@ Partial Public Class ValidationBrokenRulesProvider
         Dim sSSN1 As String = ""
         Dim sSSN2 As String = ""
 
-        If oRow("SSN") = "000000000" Or oRow("SSN") = "999999999" Then Exit Sub
+        If oRow("SSN").ToString() = "000000000" Or oRow("SSN").ToString() = "999999999" Then Exit Sub
 
         AssertRule(RULE_MEMBERSSNMATCHESANOTHERMEMBERONTHISAPP, False, True, True, BrokenRuleString, "")
 
@@ -618,7 +618,7 @@ Partial Public Class ValidationBrokenRulesProvider
     Private Sub CheckMemberAgainstRestrictedSSN(ByRef oRow As DataRow)
         ' The HOH's SSN is checked in HOHSSNChanged, so HOH rows leave here, and so do rows with a
         ' null IsHOH. Placeholder SSNs and users allowed to view restricted SSNs also leave.
-        If (oRow("SSN") = "000000000" OrElse oRow("SSN") = "999999999" OrElse oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditAppsWithRestrictedSSN)) OrElse IIf(IsDBNull(oRow("IsHOH")), True, oRow("IsHOH")) Then Exit Sub
+        If (oRow("SSN").ToString() = "000000000" OrElse oRow("SSN").ToString() = "999999999" OrElse oUser.CanDoThis(RIAAIdentity.RIAAFunctions.EditAppsWithRestrictedSSN)) OrElse IIf(IsDBNull(oRow("IsHOH")), True, oRow("IsHOH")) Then Exit Sub
 
         Dim oRestSSNParam(0) As Object
         oRestSSNParam(0) = oRow("SSN")
