@@ -247,7 +247,7 @@ Public Class IntakeTests
     <Fact>
     Public Sub AnUploadedApplicationWithAMemberWhoseSSNIsLeftBlankIsRefusedForTheMissingSSN()
         Dim oUser As RIAAIdentity = ClientStart.SignIn(2, "worker", "riaa")
-        ' A third member added with a name and birth date but no SSN, saved off line (its "SSN is
+        ' A third member added with a name but no SSN or birth date, saved off line (its "SSN is
         ' required" error does not stop a local save), then ticked for upload in the queue.
         oUser.ForceOffLine = True
         Try
@@ -255,7 +255,6 @@ Public Class IntakeTests
             oApp.Members.ValidAddNew = True
             Dim oMember As App.Member = CType(oApp.Members.AddNew(), App.Member)
             oMember.FirstName = "Ned"
-            oMember.BirthDate = #3/3/2015#
             Save(oApp)
         Finally
             oUser.ForceOffLine = False

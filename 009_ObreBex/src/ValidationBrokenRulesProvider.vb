@@ -663,7 +663,7 @@ Partial Public Class ValidationBrokenRulesProvider
 
         Dim reason As String
 
-        Dim query = From row In person.ObjectData Where (row("SSN") = ssn And Not ssn = "") Or (row("FirstName") = fname And row("LastName") = lname And row("DOB") = dob) Select row
+        Dim query = From row In person.ObjectData Where (row("SSN") = ssn And Not ssn = "") Or (row("FirstName") = fname And row("LastName") = lname And CStr(row("DOB")) = dob) Select row
         Dim lstRows = query.ToList
 
         reason = ""
